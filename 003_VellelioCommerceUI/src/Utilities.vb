@@ -1,0 +1,3 @@
+Public Class Utilities
+
+End Class

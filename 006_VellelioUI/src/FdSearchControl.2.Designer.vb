@@ -1,0 +1,53 @@
+Partial Public Class FdSearchControl
+    Inherits System.Windows.Forms.UserControl
+
+    Public WithEvents lsvSearchResults As System.Windows.Forms.ListView
+    Friend WithEvents mniLeggiSalvaImpostazioni As System.Windows.Forms.MenuItem
+    Friend WithEvents lblInterruzioneCerca As System.Windows.Forms.Label
+    Public WithEvents btnPerTogliereIlFocusDalListView As System.Windows.Forms.Button
+    Public WithEvents tlbMain As System.Windows.Forms.ToolBar
+    Public WithEvents tbbNew As System.Windows.Forms.ToolBarButton
+    Public WithEvents tbbModify As System.Windows.Forms.ToolBarButton
+    Public WithEvents tbbDuplicate As System.Windows.Forms.ToolBarButton
+    Public WithEvents tbbDelete As System.Windows.Forms.ToolBarButton
+    Public WithEvents tbbVisualize As System.Windows.Forms.ToolBarButton
+    Public WithEvents tbbSearch As System.Windows.Forms.ToolBarButton
+    Public WithEvents tbbSettings As System.Windows.Forms.ToolBarButton
+    Public WithEvents tbbClearFields As System.Windows.Forms.ToolBarButton
+    Public WithEvents tbbCancel As System.Windows.Forms.ToolBarButton
+    Public WithEvents tbbConfirm As System.Windows.Forms.ToolBarButton
+    Public WithEvents tbbExport As System.Windows.Forms.ToolBarButton
+    Public WithEvents tbbCustomAction As System.Windows.Forms.ToolBarButton
+    Friend WithEvents mniRecordSeparator1 As System.Windows.Forms.MenuItem
+    Friend WithEvents mniRecordCopyAllRowsToClipboard As System.Windows.Forms.MenuItem
+    Friend WithEvents mniRecordCopyAllRowsToClipboardWithColumnsHeader As System.Windows.Forms.MenuItem
+    Friend WithEvents mniSumColumns As System.Windows.Forms.MenuItem
+    Friend WithEvents mniCopiaRighe As System.Windows.Forms.MenuItem
+    Friend WithEvents mniSettingsExportInfo As System.Windows.Forms.MenuItem
+    Friend WithEvents mniRefreshAutomatic As System.Windows.Forms.MenuItem
+    Friend WithEvents mniVisualizzaComandoSQL As System.Windows.Forms.MenuItem
+    Public WithEvents lblTestoInAltoADestra As System.Windows.Forms.Label
+    Friend WithEvents lblNumeroDiRighe As System.Windows.Forms.Label
+    Friend WithEvents lblRigaRossaTop As System.Windows.Forms.Label
+    Friend WithEvents lblRigaRossaBottom As System.Windows.Forms.Label
+    Friend WithEvents lblRigaRossaRight As System.Windows.Forms.Label
+    Friend WithEvents lblRigaRossaLeft As System.Windows.Forms.Label
+    Friend WithEvents mniSeparatore1 As System.Windows.Forms.MenuItem
+    Friend WithEvents mniSeparatore2 As System.Windows.Forms.MenuItem
+    Friend WithEvents mniShowSQLCommand As System.Windows.Forms.MenuItem
+    Friend WithEvents mniFieldCopyToClipboard As System.Windows.Forms.MenuItem
+    Friend WithEvents mniFieldShowWithNotepad As System.Windows.Forms.MenuItem
+    Friend WithEvents mniShowHistory As System.Windows.Forms.MenuItem
+    Friend WithEvents mniFieldShowWithWordpad As System.Windows.Forms.MenuItem
+    Friend WithEvents mniSettingsTooltipEnabled As System.Windows.Forms.MenuItem
+    Friend WithEvents mniSettingsSelectAllRowsAfterSearch As System.Windows.Forms.MenuItem
+    Friend WithEvents mniSettingsOverrideAutoModifyOnSingleRecord As System.Windows.Forms.MenuItem
+    Friend WithEvents splOrizzontale As System.Windows.Forms.Splitter
+    Friend WithEvents mniRecordSeparatorBeforeStorico As System.Windows.Forms.MenuItem
+    Friend WithEvents mniRecordSeparator3 As System.Windows.Forms.MenuItem
+    Friend WithEvents mniRecordSeparator4 As System.Windows.Forms.MenuItem
+    Friend WithEvents mniSeparatore0 As System.Windows.Forms.MenuItem
+    Friend WithEvents mniSeparatore3 As System.Windows.Forms.MenuItem
+    Friend WithEvents mniRecordSeparator5 As System.Windows.Forms.MenuItem
+    Public WithEvents imlImages As System.Windows.Forms.ImageList
+End Class

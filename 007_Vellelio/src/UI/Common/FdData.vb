@@ -1,0 +1,77 @@
+Imports System.Data
+Imports Vellelio.Data
+
+Namespace UI.Common
+Public Class FdData
+
+#Region "Methods"
+
+    ' Fa un Commit su tutti i dati
+    Public Shared Function FdCommit(ByVal dataSetSources As DataSet, ByVal dataSetDestination As DataSet, ByVal databaseDestination As FdDatabase) As Boolean
+
+        Return FdCommit(FdDataSet.GetDataTablesParentChildSorted(dataSetSources), dataSetDestination, databaseDestination)
+
+    End Function
+
+    ' Fa un Commit su una sola tabella
+    Public Shared Function FdCommit(ByVal tableSource As DataTable, ByVal dataSetDestination As DataSet, ByVal databaseDestination As FdDatabase) As Boolean
+
+        Return FdCommit(New DataTable() {tableSource}, dataSetDestination, databaseDestination)
+
+    End Function
+
+    ' Fa un Commit su tutte le tabelle
+    Public Shared Function FdCommit(ByVal tablesSources() As DataTable, ByVal dataSetDestination As DataSet, ByVal databaseDestination As FdDatabase) As Boolean
+
+        ' Solo se i dati della Temp sono cambiati leggo il Database
+        ' quindi cerco il Changed poi annullo le modifiche nell'array
+        Dim changes As Boolean = False
+        Dim changedRecords(tablesSources.Length - 1) As DataTable
+        Dim recordsChanged As Integer = 0
+        For Each tableTemp As DataTable In tablesSources
+            Dim changedTable As DataTable = tableTemp.GetChanges()
+            If Not (changedTable Is Nothing) Then
+                changes = True
+
+                ' Copio solo se esiste qualche modifica
+                changedRecords(recordsChanged) = tableTemp
+
+                changedTable.Dispose()
+                recordsChanged += 1
+            End If
+        Next
+
+        If changes Then
+
+            ReDim Preserve changedRecords(recordsChanged - 1)
+
+            ' Eseguo il Commit su tutte le modifiche
+            Try
+                databaseDestination.Commit(changedRecords)
+
+                ' Se Ok eseguo l'AcceptChanges
+                For Each table As DataTable In changedRecords
+                    table.AcceptChanges()
+                    dataSetDestination.Merge(table, False, MissingSchemaAction.Ignore)
+                Next
+            Catch ex As FdDatabaseCommitException
+
+                ' Se Ko Rigetto le modifiche nelle Tabelle Temp, cioè effettua un RollBack delle modifiche
+                For Each table As DataTable In changedRecords
+                    table.RejectChanges()
+                Next
+                FdMsgBox.ErrorWarning(ex.Message, False)
+                Return False
+            End Try
+
+            Return True
+        Else
+            ' Se Non ci sono Changes esco senza fare niente
+        End If
+
+    End Function
+
+#End Region
+
+End Class
+End Namespace

@@ -1,0 +1,2 @@
+Partial Class FdDataset
+End Class
