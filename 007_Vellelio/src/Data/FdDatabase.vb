@@ -52,6 +52,9 @@ Namespace Data
         ''' command as its SelectCommand, and the command builder attaches to the adapter.
         ''' </summary>
         Public Sub New(ByVal connectionString As String, ByVal connectionType As ConnectionTypes)
+            ' SQL Server through OLE DB (SQLOLEDB, SQLNCLI, MSOLEDBSQL) goes through SqlClient, which
+            ' takes the same string once Provider= is stripped (SetConnectionString).
+            If connectionType = ConnectionTypes.OleDb AndAlso IsSqlServerOleDbProvider(connectionString) Then connectionType = ConnectionTypes.SqlClient
             _ConnectionType = connectionType
             InitializeConnection(connectionString)
             _IDbCommand = CreateCommand()
@@ -62,6 +65,17 @@ Namespace Data
         Public Sub New(ByVal connectionString As String)
             Me.New(connectionString, ConnectionTypes.OleDb)
         End Sub
+
+        ''' <summary>
+        ''' True when the string's Provider is one of SQL Server's OLE DB providers.
+        ''' </summary>
+        Private Shared Function IsSqlServerOleDbProvider(ByVal connectionString As String) As Boolean
+            If connectionString Is Nothing Then Return False
+            Dim match As System.Text.RegularExpressions.Match = System.Text.RegularExpressions.Regex.Match(connectionString, "(^|;)\s*Provider\s*=\s*""?(?<p>[^;""]*)", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
+            If Not match.Success Then Return False
+            Dim provider As String = match.Groups("p").Value.Trim.ToUpperInvariant
+            Return provider.StartsWith("SQLOLEDB") OrElse provider.StartsWith("SQLNCLI") OrElse provider.StartsWith("MSOLEDBSQL")
+        End Function
 
 #End Region
 
@@ -941,7 +955,7 @@ ErrorePrg:
 #Region " Handle the DbDataAdapter RowUpdated Event and the Update methods commands in the case of update concurrency conflict "
 
         ' *** Handle the OleDbDataAdapter RowUpdated Event ***
-        Private Sub OleDbRowUpdatedHandler(ByVal sender As Object, ByVal e As OleDb.OleDbRowUpdatedEventArgs)
+        Private Sub OleDbRowUpdatedHandler(ByVal sender As Object, ByVal e As System.Data.OleDb.OleDbRowUpdatedEventArgs)
             RowUpdatedHandler(sender, e)
         End Sub
 
@@ -951,7 +965,7 @@ ErrorePrg:
         End Sub
 
         ' *** Handle the OdbcDataAdapter RowUpdated Event ***
-        Private Sub OdbcRowUpdatedHandler(ByVal sender As Object, ByVal e As Odbc.OdbcRowUpdatedEventArgs)
+        Private Sub OdbcRowUpdatedHandler(ByVal sender As Object, ByVal e As System.Data.Odbc.OdbcRowUpdatedEventArgs)
             RowUpdatedHandler(sender, e)
         End Sub
 
@@ -1015,11 +1029,11 @@ ErrorePrg:
 
             Select Case _ConnectionType
                 Case ConnectionTypes.OleDb
-                    _IDbConnection = New OleDb.OleDbConnection()
+                    _IDbConnection = New System.Data.OleDb.OleDbConnection()
                 Case ConnectionTypes.SqlClient
                     _IDbConnection = New SqlClient.SqlConnection()
                 Case ConnectionTypes.ODBC
-                    _IDbConnection = New Odbc.OdbcConnection()
+                    _IDbConnection = New System.Data.Odbc.OdbcConnection()
                 Case Else
                     Throw New FdDatabaseConnectionTypeUnmanagedException(_ConnectionType)
             End Select
@@ -1079,25 +1093,25 @@ ErrorePrg:
         Private Sub InitializeDataAdapter()
             Select Case _ConnectionType
                 Case ConnectionTypes.OleDb
-                    _DbDataAdapter = New OleDb.OleDbDataAdapter(CType(_IDbCommand, OleDb.OleDbCommand))
-                    AddHandler CType(_DbDataAdapter, OleDb.OleDbDataAdapter).RowUpdated, AddressOf OleDbRowUpdatedHandler
+                    _DbDataAdapter = New System.Data.OleDb.OleDbDataAdapter(CType(_IDbCommand, System.Data.OleDb.OleDbCommand))
+                    AddHandler CType(_DbDataAdapter, System.Data.OleDb.OleDbDataAdapter).RowUpdated, AddressOf OleDbRowUpdatedHandler
                 Case ConnectionTypes.SqlClient
                     _DbDataAdapter = New SqlClient.SqlDataAdapter(CType(_IDbCommand, SqlClient.SqlCommand))
                     AddHandler CType(_DbDataAdapter, SqlClient.SqlDataAdapter).RowUpdated, AddressOf SqlClientRowUpdatedHandler
                 Case ConnectionTypes.ODBC
-                    _DbDataAdapter = New Odbc.OdbcDataAdapter(CType(_IDbCommand, Odbc.OdbcCommand))
-                    AddHandler CType(_DbDataAdapter, Odbc.OdbcDataAdapter).RowUpdated, AddressOf OdbcRowUpdatedHandler
+                    _DbDataAdapter = New System.Data.Odbc.OdbcDataAdapter(CType(_IDbCommand, System.Data.Odbc.OdbcCommand))
+                    AddHandler CType(_DbDataAdapter, System.Data.Odbc.OdbcDataAdapter).RowUpdated, AddressOf OdbcRowUpdatedHandler
             End Select
         End Sub
 
         Private Sub DisposeDataAdapter()
             Select Case _ConnectionType
                 Case ConnectionTypes.OleDb
-                    RemoveHandler CType(_DbDataAdapter, OleDb.OleDbDataAdapter).RowUpdated, AddressOf OleDbRowUpdatedHandler
+                    RemoveHandler CType(_DbDataAdapter, System.Data.OleDb.OleDbDataAdapter).RowUpdated, AddressOf OleDbRowUpdatedHandler
                 Case ConnectionTypes.SqlClient
                     RemoveHandler CType(_DbDataAdapter, SqlClient.SqlDataAdapter).RowUpdated, AddressOf SqlClientRowUpdatedHandler
                 Case ConnectionTypes.ODBC
-                    RemoveHandler CType(_DbDataAdapter, Odbc.OdbcDataAdapter).RowUpdated, AddressOf OdbcRowUpdatedHandler
+                    RemoveHandler CType(_DbDataAdapter, System.Data.Odbc.OdbcDataAdapter).RowUpdated, AddressOf OdbcRowUpdatedHandler
             End Select
             _DbDataAdapter.Dispose()
         End Sub
@@ -1105,11 +1119,11 @@ ErrorePrg:
         Private Sub InitializeCommandBuilder()
             Select Case _ConnectionType
                 Case ConnectionTypes.OleDb
-                    _CommandBuilder = New OleDb.OleDbCommandBuilder(CType(_DbDataAdapter, OleDb.OleDbDataAdapter))
+                    _CommandBuilder = New System.Data.OleDb.OleDbCommandBuilder(CType(_DbDataAdapter, System.Data.OleDb.OleDbDataAdapter))
                 Case ConnectionTypes.SqlClient
                     _CommandBuilder = New SqlClient.SqlCommandBuilder(CType(_DbDataAdapter, SqlClient.SqlDataAdapter))
                 Case ConnectionTypes.ODBC
-                    _CommandBuilder = New Odbc.OdbcCommandBuilder(CType(_DbDataAdapter, Odbc.OdbcDataAdapter))
+                    _CommandBuilder = New System.Data.Odbc.OdbcCommandBuilder(CType(_DbDataAdapter, System.Data.Odbc.OdbcDataAdapter))
             End Select
         End Sub
 
@@ -1126,7 +1140,7 @@ ErrorePrg:
         Public Function ConnectionGetSchema(ByVal schema As Guid, ByVal restrictions() As Object) As DataTable
             Select Case _ConnectionType
                 Case ConnectionTypes.OleDb
-                    Return DirectCast(_IDbConnection, OleDb.OleDbConnection).GetOleDbSchemaTable(schema, restrictions)
+                    Return DirectCast(_IDbConnection, System.Data.OleDb.OleDbConnection).GetOleDbSchemaTable(schema, restrictions)
                 Case Else
                     Throw New NotSupportedException("Il metodo non è supportato per connessioni " & _ConnectionType.ToString & ", ma solo per connessioni OleDb." & vbCrLf & "Per ricavare le informazioni sullo schema del Database utilizzare le tabelle di sistema.")
             End Select
@@ -1172,14 +1186,14 @@ ErrorePrg:
                 Case ConnectionTypes.OleDb
                     ' Quote characters are assigned only when they differ, because the builder
                     ' refuses quote changes once commands have been generated.
-                    If CType(_CommandBuilder, OleDb.OleDbCommandBuilder).QuotePrefix <> "[" Then
-                        CType(_CommandBuilder, OleDb.OleDbCommandBuilder).QuotePrefix = "["
+                    If CType(_CommandBuilder, System.Data.OleDb.OleDbCommandBuilder).QuotePrefix <> "[" Then
+                        CType(_CommandBuilder, System.Data.OleDb.OleDbCommandBuilder).QuotePrefix = "["
                     End If
-                    If CType(_CommandBuilder, OleDb.OleDbCommandBuilder).QuoteSuffix <> "]" Then
-                        CType(_CommandBuilder, OleDb.OleDbCommandBuilder).QuoteSuffix = "]"
+                    If CType(_CommandBuilder, System.Data.OleDb.OleDbCommandBuilder).QuoteSuffix <> "]" Then
+                        CType(_CommandBuilder, System.Data.OleDb.OleDbCommandBuilder).QuoteSuffix = "]"
                     End If
 
-                    With CType(_CommandBuilder, OleDb.OleDbCommandBuilder)
+                    With CType(_CommandBuilder, System.Data.OleDb.OleDbCommandBuilder)
                         ' RefreshSchema drops the commands generated for the previous table, so
                         ' the Get calls rebuild them from the current select command.
                         .RefreshSchema()
@@ -1197,7 +1211,7 @@ ErrorePrg:
                     End With
 
                 Case ConnectionTypes.ODBC
-                    With CType(_CommandBuilder, Odbc.OdbcCommandBuilder)
+                    With CType(_CommandBuilder, System.Data.Odbc.OdbcCommandBuilder)
                         .RefreshSchema()
                         IDbDataAdapter.UpdateCommand = .GetUpdateCommand()
                         IDbDataAdapter.InsertCommand = .GetInsertCommand()
@@ -1294,11 +1308,11 @@ ErrorePrg:
             Get
                 Select Case _ConnectionType
                     Case ConnectionTypes.OleDb
-                        Return CType(_CommandBuilder, OleDb.OleDbCommandBuilder).QuotePrefix
+                        Return CType(_CommandBuilder, System.Data.OleDb.OleDbCommandBuilder).QuotePrefix
                     Case ConnectionTypes.SqlClient
                         Return CType(_CommandBuilder, SqlClient.SqlCommandBuilder).QuotePrefix
                     Case ConnectionTypes.ODBC
-                        Return CType(_CommandBuilder, Odbc.OdbcCommandBuilder).QuotePrefix
+                        Return CType(_CommandBuilder, System.Data.Odbc.OdbcCommandBuilder).QuotePrefix
                     Case Else
                         Throw New FdDatabaseConnectionTypeUnmanagedException(_ConnectionType)
                 End Select
@@ -1306,11 +1320,11 @@ ErrorePrg:
             Set(ByVal Value As String)
                 Select Case _ConnectionType
                     Case ConnectionTypes.OleDb
-                        CType(_CommandBuilder, OleDb.OleDbCommandBuilder).QuotePrefix = Value
+                        CType(_CommandBuilder, System.Data.OleDb.OleDbCommandBuilder).QuotePrefix = Value
                     Case ConnectionTypes.SqlClient
                         CType(_CommandBuilder, SqlClient.SqlCommandBuilder).QuotePrefix = Value
                     Case ConnectionTypes.ODBC
-                        CType(_CommandBuilder, Odbc.OdbcCommandBuilder).QuotePrefix = Value
+                        CType(_CommandBuilder, System.Data.Odbc.OdbcCommandBuilder).QuotePrefix = Value
                     Case Else
                         Throw New FdDatabaseConnectionTypeUnmanagedException(_ConnectionType)
                 End Select
@@ -1321,11 +1335,11 @@ ErrorePrg:
             Get
                 Select Case _ConnectionType
                     Case ConnectionTypes.OleDb
-                        Return CType(_CommandBuilder, OleDb.OleDbCommandBuilder).QuoteSuffix
+                        Return CType(_CommandBuilder, System.Data.OleDb.OleDbCommandBuilder).QuoteSuffix
                     Case ConnectionTypes.SqlClient
                         Return CType(_CommandBuilder, SqlClient.SqlCommandBuilder).QuoteSuffix
                     Case ConnectionTypes.ODBC
-                        Return CType(_CommandBuilder, Odbc.OdbcCommandBuilder).QuoteSuffix
+                        Return CType(_CommandBuilder, System.Data.Odbc.OdbcCommandBuilder).QuoteSuffix
                     Case Else
                         Throw New FdDatabaseConnectionTypeUnmanagedException(_ConnectionType)
 
@@ -1334,11 +1348,11 @@ ErrorePrg:
             Set(ByVal Value As String)
                 Select Case _ConnectionType
                     Case ConnectionTypes.OleDb
-                        CType(_CommandBuilder, OleDb.OleDbCommandBuilder).QuoteSuffix = Value
+                        CType(_CommandBuilder, System.Data.OleDb.OleDbCommandBuilder).QuoteSuffix = Value
                     Case ConnectionTypes.SqlClient
                         CType(_CommandBuilder, SqlClient.SqlCommandBuilder).QuoteSuffix = Value
                     Case ConnectionTypes.ODBC
-                        CType(_CommandBuilder, Odbc.OdbcCommandBuilder).QuoteSuffix = Value
+                        CType(_CommandBuilder, System.Data.Odbc.OdbcCommandBuilder).QuoteSuffix = Value
                     Case Else
                         Throw New FdDatabaseConnectionTypeUnmanagedException(_ConnectionType)
                 End Select

@@ -415,7 +415,7 @@ Public Class FdCredentials
         Dim returnCode As FdWin32.CredUIConfirmCredentialsReturnCodes = FdWin32.CredUIConfirmCredentials(targetValue, valid)
         ' Failure throws using the last Win32 error, so when this method returns, the result is
         ' True.
-        If returnCode <> FdWin32.CredUIConfirmCredentialsReturnCodes.NO_ERROR Then Throw New ComponentModel.Win32Exception()
+        If returnCode <> FdWin32.CredUIConfirmCredentialsReturnCodes.NO_ERROR Then Throw New System.ComponentModel.Win32Exception()
 
         Return (returnCode = FdWin32.CredUIConfirmCredentialsReturnCodes.NO_ERROR)
     End Function
@@ -431,7 +431,7 @@ Public Class FdCredentials
     Public Sub Delete()
         ' The type goes through GetCRED_TYPE, so RunAs deletes a DOMAIN_PASSWORD entry. A missing
         ' entry throws.
-        If Not FdWin32.CredDelete(Target, GetCRED_TYPE(), 0) Then Throw New ComponentModel.Win32Exception()
+        If Not FdWin32.CredDelete(Target, GetCRED_TYPE(), 0) Then Throw New System.ComponentModel.Win32Exception()
     End Sub
 
 #End Region
@@ -477,7 +477,7 @@ Public Class FdCredentials
         Dim r As FdWin32.CredUIParseUserNameReturnCodes = FdWin32.CredUIParseUserName(userName, userNameValue, FdWin32.MAX_USERNAME_LENGTH, domainValue, FdWin32.MAX_USERNAME_LENGTH)
         ' ERROR_INVALID_ACCOUNT_NAME is tolerated, so a name CredUI cannot split does not fail
         ' Prompt or Read. Any other error code throws.
-        If r <> FdWin32.CredUIParseUserNameReturnCodes.NO_ERROR AndAlso r <> FdWin32.CredUIParseUserNameReturnCodes.ERROR_INVALID_ACCOUNT_NAME Then Throw New ComponentModel.Win32Exception()
+        If r <> FdWin32.CredUIParseUserNameReturnCodes.NO_ERROR AndAlso r <> FdWin32.CredUIParseUserNameReturnCodes.ERROR_INVALID_ACCOUNT_NAME Then Throw New System.ComponentModel.Win32Exception()
     End Sub
 
     Private Function GetCRED_TYPE() As FdWin32.CRED_TYPE

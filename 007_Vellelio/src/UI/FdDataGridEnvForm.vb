@@ -326,7 +326,7 @@ Namespace UI
         '/-------------------------------------------------------------------/
         ' Restituisce la ToolBar inferiore.
         '/-------------------------------------------------------------------/
-        <System.ComponentModel.Browsable(False)> Public ReadOnly Property FdToolBarMain() As System.Windows.Forms.ToolBar
+        <System.ComponentModel.Browsable(False)> Public ReadOnly Property FdToolBarMain() As System.Windows.Forms.ToolBar Implements IFdGridEnvForm.FdToolBarMain
             Get
                 Return Me.tlbMain
             End Get
@@ -357,7 +357,7 @@ Namespace UI
         '/-------------------------------------------------------------------/
         ' Restituisce la ToolBarButton di refresh.
         '/-------------------------------------------------------------------/
-        <System.ComponentModel.Browsable(False)> Public ReadOnly Property FdToolBarButtonRefresh() As System.Windows.Forms.ToolBarButton
+        <System.ComponentModel.Browsable(False)> Public ReadOnly Property FdToolBarButtonRefresh() As System.Windows.Forms.ToolBarButton Implements IFdGridEnvForm.FdToolBarButtonRefresh
             Get
                 Return Me.tbbRefresh
             End Get
@@ -366,7 +366,7 @@ Namespace UI
         '/-------------------------------------------------------------------/
         ' Gestione del click toolbar refresh.
         '/-------------------------------------------------------------------/
-        Protected Overridable Sub FdPerformToolBarButtonRefreshClick()
+        Protected Overridable Sub FdPerformToolBarButtonRefreshClick() Implements IFdGridEnvForm.FdPerformToolBarButtonRefreshClick
             ' On load this runs directly, without FdCheck, so nothing is checked before the first
             ' load.
             Me.FdDataLoad(Me.dgrMain.FdGetDataTableBind)
@@ -377,7 +377,7 @@ Namespace UI
         '/-------------------------------------------------------------------/
         ' Restituisce la ToolBarButton di salvataggio.
         '/-------------------------------------------------------------------/
-        <System.ComponentModel.Browsable(False)> Public ReadOnly Property FdToolBarButtonSave() As System.Windows.Forms.ToolBarButton
+        <System.ComponentModel.Browsable(False)> Public ReadOnly Property FdToolBarButtonSave() As System.Windows.Forms.ToolBarButton Implements IFdGridEnvForm.FdToolBarButtonSave
             Get
                 Return Me.tbbSave
             End Get
@@ -386,7 +386,7 @@ Namespace UI
         '/-------------------------------------------------------------------/
         ' Gestione del click toolbar save.
         '/-------------------------------------------------------------------/
-        Protected Overridable Sub FdPerformToolBarButtonSaveClick()
+        Protected Overridable Sub FdPerformToolBarButtonSaveClick() Implements IFdGridEnvForm.FdPerformToolBarButtonSaveClick
             ' Save must come before the reload, because the reload clears the table. That reload
             ' is called directly, so the HasChanges check applied to the refresh button is skipped
             ' here.

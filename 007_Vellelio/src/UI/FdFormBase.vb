@@ -127,7 +127,7 @@ Namespace UI
                                 "Il controllo " & ctrlChild.Name & " in " & ctrl.Name & " ha un valore di TabIndex superiore al numero al massimo consentito." & vbCrLf & _
                                 "TabIndex = " & ctrlChild.TabIndex & vbCrLf & _
                                 "TabIndex Massimo = " & (ctrl.Controls.Count - 1)
-                        UI.FdMsgBox.ErrorWarning(msg, False)
+                        FdMsgBox.ErrorWarning(msg, False)
 
                         hasError = True
                         Exit For
@@ -142,7 +142,7 @@ Namespace UI
                                     Dim msg As String = _
                                             "Il controllo " & ctrlChild.Name & " in " & ctrl.Name & " ha lo stesso valore di TabIndex del controllo." & ctrl.Controls(j).Name & "." & vbCrLf & _
                                             "TabIndex = " & ctrlChild.TabIndex
-                                    UI.FdMsgBox.ErrorWarning(msg, False)
+                                    FdMsgBox.ErrorWarning(msg, False)
 
                                     hasError = True
                                     ' This leaves only the inner loop. The hasError tests below
@@ -164,7 +164,7 @@ Namespace UI
                 i += 1
             End While
             If Not hasError Then
-                UI.FdMsgBox.Information("Il check del TabOrder non ha riscontrato errori.")
+                FdMsgBox.Information("Il check del TabOrder non ha riscontrato errori.")
             End If
 
             'Rilascio l'array list usato

@@ -39,8 +39,8 @@ Partial Class FdGridEnvForm
         Me.cmpGroupData = New Vellelio.UI.FdGroupProvider(Me.components)
         Me.dgrMain = New Vellelio.UI.FdDataGrid()
         Me.grbKey = New System.Windows.Forms.GroupBox()
-        Me.cmpSqlFilterMain = New Vellelio.Data.FdSqlFilter(Me.components)
-        Me.cmpSqlQueryMain = New Vellelio.Data.FdSqlQuery(Me.components)
+        Me.cmpSqlFilterMain = New Vellelio.UI.FdSqlFilter(Me.components)
+        Me.cmpSqlQueryMain = New Vellelio.UI.FdSqlQuery(Me.components)
         Me.tlbMain = New System.Windows.Forms.ToolBar()
         Me.tbbSave = New System.Windows.Forms.ToolBarButton()
         Me.tbbRefresh = New System.Windows.Forms.ToolBarButton()
@@ -146,8 +146,8 @@ Partial Class FdGridEnvForm
     Public WithEvents cmpGroupData As Vellelio.UI.FdGroupProvider
     Protected WithEvents dgrMain As Vellelio.UI.FdDataGrid
     Protected WithEvents grbKey As System.Windows.Forms.GroupBox
-    Protected WithEvents cmpSqlFilterMain As Vellelio.Data.FdSqlFilter
-    Protected WithEvents cmpSqlQueryMain As Vellelio.Data.FdSqlQuery
+    Protected WithEvents cmpSqlFilterMain As Vellelio.UI.FdSqlFilter
+    Protected WithEvents cmpSqlQueryMain As Vellelio.UI.FdSqlQuery
     Friend WithEvents tlbMain As System.Windows.Forms.ToolBar
     Friend WithEvents imlMain As System.Windows.Forms.ImageList
     Friend WithEvents tbbSave As System.Windows.Forms.ToolBarButton

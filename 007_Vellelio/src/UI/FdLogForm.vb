@@ -64,7 +64,7 @@ Friend Class FdLogForm
         Dim fntPrintFont As Font = txtOutput.Font
         Dim nPageWidth, nPageHeight As Integer
         Dim nLinesPerPage As Integer
-        Dim objPage As Printing.PageSettings = cmpPrintDocument.DefaultPageSettings
+        Dim objPage As System.Drawing.Printing.PageSettings = cmpPrintDocument.DefaultPageSettings
         nPageHeight = objPage.PaperSize.Height - objPage.Margins.Top - objPage.Margins.Bottom
         nPageWidth = objPage.PaperSize.Width - objPage.Margins.Left - objPage.Margins.Right
         Dim nMarginLeft As Integer = objPage.Margins.Left
