@@ -6,7 +6,7 @@ Partial Public Class FdDataset
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Friend Sub InitVars(ByVal initTable As Boolean)
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
         Me.tableCfgAmbientiDiEsecuzione = CType(MyBase.Tables("CfgAmbientiDiEsecuzione"),CfgAmbientiDiEsecuzioneDataTable)
         If (initTable = true) Then
             If (Not (Me.tableCfgAmbientiDiEsecuzione) Is Nothing) Then

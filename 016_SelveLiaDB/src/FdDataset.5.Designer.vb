@@ -162,7 +162,7 @@ Partial Public Class FdDataset
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function AddSpoolFaxRow( _
+        Public Overloads Function AddSpoolFaxRow( _
                     ByVal rowguid As Global.System.Guid,  _
                     ByVal ID As Decimal,  _
                     ByVal ServerSpool As String,  _

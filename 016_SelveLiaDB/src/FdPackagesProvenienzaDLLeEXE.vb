@@ -8,10 +8,10 @@ Public Class FdPackagesProvenienzaDLLeEXE
   Public Sub New()
     MyBase.New()
   End Sub
-  Public Sub New(ByVal Table As SelveLia.FdDataset.PackagesProvenienzaDLLeEXEDataTable)
+  Public Sub New(ByVal Table As SelveLia.DB.FdDataset.PackagesProvenienzaDLLeEXEDataTable)
     MyBase.New(Table)
   End Sub
-  Public Sub New(ByVal dataBase As Vellelio.Data.FdDatabase, ByVal Table As SelveLia.FdDataset.PackagesProvenienzaDLLeEXEDataTable)
+  Public Sub New(ByVal dataBase As Vellelio.Data.FdDatabase, ByVal Table As SelveLia.DB.FdDataset.PackagesProvenienzaDLLeEXEDataTable)
     MyBase.New(dataBase, Table)
   End Sub
   ''' <summary>
@@ -20,11 +20,11 @@ Public Class FdPackagesProvenienzaDLLeEXE
   ''' InvalidCastException if the base holds a table of another type, and passes Nothing through
   ''' unchanged.
   ''' </summary>
-  Public Overridable Shadows Property Table() As SelveLia.FdDataset.PackagesProvenienzaDLLeEXEDataTable
+  Public Overridable Shadows Property Table() As SelveLia.DB.FdDataset.PackagesProvenienzaDLLeEXEDataTable
     Get
-      Return DirectCast(MyBase.Table, SelveLia.FdDataset.PackagesProvenienzaDLLeEXEDataTable)
+      Return DirectCast(MyBase.Table, SelveLia.DB.FdDataset.PackagesProvenienzaDLLeEXEDataTable)
     End Get
-    Set(ByVal Value As SelveLia.FdDataset.PackagesProvenienzaDLLeEXEDataTable)
+    Set(ByVal Value As SelveLia.DB.FdDataset.PackagesProvenienzaDLLeEXEDataTable)
       MyBase.Table = Value
     End Set
   End Property
@@ -85,9 +85,9 @@ Public Class FdPackagesProvenienzaDLLeEXE
   ''' <summary>
   ''' DirectCast passes Nothing through, so this is Nothing whenever the base has no current row.
   ''' </summary>
-  Public Shadows ReadOnly Property Row() As SelveLia.FdDataset.PackagesProvenienzaDLLeEXERow
+  Public Shadows ReadOnly Property Row() As SelveLia.DB.FdDataset.PackagesProvenienzaDLLeEXERow
     Get
-      Return DirectCast(MyBase.Row, SelveLia.FdDataset.PackagesProvenienzaDLLeEXERow)
+      Return DirectCast(MyBase.Row, SelveLia.DB.FdDataset.PackagesProvenienzaDLLeEXERow)
     End Get
   End Property
   ''' <summary>
@@ -158,8 +158,8 @@ Public Class FdPackagesProvenienzaDLLeEXE
   ''' The defaults fillData False and onlyNOTNULLColumns True go straight to the base, and the
   ''' result is cast to the typed row.
   ''' </summary>
-  Public Shadows Function NewRow(Optional ByVal fillData As Boolean = False, Optional ByVal onlyNOTNULLColumns As Boolean = True) As SelveLia.FdDataset.PackagesProvenienzaDLLeEXERow
-    Return DirectCast(MyBase.NewRow(fillData, onlyNOTNULLColumns), SelveLia.FdDataset.PackagesProvenienzaDLLeEXERow)
+  Public Shadows Function NewRow(Optional ByVal fillData As Boolean = False, Optional ByVal onlyNOTNULLColumns As Boolean = True) As SelveLia.DB.FdDataset.PackagesProvenienzaDLLeEXERow
+    Return DirectCast(MyBase.NewRow(fillData, onlyNOTNULLColumns), SelveLia.DB.FdDataset.PackagesProvenienzaDLLeEXERow)
   End Function
   ''' <summary>
   ''' Keys(1) declares two slots, indices 0 and 1, because a VB array bound is the upper index.

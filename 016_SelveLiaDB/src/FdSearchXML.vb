@@ -7,10 +7,10 @@ Public Class FdSearchXML
   Public Sub New()
     MyBase.New()
   End Sub
-  Public Sub New(ByVal Table As SelveLia.FdDataset.SearchXMLDataTable)
+  Public Sub New(ByVal Table As SelveLia.DB.FdDataset.SearchXMLDataTable)
     MyBase.New(Table)
   End Sub
-  Public Sub New(ByVal dataBase As Vellelio.Data.FdDatabase, ByVal Table As SelveLia.FdDataset.SearchXMLDataTable)
+  Public Sub New(ByVal dataBase As Vellelio.Data.FdDatabase, ByVal Table As SelveLia.DB.FdDataset.SearchXMLDataTable)
     MyBase.New(dataBase, Table)
   End Sub
   ''' <summary>
@@ -18,11 +18,11 @@ Public Class FdSearchXML
   ''' FdTable reference get the untyped table. DirectCast throws InvalidCastException when the
   ''' base holds a table of a different type, and returns Nothing when the base returns Nothing.
   ''' </summary>
-  Public Overridable Shadows Property Table() As SelveLia.FdDataset.SearchXMLDataTable
+  Public Overridable Shadows Property Table() As SelveLia.DB.FdDataset.SearchXMLDataTable
     Get
-      Return DirectCast(MyBase.Table, SelveLia.FdDataset.SearchXMLDataTable)
+      Return DirectCast(MyBase.Table, SelveLia.DB.FdDataset.SearchXMLDataTable)
     End Get
-    Set(ByVal Value As SelveLia.FdDataset.SearchXMLDataTable)
+    Set(ByVal Value As SelveLia.DB.FdDataset.SearchXMLDataTable)
       MyBase.Table = Value
     End Set
   End Property
@@ -88,9 +88,9 @@ Public Class FdSearchXML
   ''' <summary>
   ''' This is Nothing when the base has no current row, because DirectCast lets Nothing through.
   ''' </summary>
-  Public Shadows ReadOnly Property Row() As SelveLia.FdDataset.SearchXMLRow
+  Public Shadows ReadOnly Property Row() As SelveLia.DB.FdDataset.SearchXMLRow
     Get
-      Return DirectCast(MyBase.Row, SelveLia.FdDataset.SearchXMLRow)
+      Return DirectCast(MyBase.Row, SelveLia.DB.FdDataset.SearchXMLRow)
     End Get
   End Property
   ''' <summary>
@@ -167,8 +167,8 @@ Public Class FdSearchXML
   ''' fillData and onlyNOTNULLColumns keep the base defaults (False, True), and the new row is
   ''' cast to SearchXMLRow.
   ''' </summary>
-  Public Shadows Function NewRow(Optional ByVal fillData As Boolean = False, Optional ByVal onlyNOTNULLColumns As Boolean = True) As SelveLia.FdDataset.SearchXMLRow
-    Return DirectCast(MyBase.NewRow(fillData, onlyNOTNULLColumns), SelveLia.FdDataset.SearchXMLRow)
+  Public Shadows Function NewRow(Optional ByVal fillData As Boolean = False, Optional ByVal onlyNOTNULLColumns As Boolean = True) As SelveLia.DB.FdDataset.SearchXMLRow
+    Return DirectCast(MyBase.NewRow(fillData, onlyNOTNULLColumns), SelveLia.DB.FdDataset.SearchXMLRow)
   End Function
   ''' <summary>
   ''' Keys(3) declares four slots, indices 0 to 3. The order is fixed: Utente, UtilizzoDatabase,

@@ -7,10 +7,10 @@ Public Class FdSharePointEtichette
   Public Sub New()
     MyBase.New()
   End Sub
-  Public Sub New(ByVal Table As SelveLia.FdDataset.SharePointEtichetteDataTable)
+  Public Sub New(ByVal Table As SelveLia.DB.FdDataset.SharePointEtichetteDataTable)
     MyBase.New(Table)
   End Sub
-  Public Sub New(ByVal dataBase As Vellelio.Data.FdDatabase, ByVal Table As SelveLia.FdDataset.SharePointEtichetteDataTable)
+  Public Sub New(ByVal dataBase As Vellelio.Data.FdDatabase, ByVal Table As SelveLia.DB.FdDataset.SharePointEtichetteDataTable)
     MyBase.New(dataBase, Table)
   End Sub
   ''' <summary>
@@ -18,11 +18,11 @@ Public Class FdSharePointEtichette
   ''' untyped table is returned. The getter throws InvalidCastException if the base holds some
   ''' other table type; a Nothing table comes back as Nothing.
   ''' </summary>
-  Public Overridable Shadows Property Table() As SelveLia.FdDataset.SharePointEtichetteDataTable
+  Public Overridable Shadows Property Table() As SelveLia.DB.FdDataset.SharePointEtichetteDataTable
     Get
-      Return DirectCast(MyBase.Table, SelveLia.FdDataset.SharePointEtichetteDataTable)
+      Return DirectCast(MyBase.Table, SelveLia.DB.FdDataset.SharePointEtichetteDataTable)
     End Get
-    Set(ByVal Value As SelveLia.FdDataset.SharePointEtichetteDataTable)
+    Set(ByVal Value As SelveLia.DB.FdDataset.SharePointEtichetteDataTable)
       MyBase.Table = Value
     End Set
   End Property
@@ -99,9 +99,9 @@ Public Class FdSharePointEtichette
   ''' When the base has no current row this returns Nothing, since DirectCast does not throw on
   ''' Nothing.
   ''' </summary>
-  Public Shadows ReadOnly Property Row() As SelveLia.FdDataset.SharePointEtichetteRow
+  Public Shadows ReadOnly Property Row() As SelveLia.DB.FdDataset.SharePointEtichetteRow
     Get
-      Return DirectCast(MyBase.Row, SelveLia.FdDataset.SharePointEtichetteRow)
+      Return DirectCast(MyBase.Row, SelveLia.DB.FdDataset.SharePointEtichetteRow)
     End Get
   End Property
   ''' <summary>
@@ -190,8 +190,8 @@ Public Class FdSharePointEtichette
   ''' The base defaults fillData False and onlyNOTNULLColumns True are kept, and the row is cast
   ''' to SharePointEtichetteRow.
   ''' </summary>
-  Public Shadows Function NewRow(Optional ByVal fillData As Boolean = False, Optional ByVal onlyNOTNULLColumns As Boolean = True) As SelveLia.FdDataset.SharePointEtichetteRow
-    Return DirectCast(MyBase.NewRow(fillData, onlyNOTNULLColumns), SelveLia.FdDataset.SharePointEtichetteRow)
+  Public Shadows Function NewRow(Optional ByVal fillData As Boolean = False, Optional ByVal onlyNOTNULLColumns As Boolean = True) As SelveLia.DB.FdDataset.SharePointEtichetteRow
+    Return DirectCast(MyBase.NewRow(fillData, onlyNOTNULLColumns), SelveLia.DB.FdDataset.SharePointEtichetteRow)
   End Function
   ''' <summary>
   ''' Keys(0) declares a single slot, because the bound is the upper index, not the count. The

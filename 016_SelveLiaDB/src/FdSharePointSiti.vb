@@ -7,10 +7,10 @@ Public Class FdSharePointSiti
   Public Sub New()
     MyBase.New()
   End Sub
-  Public Sub New(ByVal Table As SelveLia.FdDataset.SharePointSitiDataTable)
+  Public Sub New(ByVal Table As SelveLia.DB.FdDataset.SharePointSitiDataTable)
     MyBase.New(Table)
   End Sub
-  Public Sub New(ByVal dataBase As Vellelio.Data.FdDatabase, ByVal Table As SelveLia.FdDataset.SharePointSitiDataTable)
+  Public Sub New(ByVal dataBase As Vellelio.Data.FdDatabase, ByVal Table As SelveLia.DB.FdDataset.SharePointSitiDataTable)
     MyBase.New(dataBase, Table)
   End Sub
   ''' <summary>
@@ -18,11 +18,11 @@ Public Class FdSharePointSiti
   ''' property. DirectCast throws InvalidCastException on a table of another type and passes
   ''' Nothing through.
   ''' </summary>
-  Public Overridable Shadows Property Table() As SelveLia.FdDataset.SharePointSitiDataTable
+  Public Overridable Shadows Property Table() As SelveLia.DB.FdDataset.SharePointSitiDataTable
     Get
-      Return DirectCast(MyBase.Table, SelveLia.FdDataset.SharePointSitiDataTable)
+      Return DirectCast(MyBase.Table, SelveLia.DB.FdDataset.SharePointSitiDataTable)
     End Get
-    Set(ByVal Value As SelveLia.FdDataset.SharePointSitiDataTable)
+    Set(ByVal Value As SelveLia.DB.FdDataset.SharePointSitiDataTable)
       MyBase.Table = Value
     End Set
   End Property
@@ -83,9 +83,9 @@ Public Class FdSharePointSiti
   ''' <summary>
   ''' Nothing is returned when the base has no current row.
   ''' </summary>
-  Public Shadows ReadOnly Property Row() As SelveLia.FdDataset.SharePointSitiRow
+  Public Shadows ReadOnly Property Row() As SelveLia.DB.FdDataset.SharePointSitiRow
     Get
-      Return DirectCast(MyBase.Row, SelveLia.FdDataset.SharePointSitiRow)
+      Return DirectCast(MyBase.Row, SelveLia.DB.FdDataset.SharePointSitiRow)
     End Get
   End Property
   ''' <summary>
@@ -156,8 +156,8 @@ Public Class FdSharePointSiti
   ''' This passes the base defaults fillData False and onlyNOTNULLColumns True and casts the
   ''' result to SharePointSitiRow.
   ''' </summary>
-  Public Shadows Function NewRow(Optional ByVal fillData As Boolean = False, Optional ByVal onlyNOTNULLColumns As Boolean = True) As SelveLia.FdDataset.SharePointSitiRow
-    Return DirectCast(MyBase.NewRow(fillData, onlyNOTNULLColumns), SelveLia.FdDataset.SharePointSitiRow)
+  Public Shadows Function NewRow(Optional ByVal fillData As Boolean = False, Optional ByVal onlyNOTNULLColumns As Boolean = True) As SelveLia.DB.FdDataset.SharePointSitiRow
+    Return DirectCast(MyBase.NewRow(fillData, onlyNOTNULLColumns), SelveLia.DB.FdDataset.SharePointSitiRow)
   End Function
   ''' <summary>
   ''' Keys(1) declares two slots, indices 0 and 1. Slot 0 must be Sito and slot 1
