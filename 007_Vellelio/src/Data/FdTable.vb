@@ -30,21 +30,21 @@ Namespace Data
         ''' <summary>
         ''' Empties the table and reads the rows matching the (partial) key. Returns the rows read.
         ''' </summary>
-        Public Overloads Function Load(ByVal primaryKey() As Object) As Integer
+        Public Overloads Function Load(ByVal ParamArray primaryKey() As Object) As Integer
             Return AfterRead(Database.Load(Table, primaryKey))
         End Function
 
         ''' <summary>
         ''' As Load(key), keeping the rows already in the table.
         ''' </summary>
-        Public Overloads Function Fill(ByVal primaryKey() As Object) As Integer
+        Public Overloads Function Fill(ByVal ParamArray primaryKey() As Object) As Integer
             Return AfterRead(Database.Fill(Table, primaryKey))
         End Function
 
         ''' <summary>
         ''' True when the database holds a row with the (partial) key. Reads no row into the table.
         ''' </summary>
-        Public Function Exists(ByVal primaryKey() As Object) As Boolean
+        Public Function Exists(ByVal ParamArray primaryKey() As Object) As Boolean
             Return Database.Exists(Table, primaryKey)
         End Function
 
@@ -53,7 +53,7 @@ Namespace Data
         ''' the database has no such row, a local copy is dropped, no row is current and the result
         ''' is False.
         ''' </summary>
-        Public Function Read(ByVal primaryKey() As Object) As Boolean
+        Public Function Read(ByVal ParamArray primaryKey() As Object) As Boolean
             Dim row As DataRow = Database.Read(Table, primaryKey)
             SetCurrentRow(row)
             Return row IsNot Nothing
@@ -64,7 +64,7 @@ Namespace Data
         ''' there, so a row is read once. With a key entry missing (Nothing or DBNull) nothing is
         ''' read and the result is False.
         ''' </summary>
-        Public Function Find(ByVal primaryKey() As Object) As Boolean
+        Public Function Find(ByVal ParamArray primaryKey() As Object) As Boolean
             Dim keyColumns() As DataColumn = Table.PrimaryKey
             If primaryKey Is Nothing OrElse primaryKey.Length < keyColumns.Length Then Return False
             Dim key(keyColumns.Length - 1) As Object
