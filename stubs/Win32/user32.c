@@ -1,0 +1,216 @@
+/*
+ * Stand-in for the Win32 entry points that the program calls through P/Invoke (user32, wininet),
+ * built as libVellelioWin32.so and reached through Mono's dllmap (see Vellelio.dll.config in
+ * 007_Vellelio/src). Only the called entry points are here, each doing its work on Linux:
+ * - system menu of a window (GetSystemMenu, EnableMenuItem, RemoveMenu, GetMenuItemCount,
+ *   GetMenuItemID, DrawMenuBar): one menu table per window handle, starting from the items a
+ *   Windows system menu has; Mono draws its own title bar, so DrawMenuBar has nothing to draw;
+ * - GetKeyState: lock-key toggles from the X keyboard indicators, pressed state from the X keymap;
+ * - GetQueueStatus: reports no pending input (Mono's own queue is not visible from here);
+ * - InternetGetConnectedState: connected through the LAN when the kernel has a default route.
+ */
+#include <dlfcn.h>
+#include <stdint.h>
+#include <stdio.h>
+#include <stdlib.h>
+#include <string.h>
+
+/* ---------------------------------------------------------------- system menu */
+
+#define SC_SIZE 0xF000u
+#define SC_MOVE 0xF010u
+#define SC_MINIMIZE 0xF020u
+#define SC_MAXIMIZE 0xF030u
+#define SC_CLOSE 0xF060u
+#define SC_RESTORE 0xF120u
+#define MF_BYPOSITION 0x400u
+#define MF_GRAYED 0x1u
+#define MF_DISABLED 0x2u
+#define MAX_ITEMS 16
+#define MAX_MENUS 256
+
+typedef struct {
+    void *window;               /* window handle the menu belongs to */
+    int count;
+    uint32_t id[MAX_ITEMS];     /* 0 = separator */
+    uint32_t state[MAX_ITEMS];  /* MF_GRAYED | MF_DISABLED bits */
+} menu_t;
+
+static menu_t menus[MAX_MENUS];
+
+static void menu_reset(menu_t *m)
+{
+    static const uint32_t items[] = { SC_RESTORE, SC_MOVE, SC_SIZE, SC_MINIMIZE, SC_MAXIMIZE, 0, SC_CLOSE };
+    m->count = (int)(sizeof items / sizeof items[0]);
+    for (int i = 0; i < m->count; i++) { m->id[i] = items[i]; m->state[i] = 0; }
+}
+
+static menu_t *menu_of_window(void *window, int create)
+{
+    menu_t *free_slot = NULL;
+    for (int i = 0; i < MAX_MENUS; i++) {
+        if (menus[i].window == window) return &menus[i];
+        if (!menus[i].window && !free_slot) free_slot = &menus[i];
+    }
+    if (!create || !free_slot) return NULL;
+    free_slot->window = window;
+    menu_reset(free_slot);
+    return free_slot;
+}
+
+/* The menu handle is the address of its table. */
+static menu_t *menu_of_handle(void *handle)
+{
+    for (int i = 0; i < MAX_MENUS; i++)
+        if (handle == &menus[i] && menus[i].window) return &menus[i];
+    return NULL;
+}
+
+static int menu_index(menu_t *m, uint32_t item, uint32_t flags)
+{
+    if (flags & MF_BYPOSITION) return item < (uint32_t)m->count ? (int)item : -1;
+    for (int i = 0; i < m->count; i++) if (m->id[i] == item) return i;
+    return -1;
+}
+
+/* bRevert nonzero puts the default items back and returns NULL, as Windows does. */
+void *GetSystemMenu(void *hWnd, int bRevert)
+{
+    menu_t *m = menu_of_window(hWnd, 1);
+    if (!m) return NULL;
+    if (bRevert) { menu_reset(m); return NULL; }
+    return m;
+}
+
+int EnableMenuItem(void *hMenu, uint32_t uIDEnableItem, uint32_t uEnable)
+{
+    menu_t *m = menu_of_handle(hMenu);
+    int i = m ? menu_index(m, uIDEnableItem, uEnable) : -1;
+    if (i < 0) return -1;
+    int previous = (int)m->state[i];
+    m->state[i] = uEnable & (MF_GRAYED | MF_DISABLED);
+    return previous;
+}
+
+int RemoveMenu(void *hMenu, uint32_t uPosition, uint32_t uFlags)
+{
+    menu_t *m = menu_of_handle(hMenu);
+    int i = m ? menu_index(m, uPosition, uFlags) : -1;
+    if (i < 0) return 0;
+    for (int j = i; j < m->count - 1; j++) { m->id[j] = m->id[j + 1]; m->state[j] = m->state[j + 1]; }
+    m->count--;
+    return 1;
+}
+
+int GetMenuItemCount(void *hMenu)
+{
+    menu_t *m = menu_of_handle(hMenu);
+    return m ? m->count : -1;
+}
+
+uint32_t GetMenuItemID(void *hMenu, int nPos)
+{
+    menu_t *m = menu_of_handle(hMenu);
+    if (!m || nPos < 0 || nPos >= m->count) return 0xFFFFFFFFu;
+    return m->id[nPos];
+}
+
+int DrawMenuBar(void *hWnd)
+{
+    return menu_of_window(hWnd, 0) != NULL || hWnd != NULL;
+}
+
+/* ---------------------------------------------------------------- keyboard */
+
+#define VK_CAPITAL 0x14
+#define VK_NUMLOCK 0x90
+#define VK_SCROLL 0x91
+
+typedef void *(*x_open_display_t)(const char *);
+typedef int (*xkb_get_indicator_state_t)(void *, unsigned int, unsigned int *);
+typedef int (*x_query_keymap_t)(void *, char[32]);
+typedef unsigned char (*x_keysym_to_keycode_t)(void *, unsigned long);
+
+static void *x_display;
+static xkb_get_indicator_state_t xkb_get_indicator_state;
+static x_query_keymap_t x_query_keymap;
+static x_keysym_to_keycode_t x_keysym_to_keycode;
+
+static int x_open(void)
+{
+    if (x_display) return 1;
+    void *lib = dlopen("libX11.so.6", RTLD_LAZY);
+    if (!lib) return 0;
+    x_open_display_t open_display = (x_open_display_t)dlsym(lib, "XOpenDisplay");
+    xkb_get_indicator_state = (xkb_get_indicator_state_t)dlsym(lib, "XkbGetIndicatorState");
+    x_query_keymap = (x_query_keymap_t)dlsym(lib, "XQueryKeymap");
+    x_keysym_to_keycode = (x_keysym_to_keycode_t)dlsym(lib, "XKeysymToKeycode");
+    if (!open_display || !xkb_get_indicator_state || !x_query_keymap || !x_keysym_to_keycode) return 0;
+    x_display = open_display(NULL);
+    return x_display != NULL;
+}
+
+/* X keysym of a virtual-key code (letters, digits and the lock keys). */
+static unsigned long keysym_of(int vk)
+{
+    if (vk >= 'A' && vk <= 'Z') return (unsigned long)(vk - 'A' + 'a');
+    if (vk >= '0' && vk <= '9') return (unsigned long)vk;
+    switch (vk) {
+    case VK_CAPITAL: return 0xFFE5; /* XK_Caps_Lock */
+    case VK_NUMLOCK: return 0xFF7F; /* XK_Num_Lock */
+    case VK_SCROLL: return 0xFF14;  /* XK_Scroll_Lock */
+    case 0x10: return 0xFFE1;       /* VK_SHIFT: XK_Shift_L */
+    case 0x11: return 0xFFE3;       /* VK_CONTROL: XK_Control_L */
+    case 0x12: return 0xFFE9;       /* VK_MENU: XK_Alt_L */
+    default: return 0;
+    }
+}
+
+/* High bit: key down. Low bit: lock key toggled on (Caps Lock, Num Lock, Scroll Lock LEDs). */
+short GetKeyState(int nVirtKey)
+{
+    short result = 0;
+    if (!x_open()) return 0;
+    unsigned int leds = 0;
+    if (xkb_get_indicator_state(x_display, 0x0100 /* XkbUseCoreKbd */, &leds) == 0) {
+        if ((nVirtKey == VK_CAPITAL && (leds & 1)) || (nVirtKey == VK_NUMLOCK && (leds & 2)) ||
+            (nVirtKey == VK_SCROLL && (leds & 4)))
+            result |= 1;
+    }
+    unsigned long keysym = keysym_of(nVirtKey);
+    if (keysym) {
+        char keys[32];
+        unsigned char code = x_keysym_to_keycode(x_display, keysym);
+        x_query_keymap(x_display, keys);
+        if (code && (keys[code / 8] & (1 << (code % 8)))) result |= (short)0x8000;
+    }
+    return result;
+}
+
+uint32_t GetQueueStatus(uint32_t flags)
+{
+    (void)flags;
+    return 0;
+}
+
+/* ---------------------------------------------------------------- wininet */
+
+#define INTERNET_CONNECTION_LAN 0x02
+#define INTERNET_CONNECTION_CONFIGURED 0x40
+
+int InternetGetConnectedState(int *lpdwFlags, int dwReserved)
+{
+    (void)dwReserved;
+    int connected = 0;
+    FILE *f = fopen("/proc/net/route", "r");
+    if (f) {
+        char line[256], iface[64];
+        unsigned long destination;
+        if (fgets(line, sizeof line, f)) /* header */
+            while (fgets(line, sizeof line, f))
+                if (sscanf(line, "%63s %lx", iface, &destination) == 2 && destination == 0) { connected = 1; break; }
+        fclose(f);
+    }
+    if (lpdwFlags) *lpdwFlags = connected ? (INTERNET_CONNECTION_LAN | INTERNET_CONNECTION_CONFIGURED) : 0;
+    return connected;
+}

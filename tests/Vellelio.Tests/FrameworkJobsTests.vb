@@ -1,0 +1,141 @@
+Imports System.IO
+Imports Vellelio.Data
+Imports Vellelio.UI
+Imports Xunit
+
+''' <summary>
+''' One test a framework job (FW* in shared/JOBS.md) that runs here without a database server.
+''' </summary>
+Public Class FrameworkJobsTests
+
+    ''' <summary>FW24 + FW29: a base form opens under Xvfb and removes its close item through the Win32 stand-in.</summary>
+    <Fact>
+    Public Sub EnvFormOpensAndItsCloseItemCanBeRestoredAndRemoved()
+        Dim form As New FdEnvForm
+        form.FdShowApplicationInfo = False
+        form.Show()
+        Application.DoEvents()
+        Assert.True(form.Visible)
+        ' FdEnvForm closes through its own button: the system menu has no close item.
+        Assert.False(form.FdSystemMenu.ExistClose())
+
+        form.FdCloseEnabled = True
+        Assert.True(form.FdSystemMenu.ExistClose())
+        form.FdCloseEnabled = False
+        Assert.False(form.FdSystemMenu.ExistClose())
+        ' Close disposes the shown form.
+        form.Close()
+    End Sub
+
+    Private Class CheckedForm
+        Inherits FdFormBase
+
+        Public Sub Watch(ByVal table As DataTable)
+            FdHandlerDataTableColumnChanging.Add(table)
+        End Sub
+
+        Public Sub Unwatch(ByVal table As DataTable)
+            FdHandlerDataTableColumnChanging.Remove(table)
+        End Sub
+
+        Protected Overrides Sub FdDataTable_ColumnChanging(ByVal sender As Object, ByVal e As DataColumnChangeEventArgs)
+            If e.Column.ColumnName = "Quantita" AndAlso CInt(e.ProposedValue) < 0 Then e.Row.SetColumnError(e.Column, "Negativa")
+        End Sub
+    End Class
+
+    ''' <summary>FW28: a table handed to the form runs the form's column check on each change, until it is taken back.</summary>
+    <Fact>
+    Public Sub FormColumnCheckRunsOnTheTablesItWatches()
+        Dim table As New DataTable("Righe")
+        table.Columns.Add("Quantita", GetType(Integer))
+        Dim row = table.Rows.Add(1)
+        Using form As New CheckedForm
+            form.Watch(table)
+            row("Quantita") = -5
+            Assert.Equal("Negativa", row.GetColumnError("Quantita"))
+            Assert.Equal("Valore non valido.", row.RowError)
+            row("Quantita") = 3
+            Assert.False(row.HasErrors)
+
+            form.Unwatch(table)
+            row("Quantita") = -1
+            Assert.False(row.HasErrors)
+        End Using
+    End Sub
+
+    ''' <summary>FW26: the filter builds the WHERE clause from the bound controls, with parameters.</summary>
+    <Fact>
+    Public Sub SqlQueryBuildsTheWhereClauseFromBoundControls()
+        Dim negozio As New TextBox With {.Text = "N01"}
+        Dim descrizione As New TextBox With {.Text = "Centro"}
+        Dim vuoto As New TextBox
+        Dim filter As New FdSqlFilter
+        filter.FdSqlFilterItems.Add(New FdSqlFilterItemEqual With {.FdColumnName = "Negozio", .FdControl = negozio})
+        filter.FdSqlFilterItems.Add(New FdSqlFilterItemContent With {.FdColumnName = "Descrizione", .FdControl = descrizione})
+        filter.FdSqlFilterItems.Add(New FdSqlFilterItemEqual With {.FdColumnName = "Gruppo", .FdControl = vuoto})
+        Dim query As New FdSqlQuery With {.FdFrom = "Negozi", .FdFilter = filter, .FdOrderBy = "Negozio"}
+        query.FdQuery.Database = New FdDatabase("Provider=SQLOLEDB.1;User ID=sa;Initial Catalog=OrologioFULL;Data Source=127.0.0.1")
+
+        query.FdUpdateCommandText()
+
+        Dim text As String = query.FdQuery.CommandText.Replace(vbCrLf, " ")
+        Assert.Matches("^SELECT \* +FROM Negozi +WHERE +Negozio = @1 +AND +Descrizione LIKE @2 +ORDER BY Negozio$", text)
+    End Sub
+
+    ''' <summary>FW21: a report is exported to a file (Crystal Reports stand-in).</summary>
+    <Fact>
+    Public Sub ReportIsExportedToPdf()
+        Dim data As New DataSet("Timbrature")
+        Dim table = data.Tables.Add("Presenti")
+        table.Columns.Add("Nome")
+        table.Rows.Add("Mario Rossi")
+        Dim file As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".pdf")
+
+        Vellelio.Report.FdReport.Export(New CrystalDecisions.CrystalReports.Engine.ReportDocument, data, file, CrystalDecisions.Shared.ExportFormatType.PortableDocFormat)
+
+        Assert.True(IO.File.Exists(file))
+        Assert.StartsWith("%PDF", IO.File.ReadAllText(file).Substring(0, 4))
+        IO.File.Delete(file)
+    End Sub
+
+    ''' <summary>FW11: the console makes one button a row and starts the row's program.</summary>
+    <Fact>
+    Public Sub ConsoleButtonsAreMadeFromTheirRows()
+        Dim schema As New Vellelio.Console.FdConsoleSchema
+        Dim row = schema.Buttons.NewButtonsRow()
+        row.Text = "Timbrature"
+        row.Top = 10
+        row.Left = 20
+        row.Bold = True
+        schema.Buttons.AddButtonsRow(row)
+        Dim clicks As Integer = 0
+        Using form As New Form
+            Assert.True(Vellelio.Console.FdConsoleButtons.Create(schema.Buttons, form, Sub(s, e) clicks += 1))
+            form.Show()
+            Dim button = DirectCast(form.Controls(0), Button)
+            Assert.Equal("Timbrature", button.Text)
+            Assert.Equal(New Point(20, 10), button.Location)
+            Assert.Equal(New Size(100, 23), button.Size)
+            Assert.True(button.Font.Bold)
+            Assert.Same(row, Vellelio.Console.FdConsoleButtons.Buttons.Row(button))
+            button.PerformClick()
+            Assert.Equal(1, clicks)
+            Vellelio.Console.FdConsoleButtons.Clear()
+            Assert.Equal(0, form.Controls.Count)
+        End Using
+    End Sub
+
+    ''' <summary>FW8: the licence check stays in force: a key that is not valid for the enterprise is refused.</summary>
+    <Fact>
+    Public Sub LicenceKeyNotMadeForTheEnterpriseIsRefused()
+        Assert.False(Vellelio.Env.FdLicenseKey.CheckLicenseKey("12-34-56", 7, "Negozio Centrale"))
+        Assert.False(Vellelio.Env.FdLicenseKey.CheckLicenseKey("chiave", 7, "Negozio Centrale"))
+    End Sub
+
+    ''' <summary>FW18: an ICMP echo to this machine is answered.</summary>
+    <Fact>
+    Public Sub PingOfTheLoopbackIsAnswered()
+        Assert.True(Vellelio.Net.FdIcmpEcho.Request("127.0.0.1"), Vellelio.Net.FdIcmpEcho.ErrorMessage)
+    End Sub
+
+End Class
