@@ -138,4 +138,49 @@ Public Class FrameworkJobsTests
         Assert.True(Vellelio.Net.FdIcmpEcho.Request("127.0.0.1"), Vellelio.Net.FdIcmpEcho.ErrorMessage)
     End Sub
 
+    ''' <summary>FW9: the application's data file keeps the rows that hold a value and drops the empty ones.</summary>
+    <Fact>
+    Public Sub ApplicationDataIsWrittenAndReadBack()
+        Dim data As New DataSet("Dati")
+        Dim table = data.Tables.Add("Impostazioni")
+        table.Columns.Add("Stampante")
+        table.Rows.Add("Ufficio")
+        table.Rows.Add(DBNull.Value)
+        Vellelio.Env.FdApplicationData.Data.Load(data)
+        Vellelio.Env.FdApplicationData.Data.Write()
+        Try
+            Dim copy As DataSet = data.Clone()
+            Assert.True(Vellelio.Env.FdApplicationData.Data.Read(copy))
+            Assert.Equal(1, copy.Tables(0).Rows.Count)
+            Assert.Equal("Ufficio", Vellelio.Env.FdApplicationData.Data.Row("Stampante"))
+        Finally
+            IO.File.Delete(Vellelio.Env.FdApplicationData.FilePath)
+        End Try
+    End Sub
+
+    ''' <summary>FW25: the list view makes one item a row, with the row's values in the columns.</summary>
+    <Fact>
+    Public Sub ListViewIsFilledFromATable()
+        Dim table As New DataTable("Negozi")
+        table.Columns.Add("Negozio")
+        table.Columns.Add("Descrizione")
+        table.Rows.Add("N01", "Centro")
+        table.Rows.Add("N02", "Stazione")
+        Dim filled As Integer = 0
+        Using list As New FdListView
+            list.Columns.Add("Negozio")
+            list.Columns.Add("Descrizione")
+            AddHandler list.FdItemFilled, Sub(s, e) filled += 1
+            list.FdFill(table)
+            For i As Integer = 1 To 50
+                If list.Items.Count = 2 AndAlso filled = 2 Then Exit For
+                Application.DoEvents()
+                Threading.Thread.Sleep(20)
+            Next
+            Assert.Equal(2, list.Items.Count)
+            Assert.Equal("Stazione", list.Items(1).SubItems(1).Text)
+            Assert.Equal(2, filled)
+        End Using
+    End Sub
+
 End Class

@@ -1,0 +1,124 @@
+Imports Vellelio.Data
+Imports Xunit
+
+''' <summary>
+''' FW1-FW3 over the SQL Server stand-in (README: VELLELIO_SQL_SERVER, VELLELIO_SQL_USER,
+''' VELLELIO_SQL_PASSWORD), through FdDatabase's own SQL Server connection strings. Each test
+''' class run works in a fresh database.
+''' </summary>
+Public Class DatabaseJobsTests
+    Implements IClassFixture(Of DatabaseJobsTests.TestDatabase)
+
+    Public Class TestDatabase
+        Implements IDisposable
+
+        Public ReadOnly Name As String = "FwTest" & Guid.NewGuid().ToString("N").Substring(0, 8)
+
+        Public Shared Function ConnectionString(ByVal database As String) As String
+            Return "Provider=SQLOLEDB.1;Persist Security Info=False;User ID=" & Environment.GetEnvironmentVariable("VELLELIO_SQL_USER") &
+                   ";Password=" & Environment.GetEnvironmentVariable("VELLELIO_SQL_PASSWORD") &
+                   ";Initial Catalog=" & database & ";Data Source=" & Environment.GetEnvironmentVariable("VELLELIO_SQL_SERVER")
+        End Function
+
+        Public Sub New()
+            Using master As New FdDatabase(ConnectionString("master"))
+                master.ExecuteNonQuery("CREATE DATABASE " & Name)
+            End Using
+            Using db As New FdDatabase(ConnectionString(Name))
+                db.ExecuteNonQuery("CREATE TABLE Negozi (Negozio nvarchar(10) NOT NULL PRIMARY KEY, Descrizione nvarchar(50) NULL)")
+                db.ExecuteNonQuery("CREATE TABLE Individui (Negozio nvarchar(10) NOT NULL REFERENCES Negozi (Negozio), Individuo int NOT NULL, Nome nvarchar(50) NULL, PRIMARY KEY (Negozio, Individuo))")
+                db.ExecuteNonQuery("INSERT INTO Negozi (Negozio, Descrizione) VALUES ('N01', 'Centro')")
+                db.ExecuteNonQuery("INSERT INTO Individui (Negozio, Individuo, Nome) VALUES ('N01', 1, 'Mario')")
+                db.ExecuteNonQuery("INSERT INTO Individui (Negozio, Individuo, Nome) VALUES ('N01', 2, 'Anna')")
+            End Using
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
+    End Class
+
+    Private ReadOnly _Name As String
+
+    Public Sub New(ByVal fixture As TestDatabase)
+        _Name = fixture.Name
+    End Sub
+
+    Private Function OpenSchema(ByVal db As FdDatabase) As DataSet
+        Dim ds As New DataSet
+        ds.Tables.Add(db.FillSchema("Negozi"))
+        ds.Tables.Add(db.FillSchema("Individui"))
+        ds.Relations.Add("NegoziIndividui", ds.Tables("Negozi").Columns("Negozio"), ds.Tables("Individui").Columns("Negozio"), False)
+        Return ds
+    End Function
+
+    ''' <summary>FW3: an adapter loads by partial key, reads and finds by full key, and commits a change.</summary>
+    <Fact>
+    Public Sub TableAdapterLoadsReadsFindsAndCommits()
+        Using db As New FdDatabase(TestDatabase.ConnectionString(_Name))
+            Dim ds = OpenSchema(db)
+            Dim individui As New FdTable(db, ds.Tables("Individui"))
+
+            Assert.Equal(2, individui.Load(New Object() {"N01", Nothing}))
+            Assert.True(individui.Exists(New Object() {"N01", 2}))
+            Assert.False(individui.Exists(New Object() {"N01", 9}))
+            Assert.True(individui.Read(New Object() {"N01", 2}))
+            Assert.Equal("Anna", individui.GetInString(individui.Table.Columns("Nome")))
+            Assert.Equal(RowsFound.One, CType(individui.Load("Nome = 'Mario'"), RowsFound))
+
+            individui.Table.Clear()
+            Assert.True(individui.Find(New Object() {"N01", "1"}))
+            individui.SetByString(individui.Table.Columns("Nome"), "Mario Rossi")
+            individui.Commit()
+
+            Using q As New FdQuery(New FdDatabase(TestDatabase.ConnectionString(_Name)))
+                q.CommandText = "SELECT Nome FROM Individui WHERE Individuo = "
+                q.AddParameter(1)
+                Assert.True(q.Execute())
+                Assert.True(q.MoveNext())
+                Assert.Equal("Mario Rossi", q("Nome"))
+            End Using
+        End Using
+    End Sub
+
+    ''' <summary>FW1: a DataSet is committed parents first, so a new child of a new parent goes in.</summary>
+    <Fact>
+    Public Sub DataSetCommitsParentsBeforeChildren()
+        Using db As New FdDatabase(TestDatabase.ConnectionString(_Name))
+            Dim ds = OpenSchema(db)
+            ds.Tables("Negozi").Rows.Add("N02", "Stazione")
+            ds.Tables("Individui").Rows.Add("N02", 1, "Luca")
+
+            db.Commit(ds)
+
+            Assert.Equal(DataRowState.Unchanged, ds.Tables("Individui").Rows(0).RowState)
+            Assert.Equal(1, CInt(db.ExecuteScalar("SELECT COUNT(*) FROM Individui WHERE Negozio = 'N02'")))
+        End Using
+    End Sub
+
+    ''' <summary>FW1: when one table fails, nothing of the commit is kept and the tables keep their changes.</summary>
+    <Fact>
+    Public Sub FailedCommitRollsBackEveryTable()
+        Using db As New FdDatabase(TestDatabase.ConnectionString(_Name))
+            Dim ds = OpenSchema(db)
+            ds.Tables("Negozi").Rows.Add("N03", "Porto")
+            ' Key already in the database: the insert of this table fails after Negozi's went in.
+            ds.Tables("Individui").Rows.Add("N01", 1, "Doppione")
+
+            Dim ex = Assert.Throws(Of FdDatabaseCommitException)(Sub() db.Commit(ds))
+
+            Assert.Same(ds.Tables("Individui"), ex.Table)
+            Assert.Equal(0, CInt(db.ExecuteScalar("SELECT COUNT(*) FROM Negozi WHERE Negozio = 'N03'")))
+            Assert.Equal(DataRowState.Added, ds.Tables("Negozi").Rows(0).RowState)
+        End Using
+    End Sub
+
+    ''' <summary>FW2: a statement the server refuses reaches the caller as FdDatabaseSqlException with its text.</summary>
+    <Fact>
+    Public Sub BadStatementRaisesFdDatabaseSqlException()
+        Using db As New FdDatabase(TestDatabase.ConnectionString(_Name))
+            Dim ex = Assert.Throws(Of FdDatabaseSqlException)(Sub() db.ExecuteNonQuery("UPDATE TabellaInesistente SET X = 1"))
+            Assert.Equal("UPDATE TabellaInesistente SET X = 1", ex.CommandText)
+        End Using
+    End Sub
+
+End Class
