@@ -1,0 +1,1496 @@
+-- SelveLia: the system/configuration database of the Vellelio programs (part 016, SelveLia.DB).
+-- SQL Server schema derived from the typed DataSet SelveLia.DB.FdDataset: one table per DataTable, with the
+-- columns, types and NULLs of its DataColumns and the primary key of its adapter (FdXxx.Exists) in that
+-- order; one view per vw* DataTable, over the table of the same name. Followed by the rows the programs
+-- need to start.
+
+CREATE TABLE [dbo].[CfgAmbientiDiEsecuzione] (
+    [rowguid] uniqueidentifier NULL,
+    [AmbienteDiEsecuzione] nvarchar(60) NOT NULL,
+    [Descrizione] nvarchar(60) NOT NULL,
+    [MostraInStatusBar] bit NOT NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_CfgAmbientiDiEsecuzione] PRIMARY KEY ([AmbienteDiEsecuzione])
+)
+GO
+
+CREATE TABLE [dbo].[CfgAmbientiDiEsecuzione_MnemoniciDatabases] (
+    [rowguid] uniqueidentifier NULL,
+    [AmbienteDiEsecuzione] nvarchar(60) NOT NULL,
+    [MnemonicoDatabase] nvarchar(60) NOT NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_CfgAmbientiDiEsecuzione_MnemoniciDatabases] PRIMARY KEY ([AmbienteDiEsecuzione], [MnemonicoDatabase])
+)
+GO
+
+CREATE TABLE [dbo].[CfgMnemoniciDatabases] (
+    [rowguid] uniqueidentifier NULL,
+    [MnemonicoDatabase] nvarchar(60) NOT NULL,
+    [Descrizione] nvarchar(60) NULL,
+    [TipoConnessione] int NULL,
+    [StringaDiConnessione] nvarchar(1000) NULL,
+    [UtilizzoDatabase] nvarchar(60) NULL,
+    [Attivo] bit NULL,
+    [Aggiornabile] bit NULL,
+    [Owner] nvarchar(30) NULL,
+    [FormatoData] nvarchar(30) NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_CfgMnemoniciDatabases] PRIMARY KEY ([MnemonicoDatabase])
+)
+GO
+
+CREATE TABLE [dbo].[CfgNomiUtenti_AmbientiDiEsecuzione] (
+    [rowguid] uniqueidentifier NULL,
+    [NomeUtente] nvarchar(60) NOT NULL,
+    [AmbienteDiEsecuzione] nvarchar(60) NOT NULL,
+    [AmbienteDiEsecuzioneInUso] bit NULL,
+    [Attivo] bit NULL,
+    [SelezioneSoloDaMenu] bit NULL,
+    [LoginAliasAmmesso] bit NULL,
+    [CambioDiIdentitaAmmesso] bit NULL,
+    [DeployMnemonicoDatabase] nvarchar(60) NULL,
+    [NomeUtenteInUso] nvarchar(60) NULL,
+    [NomeMenu] nvarchar(60) NULL,
+    [WorkDate] datetime NULL,
+    [WorkDateManual] bit NULL,
+    [Lingua] nvarchar(30) NULL,
+    [Personalita] nvarchar(30) NOT NULL,
+    [FormatoData] nvarchar(30) NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_CfgNomiUtenti_AmbientiDiEsecuzione] PRIMARY KEY ([NomeUtente], [AmbienteDiEsecuzione])
+)
+GO
+
+CREATE TABLE [dbo].[CfgOwner] (
+    [rowguid] uniqueidentifier NULL,
+    [Owner] nvarchar(30) NOT NULL,
+    [Descrizione] nvarchar(60) NOT NULL,
+    [ServerUnit] nvarchar(60) NOT NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_CfgOwner] PRIMARY KEY ([Owner])
+)
+GO
+
+CREATE TABLE [dbo].[CfgUtilizziDatabases] (
+    [rowguid] uniqueidentifier NULL,
+    [UtilizzoDatabase] nvarchar(60) NOT NULL,
+    [Descrizione] nvarchar(60) NULL,
+    [Path] nvarchar(300) NOT NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_CfgUtilizziDatabases] PRIMARY KEY ([UtilizzoDatabase])
+)
+GO
+
+CREATE TABLE [dbo].[VellelioComandiSQL] (
+    [rowguid] uniqueidentifier NULL,
+    [Categoria] nvarchar(60) NOT NULL,
+    [Nome] nvarchar(60) NOT NULL,
+    [Deposito] int NOT NULL,
+    [Postazione] nvarchar(60) NOT NULL,
+    [Descrizione] nvarchar(60) NULL,
+    [Comando] nvarchar(max) NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_VellelioComandiSQL] PRIMARY KEY ([Categoria], [Nome], [Deposito], [Postazione])
+)
+GO
+
+CREATE TABLE [dbo].[VellelioDataset] (
+    [rowguid] uniqueidentifier NULL,
+    [DataSet] nvarchar(60) NOT NULL,
+    [ProgettoNome] nvarchar(60) NULL,
+    [ProgettoPath] nvarchar(300) NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_VellelioDataset] PRIMARY KEY ([DataSet])
+)
+GO
+
+CREATE TABLE [dbo].[VellelioDatasetDettaglio] (
+    [rowguid] uniqueidentifier NULL,
+    [DataSet] nvarchar(60) NOT NULL,
+    [OggettoNome] nvarchar(60) NOT NULL,
+    [OggettoTipo] nvarchar(60) NOT NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_VellelioDatasetDettaglio] PRIMARY KEY ([DataSet], [OggettoNome])
+)
+GO
+
+CREATE TABLE [dbo].[VellelioDescrizioni] (
+    [rowguid] uniqueidentifier NULL,
+    [Categoria] nvarchar(60) NOT NULL,
+    [Nome] nvarchar(60) NOT NULL,
+    [Deposito] int NOT NULL,
+    [Postazione] nvarchar(60) NOT NULL,
+    [Sequenza] int NULL,
+    [Descrizione] nvarchar(60) NOT NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_VellelioDescrizioni] PRIMARY KEY ([Categoria], [Nome], [Deposito], [Postazione])
+)
+GO
+
+CREATE TABLE [dbo].[VellelioFilesBinary] (
+    [rowguid] uniqueidentifier NULL,
+    [Categoria] nvarchar(60) NOT NULL,
+    [Nome] nvarchar(60) NOT NULL,
+    [Deposito] int NOT NULL,
+    [Postazione] nvarchar(60) NOT NULL,
+    [PathENomeFile] nvarchar(300) NOT NULL,
+    [Dati] varbinary(max) NOT NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_VellelioFilesBinary] PRIMARY KEY ([Categoria], [Nome], [Deposito], [Postazione])
+)
+GO
+
+CREATE TABLE [dbo].[VellelioNodiGeografici] (
+    [rowguid] uniqueidentifier NULL,
+    [NodoGeograficoCodice] int NOT NULL,
+    [Descrizione] nvarchar(60) NOT NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_VellelioNodiGeografici] PRIMARY KEY ([NodoGeograficoCodice])
+)
+GO
+
+CREATE TABLE [dbo].[VellelioNodoGeograficoLocale] (
+    [Chiave] int NOT NULL,
+    [NodoLocaleCodice] int NOT NULL,
+    [Replica] bit NOT NULL,
+    CONSTRAINT [PK_VellelioNodoGeograficoLocale] PRIMARY KEY ([Chiave])
+)
+GO
+
+CREATE TABLE [dbo].[VellelioPackagesBinary] (
+    [rowguid] uniqueidentifier NULL,
+    [Utilizzo] nvarchar(60) NOT NULL,
+    [Package] nvarchar(60) NOT NULL,
+    [Versione] nvarchar(60) NOT NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_VellelioPackagesBinary] PRIMARY KEY ([Utilizzo], [Package])
+)
+GO
+
+CREATE TABLE [dbo].[VellelioPackagesBinaryDettaglio] (
+    [rowguid] uniqueidentifier NULL,
+    [Utilizzo] nvarchar(60) NOT NULL,
+    [Package] nvarchar(60) NOT NULL,
+    [Nome] nvarchar(60) NOT NULL,
+    [Dati] varbinary(max) NOT NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_VellelioPackagesBinaryDettaglio] PRIMARY KEY ([Utilizzo], [Package], [Nome])
+)
+GO
+
+CREATE TABLE [dbo].[VellelioParametri] (
+    [rowguid] uniqueidentifier NULL,
+    [Categoria] nvarchar(60) NOT NULL,
+    [Parametro] nvarchar(60) NOT NULL,
+    [Deposito] int NOT NULL,
+    [Postazione] nvarchar(60) NOT NULL,
+    [ValoreIntero] int NULL,
+    [ValoreStringa] nvarchar(60) NULL,
+    [ValoreData] datetime NULL,
+    [ValoreDecimale] decimal(18, 4) NULL,
+    [ValoreBooleano] bit NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_VellelioParametri] PRIMARY KEY ([Categoria], [Parametro], [Deposito], [Postazione])
+)
+GO
+
+CREATE TABLE [dbo].[VellelioReplica] (
+    [rowguid] uniqueidentifier NULL,
+    [Pubblicazione] nvarchar(60) NOT NULL,
+    [Descrizione] nvarchar(60) NULL,
+    [IstanzaDiPubblicazione] nvarchar(60) NOT NULL,
+    [IstanzaDiDistribuzione] nvarchar(60) NOT NULL,
+    [DataBasePubblicazione] nvarchar(60) NOT NULL,
+    [SnapshotUtenteNome] nvarchar(60) NOT NULL,
+    [SnapshotUtentePassword] nvarchar(200) NOT NULL,
+    [SottoscrittoriGruppoNome] nvarchar(60) NOT NULL,
+    [FiltroPubblicazione] nvarchar(60) NULL,
+    [FunzioniElenco] nvarchar(60) NULL,
+    [UtenteNome] nvarchar(60) NULL,
+    [UtentePassword] nvarchar(200) NULL,
+    [Autenticazione] nvarchar(60) NOT NULL,
+    [TipoDiPubblicazione] nvarchar(60) NOT NULL,
+    [EseguiSincronizzazionePianificata] bit NOT NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_VellelioReplica] PRIMARY KEY ([Pubblicazione])
+)
+GO
+
+CREATE TABLE [dbo].[VellelioReplicaDettaglio] (
+    [rowguid] uniqueidentifier NULL,
+    [Pubblicazione] nvarchar(60) NOT NULL,
+    [TabellaNome] nvarchar(60) NOT NULL,
+    [Sequenza] int NULL,
+    [DirezioneDiSincronizzazione] nvarchar(60) NOT NULL,
+    [FiltroTabella] nvarchar(60) NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_VellelioReplicaDettaglio] PRIMARY KEY ([Pubblicazione], [TabellaNome])
+)
+GO
+
+CREATE TABLE [dbo].[VellelioReplicaSottoscrizioni] (
+    [rowguid] uniqueidentifier NULL,
+    [Nodo] int NOT NULL,
+    [Pubblicazione] nvarchar(60) NOT NULL,
+    [IstanzaDiSottoscrizione] nvarchar(60) NULL,
+    [DatabaseSottoscrizione] nvarchar(60) NULL,
+    [UtenteNome] nvarchar(60) NULL,
+    [UtentePassword] nvarchar(200) NULL,
+    [Autenticazione] nvarchar(60) NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_VellelioReplicaSottoscrizioni] PRIMARY KEY ([Nodo], [Pubblicazione])
+)
+GO
+
+CREATE TABLE [dbo].[VellelioTabelle] (
+    [rowguid] uniqueidentifier NULL,
+    [NomeTabellaOVista] nvarchar(60) NOT NULL,
+    [Standard] bit NOT NULL,
+    [Traduzione] bit NOT NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_VellelioTabelle] PRIMARY KEY ([NomeTabellaOVista])
+)
+GO
+
+CREATE TABLE [dbo].[VellelioTabelleDettaglio] (
+    [rowguid] uniqueidentifier NULL,
+    [NomeTabellaOVista] nvarchar(60) NOT NULL,
+    [NomeColonna] nvarchar(60) NOT NULL,
+    [Testo] nvarchar(max) NOT NULL,
+    [Utilizzata] bit NOT NULL,
+    [VisualizzataStandard] bit NOT NULL,
+    [VisualizzataLunghezza] int NOT NULL,
+    [VisualizzataSequenza] int NOT NULL,
+    [RicercaStandard] bit NOT NULL,
+    [RicercaSequenza] int NOT NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_VellelioTabelleDettaglio] PRIMARY KEY ([NomeTabellaOVista], [NomeColonna])
+)
+GO
+
+CREATE TABLE [dbo].[VellelioTabelleStorico] (
+    [rowguid] uniqueidentifier NULL,
+    [Tabella] nvarchar(60) NOT NULL,
+    [ImpostaAutonodoAMenoUno] bit NOT NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_VellelioTabelleStorico] PRIMARY KEY ([Tabella])
+)
+GO
+
+CREATE TABLE [dbo].[VellelioVersione] (
+    [rowguid] uniqueidentifier NULL,
+    [Chiave] int NOT NULL,
+    [Versione] nvarchar(60) NOT NULL,
+    [Modificato] bit NOT NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_VellelioVersione] PRIMARY KEY ([Chiave])
+)
+GO
+
+CREATE TABLE [dbo].[Ibutton] (
+    [rowguid] uniqueidentifier NULL,
+    [ID] nvarchar(60) NOT NULL,
+    [NomeUtente] nvarchar(60) NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_Ibutton] PRIMARY KEY ([ID])
+)
+GO
+
+CREATE TABLE [dbo].[Lingue] (
+    [rowguid] uniqueidentifier NULL,
+    [Lingua] nvarchar(30) NOT NULL,
+    [Descrizione] nvarchar(60) NULL,
+    [DescrizioneBase] nvarchar(60) NULL,
+    [AntePerInesistente] nvarchar(60) NULL,
+    [AntePerStringEmpty] nvarchar(60) NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_Lingue] PRIMARY KEY ([Lingua])
+)
+GO
+
+CREATE TABLE [dbo].[LingueFrasiItalianoCondensate] (
+    [rowguid] uniqueidentifier NULL,
+    [Progressivo] int NOT NULL,
+    [Frase] nvarchar(max) NULL,
+    [Obsoleto] bit NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_LingueFrasiItalianoCondensate] PRIMARY KEY ([Progressivo])
+)
+GO
+
+CREATE TABLE [dbo].[LingueFrasiItalianoDaPackage] (
+    [rowguid] uniqueidentifier NULL,
+    [UtilizzoDatabase] nvarchar(60) NOT NULL,
+    [Package] nvarchar(60) NOT NULL,
+    [Solution] nvarchar(60) NOT NULL,
+    [Progressivo] int NOT NULL,
+    [Frase] nvarchar(max) NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_LingueFrasiItalianoDaPackage] PRIMARY KEY ([UtilizzoDatabase], [Package], [Solution], [Progressivo])
+)
+GO
+
+CREATE TABLE [dbo].[LingueFrasiTradotte] (
+    [rowguid] uniqueidentifier NULL,
+    [Lingua] nvarchar(30) NOT NULL,
+    [Progressivo] int NOT NULL,
+    [Frase] nvarchar(max) NOT NULL,
+    [Traduzione] nvarchar(max) NOT NULL,
+    [Automatico] bit NOT NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_LingueFrasiTradotte] PRIMARY KEY ([Lingua], [Progressivo])
+)
+GO
+
+CREATE TABLE [dbo].[Menu] (
+    [rowguid] uniqueidentifier NULL,
+    [Menu] nvarchar(60) NOT NULL,
+    [Sequenza] int NULL,
+    [Descrizione] nvarchar(60) NOT NULL,
+    [Larghezza] int NULL,
+    [Altezza] int NULL,
+    [PosizioneTop] int NULL,
+    [PosizioneLeft] int NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_Menu] PRIMARY KEY ([Menu])
+)
+GO
+
+CREATE TABLE [dbo].[MenuDettaglio] (
+    [rowguid] uniqueidentifier NULL,
+    [Menu] nvarchar(60) NOT NULL,
+    [Progressivo] int NOT NULL,
+    [Sequenza] int NULL,
+    [Descrizione] nvarchar(60) NOT NULL,
+    [Utilizzo] nvarchar(60) NULL,
+    [Package] nvarchar(60) NULL,
+    [Applicazione] nvarchar(60) NOT NULL,
+    [Parametri] nvarchar(60) NULL,
+    [Vellelio] bit NOT NULL,
+    [MultiInstance] bit NOT NULL,
+    [PosizioneTop] int NOT NULL,
+    [PosizioneLeft] int NOT NULL,
+    [Larghezza] int NOT NULL,
+    [Altezza] int NOT NULL,
+    [ForeColor] int NULL,
+    [BackColor] int NULL,
+    [Font] nvarchar(60) NULL,
+    [Size] decimal(18, 4) NULL,
+    [Bold] bit NOT NULL,
+    [Italic] bit NOT NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_MenuDettaglio] PRIMARY KEY ([Menu], [Progressivo])
+)
+GO
+
+CREATE TABLE [dbo].[MenuUI] (
+    [rowguid] uniqueidentifier NULL,
+    [Pannello] nvarchar(60) NOT NULL,
+    [Descrizione] nvarchar(60) NULL,
+    [Proprieta] nvarchar(max) NULL,
+    [InModifica] bit NOT NULL,
+    [Startup] bit NOT NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_MenuUI] PRIMARY KEY ([Pannello])
+)
+GO
+
+CREATE TABLE [dbo].[MenuUIClassi] (
+    [rowguid] uniqueidentifier NULL,
+    [Classe] nvarchar(60) NOT NULL,
+    [TipoBase] nvarchar(60) NULL,
+    [Proprieta] nvarchar(max) NULL,
+    [ImmagineToolBox] varbinary(max) NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_MenuUIClassi] PRIMARY KEY ([Classe])
+)
+GO
+
+CREATE TABLE [dbo].[MenuUIDettaglio] (
+    [rowguid] uniqueidentifier NULL,
+    [Pannello] nvarchar(60) NOT NULL,
+    [Progressivo] int NOT NULL,
+    [Classe] nvarchar(60) NULL,
+    [Proprieta] nvarchar(max) NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_MenuUIDettaglio] PRIMARY KEY ([Pannello], [Progressivo])
+)
+GO
+
+CREATE TABLE [dbo].[Packages] (
+    [rowguid] uniqueidentifier NULL,
+    [UtilizzoDatabase] nvarchar(60) NOT NULL,
+    [Package] nvarchar(60) NOT NULL,
+    [SequenzaUtilizzo] int NOT NULL,
+    [SequenzaPackage] int NOT NULL,
+    [Path] nvarchar(300) NOT NULL,
+    [Eseguibile] bit NOT NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_Packages] PRIMARY KEY ([UtilizzoDatabase], [Package])
+)
+GO
+
+CREATE TABLE [dbo].[PackagesDeploy] (
+    [rowguid] uniqueidentifier NULL,
+    [Utilizzo] nvarchar(60) NOT NULL,
+    [Package] nvarchar(60) NOT NULL,
+    [ProvenienzaPath] nvarchar(300) NOT NULL,
+    [PathCache] nvarchar(300) NOT NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_PackagesDeploy] PRIMARY KEY ([Utilizzo], [Package])
+)
+GO
+
+CREATE TABLE [dbo].[PackagesDeployDettaglio] (
+    [rowguid] uniqueidentifier NULL,
+    [Utilizzo] nvarchar(60) NOT NULL,
+    [Package] nvarchar(60) NOT NULL,
+    [MnemonicoDatabase] nvarchar(60) NOT NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_PackagesDeployDettaglio] PRIMARY KEY ([Utilizzo], [Package], [MnemonicoDatabase])
+)
+GO
+
+CREATE TABLE [dbo].[PackagesDettaglio] (
+    [rowguid] uniqueidentifier NULL,
+    [UtilizzoDatabase] nvarchar(60) NOT NULL,
+    [Package] nvarchar(60) NOT NULL,
+    [Progressivo] int NOT NULL,
+    [Sequenza] int NULL,
+    [Path] nvarchar(300) NULL,
+    [Solution] nvarchar(60) NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_PackagesDettaglio] PRIMARY KEY ([UtilizzoDatabase], [Package], [Progressivo])
+)
+GO
+
+CREATE TABLE [dbo].[PackagesPermessiProgrammi] (
+    [rowguid] uniqueidentifier NULL,
+    [Applicazione] nvarchar(60) NOT NULL,
+    [Utente] nvarchar(60) NOT NULL,
+    [Permetti] bit NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_PackagesPermessiProgrammi] PRIMARY KEY ([Applicazione], [Utente])
+)
+GO
+
+CREATE TABLE [dbo].[PackagesProvenienzaDLLeEXE] (
+    [rowguid] uniqueidentifier NULL,
+    [Packages] nvarchar(60) NOT NULL,
+    [Nome] nvarchar(60) NOT NULL,
+    [Path] nvarchar(300) NOT NULL,
+    [Controllare] bit NOT NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_PackagesProvenienzaDLLeEXE] PRIMARY KEY ([Packages], [Nome])
+)
+GO
+
+CREATE TABLE [dbo].[SearchXML] (
+    [rowguid] uniqueidentifier NULL,
+    [Utente] nvarchar(60) NOT NULL,
+    [UtilizzoDatabase] nvarchar(60) NOT NULL,
+    [NomeTabella] nvarchar(60) NOT NULL,
+    [Contesto] nvarchar(60) NOT NULL,
+    [Dati] nvarchar(max) NOT NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_SearchXML] PRIMARY KEY ([Utente], [UtilizzoDatabase], [NomeTabella], [Contesto])
+)
+GO
+
+CREATE TABLE [dbo].[SharePointEtichette] (
+    [rowguid] uniqueidentifier NULL,
+    [Tick] decimal(20, 0) NOT NULL,
+    [AmbienteDiEsecuzione] nvarchar(60) NOT NULL,
+    [Tabella] nvarchar(60) NOT NULL,
+    [Cartella] nvarchar(60) NOT NULL,
+    [Serie] nvarchar(60) NOT NULL,
+    [Numero] nvarchar(60) NOT NULL,
+    [Parametri] nvarchar(60) NOT NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_SharePointEtichette] PRIMARY KEY ([Tick])
+)
+GO
+
+CREATE TABLE [dbo].[SharePointSiti] (
+    [rowguid] uniqueidentifier NULL,
+    [Sito] nvarchar(60) NOT NULL,
+    [AmbienteDiEsecuzione] nvarchar(60) NOT NULL,
+    [Sequenza] int NULL,
+    [Descrizione] nvarchar(60) NOT NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_SharePointSiti] PRIMARY KEY ([Sito], [AmbienteDiEsecuzione])
+)
+GO
+
+CREATE TABLE [dbo].[SharePointSitiDettaglio] (
+    [rowguid] uniqueidentifier NULL,
+    [Sito] nvarchar(60) NOT NULL,
+    [AmbienteDiEsecuzione] nvarchar(60) NOT NULL,
+    [Tabella] nvarchar(60) NOT NULL,
+    [Sequenza] int NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_SharePointSitiDettaglio] PRIMARY KEY ([Sito], [AmbienteDiEsecuzione], [Tabella])
+)
+GO
+
+CREATE TABLE [dbo].[SharePointTabelle] (
+    [rowguid] uniqueidentifier NULL,
+    [Tabella] nvarchar(60) NOT NULL,
+    [Sequenza] int NULL,
+    [Descrizione] nvarchar(60) NOT NULL,
+    [VisualizzaInQuickLaunch] bit NOT NULL,
+    [VersioniGestione] bit NOT NULL,
+    [VisualizzazioneNumeroColonne] int NOT NULL,
+    [EtichettaLarghezza] int NOT NULL,
+    [BoxLarghezza] int NOT NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_SharePointTabelle] PRIMARY KEY ([Tabella])
+)
+GO
+
+CREATE TABLE [dbo].[SharePointTabelleDettaglio] (
+    [rowguid] uniqueidentifier NULL,
+    [Tabella] nvarchar(60) NOT NULL,
+    [Progressivo] int NOT NULL,
+    [Sequenza] int NULL,
+    [Nome] nvarchar(60) NOT NULL,
+    [Tipo] nvarchar(30) NOT NULL,
+    [Descrizione] nvarchar(60) NOT NULL,
+    [Richiesto] bit NOT NULL,
+    [InDefaultView] bit NOT NULL,
+    [TextLunghezzaMassima] int NOT NULL,
+    [TextDefault] nvarchar(60) NOT NULL,
+    [NumberValoreMinimo] decimal(18, 4) NOT NULL,
+    [NumberValoreMassimo] decimal(18, 4) NOT NULL,
+    [NumberDecimaliNumero] int NOT NULL,
+    [NumberDefault] decimal(18, 4) NOT NULL,
+    [DateTimeSoloData] bit NOT NULL,
+    [DateTimeDefault] datetime NOT NULL,
+    [BooleanDefault] bit NOT NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_SharePointTabelleDettaglio] PRIMARY KEY ([Tabella], [Progressivo])
+)
+GO
+
+CREATE TABLE [dbo].[SharePointUtenti] (
+    [rowguid] uniqueidentifier NULL,
+    [NomeUtente] nvarchar(60) NOT NULL,
+    [AutomaticoUtente] nvarchar(60) NULL,
+    [AutomaticoPassword] nvarchar(200) NULL,
+    [AutomaticoDominio] nvarchar(60) NULL,
+    [ManualeUtente] nvarchar(60) NULL,
+    [ManualePassword] nvarchar(200) NULL,
+    [ManualeDominio] nvarchar(60) NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_SharePointUtenti] PRIMARY KEY ([NomeUtente])
+)
+GO
+
+CREATE TABLE [dbo].[SpoolFax] (
+    [rowguid] uniqueidentifier NULL,
+    [ID] decimal(20, 0) NOT NULL,
+    [ServerSpool] nvarchar(60) NOT NULL,
+    [Utente] nvarchar(60) NULL,
+    [DataOraEseguiIlAlle] datetime NULL,
+    [DataOraAccodatoIlAlle] datetime NULL,
+    [DataOraInviatoIlAlle] datetime NULL,
+    [Popup] bit NULL,
+    [PopupNotificatoAlle] datetime NULL,
+    [PopupColore] nvarchar(30) NULL,
+    [PopupTitolo] nvarchar(100) NULL,
+    [PopupOggetto] nvarchar(200) NULL,
+    [PopupTesto] nvarchar(600) NULL,
+    [PopupChiusuraManuale] bit NULL,
+    [FaxServerNome] nvarchar(30) NULL,
+    [FaxCopertina] nvarchar(300) NULL,
+    [FaxNomeDocumento] nvarchar(200) NULL,
+    [FaxDestinatarioNome] nvarchar(200) NULL,
+    [FaxDestinatarioNumeroFax] nvarchar(30) NULL,
+    [FaxMittenteNome] nvarchar(60) NULL,
+    [FaxMittenteNumeroFax] nvarchar(30) NULL,
+    [FaxMittenteSocieta] nvarchar(60) NULL,
+    [FaxMittenteIndirizzo] nvarchar(200) NULL,
+    [FaxMittenteTitolo] nvarchar(60) NULL,
+    [FaxMittenteReparto] nvarchar(60) NULL,
+    [FaxMittenteUfficio] nvarchar(60) NULL,
+    [FaxMittenteTelefonoAbitazione] nvarchar(30) NULL,
+    [FaxMittenteTelefonoUfficio] nvarchar(30) NULL,
+    [FaxMittenteEMail] nvarchar(200) NULL,
+    [FaxMessaggioNota] nvarchar(4000) NULL,
+    [FaxMessaggioOggetto] nvarchar(200) NULL,
+    [FaxInvioEsito] nvarchar(600) NULL,
+    [RispostaAmbiente] nvarchar(30) NULL,
+    [RispostaUtilizzo] nvarchar(30) NULL,
+    [RispostaNomeTabella] nvarchar(200) NULL,
+    [RispostaNomeCampoChiave1] nvarchar(200) NULL,
+    [RispostaNomeCampoChiave2] nvarchar(200) NULL,
+    [RispostaNomeCampoChiave3] nvarchar(200) NULL,
+    [RispostaNomeCampoChiave4] nvarchar(200) NULL,
+    [RispostaNomeCampoChiave5] nvarchar(200) NULL,
+    [RispostaNomeCampoChiave6] nvarchar(200) NULL,
+    [RispostaNomeCampoChiave7] nvarchar(200) NULL,
+    [RispostaNomeCampoChiave8] nvarchar(200) NULL,
+    [RispostaValoreCampoChiave1] nvarchar(200) NULL,
+    [RispostaValoreCampoChiave2] nvarchar(200) NULL,
+    [RispostaValoreCampoChiave3] nvarchar(200) NULL,
+    [RispostaValoreCampoChiave4] nvarchar(200) NULL,
+    [RispostaValoreCampoChiave5] nvarchar(200) NULL,
+    [RispostaValoreCampoChiave6] nvarchar(200) NULL,
+    [RispostaValoreCampoChiave7] nvarchar(200) NULL,
+    [RispostaValoreCampoChiave8] nvarchar(200) NULL,
+    [RispostaNomeCampoStringa] nvarchar(200) NULL,
+    [RispostaNomeCampoDecimale] nvarchar(200) NULL,
+    [RispostaNomeCampoIntero] nvarchar(200) NULL,
+    [RispostaNomeCampoData] nvarchar(200) NULL,
+    [RispostaNomeCampoBooleano] nvarchar(200) NULL,
+    [RispostaNomeCampoNote] nvarchar(200) NULL,
+    [RispostaValoreCampoStringa] nvarchar(600) NULL,
+    [RispostaValoreCampoDecimale] decimal(18, 4) NULL,
+    [RispostaValoreCampoIntero] int NULL,
+    [RispostaValoreCampoData] datetime NULL,
+    [RispostaValoreCampoBooleano] bit NULL,
+    [RispostaValoreCampoNote] nvarchar(600) NULL,
+    [RispostaNomeCampoRispostaAvvenutaDataOra] nvarchar(200) NULL,
+    [RispostaNomeCampoRispostaElaborataDataOra] nvarchar(200) NULL,
+    [RispostaNomeCampoRispostaUtente] nvarchar(200) NULL,
+    [RispostaNomeCampoAvvenutaDataOra] nvarchar(200) NULL,
+    [RispostaNomeCampoElaborataDataOra] nvarchar(200) NULL,
+    [RispostaAvvenutaDataOra] datetime NULL,
+    [RispostaElaborataDataOra] datetime NULL,
+    [RispostaAggiornamentoEsito] nvarchar(max) NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_SpoolFax] PRIMARY KEY ([ID])
+)
+GO
+
+CREATE TABLE [dbo].[SpoolFaxDettaglio] (
+    [rowguid] uniqueidentifier NULL,
+    [ID] decimal(20, 0) NOT NULL,
+    [Progressivo] int NOT NULL,
+    [Copertina] bit NULL,
+    [PathENomeOriginale] nvarchar(300) NULL,
+    [Dati] varbinary(max) NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_SpoolFaxDettaglio] PRIMARY KEY ([ID], [Progressivo])
+)
+GO
+
+CREATE TABLE [dbo].[SpoolGruppiStampanti] (
+    [rowguid] uniqueidentifier NULL,
+    [Gruppo] nvarchar(60) NOT NULL,
+    [Sequenza] int NULL,
+    [Descrizione] nvarchar(60) NULL,
+    [Attivo] bit NOT NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_SpoolGruppiStampanti] PRIMARY KEY ([Gruppo])
+)
+GO
+
+CREATE TABLE [dbo].[SpoolGruppiStampantiDettaglio] (
+    [rowguid] uniqueidentifier NULL,
+    [Gruppo] nvarchar(60) NOT NULL,
+    [Server] nvarchar(60) NOT NULL,
+    [Stampante] nvarchar(60) NOT NULL,
+    [Sequenza] int NULL,
+    [Attivo] bit NOT NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_SpoolGruppiStampantiDettaglio] PRIMARY KEY ([Gruppo], [Server], [Stampante])
+)
+GO
+
+CREATE TABLE [dbo].[SpoolMail] (
+    [rowguid] uniqueidentifier NULL,
+    [ID] decimal(20, 0) NOT NULL,
+    [ServerSpool] nvarchar(60) NOT NULL,
+    [Utente] nvarchar(60) NULL,
+    [DataOraEseguiIlAlle] datetime NULL,
+    [DataOraAccodatoIlAlle] datetime NULL,
+    [DataOraInviatoIlAlle] datetime NULL,
+    [Popup] bit NULL,
+    [PopupNotificatoAlle] datetime NULL,
+    [PopupColore] nvarchar(30) NULL,
+    [PopupTitolo] nvarchar(100) NULL,
+    [PopupOggetto] nvarchar(200) NULL,
+    [PopupTesto] nvarchar(600) NULL,
+    [PopupChiusuraManuale] bit NULL,
+    [MailServerNome] nvarchar(60) NULL,
+    [MailAutenticazioneTipo] nvarchar(30) NULL,
+    [MailUtente] nvarchar(200) NULL,
+    [MailPassword] nvarchar(200) NULL,
+    [MailBox] nvarchar(200) NULL,
+    [MailMittente] nvarchar(200) NULL,
+    [MailDestinatario] nvarchar(60) NULL,
+    [MailCC] nvarchar(60) NULL,
+    [MailBCC] nvarchar(60) NULL,
+    [MailOggetto] nvarchar(200) NULL,
+    [MailTesto] nvarchar(2000) NULL,
+    [MailInvioEsito] nvarchar(60) NULL,
+    [RispostaAmbiente] nvarchar(30) NULL,
+    [RispostaUtilizzo] nvarchar(30) NULL,
+    [RispostaNomeTabella] nvarchar(200) NULL,
+    [RispostaNomeCampoChiave1] nvarchar(200) NULL,
+    [RispostaNomeCampoChiave2] nvarchar(200) NULL,
+    [RispostaNomeCampoChiave3] nvarchar(200) NULL,
+    [RispostaNomeCampoChiave4] nvarchar(200) NULL,
+    [RispostaNomeCampoChiave5] nvarchar(200) NULL,
+    [RispostaNomeCampoChiave6] nvarchar(200) NULL,
+    [RispostaNomeCampoChiave7] nvarchar(200) NULL,
+    [RispostaNomeCampoChiave8] nvarchar(200) NULL,
+    [RispostaValoreCampoChiave1] nvarchar(200) NULL,
+    [RispostaValoreCampoChiave2] nvarchar(200) NULL,
+    [RispostaValoreCampoChiave3] nvarchar(200) NULL,
+    [RispostaValoreCampoChiave4] nvarchar(200) NULL,
+    [RispostaValoreCampoChiave5] nvarchar(200) NULL,
+    [RispostaValoreCampoChiave6] nvarchar(200) NULL,
+    [RispostaValoreCampoChiave7] nvarchar(200) NULL,
+    [RispostaValoreCampoChiave8] nvarchar(200) NULL,
+    [RispostaNomeCampoStringa] nvarchar(200) NULL,
+    [RispostaNomeCampoDecimale] nvarchar(200) NULL,
+    [RispostaNomeCampoIntero] nvarchar(200) NULL,
+    [RispostaNomeCampoData] nvarchar(200) NULL,
+    [RispostaNomeCampoBooleano] nvarchar(200) NULL,
+    [RispostaNomeCampoNote] nvarchar(200) NULL,
+    [RispostaValoreCampoStringa] nvarchar(600) NULL,
+    [RispostaValoreCampoDecimale] decimal(18, 4) NULL,
+    [RispostaValoreCampoIntero] int NULL,
+    [RispostaValoreCampoData] datetime NULL,
+    [RispostaValoreCampoBooleano] bit NULL,
+    [RispostaValoreCampoNote] nvarchar(600) NULL,
+    [RispostaNomeCampoRispostaAvvenutaDataOra] nvarchar(200) NULL,
+    [RispostaNomeCampoRispostaElaborataDataOra] nvarchar(200) NULL,
+    [RispostaNomeCampoRispostaUtente] nvarchar(200) NULL,
+    [RispostaValoreCampoRispostaAvvenutaDataOra] datetime NULL,
+    [RispostaValoreCampoRispostaElaborataDataOra] datetime NULL,
+    [RispostaValoreCampoRispostaUtente] nvarchar(60) NULL,
+    [RispostaAvvenutaDataOra] datetime NULL,
+    [RispostaElaborataDataOra] datetime NULL,
+    [RispostaAggiornamentoEsito] nvarchar(max) NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_SpoolMail] PRIMARY KEY ([ID])
+)
+GO
+
+CREATE TABLE [dbo].[SpoolMailDettaglio] (
+    [rowguid] uniqueidentifier NULL,
+    [ID] decimal(20, 0) NOT NULL,
+    [Progressivo] int NOT NULL,
+    [PathENomeOriginale] nvarchar(300) NULL,
+    [Dati] varbinary(max) NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_SpoolMailDettaglio] PRIMARY KEY ([ID], [Progressivo])
+)
+GO
+
+CREATE TABLE [dbo].[SpoolMailRicevute] (
+    [rowguid] uniqueidentifier NULL,
+    [ID] decimal(20, 0) NOT NULL,
+    [ServerNome] nvarchar(60) NOT NULL,
+    [Utente] nvarchar(60) NOT NULL,
+    [Mittente] nvarchar(60) NOT NULL,
+    [Destinatario] nvarchar(60) NOT NULL,
+    [Soggetto] nvarchar(60) NULL,
+    [Testo] nvarchar(max) NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_SpoolMailRicevute] PRIMARY KEY ([ID])
+)
+GO
+
+CREATE TABLE [dbo].[SpoolMailRicevuteGeneriche] (
+    [rowguid] uniqueidentifier NULL,
+    [ID] decimal(20, 0) NOT NULL,
+    [Tipologia] nvarchar(60) NOT NULL,
+    [ServerNome] nvarchar(60) NOT NULL,
+    [Utente] nvarchar(60) NOT NULL,
+    [Mittente] nvarchar(60) NOT NULL,
+    [Destinatario] nvarchar(60) NOT NULL,
+    [Soggetto] nvarchar(60) NULL,
+    [Testo] nvarchar(max) NULL,
+    [MailInBytes] varbinary(max) NULL,
+    [Status] nvarchar(30) NOT NULL,
+    [UtenteProcessato] nvarchar(60) NULL,
+    [DataProcessato] datetime NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_SpoolMailRicevuteGeneriche] PRIMARY KEY ([ID])
+)
+GO
+
+CREATE TABLE [dbo].[SpoolMailRicevuteGenericheAllegati] (
+    [rowguid] uniqueidentifier NULL,
+    [ID] decimal(20, 0) NOT NULL,
+    [Progressivo] int NOT NULL,
+    [NomeOriginale] nvarchar(60) NULL,
+    [AllegatoInBytes] varbinary(max) NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_SpoolMailRicevuteGenericheAllegati] PRIMARY KEY ([ID], [Progressivo])
+)
+GO
+
+CREATE TABLE [dbo].[SpoolPopUp] (
+    [rowguid] uniqueidentifier NULL,
+    [ID] decimal(20, 0) NOT NULL,
+    [Destinatario] nvarchar(60) NULL,
+    [Mittente] nvarchar(60) NULL,
+    [Titolo] nvarchar(60) NULL,
+    [Oggetto] nvarchar(60) NULL,
+    [Testo] nvarchar(max) NULL,
+    [Colore] nvarchar(60) NULL,
+    [Inviato] datetime NULL,
+    [RispostaAbilitata] bit NULL,
+    [ChiusuraManuale] bit NULL,
+    [ProcessoPrecedenteKill] bit NULL,
+    [MovimentoMillisecondi] int NULL,
+    [PausaMillisecondi] int NULL,
+    [Ricevuto] datetime NULL,
+    [ChiusoManualmente] bit NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_SpoolPopUp] PRIMARY KEY ([ID])
+)
+GO
+
+CREATE TABLE [dbo].[SpoolServer] (
+    [rowguid] uniqueidentifier NULL,
+    [Server] nvarchar(60) NOT NULL,
+    [Sequenza] int NULL,
+    [OperativitaTipo] nvarchar(200) NOT NULL,
+    [PulsazioniIntervalloMillisecondi] int NOT NULL,
+    [AdobeReaderPath] nvarchar(300) NOT NULL,
+    [PopUpPulsazioni] int NOT NULL,
+    [PopUpGestoreNome] nvarchar(30) NOT NULL,
+    [PopUpMovimentoMillisecondi] int NOT NULL,
+    [PopUpPausaMillisecondi] int NOT NULL,
+    [MailInvioPulsazioni] int NOT NULL,
+    [MailInviatiCheckPulsazioni] int NOT NULL,
+    [MailRisposteCheckPulsazioni] int NOT NULL,
+    [MailServerTipo] nvarchar(60) NOT NULL,
+    [MailServerNomePop3] nvarchar(200) NOT NULL,
+    [MailServerPortaPop3] int NOT NULL,
+    [MailServerNomeSmtp] nvarchar(200) NOT NULL,
+    [MailServerPortaSmtp] int NOT NULL,
+    [MailAutenticazioneTipo] nvarchar(30) NOT NULL,
+    [MailServerIndirizzo] nvarchar(200) NOT NULL,
+    [MailServerDatabase] nvarchar(200) NOT NULL,
+    [MailBox] nvarchar(200) NOT NULL,
+    [MailUtente] nvarchar(200) NOT NULL,
+    [MailPassword] nvarchar(200) NOT NULL,
+    [MailMittente] nvarchar(200) NOT NULL,
+    [MailOggetto] nvarchar(200) NOT NULL,
+    [MailTesto] nvarchar(2000) NOT NULL,
+    [MailInvioUltimaEsecuzioneDataOra] datetime NULL,
+    [MailRispostaUltimaEsecuzioneDataOra] datetime NULL,
+    [FaxServerTipo] nvarchar(60) NOT NULL,
+    [FaxServerNome] nvarchar(30) NOT NULL,
+    [FaxCopertina] nvarchar(300) NOT NULL,
+    [FaxMittenteNome] nvarchar(60) NOT NULL,
+    [FaxMittenteNumeroFax] nvarchar(60) NOT NULL,
+    [FaxMittenteSocieta] nvarchar(60) NOT NULL,
+    [FaxMittenteIndirizzo] nvarchar(200) NOT NULL,
+    [FaxMittenteTitolo] nvarchar(60) NOT NULL,
+    [FaxMittenteReparto] nvarchar(60) NOT NULL,
+    [FaxMittenteUfficio] nvarchar(60) NOT NULL,
+    [FaxMittenteTelefonoAbitazione] nvarchar(60) NOT NULL,
+    [FaxMittenteTelefonoUfficio] nvarchar(60) NOT NULL,
+    [FaxMittenteEMail] nvarchar(200) NOT NULL,
+    [FaxMessaggioNota] nvarchar(4000) NOT NULL,
+    [FaxMessaggioOggetto] nvarchar(200) NOT NULL,
+    [FaxInvioPulsazioni] int NOT NULL,
+    [FaxInviatiCheckPulsazioni] int NOT NULL,
+    [FaxProcessiDaChiudere] nvarchar(600) NOT NULL,
+    [FaxInattivitaProcessKillPulsazioni] int NOT NULL,
+    [FaxInvioUltimaEsecuzioneDataOra] datetime NULL,
+    [StampaServerTipo] nvarchar(60) NOT NULL,
+    [StampaServerNome] nvarchar(30) NOT NULL,
+    [StampaInvioPulsazioni] int NOT NULL,
+    [StampaInvioUltimaEsecuzioneDataOra] datetime NULL,
+    [Attivo] bit NOT NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_SpoolServer] PRIMARY KEY ([Server])
+)
+GO
+
+CREATE TABLE [dbo].[SpoolSharePoint] (
+    [rowguid] uniqueidentifier NULL,
+    [AmbienteDiEsecuzione] nvarchar(60) NOT NULL,
+    [Tabella] nvarchar(60) NOT NULL,
+    [Cartella] nvarchar(60) NOT NULL,
+    [Sequenza] int NULL,
+    [Descrizione] nvarchar(60) NULL,
+    [Sito] nvarchar(60) NULL,
+    [NomeUtente] nvarchar(60) NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_SpoolSharePoint] PRIMARY KEY ([AmbienteDiEsecuzione], [Tabella], [Cartella])
+)
+GO
+
+CREATE TABLE [dbo].[SpoolStampanti] (
+    [rowguid] uniqueidentifier NULL,
+    [Server] nvarchar(60) NOT NULL,
+    [Stampante] nvarchar(60) NOT NULL,
+    [Tipo] nvarchar(30) NULL,
+    [Descrizione] nvarchar(60) NULL,
+    [Attiva] bit NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_SpoolStampanti] PRIMARY KEY ([Server], [Stampante])
+)
+GO
+
+CREATE TABLE [dbo].[SpoolStampe] (
+    [rowguid] uniqueidentifier NULL,
+    [ID] decimal(20, 0) NOT NULL,
+    [Server] nvarchar(60) NOT NULL,
+    [Stampante] nvarchar(60) NOT NULL,
+    [EseguiILAlle] datetime NULL,
+    [EseguitoILAlle] datetime NULL,
+    [PopupNotificato] datetime NULL,
+    [PopupColore] nvarchar(30) NULL,
+    [PopupTitolo] nvarchar(100) NULL,
+    [PopupIntestazione] nvarchar(60) NULL,
+    [PopupDescrizione] nvarchar(60) NULL,
+    [CopieNumero] int NULL,
+    [Orientamento] nvarchar(60) NULL,
+    [FronteRetro] bit NULL,
+    [Descrizione] nvarchar(60) NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_SpoolStampe] PRIMARY KEY ([ID])
+)
+GO
+
+CREATE TABLE [dbo].[SpoolStampeDettaglio] (
+    [rowguid] uniqueidentifier NULL,
+    [ID] decimal(20, 0) NOT NULL,
+    [Progressivo] int NOT NULL,
+    [PathENomeOriginale] nvarchar(300) NULL,
+    [Dati] varbinary(max) NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_SpoolStampeDettaglio] PRIMARY KEY ([ID], [Progressivo])
+)
+GO
+
+CREATE TABLE [dbo].[SpoolUtentiGruppiStampanti] (
+    [rowguid] uniqueidentifier NULL,
+    [Utente] nvarchar(60) NOT NULL,
+    [Gruppo] nvarchar(60) NOT NULL,
+    [Attivo] bit NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_SpoolUtentiGruppiStampanti] PRIMARY KEY ([Utente], [Gruppo])
+)
+GO
+
+CREATE TABLE [dbo].[Utenti] (
+    [rowguid] uniqueidentifier NULL,
+    [Utente] nvarchar(60) NOT NULL,
+    [Status] nvarchar(30) NOT NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_Utenti] PRIMARY KEY ([Utente])
+)
+GO
+
+CREATE TABLE [dbo].[UtentiDettaglio] (
+    [rowguid] uniqueidentifier NULL,
+    [Utente] nvarchar(60) NOT NULL,
+    [Progressivo] int NOT NULL,
+    [Sequenza] int NULL,
+    [DettaglioTipoRecord] nvarchar(60) NOT NULL,
+    [Dato] nvarchar(60) NULL,
+    [Note] nvarchar(max) NULL,
+    [Status] nvarchar(30) NOT NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_UtentiDettaglio] PRIMARY KEY ([Utente], [Progressivo])
+)
+GO
+
+CREATE TABLE [dbo].[UtentiDettaglioStatus] (
+    [rowguid] uniqueidentifier NULL,
+    [Status] nvarchar(30) NOT NULL,
+    [Sequenza] int NULL,
+    [Descrizione] nvarchar(60) NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_UtentiDettaglioStatus] PRIMARY KEY ([Status])
+)
+GO
+
+CREATE TABLE [dbo].[UtentiDettaglioTipoRecord] (
+    [rowguid] uniqueidentifier NULL,
+    [DettaglioTipoRecord] nvarchar(60) NOT NULL,
+    [Sequenza] int NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_UtentiDettaglioTipoRecord] PRIMARY KEY ([DettaglioTipoRecord])
+)
+GO
+
+CREATE TABLE [dbo].[UtentiStatus] (
+    [rowguid] uniqueidentifier NULL,
+    [Status] nvarchar(30) NOT NULL,
+    [Sequenza] int NULL,
+    [Descrizione] nvarchar(60) NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_UtentiStatus] PRIMARY KEY ([Status])
+)
+GO
+
+CREATE VIEW [dbo].[vwVellelioFilesBinary]
+AS
+SELECT
+    x.[Categoria],
+    x.[Nome],
+    x.[Deposito],
+    x.[Postazione],
+    x.[PathENomeFile],
+    x.[Dati],
+    x.[UtenteCreazione],
+    x.[DataCreazione],
+    x.[UtenteModifica],
+    x.[DataModifica]
+FROM [VellelioFilesBinary] x
+GO
+
+CREATE VIEW [dbo].[vwLingue]
+AS
+SELECT
+    x.[Lingua],
+    x.[Descrizione],
+    x.[DescrizioneBase],
+    x.[AntePerInesistente],
+    x.[AntePerStringEmpty],
+    x.[UtenteCreazione],
+    x.[DataCreazione],
+    x.[UtenteModifica],
+    x.[DataModifica]
+FROM [Lingue] x
+GO
+
+CREATE VIEW [dbo].[vwLingueFrasiItalianoCondensate]
+AS
+SELECT
+    x.[Progressivo],
+    x.[Frase],
+    x.[Obsoleto],
+    x.[UtenteCreazione],
+    x.[DataCreazione],
+    x.[UtenteModifica],
+    x.[DataModifica]
+FROM [LingueFrasiItalianoCondensate] x
+GO
+
+CREATE VIEW [dbo].[vwLingueFrasiItalianoDaPackage]
+AS
+SELECT
+    x.[UtilizzoDatabase],
+    x.[Package],
+    x.[Solution],
+    x.[Progressivo],
+    x.[Frase],
+    x.[UtenteCreazione],
+    x.[DataCreazione],
+    x.[UtenteModifica],
+    x.[DataModifica]
+FROM [LingueFrasiItalianoDaPackage] x
+GO
+
+CREATE VIEW [dbo].[vwLingueFrasiTradotte]
+AS
+SELECT
+    x.[Lingua],
+    x.[Progressivo],
+    x.[Frase],
+    x.[Traduzione],
+    x.[Automatico],
+    x.[UtenteCreazione],
+    x.[DataCreazione],
+    x.[UtenteModifica],
+    x.[DataModifica]
+FROM [LingueFrasiTradotte] x
+GO
+
+CREATE VIEW [dbo].[vwMenuUI]
+AS
+SELECT
+    x.[Pannello],
+    x.[Descrizione],
+    x.[Proprieta],
+    x.[InModifica],
+    x.[Startup],
+    x.[UtenteCreazione],
+    x.[DataCreazione],
+    x.[UtenteModifica],
+    x.[DataModifica]
+FROM [MenuUI] x
+GO
+
+CREATE VIEW [dbo].[vwMenuUIClassi]
+AS
+SELECT
+    x.[Classe],
+    x.[TipoBase],
+    x.[Proprieta],
+    x.[ImmagineToolBox],
+    x.[UtenteCreazione],
+    x.[DataCreazione],
+    x.[UtenteModifica],
+    x.[DataModifica]
+FROM [MenuUIClassi] x
+GO
+
+CREATE VIEW [dbo].[vwMenuUIDettaglio]
+AS
+SELECT
+    x.[Pannello],
+    x.[Progressivo],
+    x.[Classe],
+    x.[Proprieta],
+    x.[UtenteCreazione],
+    x.[DataCreazione],
+    x.[UtenteModifica],
+    x.[DataModifica]
+FROM [MenuUIDettaglio] x
+GO
+
+CREATE VIEW [dbo].[vwUtenti]
+AS
+SELECT
+    x.[Utente],
+    x.[Status],
+    x.[UtenteCreazione],
+    x.[DataCreazione],
+    x.[UtenteModifica],
+    x.[DataModifica]
+FROM [Utenti] x
+GO
+
+CREATE VIEW [dbo].[vwUtentiDettaglio]
+AS
+SELECT
+    x.[Utente],
+    x.[Progressivo],
+    x.[Sequenza],
+    x.[DettaglioTipoRecord],
+    x.[Dato],
+    x.[Note],
+    x.[Status],
+    x.[UtenteCreazione],
+    x.[DataCreazione],
+    x.[UtenteModifica],
+    x.[DataModifica]
+FROM [UtentiDettaglio] x
+GO
+
+CREATE VIEW [dbo].[vwUtentiDettaglioStatus]
+AS
+SELECT
+    x.[Status],
+    x.[Sequenza],
+    x.[Descrizione],
+    x.[UtenteCreazione],
+    x.[DataCreazione],
+    x.[UtenteModifica],
+    x.[DataModifica]
+FROM [UtentiDettaglioStatus] x
+GO
+
+CREATE VIEW [dbo].[vwUtentiDettaglioTipoRecord]
+AS
+SELECT
+    x.[DettaglioTipoRecord],
+    x.[Sequenza],
+    x.[UtenteCreazione],
+    x.[DataCreazione],
+    x.[UtenteModifica],
+    x.[DataModifica]
+FROM [UtentiDettaglioTipoRecord] x
+GO
+
+CREATE VIEW [dbo].[vwUtentiStatus]
+AS
+SELECT
+    x.[Status],
+    x.[Sequenza],
+    x.[Descrizione],
+    x.[UtenteCreazione],
+    x.[DataCreazione],
+    x.[UtenteModifica],
+    x.[DataModifica]
+FROM [UtentiStatus] x
+GO
+
+-- Rows the programs need to start (004 Env.Initialize, DatabaseClass, UserClass, Language):
+-- the execution environment 'Orologio' (the one 010's user screens use), with the users 'Administrator'
+-- (whose identity 010 UtentiSearchForm sets) and 'root' (the login user here); it reaches two mnemonics: 'SelveLia'
+-- (this database, use 'SelveLia') and 'OrologioFULL' (the time-clock database, use 'VellelioOrologio',
+-- as 009 sets Env.ApplicationDatabaseUse). Their connection strings use Integrated Security, which
+-- 004 turns into the SQL login of the settings file (DatabaseClass.AlterConnectionStringIfSQLAuthentication).
+INSERT INTO [CfgOwner] ([Owner], [Descrizione], [ServerUnit]) VALUES (N'Vellelio', N'Vellelio', N'C:\')
+INSERT INTO [CfgUtilizziDatabases] ([UtilizzoDatabase], [Descrizione], [Path]) VALUES (N'SelveLia', N'Sistema e configurazione', N'')
+INSERT INTO [CfgUtilizziDatabases] ([UtilizzoDatabase], [Descrizione], [Path]) VALUES (N'VellelioOrologio', N'Timbrature', N'')
+INSERT INTO [CfgMnemoniciDatabases] ([MnemonicoDatabase], [Descrizione], [TipoConnessione], [StringaDiConnessione], [UtilizzoDatabase], [Attivo], [Aggiornabile], [Owner])
+    VALUES (N'SelveLia', N'Sistema e configurazione', 0, N'Provider=SQLOLEDB.1;Integrated Security=SSPI;Persist Security Info=False;Initial Catalog=SelveLia;Data Source=localhost', N'SelveLia', 1, 1, N'Vellelio')
+INSERT INTO [CfgMnemoniciDatabases] ([MnemonicoDatabase], [Descrizione], [TipoConnessione], [StringaDiConnessione], [UtilizzoDatabase], [Attivo], [Aggiornabile], [Owner])
+    VALUES (N'OrologioFULL', N'Timbrature', 0, N'Provider=SQLOLEDB.1;Integrated Security=SSPI;Persist Security Info=False;Initial Catalog=OrologioFULL;Data Source=localhost', N'VellelioOrologio', 1, 1, N'Vellelio')
+INSERT INTO [CfgAmbientiDiEsecuzione] ([AmbienteDiEsecuzione], [Descrizione], [MostraInStatusBar]) VALUES (N'Orologio', N'Orologio', 1)
+INSERT INTO [CfgAmbientiDiEsecuzione_MnemoniciDatabases] ([AmbienteDiEsecuzione], [MnemonicoDatabase]) VALUES (N'Orologio', N'SelveLia')
+INSERT INTO [CfgAmbientiDiEsecuzione_MnemoniciDatabases] ([AmbienteDiEsecuzione], [MnemonicoDatabase]) VALUES (N'Orologio', N'OrologioFULL')
+INSERT INTO [CfgNomiUtenti_AmbientiDiEsecuzione] ([NomeUtente], [AmbienteDiEsecuzione], [AmbienteDiEsecuzioneInUso], [Attivo], [SelezioneSoloDaMenu], [LoginAliasAmmesso], [CambioDiIdentitaAmmesso], [WorkDate], [WorkDateManual], [Lingua], [Personalita])
+    VALUES (N'Administrator', N'Orologio', 1, 1, 0, 1, 1, '19000101', 0, N'IT', N'Amministratore')
+INSERT INTO [CfgNomiUtenti_AmbientiDiEsecuzione] ([NomeUtente], [AmbienteDiEsecuzione], [AmbienteDiEsecuzioneInUso], [Attivo], [SelezioneSoloDaMenu], [LoginAliasAmmesso], [CambioDiIdentitaAmmesso], [WorkDate], [WorkDateManual], [Lingua], [Personalita])
+    VALUES (N'root', N'Orologio', 1, 1, 0, 1, 0, '19000101', 0, N'IT', N'Amministratore')
+INSERT INTO [Lingue] ([Lingua], [Descrizione], [DescrizioneBase], [AntePerInesistente], [AntePerStringEmpty]) VALUES (N'IT', N'Italiano', N'Italiano', N'', N'')
+INSERT INTO [VellelioVersione] ([Chiave], [Versione], [Modificato]) VALUES (1, N'01-11-2007', 0)
+GO
