@@ -7,8 +7,12 @@
  *   Windows system menu has; Mono draws its own title bar, so DrawMenuBar has nothing to draw;
  * - GetKeyState: lock-key toggles from the X keyboard indicators, pressed state from the X keymap;
  * - GetQueueStatus: reports no pending input (Mono's own queue is not visible from here);
+ * - SendMessage LVM_SUBITEMHITTEST: asks Mono's WinForms for the ListView behind the handle
+ *   (Control.FromHandle, ListView.HitTest) through Mono's embedding API, since the list views
+ *   of Mono are managed controls with no native window procedure;
  * - InternetGetConnectedState: connected through the LAN when the kernel has a default route.
  */
+#define _GNU_SOURCE
 #include <dlfcn.h>
 #include <stdint.h>
 #include <stdio.h>
@@ -213,4 +217,84 @@ int InternetGetConnectedState(int *lpdwFlags, int dwReserved)
     }
     if (lpdwFlags) *lpdwFlags = connected ? (INTERNET_CONNECTION_LAN | INTERNET_CONNECTION_CONFIGURED) : 0;
     return connected;
+}
+
+/* ---------------------------------------------------------------- list view hit test */
+
+#define LVM_SUBITEMHITTEST 0x1039u
+
+typedef struct { int x, y; } POINT_T;
+typedef struct { POINT_T pt; uint32_t flags; int iItem; int iSubItem; } LVHITTESTINFO_T;
+
+typedef void *(*mono_image_loaded_t)(const char *);
+typedef void *(*mono_class_from_name_t)(void *, const char *, const char *);
+typedef void *(*mono_class_get_method_from_name_t)(void *, const char *, int);
+typedef void *(*mono_runtime_invoke_t)(void *, void *, void **, void **);
+typedef void *(*mono_object_get_class_t)(void *);
+typedef void *(*mono_object_unbox_t)(void *);
+
+static mono_runtime_invoke_t mono_invoke;
+static mono_class_get_method_from_name_t mono_method;
+static mono_object_get_class_t mono_class_of;
+static mono_object_unbox_t mono_unbox;
+typedef void *(*mono_class_get_parent_t)(void *);
+static mono_class_get_parent_t mono_parent;
+
+/* Calls a method by name on obj (NULL for a static method of klass); NULL when it throws. */
+static void *call(void *klass, void *obj, const char *name, int argc, void **args)
+{
+    if (!klass) klass = mono_class_of(obj);
+    void *method = NULL;
+    for (; klass && !method; klass = mono_parent(klass)) method = mono_method(klass, name, argc);
+    void *exc = NULL;
+    if (!method) return NULL;
+    void *result = mono_invoke(method, obj, args, &exc);
+    return exc ? NULL : result;
+}
+
+static int unbox_int(void *boxed)
+{
+    return boxed ? *(int *)mono_unbox(boxed) : -1;
+}
+
+static int list_view_hit_test(void *hWnd, LVHITTESTINFO_T *info)
+{
+    mono_image_loaded_t image_loaded = (mono_image_loaded_t)dlsym(RTLD_DEFAULT, "mono_image_loaded");
+    mono_class_from_name_t class_from_name = (mono_class_from_name_t)dlsym(RTLD_DEFAULT, "mono_class_from_name");
+    mono_method = (mono_class_get_method_from_name_t)dlsym(RTLD_DEFAULT, "mono_class_get_method_from_name");
+    mono_invoke = (mono_runtime_invoke_t)dlsym(RTLD_DEFAULT, "mono_runtime_invoke");
+    mono_class_of = (mono_object_get_class_t)dlsym(RTLD_DEFAULT, "mono_object_get_class");
+    mono_unbox = (mono_object_unbox_t)dlsym(RTLD_DEFAULT, "mono_object_unbox");
+    mono_parent = (mono_class_get_parent_t)dlsym(RTLD_DEFAULT, "mono_class_get_parent");
+    if (!image_loaded || !class_from_name || !mono_method || !mono_invoke || !mono_class_of || !mono_unbox || !mono_parent) return -1;
+    void *image = image_loaded("System.Windows.Forms");
+    void *control_class = image ? class_from_name(image, "System.Windows.Forms", "Control") : NULL;
+    if (!control_class) return -1;
+
+    void *handle = hWnd;
+    void *args1[1] = { &handle };
+    void *list = call(control_class, NULL, "FromHandle", 1, args1);
+    void *args2[2] = { &info->pt.x, &info->pt.y };
+    void *hit = list ? call(NULL, list, "HitTest", 2, args2) : NULL;
+    if (!hit) return -1;
+
+    void *item = call(NULL, hit, "get_Item", 0, NULL);
+    void *sub_item = call(NULL, hit, "get_SubItem", 0, NULL);
+    info->flags = (uint32_t)unbox_int(call(NULL, hit, "get_Location", 0, NULL));
+    info->iItem = item ? unbox_int(call(NULL, item, "get_Index", 0, NULL)) : -1;
+    info->iSubItem = 0;
+    if (item && sub_item) {
+        void *sub_items = call(NULL, item, "get_SubItems", 0, NULL);
+        void *args3[1] = { sub_item };
+        info->iSubItem = sub_items ? unbox_int(call(NULL, sub_items, "IndexOf", 1, args3)) : 0;
+    }
+    return info->iItem;
+}
+
+/* Only the list-view hit test is handled; other messages return 0. */
+intptr_t SendMessage(void *hWnd, uint32_t msg, intptr_t wParam, void *lParam)
+{
+    (void)wParam;
+    if (msg == LVM_SUBITEMHITTEST && lParam) return list_view_hit_test(hWnd, (LVHITTESTINFO_T *)lParam);
+    return 0;
 }

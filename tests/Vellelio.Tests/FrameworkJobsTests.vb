@@ -180,6 +180,20 @@ Public Class FrameworkJobsTests
             Assert.Equal(2, list.Items.Count)
             Assert.Equal("Stazione", list.Items(1).SubItems(1).Text)
             Assert.Equal(2, filled)
+
+            ' The cell under a point (LVM_SUBITEMHITTEST through the Win32 stand-in).
+            Using form As New Form
+                list.View = View.Details
+                list.Dock = DockStyle.Fill
+                form.Controls.Add(list)
+                form.Show()
+                Application.DoEvents()
+                Dim cell As Rectangle = list.Items(1).SubItems(1).Bounds
+                Dim hit = FdListView.FdHitTest(list, cell.X + 3, cell.Y + cell.Height \ 2)
+                Assert.Equal(1, hit.Row)
+                Assert.Equal(1, hit.Column)
+                Assert.Equal(-1, FdListView.FdHitTest(list, 2, list.ClientSize.Height - 2).Row)
+            End Using
         End Using
     End Sub
 
