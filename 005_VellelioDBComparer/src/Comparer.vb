@@ -34,6 +34,21 @@ Public Class Comparer
         Added
         Removed
         Changed
+        ' The forms' names for the same three values.
+        AddedInChildComparer = Added
+        RemovedInChildComparer = Removed
+        Modified = Changed
+        nInsert = Added
+        nDelete = Removed
+        nModify = Changed
+    End Enum
+    ''' <summary>
+    ''' ScriptClass's names for the ChangeType values: remote is the source, local the destination.
+    ''' </summary>
+    Friend Enum DiffType
+        RemoteOnly = ChangeType.Added
+        LocalOnly = ChangeType.Removed
+        Different = ChangeType.Changed
     End Enum
     '-PER FILTRO OGGETTI DA COMPARARE-------------------------------------------------------
     'definita la stringa dei prefissi degli oggetti da filtrare - Vale X tutti
@@ -1366,7 +1381,7 @@ Public Class Comparer
     ''' </summary>
     Friend Shared Function IsColumnNamesEqual(ByVal list1 As SQLDMO.Names, ByVal list2 As SQLDMO.Names) As Boolean
         Dim i As Integer
-        For i = 0 To list1.Count - 1
+        For i = 1 To list1.Count
             Try
                 If list2.FindName(list1.Item(i)) = 0 Then
                     Return False
@@ -1376,7 +1391,7 @@ Public Class Comparer
             End Try
         Next
 
-        For i = 0 To list2.Count - 1
+        For i = 1 To list2.Count
             Try
                 If list1.FindName(list2.Item(i)) = 0 Then
                     Return False

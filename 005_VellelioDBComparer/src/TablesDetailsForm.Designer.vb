@@ -50,37 +50,37 @@ Partial Class TablesDetailsForm
         Me.HSplitterSource = New System.Windows.Forms.Splitter
         Me.pgrSource = New System.Windows.Forms.PropertyGrid
         Me.grblegenda = New System.Windows.Forms.GroupBox
-        Me.lblColModified = New Vellelio.WinForm.Language.LabelControl
-        Me.lblColAdded = New Vellelio.WinForm.Language.LabelControl
-        Me.lblColRemoved = New Vellelio.WinForm.Language.LabelControl
-        Me.lblColUnmodified = New Vellelio.WinForm.Language.LabelControl
+        Me.lblColModified = New LabelControl
+        Me.lblColAdded = New LabelControl
+        Me.lblColRemoved = New LabelControl
+        Me.lblColUnmodified = New LabelControl
         Me.tbpIndexes = New System.Windows.Forms.TabPage
         Me.cntIndexesDestination = New Vellelio.DBComparer.TableElementListControl
         Me.IndexesVSplitter = New System.Windows.Forms.Splitter
         Me.cntIndexesSource = New Vellelio.DBComparer.TableElementListControl
         Me.grbLegendaIndexes = New System.Windows.Forms.GroupBox
-        Me.lblIndexUnmodified = New Vellelio.WinForm.Language.LabelControl
-        Me.lblIndexModified = New Vellelio.WinForm.Language.LabelControl
-        Me.lblIndexAdded = New Vellelio.WinForm.Language.LabelControl
-        Me.lblIndexRemoved = New Vellelio.WinForm.Language.LabelControl
+        Me.lblIndexUnmodified = New LabelControl
+        Me.lblIndexModified = New LabelControl
+        Me.lblIndexAdded = New LabelControl
+        Me.lblIndexRemoved = New LabelControl
         Me.tbpCheck = New System.Windows.Forms.TabPage
         Me.cntCheckDestination = New Vellelio.DBComparer.TableElementListControl
         Me.CheckVSplitter = New System.Windows.Forms.Splitter
         Me.cntCheckSource = New Vellelio.DBComparer.TableElementListControl
         Me.grbLegendaCheck = New System.Windows.Forms.GroupBox
-        Me.lblCheckUnmodified = New Vellelio.WinForm.Language.LabelControl
-        Me.lblCheckModified = New Vellelio.WinForm.Language.LabelControl
-        Me.lblCheckAdded = New Vellelio.WinForm.Language.LabelControl
-        Me.lblCheckRemoved = New Vellelio.WinForm.Language.LabelControl
+        Me.lblCheckUnmodified = New LabelControl
+        Me.lblCheckModified = New LabelControl
+        Me.lblCheckAdded = New LabelControl
+        Me.lblCheckRemoved = New LabelControl
         Me.tbpTriggers = New System.Windows.Forms.TabPage
         Me.Splitter1 = New System.Windows.Forms.Splitter
         Me.cntTriggersDestination = New Vellelio.DBComparer.TableElementListControl
         Me.cntTriggersSource = New Vellelio.DBComparer.TableElementListControl
         Me.grbLegendaTriggers = New System.Windows.Forms.GroupBox
-        Me.lblTriggerUnmodified = New Vellelio.WinForm.Language.LabelControl
-        Me.lblTriggerModified = New Vellelio.WinForm.Language.LabelControl
-        Me.lblTriggerAdded = New Vellelio.WinForm.Language.LabelControl
-        Me.lblTriggerRemoved = New Vellelio.WinForm.Language.LabelControl
+        Me.lblTriggerUnmodified = New LabelControl
+        Me.lblTriggerModified = New LabelControl
+        Me.lblTriggerAdded = New LabelControl
+        Me.lblTriggerRemoved = New LabelControl
         Me.pnlButtons = New System.Windows.Forms.Panel
         Me.btnRefresh = New Vellelio.UI.FdButton
         Me.btnClose = New Vellelio.UI.FdButton
@@ -751,10 +751,10 @@ Partial Class TablesDetailsForm
     Friend WithEvents lblPropertiesSource As System.Windows.Forms.Label
     Friend WithEvents lblPropertiesDestination As System.Windows.Forms.Label
     Friend WithEvents imlKeys As System.Windows.Forms.ImageList
-    Friend WithEvents lblColModified As Vellelio.WinForm.Language.LabelControl
-    Friend WithEvents lblColAdded As Vellelio.WinForm.Language.LabelControl
-    Friend WithEvents lblColRemoved As Vellelio.WinForm.Language.LabelControl
-    Friend WithEvents lblColUnmodified As Vellelio.WinForm.Language.LabelControl
+    Friend WithEvents lblColModified As LabelControl
+    Friend WithEvents lblColAdded As LabelControl
+    Friend WithEvents lblColRemoved As LabelControl
+    Friend WithEvents lblColUnmodified As LabelControl
     Friend WithEvents mniCopy As System.Windows.Forms.MenuItem
     Friend WithEvents cmnSource As System.Windows.Forms.ContextMenu
     Friend WithEvents cmnDestination As System.Windows.Forms.ContextMenu
@@ -780,15 +780,15 @@ Partial Class TablesDetailsForm
     Friend WithEvents clhTipo As System.Windows.Forms.ColumnHeader
     Friend WithEvents clhTipoD As System.Windows.Forms.ColumnHeader
     Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
-    Friend WithEvents lblIndexModified As Vellelio.WinForm.Language.LabelControl
-    Friend WithEvents lblIndexAdded As Vellelio.WinForm.Language.LabelControl
-    Friend WithEvents lblIndexRemoved As Vellelio.WinForm.Language.LabelControl
+    Friend WithEvents lblIndexModified As LabelControl
+    Friend WithEvents lblIndexAdded As LabelControl
+    Friend WithEvents lblIndexRemoved As LabelControl
     Friend WithEvents grbLegendaIndexes As System.Windows.Forms.GroupBox
     Friend WithEvents tbpCheck As System.Windows.Forms.TabPage
     Friend WithEvents grbLegendaCheck As System.Windows.Forms.GroupBox
-    Friend WithEvents lblCheckModified As Vellelio.WinForm.Language.LabelControl
-    Friend WithEvents lblCheckAdded As Vellelio.WinForm.Language.LabelControl
-    Friend WithEvents lblCheckRemoved As Vellelio.WinForm.Language.LabelControl
+    Friend WithEvents lblCheckModified As LabelControl
+    Friend WithEvents lblCheckAdded As LabelControl
+    Friend WithEvents lblCheckRemoved As LabelControl
     Friend WithEvents cntCheckSource As Vellelio.DBComparer.TableElementListControl
     Friend WithEvents CheckVSplitter As System.Windows.Forms.Splitter
     Friend WithEvents cntCheckDestination As Vellelio.DBComparer.TableElementListControl
@@ -796,13 +796,13 @@ Partial Class TablesDetailsForm
     Friend WithEvents Splitter1 As System.Windows.Forms.Splitter
     Friend WithEvents cntTriggersDestination As Vellelio.DBComparer.TableElementListControl
     Friend WithEvents cntTriggersSource As Vellelio.DBComparer.TableElementListControl
-    Friend WithEvents lblIndexUnmodified As Vellelio.WinForm.Language.LabelControl
-    Friend WithEvents lblCheckUnmodified As Vellelio.WinForm.Language.LabelControl
+    Friend WithEvents lblIndexUnmodified As LabelControl
+    Friend WithEvents lblCheckUnmodified As LabelControl
     Friend WithEvents grbLegendaTriggers As System.Windows.Forms.GroupBox
-    Friend WithEvents lblTriggerModified As Vellelio.WinForm.Language.LabelControl
-    Friend WithEvents lblTriggerAdded As Vellelio.WinForm.Language.LabelControl
-    Friend WithEvents lblTriggerRemoved As Vellelio.WinForm.Language.LabelControl
-    Friend WithEvents lblTriggerUnmodified As Vellelio.WinForm.Language.LabelControl
+    Friend WithEvents lblTriggerModified As LabelControl
+    Friend WithEvents lblTriggerAdded As LabelControl
+    Friend WithEvents lblTriggerRemoved As LabelControl
+    Friend WithEvents lblTriggerUnmodified As LabelControl
 #End Region
 
 End Class

@@ -474,7 +474,7 @@ Friend Class TablesDetailsForm
             End If
 
             ' Fix 19-01-2006: aggiunta la gestione del full text
-            Dim deletedRow As AdChangesList.TablesRow
+            Dim deletedRow As AdChangesList._TablesRow
             ' dstChanges must already hold a row for this table. The row is deleted and the delete
             ' committed before a Modified row with the same name is added back, carrying the row
             ' count of tbl2.
@@ -492,7 +492,7 @@ Friend Class TablesDetailsForm
             If Not saveIncoherence Then
                 Return False
             End If
-            Dim deletedRow As AdChangesList.TablesRow
+            Dim deletedRow As AdChangesList._TablesRow
             deletedRow = dstChanges._Tables.FindByName(tbl1.Name)
             deletedRow.Delete()
             dstChanges._Tables.AcceptChanges()
