@@ -95,7 +95,44 @@ Public Class FrameworkJobsTests
 
         Assert.True(IO.File.Exists(file))
         Assert.StartsWith("%PDF", IO.File.ReadAllText(file).Substring(0, 4))
+        Assert.Contains("(Mario Rossi) Tj", IO.File.ReadAllText(file))
         IO.File.Delete(file)
+    End Sub
+
+    ''' <summary>FW21: the preview opens under Xvfb and its viewer shows the rows of the data set.</summary>
+    <Fact>
+    Public Sub ReportPreviewShowsTheRows()
+        Dim data As New DataSet("Timbrature")
+        Dim table = data.Tables.Add("Presenti")
+        table.Columns.Add("Nome")
+        table.Rows.Add("Mario Rossi")
+        table.Rows.Add("Anna Bianchi")
+        Dim shown As New List(Of String)
+        Dim deadline = Now.AddSeconds(20)
+        ' Preview is modal: the rows are read, and the form closed, once it is idle on screen.
+        Dim look As EventHandler =
+            Sub(sender, e)
+                For Each form As Form In Application.OpenForms
+                    Dim viewer = form.Controls.OfType(Of CrystalDecisions.Windows.Forms.CrystalReportViewer)().FirstOrDefault()
+                    If form.Visible AndAlso (viewer IsNot Nothing OrElse Now > deadline) Then
+                        If viewer IsNot Nothing Then
+                            For Each row As DataGridViewRow In viewer.Controls.OfType(Of DataGridView)().First().Rows
+                                shown.Add(CStr(row.Cells(0).Value))
+                            Next
+                        End If
+                        form.Close()
+                        Exit For
+                    End If
+                Next
+            End Sub
+        AddHandler Application.Idle, look
+        Try
+            Vellelio.Report.FdReport.Preview(New CrystalDecisions.CrystalReports.Engine.ReportDocument, data)
+        Finally
+            RemoveHandler Application.Idle, look
+        End Try
+
+        Assert.Equal({"Mario Rossi", "Anna Bianchi"}, shown)
     End Sub
 
     ''' <summary>FW11: the console makes one button a row and starts the row's program.</summary>
