@@ -1,0 +1,224 @@
+-- Stand-in for Microsoft SQL Server (see README, "Stand-ins"), PostgreSQL side: what a database needs
+-- so that T-SQL runs on it. Schema dbo holds the user objects; schema sys holds SQL Server's data types
+-- (bit, tinyint, money), its functions (GETDATE, ISNULL, YEAR, DATEADD, OBJECT_ID...), + on strings, and
+-- its system views (sysobjects, sys.tables, sys.columns...) computed from the PostgreSQL catalog.
+-- Runs at every start of the stand-in in template1 and in each database; it is idempotent.
+CREATE SCHEMA IF NOT EXISTS dbo;
+CREATE SCHEMA IF NOT EXISTS sys;
+GRANT USAGE, CREATE ON SCHEMA dbo TO PUBLIC;
+GRANT USAGE ON SCHEMA sys TO PUBLIC;
+ALTER DEFAULT PRIVILEGES IN SCHEMA dbo GRANT ALL ON TABLES TO PUBLIC;
+ALTER DEFAULT PRIVILEGES IN SCHEMA dbo GRANT ALL ON SEQUENCES TO PUBLIC;
+
+DO $$ BEGIN CREATE DOMAIN sys.bit AS smallint; EXCEPTION WHEN duplicate_object THEN NULL; END $$;
+DO $$ BEGIN CREATE DOMAIN sys.tinyint AS smallint CHECK (VALUE BETWEEN 0 AND 255); EXCEPTION WHEN duplicate_object THEN NULL; END $$;
+DO $$ BEGIN CREATE DOMAIN sys.money AS numeric(19,4); EXCEPTION WHEN duplicate_object THEN NULL; END $$;
+DO $$ BEGIN CREATE DOMAIN sys.smallmoney AS numeric(10,4); EXCEPTION WHEN duplicate_object THEN NULL; END $$;
+
+-- datetime keeps 1/300 s: the current time is rounded to it, then to the millisecond the column keeps.
+CREATE OR REPLACE FUNCTION sys.tsql_datetime(t timestamp) RETURNS timestamp(3) LANGUAGE sql IMMUTABLE AS $$
+  SELECT (date_trunc('second', t) + round((extract(microseconds FROM t)::numeric % 1000000) * 0.0003) * interval '1 second' / 300)::timestamp(3) $$;
+CREATE OR REPLACE FUNCTION sys.getdate() RETURNS timestamp(3) LANGUAGE sql STABLE AS $$ SELECT sys.tsql_datetime(statement_timestamp()::timestamp) $$;
+CREATE OR REPLACE FUNCTION sys.getutcdate() RETURNS timestamp(3) LANGUAGE sql STABLE AS $$ SELECT sys.tsql_datetime(statement_timestamp() AT TIME ZONE 'UTC') $$;
+CREATE OR REPLACE FUNCTION sys.sysdatetime() RETURNS timestamp LANGUAGE sql STABLE AS $$ SELECT statement_timestamp()::timestamp $$;
+
+CREATE OR REPLACE FUNCTION sys.isnull(a anycompatible, b anycompatible) RETURNS anycompatible LANGUAGE sql IMMUTABLE AS $$ SELECT COALESCE(a, b) $$;
+CREATE OR REPLACE FUNCTION sys.year(d timestamp) RETURNS int LANGUAGE sql IMMUTABLE AS $$ SELECT extract(year FROM d)::int $$;
+CREATE OR REPLACE FUNCTION sys.month(d timestamp) RETURNS int LANGUAGE sql IMMUTABLE AS $$ SELECT extract(month FROM d)::int $$;
+CREATE OR REPLACE FUNCTION sys.day(d timestamp) RETURNS int LANGUAGE sql IMMUTABLE AS $$ SELECT extract(day FROM d)::int $$;
+CREATE OR REPLACE FUNCTION sys.len(s text) RETURNS int LANGUAGE sql IMMUTABLE AS $$ SELECT length(rtrim(s)) $$;
+CREATE OR REPLACE FUNCTION sys.charindex(f text, s text) RETURNS int LANGUAGE sql IMMUTABLE AS $$ SELECT strpos(s, f) $$;
+CREATE OR REPLACE FUNCTION sys.charindex(f text, s text, start int) RETURNS int LANGUAGE sql IMMUTABLE AS $$
+  SELECT CASE WHEN strpos(substr(s, greatest(start, 1)), f) = 0 THEN 0 ELSE strpos(substr(s, greatest(start, 1)), f) + greatest(start, 1) - 1 END $$;
+CREATE OR REPLACE FUNCTION sys.space(n int) RETURNS text LANGUAGE sql IMMUTABLE AS $$ SELECT repeat(' ', n) $$;
+CREATE OR REPLACE FUNCTION sys.replicate(s text, n int) RETURNS text LANGUAGE sql IMMUTABLE AS $$ SELECT repeat(s, n) $$;
+CREATE OR REPLACE FUNCTION sys.newid() RETURNS uuid LANGUAGE sql VOLATILE AS $$ SELECT gen_random_uuid() $$;
+CREATE OR REPLACE FUNCTION sys.round(v double precision, n int) RETURNS double precision LANGUAGE sql IMMUTABLE AS $$ SELECT round(v::numeric, n)::double precision $$;
+CREATE OR REPLACE FUNCTION sys.db_name() RETURNS varchar(128) LANGUAGE sql STABLE AS $$ SELECT current_database()::varchar(128) $$;
+CREATE OR REPLACE FUNCTION sys.suser_sname() RETURNS varchar(128) LANGUAGE sql STABLE AS $$ SELECT session_user::varchar(128) $$;
+CREATE OR REPLACE FUNCTION sys.user_name() RETURNS varchar(128) LANGUAGE sql STABLE AS $$ SELECT current_user::varchar(128) $$;
+CREATE OR REPLACE FUNCTION sys.host_name() RETURNS varchar(128) LANGUAGE sql STABLE AS $$ SELECT current_setting('tsql.host_name', true)::varchar(128) $$;
+CREATE OR REPLACE FUNCTION sys.app_name() RETURNS varchar(128) LANGUAGE sql STABLE AS $$ SELECT current_setting('tsql.app_name', true)::varchar(128) $$;
+CREATE OR REPLACE FUNCTION sys.scope_identity() RETURNS numeric(38,0) LANGUAGE plpgsql VOLATILE AS $$
+  BEGIN RETURN lastval(); EXCEPTION WHEN object_not_in_prerequisite_state THEN RETURN NULL; END $$;
+
+CREATE OR REPLACE FUNCTION sys.dateadd(part text, n numeric, d timestamp) RETURNS timestamp LANGUAGE sql IMMUTABLE AS $$
+  SELECT d + CASE lower(part)
+    WHEN 'year' THEN make_interval(years => trunc(n)::int) WHEN 'yy' THEN make_interval(years => trunc(n)::int) WHEN 'yyyy' THEN make_interval(years => trunc(n)::int)
+    WHEN 'quarter' THEN make_interval(months => 3 * trunc(n)::int) WHEN 'qq' THEN make_interval(months => 3 * trunc(n)::int) WHEN 'q' THEN make_interval(months => 3 * trunc(n)::int)
+    WHEN 'month' THEN make_interval(months => trunc(n)::int) WHEN 'mm' THEN make_interval(months => trunc(n)::int) WHEN 'm' THEN make_interval(months => trunc(n)::int)
+    WHEN 'week' THEN make_interval(weeks => trunc(n)::int) WHEN 'wk' THEN make_interval(weeks => trunc(n)::int) WHEN 'ww' THEN make_interval(weeks => trunc(n)::int)
+    WHEN 'hour' THEN make_interval(hours => trunc(n)::int) WHEN 'hh' THEN make_interval(hours => trunc(n)::int)
+    WHEN 'minute' THEN make_interval(mins => trunc(n)::int) WHEN 'mi' THEN make_interval(mins => trunc(n)::int) WHEN 'n' THEN make_interval(mins => trunc(n)::int)
+    WHEN 'second' THEN make_interval(secs => trunc(n)) WHEN 'ss' THEN make_interval(secs => trunc(n)) WHEN 's' THEN make_interval(secs => trunc(n))
+    WHEN 'millisecond' THEN make_interval(secs => trunc(n) / 1000) WHEN 'ms' THEN make_interval(secs => trunc(n) / 1000)
+    ELSE make_interval(days => trunc(n)::int) END $$;
+
+CREATE OR REPLACE FUNCTION sys.datediff(part text, a timestamp, b timestamp) RETURNS int LANGUAGE sql IMMUTABLE AS $$
+  SELECT CASE lower(part)
+    WHEN 'year' THEN extract(year FROM b)::int - extract(year FROM a)::int
+    WHEN 'yy' THEN extract(year FROM b)::int - extract(year FROM a)::int
+    WHEN 'yyyy' THEN extract(year FROM b)::int - extract(year FROM a)::int
+    WHEN 'quarter' THEN (extract(year FROM b)::int * 4 + extract(quarter FROM b)::int) - (extract(year FROM a)::int * 4 + extract(quarter FROM a)::int)
+    WHEN 'month' THEN (extract(year FROM b)::int * 12 + extract(month FROM b)::int) - (extract(year FROM a)::int * 12 + extract(month FROM a)::int)
+    WHEN 'mm' THEN (extract(year FROM b)::int * 12 + extract(month FROM b)::int) - (extract(year FROM a)::int * 12 + extract(month FROM a)::int)
+    WHEN 'm' THEN (extract(year FROM b)::int * 12 + extract(month FROM b)::int) - (extract(year FROM a)::int * 12 + extract(month FROM a)::int)
+    WHEN 'week' THEN ((date_trunc('week', b + interval '1 day')::date - date_trunc('week', a + interval '1 day')::date) / 7)
+    WHEN 'wk' THEN ((date_trunc('week', b + interval '1 day')::date - date_trunc('week', a + interval '1 day')::date) / 7)
+    WHEN 'hour' THEN (extract(epoch FROM date_trunc('hour', b) - date_trunc('hour', a)) / 3600)::int
+    WHEN 'hh' THEN (extract(epoch FROM date_trunc('hour', b) - date_trunc('hour', a)) / 3600)::int
+    WHEN 'minute' THEN (extract(epoch FROM date_trunc('minute', b) - date_trunc('minute', a)) / 60)::int
+    WHEN 'mi' THEN (extract(epoch FROM date_trunc('minute', b) - date_trunc('minute', a)) / 60)::int
+    WHEN 'second' THEN extract(epoch FROM date_trunc('second', b) - date_trunc('second', a))::int
+    WHEN 'ss' THEN extract(epoch FROM date_trunc('second', b) - date_trunc('second', a))::int
+    WHEN 'millisecond' THEN (extract(epoch FROM date_trunc('milliseconds', b) - date_trunc('milliseconds', a)) * 1000)::int
+    WHEN 'ms' THEN (extract(epoch FROM date_trunc('milliseconds', b) - date_trunc('milliseconds', a)) * 1000)::int
+    ELSE b::date - a::date END $$;
+
+CREATE OR REPLACE FUNCTION sys.datepart(part text, d timestamp) RETURNS int LANGUAGE sql IMMUTABLE AS $$
+  SELECT CASE lower(part)
+    WHEN 'year' THEN extract(year FROM d) WHEN 'yy' THEN extract(year FROM d) WHEN 'yyyy' THEN extract(year FROM d)
+    WHEN 'quarter' THEN extract(quarter FROM d) WHEN 'qq' THEN extract(quarter FROM d) WHEN 'q' THEN extract(quarter FROM d)
+    WHEN 'month' THEN extract(month FROM d) WHEN 'mm' THEN extract(month FROM d) WHEN 'm' THEN extract(month FROM d)
+    WHEN 'dayofyear' THEN extract(doy FROM d) WHEN 'dy' THEN extract(doy FROM d) WHEN 'y' THEN extract(doy FROM d)
+    WHEN 'weekday' THEN extract(dow FROM d) + 1 WHEN 'dw' THEN extract(dow FROM d) + 1
+    WHEN 'hour' THEN extract(hour FROM d) WHEN 'hh' THEN extract(hour FROM d)
+    WHEN 'minute' THEN extract(minute FROM d) WHEN 'mi' THEN extract(minute FROM d) WHEN 'n' THEN extract(minute FROM d)
+    WHEN 'second' THEN trunc(extract(second FROM d)) WHEN 'ss' THEN trunc(extract(second FROM d)) WHEN 's' THEN trunc(extract(second FROM d))
+    WHEN 'millisecond' THEN trunc(extract(milliseconds FROM d)) % 1000 WHEN 'ms' THEN trunc(extract(milliseconds FROM d)) % 1000
+    ELSE extract(day FROM d) END::int $$;
+
+-- CONVERT(type, value, style): dates to text and text to dates in SQL Server's numbered styles.
+CREATE OR REPLACE FUNCTION sys.tsql_style_format(style int) RETURNS text LANGUAGE sql IMMUTABLE AS $$
+  SELECT CASE style % 100
+    WHEN 1 THEN 'MM/DD/YYYY' WHEN 2 THEN 'YYYY.MM.DD' WHEN 3 THEN 'DD/MM/YYYY' WHEN 4 THEN 'DD.MM.YYYY' WHEN 5 THEN 'DD-MM-YYYY'
+    WHEN 8 THEN 'HH24:MI:SS' WHEN 11 THEN 'YYYY/MM/DD' WHEN 12 THEN 'YYYYMMDD' WHEN 20 THEN 'YYYY-MM-DD HH24:MI:SS'
+    WHEN 21 THEN 'YYYY-MM-DD HH24:MI:SS.MS' WHEN 23 THEN 'YYYY-MM-DD' WHEN 26 THEN 'YYYY-MM-DD"T"HH24:MI:SS.MS'
+    ELSE 'Mon DD YYYY HH12:MIAM' END $$;
+CREATE OR REPLACE FUNCTION sys.tsql_style(v timestamp, style int) RETURNS text LANGUAGE sql IMMUTABLE AS $$
+  SELECT CASE WHEN style < 100 AND style % 100 IN (1, 2, 3, 4, 5, 11, 12)
+    THEN to_char(v, replace(sys.tsql_style_format(style), 'YYYY', 'YY')) ELSE to_char(v, sys.tsql_style_format(style)) END $$;
+CREATE OR REPLACE FUNCTION sys.tsql_style(v text, style int) RETURNS text LANGUAGE sql IMMUTABLE AS $$
+  SELECT CASE WHEN style IN (120, 121, 126, 20, 21, 23, 0, 100) THEN v
+    ELSE to_char(to_timestamp(v, sys.tsql_style_format(style)), 'YYYY-MM-DD HH24:MI:SS.MS') END $$;
+CREATE OR REPLACE FUNCTION sys.tsql_style(v numeric, style int) RETURNS text LANGUAGE sql IMMUTABLE AS $$ SELECT v::text $$;
+
+-- + joins strings; datetime + n adds days.
+CREATE OR REPLACE FUNCTION sys.tsql_add_days(d timestamp, n numeric) RETURNS timestamp LANGUAGE sql IMMUTABLE AS $$ SELECT d + n * interval '1 day' $$;
+CREATE OR REPLACE FUNCTION sys.tsql_sub_days(d timestamp, n numeric) RETURNS timestamp LANGUAGE sql IMMUTABLE AS $$ SELECT d - n * interval '1 day' $$;
+DO $$ BEGIN CREATE OPERATOR sys.+ (LEFTARG = text, RIGHTARG = text, FUNCTION = textcat); EXCEPTION WHEN duplicate_function THEN NULL; END $$;
+DO $$ BEGIN CREATE OPERATOR sys.+ (LEFTARG = timestamp, RIGHTARG = numeric, FUNCTION = sys.tsql_add_days); EXCEPTION WHEN duplicate_function THEN NULL; END $$;
+DO $$ BEGIN CREATE OPERATOR sys.- (LEFTARG = timestamp, RIGHTARG = numeric, FUNCTION = sys.tsql_sub_days); EXCEPTION WHEN duplicate_function THEN NULL; END $$;
+
+-- Logins are PostgreSQL roles; the password is given as a parameter and quoted here.
+CREATE OR REPLACE FUNCTION sys.create_login(name text, password text) RETURNS void LANGUAGE plpgsql AS $$
+  BEGIN EXECUTE format('CREATE ROLE %I LOGIN PASSWORD %L', name, password); END $$;
+CREATE OR REPLACE FUNCTION sys.alter_login_password(name text, password text) RETURNS void LANGUAGE plpgsql AS $$
+  BEGIN EXECUTE format('ALTER ROLE %I PASSWORD %L', name, password); END $$;
+CREATE OR REPLACE FUNCTION sys.drop_login(name text) RETURNS void LANGUAGE plpgsql AS $$
+  BEGIN EXECUTE format('DROP ROLE %I', name); END $$;
+
+-- ALTER TABLE t [NO]CHECK CONSTRAINT ALL | fk: the foreign keys' check triggers on the table.
+CREATE OR REPLACE FUNCTION sys.check_constraints(tab text, con text, enable boolean) RETURNS void LANGUAGE plpgsql AS $$
+DECLARE r record;
+BEGIN
+  FOR r IN SELECT t.tgname, c.oid AS rel FROM pg_trigger t JOIN pg_constraint k ON k.oid = t.tgconstraint
+           JOIN pg_class c ON c.oid = t.tgrelid JOIN pg_namespace n ON n.oid = c.relnamespace
+           WHERE n.nspname = 'dbo' AND lower(c.relname) = lower(tab) AND k.contype = 'f' AND k.conrelid = c.oid
+             AND (con IS NULL OR lower(k.conname) = lower(con))
+  LOOP
+    EXECUTE format('ALTER TABLE %s %s TRIGGER %I', r.rel::regclass, CASE WHEN enable THEN 'ENABLE' ELSE 'DISABLE' END, r.tgname);
+  END LOOP;
+END $$;
+
+DROP VIEW IF EXISTS sys.sysobjects, sys.tables, sys.views, sys.procedures, sys.triggers, sys.foreign_keys,
+  sys.index_columns, sys.indexes, sys.columns, sys.databases, sys.schemas, sys.objects CASCADE;
+
+CREATE VIEW sys.objects AS
+  SELECT c.relname::varchar(128) AS name, c.oid::int AS object_id, 1 AS schema_id, 0 AS parent_object_id,
+         (CASE c.relkind WHEN 'v' THEN 'V' ELSE 'U' END)::char(2) AS type,
+         (CASE c.relkind WHEN 'v' THEN 'VIEW' ELSE 'USER_TABLE' END)::varchar(60) AS type_desc,
+         0::sys.bit AS is_ms_shipped
+  FROM pg_class c JOIN pg_namespace n ON n.oid = c.relnamespace WHERE n.nspname = 'dbo' AND c.relkind IN ('r', 'p', 'v')
+  UNION ALL
+  SELECT k.conname::varchar(128), k.oid::int, 1, k.conrelid::int,
+         (CASE k.contype WHEN 'p' THEN 'PK' WHEN 'f' THEN 'F' WHEN 'u' THEN 'UQ' ELSE 'C' END)::char(2),
+         (CASE k.contype WHEN 'p' THEN 'PRIMARY_KEY_CONSTRAINT' WHEN 'f' THEN 'FOREIGN_KEY_CONSTRAINT' WHEN 'u' THEN 'UNIQUE_CONSTRAINT' ELSE 'CHECK_CONSTRAINT' END)::varchar(60),
+         0::sys.bit
+  FROM pg_constraint k JOIN pg_namespace n ON n.oid = k.connamespace WHERE n.nspname = 'dbo' AND k.contype IN ('p', 'f', 'u', 'c')
+  UNION ALL
+  SELECT t.tgname::varchar(128), t.oid::int, 1, t.tgrelid::int, 'TR'::char(2), 'SQL_TRIGGER'::varchar(60), 0::sys.bit
+  FROM pg_trigger t JOIN pg_class c ON c.oid = t.tgrelid JOIN pg_namespace n ON n.oid = c.relnamespace WHERE n.nspname = 'dbo' AND NOT t.tgisinternal
+  UNION ALL
+  SELECT p.proname::varchar(128), p.oid::int, 1, 0, (CASE p.prokind WHEN 'p' THEN 'P' ELSE 'FN' END)::char(2),
+         (CASE p.prokind WHEN 'p' THEN 'SQL_STORED_PROCEDURE' ELSE 'SQL_SCALAR_FUNCTION' END)::varchar(60), 0::sys.bit
+  FROM pg_proc p JOIN pg_namespace n ON n.oid = p.pronamespace WHERE n.nspname = 'dbo';
+
+CREATE VIEW sys.sysobjects AS
+  SELECT name, object_id AS id, type AS xtype, type, parent_object_id AS parent_obj, 1 AS uid FROM sys.objects;
+CREATE VIEW sys.tables AS SELECT name, object_id, schema_id, type, type_desc FROM sys.objects WHERE type = 'U';
+CREATE VIEW sys.views AS SELECT name, object_id, schema_id, type, type_desc FROM sys.objects WHERE type = 'V';
+CREATE VIEW sys.procedures AS SELECT name, object_id, schema_id, type, type_desc FROM sys.objects WHERE type = 'P';
+CREATE VIEW sys.triggers AS
+  SELECT t.tgname::varchar(128) AS name, t.oid::int AS object_id, 1 AS parent_class, t.tgrelid::int AS parent_id,
+         'TR'::char(2) AS type, (t.tgenabled = 'D')::int::sys.bit AS is_disabled,
+         ((t.tgtype & 64) <> 0)::int::sys.bit AS is_instead_of_trigger
+  FROM pg_trigger t JOIN pg_class c ON c.oid = t.tgrelid JOIN pg_namespace n ON n.oid = c.relnamespace WHERE n.nspname = 'dbo' AND NOT t.tgisinternal;
+CREATE VIEW sys.foreign_keys AS
+  SELECT k.conname::varchar(128) AS name, k.oid::int AS object_id, k.conrelid::int AS parent_object_id, k.confrelid::int AS referenced_object_id,
+         'F'::char(2) AS type,
+         EXISTS (SELECT 1 FROM pg_trigger t WHERE t.tgconstraint = k.oid AND t.tgrelid = k.conrelid AND t.tgenabled = 'D')::int::sys.bit AS is_disabled,
+         (CASE k.confdeltype WHEN 'c' THEN 1 WHEN 'n' THEN 2 WHEN 'd' THEN 3 ELSE 0 END)::sys.tinyint AS delete_referential_action,
+         (CASE k.confupdtype WHEN 'c' THEN 1 WHEN 'n' THEN 2 WHEN 'd' THEN 3 ELSE 0 END)::sys.tinyint AS update_referential_action
+  FROM pg_constraint k JOIN pg_namespace n ON n.oid = k.connamespace WHERE n.nspname = 'dbo' AND k.contype = 'f';
+CREATE VIEW sys.columns AS
+  SELECT a.attrelid::int AS object_id, a.attname::varchar(128) AS name, a.attnum::int AS column_id,
+         format_type(a.atttypid, a.atttypmod)::varchar(128) AS type_name,
+         (CASE WHEN a.atttypmod > 4 AND a.atttypid IN (1042, 1043) THEN (a.atttypmod - 4) * 2 ELSE a.attlen END)::smallint AS max_length,
+         (NOT a.attnotnull)::int::sys.bit AS is_nullable, (a.attidentity <> '')::int::sys.bit AS is_identity
+  FROM pg_attribute a JOIN pg_class c ON c.oid = a.attrelid JOIN pg_namespace n ON n.oid = c.relnamespace
+  WHERE n.nspname = 'dbo' AND c.relkind IN ('r', 'p', 'v') AND a.attnum > 0 AND NOT a.attisdropped;
+CREATE VIEW sys.indexes AS
+  SELECT i.indrelid::int AS object_id, ic.relname::varchar(128) AS name,
+         (row_number() OVER (PARTITION BY i.indrelid ORDER BY i.indisprimary DESC, i.indexrelid))::int AS index_id,
+         (CASE WHEN i.indisprimary THEN 1 ELSE 2 END)::sys.tinyint AS type,
+         (CASE WHEN i.indisprimary THEN 'CLUSTERED' ELSE 'NONCLUSTERED' END)::varchar(60) AS type_desc,
+         i.indisunique::int::sys.bit AS is_unique, i.indisprimary::int::sys.bit AS is_primary_key,
+         EXISTS (SELECT 1 FROM pg_constraint k WHERE k.conindid = i.indexrelid AND k.contype = 'u')::int::sys.bit AS is_unique_constraint
+  FROM pg_index i JOIN pg_class ic ON ic.oid = i.indexrelid JOIN pg_class c ON c.oid = i.indrelid
+  JOIN pg_namespace n ON n.oid = c.relnamespace WHERE n.nspname = 'dbo';
+CREATE VIEW sys.index_columns AS
+  SELECT x.object_id, x.index_id, k.ordinality::int AS index_column_id, k.attnum::int AS column_id, k.ordinality::sys.tinyint AS key_ordinal,
+         ((i.indoption[k.ordinality - 1] & 1) <> 0)::int::sys.bit AS is_descending_key, (k.ordinality > i.indnkeyatts)::int::sys.bit AS is_included_column
+  FROM sys.indexes x JOIN pg_class ic ON ic.relname = x.name AND ic.relkind = 'i'
+  JOIN pg_index i ON i.indexrelid = ic.oid AND i.indrelid = x.object_id
+  CROSS JOIN LATERAL unnest(i.indkey::int2[]) WITH ORDINALITY AS k(attnum, ordinality);
+CREATE VIEW sys.databases AS
+  SELECT datname::varchar(128) AS name, oid::int AS database_id, 'SQL_Latin1_General_CP1_CI_AS'::varchar(128) AS collation_name
+  FROM pg_database WHERE NOT datistemplate AND datname <> 'postgres';
+CREATE VIEW sys.schemas AS
+  SELECT nspname::varchar(128) AS name, oid::int AS schema_id FROM pg_namespace WHERE nspname IN ('dbo', 'sys');
+
+DROP FUNCTION IF EXISTS sys.object_id(text, text);
+CREATE FUNCTION sys.object_id(object_name text, object_type text DEFAULT NULL) RETURNS int LANGUAGE sql STABLE AS $$
+  SELECT o.object_id FROM sys.objects o
+  WHERE lower(o.name) = lower(regexp_replace(regexp_replace(object_name, '^.*[.]', ''), '^\[|\]$', '', 'g'))
+    AND (object_type IS NULL OR o.type = upper(trim(object_type)))
+  ORDER BY o.object_id LIMIT 1 $$;
+CREATE OR REPLACE FUNCTION sys.object_name(id int) RETURNS varchar(128) LANGUAGE sql STABLE AS $$
+  SELECT name FROM sys.objects WHERE object_id = id LIMIT 1 $$;
+CREATE OR REPLACE FUNCTION sys.objectproperty(id int, property text) RETURNS int LANGUAGE sql STABLE AS $$
+  SELECT CASE lower(property)
+    WHEN 'isusertable' THEN (o.type = 'U')::int
+    WHEN 'istable' THEN (o.type = 'U')::int
+    WHEN 'isview' THEN (o.type = 'V')::int
+    WHEN 'isprocedure' THEN (o.type = 'P')::int
+    WHEN 'istrigger' THEN (o.type = 'TR')::int
+    WHEN 'isprimarykey' THEN (o.type = 'PK')::int
+    WHEN 'isforeignkey' THEN (o.type = 'F')::int
+    WHEN 'tablehasprimarykey' THEN EXISTS (SELECT 1 FROM pg_constraint k WHERE k.conrelid = id AND k.contype = 'p')::int
+    WHEN 'cnstisdisabled' THEN EXISTS (SELECT 1 FROM pg_trigger t JOIN pg_constraint k ON k.oid = t.tgconstraint
+                                       WHERE k.oid = id AND t.tgrelid = k.conrelid AND t.tgenabled = 'D')::int
+    WHEN 'execistriggerdisabled' THEN EXISTS (SELECT 1 FROM pg_trigger t WHERE t.oid = id AND t.tgenabled = 'D')::int
+    END
+  FROM sys.objects o WHERE o.object_id = id LIMIT 1 $$;
