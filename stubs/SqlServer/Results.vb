@@ -77,8 +77,10 @@ End Module
 Friend Module Errors
     ''' <summary>The SQL Server error for a PostgreSQL error, with SQL Server's number and wording where
     ''' SQL Server has one; others keep PostgreSQL's message.</summary>
-    Public Function FromPostgres(ex As PostgresException) As TSqlException
+    Public Function FromPostgres(ex As PostgresException, Optional tr As Translation = Nothing) As TSqlException
         Dim quoted = QuotedName(ex.MessageText)
+        Dim written As String = Nothing
+        If tr IsNot Nothing AndAlso tr.Written.TryGetValue(quoted.ToLowerInvariant(), written) Then quoted = written
         Select Case ex.SqlState
             Case "42P01" : Return New TSqlException(208, "Invalid object name '" & quoted & "'.")
             Case "42703" : Return New TSqlException(207, "Invalid column name '" & quoted & "'.")

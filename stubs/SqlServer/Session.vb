@@ -821,7 +821,7 @@ Friend Class Session
                     textAsText = True
                     Continue Do
                 End If
-                Throw Errors.FromPostgres(ex)
+                Throw Errors.FromPostgres(ex, tr)
             End Try
         Loop
     End Function

@@ -171,6 +171,8 @@ Friend Class Translation
     Public ReadOnly Params As New List(Of PgParam)
     ''' <summary>Per select item of the outer SELECT: True where SQL Server gives the column no name.</summary>
     Public Anonymous As List(Of Boolean)
+    ''' <summary>Names as the statement wrote them (lower case to written), for error messages.</summary>
+    Public ReadOnly Written As New Dictionary(Of String, String)
 End Class
 
 Friend Class TSqlTranslator
@@ -550,8 +552,10 @@ Friend Class TSqlTranslator
                 Case TokKind.SysVar
                     parts.Add(SystemValueRef(tok.Value))
                 Case TokKind.QuotedId
+                    _result.Written(tok.Value.ToLowerInvariant()) = tok.Value
                     parts.Add(MapName(t, i))
                 Case TokKind.Word
+                    _result.Written(tok.Value.ToLowerInvariant()) = tok.Value
                     Dim isCall = i + 1 < t.Count AndAlso t(i + 1).IsOp("(")
                     If Keywords.Contains(tok.Value) Then
                         parts.Add(tok.Value)
