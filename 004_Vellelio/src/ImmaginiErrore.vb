@@ -487,8 +487,10 @@ Partial Public Class MsgBox_Fatto
             End Set
         End Property
 
-        Public WriteOnly Property DialogSize() As Size
-
+        Public Property DialogSize() As Size
+            Get
+                Return _dialogSize
+            End Get
             Set(ByVal value As Size)
                 _dialogSize = value
             End Set

@@ -412,6 +412,11 @@ Partial Public Class MsgBox
                 Return Me._Button
             End Get
         End Property
+        Public ReadOnly Property ButtonControl() As System.Windows.Forms.Button
+            Get
+                Return Me._Button
+            End Get
+        End Property
         Private _default As Boolean = False
         Public ReadOnly Property [Default]() As Boolean
             Get
@@ -581,7 +586,10 @@ Partial Public Class MsgBox
                 Me._buttonSize = Value
             End Set
         End Property
-        Public WriteOnly Property DialogSize() As Size
+        Public Property DialogSize() As Size
+            Get
+                Return Me._dialogSize
+            End Get
             Set(ByVal value As Size)
                 Me._dialogSize = value
             End Set

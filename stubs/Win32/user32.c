@@ -10,6 +10,8 @@
  * - SendMessage LVM_SUBITEMHITTEST: asks Mono's WinForms for the ListView behind the handle
  *   (Control.FromHandle, ListView.HitTest) through Mono's embedding API, since the list views
  *   of Mono are managed controls with no native window procedure;
+ * - BringWindowToTop: raises the X top-level window that holds the given Mono window handle;
+ * - BlockInput: grabs (or releases) the X keyboard and pointer, so no other window gets input;
  * - InternetGetConnectedState: connected through the LAN when the kernel has a default route.
  */
 #define _GNU_SOURCE
@@ -189,6 +191,70 @@ short GetKeyState(int nVirtKey)
         if (code && (keys[code / 8] & (1 << (code % 8)))) result |= (short)0x8000;
     }
     return result;
+}
+
+/* ---------------------------------------------------------------- windows and input */
+
+typedef int (*x_query_tree_t)(void *, unsigned long, unsigned long *, unsigned long *, unsigned long **, unsigned int *);
+typedef int (*x_window_t)(void *, unsigned long);
+typedef int (*x_display_t)(void *);
+typedef int (*x_free_t)(void *);
+typedef unsigned long (*x_default_root_window_t)(void *);
+typedef int (*x_grab_keyboard_t)(void *, unsigned long, int, int, int, unsigned long);
+typedef int (*x_grab_pointer_t)(void *, unsigned long, int, unsigned int, int, int, unsigned long, unsigned long, unsigned long);
+typedef int (*x_ungrab_t)(void *, unsigned long);
+
+static void *x_symbol(const char *name)
+{
+    void *lib = dlopen("libX11.so.6", RTLD_LAZY);
+    return lib ? dlsym(lib, name) : NULL;
+}
+
+/* Mono's window handle is an X window inside the frame it draws: the top-level is the ancestor
+   whose parent is the root window. */
+int BringWindowToTop(void *hWnd)
+{
+    x_query_tree_t query_tree = (x_query_tree_t)x_symbol("XQueryTree");
+    x_window_t raise = (x_window_t)x_symbol("XRaiseWindow");
+    x_display_t flush = (x_display_t)x_symbol("XFlush");
+    x_free_t xfree = (x_free_t)x_symbol("XFree");
+    if (!x_open() || !query_tree || !raise || !flush || !xfree || !hWnd) return 0;
+    unsigned long window = (unsigned long)(uintptr_t)hWnd, root = 0, parent = 0, *children = NULL;
+    unsigned int count = 0;
+    while (query_tree(x_display, window, &root, &parent, &children, &count)) {
+        if (children) xfree(children);
+        children = NULL;
+        if (parent == root || parent == 0) break;
+        window = parent;
+    }
+    raise(x_display, window);
+    flush(x_display);
+    return 1;
+}
+
+/* While blocked, this library's own X connection holds the keyboard and pointer grabs, and it
+   never reads the events they bring. */
+int BlockInput(int fBlockIt)
+{
+    x_default_root_window_t root_window = (x_default_root_window_t)x_symbol("XDefaultRootWindow");
+    x_grab_keyboard_t grab_keyboard = (x_grab_keyboard_t)x_symbol("XGrabKeyboard");
+    x_grab_pointer_t grab_pointer = (x_grab_pointer_t)x_symbol("XGrabPointer");
+    x_ungrab_t ungrab_keyboard = (x_ungrab_t)x_symbol("XUngrabKeyboard");
+    x_ungrab_t ungrab_pointer = (x_ungrab_t)x_symbol("XUngrabPointer");
+    x_display_t flush = (x_display_t)x_symbol("XFlush");
+    if (!x_open() || !root_window || !grab_keyboard || !grab_pointer || !ungrab_keyboard || !ungrab_pointer || !flush) return 0;
+    int ok = 1;
+    if (fBlockIt) {
+        unsigned long root = root_window(x_display);
+        /* GrabModeAsync = 1, CurrentTime = 0; 0 = GrabSuccess */
+        ok = grab_keyboard(x_display, root, 0, 1, 1, 0) == 0
+          && grab_pointer(x_display, root, 0, 0, 1, 1, 0, 0, 0) == 0;
+    } else {
+        ungrab_keyboard(x_display, 0);
+        ungrab_pointer(x_display, 0);
+    }
+    flush(x_display);
+    return ok;
 }
 
 uint32_t GetQueueStatus(uint32_t flags)

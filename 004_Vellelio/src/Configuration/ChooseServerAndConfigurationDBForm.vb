@@ -1,6 +1,6 @@
 Imports System.IO
 Imports Vellelio.Forms
-Imports Vellelio.Enums
+Imports Vellelio.Configuration.Enums
 
 Namespace Configuration
 Partial Public Class ChooseServerAndConfigurationDBForm

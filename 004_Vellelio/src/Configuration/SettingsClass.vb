@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Xml.Serialization
 Imports System.ComponentModel
 Imports Vellelio.Forms
-Imports Vellelio.Enums
+Imports Vellelio.Configuration.Enums
 
 Namespace Configuration
 

@@ -12,7 +12,7 @@ Namespace Configuration
 Public Class UserClass
 
     Private _dstUser As UserSchema
-    Private _dstMain As FdDataset
+    Private _dstMain As SelveLia.DB.FdDataset
     Private _userDataLoaded As Boolean
     Private _previousName As String = ""
     Public Property PreviousName() As String
@@ -369,7 +369,7 @@ Public Class UserClass
     ''' </summary>
     Sub New()
         _dstUser = New UserSchema
-        _dstMain = New FdDataset
+        _dstMain = New SelveLia.DB.FdDataset
         Me._userDataLoaded = False
     End Sub
 

@@ -17,7 +17,7 @@ Public Class FdDatabaseIsAvailableClass
         connectionStringModificata &= "Connection Timeout=1;"
 
         Try
-            m_DBCommon.InitializeWithConnectionString(connectionStringModificata, Global.Vellelio.Data.FdDatabase.ConnectionTypes.UserInterface)
+            m_DBCommon.InitializeWithConnectionString(connectionStringModificata, Global.Vellelio.Data.FdDatabase.ConnectionTypes.OleDb)
         Catch ex As Exception
             If Not silenzioso Then
                 MsgBox_Fatto.AutoSize = True
