@@ -131,7 +131,54 @@ BEGIN
   END LOOP;
 END $$;
 
-DROP VIEW IF EXISTS sys.sysobjects, sys.tables, sys.views, sys.procedures, sys.triggers, sys.foreign_keys,
+-- The T-SQL text of views and stored procedures (sys.sql_modules); procedures run in the stand-in.
+CREATE SEQUENCE IF NOT EXISTS sys.tsql_module_ids START 1000000000;
+CREATE TABLE IF NOT EXISTS sys.tsql_modules (
+  object_id int PRIMARY KEY DEFAULT nextval('sys.tsql_module_ids'),
+  name varchar(128) NOT NULL, type char(2) NOT NULL, definition text NOT NULL);
+GRANT ALL ON sys.tsql_modules TO PUBLIC;
+GRANT ALL ON SEQUENCE sys.tsql_module_ids TO PUBLIC;
+CREATE OR REPLACE FUNCTION sys.save_module(p_name text, p_type text, p_definition text, p_alter boolean) RETURNS void LANGUAGE plpgsql AS $$
+BEGIN
+  UPDATE sys.tsql_modules SET definition = p_definition WHERE lower(name) = lower(p_name) AND type = p_type;
+  IF FOUND AND p_type = 'P' AND NOT p_alter THEN
+    RAISE EXCEPTION USING ERRCODE = '42P07', MESSAGE = format('procedure "%s" already exists', p_name);
+  END IF;
+  IF NOT FOUND THEN
+    IF p_alter AND p_type = 'P' THEN
+      RAISE EXCEPTION USING ERRCODE = '42P01', MESSAGE = format('procedure "%s" does not exist', p_name);
+    END IF;
+    INSERT INTO sys.tsql_modules (name, type, definition) VALUES (p_name, p_type, p_definition);
+  END IF;
+END $$;
+CREATE OR REPLACE FUNCTION sys.drop_module(p_name text, p_type text) RETURNS void LANGUAGE plpgsql AS $$
+BEGIN
+  DELETE FROM sys.tsql_modules WHERE lower(name) = lower(p_name) AND type = p_type;
+  IF NOT FOUND AND p_type = 'P' THEN
+    RAISE EXCEPTION USING ERRCODE = '42P01', MESSAGE = format('procedure "%s" does not exist', p_name);
+  END IF;
+END $$;
+CREATE OR REPLACE FUNCTION sys.module_definition(p_name text, p_type text) RETURNS text LANGUAGE sql STABLE AS $$
+  SELECT definition FROM sys.tsql_modules WHERE lower(name) = lower(p_name) AND type = p_type $$;
+-- sp_rename of a constraint or index
+CREATE OR REPLACE FUNCTION sys.rename_constraint(p_old text, p_new text) RETURNS void LANGUAGE plpgsql AS $$
+DECLARE r record;
+BEGIN
+  SELECT k.conname, k.conrelid INTO r FROM pg_constraint k JOIN pg_namespace n ON n.oid = k.connamespace
+  WHERE n.nspname = 'dbo' AND lower(k.conname) = lower(p_old);
+  IF FOUND THEN
+    EXECUTE format('ALTER TABLE %s RENAME CONSTRAINT %I TO %I', r.conrelid::regclass, r.conname, p_new);
+  ELSE
+    SELECT c.relname INTO r FROM pg_class c JOIN pg_namespace n ON n.oid = c.relnamespace
+    WHERE n.nspname = 'dbo' AND c.relkind = 'i' AND lower(c.relname) = lower(p_old);
+    IF NOT FOUND THEN
+      RAISE EXCEPTION USING ERRCODE = '42P01', MESSAGE = format('object "%s" does not exist', p_old);
+    END IF;
+    EXECUTE format('ALTER INDEX dbo.%I RENAME TO %I', r.relname, p_new);
+  END IF;
+END $$;
+
+DROP VIEW IF EXISTS sys.sql_modules, sys.sysobjects, sys.tables, sys.views, sys.procedures, sys.triggers, sys.foreign_keys,
   sys.index_columns, sys.indexes, sys.columns, sys.databases, sys.schemas, sys.objects CASCADE;
 
 CREATE VIEW sys.objects AS
@@ -150,9 +197,14 @@ CREATE VIEW sys.objects AS
   SELECT t.tgname::varchar(128), t.oid::int, 1, t.tgrelid::int, 'TR'::char(2), 'SQL_TRIGGER'::varchar(60), 0::sys.bit
   FROM pg_trigger t JOIN pg_class c ON c.oid = t.tgrelid JOIN pg_namespace n ON n.oid = c.relnamespace WHERE n.nspname = 'dbo' AND NOT t.tgisinternal
   UNION ALL
-  SELECT p.proname::varchar(128), p.oid::int, 1, 0, (CASE p.prokind WHEN 'p' THEN 'P' ELSE 'FN' END)::char(2),
-         (CASE p.prokind WHEN 'p' THEN 'SQL_STORED_PROCEDURE' ELSE 'SQL_SCALAR_FUNCTION' END)::varchar(60), 0::sys.bit
-  FROM pg_proc p JOIN pg_namespace n ON n.oid = p.pronamespace WHERE n.nspname = 'dbo';
+  SELECT m.name, m.object_id, 1, 0, 'P'::char(2), 'SQL_STORED_PROCEDURE'::varchar(60), 0::sys.bit
+  FROM sys.tsql_modules m WHERE m.type = 'P';
+
+CREATE VIEW sys.sql_modules AS
+  SELECT COALESCE(v.oid::int, m.object_id) AS object_id, m.definition
+  FROM sys.tsql_modules m
+  LEFT JOIN (SELECT c.oid, c.relname FROM pg_class c JOIN pg_namespace n ON n.oid = c.relnamespace
+             WHERE n.nspname = 'dbo' AND c.relkind = 'v') v ON m.type = 'V' AND lower(v.relname) = lower(m.name);
 
 CREATE VIEW sys.sysobjects AS
   SELECT name, object_id AS id, type AS xtype, type, parent_object_id AS parent_obj, 1 AS uid FROM sys.objects;

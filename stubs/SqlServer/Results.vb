@@ -67,6 +67,34 @@ Friend Module ColumnTypes
         End Select
     End Sub
 
+    ''' <summary>The TDS type of a procedure's OUTPUT parameter, from its declared T-SQL type.</summary>
+    Public Function ForVariable(type As TSqlType) As TdsColumn
+        Dim c As New TdsColumn With {.Nullable = True}
+        Select Case type.BaseName
+            Case "bit" : c.Type = TdsType.BitN : c.Length = 1
+            Case "tinyint" : c.Type = TdsType.IntN : c.Length = 1
+            Case "smallint" : c.Type = TdsType.IntN : c.Length = 2
+            Case "int", "integer" : c.Type = TdsType.IntN : c.Length = 4
+            Case "bigint" : c.Type = TdsType.IntN : c.Length = 8
+            Case "money", "smallmoney" : c.Type = TdsType.MoneyN : c.Length = 8
+            Case "decimal", "numeric", "dec"
+                c.Type = TdsType.DecimalN
+                c.Precision = CByte(If(type.Args.Count > 0, Integer.Parse(type.Args(0), CultureInfo.InvariantCulture), 18))
+                c.Scale = CByte(If(type.Args.Count > 1, Integer.Parse(type.Args(1), CultureInfo.InvariantCulture), 0))
+            Case "float" : c.Type = TdsType.FltN : c.Length = 8
+            Case "real" : c.Type = TdsType.FltN : c.Length = 4
+            Case "datetime", "smalldatetime", "datetime2" : c.Type = TdsType.DateTimN : c.Length = 8
+            Case "date" : c.Type = TdsType.DateN
+            Case "uniqueidentifier" : c.Type = TdsType.Guid : c.Length = 16
+            Case "binary", "varbinary", "image", "rowversion", "timestamp" : c.Type = TdsType.BigVarBin : c.Length = &HFFFF
+            Case Else
+                c.Type = TdsType.NVarChar
+                Dim n = 0
+                If type.Args.Count > 0 AndAlso Integer.TryParse(type.Args(0), n) AndAlso n <= 4000 Then c.Length = n * 2 Else c.Length = &HFFFF
+        End Select
+        Return c
+    End Function
+
     Private Sub Convert(rows As List(Of Object()), index As Integer, f As Func(Of Object, Object))
         For Each r In rows
             If Not TypeOf r(index) Is DBNull Then r(index) = f(r(index))

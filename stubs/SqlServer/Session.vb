@@ -227,7 +227,7 @@ Friend Class Session
 
     ''' <summary>Runs a T-SQL batch; the tokens go to the response. Returns the error, if one stopped it.</summary>
     Public Function ExecuteBatch(sql As String, Optional variables As Dictionary(Of String, TSqlVariable) = Nothing) As TSqlException
-        Dim ctx As New BatchContext With {.Variables = If(variables, New Dictionary(Of String, TSqlVariable)(StringComparer.OrdinalIgnoreCase))}
+        Dim ctx As New BatchContext With {.Sql = sql, .Variables = If(variables, New Dictionary(Of String, TSqlVariable)(StringComparer.OrdinalIgnoreCase))}
         Dim failure As TSqlException = Nothing
         Try
             RunList(TSqlParser.Parse(sql), ctx)
@@ -236,6 +236,7 @@ Friend Class Session
         Catch ex As PostgresException
             failure = Errors.FromPostgres(ex)
         Catch ex As ReturnSignal
+        Catch ex As BreakSignal
         Catch ex As Exception When TypeOf ex Is NpgsqlException OrElse TypeOf ex Is NotSupportedException OrElse TypeOf ex Is InvalidCastException OrElse TypeOf ex Is FormatException OrElse TypeOf ex Is OverflowException OrElse TypeOf ex Is ArgumentException
             failure = New TSqlException(50000, ex.Message)
         End Try
@@ -286,9 +287,37 @@ Friend Class Session
             If failure Is Nothing Then _out.ReturnStatus(0)
             _out.Done(&HFE, If(failure IsNot Nothing, TdsWriter.DoneError, 0), 0, 0)
         Else
-            WriteError(New TSqlException(2812, "Could not find stored procedure '" & procName & "'.", 16, 62))
-            _out.Done(&HFE, TdsWriter.DoneError, 0, 0)
+            CallProcedure(procName, args)
         End If
+    End Sub
+
+    ''' <summary>RPC of a stored procedure: its results, RETURN value, OUTPUT parameters, DONEPROC.</summary>
+    Private Sub CallProcedure(procName As String, args As List(Of (Name As String, Output As Boolean, Type As TdsTypeInfo, Value As Object)))
+        Dim name = procName.Split("."c).Last().Trim("["c, "]"c)
+        _inProc = True
+        Try
+            Dim definition = LoadProcedure(name)
+            If definition Is Nothing Then Throw New TSqlException(2812, "Could not find stored procedure '" & procName & "'.", 16, 62)
+            Dim result = RunProcedure(name, definition, args.Select(Function(a) (a.Name, a.Value)).ToList())
+            _out.ReturnStatus(result.Status)
+            For i = 0 To args.Count - 1
+                If Not args(i).Output Then Continue For
+                Dim v As TSqlVariable = Nothing
+                If args(i).Name = "" OrElse Not result.Variables.TryGetValue(args(i).Name, v) Then
+                    If i < definition.Parameters.Count Then v = result.Variables(definition.Parameters(i).Name)
+                End If
+                If v IsNot Nothing Then _out.ReturnValue(i, v.Name, ColumnTypes.ForVariable(v.Type), v.Value)
+            Next
+            _out.Done(&HFE, 0, 0, 0)
+        Catch ex As TSqlException
+            WriteError(ex)
+            _out.Done(&HFE, TdsWriter.DoneError, 0, 0)
+        Catch ex As PostgresException
+            WriteError(Errors.FromPostgres(ex))
+            _out.Done(&HFE, TdsWriter.DoneError, 0, 0)
+        Finally
+            _inProc = False
+        End Try
     End Sub
 
     Private Shared Function ParseParameterDeclarations(text As String) As List(Of TSqlVariable)
@@ -400,10 +429,17 @@ Friend Class Session
 
     Private Class BatchContext
         Public Variables As Dictionary(Of String, TSqlVariable)
+        Public Sql As String
     End Class
 
     Private Class ReturnSignal
         Inherits Exception
+        Public Value As Integer
+    End Class
+
+    Private Class BreakSignal
+        Inherits Exception
+        Public IsContinue As Boolean
     End Class
 
     Private Sub RunList(statements As List(Of TSqlStatement), ctx As BatchContext)
@@ -442,6 +478,16 @@ Friend Class Session
             Dim cond As New List(Of Tok) From {New Tok(TokKind.Word, "CASE"), New Tok(TokKind.Word, "WHEN")}
             cond.AddRange(s.Condition)
             cond.AddRange({New Tok(TokKind.Word, "THEN"), New Tok(TokKind.Num, "1"), New Tok(TokKind.Word, "ELSE"), New Tok(TokKind.Num, "0"), New Tok(TokKind.Word, "END")})
+            If s.IsLoop Then
+                While CInt(EvaluateExpression(cond, ctx)) = 1
+                    Try
+                        RunList(s.ThenPart, ctx)
+                    Catch ex As BreakSignal
+                        If Not ex.IsContinue Then Exit While
+                    End Try
+                End While
+                Return
+            End If
             If CInt(EvaluateExpression(cond, ctx)) = 1 Then
                 RunList(s.ThenPart, ctx)
             ElseIf s.ElsePart IsNot Nothing Then
@@ -462,12 +508,19 @@ Friend Class Session
                 Dim text = EvaluateExpression(s.Tokens.GetRange(1, s.Tokens.Count - 1), ctx)
                 _out.Message(False, 0, 1, 0, Convert.ToString(text, CultureInfo.InvariantCulture), _server.Name, "", 1)
             Case "RAISERROR" : RunRaiserror(s, ctx)
-            Case "RETURN" : Throw New ReturnSignal()
+            Case "RETURN"
+                Dim value = If(s.Tokens.Count > 1, EvaluateExpression(s.Tokens.GetRange(1, s.Tokens.Count - 1), ctx), 0)
+                Throw New ReturnSignal With {.Value = If(TypeOf value Is DBNull, 0, Convert.ToInt32(value, CultureInfo.InvariantCulture))}
+            Case "BREAK", "CONTINUE" : Throw New BreakSignal With {.IsContinue = s.Keyword = "CONTINUE"}
             Case "CREATE"
                 Select Case s.Word(1)
                     Case "DATABASE" : CreateDatabase(s.Tokens(2).Value)
                     Case "LOGIN" : LoginStatement("sys.create_login", s, ctx)
                     Case "TABLE" : RunDdl(Ddl.CreateTable(s.Tokens), ctx)
+                    Case "VIEW"
+                        RunDdl(Ddl.Clean(s.Tokens), ctx)
+                        SaveModule(s, "V", ctx)
+                    Case "PROC", "PROCEDURE" : SaveModule(s, "P", ctx)
                     Case Else : RunDdl(Ddl.Clean(s.Tokens), ctx)
                 End Select
             Case "ALTER"
@@ -481,6 +534,8 @@ Friend Class Session
                         Dim t = Ddl.Clean(s.Tokens)
                         t(0) = New Tok(TokKind.Op, "CREATE OR REPLACE")
                         RunDdl(t, ctx)
+                        SaveModule(s, "V", ctx)
+                    Case "PROC", "PROCEDURE" : SaveModule(s, "P", ctx)
                     Case Else : Throw New TSqlException(102, "Incorrect syntax near '" & s.Tokens(1).Value & "' (not supported by the stand-in).", 15)
                 End Select
             Case "DROP"
@@ -488,6 +543,11 @@ Friend Class Session
                     DropDatabase(s.Tokens(2).Value)
                 ElseIf s.Word(1) = "LOGIN" Then
                     LoginStatement("sys.drop_login", s, ctx)
+                ElseIf s.Word(1) = "PROC" OrElse s.Word(1) = "PROCEDURE" Then
+                    DropModule(s, "P")
+                ElseIf s.Word(1) = "VIEW" Then
+                    RunDdl(Ddl.Drop(s.Tokens), ctx)
+                    DropModule(s, "V")
                 Else
                     RunDdl(Ddl.Drop(s.Tokens), ctx)
                 End If
@@ -613,11 +673,15 @@ Friend Class Session
         If t.Count > 1 AndAlso t(1).IsOp("(") Then
             ' EXEC ('...') / EXEC (@sql)
             Dim sql = Convert.ToString(EvaluateExpression(t.GetRange(2, t.Count - 3), ctx), CultureInfo.InvariantCulture)
-            RunList(TSqlParser.Parse(sql), New BatchContext With {.Variables = New Dictionary(Of String, TSqlVariable)(StringComparer.OrdinalIgnoreCase)})
+            RunNested(sql, Nothing)
             Return
         End If
         Dim p = 1
-        If t(p).Kind = TokKind.Var AndAlso p + 1 < t.Count AndAlso t(p + 1).IsOp("=") Then p += 2
+        Dim returnVariable As TSqlVariable = Nothing
+        If t(p).Kind = TokKind.Var AndAlso p + 1 < t.Count AndAlso t(p + 1).IsOp("=") Then
+            returnVariable = FindVariable(ctx, t(p).Value)
+            p += 2
+        End If
         Dim nameParts As New List(Of String) From {t(p).Value}
         p += 1
         While p + 1 < t.Count AndAlso t(p).IsOp(".")
@@ -632,31 +696,35 @@ Friend Class Session
             Throw New TSqlException(40515, "Reference to database '" & nameParts(0) & "' is not supported by the stand-in (current database only).")
         End If
         Dim procName = nameParts(nameParts.Count - 1)
-        Dim named As New Dictionary(Of String, List(Of Tok))(StringComparer.OrdinalIgnoreCase)
-        Dim positional As New List(Of List(Of Tok))
+        ' Arguments: [@name =] value [OUTPUT]
+        Dim args As New List(Of (Name As String, Tokens As List(Of Tok), Output As Boolean))
         If p < t.Count Then
             For Each arg In SplitTopLevel(t.GetRange(p, t.Count - p))
-                If arg.Count > 0 AndAlso arg(arg.Count - 1).IsWord("OUTPUT", "OUT") Then arg.RemoveAt(arg.Count - 1)
+                Dim output = arg.Count > 0 AndAlso arg(arg.Count - 1).IsWord("OUTPUT", "OUT")
+                If output Then arg.RemoveAt(arg.Count - 1)
                 If arg.Count > 2 AndAlso arg(0).Kind = TokKind.Var AndAlso arg(1).IsOp("=") Then
-                    named(arg(0).Value) = arg.GetRange(2, arg.Count - 2)
+                    args.Add((arg(0).Value, arg.GetRange(2, arg.Count - 2), output))
                 Else
-                    positional.Add(arg)
+                    args.Add((Nothing, arg, output))
                 End If
             Next
         End If
         Dim argument = Function(name As String, position As Integer) As Object
-                           Dim tokens As List(Of Tok) = Nothing
-                           If Not named.TryGetValue(name, tokens) Then
-                               If position >= positional.Count Then Return Nothing
-                               tokens = positional(position)
+                           Dim a = args.FirstOrDefault(Function(x) name.Equals(x.Name, StringComparison.OrdinalIgnoreCase))
+                           If a.Tokens Is Nothing Then
+                               If position >= args.Count OrElse args(position).Name IsNot Nothing Then Return Nothing
+                               a = args(position)
                            End If
-                           Return EvaluateExpression(tokens, ctx)
+                           Return EvaluateExpression(a.Tokens, ctx)
                        End Function
+        Dim text = Function(name As String, position As Integer) As String
+                       Dim v = argument(name, position)
+                       Return If(v Is Nothing OrElse TypeOf v Is DBNull, Nothing, Convert.ToString(v, CultureInfo.InvariantCulture))
+                   End Function
         Select Case procName.ToLowerInvariant()
             Case "sp_msforeachtable"
-                Dim command = Convert.ToString(argument("@command1", 0), CultureInfo.InvariantCulture)
-                Dim replaceChar = If(Convert.ToString(argument("@replacechar", 1), CultureInfo.InvariantCulture), "?")
-                If replaceChar = "" Then replaceChar = "?"
+                Dim command = text("@command1", 0)
+                Dim replaceChar = If(text("@replacechar", 1), "?")
                 Dim tables As New List(Of String)
                 Using cmd As New NpgsqlCommand("SELECT c.relname FROM pg_class c JOIN pg_namespace n ON n.oid = c.relnamespace WHERE n.nspname = 'dbo' AND c.relkind IN ('r', 'p') ORDER BY c.relname", _pg)
                     Using r = cmd.ExecuteReader()
@@ -666,24 +734,86 @@ Friend Class Session
                     End Using
                 End Using
                 For Each table In tables
-                    Dim sql = command.Replace(replaceChar, "[dbo].[" & table.Replace("]", "]]") & "]")
-                    RunList(TSqlParser.Parse(sql), New BatchContext With {.Variables = New Dictionary(Of String, TSqlVariable)(StringComparer.OrdinalIgnoreCase)})
+                    RunNested(command.Replace(replaceChar, "[dbo].[" & table.Replace("]", "]]") & "]"), Nothing)
                 Next
             Case "sp_executesql"
-                Dim sql = Convert.ToString(argument("@stmt", 0), CultureInfo.InvariantCulture)
                 Dim vars As New Dictionary(Of String, TSqlVariable)(StringComparer.OrdinalIgnoreCase)
-                If positional.Count > 1 OrElse named.ContainsKey("@params") Then
-                    Dim declared = ParseParameterDeclarations(Convert.ToString(argument("@params", 1), CultureInfo.InvariantCulture))
+                If args.Count > 1 Then
+                    Dim declared = ParseParameterDeclarations(text("@params", 1))
                     For k = 0 To declared.Count - 1
-                        declared(k).Value = argument(declared(k).Name, k + 2)
+                        declared(k).Value = If(argument(declared(k).Name, k + 2), DBNull.Value)
                         vars(declared(k).Name) = declared(k)
                     Next
                 End If
-                RunList(TSqlParser.Parse(sql), New BatchContext With {.Variables = vars})
+                RunNested(text("@stmt", 0), vars)
+            Case "sp_rename"
+                Rename(text("@objname", 0), text("@newname", 1), If(text("@objtype", 2), ""))
             Case Else
-                Throw New TSqlException(2812, "Could not find stored procedure '" & procName & "'.", 16, 62)
+                Dim definition = LoadProcedure(procName)
+                If definition Is Nothing Then Throw New TSqlException(2812, "Could not find stored procedure '" & procName & "'.", 16, 62)
+                Dim values As New List(Of (Name As String, Value As Object))
+                For Each a In args
+                    values.Add((a.Name, EvaluateExpression(a.Tokens, ctx)))
+                Next
+                Dim result = RunProcedure(procName, definition, values)
+                For k = 0 To args.Count - 1
+                    Dim a = args(k)
+                    If Not a.Output OrElse a.Tokens.Count <> 1 OrElse a.Tokens(0).Kind <> TokKind.Var Then Continue For
+                    Dim parameter = If(a.Name IsNot Nothing, definition.Parameters.FirstOrDefault(Function(x) x.Name.Equals(a.Name, StringComparison.OrdinalIgnoreCase)),
+                                       If(k < definition.Parameters.Count, definition.Parameters(k), Nothing))
+                    If parameter IsNot Nothing Then FindVariable(ctx, a.Tokens(0).Value).Value = result.Variables(parameter.Name).Value
+                Next
+                If returnVariable IsNot Nothing Then returnVariable.Value = result.Status
         End Select
     End Sub
+
+    Private Sub RunNested(sql As String, variables As Dictionary(Of String, TSqlVariable))
+        RunList(TSqlParser.Parse(sql), New BatchContext With {.Sql = sql,
+                .Variables = If(variables, New Dictionary(Of String, TSqlVariable)(StringComparer.OrdinalIgnoreCase))})
+    End Sub
+
+    ''' <summary>sp_rename 'table', 'new' | 'table.column', 'new', 'COLUMN' | 'object', 'new', 'OBJECT'/'INDEX'</summary>
+    Private Sub Rename(objectName As String, newName As String, objectType As String)
+        Dim parts = objectName.Split("."c).Select(Function(x) x.Trim("["c, "]"c)).Where(Function(x) Not x.Equals("dbo", StringComparison.OrdinalIgnoreCase)).ToList()
+        Dim names = Catalog.Names(_database, _pg)
+        Dim actual = Function(name As String) As String
+                         Dim rel As RelationNames = Nothing
+                         Return If(names.Relations.TryGetValue(name.ToLowerInvariant(), rel), rel.Name, name)
+                     End Function
+        Dim sql As String
+        Select Case objectType.ToUpperInvariant()
+            Case "COLUMN"
+                Dim table = actual(parts(0))
+                Dim rel As RelationNames = Nothing
+                Dim column = parts(1)
+                If names.Relations.TryGetValue(table.ToLowerInvariant(), rel) AndAlso rel.Columns.ContainsKey(column.ToLowerInvariant()) Then column = rel.Columns(column.ToLowerInvariant())
+                sql = "ALTER TABLE dbo." & TSqlTranslator.Quote(table) & " RENAME COLUMN " & TSqlTranslator.Quote(column) & " TO " & TSqlTranslator.Quote(newName)
+            Case "INDEX"
+                sql = "ALTER INDEX dbo." & TSqlTranslator.Quote(parts(parts.Count - 1)) & " RENAME TO " & TSqlTranslator.Quote(newName)
+            Case Else
+                Dim name = parts(parts.Count - 1)
+                If names.Relations.ContainsKey(name.ToLowerInvariant()) Then
+                    Dim rel = names.Relations(name.ToLowerInvariant())
+                    sql = "ALTER " & If(IsView(rel.Name), "VIEW", "TABLE") & " dbo." & TSqlTranslator.Quote(rel.Name) & " RENAME TO " & TSqlTranslator.Quote(newName)
+                Else
+                    sql = "SELECT sys.rename_constraint($1, $2)"
+                End If
+        End Select
+        Dim tr As New Translation With {.Sql = sql}
+        If sql.Contains("$1") Then
+            tr.Params.Add(New PgParam With {.Value = parts(parts.Count - 1), .Type = NpgsqlDbType.Text})
+            tr.Params.Add(New PgParam With {.Value = newName, .Type = NpgsqlDbType.Text})
+        End If
+        RunPg(tr, False)
+        Catalog.Changed()
+    End Sub
+
+    Private Function IsView(name As String) As Boolean
+        Using cmd As New NpgsqlCommand("SELECT relkind = 'v' FROM pg_class WHERE oid = to_regclass($1)", _pg)
+            cmd.Parameters.Add(New NpgsqlParameter With {.Value = "dbo." & TSqlTranslator.Quote(name), .NpgsqlDbType = NpgsqlDbType.Text})
+            Return CBool(If(cmd.ExecuteScalar(), False))
+        End Using
+    End Function
 
     Private Sub LoginStatement(functionName As String, s As TSqlStatement, ctx As BatchContext)
         ' CREATE LOGIN [x] WITH PASSWORD = 'p', ALTER LOGIN [x] WITH PASSWORD = 'p', DROP LOGIN [x]
@@ -783,6 +913,125 @@ Friend Class Session
             Return CByte(If(_inProc, &HFF, &HFD))
         End Get
     End Property
+
+#End Region
+
+#Region " Views and procedures "
+
+    ''' <summary>A stored procedure as its CREATE PROCEDURE text declares it.</summary>
+    Private Class ProcedureDefinition
+        Public Text As String
+        Public ReadOnly Parameters As New List(Of TSqlVariable)
+        Public ReadOnly Defaults As New List(Of List(Of Tok))
+        Public Body As List(Of Tok)
+    End Class
+
+    Private Shared Function NameEnd(t As List(Of Tok), start As Integer) As Integer
+        Dim p = start + 1
+        While p + 1 < t.Count AndAlso t(p).IsOp(".")
+            p += 2
+        End While
+        Return p
+    End Function
+
+    ''' <summary>The text of the statement, as the batch wrote it.</summary>
+    Private Shared Function StatementText(s As TSqlStatement, ctx As BatchContext) As String
+        Dim first = s.Tokens(0), last = s.Tokens(s.Tokens.Count - 1)
+        Return ctx.Sql.Substring(first.Pos, last.EndPos - first.Pos)
+    End Function
+
+    Private Sub SaveModule(s As TSqlStatement, type As String, ctx As BatchContext)
+        Dim name = s.Tokens(NameEnd(s.Tokens, 2) - 1).Value
+        Dim text = StatementText(s, ctx)
+        If s.Keyword = "ALTER" Then text = "CREATE" & text.Substring(5)
+        Dim tr As New Translation With {.Sql = "SELECT sys.save_module($1, $2, $3, $4)"}
+        tr.Params.Add(New PgParam With {.Value = name, .Type = NpgsqlDbType.Text})
+        tr.Params.Add(New PgParam With {.Value = type, .Type = NpgsqlDbType.Text})
+        tr.Params.Add(New PgParam With {.Value = text, .Type = NpgsqlDbType.Text})
+        tr.Params.Add(New PgParam With {.Value = s.Keyword = "ALTER", .Type = NpgsqlDbType.Boolean})
+        RunPg(tr, False)
+        Catalog.Changed()
+    End Sub
+
+    Private Sub DropModule(s As TSqlStatement, type As String)
+        For Each item In SplitTopLevel(s.Tokens.GetRange(2, s.Tokens.Count - 2))
+            Dim tr As New Translation With {.Sql = "SELECT sys.drop_module($1, $2)"}
+            tr.Params.Add(New PgParam With {.Value = item(item.Count - 1).Value, .Type = NpgsqlDbType.Text})
+            tr.Params.Add(New PgParam With {.Value = type, .Type = NpgsqlDbType.Text})
+            RunPg(tr, False)
+        Next
+        Catalog.Changed()
+    End Sub
+
+    Private Function LoadProcedure(name As String) As ProcedureDefinition
+        Dim tr As New Translation With {.Sql = "SELECT sys.module_definition($1, 'P')"}
+        tr.Params.Add(New PgParam With {.Value = name, .Type = NpgsqlDbType.Text})
+        Dim r = RunPg(tr, False)
+        If r.Rows.Count = 0 OrElse TypeOf r.Rows(0)(0) Is DBNull Then Return Nothing
+        Dim text = CStr(r.Rows(0)(0))
+        Dim t = TSqlLexer.Tokenize(text)
+        Dim def As New ProcedureDefinition With {.Text = text}
+        Dim p = NameEnd(t, 2)
+        Dim paren = p < t.Count AndAlso t(p).IsOp("(")
+        If paren Then p += 1
+        While p < t.Count AndAlso t(p).Kind = TokKind.Var
+            Dim v As New TSqlVariable With {.Name = t(p).Value}
+            p += 1
+            If t(p).IsWord("AS") Then p += 1
+            v.Type = TSqlType.Read(t, p, False)
+            Dim defaultValue As List(Of Tok) = Nothing
+            While p < t.Count AndAlso Not t(p).IsOp(",") AndAlso Not t(p).IsOp(")") AndAlso Not t(p).IsWord("AS", "WITH")
+                If t(p).IsOp("=") Then
+                    defaultValue = New List(Of Tok)
+                    p += 1
+                    While p < t.Count AndAlso Not t(p).IsOp(",") AndAlso Not t(p).IsOp(")") AndAlso Not t(p).IsWord("AS", "WITH", "OUT", "OUTPUT", "READONLY")
+                        defaultValue.Add(t(p))
+                        p += 1
+                    End While
+                    Continue While
+                End If
+                If t(p).IsWord("OUT", "OUTPUT") Then v.IsOutput = True
+                p += 1
+            End While
+            def.Parameters.Add(v)
+            def.Defaults.Add(defaultValue)
+            If p < t.Count AndAlso t(p).IsOp(",") Then p += 1
+        End While
+        If paren AndAlso p < t.Count AndAlso t(p).IsOp(")") Then p += 1
+        While p < t.Count AndAlso Not t(p).IsWord("AS")
+            p += 1
+        End While
+        def.Body = t.GetRange(p + 1, t.Count - p - 1)
+        Return def
+    End Function
+
+    ''' <summary>Runs a stored procedure with its arguments (by name, or by position when unnamed);
+    ''' gives its RETURN value and its parameters as they end.</summary>
+    Private Function RunProcedure(name As String, def As ProcedureDefinition, args As List(Of (Name As String, Value As Object))) As (Status As Integer, Variables As Dictionary(Of String, TSqlVariable))
+        Dim vars As New Dictionary(Of String, TSqlVariable)(StringComparer.OrdinalIgnoreCase)
+        Dim ctx As New BatchContext With {.Variables = vars, .Sql = def.Text}
+        For i = 0 To def.Parameters.Count - 1
+            Dim prm = def.Parameters(i)
+            Dim v As New TSqlVariable With {.Name = prm.Name, .Type = prm.Type, .IsOutput = prm.IsOutput}
+            Dim found = args.FindIndex(Function(a) prm.Name.Equals(a.Name, StringComparison.OrdinalIgnoreCase))
+            If found < 0 AndAlso i < args.Count AndAlso String.IsNullOrEmpty(args(i).Name) Then found = i
+            If found >= 0 Then
+                v.Value = If(args(found).Value, DBNull.Value)
+            ElseIf def.Defaults(i) IsNot Nothing Then
+                v.Value = EvaluateAs(def.Defaults(i), prm.Type, ctx)
+            ElseIf Not prm.IsOutput Then
+                Throw New TSqlException(201, "Procedure or function '" & name & "' expects parameter '" & prm.Name & "', which was not supplied.", 16, 4)
+            End If
+            vars(v.Name) = v
+        Next
+        Dim status = 0
+        Try
+            RunList(TSqlParser.Parse(def.Body), ctx)
+        Catch ex As ReturnSignal
+            status = ex.Value
+        End Try
+        Return (status, vars)
+    End Function
 
 #End Region
 

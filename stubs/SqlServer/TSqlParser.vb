@@ -18,6 +18,8 @@ Friend Class Tok
     Public Kind As TokKind
     Public Value As String      ' identifier without brackets, string contents, operator, number text
     Public Unicode As Boolean   ' N'...'
+    Public Pos As Integer       ' where the token is in the text (for the text of a view or procedure)
+    Public EndPos As Integer
 
     Public Sub New(kind As TokKind, value As String)
         Me.Kind = kind
@@ -59,6 +61,8 @@ Friend Module TSqlLexer
         Dim n = sql.Length
         While i < n
             Dim c = sql(i)
+            Dim start = i
+            Dim before = result.Count
             If Char.IsWhiteSpace(c) Then
                 i += 1
             ElseIf c = "-"c AndAlso i + 1 < n AndAlso sql(i + 1) = "-"c Then
@@ -162,6 +166,10 @@ Friend Module TSqlLexer
                     i += 1
                 End If
             End If
+            If result.Count > before Then
+                result(result.Count - 1).Pos = start
+                result(result.Count - 1).EndPos = i
+            End If
         End While
         Return result
     End Function
@@ -194,6 +202,7 @@ Friend Class TSqlStatement
     Public ThenPart As List(Of TSqlStatement)
     Public ElsePart As List(Of TSqlStatement)
     Public Block As List(Of TSqlStatement)
+    Public IsLoop As Boolean    ' WHILE: Condition and ThenPart
 
     Public ReadOnly Property Keyword As String
         Get
@@ -220,7 +229,7 @@ Friend Class TSqlParser
     Private Shared ReadOnly StartWords As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
         "SELECT", "INSERT", "UPDATE", "DELETE", "SET", "DECLARE", "EXEC", "EXECUTE", "USE", "CREATE", "ALTER",
         "DROP", "IF", "BEGIN", "COMMIT", "ROLLBACK", "SAVE", "PRINT", "RETURN", "TRUNCATE", "GRANT", "REVOKE",
-        "DENY", "WHILE", "RAISERROR"}
+        "DENY", "WHILE", "RAISERROR", "BREAK", "CONTINUE"}
 
     Public Sub New(tokens As List(Of Tok))
         _t = tokens
@@ -228,6 +237,10 @@ Friend Class TSqlParser
 
     Public Shared Function Parse(sql As String) As List(Of TSqlStatement)
         Return New TSqlParser(TSqlLexer.Tokenize(sql)).ParseList(False)
+    End Function
+
+    Public Shared Function Parse(tokens As List(Of Tok)) As List(Of TSqlStatement)
+        Return New TSqlParser(tokens).ParseList(False)
     End Function
 
     Private Function Peek(Optional offset As Integer = 0) As Tok
@@ -267,6 +280,12 @@ Friend Class TSqlParser
                 _p += 1
                 s.ElsePart = New List(Of TSqlStatement) From {ParseStatement()}
             End If
+            Return s
+        End If
+        If t.IsWord("WHILE") Then
+            _p += 1
+            Dim s As New TSqlStatement With {.Condition = Scan("WHILE"), .IsLoop = True}
+            s.ThenPart = New List(Of TSqlStatement) From {ParseStatement()}
             Return s
         End If
         If t.IsWord("BEGIN") AndAlso Not (Peek(1) IsNot Nothing AndAlso Peek(1).IsWord("TRAN", "TRANSACTION", "DISTRIBUTED")) Then

@@ -33,7 +33,17 @@ Friend Class TSqlType
 
     ''' <summary>Maps a T-SQL type name with its (already split) arguments; forCast is the CAST/CONVERT
     ''' default length of 30 for char types written without one.</summary>
+    Public BaseName As String    ' T-SQL name without arguments, lower case
+    Public Args As List(Of String)
+
     Public Shared Function FromName(typeName As String, args As List(Of String), forCast As Boolean) As TSqlType
+        Dim result = FromNameOnly(typeName, args, forCast)
+        result.BaseName = typeName.ToLowerInvariant()
+        result.Args = args
+        Return result
+    End Function
+
+    Private Shared Function FromNameOnly(typeName As String, args As List(Of String), forCast As Boolean) As TSqlType
         Dim name = typeName.ToLowerInvariant()
         Dim full = name & If(args.Count > 0, "(" & String.Join(",", args) & ")", "")
         Dim isMax = args.Count > 0 AndAlso args(0).Equals("max", StringComparison.OrdinalIgnoreCase)
@@ -520,6 +530,7 @@ Friend Class TSqlTranslator
             Return Quote(key)
         End If
         If key = "dbo" OrElse key = "sys" OrElse key = "information_schema" Then Return key
+        If key.StartsWith("#") Then Return Quote(tok.Value)
         Dim found As String = Nothing
         Dim rel As RelationNames = Nothing
         If _names.Relations.TryGetValue(key, rel) Then Return Quote(rel.Name)

@@ -235,6 +235,17 @@ Friend Class TdsWriter
         I32(value)
     End Sub
 
+    Public Sub ReturnValue(ordinal As Integer, name As String, c As TdsColumn, v As Object)
+        U8(&HAC)
+        U16(ordinal)
+        BVarChar(name)
+        U8(1)
+        U32(0)
+        U16(1)
+        TypeInfo(c)
+        Value(c, v)
+    End Sub
+
     Public Sub ColMetadata(columns As IList(Of TdsColumn))
         U8(&H81)
         U16(columns.Count)
