@@ -240,6 +240,11 @@ Friend Class Session
         Catch ex As Exception When TypeOf ex Is NpgsqlException OrElse TypeOf ex Is NotSupportedException OrElse TypeOf ex Is InvalidCastException OrElse TypeOf ex Is FormatException OrElse TypeOf ex Is OverflowException OrElse TypeOf ex Is ArgumentException
             failure = New TSqlException(50000, ex.Message)
         End Try
+        ' SET FMTONLY ON holds for the batch (or sp_executesql) that sets it: SqlClient sends the
+        ' SchemaOnly query of SqlCommandBuilder as "SET FMTONLY ON;SELECT ..." and its reset only as a
+        ' prefix of its next text batch, so the UPDATE/DELETE the builder's commands then send by RPC
+        ' would be skipped.
+        _fmtOnly = False
         If failure IsNot Nothing Then
             WriteError(failure)
             _lastError = failure.Number
