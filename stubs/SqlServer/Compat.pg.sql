@@ -178,8 +178,45 @@ BEGIN
   END IF;
 END $$;
 
+-- Names of default constraints as the T-SQL gave them (PostgreSQL's defaults have none).
+CREATE TABLE IF NOT EXISTS sys.tsql_default_names (relid oid NOT NULL, attnum int NOT NULL, name varchar(128) NOT NULL, PRIMARY KEY (relid, attnum));
+GRANT ALL ON sys.tsql_default_names TO PUBLIC;
+CREATE OR REPLACE FUNCTION sys.save_default_name(p_table text, p_column text, p_name text) RETURNS void LANGUAGE plpgsql AS $$
+DECLARE r record;
+BEGIN
+  SELECT a.attrelid, a.attnum INTO r FROM pg_attribute a JOIN pg_class c ON c.oid = a.attrelid JOIN pg_namespace n ON n.oid = c.relnamespace
+  WHERE n.nspname = 'dbo' AND lower(c.relname) = lower(p_table) AND lower(a.attname) = lower(p_column) AND a.attnum > 0;
+  IF FOUND THEN
+    INSERT INTO sys.tsql_default_names VALUES (r.attrelid, r.attnum, p_name) ON CONFLICT (relid, attnum) DO UPDATE SET name = EXCLUDED.name;
+  END IF;
+END $$;
+
+-- The T-SQL type of a PostgreSQL column type (the domains sys.bit, sys.tinyint, sys.money stand for SQL Server's).
+CREATE OR REPLACE FUNCTION sys.tsql_type_name(t oid, typmod int) RETURNS varchar(128) LANGUAGE sql STABLE AS $$
+  SELECT (CASE
+    WHEN t = 'sys.bit'::regtype THEN 'bit' WHEN t = 'sys.tinyint'::regtype THEN 'tinyint'
+    WHEN t = 'sys.money'::regtype THEN 'money' WHEN t = 'sys.smallmoney'::regtype THEN 'smallmoney'
+    WHEN t = 21 THEN 'smallint' WHEN t = 23 THEN 'int' WHEN t = 20 THEN 'bigint' WHEN t = 1700 THEN 'decimal'
+    WHEN t = 701 THEN 'float' WHEN t = 700 THEN 'real' WHEN t = 16 THEN 'bit'
+    WHEN t = 1114 THEN (CASE typmod WHEN 3 THEN 'datetime' WHEN 0 THEN 'smalldatetime' ELSE 'datetime2' END)
+    WHEN t = 1082 THEN 'date' WHEN t = 1083 THEN 'time' WHEN t = 1184 THEN 'datetimeoffset'
+    WHEN t IN (1043, 25) THEN 'nvarchar' WHEN t = 1042 THEN 'nchar'
+    WHEN t = 2950 THEN 'uniqueidentifier' WHEN t = 17 THEN 'varbinary' WHEN t = 142 THEN 'xml'
+    ELSE 'sql_variant' END)::varchar(128) $$;
+
 DROP VIEW IF EXISTS sys.sql_modules, sys.sysobjects, sys.tables, sys.views, sys.procedures, sys.triggers, sys.foreign_keys,
-  sys.index_columns, sys.indexes, sys.columns, sys.databases, sys.schemas, sys.objects CASCADE;
+  sys.foreign_key_columns, sys.key_constraints, sys.check_constraints, sys.default_constraints, sys.identity_columns,
+  sys.computed_columns, sys.sql_expression_dependencies, sys.index_columns, sys.indexes, sys.columns, sys.types,
+  sys.databases, sys.database_files, sys.sysprocesses, sys.schemas, sys.objects CASCADE;
+
+CREATE VIEW sys.default_constraints AS
+  SELECT COALESCE(dn.name, 'DF_' || c.relname || '_' || a.attname)::varchar(128) AS name, d.oid::int AS object_id,
+         d.adrelid::int AS parent_object_id, d.adnum::int AS parent_column_id, 'D'::char(2) AS type,
+         ('(' || pg_get_expr(d.adbin, d.adrelid) || ')')::text AS definition, (dn.name IS NULL)::int::sys.bit AS is_system_named
+  FROM pg_attrdef d JOIN pg_attribute a ON a.attrelid = d.adrelid AND a.attnum = d.adnum AND a.attgenerated = ''
+  JOIN pg_class c ON c.oid = d.adrelid JOIN pg_namespace n ON n.oid = c.relnamespace
+  LEFT JOIN sys.tsql_default_names dn ON dn.relid = d.adrelid AND dn.attnum = d.adnum
+  WHERE n.nspname = 'dbo';
 
 CREATE VIEW sys.objects AS
   SELECT c.relname::varchar(128) AS name, c.oid::int AS object_id, 1 AS schema_id, 0 AS parent_object_id,
@@ -193,6 +230,8 @@ CREATE VIEW sys.objects AS
          (CASE k.contype WHEN 'p' THEN 'PRIMARY_KEY_CONSTRAINT' WHEN 'f' THEN 'FOREIGN_KEY_CONSTRAINT' WHEN 'u' THEN 'UNIQUE_CONSTRAINT' ELSE 'CHECK_CONSTRAINT' END)::varchar(60),
          0::sys.bit
   FROM pg_constraint k JOIN pg_namespace n ON n.oid = k.connamespace WHERE n.nspname = 'dbo' AND k.contype IN ('p', 'f', 'u', 'c')
+  UNION ALL
+  SELECT name, object_id, 1, parent_object_id, type, 'DEFAULT_CONSTRAINT'::varchar(60), 0::sys.bit FROM sys.default_constraints
   UNION ALL
   SELECT t.tgname::varchar(128), t.oid::int, 1, t.tgrelid::int, 'TR'::char(2), 'SQL_TRIGGER'::varchar(60), 0::sys.bit
   FROM pg_trigger t JOIN pg_class c ON c.oid = t.tgrelid JOIN pg_namespace n ON n.oid = c.relnamespace WHERE n.nspname = 'dbo' AND NOT t.tgisinternal
@@ -208,46 +247,128 @@ CREATE VIEW sys.sql_modules AS
 
 CREATE VIEW sys.sysobjects AS
   SELECT name, object_id AS id, type AS xtype, type, parent_object_id AS parent_obj, 1 AS uid FROM sys.objects;
-CREATE VIEW sys.tables AS SELECT name, object_id, schema_id, type, type_desc FROM sys.objects WHERE type = 'U';
-CREATE VIEW sys.views AS SELECT name, object_id, schema_id, type, type_desc FROM sys.objects WHERE type = 'V';
-CREATE VIEW sys.procedures AS SELECT name, object_id, schema_id, type, type_desc FROM sys.objects WHERE type = 'P';
+CREATE VIEW sys.tables AS SELECT name, object_id, schema_id, type, type_desc, is_ms_shipped FROM sys.objects WHERE type = 'U';
+CREATE VIEW sys.views AS SELECT name, object_id, schema_id, type, type_desc, is_ms_shipped FROM sys.objects WHERE type = 'V';
+CREATE VIEW sys.procedures AS SELECT name, object_id, schema_id, type, type_desc, is_ms_shipped FROM sys.objects WHERE type = 'P';
 CREATE VIEW sys.triggers AS
   SELECT t.tgname::varchar(128) AS name, t.oid::int AS object_id, 1 AS parent_class, t.tgrelid::int AS parent_id,
-         'TR'::char(2) AS type, (t.tgenabled = 'D')::int::sys.bit AS is_disabled,
-         ((t.tgtype & 64) <> 0)::int::sys.bit AS is_instead_of_trigger
+         'TR'::char(2) AS type, 0::sys.bit AS is_ms_shipped, (t.tgenabled = 'D')::int::sys.bit AS is_disabled,
+         0::sys.bit AS is_not_for_replication, ((t.tgtype & 64) <> 0)::int::sys.bit AS is_instead_of_trigger
   FROM pg_trigger t JOIN pg_class c ON c.oid = t.tgrelid JOIN pg_namespace n ON n.oid = c.relnamespace WHERE n.nspname = 'dbo' AND NOT t.tgisinternal;
-CREATE VIEW sys.foreign_keys AS
-  SELECT k.conname::varchar(128) AS name, k.oid::int AS object_id, k.conrelid::int AS parent_object_id, k.confrelid::int AS referenced_object_id,
-         'F'::char(2) AS type,
-         EXISTS (SELECT 1 FROM pg_trigger t WHERE t.tgconstraint = k.oid AND t.tgrelid = k.conrelid AND t.tgenabled = 'D')::int::sys.bit AS is_disabled,
-         (CASE k.confdeltype WHEN 'c' THEN 1 WHEN 'n' THEN 2 WHEN 'd' THEN 3 ELSE 0 END)::sys.tinyint AS delete_referential_action,
-         (CASE k.confupdtype WHEN 'c' THEN 1 WHEN 'n' THEN 2 WHEN 'd' THEN 3 ELSE 0 END)::sys.tinyint AS update_referential_action
-  FROM pg_constraint k JOIN pg_namespace n ON n.oid = k.connamespace WHERE n.nspname = 'dbo' AND k.contype = 'f';
+
+CREATE VIEW sys.types AS
+  SELECT t.name::varchar(128) AS name, t.system_type_id::sys.tinyint AS system_type_id, t.user_type_id, 4 AS schema_id,
+         t.max_length::smallint AS max_length, t.precision::sys.tinyint AS precision, t.scale::sys.tinyint AS scale,
+         (CASE WHEN t.name IN ('char', 'varchar', 'text', 'nchar', 'nvarchar', 'ntext', 'sysname') THEN 'SQL_Latin1_General_CP1_CI_AS' END)::varchar(128) AS collation_name,
+         1::sys.bit AS is_nullable, 0::sys.bit AS is_user_defined, 0::sys.bit AS is_assembly_type
+  FROM (VALUES ('bit', 104, 104, 1, 1, 0), ('tinyint', 48, 48, 1, 3, 0), ('smallint', 52, 52, 2, 5, 0), ('int', 56, 56, 4, 10, 0),
+               ('bigint', 127, 127, 8, 19, 0), ('decimal', 106, 106, 17, 38, 38), ('numeric', 108, 108, 17, 38, 38),
+               ('money', 60, 60, 8, 19, 4), ('smallmoney', 122, 122, 4, 10, 4), ('float', 62, 62, 8, 53, 0), ('real', 59, 59, 4, 24, 0),
+               ('datetime', 61, 61, 8, 23, 3), ('smalldatetime', 58, 58, 4, 16, 0), ('datetime2', 42, 42, 8, 27, 7),
+               ('date', 40, 40, 3, 10, 0), ('time', 41, 41, 5, 16, 7), ('datetimeoffset', 43, 43, 10, 34, 7),
+               ('char', 175, 175, 8000, 0, 0), ('varchar', 167, 167, 8000, 0, 0), ('text', 35, 35, 16, 0, 0),
+               ('nchar', 239, 239, 8000, 0, 0), ('nvarchar', 231, 231, 8000, 0, 0), ('ntext', 99, 99, 16, 0, 0),
+               ('binary', 173, 173, 8000, 0, 0), ('varbinary', 165, 165, 8000, 0, 0), ('image', 34, 34, 16, 0, 0),
+               ('uniqueidentifier', 36, 36, 16, 0, 0), ('xml', 241, 241, -1, 0, 0), ('sql_variant', 98, 98, 8016, 0, 0),
+               ('timestamp', 189, 189, 8, 0, 0), ('sysname', 231, 256, 256, 0, 0))
+       AS t(name, system_type_id, user_type_id, max_length, precision, scale);
+
 CREATE VIEW sys.columns AS
   SELECT a.attrelid::int AS object_id, a.attname::varchar(128) AS name, a.attnum::int AS column_id,
-         format_type(a.atttypid, a.atttypmod)::varchar(128) AS type_name,
-         (CASE WHEN a.atttypmod > 4 AND a.atttypid IN (1042, 1043) THEN (a.atttypmod - 4) * 2 ELSE a.attlen END)::smallint AS max_length,
-         (NOT a.attnotnull)::int::sys.bit AS is_nullable, (a.attidentity <> '')::int::sys.bit AS is_identity
+         ty.system_type_id, ty.user_type_id,
+         (CASE WHEN ty.name IN ('nvarchar', 'nchar') THEN (CASE WHEN a.atttypmod > 4 THEN (a.atttypmod - 4) * 2 ELSE -1 END)
+               WHEN ty.name = 'varbinary' THEN -1
+               WHEN ty.name = 'decimal' THEN (CASE WHEN a.atttypmod < 4 THEN 17 WHEN ((a.atttypmod - 4) >> 16) <= 9 THEN 5
+                                                   WHEN ((a.atttypmod - 4) >> 16) <= 19 THEN 9 WHEN ((a.atttypmod - 4) >> 16) <= 28 THEN 13 ELSE 17 END)
+               ELSE ty.max_length END)::smallint AS max_length,
+         (CASE WHEN ty.name = 'decimal' THEN (CASE WHEN a.atttypmod < 4 THEN 38 ELSE ((a.atttypmod - 4) >> 16) & 65535 END)
+               ELSE ty.precision END)::sys.tinyint AS precision,
+         (CASE WHEN ty.name = 'decimal' THEN (CASE WHEN a.atttypmod < 4 THEN 0 ELSE (a.atttypmod - 4) & 65535 END)
+               ELSE ty.scale END)::sys.tinyint AS scale,
+         (CASE WHEN ty.name IN ('nvarchar', 'nchar') THEN 'SQL_Latin1_General_CP1_CI_AS' END)::varchar(128) AS collation_name,
+         (NOT a.attnotnull)::int::sys.bit AS is_nullable, (a.attidentity <> '')::int::sys.bit AS is_identity,
+         (a.attgenerated <> '')::int::sys.bit AS is_computed, 0::sys.bit AS is_rowguidcol,
+         COALESCE(d.oid::int, 0) AS default_object_id
   FROM pg_attribute a JOIN pg_class c ON c.oid = a.attrelid JOIN pg_namespace n ON n.oid = c.relnamespace
+  JOIN sys.types ty ON ty.name = sys.tsql_type_name(a.atttypid, a.atttypmod) AND ty.user_type_id = ty.system_type_id
+  LEFT JOIN pg_attrdef d ON d.adrelid = a.attrelid AND d.adnum = a.attnum AND a.attgenerated = ''
   WHERE n.nspname = 'dbo' AND c.relkind IN ('r', 'p', 'v') AND a.attnum > 0 AND NOT a.attisdropped;
+
+CREATE VIEW sys.identity_columns AS
+  SELECT a.attrelid::int AS object_id, a.attnum::int AS column_id, a.attname::varchar(128) AS name,
+         s.seqstart AS seed_value, s.seqincrement AS increment_value
+  FROM pg_attribute a JOIN pg_class c ON c.oid = a.attrelid JOIN pg_namespace n ON n.oid = c.relnamespace
+  JOIN pg_sequence s ON s.seqrelid = pg_get_serial_sequence(quote_ident(n.nspname) || '.' || quote_ident(c.relname), a.attname)::regclass
+  WHERE n.nspname = 'dbo' AND a.attidentity <> '';
+CREATE VIEW sys.computed_columns AS
+  SELECT a.attrelid::int AS object_id, a.attnum::int AS column_id, a.attname::varchar(128) AS name,
+         ('(' || pg_get_expr(d.adbin, d.adrelid) || ')')::text AS definition
+  FROM pg_attribute a JOIN pg_attrdef d ON d.adrelid = a.attrelid AND d.adnum = a.attnum
+  JOIN pg_class c ON c.oid = a.attrelid JOIN pg_namespace n ON n.oid = c.relnamespace
+  WHERE n.nspname = 'dbo' AND a.attgenerated <> '';
+
 CREATE VIEW sys.indexes AS
   SELECT i.indrelid::int AS object_id, ic.relname::varchar(128) AS name,
          (row_number() OVER (PARTITION BY i.indrelid ORDER BY i.indisprimary DESC, i.indexrelid))::int AS index_id,
          (CASE WHEN i.indisprimary THEN 1 ELSE 2 END)::sys.tinyint AS type,
          (CASE WHEN i.indisprimary THEN 'CLUSTERED' ELSE 'NONCLUSTERED' END)::varchar(60) AS type_desc,
          i.indisunique::int::sys.bit AS is_unique, i.indisprimary::int::sys.bit AS is_primary_key,
-         EXISTS (SELECT 1 FROM pg_constraint k WHERE k.conindid = i.indexrelid AND k.contype = 'u')::int::sys.bit AS is_unique_constraint
+         EXISTS (SELECT 1 FROM pg_constraint k WHERE k.conindid = i.indexrelid AND k.contype = 'u')::int::sys.bit AS is_unique_constraint,
+         0::sys.bit AS ignore_dup_key, 0::sys.bit AS is_padded, 0::sys.bit AS is_hypothetical, 0::sys.bit AS is_disabled,
+         0::sys.tinyint AS fill_factor, 1 AS data_space_id, i.indexrelid AS pg_index_oid
   FROM pg_index i JOIN pg_class ic ON ic.oid = i.indexrelid JOIN pg_class c ON c.oid = i.indrelid
   JOIN pg_namespace n ON n.oid = c.relnamespace WHERE n.nspname = 'dbo';
 CREATE VIEW sys.index_columns AS
-  SELECT x.object_id, x.index_id, k.ordinality::int AS index_column_id, k.attnum::int AS column_id, k.ordinality::sys.tinyint AS key_ordinal,
+  SELECT x.object_id, x.index_id, k.ordinality::int AS index_column_id, k.attnum::int AS column_id,
+         (CASE WHEN k.ordinality > i.indnkeyatts THEN 0 ELSE k.ordinality END)::sys.tinyint AS key_ordinal,
          ((i.indoption[k.ordinality - 1] & 1) <> 0)::int::sys.bit AS is_descending_key, (k.ordinality > i.indnkeyatts)::int::sys.bit AS is_included_column
-  FROM sys.indexes x JOIN pg_class ic ON ic.relname = x.name AND ic.relkind = 'i'
-  JOIN pg_index i ON i.indexrelid = ic.oid AND i.indrelid = x.object_id
+  FROM sys.indexes x JOIN pg_index i ON i.indexrelid = x.pg_index_oid
   CROSS JOIN LATERAL unnest(i.indkey::int2[]) WITH ORDINALITY AS k(attnum, ordinality);
+CREATE VIEW sys.key_constraints AS
+  SELECT k.conname::varchar(128) AS name, k.oid::int AS object_id, k.conrelid::int AS parent_object_id,
+         (CASE k.contype WHEN 'p' THEN 'PK' ELSE 'UQ' END)::char(2) AS type, x.index_id AS unique_index_id, 0::sys.bit AS is_system_named
+  FROM pg_constraint k JOIN pg_namespace n ON n.oid = k.connamespace JOIN sys.indexes x ON x.pg_index_oid = k.conindid
+  WHERE n.nspname = 'dbo' AND k.contype IN ('p', 'u');
+CREATE VIEW sys.foreign_keys AS
+  SELECT k.conname::varchar(128) AS name, k.oid::int AS object_id, k.conrelid::int AS parent_object_id, k.confrelid::int AS referenced_object_id,
+         x.index_id AS key_index_id, 'F'::char(2) AS type,
+         EXISTS (SELECT 1 FROM pg_trigger t WHERE t.tgconstraint = k.oid AND t.tgrelid = k.conrelid AND t.tgenabled = 'D')::int::sys.bit AS is_disabled,
+         0::sys.bit AS is_not_for_replication, 0::sys.bit AS is_not_trusted, 0::sys.bit AS is_system_named,
+         (CASE k.confdeltype WHEN 'c' THEN 1 WHEN 'n' THEN 2 WHEN 'd' THEN 3 ELSE 0 END)::sys.tinyint AS delete_referential_action,
+         (CASE k.confupdtype WHEN 'c' THEN 1 WHEN 'n' THEN 2 WHEN 'd' THEN 3 ELSE 0 END)::sys.tinyint AS update_referential_action
+  FROM pg_constraint k JOIN pg_namespace n ON n.oid = k.connamespace LEFT JOIN sys.indexes x ON x.pg_index_oid = k.conindid
+  WHERE n.nspname = 'dbo' AND k.contype = 'f';
+CREATE VIEW sys.foreign_key_columns AS
+  SELECT k.oid::int AS constraint_object_id, u.ordinality::int AS constraint_column_id, k.conrelid::int AS parent_object_id,
+         u.parent_column::int AS parent_column_id, k.confrelid::int AS referenced_object_id, u.referenced_column::int AS referenced_column_id
+  FROM pg_constraint k JOIN pg_namespace n ON n.oid = k.connamespace
+  CROSS JOIN LATERAL unnest(k.conkey, k.confkey) WITH ORDINALITY AS u(parent_column, referenced_column, ordinality)
+  WHERE n.nspname = 'dbo' AND k.contype = 'f';
+CREATE VIEW sys.check_constraints AS
+  SELECT k.conname::varchar(128) AS name, k.oid::int AS object_id, k.conrelid::int AS parent_object_id,
+         (CASE WHEN array_length(k.conkey, 1) = 1 THEN k.conkey[1] ELSE 0 END)::int AS parent_column_id, 'C'::char(2) AS type,
+         ('(' || pg_get_expr(k.conbin, k.conrelid) || ')')::text AS definition,
+         0::sys.bit AS is_disabled, 0::sys.bit AS is_not_for_replication, 0::sys.bit AS is_system_named
+  FROM pg_constraint k JOIN pg_namespace n ON n.oid = k.connamespace WHERE n.nspname = 'dbo' AND k.contype = 'c';
+CREATE VIEW sys.sql_expression_dependencies AS
+  SELECT DISTINCT r.ev_class::int AS referencing_id, 1 AS referencing_class, 1 AS referenced_class, d.refobjid::int AS referenced_id,
+         'dbo'::varchar(128) AS referenced_schema_name, c.relname::varchar(128) AS referenced_entity_name, 0::sys.bit AS is_schema_bound_reference
+  FROM pg_depend d JOIN pg_rewrite r ON r.oid = d.objid JOIN pg_class c ON c.oid = d.refobjid
+  JOIN pg_namespace n ON n.oid = c.relnamespace
+  WHERE d.classid = 'pg_rewrite'::regclass AND d.refclassid = 'pg_class'::regclass AND d.refobjid <> r.ev_class AND n.nspname = 'dbo';
+
 CREATE VIEW sys.databases AS
   SELECT datname::varchar(128) AS name, oid::int AS database_id, 'SQL_Latin1_General_CP1_CI_AS'::varchar(128) AS collation_name
   FROM pg_database WHERE NOT datistemplate AND datname <> 'postgres';
+CREATE VIEW sys.database_files AS
+  SELECT 1 AS file_id, current_database()::varchar(128) AS name, 0::sys.tinyint AS type, 'ROWS'::varchar(60) AS type_desc,
+         (current_setting('data_directory', true) || '/base/' || (SELECT oid FROM pg_database WHERE datname = current_database()))::varchar(260) AS physical_name
+  UNION ALL
+  SELECT 2, (current_database() || '_log')::varchar(128), 1::sys.tinyint, 'LOG'::varchar(60), (current_setting('data_directory', true) || '/pg_wal')::varchar(260);
+CREATE VIEW sys.sysprocesses AS
+  SELECT pid AS spid, usename::varchar(128) AS loginame, datid::int AS dbid, application_name::varchar(128) AS program_name,
+         COALESCE(client_addr::text, '')::varchar(128) AS hostname, COALESCE(state, '')::varchar(30) AS status, backend_start::timestamp(3) AS login_time
+  FROM pg_stat_activity WHERE backend_type = 'client backend';
 CREATE VIEW sys.schemas AS
   SELECT nspname::varchar(128) AS name, oid::int AS schema_id FROM pg_namespace WHERE nspname IN ('dbo', 'sys');
 
@@ -268,9 +389,42 @@ CREATE OR REPLACE FUNCTION sys.objectproperty(id int, property text) RETURNS int
     WHEN 'istrigger' THEN (o.type = 'TR')::int
     WHEN 'isprimarykey' THEN (o.type = 'PK')::int
     WHEN 'isforeignkey' THEN (o.type = 'F')::int
+    WHEN 'ismsshipped' THEN 0
     WHEN 'tablehasprimarykey' THEN EXISTS (SELECT 1 FROM pg_constraint k WHERE k.conrelid = id AND k.contype = 'p')::int
     WHEN 'cnstisdisabled' THEN EXISTS (SELECT 1 FROM pg_trigger t JOIN pg_constraint k ON k.oid = t.tgconstraint
                                        WHERE k.oid = id AND t.tgrelid = k.conrelid AND t.tgenabled = 'D')::int
     WHEN 'execistriggerdisabled' THEN EXISTS (SELECT 1 FROM pg_trigger t WHERE t.oid = id AND t.tgenabled = 'D')::int
+    WHEN 'execisinserttrigger' THEN EXISTS (SELECT 1 FROM pg_trigger t WHERE t.oid = id AND (t.tgtype & 4) <> 0)::int
+    WHEN 'execisdeletetrigger' THEN EXISTS (SELECT 1 FROM pg_trigger t WHERE t.oid = id AND (t.tgtype & 8) <> 0)::int
+    WHEN 'execisupdatetrigger' THEN EXISTS (SELECT 1 FROM pg_trigger t WHERE t.oid = id AND (t.tgtype & 16) <> 0)::int
+    WHEN 'execisaftertrigger' THEN EXISTS (SELECT 1 FROM pg_trigger t WHERE t.oid = id AND (t.tgtype & 66) = 0)::int
     END
   FROM sys.objects o WHERE o.object_id = id LIMIT 1 $$;
+CREATE OR REPLACE FUNCTION sys.db_name(id int) RETURNS varchar(128) LANGUAGE sql STABLE AS $$
+  SELECT datname::varchar(128) FROM pg_database WHERE oid = id $$;
+CREATE OR REPLACE FUNCTION sys.db_id(name text) RETURNS int LANGUAGE sql STABLE AS $$
+  SELECT oid::int FROM pg_database WHERE lower(datname) = lower(name) $$;
+CREATE OR REPLACE FUNCTION sys.is_srvrolemember(role text) RETURNS int LANGUAGE sql STABLE AS $$
+  SELECT CASE WHEN lower(role) = 'sysadmin' THEN (SELECT rolsuper::int FROM pg_roles WHERE rolname = session_user) ELSE 0 END $$;
+CREATE OR REPLACE FUNCTION sys.has_dbaccess(name text) RETURNS int LANGUAGE sql STABLE AS $$
+  SELECT has_database_privilege(session_user, d.datname, 'CONNECT')::int FROM pg_database d WHERE lower(d.datname) = lower(name) LIMIT 1 $$;
+-- ALTER TABLE t DROP CONSTRAINT name: a constraint, or a default named as SQL Server names it.
+CREATE OR REPLACE FUNCTION sys.drop_constraint(p_table text, p_name text) RETURNS void LANGUAGE plpgsql AS $$
+DECLARE r record;
+BEGIN
+  SELECT k.conname, k.conrelid INTO r FROM pg_constraint k JOIN pg_class c ON c.oid = k.conrelid JOIN pg_namespace n ON n.oid = c.relnamespace
+  WHERE n.nspname = 'dbo' AND lower(c.relname) = lower(p_table) AND lower(k.conname) = lower(p_name);
+  IF FOUND THEN
+    EXECUTE format('ALTER TABLE %s DROP CONSTRAINT %I', r.conrelid::regclass, r.conname);
+    RETURN;
+  END IF;
+  SELECT d.parent_object_id, d.parent_column_id, a.attname INTO r FROM sys.default_constraints d
+  JOIN pg_attribute a ON a.attrelid = d.parent_object_id AND a.attnum = d.parent_column_id
+  JOIN pg_class c ON c.oid = d.parent_object_id
+  WHERE lower(c.relname) = lower(p_table) AND lower(d.name) = lower(p_name);
+  IF NOT FOUND THEN
+    RAISE EXCEPTION USING ERRCODE = '42704', MESSAGE = format('''%s'' is not a constraint.', p_name);
+  END IF;
+  EXECUTE format('ALTER TABLE %s ALTER COLUMN %I DROP DEFAULT', r.parent_object_id::regclass, r.attname);
+  DELETE FROM sys.tsql_default_names WHERE relid = r.parent_object_id AND attnum = r.parent_column_id;
+END $$;

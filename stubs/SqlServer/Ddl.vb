@@ -174,6 +174,11 @@ Friend Module Ddl
             Next
             Return result
         End If
+        If rest.Count = 3 AndAlso rest(0).IsWord("DROP") AndAlso rest(1).IsWord("CONSTRAINT") Then
+            ' a constraint, or a default by the name SQL Server gives it
+            result.Add(New List(Of Tok) From {Raw("SELECT sys.drop_constraint("), New Tok(TokKind.Str, table), Raw(","), New Tok(TokKind.Str, rest(2).Value), Raw(")")})
+            Return result
+        End If
         If rest.Count > 2 AndAlso rest(0).IsWord("ALTER") AndAlso rest(1).IsWord("COLUMN") Then
             Dim column = rest(2)
             Dim p = 3
@@ -189,6 +194,32 @@ Friend Module Ddl
             Return result
         End If
         result.Add(t)
+        Return result
+    End Function
+
+    ''' <summary>The names that CREATE TABLE (CONSTRAINT name DEFAULT) and ALTER TABLE (ADD CONSTRAINT name
+    ''' DEFAULT x FOR column) give to defaults: table, column, name.</summary>
+    Public Function DefaultNames(tokens As List(Of Tok)) As List(Of (Table As String, Column As String, Name As String))
+        Dim result As New List(Of (Table As String, Column As String, Name As String))
+        Dim nameEnd = Ddl.NameEnd(tokens, 2)
+        Dim table = tokens(nameEnd - 1).Value
+        If tokens(0).IsWord("CREATE") Then
+            Dim open = tokens.FindIndex(Function(x) x.IsOp("("))
+            If open < 0 Then Return result
+            For Each item In SplitItems(tokens, open + 1, MatchParen(tokens, open))
+                If IsConstraintStart(item) Then Continue For
+                For j = 1 To item.Count - 3
+                    If item(j).IsWord("CONSTRAINT") AndAlso item(j + 2).IsWord("DEFAULT") Then result.Add((table, item(0).Value, item(j + 1).Value))
+                Next
+            Next
+        Else
+            For j = nameEnd To tokens.Count - 4
+                If tokens(j).IsWord("CONSTRAINT") AndAlso tokens(j + 2).IsWord("DEFAULT") Then
+                    Dim forAt = tokens.FindIndex(j, Function(x) x.IsWord("FOR"))
+                    If forAt > 0 AndAlso forAt + 1 < tokens.Count Then result.Add((table, tokens(forAt + 1).Value, tokens(j + 1).Value))
+                End If
+            Next
+        End If
         Return result
     End Function
 

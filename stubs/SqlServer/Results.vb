@@ -129,6 +129,7 @@ Friend Module Errors
             Case "40P01" : Return New TSqlException(1205, "Transaction was deadlocked and has been chosen as the deadlock victim. Rerun the transaction.", 13, 51)
             Case "3D000" : Return New TSqlException(911, "Database '" & quoted & "' does not exist. Make sure that the name is entered correctly.")
             Case "42501" : Return New TSqlException(229, "The permission was denied: " & ex.MessageText & ".", 14)
+            Case "42704" : Return New TSqlException(3728, ex.MessageText)
         End Select
         Return New TSqlException(50000, ex.MessageText & If(ex.Detail IsNot Nothing, " " & ex.Detail, ""))
     End Function

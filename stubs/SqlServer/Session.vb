@@ -29,12 +29,10 @@ Friend Class Session
     Private _lastError As Integer
     Private _inProc As Boolean
     Private Shared _nextTranId As Long
-    Private Shared _nextSpid As Integer = 50
-    Private ReadOnly _spid As Integer
+    Private _spid As Integer
 
     Public Sub New(server As ServerConfig)
         _server = server
-        _spid = Threading.Interlocked.Increment(_nextSpid)
     End Sub
 
 #Region " Connection "
@@ -175,6 +173,7 @@ Friend Class Session
         If _pg IsNot Nothing Then _pg.Dispose()
         _pg = pg
         _database = database
+        _spid = pg.ProcessID
         SetSessionConfig("tsql.host_name", _hostName)
         SetSessionConfig("tsql.app_name", _appName)
         SetSessionConfig("tsql.server_name", _server.Name)
@@ -521,7 +520,9 @@ Friend Class Session
                 Select Case s.Word(1)
                     Case "DATABASE" : CreateDatabase(s.Tokens(2).Value)
                     Case "LOGIN" : LoginStatement("sys.create_login", s, ctx)
-                    Case "TABLE" : RunDdl(Ddl.CreateTable(s.Tokens), ctx)
+                    Case "TABLE"
+                        RunDdl(Ddl.CreateTable(s.Tokens), ctx)
+                        SaveDefaultNames(s)
                     Case "VIEW"
                         RunDdl(Ddl.Clean(s.Tokens), ctx)
                         SaveModule(s, "V", ctx)
@@ -535,6 +536,7 @@ Friend Class Session
                         For Each part In Ddl.AlterTable(s.Tokens)
                             RunDdl(part, ctx)
                         Next
+                        SaveDefaultNames(s)
                     Case "VIEW"
                         Dim t = Ddl.Clean(s.Tokens)
                         t(0) = New Tok(TokKind.Op, "CREATE OR REPLACE")
@@ -558,6 +560,10 @@ Friend Class Session
                 End If
             Case "SELECT", "INSERT", "UPDATE", "DELETE", "TRUNCATE", "WITH"
                 RunQuery(s.Tokens, ctx)
+            Case "KILL"
+                Dim tr As New Translation With {.Sql = "SELECT pg_terminate_backend($1)"}
+                tr.Params.Add(New PgParam With {.Value = Integer.Parse(s.Tokens(1).Value, CultureInfo.InvariantCulture), .Type = NpgsqlDbType.Integer})
+                RunPg(tr, False)
             Case Else
                 Throw New TSqlException(102, "Incorrect syntax near '" & If(s.Tokens.Count > 0, s.Tokens(0).Value, "") & "'.", 15)
         End Select
@@ -944,6 +950,16 @@ Friend Class Session
         Dim first = s.Tokens(0), last = s.Tokens(s.Tokens.Count - 1)
         Return ctx.Sql.Substring(first.Pos, last.EndPos - first.Pos)
     End Function
+
+    Private Sub SaveDefaultNames(s As TSqlStatement)
+        For Each d In Ddl.DefaultNames(s.Tokens)
+            Dim tr As New Translation With {.Sql = "SELECT sys.save_default_name($1, $2, $3)"}
+            tr.Params.Add(New PgParam With {.Value = d.Table, .Type = NpgsqlDbType.Text})
+            tr.Params.Add(New PgParam With {.Value = d.Column, .Type = NpgsqlDbType.Text})
+            tr.Params.Add(New PgParam With {.Value = d.Name, .Type = NpgsqlDbType.Text})
+            RunPg(tr, False)
+        Next
+    End Sub
 
     Private Sub SaveModule(s As TSqlStatement, type As String, ctx As BatchContext)
         Dim name = s.Tokens(NameEnd(s.Tokens, 2) - 1).Value

@@ -229,7 +229,7 @@ Friend Class TSqlParser
     Private Shared ReadOnly StartWords As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
         "SELECT", "INSERT", "UPDATE", "DELETE", "SET", "DECLARE", "EXEC", "EXECUTE", "USE", "CREATE", "ALTER",
         "DROP", "IF", "BEGIN", "COMMIT", "ROLLBACK", "SAVE", "PRINT", "RETURN", "TRUNCATE", "GRANT", "REVOKE",
-        "DENY", "WHILE", "RAISERROR", "BREAK", "CONTINUE"}
+        "DENY", "WHILE", "RAISERROR", "BREAK", "CONTINUE", "KILL"}
 
     Public Sub New(tokens As List(Of Tok))
         _t = tokens
@@ -316,7 +316,7 @@ Friend Class TSqlParser
                 If t.IsOp(";") Then Exit While
                 If t.IsWord("END", "ELSE") Then Exit While
                 If t.Kind = TokKind.Word AndAlso StartWords.Contains(t.Value) AndAlso
-                   Not Continues(t, kind, If(result.Count > 0, result(result.Count - 1), Nothing), seenSet, seenRows) Then Exit While
+                   Not Continues(t, kind, If(result.Count > 0, result(result.Count - 1), Nothing), If(_p + 1 < _t.Count, _t(_p + 1), Nothing), seenSet, seenRows) Then Exit While
             End If
             If t.IsOp("(") Then depth += 1
             If t.IsOp(")") Then depth -= 1
@@ -330,10 +330,12 @@ Friend Class TSqlParser
         Return result
     End Function
 
-    Private Shared Function Continues(t As Tok, kind As String, prev As Tok, seenSet As Boolean, seenRows As Boolean) As Boolean
+    Private Shared Function Continues(t As Tok, kind As String, prev As Tok, nextTok As Tok, seenSet As Boolean, seenRows As Boolean) As Boolean
         If prev IsNot Nothing AndAlso prev.IsWord("ON") AndAlso t.IsWord("DELETE", "UPDATE") Then Return True
         If prev IsNot Nothing AndAlso prev.IsWord("FOR") Then Return True
         If kind = "GRANT" OrElse kind = "REVOKE" OrElse kind = "DENY" Then Return True
+        ' ALTER TABLE t ALTER COLUMN ... / DROP COLUMN | CONSTRAINT ...
+        If kind = "ALTER" AndAlso t.IsWord("ALTER", "DROP") AndAlso nextTok IsNot Nothing AndAlso nextTok.IsWord("COLUMN", "CONSTRAINT") Then Return True
         Select Case t.Value.ToUpperInvariant()
             Case "SELECT"
                 If prev IsNot Nothing AndAlso prev.IsWord("UNION", "ALL", "EXCEPT", "INTERSECT", "AS") Then Return True
