@@ -10,20 +10,11 @@ Public Class DatabaseClassTests
 
     <Fact>
     Public Sub MnemonicGivesTheConnectionStringStoredForTheUsersEnvironment()
-        ' User cf8 in two environments: Orologio (in use, with 016's mnemonics) and CF8Prova (not in
-        ' use), whose own mnemonic CF8Prova is for the same database use.
+        ' User cf8 in two environments: CF8 (in use) and CF8Prova, each with its own mnemonic for the
+        ' database use VellelioOrologio.
         Execute("DELETE FROM CfgNomiUtenti_AmbientiDiEsecuzione WHERE NomeUtente = @0", "cf8")
-        Execute("DELETE FROM CfgAmbientiDiEsecuzione_MnemoniciDatabases WHERE AmbienteDiEsecuzione = @0", "CF8Prova")
-        Execute("DELETE FROM CfgMnemoniciDatabases WHERE MnemonicoDatabase = @0", "CF8Prova")
-        Execute("DELETE FROM CfgAmbientiDiEsecuzione WHERE AmbienteDiEsecuzione = @0", "CF8Prova")
-        Execute("INSERT INTO CfgAmbientiDiEsecuzione (AmbienteDiEsecuzione, Descrizione, MostraInStatusBar) VALUES (@0, @1, 1)", "CF8Prova", "Prova")
-        Execute("INSERT INTO CfgMnemoniciDatabases (MnemonicoDatabase, Descrizione, TipoConnessione, StringaDiConnessione, UtilizzoDatabase, Attivo, Aggiornabile, Owner) VALUES (@0, @1, 0, @2, @3, 1, 1, @4)",
-                "CF8Prova", "Prova", "Provider=SQLOLEDB.1;Integrated Security=SSPI;Persist Security Info=False;Initial Catalog=Prova;Data Source=localhost", "VellelioOrologio", "Vellelio")
-        Execute("INSERT INTO CfgAmbientiDiEsecuzione_MnemoniciDatabases (AmbienteDiEsecuzione, MnemonicoDatabase) VALUES (@0, @0)", "CF8Prova")
-        For Each environment In {"Orologio", "CF8Prova"}
-            Execute("INSERT INTO CfgNomiUtenti_AmbientiDiEsecuzione (NomeUtente, AmbienteDiEsecuzione, AmbienteDiEsecuzioneInUso, Attivo, SelezioneSoloDaMenu, LoginAliasAmmesso, CambioDiIdentitaAmmesso, WorkDate, WorkDateManual, Lingua, Personalita) VALUES (@0, @1, @2, 1, 0, 1, 0, @3, 0, @4, @5)",
-                    "cf8", environment, environment = "Orologio", New Date(2024, 1, 1), "IT", "Utente")
-        Next
+        AddUserEnvironment("cf8", "CF8", "CF8Orologio", "VellelioOrologio", "OrologioFULL", True)
+        AddUserEnvironment("cf8", "CF8Prova", "CF8Prova", "VellelioOrologio", "Prova", False)
 
         Dim folder = NewFolder("cf8")
         Try
@@ -34,16 +25,16 @@ Public Class DatabaseClassTests
             Env.User.LoadUserSettings(file)
             Env.User.Name = Env.User.Settings.AliasUser
 
-            Assert.Equal({"CF8Prova", "Orologio"}, Env.User.ActiveExecutionEnvironments.Select(Function(e) e.Name).OrderBy(Function(n) n))
-            Assert.Equal("Orologio", Env.User.CurrentExecutionEnvironment.Name)
-            Assert.Equal("OrologioFULL", DatabaseClass.GetDBName("VellelioOrologio"))
+            Assert.Equal({"CF8", "CF8Prova"}, Env.User.ActiveExecutionEnvironments.Select(Function(e) e.Name).OrderBy(Function(n) n))
+            Assert.Equal("CF8", Env.User.CurrentExecutionEnvironment.Name)
+            Assert.Equal("CF8Orologio", DatabaseClass.GetDBName("VellelioOrologio"))
             ' The string stored for the mnemonic, with the SQL login of the settings in place of
             ' integrated security.
             Assert.Equal("Provider=SQLOLEDB.1;User ID=" & Setting("VELLELIO_SQL_USER") & ";Password=" & Setting("VELLELIO_SQL_PASSWORD") &
-                         ";Persist Security Info=True;Initial Catalog=OrologioFULL;Data Source=localhost", DatabaseClass.GetConnectionString("OrologioFULL"))
+                         ";Persist Security Info=True;Initial Catalog=OrologioFULL;Data Source=" & Setting("VELLELIO_SQL_DATASOURCE"), DatabaseClass.GetConnectionString("CF8Orologio"))
             ' A mnemonic of another of the user's environments is not served.
             Assert.Equal("", DatabaseClass.GetConnectionString("CF8Prova"))
-            Assert.Equal("OrologioFULL", DatabaseClass.GetDBNameRealOnServer("OrologioFULL"))
+            Assert.Equal("OrologioFULL", DatabaseClass.GetDBNameRealOnServer("CF8Orologio"))
         Finally
             Env.Reset()
             DatabaseClass.databasesForExecutionEnvironmentInUse_Loaded = False

@@ -2,41 +2,86 @@ Imports System.IO
 Imports Xunit
 
 ''' <summary>
-''' CF1 as far as the licence (CF2), with CF14 and CF11 on the way: Env.Initialize in a process of its
-''' own (StartUpProgram), with a user settings file under its application-data folder, on SelveLia of the
-''' SQL Server stand-in, and no licence file.
+''' CF1 with CF14, CF11, CF2, CF3, CF4: Env.Initialize in a process of its own (StartUpProgram), with a
+''' user settings file under its application-data folder, on SelveLia and OrologioFULL of the SQL Server
+''' stand-in.
 ''' </summary>
 Public Class StartUpTests
 
-    <Fact>
-    Public Sub StartWithoutLicenceFileStopsAtTheLicenceWithExitCode99()
+    ''' <summary>The user cf1, in environment CF1, with the time-clock database OrologioFULL of the stand-in.</summary>
+    Shared Sub New()
+        AddUserEnvironment("cf1", "CF1", "CF1Orologio", "VellelioOrologio", "OrologioFULL", True)
+    End Sub
+
+    ''' <summary>
+    ''' Runs StartUpProgram in a new home folder with the settings file given (and a second one when
+    ''' copy is set) and a working folder without licence file; gives its exit code and output lines.
+    ''' </summary>
+    Private Shared Function Start(ByVal settings As SettingsClass, ByVal copy As Boolean, ByVal licence As String, ByVal datasetVersion As String) As Tuple(Of Integer, String(), String)
         Dim home = NewFolder("cf1")
         Try
-            ' No password in the file: the SQL login dialog asks for it. Two settings files: the
-            ' environment picker opens.
             Dim settingsFolder = Path.Combine(home, ".config", "Vellelio")
-            SettingsClass.Save(NewSettings("root", False), Path.Combine(settingsFolder, "Vellelio310System.xml"))
-            SettingsClass.Save(NewSettings("root", True), Path.Combine(settingsFolder, "Vellelio310System.xml#copia"))
+            SettingsClass.Save(settings, Path.Combine(settingsFolder, "Vellelio310System.xml"))
+            If copy Then SettingsClass.Save(settings, Path.Combine(settingsFolder, "Vellelio310System.xml#copia"))
             Dim work = Path.Combine(home, "lavoro")
             Directory.CreateDirectory(work)
 
-            Dim start As New ProcessStartInfo("mono", """" & GetType(StartUpProgram).Assembly.Location & """ VellelioLicenzaTimbrature.txt_Criptato " & Setting("VELLELIO_SQL_PASSWORD")) With {
+            Dim info As New ProcessStartInfo("mono", String.Format("""{0}"" {1} {2} {3}", GetType(StartUpProgram).Assembly.Location, licence, datasetVersion, Setting("VELLELIO_SQL_PASSWORD"))) With {
                 .UseShellExecute = False, .RedirectStandardOutput = True, .WorkingDirectory = work}
-            start.EnvironmentVariables("HOME") = home
-            start.EnvironmentVariables("XDG_CONFIG_HOME") = Path.Combine(home, ".config")
-            Using child = Process.Start(start)
+            info.EnvironmentVariables("HOME") = home
+            info.EnvironmentVariables("XDG_CONFIG_HOME") = Path.Combine(home, ".config")
+            Using child = Process.Start(info)
                 Dim output = child.StandardOutput.ReadToEndAsync
                 If Not child.WaitForExit(120000) Then child.Kill()
-                Dim lines = output.Result.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
-
-                Assert.Equal(99, child.ExitCode)
-                Assert.Equal("SQLLoginForm " & Setting("VELLELIO_SQL_USER"), lines(0))
-                Assert.Equal("SelectExecutionEnvironmentForm Orologio", lines(1))
-                Assert.StartsWith("FdMessageBoxForm_Fatto Manca il file criptato: '" & Path.Combine(work, "VellelioLicenzaTimbrature.txt_Criptato") & "'", lines(2))
-                Assert.Equal(3, lines.Length)
+                Return Tuple.Create(child.ExitCode, output.Result.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries), work)
             End Using
         Finally
             Directory.Delete(home, True)
+        End Try
+    End Function
+
+    <Fact>
+    Public Sub StartWithoutLicenceFileStopsAtTheLicenceWithExitCode99()
+        ' No password in the file: the SQL login dialog asks for it. Two settings files: the
+        ' environment picker opens.
+        Dim run = Start(NewSettings("cf1", False), True, "VellelioLicenzaTimbrature.txt_Criptato", "01-11-2007")
+
+        Assert.Equal(99, run.Item1)
+        Assert.Equal({"SQLLoginForm " & Setting("VELLELIO_SQL_USER"),
+                      "SelectExecutionEnvironmentForm CF1",
+                      "FdMessageBoxForm_Fatto Manca il file criptato: '" & Path.Combine(run.Item3, "VellelioLicenzaTimbrature.txt_Criptato") & "'   L'applicazione non può essere eseguita"},
+                     run.Item2)
+    End Sub
+
+    ''' <summary>A program that asks for no licence file (as 002 starts) goes through to the end.</summary>
+    <Fact>
+    Public Sub StartWithoutLicenceRequirementEndsInitialized()
+        Dim run = Start(NewSettings("cf1", True), False, "-", "01-11-2007")
+
+        Assert.Equal({"Initialized"}, run.Item2)
+        Assert.Equal(0, run.Item1)
+    End Sub
+
+    <Fact>
+    Public Sub StartWithAnotherDatasetVersionEndsWithExitCode0()
+        Dim run = Start(NewSettings("cf1", True), False, "-", "02-02-2002")
+
+        Assert.Equal({"FdMessageBoxForm_Fatto La versione del database (01-11-2007) non coincide con quella del dataset (02-02-2002)."}, run.Item2)
+        Assert.Equal(0, run.Item1)
+    End Sub
+
+    <Fact>
+    Public Sub StartOfAProgramDeniedToAllEndsWithExitCode0()
+        Dim program = Path.GetFileNameWithoutExtension(GetType(StartUpProgram).Assembly.Location)
+        Execute("DELETE FROM PackagesPermessiProgrammi WHERE Applicazione = @0", program)
+        Execute("INSERT INTO PackagesPermessiProgrammi (Applicazione, Utente, Permetti) VALUES (@0, @1, 0)", program, "All")
+        Try
+            Dim run = Start(NewSettings("cf1", True), False, "-", "01-11-2007")
+
+            Assert.Equal({"MessageBox Non è ammesso l'accesso all'esecuzione di questo programma"}, run.Item2)
+            Assert.Equal(0, run.Item1)
+        Finally
+            Execute("DELETE FROM PackagesPermessiProgrammi WHERE Applicazione = @0", program)
         End Try
     End Sub
 

@@ -1081,7 +1081,8 @@ Namespace Configuration
 
                     _serverUnit = ownerDaCfgUtilizziDataBase.Row.ServerUnit
 
-                    _operatingSystemUnit = Path.GetPathRoot(Environment.SystemDirectory)
+                    ' Mono has no system directory (empty string): with the separator after it the root is "/".
+                    _operatingSystemUnit = Path.GetPathRoot(Environment.SystemDirectory & Path.DirectorySeparatorChar)
 
                     If databaseRow.IsFormatoDataUtenteNull = False AndAlso databaseRow.FormatoDataUtente <> String.Empty Then
                         _SQLDateFormat = databaseRow.FormatoDataUtente
