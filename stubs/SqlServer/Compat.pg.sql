@@ -1,6 +1,6 @@
 -- Stand-in for Microsoft SQL Server (see README, "Stand-ins"), PostgreSQL side: what a database needs
 -- so that T-SQL runs on it. Schema dbo holds the user objects; schema sys holds SQL Server's data types
--- (bit, tinyint, money), its functions (GETDATE, ISNULL, YEAR, DATEADD, OBJECT_ID...), + on strings, and
+-- (bit, tinyint, money), its functions (GETDATE, ISNULL, YEAR, CONVERT styles, OBJECT_ID...), + on strings, and
 -- its system views (sysobjects, sys.tables, sys.columns...) computed from the PostgreSQL catalog.
 -- Runs at every start of the stand-in in template1 and in each database; it is idempotent.
 CREATE SCHEMA IF NOT EXISTS dbo;
@@ -10,6 +10,8 @@ GRANT USAGE ON SCHEMA sys TO PUBLIC;
 ALTER DEFAULT PRIVILEGES IN SCHEMA dbo GRANT ALL ON TABLES TO PUBLIC;
 ALTER DEFAULT PRIVILEGES IN SCHEMA dbo GRANT ALL ON SEQUENCES TO PUBLIC;
 
+-- Text columns compare without regard to case (SQL Server's usual collation); LIKE becomes ILIKE.
+DO $$ BEGIN CREATE COLLATION sys.tsql_ci (provider = icu, locale = 'und-u-ks-level2', deterministic = false); EXCEPTION WHEN duplicate_object THEN NULL; END $$;
 DO $$ BEGIN CREATE DOMAIN sys.bit AS smallint; EXCEPTION WHEN duplicate_object THEN NULL; END $$;
 DO $$ BEGIN CREATE DOMAIN sys.tinyint AS smallint CHECK (VALUE BETWEEN 0 AND 255); EXCEPTION WHEN duplicate_object THEN NULL; END $$;
 DO $$ BEGIN CREATE DOMAIN sys.money AS numeric(19,4); EXCEPTION WHEN duplicate_object THEN NULL; END $$;
@@ -19,74 +21,16 @@ DO $$ BEGIN CREATE DOMAIN sys.smallmoney AS numeric(10,4); EXCEPTION WHEN duplic
 CREATE OR REPLACE FUNCTION sys.tsql_datetime(t timestamp) RETURNS timestamp(3) LANGUAGE sql IMMUTABLE AS $$
   SELECT (date_trunc('second', t) + round((extract(microseconds FROM t)::numeric % 1000000) * 0.0003) * interval '1 second' / 300)::timestamp(3) $$;
 CREATE OR REPLACE FUNCTION sys.getdate() RETURNS timestamp(3) LANGUAGE sql STABLE AS $$ SELECT sys.tsql_datetime(statement_timestamp()::timestamp) $$;
-CREATE OR REPLACE FUNCTION sys.getutcdate() RETURNS timestamp(3) LANGUAGE sql STABLE AS $$ SELECT sys.tsql_datetime(statement_timestamp() AT TIME ZONE 'UTC') $$;
-CREATE OR REPLACE FUNCTION sys.sysdatetime() RETURNS timestamp LANGUAGE sql STABLE AS $$ SELECT statement_timestamp()::timestamp $$;
 
 CREATE OR REPLACE FUNCTION sys.isnull(a anycompatible, b anycompatible) RETURNS anycompatible LANGUAGE sql IMMUTABLE AS $$ SELECT COALESCE(a, b) $$;
 CREATE OR REPLACE FUNCTION sys.year(d timestamp) RETURNS int LANGUAGE sql IMMUTABLE AS $$ SELECT extract(year FROM d)::int $$;
 CREATE OR REPLACE FUNCTION sys.month(d timestamp) RETURNS int LANGUAGE sql IMMUTABLE AS $$ SELECT extract(month FROM d)::int $$;
 CREATE OR REPLACE FUNCTION sys.day(d timestamp) RETURNS int LANGUAGE sql IMMUTABLE AS $$ SELECT extract(day FROM d)::int $$;
-CREATE OR REPLACE FUNCTION sys.len(s text) RETURNS int LANGUAGE sql IMMUTABLE AS $$ SELECT length(rtrim(s)) $$;
-CREATE OR REPLACE FUNCTION sys.charindex(f text, s text) RETURNS int LANGUAGE sql IMMUTABLE AS $$ SELECT strpos(s, f) $$;
-CREATE OR REPLACE FUNCTION sys.charindex(f text, s text, start int) RETURNS int LANGUAGE sql IMMUTABLE AS $$
-  SELECT CASE WHEN strpos(substr(s, greatest(start, 1)), f) = 0 THEN 0 ELSE strpos(substr(s, greatest(start, 1)), f) + greatest(start, 1) - 1 END $$;
-CREATE OR REPLACE FUNCTION sys.space(n int) RETURNS text LANGUAGE sql IMMUTABLE AS $$ SELECT repeat(' ', n) $$;
-CREATE OR REPLACE FUNCTION sys.replicate(s text, n int) RETURNS text LANGUAGE sql IMMUTABLE AS $$ SELECT repeat(s, n) $$;
-CREATE OR REPLACE FUNCTION sys.newid() RETURNS uuid LANGUAGE sql VOLATILE AS $$ SELECT gen_random_uuid() $$;
-CREATE OR REPLACE FUNCTION sys.round(v double precision, n int) RETURNS double precision LANGUAGE sql IMMUTABLE AS $$ SELECT round(v::numeric, n)::double precision $$;
 CREATE OR REPLACE FUNCTION sys.db_name() RETURNS varchar(128) LANGUAGE sql STABLE AS $$ SELECT current_database()::varchar(128) $$;
 CREATE OR REPLACE FUNCTION sys.suser_sname() RETURNS varchar(128) LANGUAGE sql STABLE AS $$ SELECT session_user::varchar(128) $$;
-CREATE OR REPLACE FUNCTION sys.user_name() RETURNS varchar(128) LANGUAGE sql STABLE AS $$ SELECT current_user::varchar(128) $$;
-CREATE OR REPLACE FUNCTION sys.host_name() RETURNS varchar(128) LANGUAGE sql STABLE AS $$ SELECT current_setting('tsql.host_name', true)::varchar(128) $$;
-CREATE OR REPLACE FUNCTION sys.app_name() RETURNS varchar(128) LANGUAGE sql STABLE AS $$ SELECT current_setting('tsql.app_name', true)::varchar(128) $$;
-CREATE OR REPLACE FUNCTION sys.scope_identity() RETURNS numeric(38,0) LANGUAGE plpgsql VOLATILE AS $$
-  BEGIN RETURN lastval(); EXCEPTION WHEN object_not_in_prerequisite_state THEN RETURN NULL; END $$;
 
-CREATE OR REPLACE FUNCTION sys.dateadd(part text, n numeric, d timestamp) RETURNS timestamp LANGUAGE sql IMMUTABLE AS $$
-  SELECT d + CASE lower(part)
-    WHEN 'year' THEN make_interval(years => trunc(n)::int) WHEN 'yy' THEN make_interval(years => trunc(n)::int) WHEN 'yyyy' THEN make_interval(years => trunc(n)::int)
-    WHEN 'quarter' THEN make_interval(months => 3 * trunc(n)::int) WHEN 'qq' THEN make_interval(months => 3 * trunc(n)::int) WHEN 'q' THEN make_interval(months => 3 * trunc(n)::int)
-    WHEN 'month' THEN make_interval(months => trunc(n)::int) WHEN 'mm' THEN make_interval(months => trunc(n)::int) WHEN 'm' THEN make_interval(months => trunc(n)::int)
-    WHEN 'week' THEN make_interval(weeks => trunc(n)::int) WHEN 'wk' THEN make_interval(weeks => trunc(n)::int) WHEN 'ww' THEN make_interval(weeks => trunc(n)::int)
-    WHEN 'hour' THEN make_interval(hours => trunc(n)::int) WHEN 'hh' THEN make_interval(hours => trunc(n)::int)
-    WHEN 'minute' THEN make_interval(mins => trunc(n)::int) WHEN 'mi' THEN make_interval(mins => trunc(n)::int) WHEN 'n' THEN make_interval(mins => trunc(n)::int)
-    WHEN 'second' THEN make_interval(secs => trunc(n)) WHEN 'ss' THEN make_interval(secs => trunc(n)) WHEN 's' THEN make_interval(secs => trunc(n))
-    WHEN 'millisecond' THEN make_interval(secs => trunc(n) / 1000) WHEN 'ms' THEN make_interval(secs => trunc(n) / 1000)
-    ELSE make_interval(days => trunc(n)::int) END $$;
 
-CREATE OR REPLACE FUNCTION sys.datediff(part text, a timestamp, b timestamp) RETURNS int LANGUAGE sql IMMUTABLE AS $$
-  SELECT CASE lower(part)
-    WHEN 'year' THEN extract(year FROM b)::int - extract(year FROM a)::int
-    WHEN 'yy' THEN extract(year FROM b)::int - extract(year FROM a)::int
-    WHEN 'yyyy' THEN extract(year FROM b)::int - extract(year FROM a)::int
-    WHEN 'quarter' THEN (extract(year FROM b)::int * 4 + extract(quarter FROM b)::int) - (extract(year FROM a)::int * 4 + extract(quarter FROM a)::int)
-    WHEN 'month' THEN (extract(year FROM b)::int * 12 + extract(month FROM b)::int) - (extract(year FROM a)::int * 12 + extract(month FROM a)::int)
-    WHEN 'mm' THEN (extract(year FROM b)::int * 12 + extract(month FROM b)::int) - (extract(year FROM a)::int * 12 + extract(month FROM a)::int)
-    WHEN 'm' THEN (extract(year FROM b)::int * 12 + extract(month FROM b)::int) - (extract(year FROM a)::int * 12 + extract(month FROM a)::int)
-    WHEN 'week' THEN ((date_trunc('week', b + interval '1 day')::date - date_trunc('week', a + interval '1 day')::date) / 7)
-    WHEN 'wk' THEN ((date_trunc('week', b + interval '1 day')::date - date_trunc('week', a + interval '1 day')::date) / 7)
-    WHEN 'hour' THEN (extract(epoch FROM date_trunc('hour', b) - date_trunc('hour', a)) / 3600)::int
-    WHEN 'hh' THEN (extract(epoch FROM date_trunc('hour', b) - date_trunc('hour', a)) / 3600)::int
-    WHEN 'minute' THEN (extract(epoch FROM date_trunc('minute', b) - date_trunc('minute', a)) / 60)::int
-    WHEN 'mi' THEN (extract(epoch FROM date_trunc('minute', b) - date_trunc('minute', a)) / 60)::int
-    WHEN 'second' THEN extract(epoch FROM date_trunc('second', b) - date_trunc('second', a))::int
-    WHEN 'ss' THEN extract(epoch FROM date_trunc('second', b) - date_trunc('second', a))::int
-    WHEN 'millisecond' THEN (extract(epoch FROM date_trunc('milliseconds', b) - date_trunc('milliseconds', a)) * 1000)::int
-    WHEN 'ms' THEN (extract(epoch FROM date_trunc('milliseconds', b) - date_trunc('milliseconds', a)) * 1000)::int
-    ELSE b::date - a::date END $$;
 
-CREATE OR REPLACE FUNCTION sys.datepart(part text, d timestamp) RETURNS int LANGUAGE sql IMMUTABLE AS $$
-  SELECT CASE lower(part)
-    WHEN 'year' THEN extract(year FROM d) WHEN 'yy' THEN extract(year FROM d) WHEN 'yyyy' THEN extract(year FROM d)
-    WHEN 'quarter' THEN extract(quarter FROM d) WHEN 'qq' THEN extract(quarter FROM d) WHEN 'q' THEN extract(quarter FROM d)
-    WHEN 'month' THEN extract(month FROM d) WHEN 'mm' THEN extract(month FROM d) WHEN 'm' THEN extract(month FROM d)
-    WHEN 'dayofyear' THEN extract(doy FROM d) WHEN 'dy' THEN extract(doy FROM d) WHEN 'y' THEN extract(doy FROM d)
-    WHEN 'weekday' THEN extract(dow FROM d) + 1 WHEN 'dw' THEN extract(dow FROM d) + 1
-    WHEN 'hour' THEN extract(hour FROM d) WHEN 'hh' THEN extract(hour FROM d)
-    WHEN 'minute' THEN extract(minute FROM d) WHEN 'mi' THEN extract(minute FROM d) WHEN 'n' THEN extract(minute FROM d)
-    WHEN 'second' THEN trunc(extract(second FROM d)) WHEN 'ss' THEN trunc(extract(second FROM d)) WHEN 's' THEN trunc(extract(second FROM d))
-    WHEN 'millisecond' THEN trunc(extract(milliseconds FROM d)) % 1000 WHEN 'ms' THEN trunc(extract(milliseconds FROM d)) % 1000
-    ELSE extract(day FROM d) END::int $$;
 
 -- CONVERT(type, value, style): dates to text and text to dates in SQL Server's numbered styles.
 CREATE OR REPLACE FUNCTION sys.tsql_style_format(style int) RETURNS text LANGUAGE sql IMMUTABLE AS $$
@@ -103,12 +47,8 @@ CREATE OR REPLACE FUNCTION sys.tsql_style(v text, style int) RETURNS text LANGUA
     ELSE to_char(to_timestamp(v, sys.tsql_style_format(style)), 'YYYY-MM-DD HH24:MI:SS.MS') END $$;
 CREATE OR REPLACE FUNCTION sys.tsql_style(v numeric, style int) RETURNS text LANGUAGE sql IMMUTABLE AS $$ SELECT v::text $$;
 
--- + joins strings; datetime + n adds days.
-CREATE OR REPLACE FUNCTION sys.tsql_add_days(d timestamp, n numeric) RETURNS timestamp LANGUAGE sql IMMUTABLE AS $$ SELECT d + n * interval '1 day' $$;
-CREATE OR REPLACE FUNCTION sys.tsql_sub_days(d timestamp, n numeric) RETURNS timestamp LANGUAGE sql IMMUTABLE AS $$ SELECT d - n * interval '1 day' $$;
+-- + joins strings.
 DO $$ BEGIN CREATE OPERATOR sys.+ (LEFTARG = text, RIGHTARG = text, FUNCTION = textcat); EXCEPTION WHEN duplicate_function THEN NULL; END $$;
-DO $$ BEGIN CREATE OPERATOR sys.+ (LEFTARG = timestamp, RIGHTARG = numeric, FUNCTION = sys.tsql_add_days); EXCEPTION WHEN duplicate_function THEN NULL; END $$;
-DO $$ BEGIN CREATE OPERATOR sys.- (LEFTARG = timestamp, RIGHTARG = numeric, FUNCTION = sys.tsql_sub_days); EXCEPTION WHEN duplicate_function THEN NULL; END $$;
 
 -- Logins are PostgreSQL roles; the password is given as a parameter and quoted here.
 CREATE OR REPLACE FUNCTION sys.create_login(name text, password text) RETURNS void LANGUAGE plpgsql AS $$
@@ -378,8 +318,6 @@ CREATE FUNCTION sys.object_id(object_name text, object_type text DEFAULT NULL) R
   WHERE lower(o.name) = lower(regexp_replace(regexp_replace(object_name, '^.*[.]', ''), '^\[|\]$', '', 'g'))
     AND (object_type IS NULL OR o.type = upper(trim(object_type)))
   ORDER BY o.object_id LIMIT 1 $$;
-CREATE OR REPLACE FUNCTION sys.object_name(id int) RETURNS varchar(128) LANGUAGE sql STABLE AS $$
-  SELECT name FROM sys.objects WHERE object_id = id LIMIT 1 $$;
 CREATE OR REPLACE FUNCTION sys.objectproperty(id int, property text) RETURNS int LANGUAGE sql STABLE AS $$
   SELECT CASE lower(property)
     WHEN 'isusertable' THEN (o.type = 'U')::int
@@ -402,8 +340,6 @@ CREATE OR REPLACE FUNCTION sys.objectproperty(id int, property text) RETURNS int
   FROM sys.objects o WHERE o.object_id = id LIMIT 1 $$;
 CREATE OR REPLACE FUNCTION sys.db_name(id int) RETURNS varchar(128) LANGUAGE sql STABLE AS $$
   SELECT datname::varchar(128) FROM pg_database WHERE oid = id $$;
-CREATE OR REPLACE FUNCTION sys.db_id(name text) RETURNS int LANGUAGE sql STABLE AS $$
-  SELECT oid::int FROM pg_database WHERE lower(datname) = lower(name) $$;
 CREATE OR REPLACE FUNCTION sys.is_srvrolemember(role text) RETURNS int LANGUAGE sql STABLE AS $$
   SELECT CASE WHEN lower(role) = 'sysadmin' THEN (SELECT rolsuper::int FROM pg_roles WHERE rolname = session_user) ELSE 0 END $$;
 CREATE OR REPLACE FUNCTION sys.has_dbaccess(name text) RETURNS int LANGUAGE sql STABLE AS $$

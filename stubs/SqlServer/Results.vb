@@ -21,6 +21,11 @@ Friend Module ColumnTypes
             Case 20, 26
                 c.Type = TdsType.IntN : c.Length = 8
                 Convert(rows, index, Function(v) System.Convert.ToInt64(v, CultureInfo.InvariantCulture))
+                ' COUNT(*) and SUM of int are bigint in PostgreSQL, int in SQL Server.
+                If Not isTableColumn AndAlso rows.All(Function(r) TypeOf r(index) Is DBNull OrElse (CLng(r(index)) >= Integer.MinValue AndAlso CLng(r(index)) <= Integer.MaxValue)) Then
+                    c.Length = 4
+                    Convert(rows, index, Function(v) CInt(CLng(v)))
+                End If
             Case 16 : c.Type = TdsType.BitN : c.Length = 1
             Case 700 : c.Type = TdsType.FltN : c.Length = 4
             Case 701 : c.Type = TdsType.FltN : c.Length = 8

@@ -18,7 +18,6 @@ Friend Class Session
     Private _loginDatabase As String
     Private _login As String
     Private _password As String
-    Private _hostName As String = ""
     Private _appName As String = ""
     Private _tranCount As Integer
     Private _tranId As Long
@@ -116,7 +115,6 @@ Friend Class Session
                     End Function
         r.Position = 8
         Dim packetSize = r.I32()
-        _hostName = field(36)
         _login = field(40)
         r.Position = 44
         Dim pwStart = r.U16(), pwLength = r.U16()
@@ -174,17 +172,6 @@ Friend Class Session
         _pg = pg
         _database = database
         _spid = pg.ProcessID
-        SetSessionConfig("tsql.host_name", _hostName)
-        SetSessionConfig("tsql.app_name", _appName)
-        SetSessionConfig("tsql.server_name", _server.Name)
-    End Sub
-
-    Private Sub SetSessionConfig(name As String, value As String)
-        Using cmd As New NpgsqlCommand("SELECT set_config($1, $2, false)", _pg)
-            cmd.Parameters.Add(New NpgsqlParameter With {.Value = name, .NpgsqlDbType = NpgsqlDbType.Text})
-            cmd.Parameters.Add(New NpgsqlParameter With {.Value = value, .NpgsqlDbType = NpgsqlDbType.Text})
-            cmd.ExecuteNonQuery()
-        End Using
     End Sub
 
     ''' <summary>A pooled client connection is handed to a new user: back to the state after login.</summary>
@@ -466,9 +453,6 @@ Friend Class Session
             Case "@@SPID" : Return _spid
             Case "@@SERVERNAME" : Return _server.Name
             Case "@@VERSION" : Return "SQL Server stand-in 15.0.2000 over PostgreSQL"
-            Case "@@LANGUAGE" : Return "us_english"
-            Case "@@DATEFIRST" : Return 7
-            Case "@@IDENTITY" : Return DBNull.Value
         End Select
         Return Nothing
     End Function

@@ -2,7 +2,8 @@
 ' PostgreSQL. Only the forms the programs and the schema scripts send are rewritten: TOP n,
 ' [bracketed] and case-insensitive names, @variables and parameters, N'' literals, CONVERT/CAST types,
 ' DATEADD-style date parts, table hints, INSERT without INTO, DELETE without FROM, SQL Server's
-' NULL ordering, "alias = expression" select items. Functions such as GETDATE, ISNULL, YEAR live in
+' NULL ordering, "alias = expression" select items, LIKE without regard to case. Functions such as
+' GETDATE, ISNULL, YEAR live in
 ' the database (Compat.pg.sql) and are not rewritten.
 Imports System.Globalization
 Imports NpgsqlTypes
@@ -33,6 +34,9 @@ Friend Class TSqlType
 
     ''' <summary>Maps a T-SQL type name with its (already split) arguments; forCast is the CAST/CONVERT
     ''' default length of 30 for char types written without one.</summary>
+    ''' <summary>Text columns compare without regard to case, as with SQL Server's usual collation.</summary>
+    Private Const CaseInsensitive As String = " COLLATE sys.tsql_ci"
+
     Public BaseName As String    ' T-SQL name without arguments, lower case
     Public Args As List(Of String)
 
@@ -73,12 +77,13 @@ Friend Class TSqlType
             Case "datetimeoffset" : Return Make(full, "timestamptz", "timestamptz", NpgsqlDbType.TimestampTz)
             Case "char", "nchar", "varchar", "nvarchar", "sysname"
                 Dim fixedLength = name = "char" OrElse name = "nchar"
-                If name = "sysname" Then Return Make(full, "varchar(128)", "varchar(128)", NpgsqlDbType.Unknown)
-                If isMax Then Return Make(full, "text", "text", NpgsqlDbType.Unknown)
+                If name = "sysname" Then Return Make(full, "varchar(128)" & CaseInsensitive, "varchar(128)", NpgsqlDbType.Unknown)
+                If isMax Then Return Make(full, "text" & CaseInsensitive, "text", NpgsqlDbType.Unknown)
                 Dim n = If(args.Count > 0, args(0), If(forCast, "30", "1"))
                 Dim pg = If(fixedLength, "char(", "varchar(") & n & ")"
-                Return Make(full, pg, pg, NpgsqlDbType.Unknown)
-            Case "text", "ntext", "xml", "sql_variant" : Return Make(full, "text", "text", NpgsqlDbType.Unknown)
+                Return Make(full, pg & CaseInsensitive, pg, NpgsqlDbType.Unknown)
+            Case "text", "ntext" : Return Make(full, "text" & CaseInsensitive, "text", NpgsqlDbType.Unknown)
+            Case "xml", "sql_variant" : Return Make(full, "text", "text", NpgsqlDbType.Unknown)
             Case "uniqueidentifier" : Return Make(full, "uuid", "uuid", NpgsqlDbType.Uuid)
             Case "binary", "varbinary", "image", "rowversion", "timestamp" : Return Make(full, "bytea", "bytea", NpgsqlDbType.Bytea)
         End Select
@@ -231,6 +236,7 @@ Friend Class TSqlTranslator
         Dim t As New List(Of Tok)(source)
         RewriteDatabaseQualifiers(t)
         RemoveHintsAndCollations(t)
+        RewriteLike(t)
         RewriteShorthands(t)
         RewriteConvertAndCast(t)
         RewriteTop(t)
@@ -303,19 +309,24 @@ Friend Class TSqlTranslator
         End While
     End Sub
 
-    ' INSERT t -> INSERT INTO t; DELETE t -> DELETE FROM t; CHAR(n) -> chr(n); DATEADD(day, ...) -> dateadd('day', ...)
+    ' x [NOT] LIKE p -> x COLLATE "C" [NOT] ILIKE p: SQL Server compares without regard to case, and the
+    ' case-insensitive collation of the columns takes no pattern matching.
+    Private Shared Sub RewriteLike(t As List(Of Tok))
+        For i = t.Count - 1 To 1 Step -1
+            If t(i).IsWord("LIKE") Then
+                t(i) = Raw("ILIKE")
+                t.Insert(If(t(i - 1).IsWord("NOT"), i - 1, i), Raw("COLLATE ""C"""))
+            End If
+        Next
+    End Sub
+
+    ' INSERT t -> INSERT INTO t; DELETE t -> DELETE FROM t; CHAR(n) -> chr(n)
     Private Shared Sub RewriteShorthands(t As List(Of Tok))
         If t.Count > 1 AndAlso t(0).IsWord("INSERT") AndAlso Not t(1).IsWord("INTO") Then t.Insert(1, New Tok(TokKind.Word, "INTO"))
         If t.Count > 1 AndAlso t(0).IsWord("DELETE") AndAlso Not t(1).IsWord("FROM") Then t.Insert(1, New Tok(TokKind.Word, "FROM"))
         For i = 0 To t.Count - 3
             If t(i + 1).IsOp("(") AndAlso t(i).IsWord("CHAR", "NCHAR") AndAlso (i = 0 OrElse Not t(i - 1).IsWord("AS")) Then
                 t(i) = Raw("chr")
-            ElseIf t(i + 1).IsOp("(") AndAlso t(i).IsWord("DATEADD", "DATEDIFF", "DATEPART", "DATENAME") AndAlso t(i + 2).Kind = TokKind.Word Then
-                t(i + 2) = New Tok(TokKind.Str, t(i + 2).Value.ToLowerInvariant())
-            ElseIf t(i).IsWord("SYSTEM_USER") Then
-                t(i) = Raw("session_user")
-            ElseIf t(i).IsWord("CURRENT_TIMESTAMP") Then
-                t(i) = Raw("getdate()")
             End If
         Next
     End Sub
