@@ -25,7 +25,7 @@ Public Class AdDBSelveLiaTests
         Assert.True(user.IsNomeUtenteInUsoNull())
 
         Assert.True(db.CfgAmbientiDiEsecuzione_MnemoniciDatabases.Exists("Orologio", "OrologioFULL"))
-        Assert.Equal(1, db.CfgMnemoniciDatabases.Load("UtilizzoDatabase = 'VellelioOrologio' AND Attivo = 1"))
+        Assert.Equal(1, db.CfgMnemoniciDatabases.Load("UtilizzoDatabase = 'VellelioOrologio' AND Attivo = 1 AND MnemonicoDatabase = 'OrologioFULL'"))
         Assert.Contains("Initial Catalog=OrologioFULL", db.CfgMnemoniciDatabases.Row.StringaDiConnessione)
         Assert.True(db.CfgUtilizziDatabases.Read("VellelioOrologio"))
         Assert.True(db.CfgOwner.Read(db.CfgMnemoniciDatabases.Row.Owner))
