@@ -64,6 +64,14 @@ Friend Class Session
                         Catch ex As TSqlException
                             WriteError(ex)
                             _out.Done(&HFD, TdsWriter.DoneError, 0, 0)
+                        Catch ex As PostgresException
+                            WriteError(Errors.FromPostgres(ex))
+                            _out.Done(&HFD, TdsWriter.DoneError, 0, 0)
+                        Catch ex As Exception When Not TypeOf ex Is IOException AndAlso Not TypeOf ex Is SocketException
+                            ' A fault of the stand-in reaches the client as an error, not as a dropped connection.
+                            Console.Error.WriteLine("session " & _spid & ": " & ex.ToString())
+                            WriteError(New TSqlException(50000, "SQL Server stand-in: " & ex.Message, 16))
+                            _out.Done(&HFD, TdsWriter.DoneError, 0, 0)
                         End Try
                         Flush()
                     Case 6
