@@ -1,6 +1,6 @@
 Imports Vellelio.Conversions
 Imports Vellelio.Logging
-Imports Vellelio.Commerce.DB.VellelioCommerce
+Imports VellelioCommerce.DB
 Imports Vellelio.Configuration
 Imports Vellelio.Configuration.DB
 Imports Vellelio.Data

@@ -1,5 +1,5 @@
 Imports Vellelio.Commerce.Sistema.Utilities
-Imports Vellelio.Commerce.Sistema.DB
+Imports VellelioCommerce.DB
 Imports Vellelio.Utilities
 
 Partial Public Class Parameters

@@ -8,7 +8,7 @@ Imports Crystaldecisions.Shared
 
 
 Imports Vellelio.Framework
-Imports DB.VellelioCommerce
+Imports VellelioCommerce.DB
 Imports Vellelio.Spool
 
 Imports System.Runtime.InteropServices

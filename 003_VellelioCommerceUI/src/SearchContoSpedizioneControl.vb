@@ -6,7 +6,7 @@ Imports Vellelio.Utilities
 Imports Vellelio.Commerce.UI.Info
 Imports Vellelio.Commerce.Articoli
 Imports System.Windows.Forms
-Imports DB.VellelioCommerce
+Imports VellelioCommerce.DB
 
 Public Class SearchContoSpedizioneControl
 

@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports System.Text
 Imports Vellelio.Data
 Imports Vellelio.Configuration
-Imports DB.VellelioCommerce
+Imports VellelioCommerce.DB
 
 
 Namespace StoredProcedures

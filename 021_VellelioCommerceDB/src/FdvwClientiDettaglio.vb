@@ -1,0 +1,51 @@
+Imports Vellelio.Data
+
+''' <summary>
+''' Typed FdView over FdDataset.vwClientiDettaglioDataTable (view vwClientiDettaglio of the commerce database).
+''' </summary>
+Public Class FdvwClientiDettaglio
+    Inherits FdView
+
+    Public Sub New()
+        MyBase.New()
+    End Sub
+
+    Public Sub New(ByVal Table As FdDataset.vwClientiDettaglioDataTable)
+        MyBase.New(Table)
+    End Sub
+
+    Public Sub New(ByVal dataBase As FdDatabase, ByVal Table As FdDataset.vwClientiDettaglioDataTable)
+        MyBase.New(dataBase, Table)
+    End Sub
+
+    Public Overridable Shadows Property Table() As FdDataset.vwClientiDettaglioDataTable
+        Get
+            Return CType(MyBase.Table, FdDataset.vwClientiDettaglioDataTable)
+        End Get
+        Set(ByVal value As FdDataset.vwClientiDettaglioDataTable)
+            MyBase.Table = value
+        End Set
+    End Property
+
+    Public ReadOnly Property ContoColumn() As DataColumn
+        Get
+            Return Table.ContoColumn
+        End Get
+    End Property
+
+    Public ReadOnly Property ContattoColumn() As DataColumn
+        Get
+            Return Table.ContattoColumn
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Nothing when no row is current in the base.
+    ''' </summary>
+    Public Shadows ReadOnly Property Row() As FdDataset.vwClientiDettaglioRow
+        Get
+            Return CType(MyBase.Row, FdDataset.vwClientiDettaglioRow)
+        End Get
+    End Property
+
+End Class
