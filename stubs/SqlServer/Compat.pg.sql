@@ -26,6 +26,9 @@ CREATE OR REPLACE FUNCTION sys.isnull(a anycompatible, b anycompatible) RETURNS 
 CREATE OR REPLACE FUNCTION sys.year(d timestamp) RETURNS int LANGUAGE sql IMMUTABLE AS $$ SELECT extract(year FROM d)::int $$;
 CREATE OR REPLACE FUNCTION sys.month(d timestamp) RETURNS int LANGUAGE sql IMMUTABLE AS $$ SELECT extract(month FROM d)::int $$;
 CREATE OR REPLACE FUNCTION sys.day(d timestamp) RETURNS int LANGUAGE sql IMMUTABLE AS $$ SELECT extract(day FROM d)::int $$;
+CREATE OR REPLACE FUNCTION sys.len(s text) RETURNS int LANGUAGE sql IMMUTABLE AS $$ SELECT length(rtrim(s)) $$;
+CREATE OR REPLACE FUNCTION sys.charindex(f text, s text, start int) RETURNS int LANGUAGE sql IMMUTABLE AS $$
+  SELECT CASE WHEN strpos(substr(s, greatest(start, 1)), f) = 0 THEN 0 ELSE strpos(substr(s, greatest(start, 1)), f) + greatest(start, 1) - 1 END $$;
 CREATE OR REPLACE FUNCTION sys.db_name() RETURNS varchar(128) LANGUAGE sql STABLE AS $$ SELECT current_database()::varchar(128) $$;
 CREATE OR REPLACE FUNCTION sys.suser_sname() RETURNS varchar(128) LANGUAGE sql STABLE AS $$ SELECT session_user::varchar(128) $$;
 
