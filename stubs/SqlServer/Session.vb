@@ -145,6 +145,10 @@ Friend Class Session
         Catch ex As PostgresException When ex.SqlState = "28P01" OrElse ex.SqlState = "28000"
             LoginFailed()
             Return False
+        Catch ex As Exception When TypeOf ex Is NpgsqlException OrElse TypeOf ex Is PostgresException
+            Console.Error.WriteLine("login of " & _login & ": " & ex.Message)
+            LoginFailed()
+            Return False
         Catch ex As TSqlException
             WriteError(ex)
             If ex.Number <> 4060 Then WriteError(New TSqlException(18456, "Login failed for user '" & _login & "'.", 14))
@@ -271,7 +275,7 @@ Friend Class Session
         If procName.Equals("sp_executesql", StringComparison.OrdinalIgnoreCase) Then
             Dim sql = CStr(args(0).Value)
             Dim vars As New Dictionary(Of String, TSqlVariable)(StringComparer.OrdinalIgnoreCase)
-            Dim declared = If(args.Count > 1, ParseParameterDeclarations(CStr(args(1).Value)), New List(Of TSqlVariable))
+            Dim declared = If(args.Count > 1 AndAlso TypeOf args(1).Value Is String, ParseParameterDeclarations(CStr(args(1).Value)), New List(Of TSqlVariable))
             For i = 2 To args.Count - 1
                 Dim a = args(i)
                 Dim v = If(a.Name <> "", declared.FirstOrDefault(Function(d) d.Name.Equals(a.Name, StringComparison.OrdinalIgnoreCase)),
@@ -1038,10 +1042,14 @@ Friend Class Session
             vars(v.Name) = v
         Next
         Dim status = 0
+        Dim noCount = _noCount
         Try
             RunList(TSqlParser.Parse(def.Body), ctx)
         Catch ex As ReturnSignal
             status = ex.Value
+        Finally
+            ' SET NOCOUNT inside a procedure lasts until it returns.
+            _noCount = noCount
         End Try
         Return (status, vars)
     End Function

@@ -241,7 +241,13 @@ Friend Class TSqlTranslator
         RewriteConvertAndCast(t)
         RewriteTop(t)
         RewriteOrderBy(t)
-        If t.Count > 0 AndAlso t(0).IsWord("SELECT") Then _result.Anonymous = RewriteSelectList(t, 0)
+        If t.Count > 0 AndAlso t(0).IsWord("SELECT") Then
+            _result.Anonymous = RewriteSelectList(t, 0)
+        ElseIf t.Count > 2 AndAlso t(1).IsWord("VIEW") Then
+            ' CREATE VIEW v AS SELECT alias = expression ...
+            Dim first = t.FindIndex(Function(x) x.IsWord("SELECT"))
+            If first > 0 Then RewriteSelectList(t, first)
+        End If
         CollectScope(t)
         _result.Sql = Emit(t)
         Return _result
@@ -527,7 +533,7 @@ Friend Class TSqlTranslator
                     If Not _scope.ContainsKey(c.Key) Then _scope(c.Key) = c.Value
                 Next
             End If
-            If i > 0 AndAlso t(i - 1).IsWord("AS") AndAlso Not _aliases.ContainsKey(tok.Value.ToLowerInvariant()) Then
+            If i > 0 AndAlso (t(i - 1).IsWord("AS") OrElse t(i - 1).IsOp("AS")) AndAlso Not _aliases.ContainsKey(tok.Value.ToLowerInvariant()) Then
                 _aliases(tok.Value.ToLowerInvariant()) = tok.Value
             End If
         Next
