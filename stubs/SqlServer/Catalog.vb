@@ -33,7 +33,8 @@ Friend Module Catalog
         Using cmd As New NpgsqlCommand(
             "SELECT n.nspname, c.relname, a.attname FROM pg_class c JOIN pg_namespace n ON n.oid = c.relnamespace " &
             "LEFT JOIN pg_attribute a ON a.attrelid = c.oid AND a.attnum > 0 AND NOT a.attisdropped " &
-            "WHERE n.nspname IN ('dbo', 'sys') AND c.relkind IN ('r', 'v', 'm', 'p', 'f') ORDER BY n.nspname", connection)
+            "WHERE (n.nspname IN ('dbo', 'sys') OR (n.nspname LIKE 'pg\_temp\_%' AND c.relname LIKE '#%')) " &
+            "AND c.relkind IN ('r', 'v', 'm', 'p', 'f') ORDER BY n.nspname", connection)
             Using r = cmd.ExecuteReader()
                 While r.Read()
                     Dim schema = r.GetString(0), relation = r.GetString(1)

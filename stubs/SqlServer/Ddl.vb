@@ -116,6 +116,8 @@ Friend Module Ddl
         If open < 0 Then Throw New TSqlException(102, "Incorrect syntax near 'TABLE'.", 15)
         Dim close = MatchParen(t, open)
         Dim result = t.GetRange(0, open + 1)
+        ' #name: a temporary table of the session
+        If t(2).Value.StartsWith("#") Then result(1) = Raw("TEMP TABLE")
         Dim first = True
         For Each item In SplitItems(t, open + 1, close)
             If Not first Then result.Add(Raw(","))

@@ -587,7 +587,8 @@ Friend Class TSqlTranslator
                     Dim isCall = i + 1 < t.Count AndAlso t(i + 1).IsOp("(")
                     If Keywords.Contains(tok.Value) Then
                         parts.Add(tok.Value)
-                    ElseIf isCall AndAlso Not _names.Relations.ContainsKey(tok.Value.ToLowerInvariant()) AndAlso Not (i > 0 AndAlso t(i - 1).IsWord("INTO", "TABLE", "REFERENCES", "ON", "VIEW")) Then
+                    ElseIf isCall AndAlso Not tok.Value.StartsWith("#") AndAlso Not _names.Relations.ContainsKey(tok.Value.ToLowerInvariant()) AndAlso
+                           Not (i > 0 AndAlso t(i - 1).IsWord("INTO", "TABLE", "REFERENCES", "ON", "VIEW")) Then
                         parts.Add(tok.Value.ToLowerInvariant())
                     Else
                         parts.Add(MapName(t, i))
