@@ -539,6 +539,7 @@ Friend Class Session
                         RunDdl(t, ctx)
                         SaveModule(s, "V", ctx)
                     Case "PROC", "PROCEDURE" : SaveModule(s, "P", ctx)
+                    Case "DATABASE" : AlterDatabase(s)
                     Case Else : Throw New TSqlException(102, "Incorrect syntax near '" & s.Tokens(1).Value & "' (not supported by the stand-in).", 15)
                 End Select
             Case "DROP"
@@ -700,7 +701,20 @@ Friend Class Session
             End If
         End While
         If nameParts.Count = 3 AndAlso Not nameParts(0).Equals(_database, StringComparison.OrdinalIgnoreCase) Then
-            Throw New TSqlException(40515, "Reference to database '" & nameParts(0) & "' is not supported by the stand-in (current database only).")
+            ' [db].dbo.proc: run in that database, then come back
+            Dim target = _server.FindDatabase(nameParts(0))
+            If target Is Nothing Then Throw New TSqlException(911, "Database '" & nameParts(0) & "' does not exist. Make sure that the name is entered correctly.")
+            If _tranCount > 0 Then Throw New TSqlException(3906, "A procedure of another database inside a transaction is not supported by the stand-in.")
+            Dim home = _database
+            Dim local As New List(Of Tok)(t)
+            local.RemoveRange(If(returnVariable IsNot Nothing, 3, 1), p - If(returnVariable IsNot Nothing, 3, 1) - 1)
+            Connect(target)
+            Try
+                RunExec(New TSqlStatement With {.Tokens = local}, ctx)
+            Finally
+                Connect(home)
+            End Try
+            Return
         End If
         Dim procName = nameParts(nameParts.Count - 1)
         ' Arguments: [@name =] value [OUTPUT]
@@ -742,6 +756,20 @@ Friend Class Session
                 End Using
                 For Each table In tables
                     RunNested(command.Replace(replaceChar, "[dbo].[" & table.Replace("]", "]]") & "]"), Nothing)
+                Next
+            Case "sp_msforeachdb"
+                Dim command = text("@command1", 0)
+                Dim replaceChar = If(text("@replacechar", 1), "?")
+                Dim databases As New List(Of String)
+                Using cmd As New NpgsqlCommand("SELECT datname FROM pg_database WHERE datallowconn AND NOT datistemplate AND datname <> 'postgres' ORDER BY datname", _pg)
+                    Using r = cmd.ExecuteReader()
+                        While r.Read()
+                            databases.Add(r.GetString(0))
+                        End While
+                    End Using
+                End Using
+                For Each database In databases
+                    RunNested(command.Replace(replaceChar, database), Nothing)
                 Next
             Case "sp_executesql"
                 Dim vars As New Dictionary(Of String, TSqlVariable)(StringComparer.OrdinalIgnoreCase)
@@ -835,6 +863,17 @@ Friend Class Session
         Dim tr As New Translation With {.Sql = "SELECT " & functionName & "(" & String.Join(", ", args.Select(Function(a, k) "$" & (k + 1))) & ")"}
         tr.Params.AddRange(args)
         RunPg(tr, False)
+    End Sub
+
+    ''' <summary>ALTER DATABASE [x] SET AUTO_... : PostgreSQL keeps statistics and files by itself (autovacuum),
+    ''' so these options are accepted as they are.</summary>
+    Private Sub AlterDatabase(s As TSqlStatement)
+        If _server.FindDatabase(s.Tokens(2).Value) Is Nothing Then Throw New TSqlException(911, "Database '" & s.Tokens(2).Value & "' does not exist. Make sure that the name is entered correctly.")
+        Dim options As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
+            "AUTO_CLOSE", "AUTO_CREATE_STATISTICS", "AUTO_UPDATE_STATISTICS", "AUTO_SHRINK", "AUTO_UPDATE_STATISTICS_ASYNC"}
+        If s.Word(3) <> "SET" OrElse Not options.Contains(s.Word(4)) Then
+            Throw New TSqlException(102, "ALTER DATABASE ... " & s.Word(3) & " " & s.Word(4) & " is not supported by the stand-in.", 15)
+        End If
     End Sub
 
     Private Sub CreateDatabase(name As String)
