@@ -42,7 +42,7 @@ Friend Module StandIn
     ''' Gives user the environment (in use) with one mnemonic for databaseUse, reaching catalog on the
     ''' stand-in with integrated security in the string, as 016's rows are written.
     ''' </summary>
-    Sub AddUserEnvironment(ByVal user As String, ByVal environment As String, ByVal mnemonic As String, ByVal databaseUse As String, ByVal catalog As String, ByVal inUse As Boolean)
+    Sub AddUserEnvironment(ByVal user As String, ByVal environment As String, ByVal mnemonic As String, ByVal databaseUse As String, ByVal catalog As String, ByVal inUse As Boolean, Optional ByVal language As String = "IT")
         Execute("DELETE FROM CfgNomiUtenti_AmbientiDiEsecuzione WHERE NomeUtente = @0 AND AmbienteDiEsecuzione = @1", user, environment)
         Execute("DELETE FROM CfgAmbientiDiEsecuzione_MnemoniciDatabases WHERE AmbienteDiEsecuzione = @0", environment)
         Execute("DELETE FROM CfgMnemoniciDatabases WHERE MnemonicoDatabase = @0", mnemonic)
@@ -52,7 +52,7 @@ Friend Module StandIn
                 mnemonic, "Provider=SQLOLEDB.1;Integrated Security=SSPI;Persist Security Info=False;Initial Catalog=" & catalog & ";Data Source=" & Setting("VELLELIO_SQL_DATASOURCE"), databaseUse, "Vellelio")
         Execute("INSERT INTO CfgAmbientiDiEsecuzione_MnemoniciDatabases (AmbienteDiEsecuzione, MnemonicoDatabase) VALUES (@0, @1)", environment, mnemonic)
         Execute("INSERT INTO CfgNomiUtenti_AmbientiDiEsecuzione (NomeUtente, AmbienteDiEsecuzione, AmbienteDiEsecuzioneInUso, Attivo, SelezioneSoloDaMenu, LoginAliasAmmesso, CambioDiIdentitaAmmesso, WorkDate, WorkDateManual, Lingua, Personalita) VALUES (@0, @1, @2, 1, 0, 1, 0, @3, 0, @4, @5)",
-                user, environment, inUse, New Date(2024, 1, 1), "IT", "Utente")
+                user, environment, inUse, New Date(2024, 1, 1), language, "Utente")
     End Sub
 
     Function NewFolder(ByVal prefix As String) As String

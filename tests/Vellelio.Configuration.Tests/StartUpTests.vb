@@ -2,7 +2,7 @@ Imports System.IO
 Imports Xunit
 
 ''' <summary>
-''' CF1 with CF14, CF11, CF2, CF3, CF4: Env.Initialize in a process of its own (StartUpProgram), with a
+''' CF1 with CF14, CF11, CF2, CF3, CF4, CF16: Env.Initialize in a process of its own (StartUpProgram), with a
 ''' user settings file under its application-data folder, on SelveLia and OrologioFULL of the SQL Server
 ''' stand-in.
 ''' </summary>
@@ -67,6 +67,22 @@ Public Class StartUpTests
         Dim run = Start(NewSettings("cf1", True), False, "-", "02-02-2002")
 
         Assert.Equal({"FdMessageBoxForm_Fatto La versione del database (01-11-2007) non coincide con quella del dataset (02-02-2002)."}, run.Item2)
+        Assert.Equal(0, run.Item1)
+    End Sub
+
+    ''' <summary>CF16: a user whose language is EN reads the messages in the translations of LingueFrasiTradotte.</summary>
+    <Fact>
+    Public Sub MessagesAreTranslatedIntoTheUsersLanguage()
+        AddUserEnvironment("cf16", "CF16", "CF16Orologio", "VellelioOrologio", "OrologioFULL", True, "EN")
+        Execute("DELETE FROM LingueFrasiTradotte WHERE Lingua = @0", "EN")
+        Execute("DELETE FROM Lingue WHERE Lingua = @0", "EN")
+        Execute("INSERT INTO Lingue (Lingua, Descrizione, AntePerInesistente, AntePerStringEmpty) VALUES (@0, @1, @2, @3)", "EN", "English", "(EN?)", "(EN-)")
+        Execute("INSERT INTO LingueFrasiTradotte (Lingua, Progressivo, Frase, Traduzione, Automatico) VALUES (@0, 1, @1, @2, 0)", "EN", "La versione del database", "The database version")
+        Execute("INSERT INTO LingueFrasiTradotte (Lingua, Progressivo, Frase, Traduzione, Automatico) VALUES (@0, 2, @1, @2, 0)", "EN", "non coincide con quella del dataset", "differs from the dataset version")
+
+        Dim run = Start(NewSettings("cf16", True), False, "-", "02-02-2002")
+
+        Assert.Equal({"FdMessageBoxForm_Fatto The database version (01-11-2007) differs from the dataset version (02-02-2002)."}, run.Item2)
         Assert.Equal(0, run.Item1)
     End Sub
 
