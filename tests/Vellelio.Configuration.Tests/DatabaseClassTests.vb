@@ -2,11 +2,23 @@ Imports System.IO
 Imports Xunit
 
 ''' <summary>
-''' CF8, CF9: the databases of the current user and execution environment, from the configuration rows
-''' of SelveLia on the SQL Server stand-in, read as Env.Initialize reads them (user settings, then the
-''' user's environments).
+''' CF8, CF9, CF6, CF20: the databases of the current user and execution environment, from the
+''' configuration rows of SelveLia on the SQL Server stand-in, read as Env.Initialize reads them (user
+''' settings, then the user's environments).
 ''' </summary>
 Public Class DatabaseClassTests
+
+    ''' <summary>Loads the settings file of user (on SelveLia of the stand-in) as Env.Initialize does.</summary>
+    Private Shared Function LoadUser(ByVal user As String) As String
+        Dim folder = NewFolder(user)
+        Dim file = Path.Combine(folder, "Vellelio310System.xml")
+        SettingsClass.Save(NewSettings(user, True), file)
+        Env.Reset()
+        DatabaseClass.databasesForExecutionEnvironmentInUse_Loaded = False
+        Env.User.LoadUserSettings(file)
+        Env.User.Name = Env.User.Settings.AliasUser
+        Return folder
+    End Function
 
     <Fact>
     Public Sub MnemonicGivesTheConnectionStringStoredForTheUsersEnvironment()
@@ -16,14 +28,8 @@ Public Class DatabaseClassTests
         AddUserEnvironment("cf8", "CF8", "CF8Orologio", "VellelioOrologio", "OrologioFULL", True)
         AddUserEnvironment("cf8", "CF8Prova", "CF8Prova", "VellelioOrologio", "Prova", False)
 
-        Dim folder = NewFolder("cf8")
+        Dim folder = LoadUser("cf8")
         Try
-            Dim file = Path.Combine(folder, "Vellelio310System.xml")
-            SettingsClass.Save(NewSettings("cf8", True), file)
-            Env.Reset()
-            DatabaseClass.databasesForExecutionEnvironmentInUse_Loaded = False
-            Env.User.LoadUserSettings(file)
-            Env.User.Name = Env.User.Settings.AliasUser
 
             Assert.Equal({"CF8", "CF8Prova"}, Env.User.ActiveExecutionEnvironments.Select(Function(e) e.Name).OrderBy(Function(n) n))
             Assert.Equal("CF8", Env.User.CurrentExecutionEnvironment.Name)
@@ -40,6 +46,45 @@ Public Class DatabaseClassTests
             DatabaseClass.databasesForExecutionEnvironmentInUse_Loaded = False
             Directory.Delete(folder, True)
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub WorkdateChangeIsKeptForTheUsersEnvironment()
+        AddUserEnvironment("cf6", "CF6", "CF6Orologio", "VellelioOrologio", "OrologioFULL", True)
+        Dim folder = LoadUser("cf6")
+        Dim raised As Boolean = False
+        Dim handler As Configuration.Env.WorkdateChangedEventHandler = Sub(sender, e) raised = True
+        AddHandler Env.WorkdateChanged, handler
+        Try
+            Env.WorkdateChange(New Date(2024, 3, 15), False, Me)
+
+            Assert.True(raised)
+            Assert.Equal(New Date(2024, 3, 15), Env.Workdate)
+            Assert.True(Env.WorkdateManual)
+            Dim row As New SelveLia.DB.FdCfgNomiUtenti_AmbientiDiEsecuzione(Env.ConfigurationDatabase, New SelveLia.DB.FdDataset().CfgNomiUtenti_AmbientiDiEsecuzione)
+            Assert.True(row.Read("cf6", "CF6"))
+            Assert.Equal(New Date(2024, 3, 15), row.Row.WorkDate)
+            Assert.True(row.Row.WorkDateManual)
+            ' The SQL literal of a date in the default format.
+            Assert.Equal("'15/03/2024 00:00:00'", Env.SQLDateTimeToStringTraApici(Env.Workdate))
+
+            Env.WorkdateChange(New Date(2024, 3, 15), True, Me)
+            Assert.Equal(Today, Env.Workdate)
+        Finally
+            RemoveHandler Env.WorkdateChanged, handler
+            Env.Reset()
+            Directory.Delete(folder, True)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DatabaseWithSuffixIsCheckedForAvailability()
+        Dim login = "Provider=SQLOLEDB.1;User ID=" & Setting("VELLELIO_SQL_USER") & ";Password=" & Setting("VELLELIO_SQL_PASSWORD") & ";Data Source=" & Setting("VELLELIO_SQL_DATASOURCE")
+
+        Assert.True(Database.FdDatabaseIsAvailableClass.Check(login & ";Initial Catalog=SelveLia", True))
+        Assert.False(Database.FdDatabaseIsAvailableClass.Check(login & ";Initial Catalog=Inesistente", True))
+        ' The suffix goes after the catalog named in the string.
+        Assert.Equal(login & ";Initial Catalog=SelveLia;", Database.FdDatabaseExtraClass.GetConnectionString(login & ";Initial Catalog=Selve", "Lia"))
     End Sub
 
 End Class

@@ -2,7 +2,7 @@ Imports System.IO
 Imports Xunit
 
 ''' <summary>
-''' CF1 with CF14, CF11, CF2, CF3, CF4, CF16: Env.Initialize in a process of its own (StartUpProgram), with a
+''' CF1 with CF14, CF11, CF2, CF3, CF4, CF5, CF16: Env.Initialize in a process of its own (StartUpProgram), with a
 ''' user settings file under its application-data folder, on SelveLia and OrologioFULL of the SQL Server
 ''' stand-in.
 ''' </summary>
@@ -17,7 +17,7 @@ Public Class StartUpTests
     ''' Runs StartUpProgram in a new home folder with the settings file given (and a second one when
     ''' copy is set) and a working folder without licence file; gives its exit code and output lines.
     ''' </summary>
-    Private Shared Function Start(ByVal settings As SettingsClass, ByVal copy As Boolean, ByVal licence As String, ByVal datasetVersion As String) As Tuple(Of Integer, String(), String)
+    Private Shared Function Start(ByVal settings As SettingsClass, ByVal copy As Boolean, ByVal licence As String, ByVal datasetVersion As String, Optional ByVal program As String = Nothing) As Tuple(Of Integer, String(), String)
         Dim home = NewFolder("cf1")
         Try
             Dim settingsFolder = Path.Combine(home, ".config", "Vellelio")
@@ -26,7 +26,7 @@ Public Class StartUpTests
             Dim work = Path.Combine(home, "lavoro")
             Directory.CreateDirectory(work)
 
-            Dim info As New ProcessStartInfo("mono", String.Format("""{0}"" {1} {2} {3}", GetType(StartUpProgram).Assembly.Location, licence, datasetVersion, Setting("VELLELIO_SQL_PASSWORD"))) With {
+            Dim info As New ProcessStartInfo("mono", String.Format("""{0}"" {1} {2} {3}", If(program, GetType(StartUpProgram).Assembly.Location), licence, datasetVersion, Setting("VELLELIO_SQL_PASSWORD"))) With {
                 .UseShellExecute = False, .RedirectStandardOutput = True, .WorkingDirectory = work}
             info.EnvironmentVariables("HOME") = home
             info.EnvironmentVariables("XDG_CONFIG_HOME") = Path.Combine(home, ".config")
@@ -84,6 +84,37 @@ Public Class StartUpTests
 
         Assert.Equal({"FdMessageBoxForm_Fatto The database version (01-11-2007) differs from the dataset version (02-02-2002)."}, run.Item2)
         Assert.Equal(0, run.Item1)
+    End Sub
+
+    ''' <summary>CF5: run from the package cache, a program whose package has a newer version on the server stops.</summary>
+    <Fact>
+    Public Sub StartFromThePackageCacheOfAnOlderPackageEndsWithExitCode0()
+        Dim program = Path.GetFileName(GetType(StartUpProgram).Assembly.Location)
+        For Each table In {"VellelioPackagesBinaryDettaglio", "VellelioPackagesBinary", "PackagesDeploy"}
+            Execute("DELETE FROM " & table & " WHERE Utilizzo = @0", "CF5")
+        Next
+        Execute("INSERT INTO VellelioPackagesBinaryDettaglio (Utilizzo, Package, Nome, Dati) VALUES (@0, @1, @2, @3)", "CF5", "Orologio", program, New Byte() {0})
+        Execute("INSERT INTO VellelioPackagesBinary (Utilizzo, Package, Versione) VALUES (@0, @1, @2)", "CF5", "Orologio", "2.0")
+        Execute("INSERT INTO PackagesDeploy (Utilizzo, Package, ProvenienzaPath, PathCache) VALUES (@0, @1, @2, @3)", "CF5", "Orologio", "Orologio", "Orologio")
+        Dim cache = Path.Combine(NewFolder("cf5"), "Vellelio", "PackageCache", "Orologio")
+        Try
+            Directory.CreateDirectory(cache)
+            For Each file In Directory.GetFiles(Path.GetDirectoryName(GetType(StartUpProgram).Assembly.Location))
+                IO.File.Copy(file, Path.Combine(cache, Path.GetFileName(file)))
+            Next
+            IO.File.WriteAllText(Path.Combine(cache, "VellelioPackage.xml"), "<VellelioPackage><Package><PackageName>Orologio</PackageName><Version>1.0</Version></Package></VellelioPackage>")
+
+            Dim run = Start(NewSettings("cf1", True), False, "-", "01-11-2007", Path.Combine(cache, program))
+
+            Assert.Single(run.Item2)
+            Assert.StartsWith("FdMessageBoxForm_Fatto E' disponibile una nuova versione del programma:  - versione corrente: 1.0 - ultima versione disponibile: 2.0", run.Item2(0))
+            Assert.Equal(0, run.Item1)
+        Finally
+            Directory.Delete(Path.GetDirectoryName(Path.GetDirectoryName(Path.GetDirectoryName(cache))), True)
+            For Each table In {"VellelioPackagesBinaryDettaglio", "VellelioPackagesBinary", "PackagesDeploy"}
+                Execute("DELETE FROM " & table & " WHERE Utilizzo = @0", "CF5")
+            Next
+        End Try
     End Sub
 
     <Fact>

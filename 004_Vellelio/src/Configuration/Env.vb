@@ -1311,7 +1311,8 @@ Namespace Configuration
                 _user._searchConfigurationSourceUser = utenzaDettaglio.GetDatoInString()
             End If
 
-            If ApplicazionePathENome.IndexOf(Env.DirectoryPackageCache) <> -1 Then
+            ' DirectoryPackageCache is written with Windows' separator: the path is compared in that form.
+            If ApplicazionePathENome.Replace(Path.DirectorySeparatorChar, "\"c).IndexOf(Env.DirectoryPackageCache) <> -1 Then
                 Dim vellelioPackagesBinary As FdVellelioPackagesBinary = New FdVellelioPackagesBinary(Env.ConfigurationDatabase, Env.ConfigurationDataset.VellelioPackagesBinary)
                 Dim vellelioPackagesBinaryDettaglio As FdVellelioPackagesBinaryDettaglio = New FdVellelioPackagesBinaryDettaglio(Env.ConfigurationDatabase, Env.ConfigurationDataset.VellelioPackagesBinaryDettaglio)
                 Dim packagesDeploy As New FdPackagesDeploy(Env.ConfigurationDatabase, Env.ConfigurationDataset.PackagesDeploy)
