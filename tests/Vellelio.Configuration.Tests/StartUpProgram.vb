@@ -17,11 +17,13 @@ Public Module StartUpProgram
         AddHandler answer.Tick,
             Sub()
                 For Each form As Form In Application.OpenForms.Cast(Of Form).ToArray
-                    If Not form.Visible Then Continue For
+                    ' A form that has its result already is closing by itself.
+                    If Not form.Visible OrElse form.DialogResult <> DialogResult.None Then Continue For
                     Select Case form.GetType.Name
                         Case "SQLLoginForm"
                             Say("SQLLoginForm " & form.Controls.Find("txtUtente", True)(0).Text)
                             form.Controls.Find("txtPassword", True)(0).Text = password
+                            CType(form.Controls.Find("chkSalvaUserPassword", True)(0), CheckBox).Checked = True
                             CType(form.Controls.Find("btnOK", True)(0), Button).PerformClick()
                         Case "SelectExecutionEnvironmentForm"
                             Dim environments = CType(form.Controls.Find("lsvEnvironments", True)(0), ListView)

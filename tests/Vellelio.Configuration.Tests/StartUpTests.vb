@@ -17,8 +17,8 @@ Public Class StartUpTests
     ''' Runs StartUpProgram in a new home folder with the settings file given (and a second one when
     ''' copy is set) and a working folder without licence file; gives its exit code and output lines.
     ''' </summary>
-    Private Shared Function Start(ByVal settings As SettingsClass, ByVal copy As Boolean, ByVal licence As String, ByVal datasetVersion As String, Optional ByVal program As String = Nothing) As Tuple(Of Integer, String(), String)
-        Dim home = NewFolder("cf1")
+    Private Shared Function Start(ByVal settings As SettingsClass, ByVal copy As Boolean, ByVal licence As String, ByVal datasetVersion As String, Optional ByVal program As String = Nothing, Optional ByVal keptHome As String = Nothing) As Tuple(Of Integer, String(), String)
+        Dim home = If(keptHome, NewFolder("cf1"))
         Try
             Dim settingsFolder = Path.Combine(home, ".config", "Vellelio")
             SettingsClass.Save(settings, Path.Combine(settingsFolder, "Vellelio310System.xml"))
@@ -36,21 +36,30 @@ Public Class StartUpTests
                 Return Tuple.Create(child.ExitCode, output.Result.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries), work)
             End Using
         Finally
-            Directory.Delete(home, True)
+            If keptHome Is Nothing Then Directory.Delete(home, True)
         End Try
     End Function
 
     <Fact>
     Public Sub StartWithoutLicenceFileStopsAtTheLicenceWithExitCode99()
-        ' No password in the file: the SQL login dialog asks for it. Two settings files: the
-        ' environment picker opens.
-        Dim run = Start(NewSettings("cf1", False), True, "VellelioLicenzaTimbrature.txt_Criptato", "01-11-2007")
+        Dim home = NewFolder("cf1")
+        Try
+            ' No password in the file: the SQL login dialog asks for it (and is told to remember it).
+            ' Two settings files: the environment picker opens.
+            Dim run = Start(NewSettings("cf1", False), True, "VellelioLicenzaTimbrature.txt_Criptato", "01-11-2007", Nothing, home)
 
-        Assert.Equal(99, run.Item1)
-        Assert.Equal({"SQLLoginForm " & Setting("VELLELIO_SQL_USER"),
-                      "SelectExecutionEnvironmentForm CF1",
-                      "FdMessageBoxForm_Fatto Manca il file criptato: '" & Path.Combine(run.Item3, "VellelioLicenzaTimbrature.txt_Criptato") & "'   L'applicazione non può essere eseguita"},
-                     run.Item2)
+            Dim refusal = "FdMessageBoxForm_Fatto Manca il file criptato: '" & Path.Combine(run.Item3, "VellelioLicenzaTimbrature.txt_Criptato") & "'   L'applicazione non può essere eseguita"
+            Assert.Equal(99, run.Item1)
+            Assert.Equal({"SQLLoginForm " & Setting("VELLELIO_SQL_USER"), "SelectExecutionEnvironmentForm CF1", refusal}, run.Item2)
+
+            ' The next start takes the remembered login (CF14) and asks nothing.
+            run = Start(NewSettings("cf1", False), True, "VellelioLicenzaTimbrature.txt_Criptato", "01-11-2007", Nothing, home)
+
+            Assert.Equal(99, run.Item1)
+            Assert.Equal({"SelectExecutionEnvironmentForm CF1", refusal}, run.Item2)
+        Finally
+            Directory.Delete(home, True)
+        End Try
     End Sub
 
     ''' <summary>A program that asks for no licence file (as 002 starts) goes through to the end.</summary>
