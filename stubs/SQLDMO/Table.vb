@@ -250,7 +250,7 @@ Public Class Columns
                 .NumericPrecision = r.Int(i, "precision"), .NumericScale = r.Int(i, "scale"),
                 .Identity = r.Flag(i, "is_identity"), .IdentitySeed = r.Int(i, "seed_value"), .IdentityIncrement = r.Int(i, "increment_value"),
                 .IsComputed = r.Flag(i, "is_computed"), .ComputedText = If(r.Text(i, "computed_definition"), ""),
-                .IsRowGuidCol = r.Flag(i, "is_rowguidcol"), .Collation = If(r.Text(i, "collation_name"), "")}
+                .IsRowGuidCol = r.Flag(i, "is_rowguidcol"), .Collation = r.Text(i, "collation_name")}
             c.SetLoaded(r.Text(i, "name"), r.Flag(i, "is_nullable"), r.Text(i, "default_name"), r.Text(i, "default_definition"))
             c.InPrimaryKey = primaryKey.Contains(c.Name, StringComparer.OrdinalIgnoreCase)
             list.Add(c)
@@ -329,7 +329,8 @@ Public Class Column2
     Public Property IsComputed As Boolean
     Public Property ComputedText As String = ""
     Public Property IsRowGuidCol As Boolean
-    Public Property Collation As String = ""
+    ''' <summary>Nothing for a column that holds no text.</summary>
+    Public Property Collation As String
     Public Property NotForRepl As Boolean
     Public Property InPrimaryKey As Boolean
     ''' <summary>Bound defaults and rules (sp_bindefault/sp_bindrule) are not kept by the server here.</summary>
