@@ -9,9 +9,21 @@ Public Class ComparerTests
     Private ReadOnly _dbs As New TwoDatabases()
     Private ReadOnly _boxes As New MessageBoxes()
 
+    Public Sub New()
+        ' As DatabaseComparerControl with "Non controllare la Collation" ticked: the stand-in's text
+        ' columns are SQL_Latin1_General_CP1_CI_AS, which the comparer would report column by column.
+        Comparer.SetCheckNonControllareLaCollation(True)
+    End Sub
+
     Private Function Compare(ByVal changes As AdChangesList) As Integer
         Return Comparer.CompareDatabases(_dbs.Info(_dbs.Source), _dbs.Info(_dbs.Destination), changes, New AdCompareObjectList(), True, False)
     End Function
+
+    Private Shared Sub SelectOnly(ByVal list As ListView, ByVal name As String)
+        For Each item As ListViewItem In list.Items
+            item.Selected = (item.Text = name)
+        Next
+    End Sub
 
     Private Shared Function Rows(ByVal table As DataTable, ByVal filter As String) As String()
         Return table.Select(filter, "Name").Select(Function(r) r("Name").ToString() & ":" & r("DiffType").ToString()).ToArray()
@@ -31,6 +43,33 @@ Public Class ComparerTests
             Assert.Empty(other.Select("TableName = 'clienti'"))
         Next
         Assert.Equal(0, changes.Functions.Count + changes.Procedures.Count + changes.Views.Count)
+    End Sub
+
+    <Fact>
+    Public Sub AligningTheDestinationInTheChangesFormMakesTheDatabasesIdentical()
+        Dim changes As New AdChangesList()
+        Dim objects As New AdCompareObjectList()
+        Dim source = _dbs.Info(_dbs.Source)
+        Dim destination = _dbs.Info(_dbs.Destination)
+        Comparer.CompareDatabases(source, destination, changes, objects, True, False)
+        Using form As New ChangesForm()
+            form.DatasetChanges = changes
+            form.DatasetCompareObjectList = objects
+            form.SourceDAInfo = source
+            form.DestinationDAInfo = destination
+            form.Show()
+            Application.DoEvents()
+            ' Ordini is only in the source: copied. Clienti differs and is empty: dropped and made again.
+            SelectOnly(form.lsvTablesSource, "ordini")
+            form.btnCopy.PerformClick()
+            SelectOnly(form.lsvTablesDestination, "clienti")
+            form.btnAlignDestination.PerformClick()
+            Assert.DoesNotContain("FAIL", form.lgdInfo.FdText)
+        End Using
+        Dim again As New AdChangesList()
+        Assert.Equal(0, Compare(again))
+        Assert.Equal(0, again._Tables.Count + again.TableColumns.Count + again.TableIndexes.Count)
+        Assert.Equal(0, CInt(_dbs.Scalar(_dbs.Destination, "SELECT COUNT(*) FROM sys.indexes WHERE name = 'IX_Clienti_Nome'")) - 1)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
