@@ -168,11 +168,11 @@ Public Class Login
 End Class
 
 ''' <summary>The SQL Servers this machine knows of: the names in the environment variable
-''' SQLDMO_SERVERS (comma-separated), the setting that points the programs at the server here.</summary>
+''' SQLDMO_SERVERS (separated by semicolons, as a name may hold host,port), the setting that points the programs at the server here.</summary>
 Public Class ApplicationClass
     Public Function ListAvailableSQLServers() As NameList
         Dim list As New NameList()
-        For Each s In If(Environment.GetEnvironmentVariable("SQLDMO_SERVERS"), "").Split(","c)
+        For Each s In If(Environment.GetEnvironmentVariable("SQLDMO_SERVERS"), "").Split(";"c)
             If s.Trim() <> "" Then list.Add(s.Trim())
         Next
         Return list

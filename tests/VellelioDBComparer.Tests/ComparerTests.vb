@@ -72,6 +72,58 @@ Public Class ComparerTests
         Assert.Equal(0, CInt(_dbs.Scalar(_dbs.Destination, "SELECT COUNT(*) FROM sys.indexes WHERE name = 'IX_Clienti_Nome'")) - 1)
     End Sub
 
+    <Fact>
+    Public Sub TableDetailsCopyTheMissingColumnAndIndex()
+        _dbs.Execute(_dbs.Destination, TwoDatabases.Ordini)
+        Dim changes As New AdChangesList()
+        Compare(changes)
+        Using form As New TablesDetailsForm()
+            form.DatasetChanges = changes
+            form.SourceDAInfo = _dbs.Info(_dbs.Source)
+            form.DestinationDAInfo = _dbs.Info(_dbs.Destination)
+            form.TableName = "clienti"
+            form.Show()
+            Application.DoEvents()
+            SelectOnly(form.lsvTableSource, "Email")
+            form.mniCopy.PerformClick()
+            form.tbcAlignTable.SelectedTab = form.tbpIndexes
+            Application.DoEvents()
+            Assert.True(form.cntIndexesSource.AdIsActionEnabled)
+            SelectOnly(form.cntIndexesSource.lsvElements, "ix_clienti_nome")
+            form.cntIndexesSource.btnAction.PerformClick()
+        End Using
+        Assert.Empty(_boxes.Texts)
+        Dim again As New AdChangesList()
+        Assert.Equal(0, Compare(again))
+    End Sub
+
+    <Fact>
+    Public Sub AlignmentScriptIsWritten()
+        Dim changes As New AdChangesList()
+        Dim source = _dbs.Info(_dbs.Source)
+        Dim destination = _dbs.Info(_dbs.Destination)
+        Comparer.CompareDatabases(source, destination, changes, New AdCompareObjectList(), True, False)
+        Const file As String = "C:\Temp\AllineamentoAutomaticoDatabaseScripts.txt"
+        Dim folder = IO.Path.GetDirectoryName(file)
+        If folder <> "" Then IO.Directory.CreateDirectory(folder)
+        ' Under MONO_IOMAP the job's File.Exists does not see the file its AppendText writes, so an
+        ' earlier file is emptied here.
+        IO.File.WriteAllText(file, "")
+        ScriptClass.Generate(source, destination, changes, New AdCompareObjectList())
+        Dim script = IO.File.ReadAllText(file)
+        IO.File.WriteAllText(file, "")
+        Assert.Single(_boxes.Texts)
+        Assert.Contains("' Database Destinazione: '" & _dbs.Destination & "'", script)
+        ' The new table as VB lines that build the command and run it.
+        Assert.Contains("StringaComando = ""CREATE TABLE [dbo].[Ordini] ("" & Vellelio.CrLf", script)
+        Assert.Contains("[Totale] [decimal] (12, 2) NULL CONSTRAINT [DF_Ordini_Totale] DEFAULT (0)", script)
+        Assert.Contains("CONSTRAINT [PK_Ordini] PRIMARY KEY CLUSTERED ([Ordine])", script)
+        ' Clienti differs: dropped, then made again with its index.
+        Assert.Contains("StringaComando = ""DROP TABLE [dbo].[Clienti]"" & Vellelio.CrLf", script)
+        Assert.Contains("CREATE NONCLUSTERED INDEX [IX_Clienti_Nome] ON [dbo].[Clienti] ([Nome])", script)
+        Assert.Contains("FunzioniFisseClass.EsecuzioneComando(StringaComando)", script)
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         _boxes.Dispose()
         _dbs.Dispose()

@@ -20,6 +20,10 @@ Public Class TwoDatabases
         "CREATE TABLE [dbo].[VellelioDatasetDettaglio] ([ID] [int] IDENTITY (1, 1) NOT NULL, [DataSet] [nvarchar](50) NOT NULL, [OggettoNome] [nvarchar](128) NOT NULL," &
         " [OggettoTipo] [nvarchar](50) NOT NULL, [UtenteCreazione] [nvarchar](50) NULL, [DataCreazione] [datetime] NULL, CONSTRAINT [PK_VellelioDatasetDettaglio] PRIMARY KEY ([ID]))" & vbCrLf
 
+    Public Const Ordini As String =
+        "CREATE TABLE [dbo].[Ordini] ([Ordine] [int] NOT NULL, [Cliente] [int] NOT NULL, [Totale] [decimal](12, 2) NULL CONSTRAINT [DF_Ordini_Totale] DEFAULT (0)," &
+        " CONSTRAINT [PK_Ordini] PRIMARY KEY CLUSTERED ([Ordine]))"
+
     Public Sub New()
         If String.IsNullOrEmpty(Server) Then Throw New InvalidOperationException("VELLELIO_SQL_DATASOURCE is not set: run the tests with bash .ci/test, which starts the SQL Server stand-in.")
         Dim suffix = Guid.NewGuid().ToString("N").Substring(0, 8)
@@ -31,8 +35,7 @@ Public Class TwoDatabases
             "CREATE TABLE [dbo].[Clienti] ([Cliente] [int] NOT NULL, [Nome] [nvarchar](50) NULL, [Email] [nvarchar](100) NULL," &
             " CONSTRAINT [PK_Clienti] PRIMARY KEY CLUSTERED ([Cliente]))" & vbCrLf &
             "CREATE NONCLUSTERED INDEX [IX_Clienti_Nome] ON [dbo].[Clienti] ([Nome])" & vbCrLf &
-            "CREATE TABLE [dbo].[Ordini] ([Ordine] [int] NOT NULL, [Cliente] [int] NOT NULL, [Totale] [decimal](12, 2) NULL CONSTRAINT [DF_Ordini_Totale] DEFAULT (0)," &
-            " CONSTRAINT [PK_Ordini] PRIMARY KEY CLUSTERED ([Ordine]))")
+            Ordini)
         Execute(Destination, Common &
             "CREATE TABLE [dbo].[Clienti] ([Cliente] [int] NOT NULL, [Nome] [nvarchar](50) NULL," &
             " CONSTRAINT [PK_Clienti] PRIMARY KEY CLUSTERED ([Cliente]))")

@@ -1,0 +1,80 @@
+Imports Xunit
+
+''' <summary>
+''' DatabaseConnectionControl (DC7, hosted by 004's SettingsForm and 014) and the SQL Server helpers of
+''' FdSQLDMO (DC9) and 007's DAC.FdSqlServer (FW14) on the SQL Server stand-in.
+''' </summary>
+Public Class ConnectionTests
+    Implements IDisposable
+
+    Private ReadOnly _dbs As New TwoDatabases()
+    Private ReadOnly _boxes As New MessageBoxes()
+
+    <Fact>
+    Public Sub ConnectionControlVerifiesAGoodLoginAndRefusesABadOne()
+        ' The servers the control offers: the setting that points SQL-DMO at the server here.
+        Environment.SetEnvironmentVariable("SQLDMO_SERVERS", _dbs.Server)
+        Using form As New Form()
+            Dim control As New DatabaseConnectionControl With {.AdSilentMode = True}
+            form.Controls.Add(control)
+            form.Show()
+            Application.DoEvents()
+            control.rdbSQLAutSource.Checked = True
+            control.txtUserSource.Text = _dbs.User
+            control.txtPasswordSource.Text = _dbs.Password
+            control.cmbServerSource.SelectedItem = _dbs.Server
+            Assert.Contains(_dbs.Source, control.cmbDatabaseSource.Items.Cast(Of Object)().Select(Function(o) o.ToString()))
+
+            control.cmbDatabaseSource.Text = _dbs.Source
+            control.btnConnectionVerifySource.PerformClick()
+            Assert.True(control.AdDatabaseExist)
+            Assert.Equal(_dbs.Source, control.AdConnectionInfo.Info.DatabaseName)
+            Assert.Contains("Initial Catalog=" & _dbs.Source & ";Data Source=" & _dbs.Server, control.AdConnectionString)
+            Assert.Contains("User ID=" & _dbs.User, control.AdConnectionString)
+            Assert.Empty(_boxes.Texts)
+
+            control.txtPasswordSource.Text = "not" & _dbs.Password
+            control.cmbDatabaseSource.Text = _dbs.Source
+            control.btnConnectionVerifySource.PerformClick()
+            Assert.False(control.AdDatabaseExist)
+            Assert.Equal("", control.cmbDatabaseSource.Text)
+            Assert.Single(_boxes.Texts)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DatabaseIsCreatedFoundAndDeleted()
+        Dim server As New SQLDMO.SQLServer2Class With {.Name = _dbs.Server, .LoginSecure = False, .Login = _dbs.User, .Password = _dbs.Password}
+        server.Connect()
+        Dim name = _dbs.Source & "New"
+        Dim message = ""
+        Assert.True(FdSQLDMO.CreateDatabase(server, name, "", message), message)
+        Assert.True(FdSQLDMO.ExistDatabase(server, name))
+        Assert.False(FdSQLDMO.CreateDatabase(server, name, "", message))
+        Assert.Equal("Database già esistente", message)
+        Assert.True(FdSQLDMO.DeleteDatabase(server, name, message), message)
+        Assert.False(FdSQLDMO.ExistDatabase(server, name))
+        Assert.False(FdSQLDMO.DeleteDatabase(server, name, message))
+        server.DisConnect()
+    End Sub
+
+    <Fact>
+    Public Sub FrameworkListsTheDatabasesAndVerifiesTheLogin()
+        Dim message = ""
+        Dim names = Vellelio.DAC.FdSqlServer.GetDBList(_dbs.Server, _dbs.User, _dbs.Password, message)
+        Assert.Equal("", names(0))
+        Assert.Contains(_dbs.Destination, names)
+        Assert.Null(Vellelio.DAC.FdSqlServer.GetDBList(_dbs.Server, _dbs.User, "not" & _dbs.Password, message))
+        Assert.NotEqual("", message)
+
+        Dim server As New SQLDMO.SQLServer2Class With {.Name = _dbs.Server}
+        Vellelio.DAC.FdSqlServer.SetConnectionParameters(server, False, _dbs.User, _dbs.Password)
+        Assert.True(Vellelio.DAC.FdSqlServer.VerifyConnection(server, _dbs.Source, message))
+        Assert.Equal(Vellelio.DAC.FdSqlServer.ConnectionVerifiedMessage, message)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _boxes.Dispose()
+        _dbs.Dispose()
+    End Sub
+End Class
