@@ -124,6 +124,32 @@ Public Class ComparerTests
         Assert.Contains("FunzioniFisseClass.EsecuzioneComando(StringaComando)", script)
     End Sub
 
+    Private Sub AddDataset()
+        _dbs.Execute(_dbs.Source,
+            "INSERT INTO VellelioDataset (DataSet, ProgettoNome, ProgettoPath) VALUES ('Base', 'Clienti e ordini', 'C:\Progetti\Base')" & vbCrLf &
+            "INSERT INTO VellelioDatasetDettaglio (DataSet, OggettoNome, OggettoTipo) VALUES ('Base', 'Clienti', 'Tables')" & vbCrLf &
+            "INSERT INTO VellelioDatasetDettaglio (DataSet, OggettoNome, OggettoTipo) VALUES ('Base', 'Fatture', 'Tables')")
+    End Sub
+
+    <Fact>
+    Public Sub DatasetDefinitionIsCopiedToTheDestination()
+        AddDataset()
+        Common.AlignSourceDestinationDataset("Base", _dbs.Info(_dbs.Source), _dbs.Info(_dbs.Destination))
+        Assert.Equal({"Dataset alignement correctly execute."}, _boxes.Texts)
+        Assert.Equal("Clienti e ordini", _dbs.Scalar(_dbs.Destination, "SELECT ProgettoNome FROM VellelioDataset WHERE DataSet = 'Base' AND UtenteCreazione = 'System'"))
+        Assert.Equal(2, CInt(_dbs.Scalar(_dbs.Destination, "SELECT COUNT(*) FROM VellelioDatasetDettaglio WHERE DataSet = 'Base' AND DataCreazione IS NOT NULL")))
+    End Sub
+
+    <Fact>
+    Public Sub ObjectsOutsideDatasetsAndDatasetEntriesWithoutObjectsAreListed()
+        AddDataset()
+        Dim source = _dbs.Info(_dbs.Source)
+        Dim notInDatasets = Common.GetDatabaseObjectsNotInDatasets(source).Select(Function(r) r.OggettoNome & ":" & r.OggettoTipo).OrderBy(Function(n) n)
+        Assert.Equal({"Ordini:Tables", "VellelioDataset:Tables", "VellelioDatasetDettaglio:Tables"}, notInDatasets)
+        Dim notInDatabase = Common.GetDatasetObjectsNotInDatabase(source).Select(Function(r) r.OggettoNome)
+        Assert.Equal({"Fatture"}, notInDatabase)
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         _boxes.Dispose()
         _dbs.Dispose()

@@ -43,6 +43,29 @@ Public Class ConnectionTests
     End Sub
 
     <Fact>
+    Public Sub DatabaseListShowsTheServersDatabasesButTheSystemOnes()
+        Environment.SetEnvironmentVariable("SQLDMO_SERVERS", _dbs.Server)
+        Using form As New Form()
+            Dim list As New DatabaseListControl()
+            form.Controls.Add(list)
+            form.Show()
+            Application.DoEvents()
+            Dim connection = list.cntDatabaseConnection
+            connection.rdbSQLAutSource.Checked = True
+            connection.txtUserSource.Text = _dbs.User
+            connection.txtPasswordSource.Text = _dbs.Password
+            ' Load empties the server list: the server is typed, and leaving the box validates it.
+            connection.cmbServerSource.Text = _dbs.Server
+            GetType(Control).GetMethod("OnValidating", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).
+                Invoke(connection.cmbServerSource, {New System.ComponentModel.CancelEventArgs()})
+            Dim names = list.lsvElencoDatabase.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToList()
+            Assert.Contains(_dbs.Source, names)
+            Assert.Contains(_dbs.Destination, names)
+            Assert.DoesNotContain("master", names)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub DatabaseIsCreatedFoundAndDeleted()
         Dim server As New SQLDMO.SQLServer2Class With {.Name = _dbs.Server, .LoginSecure = False, .Login = _dbs.User, .Password = _dbs.Password}
         server.Connect()
