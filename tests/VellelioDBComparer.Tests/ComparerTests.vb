@@ -31,10 +31,33 @@ Public Class ComparerTests
 
     <Fact>
     Public Sub CompareReportsTheMissingTableColumnAndIndex()
-        Dim changes As New AdChangesList()
-        Dim result = Compare(changes)
-        If _boxes.Texts.Count > 0 Then Throw New Exception(String.Join("|", _boxes.Texts))
-        Assert.Equal(1, result)
+        Environment.SetEnvironmentVariable("SQLDMO_SERVERS", _dbs.Server)
+        Dim changes As AdChangesList
+        Using form As New Form()
+            Dim control As New DatabaseComparerControl With {.AdSilentMode = True}
+            form.Controls.Add(control)
+            form.Show()
+            Application.DoEvents()
+            control.rdbSQLAutSource.Checked = True
+            control.txtUserSource.Text = _dbs.User
+            control.txtPasswordSource.Text = _dbs.Password
+            control.cmbServerSource.SelectedItem = _dbs.Server
+            control.cmbDatabaseSource.Text = _dbs.Source
+            Assert.True(control.AdSourceConnection())
+            control.rdbSQLAutDestination.Checked = True
+            control.txtUserDestination.Text = _dbs.User
+            control.txtPasswordDestination.Text = _dbs.Password
+            control.cmbServerDestination.SelectedItem = _dbs.Server
+            control.cmbDataBaseDestination.Text = _dbs.Destination
+            Assert.True(control.AdDestinationConnection())
+            control.chkNonControllareLaCollation.Checked = True
+            ' "There are differences between databases. Visualize changes?" No.
+            _boxes.Answer = DialogResult.No
+            control.btnCompareDB.PerformClick()
+            changes = control.dstChanges
+        End Using
+        Assert.Single(_boxes.Texts)
+        Assert.Contains("There are differences between databases.", _boxes.Texts(0))
         ' 0 Added (only in the source), 2 Changed.
         Assert.Equal({"clienti:2", "ordini:0"}, Rows(changes._Tables, ""))
         Assert.Equal({"email:0"}, Rows(changes.TableColumns, "TableName = 'clienti'"))
