@@ -1475,18 +1475,23 @@ GO
 -- the execution environment 'Orologio' (the one 010's user screens use), with the users 'Administrator'
 -- (whose identity 010 UtentiSearchForm sets) and 'root' (the login user here); it reaches two mnemonics: 'SelveLia'
 -- (this database, use 'SelveLia') and 'OrologioFULL' (the time-clock database, use 'VellelioOrologio',
--- as 009 sets Env.ApplicationDatabaseUse). Their connection strings use Integrated Security, which
+-- as 009 sets Env.ApplicationDatabaseUse), and 'VellelioCommerce' (the commerce database of 001-003, use
+-- 'VellelioCommerce', read by 002 Env.Initialize). Their connection strings use Integrated Security, which
 -- 004 turns into the SQL login of the settings file (DatabaseClass.AlterConnectionStringIfSQLAuthentication).
 INSERT INTO [CfgOwner] ([Owner], [Descrizione], [ServerUnit]) VALUES (N'Vellelio', N'Vellelio', N'C:\')
 INSERT INTO [CfgUtilizziDatabases] ([UtilizzoDatabase], [Descrizione], [Path]) VALUES (N'SelveLia', N'Sistema e configurazione', N'')
 INSERT INTO [CfgUtilizziDatabases] ([UtilizzoDatabase], [Descrizione], [Path]) VALUES (N'VellelioOrologio', N'Timbrature', N'')
+INSERT INTO [CfgUtilizziDatabases] ([UtilizzoDatabase], [Descrizione], [Path]) VALUES (N'VellelioCommerce', N'Commerce', N'')
 INSERT INTO [CfgMnemoniciDatabases] ([MnemonicoDatabase], [Descrizione], [TipoConnessione], [StringaDiConnessione], [UtilizzoDatabase], [Attivo], [Aggiornabile], [Owner])
     VALUES (N'SelveLia', N'Sistema e configurazione', 0, N'Provider=SQLOLEDB.1;Integrated Security=SSPI;Persist Security Info=False;Initial Catalog=SelveLia;Data Source=127.0.0.1,1433', N'SelveLia', 1, 1, N'Vellelio')
 INSERT INTO [CfgMnemoniciDatabases] ([MnemonicoDatabase], [Descrizione], [TipoConnessione], [StringaDiConnessione], [UtilizzoDatabase], [Attivo], [Aggiornabile], [Owner])
     VALUES (N'OrologioFULL', N'Timbrature', 0, N'Provider=SQLOLEDB.1;Integrated Security=SSPI;Persist Security Info=False;Initial Catalog=OrologioFULL;Data Source=127.0.0.1,1433', N'VellelioOrologio', 1, 1, N'Vellelio')
+INSERT INTO [CfgMnemoniciDatabases] ([MnemonicoDatabase], [Descrizione], [TipoConnessione], [StringaDiConnessione], [UtilizzoDatabase], [Attivo], [Aggiornabile], [Owner])
+    VALUES (N'VellelioCommerce', N'Commerce', 0, N'Provider=SQLOLEDB.1;Integrated Security=SSPI;Persist Security Info=False;Initial Catalog=VellelioCommerce;Data Source=127.0.0.1,1433', N'VellelioCommerce', 1, 1, N'Vellelio')
 INSERT INTO [CfgAmbientiDiEsecuzione] ([AmbienteDiEsecuzione], [Descrizione], [MostraInStatusBar]) VALUES (N'Orologio', N'Orologio', 1)
 INSERT INTO [CfgAmbientiDiEsecuzione_MnemoniciDatabases] ([AmbienteDiEsecuzione], [MnemonicoDatabase]) VALUES (N'Orologio', N'SelveLia')
 INSERT INTO [CfgAmbientiDiEsecuzione_MnemoniciDatabases] ([AmbienteDiEsecuzione], [MnemonicoDatabase]) VALUES (N'Orologio', N'OrologioFULL')
+INSERT INTO [CfgAmbientiDiEsecuzione_MnemoniciDatabases] ([AmbienteDiEsecuzione], [MnemonicoDatabase]) VALUES (N'Orologio', N'VellelioCommerce')
 INSERT INTO [CfgNomiUtenti_AmbientiDiEsecuzione] ([NomeUtente], [AmbienteDiEsecuzione], [AmbienteDiEsecuzioneInUso], [Attivo], [SelezioneSoloDaMenu], [LoginAliasAmmesso], [CambioDiIdentitaAmmesso], [WorkDate], [WorkDateManual], [Lingua], [Personalita])
     VALUES (N'Administrator', N'Orologio', 1, 1, 0, 1, 1, '19000101', 0, N'IT', N'Amministratore')
 INSERT INTO [CfgNomiUtenti_AmbientiDiEsecuzione] ([NomeUtente], [AmbienteDiEsecuzione], [AmbienteDiEsecuzioneInUso], [Attivo], [SelezioneSoloDaMenu], [LoginAliasAmmesso], [CambioDiIdentitaAmmesso], [WorkDate], [WorkDateManual], [Lingua], [Personalita])

@@ -1260,4 +1260,7 @@ INSERT INTO [Depositi] ([Deposito], [Pseudonimo], [Sequenza], [Paese], [Nodo]) V
 INSERT INTO [Postazioni] ([Postazione], [Deposito], [Reparto], [Sequenza]) VALUES (N'Sistema', -1, 0, 0)
 INSERT INTO [Postazioni] ([Postazione], [Deposito], [Reparto], [Sequenza]) VALUES (N'Administrator', 1, 1, 1)
 INSERT INTO [Postazioni] ([Postazione], [Deposito], [Reparto], [Sequenza]) VALUES (N'root', 1, 1, 2)
+-- The company code (002 Ditta.LoadFromDataBase, for every depot and workstation): codes starting with
+-- 1002 are accepted whatever the enterprise of the database's owner (SelveLia's owner 'Vellelio').
+INSERT INTO [Parametri] ([Categoria], [Parametro], [Deposito], [Postazione], [ValoreStringa]) VALUES (N'Ditta', N'Codice Ditta', -1, N'Sistema', N'1002')
 GO

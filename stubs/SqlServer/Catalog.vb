@@ -63,14 +63,24 @@ Friend Module Catalog
         Dim known = cached.Item2
         Dim missing = oids.Select(Function(o) CLng(o)).Where(Function(o) Not known.ContainsKey(o)).Distinct().ToArray()
         If missing.Length > 0 Then
+            ' A column of a view over one table is described as the column of that table with the same
+            ' name, as SQL Server's browse mode gives the base table of a view (a vw* view is committed
+            ' through it); other view columns stay the view's own.
             Using cmd As New NpgsqlCommand(
-                "SELECT a.attrelid::int8, a.attnum::int4, c.relname, a.attname, a.attnotnull, a.attidentity <> '', " &
+                "SELECT a0.attrelid::int8, a0.attnum::int4, c.relname, a.attname, a.attnotnull, a.attidentity <> '', " &
                 "CASE WHEN tn.nspname = 'sys' THEN t.typname ELSE '' END, " &
                 "EXISTS (SELECT 1 FROM pg_index i WHERE i.indrelid = c.oid AND i.indisprimary AND a.attnum = ANY (i.indkey)), " &
                 "c.relkind IN ('r', 'p') " &
-                "FROM pg_attribute a JOIN pg_class c ON c.oid = a.attrelid JOIN pg_type t ON t.oid = a.atttypid " &
+                "FROM pg_attribute a0 JOIN pg_class c0 ON c0.oid = a0.attrelid " &
+                "LEFT JOIN LATERAL (SELECT MIN(d.refobjid::int8)::oid AS base FROM pg_rewrite rw JOIN pg_depend d " &
+                "ON d.classid = 'pg_rewrite'::regclass AND d.objid = rw.oid AND d.refclassid = 'pg_class'::regclass " &
+                "AND d.refobjid <> c0.oid AND d.refobjsubid > 0 WHERE rw.ev_class = c0.oid AND c0.relkind = 'v' " &
+                "HAVING COUNT(DISTINCT d.refobjid) = 1) v ON TRUE " &
+                "LEFT JOIN pg_attribute ba ON ba.attrelid = v.base AND ba.attname = a0.attname AND NOT ba.attisdropped " &
+                "JOIN pg_attribute a ON a.attrelid = COALESCE(ba.attrelid, a0.attrelid) AND a.attnum = COALESCE(ba.attnum, a0.attnum) " &
+                "JOIN pg_class c ON c.oid = a.attrelid JOIN pg_type t ON t.oid = a.atttypid " &
                 "JOIN pg_namespace tn ON tn.oid = t.typnamespace " &
-                "WHERE a.attrelid = ANY ($1) AND a.attnum > 0", connection)
+                "WHERE a0.attrelid = ANY ($1) AND a0.attnum > 0", connection)
                 cmd.Parameters.Add(New NpgsqlParameter With {.Value = missing.Select(Function(o) CUInt(o)).ToArray(), .NpgsqlDbType = NpgsqlTypes.NpgsqlDbType.Array Or NpgsqlTypes.NpgsqlDbType.Oid})
                 Dim found As New Dictionary(Of Long, Dictionary(Of Integer, PgColumnInfo))
                 For Each o In missing

@@ -526,7 +526,7 @@ Namespace Data
         ''' Rows.Find both get correctly typed values. Example: the string "42" becomes 42 for an
         ''' Int32 key column. The table must have a primary key.
         ''' </summary>
-        Public Function Read(ByVal table As DataTable, ByVal primaryKey() As Object) As DataRow
+        Public Function Read(ByVal table As DataTable, ByVal ParamArray primaryKey() As Object) As DataRow
             Dim newRow As DataRow
 
             ' Create a new primary key array whose values
