@@ -76,6 +76,13 @@ Public Module Shortcut
     End Function
 
     ''' <summary>
+    ''' Seconds in the given minutes, for timeouts given in seconds: Minuti(50) is 3000.
+    ''' </summary>
+    Public Function Minuti(ByVal numero As Integer) As Integer
+        Return numero * 60
+    End Function
+
+    ''' <summary>
     ''' Zero or a negative count gives an empty string; 3 gives three tab characters.
     ''' </summary>
     Public Function TabulazioneAggiungi(ByVal numero As Integer) As String

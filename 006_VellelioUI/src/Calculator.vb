@@ -26,7 +26,7 @@ Partial Public Class Calculator
         End Get
     End Property
 
-    <ComponentModel.Browsable(False)> Friend Property FdValue() As Double
+    <System.ComponentModel.Browsable(False)> Friend Property FdValue() As Double
         Get
             ' An empty display reads as 0. Any other text must parse with CDbl in the current
             ' culture.

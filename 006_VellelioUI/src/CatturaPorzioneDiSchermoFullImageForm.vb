@@ -62,6 +62,16 @@ Public Class CatturaPorzioneDiSchermoFullImageForm
         End If
 
     End Sub
+    ''' <summary>
+    ''' Starts the selection rectangle where the button went down; MouseMove draws it and MouseUp
+    ''' captures it.
+    ''' </summary>
+    Private Sub Control_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        If e.Button <> MouseButtons.Left Then Exit Sub
+        _poitStartSelectionShape = New Point(e.X, e.Y)
+        _lastSelectionShapeRect = Rectangle.Empty
+        _canDrawSelectionShape = True
+    End Sub
     Private Sub Control_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
 
         ' Stop tracking before the modal dialogs below, so mouse moves no longer draw frames.
@@ -119,9 +129,9 @@ Public Class CatturaPorzioneDiSchermoFullImageForm
                     ' For any other release strPrg stays empty and the path names the folder
                     ' itself. File.Exists then returns False, so only the message is shown.
                     Select Case Vellelio.Configuration.Env.ProductRelease
-                        Case Vellelio.Configuration.Env.ProductReleaseEnum.Vellelio310
+                        Case Vellelio.Configuration.Env.ProductReleaseEnum.VS2003
                             strPrg = "Vellelio310.MenuUI\Vellelio310.StampaSchermoCatturato.exe"
-                        Case Vellelio.Configuration.Env.ProductReleaseEnum.Vellelio2015
+                        Case Vellelio.Configuration.Env.ProductReleaseEnum.VS2015
                             strPrg = "Vellelio__2015.MenuUI\Vellelio.StampaSchermoCatturato.exe"
                     End Select
 

@@ -62,6 +62,10 @@ Public Class Enums
         ''' Brackets are required because RaiseEvent is a VB keyword.
         ''' </summary>
         [RaiseEvent]
+        ''' <summary>
+        ''' A toolbar separator: clicking it does nothing (FdMDIContainerForm).
+        ''' </summary>
+        Separator
     End Enum
     ''' <summary>
     ''' Enumerativo che mappa le possibili scelte per il parametro

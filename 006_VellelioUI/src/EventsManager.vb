@@ -60,13 +60,13 @@ Public Class EventsManager
         Return m
     End Function
 
-    Private Function GetEvents() As ComponentModel.EventHandlerList
+    Private Function GetEvents() As System.ComponentModel.EventHandlerList
         Dim m As Reflection.MethodInfo
 
         m = GetEventsMethod(_obj.GetType())
         If m Is Nothing Then Return Nothing
 
-        GetEvents = DirectCast(m.Invoke(_obj, New Object() {}), ComponentModel.EventHandlerList)
+        GetEvents = DirectCast(m.Invoke(_obj, New Object() {}), System.ComponentModel.EventHandlerList)
     End Function
 
     ''' <summary>
@@ -122,7 +122,7 @@ Public Class EventsManager
         Dim objCEvent As [Delegate]
         Dim aObjCode() As Object
         Dim objCode As Object
-        Dim eHandlerList As ComponentModel.EventHandlerList
+        Dim eHandlerList As System.ComponentModel.EventHandlerList
         Dim j As Integer
 
         eHandlerList = GetEvents()

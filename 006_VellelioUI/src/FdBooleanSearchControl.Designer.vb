@@ -14,21 +14,21 @@ Partial Public Class FdBooleanSearchControl
 	'Required by the Windows Form Designer
 	Private components As System.ComponentModel.IContainer
 
-		Friend WithEvents rdbFalse As Vellelio.FdRadioButtonExt
-		Friend WithEvents rdbNull As Vellelio.FdRadioButtonExt
-		Friend WithEvents rdbNotNull As Vellelio.FdRadioButtonExt
-		Friend WithEvents rdbAll As Vellelio.FdRadioButtonExt
-		Friend WithEvents rdbTrue As Vellelio.FdRadioButtonExt
+		Friend WithEvents rdbFalse As Vellelio.UI.FdRadioButtonExt
+		Friend WithEvents rdbNull As Vellelio.UI.FdRadioButtonExt
+		Friend WithEvents rdbNotNull As Vellelio.UI.FdRadioButtonExt
+		Friend WithEvents rdbAll As Vellelio.UI.FdRadioButtonExt
+		Friend WithEvents rdbTrue As Vellelio.UI.FdRadioButtonExt
     Public WithEvents lblRigaRossa As System.Windows.Forms.Label
 	'NOTE: The following procedure is required by the Windows Form Designer
 	'It can be modified using the Windows Form Designer.  
 	'Do not modify it using the code editor.
 	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
-        Me.rdbTrue = New Vellelio.FdRadioButtonExt
-        Me.rdbFalse = New Vellelio.FdRadioButtonExt
-        Me.rdbNull = New Vellelio.FdRadioButtonExt
-        Me.rdbNotNull = New Vellelio.FdRadioButtonExt
-        Me.rdbAll = New Vellelio.FdRadioButtonExt
+        Me.rdbTrue = New Vellelio.UI.FdRadioButtonExt
+        Me.rdbFalse = New Vellelio.UI.FdRadioButtonExt
+        Me.rdbNull = New Vellelio.UI.FdRadioButtonExt
+        Me.rdbNotNull = New Vellelio.UI.FdRadioButtonExt
+        Me.rdbAll = New Vellelio.UI.FdRadioButtonExt
         Me.lblRigaRossa = New System.Windows.Forms.Label
         Me.SuspendLayout()
         '

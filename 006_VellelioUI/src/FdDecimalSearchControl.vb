@@ -32,7 +32,7 @@ Public Class FdDecimalSearchControl
             If Not (txt.Text.ToUpper = "NULL" OrElse txt.Text.ToUpper = "!NULL") Then
                 If Not IsNumeric(txt.Text) Then
                     txt.Focus()
-                    MsgBox_Fatto.Warning(, fdStr)
+                    MsgBox_Fatto.Warning(Nothing, fdStr)
                     searchControlErroriDuranteValidateCampiDiRicerca = True
                     Return False
                 End If
@@ -50,7 +50,7 @@ Public Class FdDecimalSearchControl
         Dim s As String = txtScattered.Text
 
         If s.Trim(" ").ToUpper = "!" Then
-            MsgBox_Fatto.Information(, Traduci("Il campo 'Valori sparsi' non accetta il carattere '!' da solo"))
+            MsgBox_Fatto.Information(Nothing, Traduci("Il campo 'Valori sparsi' non accetta il carattere '!' da solo"))
             searchControlErroriDuranteValidateCampiDiRicerca = True
             Return False
         End If
@@ -72,7 +72,7 @@ Public Class FdDecimalSearchControl
                         txtScattered.Text.Substring(idx, 1) = "." Or _
                         txtScattered.Text.Substring(idx, 1) = "," Or _
                         (txtScattered.Text.Substring(idx, 1) >= "0" And txtScattered.Text.Substring(idx, 1) <= "9")) Then
-                    MsgBox_Fatto.Information(, Traduci("Il campo 'Valori sparsi' per il valore 'diverso da' accetta solo spazi e numeri"))
+                    MsgBox_Fatto.Information(Nothing, Traduci("Il campo 'Valori sparsi' per il valore 'diverso da' accetta solo spazi e numeri"))
                     searchControlErroriDuranteValidateCampiDiRicerca = True
                     Return False
                 End If
@@ -85,7 +85,7 @@ Public Class FdDecimalSearchControl
                         txtScattered.Text.Substring(idx, 1) = "." Or _
                         txtScattered.Text.Substring(idx, 1) = "," Or _
                         (txtScattered.Text.Substring(idx, 1) >= "0" And txtScattered.Text.Substring(idx, 1) <= "9")) Then
-                    MsgBox_Fatto.Information(, Traduci("Il campo 'Valori sparsi' accetta solo spazi e numeri"))
+                    MsgBox_Fatto.Information(Nothing, Traduci("Il campo 'Valori sparsi' accetta solo spazi e numeri"))
                     searchControlErroriDuranteValidateCampiDiRicerca = True
                     Return False
                 End If
@@ -93,7 +93,7 @@ Public Class FdDecimalSearchControl
         End If
         Return True
     End Function
-    Public Function FdVerifySearchCondition() As Boolean
+    Public Function FdVerifySearchCondition() As Boolean Implements IFdSearchControl.FdVerifySearchCondition
         If Not FdValidateTextBox(Me.txtFrom) Then
             Return False
         End If
@@ -220,7 +220,7 @@ Public Class FdDecimalSearchControl
             'Se è stato inserito un valore nel campo 'Valori sparsi' ripulisco i campi 'Da - Al'
             If txtScattered.Text <> "" Then
                 If txtFrom.Text <> "" OrElse txtTo.Text <> "" Then
-                    MsgBox_Fatto.Information(, Traduci("Ricerca per 'Valori sparsi' i campi 'Dal-Al' vengono ripuliti"))
+                    MsgBox_Fatto.Information(Nothing, Traduci("Ricerca per 'Valori sparsi' i campi 'Dal-Al' vengono ripuliti"))
                     txtFrom.Text = ""
                     txtTo.Text = ""
                 End If
@@ -310,10 +310,10 @@ Public Class FdDecimalSearchControl
 
         ' Warnings appear when the range boxes hold text but no range filter was derived from it.
         If _filter = ControlFilter.CF_NONE AndAlso (txtFrom.Text <> String.Empty OrElse txtTo.Text <> String.Empty) Then
-            MsgBox_Fatto.Warning(, Traduci("Il campo 'Da' contiene un valore non valido e varrà ignorato (valori ammessi: numeri)"))
+            MsgBox_Fatto.Warning(Nothing, Traduci("Il campo 'Da' contiene un valore non valido e varrà ignorato (valori ammessi: numeri)"))
         End If
         If _filter = ControlFilter.CF_NONE AndAlso (txtFrom.Text <> String.Empty OrElse txtTo.Text <> String.Empty) Then
-            MsgBox_Fatto.Warning(, Traduci("Il campo 'A' contiene un valore non valido e varrà ignorato (valori ammessi: numeri)"))
+            MsgBox_Fatto.Warning(Nothing, Traduci("Il campo 'A' contiene un valore non valido e varrà ignorato (valori ammessi: numeri)"))
         End If
 
         select_from = ""

@@ -85,7 +85,7 @@ Public Class FdExcelExt
   Public Shared Function ChiudiExcelAperti(ByVal silenzioso As Boolean) As Boolean
     If Env.ContaProcessiNellaSessione("EXCEL.EXE") > 0 Then
       If Not silenzioso Then
-        If MsgBox_Fatto.Question(Nothing, Shortcut.Traduci("Per proseguire tutti i processi 'Excel' verranno chiusi (senza salvare).") & Shortcut.CrLfDoppio & Shortcut.Traduci("Sei certo di voler proseguire?"), MsgBox_Fatto.QuestionBoxDefaultButton.Secondo) = DialogResult.No Then Return False
+        If MsgBox_Fatto.Question(Nothing, Shortcut.Traduci("Per proseguire tutti i processi 'Excel' verranno chiusi (senza salvare).") & Shortcut.CrLfDoppio & Shortcut.Traduci("Sei certo di voler proseguire?"), MsgBox_Fatto.QuestionBoxDefaultButton.No) = DialogResult.No Then Return False
       End If
       ' Unsaved work in every excel process is lost; False comes only when the user declines.
       Dim processi As Process() = Process.GetProcessesByName("excel")

@@ -305,13 +305,13 @@ Public Class FdExtensionBaseForm
             FormSaveSettings.Utenti = SetFormFieldsBeforeWriteToXML(True, True) 'Metodo che ritorna la lista degli utenti
             FormSaveSettings.ShowDialog(Me)
             Select Case FormSaveSettings.Risposta
-                Case FdSaveVideoSettingsForm.RispostaEnum.Salva
+                Case FdSaveVideoSettingsForm.RispostaEnum.ConPopUp
                     SetFormFieldsBeforeWriteToXML(True)
-                Case FdSaveVideoSettingsForm.RispostaEnum.SalvaSenzaPopUp
+                Case FdSaveVideoSettingsForm.RispostaEnum.SenzaPopUp
                     SetFormFieldsBeforeWriteToXML(False)
                 Case FdSaveVideoSettingsForm.RispostaEnum.Cancella
                     SetFormFieldsDeleteFromXML()
-                Case FdSaveVideoSettingsForm.RispostaEnum.CopiaDaUtente
+                Case FdSaveVideoSettingsForm.RispostaEnum.Copia
                     SetFormFieldsCopyXMLFromUser(FormSaveSettings.cmbUtenti.Text)
             End Select
         ElseIf e.StatusBarPanel Is stpMainCustom Then

@@ -163,7 +163,7 @@ Friend Class FdInputControlBase
         If searchDialog.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK Then
             ' Takes the FdColumnName field of the first returned record. It is assigned
             ' through the overridable FdValue so the derived control shows it.
-            Me.FdValue = searchDialog.Records(0)(Me.FdColumnName)
+            Me.FdValue = searchDialog.FdRows(0)(Me.FdColumnName)
         End If
 
         ' A form shown with ShowDialog is not disposed when it closes, so it is disposed here.

@@ -629,7 +629,7 @@ Partial Public Class FdMultilineEditorForm
         Try
             ' Se è già presente del testo, andiamo a sostituirlo?
             If Me.txtNote.Text <> "" Then
-                If MsgBox.Question(Me, Vellelio.Shortcut.Traduci("Testo già presente. Vuoi sostituirlo?"), MsgBox.QuestionBoxDefaultButton.Button1) = Windows.Forms.DialogResult.No Then
+                If MsgBox.Question(Me, Vellelio.Shortcut.Traduci("Testo già presente. Vuoi sostituirlo?"), MsgBox.QuestionBoxDefaultButton.Yes) = Windows.Forms.DialogResult.No Then
                     Exit Sub
                 End If
             End If

@@ -61,7 +61,7 @@ Public Class FdPasswordChangeForm
         ' Chiedo conferma
         MsgBox_Fatto.AutoSize = True
         ' The default is the second button, so pressing Enter alone does not confirm.
-        If MsgBox_Fatto.Question(Me, Vellelio.Shortcut.Traduci("Confermi di voler cambiare la password?") & Vellelio.Shortcut.CrLfDoppio & Vellelio.Shortcut.Traduci("ATTENZIONE!") & " - " & Vellelio.Shortcut.Traduci("Nessuno sarà in grado di recuperarla"), MsgBox_Fatto.QuestionBoxDefaultButton.Second) = DialogResult.No Then
+        If MsgBox_Fatto.Question(Me, Vellelio.Shortcut.Traduci("Confermi di voler cambiare la password?") & Vellelio.Shortcut.CrLfDoppio & Vellelio.Shortcut.Traduci("ATTENZIONE!") & " - " & Vellelio.Shortcut.Traduci("Nessuno sarà in grado di recuperarla"), MsgBox_Fatto.QuestionBoxDefaultButton.No) = DialogResult.No Then
             Exit Sub
         End If
 

@@ -56,7 +56,7 @@ Public Class FdSaveVideoSettingsForm
         Me.Close()
     End Sub
 
-    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         Risposta = RispostaEnum.Annulla
         Me.Close()
     End Sub

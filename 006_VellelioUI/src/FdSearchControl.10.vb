@@ -16,9 +16,6 @@ Partial Public Class FdSearchControl
 
 #Region "Properties"
 	' property appresent nella designer 
-	Public Property FdTableName As String
-	Public Property FdTableName_Visualization As String
-	Public Property FdConfiguration As FdSearchConfiguration
 		' nome della tabella da visualizzare nella form
 		' Di norma coincide con la search table, ma può essere diversa:
 		' - ad esempio nelle tabelle chiamate che permettono di restituire
@@ -27,12 +24,6 @@ Partial Public Class FdSearchControl
 		'   Es. in possesso di una tabella che collega impiegati e clienti, FdTableName_Visualization deve
 		'       essere impostata o a Impiegato o a Cliente, di volta in volta
 	' funzionamento del controllo FdSearchControl
-	Public Property FdAllowNew As Boolean
-	Public Property FdAllowDuplicate As Boolean
-	Public Property FdAllowModify As Boolean
-	Public Property FdAllowVisualize As Boolean
-	Public Property FdAllowVisualizeWithoutToolButton As Boolean ' se abilitato appare il menu contestuale, quindi anche se FdAllowVisualize è false sarà possibile visualizzare la riga
-	Public Property FdUseItemStyleForSubItems As Boolean
 #End Region
 #Region "Fields"
 	' collegamento al database
@@ -249,7 +240,7 @@ Partial Public Class FdSearchControl
 		If (conto * warowFiltered.Length) > 100000 Then
 			MsgBox_Fatto.AutoSize = True
 			If MsgBox_Fatto.Question(Me.ParentForm, "Il numero di campi da ridimensionare in automatico (-1 e -2) supera 100.000." & Shortcut.CrLfDoppio & _
-				"Per visualizzare più velocemente, vuoi che la larghezza delle colonne (-1 e -2) venga impostata a 100?", MsgBox_Fatto.QuestionBoxDefaultButton.Button1) = DialogResult.Yes Then
+				"Per visualizzare più velocemente, vuoi che la larghezza delle colonne (-1 e -2) venga impostata a 100?", MsgBox_Fatto.QuestionBoxDefaultButton.Yes) = DialogResult.Yes Then
 				For i = 0 To columnConfigs.Count - 1
 					If columnConfigs.Item(i).Width = -1 Or columnConfigs.Item(i).Width = -2 Then
 						lsvSearchResults.Columns.Item(i).Width = 100
@@ -490,7 +481,7 @@ EsciCiSiamo:
 					_tableCheckOnModifyBefore.Clear()
 					rowNuova = _database.Read(_tableCheckOnModifyBefore, pk)
 					If rowNuova Is Nothing Then
-						If MsgBox_Fatto.Question(Me.ParentForm, Traduci("Attenzione! La riga selezionata è stata cancellata da un programma esterno. Impossibile effettuare la modifica.") & Shortcut.CrLfDoppio & Traduci("Effettuare l'aggiornamento dei dati in elenco in modo automatico?"), MsgBox_Fatto.QuestionBoxDefaultButton.Button1) = DialogResult.Yes Then
+						If MsgBox_Fatto.Question(Me.ParentForm, Traduci("Attenzione! La riga selezionata è stata cancellata da un programma esterno. Impossibile effettuare la modifica.") & Shortcut.CrLfDoppio & Traduci("Effettuare l'aggiornamento dei dati in elenco in modo automatico?"), MsgBox_Fatto.QuestionBoxDefaultButton.Yes) = DialogResult.Yes Then
 							' After a refresh the sub still exits, so the user must select the row
 							' again.
 							FdPerformSearch(False, False)
@@ -522,7 +513,7 @@ EsciCiSiamo:
 						End If
 					Next
 					If Not tutteUguali Then
-						If MsgBox_Fatto.Question(Me.ParentForm, Traduci("Attenzione! La riga selezionata è stata modificata da un programma esterno. Impossibile effettuare la modifica, se non dopo aver aggiornato i dati in elenco.") & Shortcut.CrLfDoppio & Traduci("Effettuare l'aggiornamento dei dati in elenco in modo automatico?"), MsgBox_Fatto.QuestionBoxDefaultButton.Button1) = DialogResult.Yes Then
+						If MsgBox_Fatto.Question(Me.ParentForm, Traduci("Attenzione! La riga selezionata è stata modificata da un programma esterno. Impossibile effettuare la modifica, se non dopo aver aggiornato i dati in elenco.") & Shortcut.CrLfDoppio & Traduci("Effettuare l'aggiornamento dei dati in elenco in modo automatico?"), MsgBox_Fatto.QuestionBoxDefaultButton.Yes) = DialogResult.Yes Then
 							FdPerformSearch(False, False)
 						End If
 						Exit Sub

@@ -264,7 +264,7 @@ Partial Public Class FdSearchControl
     ''' Runs for every closed MDI child but acts only on editor forms whose parent is this
     ''' control's form.
     ''' </summary>
-    Private Sub OnMDIChildClosed(ByVal sender As Object, ByVal e As MDIClosedEventArgs)
+    Private Sub OnMDIChildClosed(ByVal sender As Object, ByVal e As MDIEnv.MDIClosedEventArgs)
         ' The flag is cleared first so that it is True only after an editor of this form has
         ' just closed.
         _MDIClosedEditorForm = False

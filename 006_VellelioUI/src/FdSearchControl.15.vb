@@ -377,7 +377,7 @@ Partial Public Class FdSearchControl
                     strMsg &= Traduci("Impossibile modificarne il valore")
                     strMsg = strMsg & CrLfDoppio() & Traduci("Vuoi interrompere l'esecuzione del programma?")
 
-                    If MsgBox_Fatto.Question(Nothing, strMsg, 1) = Windows.Forms.DialogResult.Yes Then
+                    If MsgBox_Fatto.Question(Nothing, strMsg, MsgBox_Fatto.QuestionBoxDefaultButton.No) = Windows.Forms.DialogResult.Yes Then
                         ' Choosing Yes ends the whole process with exit code 1. The Catch below
                         ' never sees it.
                         Environment.Exit(1)
@@ -587,7 +587,7 @@ Partial Public Class FdSearchControl
 
         Private _isDisposed As Boolean
         Private _db As FdDatabase
-        Private _dst As FdDataset
+        Private _dst As SelveLia.DB.FdDataset
         Private _vellelioTabelle As FdVellelioTabelle
         Private _vellelioTabelleDettaglio As FdVellelioTabelleDettaglio
         Private _prevTableName As String
@@ -652,7 +652,7 @@ Partial Public Class FdSearchControl
         Public Sub New(ByVal database As FdDatabase)
             Try
                 _db = database
-                _dst = New FdDataset()
+                _dst = New SelveLia.DB.FdDataset()
                 _vellelioTabelle = New FdVellelioTabelle(_db, _dst.VellelioTabelle)
                 _vellelioTabelleDettaglio = New FdVellelioTabelleDettaglio(_db, _dst.VellelioTabelleDettaglio)
                 _vellelioTabelle.Load()
@@ -734,7 +734,7 @@ Partial Public Class FdSearchControl
     Public Delegate Sub FdItemAddedBeforeEventHandler(ByVal sender As Object, ByVal e As FdRowEventArgs)
     Public Delegate Sub FdItemAddedEventHandler(ByVal sender As Object, ByVal e As FdListViewItemEventArgs)
     Public Delegate Sub FdItemSelectedEventHandler(ByVal sender As Object, ByVal e As FdListViewItemEventArgs)
-    Friend Delegate Sub FdItemSelectedOnMultiselectEventHandler(ByVal sender As Object, ByVal e As System.EventArgs)
+    Public Delegate Sub FdItemSelectedOnMultiselectEventHandler(ByVal sender As Object, ByVal e As System.EventArgs)
 
 #End Region
 

@@ -18,7 +18,7 @@ Partial Public Class FdSearchControl
     Inherits UserControl
 
     Public Delegate Sub FdItemSelectionClearedEventHandler(ByVal sender As Object, ByVal e As EventArgs)
-    Friend Delegate Sub FdItemSelectionClearedOnMultiselectEventHandler(ByVal sender As Object, ByVal e As EventArgs)
+    Public Delegate Sub FdItemSelectionClearedOnMultiselectEventHandler(ByVal sender As Object, ByVal e As EventArgs)
     Public Delegate Sub FdItemsContextMenuPopupEventHandler(ByVal sender As Object, ByVal e As FdRowContextMenuPopupEventArgs)
     Public Delegate Sub FdLeaveSearchFieldEventHandler(ByVal sender As Object, ByVal e As EventArgs)
     Public Delegate Sub FdLoadedEventHandler(ByVal sender As Object, ByVal e As EventArgs)
@@ -42,7 +42,7 @@ Partial Public Class FdSearchControl
     Public Delegate Sub FdSearchBeginFromCntSearchEventHandler(ByVal sender As Object, ByVal e As EventArgs)
     Public Delegate Sub FdSearchEndBeforeFillListViewEventHandler(ByVal sender As Object, ByVal e As EventArgs)
     Public Delegate Sub FdSearchEndEventHandler(ByVal sender As Object, ByVal e As EventArgs)
-    Friend Delegate Sub FdSearchInterruptedEventHandler(ByVal sender As Object, ByVal e As EventArgs)
+    Public Delegate Sub FdSearchInterruptedEventHandler(ByVal sender As Object, ByVal e As EventArgs)
     Public Delegate Sub FdSumColumnsEventHandler(ByVal sender As Object, ByVal e As FdRowClickEventArgs)
     ''' <summary>
     ''' Handlers can set Cancel on the CancelEventArgs to stop the visualization.

@@ -34,7 +34,10 @@ Partial Public Class FdSearchControl
     ''' <remarks>Con il ByVal permette di capire se l'utente ha lasciato la tabella e il contesto impliciti come primi due parametri tra '##'</remarks>
     <Description("Imposta il comando di ricerca SQL"), _
     Category("Vellelio")> _
-    Public WriteOnly Property FdQueryCommandText(Optional ByVal tabellaEContestoSonoPresentiTraCancellettiAllInizioDellaStringa As Boolean = False) As String
+    Public Property FdQueryCommandText(Optional ByVal tabellaEContestoSonoPresentiTraCancellettiAllInizioDellaStringa As Boolean = False) As String
+        Get
+            Return _queryCommandText
+        End Get
         Set(ByVal Value As String)
             ' FdDataset must be assigned before this property, because the visualization dataset
             ' below is taken from it.

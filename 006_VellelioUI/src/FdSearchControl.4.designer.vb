@@ -935,12 +935,6 @@ Partial Public Class FdSearchControl
 #End Region
 
 #Region "Variabili"
-#Region "FdQueryCommandText"
-	Public ReadOnly Property FdQueryCommandText(Optional ByVal tabellaEContestoSonoPresentiTraCancellettiAllInizioDellaStringa As Boolean = False) As String
-		Get
-			Return _queryCommandText
-		End Get
-	End Property
-#End Region
+
 #End Region
 End Class

@@ -1,4 +1,3 @@
-Imports Outlook = Microsoft.Office.Interop.Outlook
 Imports Vellelio.Shortcut
 Imports System.Runtime.InteropServices
 
@@ -17,7 +16,7 @@ Partial Public Class FdSearchControl
         End If
 
         Select Case FdRecordEditorFormOpenMode
-            Case FdEditorBaseForm.OpenMode.Dialog
+            Case FdEditorBaseForm.OpenMode.Modal
             Case FdEditorBaseForm.OpenMode.SDI
                 ' Only the SDI editor is closed before its mode and rows are replaced; dialog and
                 ' MDI editors are reconfigured as they are.
@@ -159,7 +158,7 @@ Partial Public Class FdSearchControl
         Next i
 
         Select Case FdRecordEditorFormOpenMode
-            Case FdEditorBaseForm.OpenMode.Dialog
+            Case FdEditorBaseForm.OpenMode.Modal
                 ' The list is searched again only when the dialog returns OK; cancelling leaves
                 ' the results as they were.
                 If FdRecordEditorForm.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then

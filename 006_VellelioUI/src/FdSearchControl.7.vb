@@ -7,7 +7,6 @@ Imports System.ComponentModel
 Partial Public Class FdSearchControl
     Inherits UserControl
 
-    Private Const SIF_ALL As Integer = 23
 
 #Region " Disposazione "
 
@@ -139,7 +138,7 @@ Partial Public Class FdSearchControl
         '
         If _recordEditorForm Is Nothing OrElse _recordEditorForm.IsDisposed Then
 
-            _recordEditorForm = CType(Utils.CreateFormInstanceFromFullTypeName(_recordEditorFormFullTypeName), FdEditorBaseForm)
+            _recordEditorForm = CType(MDIEnv.Utils.CreateFormInstanceFromFullTypeName(_recordEditorFormFullTypeName), FdEditorBaseForm)
 
             If _recordEditorForm Is Nothing Then
                 MsgBox_Fatto.Stop(ParentForm, _
@@ -164,7 +163,7 @@ Partial Public Class FdSearchControl
             ' copied. CreateGraphics forces its handle to be created first. Any failure is only
             ' reported, and the editor form is kept and used anyway.
             Try
-                recordEditorFormTemp = CType(Utils.CreateFormInstanceFromFullTypeName(_recordEditorFormFullTypeName), FdEditorBaseForm)
+                recordEditorFormTemp = CType(MDIEnv.Utils.CreateFormInstanceFromFullTypeName(_recordEditorFormFullTypeName), FdEditorBaseForm)
                 recordEditorFormTemp.CreateGraphics()
                 _recordEditorForm.Height = recordEditorFormTemp.Height
                 If Not recordEditorFormTemp Is Nothing Then
@@ -309,7 +308,7 @@ Partial Public Class FdSearchControl
                 Try
                     If FdDataset.Tables.Contains("VellelioTabelleStorico") Then
                         For indexHistoryManagedTablesNames As Integer = 0 To _historyManagedTablesNames.Length - 1
-                            If _database.Exists(FdDataset.Tables("VellelioTabelleStorico"), _historyManagedTablesNames(indexHistoryManagedTablesNames)) Then
+                            If _database.Exists(FdDataset.Tables("VellelioTabelleStorico"), New Object() {_historyManagedTablesNames(indexHistoryManagedTablesNames)}) Then
                                 historyLoaded = True
                                 Exit For
                             End If

@@ -466,7 +466,7 @@ Optional ByVal useTempOrder As Boolean = False)
                 messaggio = messaggio & Shortcut.Traduci("Vuoi vedere tutte le righe selezionate?")
                 If MsgBox_Fatto.Question(Me.ParentForm, messaggio, _
                         Shortcut.Traduci("La selezione ha superato il valore di avvertimento"), _
-                        MsgBox_Fatto.QuestionBoxDefaultButton.DefaultButton2) = DialogResult.No Then
+                        MsgBox_Fatto.QuestionBoxDefaultButton.No) = DialogResult.No Then
                     numeroDiRecInSearch = Math.Abs(FdConfiguration.MaxRecords)
                 End If
             End If
@@ -481,7 +481,7 @@ Optional ByVal useTempOrder As Boolean = False)
                     & Shortcut.Traduci("(Con il rischio di errore per memoria insufficiente)")
                 If MsgBox_Fatto.Question(Me.ParentForm, messaggio, _
                         Shortcut.Traduci("La selezione ha superato il valore di avvertimento"), _
-                        MsgBox_Fatto.QuestionBoxDefaultButton.DefaultButton2) = DialogResult.No Then
+                        MsgBox_Fatto.QuestionBoxDefaultButton.No) = DialogResult.No Then
                     numeroDiRecInSearch = Math.Abs(Vellelio.UI.Common.Base.FdMassimoNumeroDiRecordPerAvvisoInSearchDaParametri)
                 End If
             End If

@@ -20,7 +20,7 @@ Partial Class FdSearchControlBase
     '(Il metodo Codice non può essere modificato con l'editor del codice.)
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.lblDescription = New Vellelio.FdLabelExt
+        Me.lblDescription = New Vellelio.UI.FdLabelExt
         Me.SuspendLayout()
         '
         'lblDescription

@@ -14,8 +14,8 @@ Partial Class FdSearchDettaglioCampiControl
     'Richiesto da Progettazione Windows Form
     Private components As System.ComponentModel.IContainer
 
-    Friend WithEvents lblCampo As Vellelio.FdLabelExt
-    Friend WithEvents txtValore As Vellelio.FdTextBoxExt
+    Friend WithEvents lblCampo As Vellelio.UI.FdLabelExt
+    Friend WithEvents txtValore As Vellelio.UI.FdTextBoxExt
     Friend WithEvents lblLinea As System.Windows.Forms.Label
 
     'NOTA: la procedura che segue è richiesta da Progettazione Windows Form
@@ -23,8 +23,8 @@ Partial Class FdSearchDettaglioCampiControl
     '(Il metodo Codice non può essere modificato con l'editor del codice.)
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.lblCampo = New Vellelio.FdLabelExt
-        Me.txtValore = New Vellelio.FdTextBoxExt
+        Me.lblCampo = New Vellelio.UI.FdLabelExt
+        Me.txtValore = New Vellelio.UI.FdTextBoxExt
         Me.lblLinea = New System.Windows.Forms.Label
         Me.SuspendLayout()
         '

@@ -654,7 +654,7 @@ Public Class FdSearchForm
 
     Public ReadOnly Property FdSelectedRowsIndex(ByVal index As Integer) As Integer
         Get
-            Return cntSearch(index)
+            Return cntSearch.FdSelectedIndices(index)
         End Get
     End Property
 

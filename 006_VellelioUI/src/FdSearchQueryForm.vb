@@ -201,7 +201,7 @@ Public Class FdSearchQueryForm
             cntSearch.FdShowExportButton = value
         End Set
     End Property
-    <ComponentModel.Category("Vellelio"), ComponentModel.Description("Mostra tutte le colonne alla prima visualizzazione della form"), ComponentModel.DefaultValue(False)>
+    <System.ComponentModel.Category("Vellelio"), System.ComponentModel.Description("Mostra tutte le colonne alla prima visualizzazione della form"), System.ComponentModel.DefaultValue(False)>
     Public Property FdShowAllColumnsAtFirstVisualization As Boolean
         Get
             Return cntSearch.FdShowAllColumnsAtFirstVisualization
@@ -212,7 +212,7 @@ Public Class FdSearchQueryForm
     End Property
 
 
-    <ComponentModel.Category("Vellelio"), ComponentModel.Description("Forza la visualizzazione di tutte le colonne, senza tener conto della configurazione"), ComponentModel.DefaultValue(False)>
+    <System.ComponentModel.Category("Vellelio"), System.ComponentModel.Description("Forza la visualizzazione di tutte le colonne, senza tener conto della configurazione"), System.ComponentModel.DefaultValue(False)>
     Public Property FdShowAllColumnsAlways As Boolean
         Get
             Return cntSearch.FdShowAllColumnsAlways
@@ -328,7 +328,7 @@ Public Class FdSearchQueryForm
             Return cntSearch.FdForcePerformSearchOnLoad
         End Get
     End Property
-    <ComponentModel.Category("Vellelio"),ComponentModel.Description("Usa gli attributi della riga per ogni colonna")>
+    <System.ComponentModel.Category("Vellelio"),System.ComponentModel.Description("Usa gli attributi della riga per ogni colonna")>
     Public Property FdUseItemStyleForSubItems As Boolean
         Set(ByVal value As Boolean)
             cntSearch.FdUseItemStyleForSubItems = value
@@ -380,7 +380,7 @@ Public Class FdSearchQueryForm
         End Set
     End Property
 
-    <ComponentModel.Category("Vellelio"), ComponentModel.Description("Abilita l'utilizzo del pulsante Annulla come CancelButton"), ComponentModel.DefaultValue(False)>
+    <System.ComponentModel.Category("Vellelio"), System.ComponentModel.Description("Abilita l'utilizzo del pulsante Annulla come CancelButton"), System.ComponentModel.DefaultValue(False)>
     Public Property FdEnableCancelButtonOnEscape() As Boolean
         Set(value As Boolean)
             cntSearch.FdEnableCancelButtonOnEscape = value
@@ -389,7 +389,7 @@ Public Class FdSearchQueryForm
             Return cntSearch.FdEnableCancelButtonOnEscape
         End Get
     End Property
-    <ComponentModel.Category("Vellelio"), ComponentModel.Description("Abilita l'utilizzo del pulsante OK come AcceptButton"), ComponentModel.DefaultValue(False)>
+    <System.ComponentModel.Category("Vellelio"), System.ComponentModel.Description("Abilita l'utilizzo del pulsante OK come AcceptButton"), System.ComponentModel.DefaultValue(False)>
     Public Property FdEnableAcceptButtonOnEnter() As Boolean
         Set(value As Boolean)
             cntSearch.FdEnableAcceptButtonOnEnter = value

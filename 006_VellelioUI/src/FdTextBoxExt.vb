@@ -671,7 +671,7 @@ Public Class FdTextBoxExt
                 Try
                     Dim cfgContext As String = mArgs.Context.Substring(Extension.DeleteConfigurationHeader.Length)
                     'carico la configurazione di default
-                    _dropDownConfig = Base.ReadFromDocumentsAndSettings(Of FdSearchConfiguration)(mArgs.Data.TableName, cfgContext, "", Base.ProfonditaDiLetturaXMLEnum.Utente, False, False)
+                    _dropDownConfig = Base.ReadFromDocumentsAndSettings(mArgs.Data.TableName, cfgContext, "", Base.ProfonditaDiLetturaXMLEnum.Utente, False, False)
                     If _dropDownConfig IsNot Nothing Then
                         'la riscrivo
                         Base.WriteToDocumentsAndSettings(_dropDownConfig, mArgs.Data.TableName, cfgContext, "", True, False)
@@ -708,7 +708,7 @@ Public Class FdTextBoxExt
                     ' The layout is read at the developer level, and an empty configuration is
                     ' used when none is found. The reset branch above reads at the user level
                     ' instead.
-                    _dropDownConfig = Base.ReadFromDocumentsAndSettings(Of FdSearchConfiguration)(_dropDownTableName, _dropDownContext, "", Base.ProfonditaDiLetturaXMLEnum.Sviluppatore, False, False)
+                    _dropDownConfig = Base.ReadFromDocumentsAndSettings(_dropDownTableName, _dropDownContext, "", Base.ProfonditaDiLetturaXMLEnum.Sviluppatore, False, False)
 
                     If _dropDownConfig Is Nothing Then
                         _dropDownConfig = New FdSearchConfiguration()

@@ -1014,7 +1014,7 @@ Public Class FdTreeEditorControl
         End If
 
         ' Cancelliamo gli elementi selezionati nel list view
-        If MsgBox_Fatto.Question(Me.ParentForm, Shortcut.Traduci(element), MsgBox_Fatto.QuestionBoxDefaultButton.Button2) = DialogResult.No Then Exit Sub
+        If MsgBox_Fatto.Question(Me.ParentForm, Shortcut.Traduci(element), MsgBox_Fatto.QuestionBoxDefaultButton.No) = DialogResult.No Then Exit Sub
 
         ' Iniziamo a cancellare...
         Dim item As ListViewItem
@@ -1033,7 +1033,7 @@ Public Class FdTreeEditorControl
                     If MsgBox_Fatto.Question(Me.ParentForm, _
                                                    Shortcut.Traduci("L'elemento") & Shortcut.TraApici(tempRow.Descrizione, "'", "'", True) & _
                                                    Shortcut.Traduci("ha nodi figli.") & Shortcut.CrLf() & _
-                                                   Shortcut.Traduci("Cancellare comunque?"), MsgBox_Fatto.QuestionBoxDefaultButton.Button2) = DialogResult.No Then
+                                                   Shortcut.Traduci("Cancellare comunque?"), MsgBox_Fatto.QuestionBoxDefaultButton.No) = DialogResult.No Then
                         bDelokay = False
                     End If
                 End If
@@ -1600,7 +1600,7 @@ Public Class FdTreeEditorControl
                 'Attivo il timer dopo tot millisecondi verifica...
                 tmrExpand.Enabled = False
                 tmrExpand.Enabled = True
-                Console.WriteLine(Me.Name & ":abilito il timer")
+                System.Console.WriteLine(Me.Name & ":abilito il timer")
                 lastnode = node
             End If
 
@@ -1611,7 +1611,7 @@ Public Class FdTreeEditorControl
             ' With no node under the pointer the selection is cleared, so a drop there finds
             ' SelectedNode Nothing and is ignored.
             tvwSets.SelectedNode = Nothing
-            Console.WriteLine(Me.Name & ": disabilito")
+            System.Console.WriteLine(Me.Name & ": disabilito")
 
         End If
 
@@ -1927,7 +1927,7 @@ Public Class FdTreeEditorControl
     End Sub
 
     Private Sub tmrExpand_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrExpand.Tick
-        Console.WriteLine(Me.Name & ": timer tick")
+        System.Console.WriteLine(Me.Name & ": timer tick")
         ' One-shot: expands the hovered node once and stops the timer.
         If Not Me.tvwSets.SelectedNode Is Nothing AndAlso Not Me.tvwSets.SelectedNode.IsExpanded Then
             Me.tvwSets.SelectedNode.Expand()

@@ -116,7 +116,7 @@ Public Class PopupManagementClass
     If sonoInTest Then
       If CType(Env.ProductRelease, vellelio.configuration.env.ProductReleaseEnum) = 310 Then
         applicazionePopup = "Y:\Vellelio310.System\Applications\Vellelio310.PopUpNotifica\bin\Vellelio310.PopUpNotifica.exe"
-      ElseIf CType(Env.ProductRelease, vellelio.configuration.env.ProductReleaseEnum) = vellelio.configuration.env.ProductReleaseEnum.Release2015 Then
+      ElseIf CType(Env.ProductRelease, vellelio.configuration.env.ProductReleaseEnum) = vellelio.configuration.env.ProductReleaseEnum.VS2015 Then
         applicazionePopup = "Y:\Vellelio__2015.System\Applications\Vellelio.PopUpNotifica\bin\Vellelio.PopUpNotifica.exe"
       End If
     Else
@@ -126,7 +126,7 @@ Public Class PopupManagementClass
       If CType(Env.ProductRelease, vellelio.configuration.env.ProductReleaseEnum) = 310 Then
         applicazionePopup = Path.Combine(applicazionePopup, "Vellelio310.MenuUI")
         applicazionePopup = Path.Combine(applicazionePopup, "Vellelio310.PopUpNotifica.exe")
-      ElseIf CType(Env.ProductRelease, vellelio.configuration.env.ProductReleaseEnum) = vellelio.configuration.env.ProductReleaseEnum.Release2015 Then
+      ElseIf CType(Env.ProductRelease, vellelio.configuration.env.ProductReleaseEnum) = vellelio.configuration.env.ProductReleaseEnum.VS2015 Then
         applicazionePopup = Path.Combine(applicazionePopup, "Vellelio.MenuUI")
         applicazionePopup = Path.Combine(applicazionePopup, "Vellelio.PopUpNotifica.exe")
       End If

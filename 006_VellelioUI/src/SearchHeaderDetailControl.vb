@@ -68,7 +68,7 @@ Public Class SearchHeaderDetailControl
     End Sub
 
 #Region "Properties del controllo"
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public Property AdDatabase() As Vellelio.Data.FdDatabase
         Get
             Return _database
@@ -77,7 +77,7 @@ Public Class SearchHeaderDetailControl
             _database = value
         End Set
     End Property
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public Property AdDataset() As DataSet
         Get
             Return _dataset
@@ -86,7 +86,7 @@ Public Class SearchHeaderDetailControl
             _dataset = value
         End Set
     End Property
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public Property AdDatasetVisualization() As DataSet
         Get
             Return _datasetVisualization
@@ -95,7 +95,7 @@ Public Class SearchHeaderDetailControl
             _datasetVisualization = value
         End Set
     End Property
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public Property AdHeaderTableName() As String
         Get
             Return _headerTableName
@@ -104,7 +104,7 @@ Public Class SearchHeaderDetailControl
             _headerTableName = value
         End Set
     End Property
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public Property AdHeaderVisualizationTableName() As String
         Get
             Return _headerVisualizationTableName
@@ -113,7 +113,7 @@ Public Class SearchHeaderDetailControl
             _headerVisualizationTableName = value
         End Set
     End Property
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public Property AdDetailTableName() As String
         Get
             Return _detailTableName
@@ -122,7 +122,7 @@ Public Class SearchHeaderDetailControl
             _detailTableName = value
         End Set
     End Property
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public Property AdDetailVisualizationTableName() As String
         Get
             Return _detailVisualizationTableName
@@ -132,7 +132,7 @@ Public Class SearchHeaderDetailControl
         End Set
     End Property
 
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public Property AdDetailMantainManualFilterOnHeaderChange() As Boolean
         Get
             Return _detailMantainManualFilterOnHeaderChange
@@ -143,7 +143,7 @@ Public Class SearchHeaderDetailControl
     End Property
 
 
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public Property AdContext() As String
         Get
             Return _context
@@ -153,7 +153,7 @@ Public Class SearchHeaderDetailControl
         End Set
     End Property
 
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public Property AdContextAdditional() As String
         Get
             Return _contextAdditional
@@ -163,14 +163,14 @@ Public Class SearchHeaderDetailControl
         End Set
     End Property
 
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public ReadOnly Property AdHeaderRows() As DataRow()
         Get
             Return cntTestataSearch.FdRows
         End Get
     End Property
 
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public ReadOnly Property AdSelectedRowHeader() As DataRow
         Get
             ' In multiselect a single row is not meaningful. Use the rows passed by
@@ -181,27 +181,27 @@ Public Class SearchHeaderDetailControl
             Return _selectedRowHeader
         End Get
     End Property
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public ReadOnly Property AdSelectedRowIndexHeader() As Integer
         Get
             Return _selectedRowIndexHeader
         End Get
     End Property
 
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public ReadOnly Property AdSelectedRowDetail() As DataRow
         Get
             Return _selectedRowDetail
         End Get
     End Property
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public ReadOnly Property AdSelectedRowIndexDetail() As Integer
         Get
             Return _selectedRowIndexDetail
         End Get
     End Property
 
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public ReadOnly Property AdDetailRows() As DataRow()
         Get
             Return cntDettaglioSearch.FdRows
@@ -209,7 +209,7 @@ Public Class SearchHeaderDetailControl
     End Property
 
 
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public ReadOnly Property AdSelectedRowsDetail() As DataRow()
         Get
             Return Me.cntDettaglioSearch.FdSelectedRows_Slow_DontUseRecursively
@@ -218,7 +218,7 @@ Public Class SearchHeaderDetailControl
 
     ' Fa schifo, ma siccome i controlli non sono gestiti bene e il datarow non rimane selezionato neanche provando a reimpostarlo
     ' la lista degli indici selezionati può servire come seconda possibilità.
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public ReadOnly Property AdSelectedRowsIndexDetail() As Integer()
         Get
             ' With no selection, Count-1 is -1 and the array is empty. The indices are copied from
@@ -229,7 +229,7 @@ Public Class SearchHeaderDetailControl
         End Get
     End Property
 
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public Property AdHeaderFilterOnStart() As String
         Get
             Return _headerFilterOnStart
@@ -239,7 +239,7 @@ Public Class SearchHeaderDetailControl
         End Set
     End Property
 
-    <ComponentModel.Browsable(True)> _
+    <System.ComponentModel.Browsable(True)> _
     Public Property AdHeaderDescription() As String
         Get
             Return Me.cntTestataSearch.FdTestoInAltoADestraTesto
@@ -249,7 +249,7 @@ Public Class SearchHeaderDetailControl
         End Set
     End Property
 
-    <ComponentModel.Browsable(True)> _
+    <System.ComponentModel.Browsable(True)> _
     Public Property AdHeaderDescriptionFont() As Font
         Get
             Return Me.cntTestataSearch.FdTestoInAltoADestraFont
@@ -258,7 +258,7 @@ Public Class SearchHeaderDetailControl
             Me.cntTestataSearch.FdTestoInAltoADestraFont = value
         End Set
     End Property
-    <ComponentModel.Browsable(True)> _
+    <System.ComponentModel.Browsable(True)> _
     Public Property AdHeaderDescriptionForeColor() As Color
         Get
             Return Me.cntTestataSearch.FdTestoInAltoADestraColore
@@ -267,7 +267,7 @@ Public Class SearchHeaderDetailControl
             Me.cntTestataSearch.FdTestoInAltoADestraColore = value
         End Set
     End Property
-    <ComponentModel.Browsable(True)> _
+    <System.ComponentModel.Browsable(True)> _
     Public Property AdHeaderDescriptionBackColor() As Color
         Get
             Return cntTestataSearch.FdTestoInAltoADestraColoreBack
@@ -278,7 +278,7 @@ Public Class SearchHeaderDetailControl
     End Property
 
 
-    <ComponentModel.Browsable(True)> _
+    <System.ComponentModel.Browsable(True)> _
     Public Property AdHeaderAllowMultiSelect() As Boolean
         Get
             Return _headerAllowMultiSelect
@@ -288,7 +288,7 @@ Public Class SearchHeaderDetailControl
         End Set
     End Property
 
-    <ComponentModel.Browsable(True)> _
+    <System.ComponentModel.Browsable(True)> _
     Public Property AdDetailDescription() As String
         Get
             Return cntDettaglioSearch.FdTestoInAltoADestraTesto
@@ -298,7 +298,7 @@ Public Class SearchHeaderDetailControl
         End Set
     End Property
 
-    <ComponentModel.Browsable(True)> _
+    <System.ComponentModel.Browsable(True)> _
     Public Property AdDetailDescriptionFont() As Font
         Get
             Return cntDettaglioSearch.FdTestoInAltoADestraFont
@@ -307,7 +307,7 @@ Public Class SearchHeaderDetailControl
             cntDettaglioSearch.FdTestoInAltoADestraFont = value
         End Set
     End Property
-    <ComponentModel.Browsable(True)> _
+    <System.ComponentModel.Browsable(True)> _
     Public Property AdDetailDescriptionForeColor() As Color
         Get
             Return Me.cntDettaglioSearch.FdTestoInAltoADestraColore
@@ -316,7 +316,7 @@ Public Class SearchHeaderDetailControl
             Me.cntDettaglioSearch.FdTestoInAltoADestraColore = value
         End Set
     End Property
-    <ComponentModel.Browsable(True)> _
+    <System.ComponentModel.Browsable(True)> _
     Public Property AdDetailDescriptionBackColor() As Color
         Get
             Return Me.cntDettaglioSearch.FdTestoInAltoADestraColoreBack
@@ -326,7 +326,7 @@ Public Class SearchHeaderDetailControl
         End Set
     End Property
 
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public Property AdDetailSelectionValuesOnStart() As SelectionValueType()
         Get
             Return _detailSelectionValuesOnStart
@@ -336,7 +336,7 @@ Public Class SearchHeaderDetailControl
         End Set
     End Property
 
-    <ComponentModel.Browsable(True)> _
+    <System.ComponentModel.Browsable(True)> _
     Public Property AdDetailAllowMultiSelect() As Boolean
         Get
             Return _detailAllowMultiSelect
@@ -346,7 +346,7 @@ Public Class SearchHeaderDetailControl
         End Set
     End Property
 
-    <ComponentModel.Browsable(True)> _
+    <System.ComponentModel.Browsable(True)> _
     Public Property AdDisposeAutomaticInControl() As Boolean
         Get
             Return _disposeAutomaticInControl
@@ -356,7 +356,7 @@ Public Class SearchHeaderDetailControl
         End Set
     End Property
 
-    <ComponentModel.Browsable(True)> _
+    <System.ComponentModel.Browsable(True)> _
     Public Property AdDetailShowToolBar() As Boolean
         Get
             Return cntDettaglioSearch.FdShowToolBar
@@ -366,7 +366,7 @@ Public Class SearchHeaderDetailControl
         End Set
     End Property
 
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public Property AdSQLFilter() As String
         Get
             Return cntTestataSearch.FdSQLFilter
@@ -376,7 +376,7 @@ Public Class SearchHeaderDetailControl
         End Set
     End Property
 
-    <ComponentModel.Browsable(True)> _
+    <System.ComponentModel.Browsable(True)> _
     Public Property AdHeaderQueryAlVolo_LeColonneNonCambieranno_NonControllareIlComandoMemorizzato() As Boolean
         Get
             Return _headerQueryAlVolo_LeColonneNonCambieranno_NonControllareIlComandoMemorizzato
@@ -386,7 +386,7 @@ Public Class SearchHeaderDetailControl
         End Set
     End Property
 
-    <ComponentModel.Browsable(True)> _
+    <System.ComponentModel.Browsable(True)> _
     Public Property AdDetailQueryAlVolo_LeColonneNonCambieranno_NonControllareIlComandoMemorizzato() As Boolean
         Get
             Return _detailQueryAlVolo_LeColonneNonCambieranno_NonControllareIlComandoMemorizzato
@@ -397,8 +397,8 @@ Public Class SearchHeaderDetailControl
     End Property
 
 
-    <ComponentModel.Description("Percentuale altezza componente header in funzione dell' altezza dell'oggetto ")> _
-   <ComponentModel.DefaultValue(50)> _
+    <System.ComponentModel.Description("Percentuale altezza componente header in funzione dell' altezza dell'oggetto ")> _
+   <System.ComponentModel.DefaultValue(50)> _
    Public Property AdPercentHeaderHeight() As Integer
         Get
             Return _percentHeaderHeight
@@ -1175,7 +1175,7 @@ Public Class SearchHeaderDetailControl
         End If
     End Sub
 
-    Private Sub ParentFormClosing(ByVal sender As Object, ByVal e As ComponentModel.CancelEventArgs)
+    Private Sub ParentFormClosing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
         If _disposeAutomaticInControl Then
             FdDisposing()
         End If

@@ -37,7 +37,7 @@ Partial Public Class VellelioGridBaseRowControl
     '' generata da VellelioGridTemplate.vb al runtime
     '------------------------------------------------------------------------------
 #Region " Variabili private "
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public Property FdPosizioneOriginale() As Int32
         Get
             Return _posizioneOriginale
@@ -47,7 +47,7 @@ Partial Public Class VellelioGridBaseRowControl
         End Set
     End Property
 
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public Property FdPosizioneAttuale() As Int32
         Get
             Return _posizioneAttuale
@@ -57,7 +57,7 @@ Partial Public Class VellelioGridBaseRowControl
         End Set
     End Property
 
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public Property FdTipoRiga() As FdTipoRigaEnum
         Get
             Return _tipoRiga
@@ -67,7 +67,7 @@ Partial Public Class VellelioGridBaseRowControl
         End Set
     End Property
 
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public Property FdCancellazioneDatiOriginaliSilenziosa() As Boolean
         Get
             Return _cancellazioneDatiOriginaliSilenziosa
@@ -83,8 +83,8 @@ Partial Public Class VellelioGridBaseRowControl
     ''' Deve sempre essere invocata nel getter dell'istanza specializzata 
     ''' di FdDesignerVerbCheckTabOrder
     ''' </summary>
-    <ComponentModel.Browsable(False)> _
-    Protected ReadOnly Property FdDesigner() As ComponentModel.Design.IDesigner
+    <System.ComponentModel.Browsable(False)> _
+    Protected ReadOnly Property FdDesigner() As System.ComponentModel.Design.IDesigner
         Get
             Return Vellelio.UI.Design.FdDesigner.GetDesigner(Me)
         End Get
@@ -102,15 +102,15 @@ Partial Public Class VellelioGridBaseRowControl
     ''' The handler is bound to an overridable method, so a derived row's override is the one that
     ''' runs.
     ''' </summary>
-    Dim _FdDesignerVerbCheckTabOrder As New ComponentModel.Design.DesignerVerb( _
+    Dim _FdDesignerVerbCheckTabOrder As New System.ComponentModel.Design.DesignerVerb( _
             "Check TabOrder", AddressOf FdDesignerVerbPerformCheckTabOrder)
 
     ''' <summary>
     ''' Se si eredita da questa classe occorre effettuare
     ''' un Shadow di questa proprietà in modo che essa punti
-    ''' ad un ComponentModel.Design.DesignerVerb "specializzato"
+    ''' ad un System.ComponentModel.Design.DesignerVerb "specializzato"
     ''' </summary>
-    Protected Overridable ReadOnly Property FdDesignerVerbCheckTabOrder() As ComponentModel.Design.DesignerVerb
+    Protected Overridable ReadOnly Property FdDesignerVerbCheckTabOrder() As System.ComponentModel.Design.DesignerVerb
         Get
             Return _FdDesignerVerbCheckTabOrder
         End Get

@@ -43,6 +43,12 @@ Public Module Base
     Public FdFormClosedForAutomaticButtonActionComponent As Boolean
     Public FdFormClosedForAutomaticButtonActionComponent_UltimaExtensionFormAperta_Name As String
     Friend searchControlErroriDuranteValidateCampiDiRicerca As Boolean
+    ''' <summary>
+    ''' Set to skip the next validation of a search field (for a search not to be run, or after ESC
+    ''' in a key press); the validation that finds one of them clears both.
+    ''' </summary>
+    Friend FdDontPerformSearch As Boolean
+    Friend MessageEscInKeyPressEventOccurred As Boolean
 
 #Region "EnumerativiPerCatturaSchermate"
     Public Enum CatchScreenOperativityEnum
@@ -136,11 +142,11 @@ Public Module Base
 
         ' Matching is case-insensitive. Members with a DescriptionAttribute match by description
         ' only; members without one match by name. Throws ArgumentException when nothing matches.
-        Dim objAttribute As ComponentModel.DescriptionAttribute
+        Dim objAttribute As System.ComponentModel.DescriptionAttribute
 
         For Each Item As FieldInfo In enumType.GetFields
 
-            objAttribute = System.Attribute.GetCustomAttribute(Item, GetType(ComponentModel.DescriptionAttribute))
+            objAttribute = System.Attribute.GetCustomAttribute(Item, GetType(System.ComponentModel.DescriptionAttribute))
 
             If Not objAttribute Is Nothing Then
                 If objAttribute.Description.ToLower() = description.ToLower() Then
@@ -977,7 +983,7 @@ Public Module Base
                 descriptionAttributes = enumFld.GetCustomAttributes(GetType(System.ComponentModel.DescriptionAttribute), False)
 
                 If descriptionAttributes.Length > 0 Then
-                    descriptionText = CType(descriptionAttributes(0), ComponentModel.DescriptionAttribute).Description
+                    descriptionText = CType(descriptionAttributes(0), System.ComponentModel.DescriptionAttribute).Description
                     ' Descriptions are translated, so with BindToDescription the stored value
                     ' depends on the current language.
                     descriptionText = Shortcut.Traduci(descriptionText)
@@ -1334,7 +1340,7 @@ Public Module Base
     Private tableHash As New Hashtable
     '-------------------------------------------------------------------------------------
 
-    Private Sub ConnettiDBLocale()
+    Friend Sub ConnettiDBLocale()
         ' Created once per process and reused; connection details come from the configured
         ' SelveLia database.
         If DbLocale Is Nothing Then

@@ -26,7 +26,7 @@ Namespace Common
         ''' space and a time. Returns empty for anything it cannot read. dateString must not be
         ''' Nothing.
         ''' </summary>
-        Public Function FdParseDate(ByVal dateString As String, ByVal timeAllowed As Boolean) As String
+        <System.Runtime.CompilerServices.Extension()> Public Function FdParseDate(ByVal dateString As String, ByVal timeAllowed As Boolean) As String
             Dim TimeExclusion As String = ""
             If timeAllowed Then
                 ' With time allowed, the entry is "date" or "date time" separated by exactly one
@@ -247,7 +247,7 @@ Namespace Common
         ''' Reading Handle creates the window handle if the form has none yet. Any exception,
         ''' including from a disposed form, is swallowed, and the API result is not checked.
         ''' </summary>
-        Public Sub FdBringWindowToTop(ByVal frm As Form)
+        <System.Runtime.CompilerServices.Extension()> Public Sub FdBringWindowToTop(ByVal frm As Form)
             Try
                 BringWindowToTop(frm.Handle)
             Catch ex As Exception

@@ -72,7 +72,7 @@ Public Module TextBoxDropDown
         ' puoEsegui stays False, so no query runs.
         If senderTestoNormalizzato = deleteConfigurationPattern Then
             MsgBox_Fatto.AutoSize = True
-            If MsgBox_Fatto.Question(Nothing, Traduci("Confermi di voler cancellare l'attuale configurazione dell'indagine relativa a questo controllo 'TextBox'?"), MsgBox_Fatto.QuestionBoxDefaultButton.Second) = Windows.Forms.DialogResult.Yes Then
+            If MsgBox_Fatto.Question(Nothing, Traduci("Confermi di voler cancellare l'attuale configurazione dell'indagine relativa a questo controllo 'TextBox'?"), MsgBox_Fatto.QuestionBoxDefaultButton.No) = Windows.Forms.DialogResult.Yes Then
                 e.Context = Extension.DeleteConfigurationHeader + contesto
                 e.Data.TableName = nomeTabella
             End If

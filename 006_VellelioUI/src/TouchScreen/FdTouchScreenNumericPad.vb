@@ -9,8 +9,8 @@ Public Class FdTouchScreenNumericPad
         InitializeComponent()
     End Sub
 
-    <ComponentModel.Category("Vellelio")> _
-    <ComponentModel.Description("Numero di cifre decimali")> _
+    <System.ComponentModel.Category("Vellelio")> _
+    <System.ComponentModel.Description("Numero di cifre decimali")> _
     Public Property DecimalPlaces() As Int32
         Get
             Return _decimalPlaces
@@ -26,8 +26,8 @@ Public Class FdTouchScreenNumericPad
     End Property
     Private _decimalPlaces As Int32
 
-    <ComponentModel.Category("Vellelio")> _
-    <ComponentModel.Description("Valore visualizzato")> _
+    <System.ComponentModel.Category("Vellelio")> _
+    <System.ComponentModel.Description("Valore visualizzato")> _
     Public Property Value() As Decimal
         Get
             If IsNumeric(txtText.Text) Then
@@ -60,9 +60,9 @@ Public Class FdTouchScreenNumericPad
         End Get
     End Property
 
-    <ComponentModel.Category("Vellelio")> _
-    <ComponentModel.Description("Intestazione del controllo")> _
-    <ComponentModel.Browsable(True)> _
+    <System.ComponentModel.Category("Vellelio")> _
+    <System.ComponentModel.Description("Intestazione del controllo")> _
+    <System.ComponentModel.Browsable(True)> _
     Public Property Label() As FdLabelExt
         Get
             Return lblLabel

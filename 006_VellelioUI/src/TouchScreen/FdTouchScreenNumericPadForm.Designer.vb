@@ -47,7 +47,7 @@ Partial Class FdTouchScreenNumericPadForm
         Me.btnCancel.BackColor = System.Drawing.Color.Transparent
         Me.btnCancel.Font = New System.Drawing.Font("Verdana", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnCancel.ForeColor = System.Drawing.Color.Red
-        Me.btnCancel.KeyType = Vellelio.Enums.TouchScreenKeyType.CancelButton
+        Me.btnCancel.KeyType = Vellelio.UI.TouchScreen.Enums.TouchScreenKeyType.CancelButton
         Me.btnCancel.Location = New System.Drawing.Point(128, 360)
         Me.btnCancel.Name = "btnCancel"
         Me.btnCancel.Pushed = False
@@ -63,7 +63,7 @@ Partial Class FdTouchScreenNumericPadForm
         Me.btnOK.BackColor = System.Drawing.Color.Transparent
         Me.btnOK.Font = New System.Drawing.Font("Verdana", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnOK.ForeColor = System.Drawing.Color.Green
-        Me.btnOK.KeyType = Vellelio.Enums.TouchScreenKeyType.ConfirmButton
+        Me.btnOK.KeyType = Vellelio.UI.TouchScreen.Enums.TouchScreenKeyType.ConfirmButton
         Me.btnOK.Location = New System.Drawing.Point(12, 360)
         Me.btnOK.Name = "btnOK"
         Me.btnOK.Pushed = False

@@ -192,7 +192,7 @@ Public Class FdMDIContainerForm
         wrkRowButtons.Enabled = Me.Enabled
         wrkRowButtons.Testo = "Chiudi"
         wrkRowButtons.ImageIndex = ImageIndex
-        wrkRowButtons.Action = Enums.ButtonAction.CloseForm
+        wrkRowButtons.Action = Enums.ButtonAction.CloseActiveForm
         wrkRowButtons.Visible = True
         _dstMDI.Buttons.AddButtonsRow(wrkRowButtons)
 
@@ -460,7 +460,7 @@ Public Class FdMDIContainerForm
             Case Enums.ButtonAction.Separator
                 Return
 
-            Case Enums.ButtonAction.CloseForm
+            Case Enums.ButtonAction.CloseActiveForm
 
                 If MdiChildren.Length > 0 Then
                     Try
