@@ -319,7 +319,7 @@ Public Class AccodamentoFaxClass
 				binaryReader = Nothing
 				dbSpool.SpoolFaxDettaglio.Row.Dati = dati
 				dbSpool.SpoolFaxDettaglio.Row.UtenteCreazione = Env.User.Name
-				dbSpool.SpoolFaxDettaglio.Row.DataCreazione = dbSystem.SpoolFax.Row.DataCreazione
+				dbSpool.SpoolFaxDettaglio.Row.DataCreazione = dbSpool.SpoolFax.Row.DataCreazione
 				dbSpool.SpoolFaxDettaglio.Add()
 			End If
 

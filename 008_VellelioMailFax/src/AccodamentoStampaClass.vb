@@ -9,7 +9,6 @@ Imports System.Security.Cryptography
 
 Imports Vellelio.Utilities
 
-Imports Outlook = Microsoft.Office.Interop.Outlook
 Imports FAXCOMEXLib
 
 ''' <summary>

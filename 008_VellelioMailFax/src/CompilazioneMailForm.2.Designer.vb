@@ -227,7 +227,7 @@ Partial Public Class CompilazioneMailForm
         'btnChiudi
         '
         Me.btnChiudi.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnChiudi.FdButtonType = Vellelio.UI.Enums.ButtonType.Classic
+        Me.btnChiudi.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnChiudi.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnChiudi.FdTranslate = True
         Me.btnChiudi.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -241,7 +241,7 @@ Partial Public Class CompilazioneMailForm
         'btnAllega
         '
         Me.btnAllega.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnAllega.FdButtonType = Vellelio.UI.Enums.ButtonType.Classic
+        Me.btnAllega.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnAllega.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnAllega.FdTranslate = True
         Me.btnAllega.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -324,7 +324,7 @@ Partial Public Class CompilazioneMailForm
         '
         Me.btnInviaDirettamente.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnInviaDirettamente.FdButtonType = Vellelio.UI.Enums.ButtonType.Classic
+        Me.btnInviaDirettamente.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnInviaDirettamente.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnInviaDirettamente.FdTranslate = True
         Me.btnInviaDirettamente.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -406,7 +406,7 @@ Partial Public Class CompilazioneMailForm
         '
         Me.btnCambiaForm.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnCambiaForm.FdButtonType = Vellelio.UI.Enums.ButtonType.Classic
+        Me.btnCambiaForm.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnCambiaForm.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnCambiaForm.FdTranslate = True
         Me.btnCambiaForm.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -421,7 +421,7 @@ Partial Public Class CompilazioneMailForm
         '
         Me.btnInviaInDifferita.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnInviaInDifferita.FdButtonType = Vellelio.UI.Enums.ButtonType.Classic
+        Me.btnInviaInDifferita.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnInviaInDifferita.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnInviaInDifferita.FdTranslate = True
         Me.btnInviaInDifferita.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -478,7 +478,7 @@ Partial Public Class CompilazioneMailForm
         '
         Me.btnSceltaDestinatariEAllegatiDaExcel.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnSceltaDestinatariEAllegatiDaExcel.FdButtonType = Vellelio.UI.Enums.ButtonType.Classic
+        Me.btnSceltaDestinatariEAllegatiDaExcel.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnSceltaDestinatariEAllegatiDaExcel.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnSceltaDestinatariEAllegatiDaExcel.FdTranslate = True
         Me.btnSceltaDestinatariEAllegatiDaExcel.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -847,7 +847,7 @@ Partial Public Class CompilazioneMailForm
         'btnCaricaTestoDaFile
         '
         Me.btnCaricaTestoDaFile.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnCaricaTestoDaFile.FdButtonType = Vellelio.UI.Enums.ButtonType.Classic
+        Me.btnCaricaTestoDaFile.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnCaricaTestoDaFile.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnCaricaTestoDaFile.FdTranslate = True
         Me.btnCaricaTestoDaFile.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -869,7 +869,7 @@ Partial Public Class CompilazioneMailForm
         '
         'btnInserisciCostante
         '
-        Me.btnInserisciCostante.FdButtonType = Vellelio.UI.Enums.ButtonType.Classic
+        Me.btnInserisciCostante.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnInserisciCostante.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnInserisciCostante.FdTranslate = True
         Me.btnInserisciCostante.FlatStyle = System.Windows.Forms.FlatStyle.System

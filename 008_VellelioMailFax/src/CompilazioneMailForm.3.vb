@@ -326,7 +326,7 @@ Partial Public Class CompilazioneMailForm
 
 		' SpoolMail and SpoolMailDettaglio are committed together once, covering every message
 		' queued above.
-		Globale.dbSystem.Database.Commit(Globale.dbSystem.SpoolMail.Table, Globale.dbSystem.SpoolMailDettaglio.Table)
+		Globale.dbSpool.Database.Commit(Globale.dbSpool.SpoolMail.Table, Globale.dbSpool.SpoolMailDettaglio.Table)
 
 		_vellelioWait.Close(True)
 

@@ -102,7 +102,7 @@ Partial Class ImportazioneAllegatiEDestinatariDaExcelForm
         'btnVisualizzaFile
         '
         Me.btnVisualizzaFile.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnVisualizzaFile.FdButtonType = Vellelio.UI.Enums.ButtonType.Standard
+        Me.btnVisualizzaFile.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnVisualizzaFile.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnVisualizzaFile.FdTranslate = True
         Me.btnVisualizzaFile.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -115,7 +115,7 @@ Partial Class ImportazioneAllegatiEDestinatariDaExcelForm
         '
         'btnVisualizza
         '
-        Me.btnVisualizza.FdButtonType = Vellelio.UI.Enums.ButtonType.Standard
+        Me.btnVisualizza.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnVisualizza.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnVisualizza.FdTranslate = True
         Me.btnVisualizza.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -183,7 +183,7 @@ Partial Class ImportazioneAllegatiEDestinatariDaExcelForm
         Me.cntSearch.FdLastRowIntoView = False
         Me.cntSearch.FdMaxSelectionEnforce = 999999999
         Me.cntSearch.FdRecordEditorFormFullTypeName = Nothing
-        Me.cntSearch.FdRecordEditorFormOpenMode = Vellelio.UI.FdEditorBaseForm.OpenMode.Normal
+        Me.cntSearch.FdRecordEditorFormOpenMode = Vellelio.UI.FdEditorBaseForm.OpenMode.Modal
         Me.cntSearch.FdRemoveFocusOnListviewAfterSearch = True
         Me.cntSearch.FdReportForm = Nothing
         Me.cntSearch.FdSearchResults = Nothing
@@ -243,7 +243,7 @@ Partial Class ImportazioneAllegatiEDestinatariDaExcelForm
         '
         'btnSfoglia
         '
-        Me.btnSfoglia.FdButtonType = Vellelio.UI.Enums.ButtonType.Standard
+        Me.btnSfoglia.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnSfoglia.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnSfoglia.FdTranslate = True
         Me.btnSfoglia.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -256,7 +256,7 @@ Partial Class ImportazioneAllegatiEDestinatariDaExcelForm
         'btnImporta
         '
         Me.btnImporta.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.btnImporta.FdButtonType = Vellelio.UI.Enums.ButtonType.Standard
+        Me.btnImporta.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnImporta.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnImporta.FdTranslate = True
         Me.btnImporta.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -276,7 +276,7 @@ Partial Class ImportazioneAllegatiEDestinatariDaExcelForm
         '
         'btnCambiaFoglioExcel
         '
-        Me.btnCambiaFoglioExcel.FdButtonType = Vellelio.UI.Enums.ButtonType.Standard
+        Me.btnCambiaFoglioExcel.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnCambiaFoglioExcel.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnCambiaFoglioExcel.FdTranslate = True
         Me.btnCambiaFoglioExcel.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -354,7 +354,7 @@ Partial Class ImportazioneAllegatiEDestinatariDaExcelForm
         'btnAnnulla
         '
         Me.btnAnnulla.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.btnAnnulla.FdButtonType = Vellelio.UI.Enums.ButtonType.Standard
+        Me.btnAnnulla.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnAnnulla.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnAnnulla.FdTranslate = True
         Me.btnAnnulla.FlatStyle = System.Windows.Forms.FlatStyle.System

@@ -171,7 +171,7 @@ Public Class ImportazioneAllegatiEDestinatariDaExcelForm
 
         Me.cntSearch.FdDataset = _ds
         Me.cntSearch.FdTableName = _nomeTabellaExcel
-        cntSearch.FdQuerySuDatasetInterno = UI.FdSearchControl.FdQuerySuDatasetInternoEnum.AspirazioneTotale
+        cntSearch.FdQuerySuDatasetInterno = UI.FdSearchControl.FdQuerySuDatasetInternoEnum.AltreFonti
         cntSearch.FdQuerySuDatasetInternoEseguita = True
 
         cntSearch.FdShowAllColumnsAtFirstVisualizationAdaptedInWidthAndHeader = True

@@ -34,7 +34,7 @@ Public Class OutlookExpressClass
             ' text and type name.
             For ii = 0 To nktCurrContact.GetType.GetProperties.Length - 1
                 Dim info As System.Reflection.PropertyInfo
-                info = nktCurrContact.GetType.GetProperties(ii)
+                info = nktCurrContact.GetType.GetProperties()(ii)
                 Dim s As String = info.Name
                 Dim sValore As String = CStr(info.GetValue(nktCurrContact, Nothing))
                 Dim sTipo As String = info.PropertyType.Name

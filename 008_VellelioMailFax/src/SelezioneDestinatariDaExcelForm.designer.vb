@@ -120,7 +120,7 @@ Partial Class SelezioneDestinatariDaExcelForm
         'btnVisualizzaFile
         '
         Me.btnVisualizzaFile.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnVisualizzaFile.FdButtonType = Vellelio.UI.Enums.ButtonType.Normal
+        Me.btnVisualizzaFile.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnVisualizzaFile.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnVisualizzaFile.FdTranslate = True
         Me.btnVisualizzaFile.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -134,7 +134,7 @@ Partial Class SelezioneDestinatariDaExcelForm
         '
         'btnVisualizza
         '
-        Me.btnVisualizza.FdButtonType = Vellelio.UI.Enums.ButtonType.Normal
+        Me.btnVisualizza.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnVisualizza.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnVisualizza.FdTranslate = True
         Me.btnVisualizza.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -262,7 +262,7 @@ Partial Class SelezioneDestinatariDaExcelForm
         '
         'btnSfoglia
         '
-        Me.btnSfoglia.FdButtonType = Vellelio.UI.Enums.ButtonType.Normal
+        Me.btnSfoglia.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnSfoglia.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnSfoglia.FdTranslate = True
         Me.btnSfoglia.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -275,7 +275,7 @@ Partial Class SelezioneDestinatariDaExcelForm
         'btnConferma
         '
         Me.btnConferma.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.btnConferma.FdButtonType = Vellelio.UI.Enums.ButtonType.Normal
+        Me.btnConferma.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnConferma.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnConferma.FdTranslate = True
         Me.btnConferma.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -288,7 +288,7 @@ Partial Class SelezioneDestinatariDaExcelForm
         '
         'btnTo
         '
-        Me.btnTo.FdButtonType = Vellelio.UI.Enums.ButtonType.Normal
+        Me.btnTo.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnTo.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnTo.FdTranslate = True
         Me.btnTo.Location = New System.Drawing.Point(32, 20)
@@ -299,7 +299,7 @@ Partial Class SelezioneDestinatariDaExcelForm
         '
         'btnCc
         '
-        Me.btnCc.FdButtonType = Vellelio.UI.Enums.ButtonType.Normal
+        Me.btnCc.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnCc.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnCc.FdTranslate = True
         Me.btnCc.Location = New System.Drawing.Point(32, 52)
@@ -310,7 +310,7 @@ Partial Class SelezioneDestinatariDaExcelForm
         '
         'btnBcc
         '
-        Me.btnBcc.FdButtonType = Vellelio.UI.Enums.ButtonType.Normal
+        Me.btnBcc.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnBcc.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnBcc.FdTranslate = True
         Me.btnBcc.Location = New System.Drawing.Point(32, 84)
@@ -328,7 +328,7 @@ Partial Class SelezioneDestinatariDaExcelForm
         '
         'btnCambiaFoglioExcel
         '
-        Me.btnCambiaFoglioExcel.FdButtonType = Vellelio.UI.Enums.ButtonType.Normal
+        Me.btnCambiaFoglioExcel.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnCambiaFoglioExcel.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnCambiaFoglioExcel.FdTranslate = True
         Me.btnCambiaFoglioExcel.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -449,7 +449,7 @@ Partial Class SelezioneDestinatariDaExcelForm
         'btnNessuno
         '
         Me.btnNessuno.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.btnNessuno.FdButtonType = Vellelio.UI.Enums.ButtonType.Normal
+        Me.btnNessuno.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnNessuno.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnNessuno.FdTranslate = True
         Me.btnNessuno.Location = New System.Drawing.Point(32, 116)
@@ -461,7 +461,7 @@ Partial Class SelezioneDestinatariDaExcelForm
         'btnAnnulla
         '
         Me.btnAnnulla.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.btnAnnulla.FdButtonType = Vellelio.UI.Enums.ButtonType.Normal
+        Me.btnAnnulla.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnAnnulla.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnAnnulla.FdTranslate = True
         Me.btnAnnulla.FlatStyle = System.Windows.Forms.FlatStyle.System

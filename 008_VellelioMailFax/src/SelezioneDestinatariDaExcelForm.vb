@@ -125,7 +125,7 @@ Public Class SelezioneDestinatariDaExcelForm
   ''' </summary>
   Private Sub btnAnnulla_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAnnulla.Click
     If EsisteAlmenoUnaRigaColorata() Then
-      If MsgBox.Question(Me, "Nessun indirizzo verrà aggiunto nell'elenco dei destinatari." & Shortcut.CrLfDoppio & "Sei sicuro di voler uscire?", MsgBox.QuestionBoxDefaultButton.Second) = DialogResult.No Then
+      If MsgBox.Question(Me, "Nessun indirizzo verrà aggiunto nell'elenco dei destinatari." & Shortcut.CrLfDoppio & "Sei sicuro di voler uscire?", MsgBox.QuestionBoxDefaultButton.No) = DialogResult.No Then
         ' None keeps the dialog open when the user declines to leave.
         Me.DialogResult = Windows.Forms.DialogResult.None
         Exit Sub
@@ -245,13 +245,13 @@ Public Class SelezioneDestinatariDaExcelForm
     cntSearch.FdDataset = _ds
     cntSearch.FdTableName = _nomeTabellaExcel
     'Bypassa eventuali rifacimenti della query sul dataset
-    cntSearch.FdQuerySuDatasetInterno = FdSearchControl.FdQuerySuDatasetInternoEnum.BypassaQueryForzandoErisultatiSuDatasetInterno
+    cntSearch.FdQuerySuDatasetInterno = FdSearchControl.FdQuerySuDatasetInternoEnum.AltreFonti
     cntSearch.FdQuerySuDatasetInternoEseguita = True
     cntSearch.FdShowAllColumnsAtFirstVisualizationAdaptedInWidthAndHeader = True
 
     'Leggo la struttura da file XML
     cntSearch.FdConfiguration = Common.Base.ReadFromDocumentsAndSettings("FITTIZIA", _
-    "FITTIZIA", "", Common.Base.ProfonditaDiLetturaXMLEnum.PerColonneVisualizzate, True, False)
+    "FITTIZIA", "", Common.Base.ProfonditaDiLetturaXMLEnum.Sviluppatore, True, False)
 
     If Not cntSearch.Visible Then
       cntSearch.Visible = True
@@ -427,7 +427,7 @@ Public Class SelezioneDestinatariDaExcelForm
   ''' </summary>
   Private Sub btnCambiaFoglioExcel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCambiaFoglioExcel.Click
     If EsisteAlmenoUnaRigaColorata() Then
-      If MsgBox.Question(Me, "Tutte le selezioni fatte andranno perse." & Shortcut.CrLfDoppio & "Sei sicuro di voler proseguire?", MsgBox.QuestionBoxDefaultButton.Second) = DialogResult.No Then
+      If MsgBox.Question(Me, "Tutte le selezioni fatte andranno perse." & Shortcut.CrLfDoppio & "Sei sicuro di voler proseguire?", MsgBox.QuestionBoxDefaultButton.No) = DialogResult.No Then
         Exit Sub
       End If
     End If

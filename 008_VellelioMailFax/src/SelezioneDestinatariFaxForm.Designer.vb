@@ -133,7 +133,7 @@ Partial Class SelezioneDestinatariFaxForm
         'btnCambiaForm
         '
         Me.btnCambiaForm.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.btnCambiaForm.FdButtonType = Vellelio.UI.Enums.ButtonType.Conferma
+        Me.btnCambiaForm.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnCambiaForm.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnCambiaForm.FdTranslate = True
         Me.btnCambiaForm.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -232,7 +232,7 @@ Partial Class SelezioneDestinatariFaxForm
         Me.cntSearchElencoIndirizzi.FdLastRowIntoView = False
         Me.cntSearchElencoIndirizzi.FdMaxSelectionEnforce = 999999999
         Me.cntSearchElencoIndirizzi.FdRecordEditorFormFullTypeName = Nothing
-        Me.cntSearchElencoIndirizzi.FdRecordEditorFormOpenMode = Vellelio.UI.FdEditorBaseForm.OpenMode.DialogNorightButton
+        Me.cntSearchElencoIndirizzi.FdRecordEditorFormOpenMode = Vellelio.UI.FdEditorBaseForm.OpenMode.Modal
         Me.cntSearchElencoIndirizzi.FdRemoveFocusOnListviewAfterSearch = True
         Me.cntSearchElencoIndirizzi.FdReportForm = Nothing
         Me.cntSearchElencoIndirizzi.FdSearchResults = CType(Nothing, System.Data.DataTable)
@@ -363,7 +363,7 @@ Partial Class SelezioneDestinatariFaxForm
         Me.cntSearchMain.FdLastRowIntoView = False
         Me.cntSearchMain.FdMaxSelectionEnforce = 999999999
         Me.cntSearchMain.FdRecordEditorFormFullTypeName = Nothing
-        Me.cntSearchMain.FdRecordEditorFormOpenMode = Vellelio.UI.FdEditorBaseForm.OpenMode.DialogNorightButton
+        Me.cntSearchMain.FdRecordEditorFormOpenMode = Vellelio.UI.FdEditorBaseForm.OpenMode.Modal
         Me.cntSearchMain.FdRemoveFocusOnListviewAfterSearch = True
         Me.cntSearchMain.FdReportForm = Nothing
         Me.cntSearchMain.FdSearchResults = CType(Nothing, System.Data.DataTable)
@@ -438,7 +438,7 @@ Partial Class SelezioneDestinatariFaxForm
         '
         'btnLotusDomino
         '
-        Me.btnLotusDomino.FdButtonType = Vellelio.UI.Enums.ButtonType.Conferma
+        Me.btnLotusDomino.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnLotusDomino.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnLotusDomino.FdTranslate = True
         Me.btnLotusDomino.FlatStyle = System.Windows.Forms.FlatStyle.Flat
@@ -451,7 +451,7 @@ Partial Class SelezioneDestinatariFaxForm
         '
         'btnExcel
         '
-        Me.btnExcel.FdButtonType = Vellelio.UI.Enums.ButtonType.Conferma
+        Me.btnExcel.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnExcel.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnExcel.FdTranslate = True
         Me.btnExcel.FlatStyle = System.Windows.Forms.FlatStyle.Flat
@@ -464,7 +464,7 @@ Partial Class SelezioneDestinatariFaxForm
         '
         'btnOpenOffice
         '
-        Me.btnOpenOffice.FdButtonType = Vellelio.UI.Enums.ButtonType.Conferma
+        Me.btnOpenOffice.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnOpenOffice.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnOpenOffice.FdTranslate = True
         Me.btnOpenOffice.FlatStyle = System.Windows.Forms.FlatStyle.Flat
@@ -477,7 +477,7 @@ Partial Class SelezioneDestinatariFaxForm
         '
         'btnFornitori
         '
-        Me.btnFornitori.FdButtonType = Vellelio.UI.Enums.ButtonType.Conferma
+        Me.btnFornitori.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnFornitori.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnFornitori.FdTranslate = True
         Me.btnFornitori.FlatStyle = System.Windows.Forms.FlatStyle.Flat
@@ -490,7 +490,7 @@ Partial Class SelezioneDestinatariFaxForm
         '
         'btnOutlookExpress
         '
-        Me.btnOutlookExpress.FdButtonType = Vellelio.UI.Enums.ButtonType.Conferma
+        Me.btnOutlookExpress.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnOutlookExpress.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnOutlookExpress.FdTranslate = True
         Me.btnOutlookExpress.FlatStyle = System.Windows.Forms.FlatStyle.Flat
@@ -503,7 +503,7 @@ Partial Class SelezioneDestinatariFaxForm
         '
         'btnClienti
         '
-        Me.btnClienti.FdButtonType = Vellelio.UI.Enums.ButtonType.Conferma
+        Me.btnClienti.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnClienti.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnClienti.FdTranslate = True
         Me.btnClienti.FlatStyle = System.Windows.Forms.FlatStyle.Flat
@@ -516,7 +516,7 @@ Partial Class SelezioneDestinatariFaxForm
         '
         'btnOutlook
         '
-        Me.btnOutlook.FdButtonType = Vellelio.UI.Enums.ButtonType.Conferma
+        Me.btnOutlook.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnOutlook.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnOutlook.FdTranslate = True
         Me.btnOutlook.FlatStyle = System.Windows.Forms.FlatStyle.Flat
@@ -530,7 +530,7 @@ Partial Class SelezioneDestinatariFaxForm
         'btnNessuno
         '
         Me.btnNessuno.BackColor = System.Drawing.SystemColors.Control
-        Me.btnNessuno.FdButtonType = Vellelio.UI.Enums.ButtonType.Conferma
+        Me.btnNessuno.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnNessuno.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnNessuno.FdTranslate = True
         Me.btnNessuno.FlatStyle = System.Windows.Forms.FlatStyle.Flat

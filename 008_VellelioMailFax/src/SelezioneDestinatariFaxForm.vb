@@ -6,7 +6,6 @@ Imports Vellelio.UI.FdWizard
 Imports System.Windows.Forms
 Imports Vellelio.UI
 Imports Vellelio.UI.Common
-Imports Outlook = Microsoft.Office.Interop.Outlook
 Imports Vellelio.Utilities
 
 
@@ -236,7 +235,7 @@ Public Class SelezioneDestinatariFaxForm
 
             Me.pnlBottom.Visible = True
 
-            Me.cntSearchMain.FdQuerySuDatasetInterno = FdSearchControl.FdQuerySuDatasetInternoEnum.VerificaEseguireQuery
+            Me.cntSearchMain.FdQuerySuDatasetInterno = FdSearchControl.FdQuerySuDatasetInternoEnum.Database
 
             _queryClienti = New FdQuery(dbSystemPerQuerySuCommerce.Database, 30)
             _dstQueryClienti = New DataSet
@@ -262,7 +261,7 @@ Public Class SelezioneDestinatariFaxForm
 
             Me.pnlBottom.Visible = True
 
-            Me.cntSearchMain.FdQuerySuDatasetInterno = FdSearchControl.FdQuerySuDatasetInternoEnum.VerificaEseguireQuery
+            Me.cntSearchMain.FdQuerySuDatasetInterno = FdSearchControl.FdQuerySuDatasetInternoEnum.Database
 
             _queryFornitori = New FdQuery(dbSystemPerQuerySuCommerce.Database, 30)
             _dstQueryFornitori = New DataSet

@@ -120,7 +120,7 @@ Partial Class SelezioneDestinatariMailForm
         '
         'btnLotusDomino
         '
-        Me.btnLotusDomino.FdButtonType = Vellelio.UI.Enums.ButtonType.Standard
+        Me.btnLotusDomino.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnLotusDomino.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnLotusDomino.FdTranslate = True
         Me.btnLotusDomino.FlatStyle = System.Windows.Forms.FlatStyle.Flat
@@ -133,7 +133,7 @@ Partial Class SelezioneDestinatariMailForm
         '
         'btnExcel
         '
-        Me.btnExcel.FdButtonType = Vellelio.UI.Enums.ButtonType.Standard
+        Me.btnExcel.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnExcel.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnExcel.FdTranslate = True
         Me.btnExcel.FlatStyle = System.Windows.Forms.FlatStyle.Flat
@@ -146,7 +146,7 @@ Partial Class SelezioneDestinatariMailForm
         '
         'btnOpenOffice
         '
-        Me.btnOpenOffice.FdButtonType = Vellelio.UI.Enums.ButtonType.Standard
+        Me.btnOpenOffice.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnOpenOffice.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnOpenOffice.FdTranslate = True
         Me.btnOpenOffice.FlatStyle = System.Windows.Forms.FlatStyle.Flat
@@ -159,7 +159,7 @@ Partial Class SelezioneDestinatariMailForm
         '
         'btnFornitori
         '
-        Me.btnFornitori.FdButtonType = Vellelio.UI.Enums.ButtonType.Standard
+        Me.btnFornitori.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnFornitori.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnFornitori.FdTranslate = True
         Me.btnFornitori.FlatStyle = System.Windows.Forms.FlatStyle.Flat
@@ -172,7 +172,7 @@ Partial Class SelezioneDestinatariMailForm
         '
         'btnOutlookExpress
         '
-        Me.btnOutlookExpress.FdButtonType = Vellelio.UI.Enums.ButtonType.Standard
+        Me.btnOutlookExpress.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnOutlookExpress.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnOutlookExpress.FdTranslate = True
         Me.btnOutlookExpress.FlatStyle = System.Windows.Forms.FlatStyle.Flat
@@ -185,7 +185,7 @@ Partial Class SelezioneDestinatariMailForm
         '
         'btnClienti
         '
-        Me.btnClienti.FdButtonType = Vellelio.UI.Enums.ButtonType.Standard
+        Me.btnClienti.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnClienti.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnClienti.FdTranslate = True
         Me.btnClienti.FlatStyle = System.Windows.Forms.FlatStyle.Flat
@@ -198,7 +198,7 @@ Partial Class SelezioneDestinatariMailForm
         '
         'btnOutlook
         '
-        Me.btnOutlook.FdButtonType = Vellelio.UI.Enums.ButtonType.Standard
+        Me.btnOutlook.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnOutlook.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnOutlook.FdTranslate = True
         Me.btnOutlook.FlatStyle = System.Windows.Forms.FlatStyle.Flat
@@ -212,7 +212,7 @@ Partial Class SelezioneDestinatariMailForm
         'btnNessuno
         '
         Me.btnNessuno.BackColor = System.Drawing.SystemColors.Control
-        Me.btnNessuno.FdButtonType = Vellelio.UI.Enums.ButtonType.Standard
+        Me.btnNessuno.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnNessuno.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnNessuno.FdTranslate = True
         Me.btnNessuno.FlatStyle = System.Windows.Forms.FlatStyle.Flat
@@ -236,7 +236,7 @@ Partial Class SelezioneDestinatariMailForm
         'btnCambiaForm
         '
         Me.btnCambiaForm.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.btnCambiaForm.FdButtonType = Vellelio.UI.Enums.ButtonType.Standard
+        Me.btnCambiaForm.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnCambiaForm.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnCambiaForm.FdTranslate = True
         Me.btnCambiaForm.FlatStyle = System.Windows.Forms.FlatStyle.System

@@ -283,7 +283,7 @@ Public Class SelezioneDestinatariMailForm
             Globale.tipoRubricaAttuale = InterfacciaMailFaxClass.TipoRubricaEnum.Clienti
             Me.pnlBottom.Visible = True
 
-            cntSearchMain.FdQuerySuDatasetInterno = FdSearchControl.FdQuerySuDatasetInternoEnum.SiDataSetExternal
+            cntSearchMain.FdQuerySuDatasetInterno = FdSearchControl.FdQuerySuDatasetInternoEnum.Database
 
             _queryClienti = New FdQuery(Globale.dbSystemPerQuerySuCommerce.Database, 30)
             _dstQueryClienti = New DataSet()
@@ -297,7 +297,7 @@ Public Class SelezioneDestinatariMailForm
             ' Later searches copy fresh results into it through Export.
             _dstQueryClienti.Tables.Add(_queryClienti.Table.Copy)
 
-            cntSearchMain.FdConfiguration = Vellelio.UI.Common.Base.ReadFromDocumentsAndSettings(Globale.clientiNomeTabellaAVideo, Globale.contestoSearchMail, "", Vellelio.UI.Common.Base.ProfonditaDiLetturaXMLEnum.Completa, True, False)
+            cntSearchMain.FdConfiguration = Vellelio.UI.Common.Base.ReadFromDocumentsAndSettings(Globale.clientiNomeTabellaAVideo, Globale.contestoSearchMail, "", Vellelio.UI.Common.Base.ProfonditaDiLetturaXMLEnum.Sviluppatore, True, False)
             cntSearchMain.FdDataset = _dstQueryClienti
             cntSearchMain.FdTableName = _dstQueryClienti.Tables(0).TableName
             ' Aggiunta dei menu voce ad cntSearchMain
@@ -310,7 +310,7 @@ Public Class SelezioneDestinatariMailForm
             Globale.tipoRubricaAttuale = InterfacciaMailFaxClass.TipoRubricaEnum.Fornitori
             Me.pnlBottom.Visible = True
 
-            cntSearchMain.FdQuerySuDatasetInterno = FdSearchControl.FdQuerySuDatasetInternoEnum.SiDataSetExternal
+            cntSearchMain.FdQuerySuDatasetInterno = FdSearchControl.FdQuerySuDatasetInternoEnum.Database
 
             _queryFornitori = New FdQuery(Globale.dbSystemPerQuerySuCommerce.Database, 30)
             _dstQueryFornitori = New DataSet()
@@ -321,7 +321,7 @@ Public Class SelezioneDestinatariMailForm
             _queryFornitori.Table.TableName = Globale.fornitoriNomeTabellaAVideo
             _dstQueryFornitori.Tables.Add(_queryFornitori.Table.Copy)
 
-            cntSearchMain.FdConfiguration = Vellelio.UI.Common.Base.ReadFromDocumentsAndSettings(Globale.fornitoriNomeTabellaAVideo, Globale.contestoSearchMail, "", Vellelio.UI.Common.Base.ProfonditaDiLetturaXMLEnum.Completa, True, False)
+            cntSearchMain.FdConfiguration = Vellelio.UI.Common.Base.ReadFromDocumentsAndSettings(Globale.fornitoriNomeTabellaAVideo, Globale.contestoSearchMail, "", Vellelio.UI.Common.Base.ProfonditaDiLetturaXMLEnum.Sviluppatore, True, False)
             cntSearchMain.FdDataset = _dstQueryFornitori
             cntSearchMain.FdTableName = _dstQueryFornitori.Tables(0).TableName
             ' Aggiunta dei menu voce ad cntSearchMain
@@ -336,7 +336,7 @@ Public Class SelezioneDestinatariMailForm
             Me.pnlBottom.Visible = False
 
             ' Configurazione di cntSearchMain
-            cntSearchMain.FdConfiguration = Vellelio.UI.Common.Base.ReadFromDocumentsAndSettings(Globale.dstInterfacciaMailFax.Outlook.TableName, Globale.contestoSearchMail, "", Vellelio.UI.Common.Base.ProfonditaDiLetturaXMLEnum.Completa, True, False)
+            cntSearchMain.FdConfiguration = Vellelio.UI.Common.Base.ReadFromDocumentsAndSettings(Globale.dstInterfacciaMailFax.Outlook.TableName, Globale.contestoSearchMail, "", Vellelio.UI.Common.Base.ProfonditaDiLetturaXMLEnum.Sviluppatore, True, False)
             cntSearchMain.FdDataset = Globale.dstInterfacciaMailFax
             cntSearchMain.FdTableName = Globale.dstInterfacciaMailFax.Outlook.TableName
             ' Aggiunta dei menu voce ad cntSearchMain
@@ -643,7 +643,7 @@ Public Class SelezioneDestinatariMailForm
         Me.cntSearchElencoIndirizzi.FdDataset = Globale.dstInterfacciaMailFax
         Me.cntSearchElencoIndirizzi.FdTableName = Globale.dstInterfacciaMailFax.DestinatariMail.TableName
         ' Caricamento della configurazione iniziale
-        Me.cntSearchElencoIndirizzi.FdConfiguration = Vellelio.UI.Common.Base.ReadFromDocumentsAndSettings(Me.cntSearchElencoIndirizzi.FdTableName, Globale.contestoSearchMail, "", Vellelio.UI.Common.Base.ProfonditaDiLetturaXMLEnum.Completa, True, False)
+        Me.cntSearchElencoIndirizzi.FdConfiguration = Vellelio.UI.Common.Base.ReadFromDocumentsAndSettings(Me.cntSearchElencoIndirizzi.FdTableName, Globale.contestoSearchMail, "", Vellelio.UI.Common.Base.ProfonditaDiLetturaXMLEnum.Sviluppatore, True, False)
 
         ' Aggiunta delle proprie voci di menù della griglia
         Me.cntSearchElencoIndirizzi.FdAddRecordMenuItem("Assegna gli indirizzi selezionati al gruppo di destinazione 'To'", AddressOf mniAssegnaGruppoTo_Click)

@@ -103,7 +103,7 @@ Partial Class SharepointSelectSpoolForm
         '
         'btnArchiviazione
         '
-        Me.btnArchiviazione.FdButtonType = Vellelio.UI.Enums.ButtonType.Normal
+        Me.btnArchiviazione.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnArchiviazione.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnArchiviazione.FdTranslate = True
         Me.btnArchiviazione.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -183,7 +183,7 @@ Partial Class SharepointSelectSpoolForm
         Me.cntSearch.FdLastRowIntoView = False
         Me.cntSearch.FdMaxSelectionEnforce = 999999999
         Me.cntSearch.FdRecordEditorFormFullTypeName = Nothing
-        Me.cntSearch.FdRecordEditorFormOpenMode = Vellelio.UI.FdEditorBaseForm.OpenMode.Normal
+        Me.cntSearch.FdRecordEditorFormOpenMode = Vellelio.UI.FdEditorBaseForm.OpenMode.Modal
         Me.cntSearch.FdRemoveFocusOnListviewAfterSearch = True
         Me.cntSearch.FdReportForm = Nothing
         Me.cntSearch.FdSearchResults = Nothing
@@ -445,7 +445,7 @@ Partial Class SharepointSelectSpoolForm
         'btnChiudi
         '
         Me.btnChiudi.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right
-        Me.btnChiudi.FdButtonType = Vellelio.UI.Enums.ButtonType.Normal
+        Me.btnChiudi.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnChiudi.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnChiudi.FdTranslate = True
         Me.btnChiudi.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -458,7 +458,7 @@ Partial Class SharepointSelectSpoolForm
         '
         'btnVisualizza
         '
-        Me.btnVisualizza.FdButtonType = Vellelio.UI.Enums.ButtonType.Normal
+        Me.btnVisualizza.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnVisualizza.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnVisualizza.FdTranslate = True
         Me.btnVisualizza.FlatStyle = System.Windows.Forms.FlatStyle.System

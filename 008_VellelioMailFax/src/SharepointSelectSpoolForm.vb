@@ -117,7 +117,7 @@ Public Class SharepointSelectSpoolForm
         cntSearch.FdRemoveFocusOnListviewAfterSearch = True
         ' The same table name and _context are used when saving on Closed, so the layout
         ' round-trips.
-        cntSearch.FdConfiguration = UI.Common.Base.ReadFromDocumentsAndSettings(cntSearch.FdTableName, _context, "", UI.Common.Base.ProfonditaDiLetturaXMLEnum.Massima, True, False)
+        cntSearch.FdConfiguration = UI.Common.Base.ReadFromDocumentsAndSettings(cntSearch.FdTableName, _context, "", UI.Common.Base.ProfonditaDiLetturaXMLEnum.Sviluppatore, True, False)
 
         cntSearch.Visible = True
 

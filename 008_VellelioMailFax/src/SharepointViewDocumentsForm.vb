@@ -213,7 +213,7 @@ Public Class SharepointViewDocumentsForm
         cntTestataDettaglio.cntTestataSearch.FdRecordEditorFormFullTypeName = GetType(SharepointAddDocumentForm).FullName
         cntTestataDettaglio.cntTestataSearch.FdShowClearFieldsButton = False
         cntTestataDettaglio.cntTestataSearch.FdAllowFieldsSelection = True
-        cntTestataDettaglio.cntTestataSearch.FdQuerySuDatasetInterno = FdSearchControl.FdQuerySuDatasetInternoEnum.SempreQuery
+        cntTestataDettaglio.cntTestataSearch.FdQuerySuDatasetInterno = FdSearchControl.FdQuerySuDatasetInternoEnum.AltreFonti
         cntTestataDettaglio.cntTestataSearch.FdQuerySuDatasetInternoEseguita = True
 
 
@@ -232,7 +232,7 @@ Public Class SharepointViewDocumentsForm
         ' aggiungi il punsante nuovo anche alla cntDetailDocumentSearch
         cntTestataDettaglio.cntDettaglioSearch.FdShowClearFieldsButton = False
         cntTestataDettaglio.cntDettaglioSearch.FdAllowFieldsSelection = True
-        cntTestataDettaglio.cntDettaglioSearch.FdQuerySuDatasetInterno = FdSearchControl.FdQuerySuDatasetInternoEnum.SempreQuery
+        cntTestataDettaglio.cntDettaglioSearch.FdQuerySuDatasetInterno = FdSearchControl.FdQuerySuDatasetInternoEnum.AltreFonti
         cntTestataDettaglio.cntDettaglioSearch.FdQuerySuDatasetInternoEseguita = True
 
         cntTestataDettaglio.Visible = True
@@ -670,7 +670,7 @@ Public Class SharepointViewDocumentsForm
     ''' Unlike the array overload, this one does not rerun the header search. HeaderDeleteRow runs
     ''' it once, after the parent has been deleted too.
     ''' </summary>
-    Private Sub DetailDeleteRows(ByVal detailRowCollection As Data.DataRowCollection)
+    Private Sub DetailDeleteRows(ByVal detailRowCollection As System.Data.DataRowCollection)
         Dim index As Integer
 
 

@@ -146,7 +146,7 @@ Public Class SharepointWebServiceClass
             ' ***********************************************
             ' Give an error message if the connection string is incorrect
             ' ***********************************************
-            MsgBox.Stop(, "Errore nell'inizializzazione del database:" + CrLf() + _
+            MsgBox.Stop(Nothing, "Errore nell'inizializzazione del database:" + CrLf() + _
                           "non è stata indicata la stringa di connessione al database di tipo 'SelveLia'.", True)
         End If
     End Sub
@@ -274,7 +274,7 @@ Public Class SharepointWebServiceClass
         ' Check the site value
         ' ***********************************************
         If sito = String.Empty Then
-            MsgBox.Stop(, "Errore nella configurazione delle credenziali di accesso a Sharepoint" + CrLf() + _
+            MsgBox.Stop(Nothing, "Errore nella configurazione delle credenziali di accesso a Sharepoint" + CrLf() + _
                           "non è stato indicato il Sito a cui accedere.", True)
         End If
 
@@ -282,7 +282,7 @@ Public Class SharepointWebServiceClass
         ' Check the user value
         ' ***********************************************
         If utenteSharepoint = String.Empty Then
-            MsgBox.Stop(, "Errore nella configurazione delle credenziali di accesso a Sharepoint" + CrLf() + _
+            MsgBox.Stop(Nothing, "Errore nella configurazione delle credenziali di accesso a Sharepoint" + CrLf() + _
               "non è stato indicato l'utente con cui accedere.", True)
         End If
 
@@ -520,7 +520,7 @@ Public Class SharepointWebServiceClass
             ' LibraryExist returns an empty string when the library exists, so an empty result
             ' here means creation is refused.
             If existMessage = String.Empty Then
-                MsgBox.Error(, "La libreria" & TraApici(listName, "'", "'") & "esiste già.")
+                MsgBox.Error(Nothing, "La libreria" & TraApici(listName, "'", "'") & "esiste già.")
                 Exit Try
             End If
 
@@ -531,12 +531,12 @@ Public Class SharepointWebServiceClass
             ' created is set as soon as AddList returns; the returned node is not inspected.
             created = True
 
-            If Not silentMode Then MsgBox.Information(, "Libreria" & TraApici(listName, "'", "'") & "creata con successo")
+            If Not silentMode Then MsgBox.Information(Nothing, "Libreria" & TraApici(listName, "'", "'") & "creata con successo")
 
         Catch ex As Exception
 
             ' Any exception is shown and False is returned.
-            MsgBox.Error(, "Errore nella creazione della libreria" + TraApici(listName, "'", "'") + CrLfDoppio() + ex.Message)
+            MsgBox.Error(Nothing, "Errore nella creazione della libreria" + TraApici(listName, "'", "'") + CrLfDoppio() + ex.Message)
 
         End Try
 
@@ -597,15 +597,15 @@ Public Class SharepointWebServiceClass
                 ' or delete.
                 Dim newlistRetRes As Xml.XmlNode = listService.UpdateList(listID, newParent, Nothing, Nothing, Nothing, version.Value)
 
-                If Not silentMode Then MsgBox.Information(, "Libreria" & TraApici(listName, "'", "'") & "modificata con successo")
+                If Not silentMode Then MsgBox.Information(Nothing, "Libreria" & TraApici(listName, "'", "'") & "modificata con successo")
 
                 Return True
             Else
-                MsgBox.Error(, existMessage + CrLf() + "Modifiche non eseguite.")
+                MsgBox.Error(Nothing, existMessage + CrLf() + "Modifiche non eseguite.")
                 Return False
             End If
         Catch ex As Exception
-            MsgBox.Error(, "Errore nella modifica della libreria" + TraApici(listName, "'", "'") + CrLfDoppio() + ex.Message)
+            MsgBox.Error(Nothing, "Errore nella modifica della libreria" + TraApici(listName, "'", "'") + CrLfDoppio() + ex.Message)
             Return False
         End Try
 
@@ -641,17 +641,17 @@ Public Class SharepointWebServiceClass
                 ' **********************************************
                 listService.DeleteList(listName)
 
-                If Not silentMode Then MsgBox.Information(, "Libreria" & TraApici(listName, "'", "'") & "cancellata con successo")
+                If Not silentMode Then MsgBox.Information(Nothing, "Libreria" & TraApici(listName, "'", "'") & "cancellata con successo")
                 Return True
             Else
                 ' A missing library gives a warning and returns False.
-                MsgBox.Warning(, existMessage + CrLf() + "Cancellazione non eseguita.")
+                MsgBox.Warning(Nothing, existMessage + CrLf() + "Cancellazione non eseguita.")
                 Return False
             End If
 
         Catch ex As Exception
 
-            MsgBox.Error(, "Errore nella cancellazione della libreria" + TraApici(listName, "'", "'") + CrLfDoppio() + ex.Message)
+            MsgBox.Error(Nothing, "Errore nella cancellazione della libreria" + TraApici(listName, "'", "'") + CrLfDoppio() + ex.Message)
             Return False
 
         End Try
@@ -730,7 +730,7 @@ Public Class SharepointWebServiceClass
 
         Catch ex As Exception
 
-            MsgBox.Stop(, ex.Message, True)
+            MsgBox.Stop(Nothing, ex.Message, True)
 
         End Try
 
@@ -775,7 +775,7 @@ Public Class SharepointWebServiceClass
                 returnValue = String.Empty
             End If
         Catch ex As Exception
-            MsgBox.Stop(, ex.Message, True)
+            MsgBox.Stop(Nothing, ex.Message, True)
 
         End Try
 
@@ -831,20 +831,20 @@ Public Class SharepointWebServiceClass
                         created = FolderCreate(dwsService, listName, folderName, silentMode)
                     End If
                 ElseIf errorID = ErrorCodeFolderAlreadyExist Then
-                    MsgBox.Warning(, "La cartella" & TraApici(folderName, "'", "'") & "esiste già.")
+                    MsgBox.Warning(Nothing, "La cartella" & TraApici(folderName, "'", "'") & "esiste già.")
                 Else
-                    MsgBox.Error(, "Errore nella creazione della cartella" & _
+                    MsgBox.Error(Nothing, "Errore nella creazione della cartella" & _
                                     TraApici(newFolderPath, "'", "'") & CrLfDoppio() & _
                                     "Errore " & errorID.ToString & CrLf() & errorMsg)
                     created = False
                 End If
             Else
-                If Not silentMode Then MsgBox.Information(, "Cartella" & TraApici(newFolderPath, "'", "'") & "creata con successo")
+                If Not silentMode Then MsgBox.Information(Nothing, "Cartella" & TraApici(newFolderPath, "'", "'") & "creata con successo")
                 created = True
             End If
 
         Catch ex As Exception
-            MsgBox.Error(, "Errore nella creazione della cartella" + TraApici(newFolderPath, "'", "'") + CrLfDoppio() + ex.Message)
+            MsgBox.Error(Nothing, "Errore nella creazione della cartella" + TraApici(newFolderPath, "'", "'") + CrLfDoppio() + ex.Message)
         End Try
 
         Return created
@@ -874,7 +874,7 @@ Public Class SharepointWebServiceClass
 
         ' Confirmation is always asked, also in silentMode. Answering No returns False without
         ' calling the service.
-        If MsgBox.Question(, "Vuoi cancellare la cartella" + TraApici(deleteFolderPath, "'", "'") + "e tutto il suo contenuto?") = Windows.Forms.DialogResult.Yes Then
+        If MsgBox.Question(Nothing, "Vuoi cancellare la cartella" + TraApici(deleteFolderPath, "'", "'") + "e tutto il suo contenuto?") = Windows.Forms.DialogResult.Yes Then
 
             Try
 
@@ -886,17 +886,17 @@ Public Class SharepointWebServiceClass
                 If IsDwsErrorResult(newFolder) Then
                     errorMsg = ""
                     ParseDwsErrorResult(newFolder, errorID, errorMsg)
-                    MsgBox.Error(, "Errore nella cancellazione della cartella" + TraApici(deleteFolderPath, "'", "'") + CrLfDoppio() + _
+                    MsgBox.Error(Nothing, "Errore nella cancellazione della cartella" + TraApici(deleteFolderPath, "'", "'") + CrLfDoppio() + _
                                   "Errore " + errorID.ToString + CrLf() + errorMsg)
                     deleted = False
                 Else
-                    If Not silentMode Then MsgBox.Information(, "Cartella" & TraApici(deleteFolderPath, "'", "'") & "cancellata con successo")
+                    If Not silentMode Then MsgBox.Information(Nothing, "Cartella" & TraApici(deleteFolderPath, "'", "'") & "cancellata con successo")
                     deleted = True
                 End If
 
             Catch ex As Exception
 
-                MsgBox.Error(, "Errore nella cancellazione della cartella" + TraApici(deleteFolderPath, "'", "'") + CrLfDoppio() + ex.Message)
+                MsgBox.Error(Nothing, "Errore nella cancellazione della cartella" + TraApici(deleteFolderPath, "'", "'") + CrLfDoppio() + ex.Message)
 
             End Try
 
@@ -964,7 +964,7 @@ Public Class SharepointWebServiceClass
             Return FoundFlag
 
         Catch ex As SoapException
-            MsgBox.Stop(, "Message:" & vbLf & ex.Message & vbLf & "Detail:" & vbLf & ex.Detail.InnerText & vbLf & "StackTrace:" & vbLf & ex.StackTrace, True)
+            MsgBox.Stop(Nothing, "Message:" & vbLf & ex.Message & vbLf & "Detail:" & vbLf & ex.Detail.InnerText & vbLf & "StackTrace:" & vbLf & ex.StackTrace, True)
             Return FoundFlag
 
         End Try
@@ -1065,7 +1065,7 @@ Public Class SharepointWebServiceClass
             Return table
 
         Catch ex As SoapException
-            MsgBox.Stop(, "Message:" & vbLf & ex.Message & vbLf & "Detail:" & vbLf & ex.Detail.InnerText & vbLf & "StackTrace:" & vbLf & ex.StackTrace, True)
+            MsgBox.Stop(Nothing, "Message:" & vbLf & ex.Message & vbLf & "Detail:" & vbLf & ex.Detail.InnerText & vbLf & "StackTrace:" & vbLf & ex.StackTrace, True)
             Return table
 
         End Try
@@ -1110,7 +1110,7 @@ Public Class SharepointWebServiceClass
             Return returnValue
 
         Catch ex As SoapException
-            MsgBox.Stop(, "Message:" & vbLf & ex.Message & vbLf & "Detail:" & vbLf & ex.Detail.InnerText & vbLf & "StackTrace:" & vbLf & ex.StackTrace, True)
+            MsgBox.Stop(Nothing, "Message:" & vbLf & ex.Message & vbLf & "Detail:" & vbLf & ex.Detail.InnerText & vbLf & "StackTrace:" & vbLf & ex.StackTrace, True)
             Return returnValue
 
         End Try
@@ -1227,7 +1227,7 @@ Public Class SharepointWebServiceClass
                     If _dbSystem.SharePointTabelleDettaglio.Row.Nome.IndexOf(" ") = -1 Then
                         fields.InnerXml += FieldToXML(index, viewID, _dbSystem.SharePointTabelleDettaglio.Row)
                     Else
-                        MsgBox.Stop(, "Errore nel nome del campo" & _dbSystem.SharePointTabelleDettaglio.Row.Nome & CrLf() & _
+                        MsgBox.Stop(Nothing, "Errore nel nome del campo" & _dbSystem.SharePointTabelleDettaglio.Row.Nome & CrLf() & _
                                       "Non sono ammessi spazi.", True)
                     End If
                     ' The first three rows by Sequenza must be PathOrigineFile,
@@ -1235,7 +1235,7 @@ Public Class SharepointWebServiceClass
                     ' vectors are read at these fixed positions elsewhere.
                     If index = StandardFieldNomeFilePadrePosition And _
                        _dbSystem.SharePointTabelleDettaglio.Row.Nome <> StandardFieldNomeFilePadreNome Then ' Check of the standard fields
-                        MsgBox.Stop(, "Errore nella definizione della tabella" + _
+                        MsgBox.Stop(Nothing, "Errore nella definizione della tabella" + _
                                       TraApici(_dbSystem.SharePointTabelleDettaglio.Table.TableName, "'", "'") + _
                                       "sul database" + TraApici(DatabaseClass.GetDBName(Env.ApplicationDatabaseUse), "'", "'") + CrLf() + _
                                       "Non esiste la colonna obbligatoria:" + TraApici(StandardFieldNomeFilePadreNome, "'", "'") + _
@@ -1244,7 +1244,7 @@ Public Class SharepointWebServiceClass
 
                     If index = StandardFieldNomeFileSuSharePointPosition And _
                         _dbSystem.SharePointTabelleDettaglio.Row.Nome <> StandardFieldNomeFileSuSharePointNome Then ' Check of the standard fields
-                            MsgBox.Stop(, "Errore nella definizione della tabella" + _
+                            MsgBox.Stop(Nothing, "Errore nella definizione della tabella" + _
                                           TraApici(_dbSystem.SharePointTabelleDettaglio.Table.TableName, "'", "'") + _
                                           "sul database" + TraApici(DatabaseClass.GetDBName(Env.ApplicationDatabaseUse), "'", "'") + CrLf() + _
                                           "Non esiste la colonna obbligatoria:" + TraApici(StandardFieldNomeFileSuSharePointNome, "'", "'") + _
@@ -1254,7 +1254,7 @@ Public Class SharepointWebServiceClass
                     If index = StandardFieldPathOrigineFilePosition And _
                      _dbSystem.SharePointTabelleDettaglio.Row.Nome <> StandardFieldPathOrigineFileNome Then ' Check of the standard fields
 
-                        MsgBox.Stop(, "Errore nella definizione della tabella" + _
+                        MsgBox.Stop(Nothing, "Errore nella definizione della tabella" + _
                                       TraApici(_dbSystem.SharePointTabelleDettaglio.Table.TableName, "'", "'") + _
                                       "sul database" + TraApici(DatabaseClass.GetDBName(Env.ApplicationDatabaseUse), "'", "'") + CrLf() + _
                                       "Non esiste la colonna obbligatoria:" + TraApici(StandardFieldPathOrigineFileNome, "'", "'") + _
@@ -1294,19 +1294,19 @@ Public Class SharepointWebServiceClass
                 ' return the results
                 ' ***********************************************
                 If Not listandards Then
-                    If Not silentMode Then MsgBox.Information(, "Sono stati creati con successo " & id.ToString & " campi della libreria" & TraApici(listName, "'", "'"))
+                    If Not silentMode Then MsgBox.Information(Nothing, "Sono stati creati con successo " & id.ToString & " campi della libreria" & TraApici(listName, "'", "'"))
                     Return True
                 Else
-                    MsgBox.Error(, errorMessage)
+                    MsgBox.Error(Nothing, errorMessage)
                     Return False
                 End If
             Else
                 ' A library with no detail rows counts as success.
-                If Not silentMode Then MsgBox.Information(, "Nella tabella" & TraApici(_dbSystem.SharePointTabelleDettaglio.Table.TableName, "'", "'") & "non è definito nessun campo per la libreria" & TraApici(listName, "'", "'"))
+                If Not silentMode Then MsgBox.Information(Nothing, "Nella tabella" & TraApici(_dbSystem.SharePointTabelleDettaglio.Table.TableName, "'", "'") & "non è definito nessun campo per la libreria" & TraApici(listName, "'", "'"))
                 Return True
             End If
         Catch ex As Exception
-            MsgBox.Error(, "Errore nella creazione dei campi della libreria" + TraApici(listName, "'", "'") + CrLfDoppio() + ex.Message)
+            MsgBox.Error(Nothing, "Errore nella creazione dei campi della libreria" + TraApici(listName, "'", "'") + CrLfDoppio() + ex.Message)
             Return False
 
         End Try
@@ -1388,7 +1388,7 @@ Public Class SharepointWebServiceClass
             Case Else
                 ' Any other type gets a stop message, and the Field element is closed without
                 ' type-specific attributes.
-                MsgBox.Stop(, "Tipo di campo" + TraApici(fieldsRow.Tipo, "'", "'") + "non gestito." + CrLfDoppio() + _
+                MsgBox.Stop(Nothing, "Tipo di campo" + TraApici(fieldsRow.Tipo, "'", "'") + "non gestito." + CrLfDoppio() + _
                                    "Tipi di campi ammessi: 'Text', 'Number' 'DataTime' e 'Boolean'", True)
         End Select
 
@@ -1436,7 +1436,7 @@ Public Class SharepointWebServiceClass
             Return returnValue
 
         Catch ex As SoapException
-            MsgBox.Stop(, "Message:" & vbLf & ex.Message & vbLf & "Detail:" & vbLf & ex.Detail.InnerText & vbLf & "StackTrace:" & vbLf & ex.StackTrace, True)
+            MsgBox.Stop(Nothing, "Message:" & vbLf & ex.Message & vbLf & "Detail:" & vbLf & ex.Detail.InnerText & vbLf & "StackTrace:" & vbLf & ex.StackTrace, True)
             Return returnValue
 
         End Try
@@ -1506,7 +1506,7 @@ Public Class SharepointWebServiceClass
             Return table
 
         Catch ex As SoapException
-            MsgBox.Stop(, "Message:" & vbLf & ex.Message & vbLf & "Detail:" & vbLf & ex.Detail.InnerText & vbLf & "StackTrace:" & vbLf & ex.StackTrace, True)
+            MsgBox.Stop(Nothing, "Message:" & vbLf & ex.Message & vbLf & "Detail:" & vbLf & ex.Detail.InnerText & vbLf & "StackTrace:" & vbLf & ex.StackTrace, True)
             Return table
 
         End Try
@@ -1538,7 +1538,7 @@ Public Class SharepointWebServiceClass
                           "La directory" + TraApici(localFolderPath, "'", "'") + "non esiste o non è accessibile." + CrLf() + _
                           "Controllare l'esistenza della cartella o le credenziali di accesso." + CrLf() + _
                           "Archiviazione del file non eseguita."
-                If Not silentMode Then MsgBox.Error(, message)
+                If Not silentMode Then MsgBox.Error(Nothing, message)
                 Return False
             End If
 
@@ -1551,7 +1551,7 @@ Public Class SharepointWebServiceClass
                     message = "Errore nell'archiviazione del file" + TraApici(sharePointDataVector(0).Data, "'", "'") + CrLf() + _
                               "Il campo obbligatorio" + TraApici(sharePointDataVector(index).FieldName, "'", "'") + "è vuoto." + CrLf() + _
                               "Archiviazione del file non eseguita."
-                    If Not silentMode Then MsgBox.Error(, message)
+                    If Not silentMode Then MsgBox.Error(Nothing, message)
                     checkInResult = False
                 End If
             Next
@@ -1562,7 +1562,7 @@ Public Class SharepointWebServiceClass
             If checkInResult Then
                 ' Only the name on SharePoint is checked for forbidden characters.
                 checkInResult = CheckFileName(sharePointDataVector(StandardFieldNomeFileSuSharePointPosition).Data, message)
-                If Not silentMode And Not checkInResult Then MsgBox.Error(, message)
+                If Not silentMode And Not checkInResult Then MsgBox.Error(Nothing, message)
             End If
 
             ' ***********************************************
@@ -1583,7 +1583,7 @@ Public Class SharepointWebServiceClass
                     ' When overWrite is False and the file exists, the user decides. The existing
                     ' file is checked out before it is replaced.
                     If FolderGetItemID(SharepointWebServiceClass.listService, listName, sharepointFolderPath, nomeFileSuSharepoint) <> "" Then
-                        If MsgBox.Question(, "Il file" & TraApici(nomeFileSuSharepoint, "'", "'") & CrLf() & _
+                        If MsgBox.Question(Nothing, "Il file" & TraApici(nomeFileSuSharepoint, "'", "'") & CrLf() & _
                                            "è gia presente nella libreria" & TraApici(listAndFolderPath, "'", "'") & CrLf() & _
                                            "del sito" & TraApici(listService.Url.Replace(ListsWebServicePage, ""), "'", "'") + CrLfDoppio() + _
                                            "Sovrascrivere?") = Windows.Forms.DialogResult.Yes Then
@@ -1616,21 +1616,21 @@ Public Class SharepointWebServiceClass
                             checkInResult = False
                         Else
                             message = "Archiviazione del documento eseguita correttamente"
-                            If Not silentMode Then MsgBox.Information(, message)
+                            If Not silentMode Then MsgBox.Information(Nothing, message)
                         End If
                     Else
                         message = "Archiviazione del documento" + TraApici(nomeFileSuSharepoint, "'", "'") + "non eseguita." + CrLfDoppio() + message
-                        If Not silentMode Then MsgBox.Warning(, message)
+                        If Not silentMode Then MsgBox.Warning(Nothing, message)
                         checkInResult = False
                     End If
                 Else
                     message = "Archiviazione del documento" + TraApici(nomeFileSuSharepoint, "'", "'") + "non eseguita." + CrLfDoppio() + message
-                    If Not silentMode Then MsgBox.Warning(, message)
+                    If Not silentMode Then MsgBox.Warning(Nothing, message)
                 End If
             End If
         Catch ex As Exception
             message = "Archiviazione del documento non eseguita." + CrLfDoppio() + ex.Message
-            If Not silentMode Then MsgBox.Error(, message)
+            If Not silentMode Then MsgBox.Error(Nothing, message)
             checkInResult = False
         End Try
 
@@ -1672,13 +1672,13 @@ Public Class SharepointWebServiceClass
             Else
                 ' Any reply text is treated as an error and shown decoded as ASCII.
                 message = "Errore nell'archiviazione del file" & TraApici(localPathEFile, "'", "'") & "nella cartella" & TraApici(remoteFileURL.Replace(Path.GetFileName(localPathEFile), ""), "'", "'") & CrLfDoppio() & Encoding.ASCII.GetString(returnValue)
-                If Not silentMode Then MsgBox.Error(, message)
+                If Not silentMode Then MsgBox.Error(Nothing, message)
                 Return False
             End If
 
         Catch ex As Exception
             message = "Errore nell'archiviazione del file" & TraApici(localPathEFile, "'", "'") & "nella cartella" & TraApici(remoteFileURL.Replace(Path.GetFileName(localPathEFile), ""), "'", "'") & CrLfDoppio() & ex.Message
-            If Not silentMode Then MsgBox.Error(, message)
+            If Not silentMode Then MsgBox.Error(Nothing, message)
             Return False
 
         End Try
@@ -1697,7 +1697,7 @@ Public Class SharepointWebServiceClass
             Return True
 
         Catch ex As Exception
-            MsgBox.Error(, "Errore nel download del file" & TraApici(remoteFileURL, "'", "'") & "nella cartella" & TraApici(Path.GetDirectoryName(localPathEFile), "'", "'") & CrLfDoppio() & ex.Message)
+            MsgBox.Error(Nothing, "Errore nel download del file" & TraApici(remoteFileURL, "'", "'") & "nella cartella" & TraApici(Path.GetDirectoryName(localPathEFile), "'", "'") & CrLfDoppio() & ex.Message)
             Return False
 
         End Try
@@ -1742,19 +1742,19 @@ Public Class SharepointWebServiceClass
                     If checkInFile Then
                         ' The file is checked in as a major version only when checkInFile is True.
                         If CheckIn(remoteFileURL, "Archiviazione automatica Vellelio", CheckInTypeEnum.MajorCheckIn) Then
-                            If Not silentMode Then MsgBox.Information(, "Modifica delle proprietà eseguita correttamente.")
+                            If Not silentMode Then MsgBox.Information(Nothing, "Modifica delle proprietà eseguita correttamente.")
 
                         End If
                     Else
                         message = "Inserimento delle proprietà eseguita correttamente."
-                        If Not silentMode Then MsgBox.Information(, message)
+                        If Not silentMode Then MsgBox.Information(Nothing, message)
 
                     End If
 
                 Else
 
                     message = "Inserimento delle proprietà non eseguito correttamente." + CrLfDoppio() + "Codice di errore: " + returnValue.ChildNodes(0).InnerText.Insert(ErrorCodeFolderNotExist, CrLf)
-                    If Not silentMode Then MsgBox.Error(, message)
+                    If Not silentMode Then MsgBox.Error(Nothing, message)
 
                     Return False
                 End If
@@ -1764,14 +1764,14 @@ Public Class SharepointWebServiceClass
 
                 message = "Inserimento delle proprietà non eseguito correttamente." + CrLfDoppio() + _
                           "La libreria" + TraApici(listName, "'", "'") + "non esiste."
-                If Not silentMode Then MsgBox.Error(, message)
+                If Not silentMode Then MsgBox.Error(Nothing, message)
 
                 Return False
             End If
         Catch ex As Exception
 
             message = ex.Message
-            If Not silentMode Then MsgBox.Error(, message)
+            If Not silentMode Then MsgBox.Error(Nothing, message)
 
             Return False
         End Try
@@ -1844,25 +1844,25 @@ Public Class SharepointWebServiceClass
                 ' ***********************************************
                 If returnValue.ChildNodes(0).InnerText.Substring(0, ErrorCodeFolderNotExist) = "0x00000000" Then
 
-                    If Not silentMode Then MsgBox.Information(, "Cancellazione del file" + TraApici(sharePointFileName, "'", "'") + "eseguita correttamente")
+                    If Not silentMode Then MsgBox.Information(Nothing, "Cancellazione del file" + TraApici(sharePointFileName, "'", "'") + "eseguita correttamente")
                     Return True
                 Else
                     message = "Cancellazione del file" + TraApici(sharePointFileName, "'", "'") + "non eseguita" + CrLfDoppio() + "Codice di errore: " + returnValue.ChildNodes(0).InnerText.Insert(ErrorCodeFolderNotExist, CrLf)
-                    If Not silentMode Then MsgBox.Error(, message)
+                    If Not silentMode Then MsgBox.Error(Nothing, message)
                     Return False
 
                 End If
 
             Else
                 message = "Cancellazione del file" + TraApici(sharePointFileName, "'", "'") + "non eseguita" + CrLfDoppio() + "La libreria " + listAndFolderPath + " non esiste."
-                If Not silentMode Then MsgBox.Error(, message)
+                If Not silentMode Then MsgBox.Error(Nothing, message)
                 Return False
 
             End If
 
         Catch ex As Exception
             message = ex.Message
-            If Not silentMode Then MsgBox.Error(, message)
+            If Not silentMode Then MsgBox.Error(Nothing, message)
             Return False
 
         End Try
@@ -1991,7 +1991,7 @@ Public Class SharepointWebServiceClass
         If _dbSystem.SharePointTabelleDettaglio.Row.Nome.IndexOf(" ") = -1 Then
             fieldProperties.FieldName = _dbSystem.SharePointTabelleDettaglio.Row.Nome
         Else
-            MsgBox.Stop(, "Errore nella definizione della tabella" & _
+            MsgBox.Stop(Nothing, "Errore nella definizione della tabella" & _
                           TraApici(_dbSystem.SharePointTabelleDettaglio.Table.TableName, "'", "'") & _
                           "sul database" & TraApici(DatabaseClass.GetDBName(Env.ApplicationDatabaseUse), "'", "'") & CrLf() & _
                           "Nel nome del campo" & TraApici(_dbSystem.SharePointTabelleDettaglio.Row.Nome, "'", "'") & _
@@ -2001,7 +2001,7 @@ Public Class SharepointWebServiceClass
         ' Messages here show the position plus one, so position 0 is reported as sequence 1.
         If i = StandardFieldNomeFilePadrePosition And _
            _dbSystem.SharePointTabelleDettaglio.Row.Nome <> StandardFieldNomeFilePadreNome Then
-            MsgBox.Stop(, "Errore nella definizione della tabella" & _
+            MsgBox.Stop(Nothing, "Errore nella definizione della tabella" & _
                           TraApici(_dbSystem.SharePointTabelleDettaglio.Table.TableName, "'", "'") & _
                           "sul databasesul database" & TraApici(DatabaseClass.GetDBName(Env.ApplicationDatabaseUse), "'", "'") & CrLf() & _
                           "Non esiste la colonna obbligatoria:" & TraApici(StandardFieldNomeFilePadreNome, "'", "'") & _
@@ -2010,7 +2010,7 @@ Public Class SharepointWebServiceClass
 
         If i = StandardFieldNomeFileSuSharePointPosition And _
            _dbSystem.SharePointTabelleDettaglio.Row.Nome <> StandardFieldNomeFileSuSharePointNome Then
-            MsgBox.Stop(, "Errore nella definizione della tabella" & _
+            MsgBox.Stop(Nothing, "Errore nella definizione della tabella" & _
                           TraApici(_dbSystem.SharePointTabelleDettaglio.Table.TableName, "'", "'") & _
                           "sul databasesul database" & TraApici(DatabaseClass.GetDBName(Env.ApplicationDatabaseUse), "'", "'") & CrLf() & _
                           "Non esiste la colonna obbligatoria:" & TraApici(StandardFieldNomeFileSuSharePointNome, "'", "'") & _
@@ -2019,7 +2019,7 @@ Public Class SharepointWebServiceClass
 
         If i = StandardFieldPathOrigineFilePosition And _
            _dbSystem.SharePointTabelleDettaglio.Row.Nome <> StandardFieldPathOrigineFileNome Then
-            MsgBox.Stop(, "Errore nella definizione della tabella" & _
+            MsgBox.Stop(Nothing, "Errore nella definizione della tabella" & _
                           TraApici(_dbSystem.SharePointTabelleDettaglio.Table.TableName, "'", "'") & _
                           "sul databasesul database" & TraApici(DatabaseClass.GetDBName(Env.ApplicationDatabaseUse), "'", "'") & CrLf() & _
                           "Non esiste la colonna obbligatoria:" & TraApici(StandardFieldPathOrigineFileNome, "'", "'") & _
@@ -2109,7 +2109,7 @@ Public Class SharepointWebServiceClass
             message = "Il file" & CrLf() & _
                       TraApici(attachmentPath, "'", "'") & CrLf() & _
                       "non esiste"
-            If Not silentMode Then MsgBox.Error(, message)
+            If Not silentMode Then MsgBox.Error(Nothing, message)
             Return False
         End If
 
@@ -2119,7 +2119,7 @@ Public Class SharepointWebServiceClass
         If SharepointWebServiceClass.LibraryGetItemID(SharepointWebServiceClass.listService, listName, fileName) = String.Empty AndAlso _
             SharepointWebServiceClass.FolderGetItemID(SharepointWebServiceClass.listService, listName, folderPath, fileName) = String.Empty Then
             message = "Il file padre" & TraApici(fileName, "'", "'") & "non esiste."
-            If Not silentMode Then MsgBox.Warning(, message)
+            If Not silentMode Then MsgBox.Warning(Nothing, message)
             Return False
         End If
 
@@ -2128,7 +2128,7 @@ Public Class SharepointWebServiceClass
         ' Check the attachment file name
         ' ***********************************************
         If Not CheckFileName(attachmentNomeFileSuSharepoint, message) Then
-            If Not silentMode Then MsgBox.Warning(, message)
+            If Not silentMode Then MsgBox.Warning(Nothing, message)
             Return False
         End If
 
@@ -2181,9 +2181,9 @@ Public Class SharepointWebServiceClass
             ' The inner calls also receive silentMode, so in non-silent mode a message may appear
             ' both there and here.
             If AddAttachmentCustom Then
-                MsgBox.Information(, message)
+                MsgBox.Information(Nothing, message)
             Else
-                MsgBox.Error(, message)
+                MsgBox.Error(Nothing, message)
             End If
 
         End If
@@ -2240,7 +2240,7 @@ Public Class SharepointWebServiceClass
         Try
             Dim resultUrl As String = listService.AddAttachment(listName, LibraryGetItemID(listService, listName, nomeFileSuSharePointParent), filename, fileContents)
         Catch ex As SoapException
-            MsgBox.Error(, ex.Message)
+            MsgBox.Error(Nothing, ex.Message)
         End Try
 
     End Sub
@@ -2276,17 +2276,17 @@ Public Class SharepointWebServiceClass
             ' Control the passed parameter
             ' **********************************************
             If groupName = "" Then
-                MsgBox.Warning(, "Non è stato indicato il gruppo di appartenenza")
+                MsgBox.Warning(Nothing, "Non è stato indicato il gruppo di appartenenza")
                 Return False
             End If
 
             If userName = "" Then
-                MsgBox.Warning(, "Non è stato indicato il nome dell'utente")
+                MsgBox.Warning(Nothing, "Non è stato indicato il nome dell'utente")
                 Return False
             End If
 
             If userLoginName = "" Then
-                MsgBox.Warning(, "Non è stato indicato l'utente di login")
+                MsgBox.Warning(Nothing, "Non è stato indicato l'utente di login")
                 Return False
             End If
 
@@ -2295,10 +2295,10 @@ Public Class SharepointWebServiceClass
             ' **********************************************
             userGroupService.AddUserToGroup(groupName, userName, userLoginName, userEmail, userNotes)
 
-            If Not silentMode Then MsgBox.Information(, "L'utente" & TraApici(userName, "'", "'") & "è stato creato correttamente e inserito nel gruppo" & TraApici(groupName, "'", "'"))
+            If Not silentMode Then MsgBox.Information(Nothing, "L'utente" & TraApici(userName, "'", "'") & "è stato creato correttamente e inserito nel gruppo" & TraApici(groupName, "'", "'"))
 
         Catch ex As Exception
-            MsgBox.Error(, "Errore nella creazione dell'utente" + TraApici(userName, "'", "'") + CrLfDoppio() + ex.Message)
+            MsgBox.Error(Nothing, "Errore nella creazione dell'utente" + TraApici(userName, "'", "'") + CrLfDoppio() + ex.Message)
         End Try
 
         Return True
@@ -2346,7 +2346,7 @@ Public Class SharepointWebServiceClass
             Dim errorResultVector(0) As String
             errorResultVector(0) = ""
             GetGroups = errorResultVector
-            MsgBox.Error(, "Errore nell'elencazione dei gruppi del sito di Sharepoint." + CrLfDoppio() + ex.Message)
+            MsgBox.Error(Nothing, "Errore nell'elencazione dei gruppi del sito di Sharepoint." + CrLfDoppio() + ex.Message)
         End Try
 
 
@@ -2407,7 +2407,7 @@ Public Class SharepointWebServiceClass
             Dim errorResultVector(0) As String
             errorResultVector(0) = ""
             GetUsers = errorResultVector
-            MsgBox.Error(, "Errore nell'elencazione dei gruppi del sito di Sharepoint." + CrLfDoppio() + ex.Message)
+            MsgBox.Error(Nothing, "Errore nell'elencazione dei gruppi del sito di Sharepoint." + CrLfDoppio() + ex.Message)
         End Try
 
     End Function
@@ -2510,7 +2510,7 @@ Public Class SharepointWebServiceClass
                 message = "Il file" & CrLf() & _
                                     TraApici(pathDocument, "'", "'") & CrLf() & _
                                     "non esiste."
-                MsgBox.Error(, message)
+                MsgBox.Error(Nothing, message)
             End If
 
             Return False
@@ -2524,7 +2524,7 @@ Public Class SharepointWebServiceClass
                 ' message.
                 message = "Impossibile aprire il documento" & CrLf() & TraApici(pathDocument, "'", "'") & CrLfDoppio()
                 message &= ex.Message
-                MsgBox.Error(, message)
+                MsgBox.Error(Nothing, message)
                 Return False
             End Try
         End If
@@ -2541,11 +2541,11 @@ Public Class SharepointWebServiceClass
 
         Public Sub AllKeysExistControl()
 
-            If AmbienteDiEsecuzione = String.Empty Then MsgBox.Stop(, "Errore nell'accesso alla tabella 'SpoolSharepoint':" + CrLf() + _
+            If AmbienteDiEsecuzione = String.Empty Then MsgBox.Stop(Nothing, "Errore nell'accesso alla tabella 'SpoolSharepoint':" + CrLf() + _
                                           "non è stato indicato il campo 'Ambiente di esecuzione' ", True)
-            If Tabella = String.Empty Then MsgBox.Stop(, "Errore nell'accesso alla tabella 'SpoolSharepoint':" + CrLf() + _
+            If Tabella = String.Empty Then MsgBox.Stop(Nothing, "Errore nell'accesso alla tabella 'SpoolSharepoint':" + CrLf() + _
                                           "non è stato indicato il campo 'Tabella' ", True)
-            If Cartella = String.Empty Then MsgBox.Stop(, "Errore nell'accesso alla tabella 'SpoolSharepoint':" + CrLf() + _
+            If Cartella = String.Empty Then MsgBox.Stop(Nothing, "Errore nell'accesso alla tabella 'SpoolSharepoint':" + CrLf() + _
                                           "non è stato indicato il campo 'Cartella' ", True)
 
         End Sub
@@ -2558,7 +2558,7 @@ Public Class SharepointWebServiceClass
                 Cartella <> String.Empty And _
                 Tabella <> String.Empty) Then Exit Sub
 
-            MsgBox.Stop(, "Non sono stati indicati tutti i campi chiave ('Ambiente di esecuzione', 'Tabella', 'Cartella') della tabella 'SpoolSharepoint'.", True)
+            MsgBox.Stop(Nothing, "Non sono stati indicati tutti i campi chiave ('Ambiente di esecuzione', 'Tabella', 'Cartella') della tabella 'SpoolSharepoint'.", True)
         End Sub
     End Structure
 
@@ -2570,8 +2570,8 @@ Public Class SharepointWebServiceClass
         Public [Operator] As CAMLOperatorsEnum
         Public Operand2 As String
         Public Sub CheckField()
-            If Operand1 = String.Empty Then MsgBox.Stop(, "Non è stato indicato il primo operando", True)
-            If [Operator] = CAMLOperatorsEnum.None Then MsgBox.Stop(, "Non è stato indicato l'operatore", True)
+            If Operand1 = String.Empty Then MsgBox.Stop(Nothing, "Non è stato indicato il primo operando", True)
+            If [Operator] = CAMLOperatorsEnum.None Then MsgBox.Stop(Nothing, "Non è stato indicato l'operatore", True)
         End Sub
     End Structure
 

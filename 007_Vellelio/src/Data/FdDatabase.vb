@@ -617,7 +617,7 @@ Namespace Data
             Update(New DataTable() {tableSingle})
         End Sub
 
-        Public Sub Commit(ByVal tablesArray() As DataTable)
+        Public Sub Commit(ByVal ParamArray tablesArray() As DataTable)
             If tablesArray Is Nothing Then FdMsgBox.ErrorProgram("Chiamata della funzione 'Commit' con parametro 'tablesArray' senza aver chiamato precedentemente la funzione 'GetTableArray' che crea l'elenco delle tabelle da committare", True)
             Update(tablesArray)
         End Sub

@@ -290,4 +290,48 @@ Namespace DwsWebService
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.81.0")>  _
+    Public Delegate Sub CreateDwsCompletedEventHandler(ByVal sender As Object, ByVal e As CreateDwsCompletedEventArgs)
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.81.0")>  _
+    Public Delegate Sub DeleteDwsCompletedEventHandler(ByVal sender As Object, ByVal e As DeleteDwsCompletedEventArgs)
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.81.0")>  _
+    Public Delegate Sub GetDwsMetaDataCompletedEventHandler(ByVal sender As Object, ByVal e As GetDwsMetaDataCompletedEventArgs)
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.81.0")>  _
+    Public Delegate Sub GetDwsDataCompletedEventHandler(ByVal sender As Object, ByVal e As GetDwsDataCompletedEventArgs)
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.81.0")>  _
+    Public Delegate Sub UpdateDwsDataCompletedEventHandler(ByVal sender As Object, ByVal e As UpdateDwsDataCompletedEventArgs)
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.81.0")>  _
+    Public Delegate Sub RemoveDwsUserCompletedEventHandler(ByVal sender As Object, ByVal e As RemoveDwsUserCompletedEventArgs)
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.81.0")>  _
+    Public Delegate Sub RenameDwsCompletedEventHandler(ByVal sender As Object, ByVal e As RenameDwsCompletedEventArgs)
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.81.0")>  _
+    Public Delegate Sub FindDwsDocCompletedEventHandler(ByVal sender As Object, ByVal e As FindDwsDocCompletedEventArgs)
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.81.0")>  _
+    Public Delegate Sub CanCreateDwsUrlCompletedEventHandler(ByVal sender As Object, ByVal e As CanCreateDwsUrlCompletedEventArgs)
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.81.0")>  _
+    Public Delegate Sub CreateFolderCompletedEventHandler(ByVal sender As Object, ByVal e As CreateFolderCompletedEventArgs)
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.81.0")>  _
+    Public Delegate Sub DeleteFolderCompletedEventHandler(ByVal sender As Object, ByVal e As DeleteFolderCompletedEventArgs)
 End Namespace
