@@ -204,7 +204,7 @@ Partial Class CompilazioneFaxForm
         '
         'CompilazioneFaxForm
         '
-        Me.ClientSize = New System.Drawing.Size(632, 490)
+        Me.ClientSize = New System.Drawing.Size(632, 514)
         Me.Controls.Add(Me.grpSelezioneServer)
         Me.Controls.Add(Me.grbDestinatari)
         Me.Controls.Add(Me.grbFax)

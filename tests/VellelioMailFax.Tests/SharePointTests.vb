@@ -1,0 +1,76 @@
+Imports System.IO
+Imports System.Xml
+Imports Vellelio.MailFax
+Imports Xunit
+
+''' <summary>
+''' SP10, SP22: documents archived through the SharePoint web-service client (SharepointWebServiceClass) on
+''' the SharePoint stand-in of the run, with the library's fields as SelveLia's SharePointTabelleDettaglio
+''' defines them.
+''' </summary>
+Public Class SharePointTests
+
+    Private Shared Sub AddField(ByVal library As String, ByVal progressivo As Integer, ByVal nome As String, ByVal richiesto As Boolean)
+        Execute("INSERT INTO SharePointTabelleDettaglio (Tabella, Progressivo, Sequenza, Nome, Tipo, Descrizione, Richiesto, InDefaultView, TextLunghezzaMassima, TextDefault, NumberValoreMinimo, NumberValoreMassimo, NumberDecimaliNumero, NumberDefault, DateTimeSoloData, DateTimeDefault, BooleanDefault) " &
+                "VALUES (@0, @1, @1, @2, 'Text', @2, @3, 1, 255, '', 0, 0, 0, 0, 0, @4, 0)", library, progressivo, nome, richiesto, New Date(2024, 1, 1))
+    End Sub
+
+    <Fact>
+    Public Sub DocumentArchivedOnALibraryFolderKeepsItsFileAndItsPropertiesUpdate()
+        Dim library = "Fatture" & Guid.NewGuid.ToString("N").Substring(0, 8)
+        Execute("DELETE FROM SharePointTabelleDettaglio WHERE Tabella = @0", library)
+        AddField(library, 1, "PathOrigineFile", True)
+        AddField(library, 2, "NomeFileSuSharePoint", True)
+        AddField(library, 3, "NomeFilePadre", False)
+        AddField(library, 4, "Cliente", True)
+        Dim site = Setting("VELLELIO_SHAREPOINT_SITE")
+        Dim connection = "Provider=SQLOLEDB.1;Data Source=" & Setting("VELLELIO_SQL_DATASOURCE") & ";Initial Catalog=SelveLia;User ID=" & Setting("VELLELIO_SQL_USER") & ";Password=" & Setting("VELLELIO_SQL_PASSWORD")
+        SharepointWebServiceClass.SharePointInitialize(connection, site, False, "mailfax008")
+
+        ' The library and its folder 2024\Marzo (the folder above is made first).
+        Assert.True(SharepointWebServiceClass.LibraryCreate(SharepointWebServiceClass.listService, library, "Fatture di acquisto", SharepointWebServiceClass.LibraryTemplateID, True))
+        Assert.Equal("", SharepointWebServiceClass.LibraryExist(SharepointWebServiceClass.listService, library))
+        Assert.True(SharepointWebServiceClass.FolderCreate(SharepointWebServiceClass.dwsService, library, "2024\Marzo", True))
+        Assert.True(SharepointWebServiceClass.FolderExist(SharepointWebServiceClass.listService, library, "2024/Marzo"))
+        Assert.False(SharepointWebServiceClass.FolderExist(SharepointWebServiceClass.listService, library, "2024/Aprile"))
+
+        Dim source = Path.Combine(NewFolder("sharepoint"), "fattura 12.pdf")
+        File.WriteAllText(source, "%PDF fattura 12")
+        Dim data = SharepointWebServiceClass.FillSharePointDataVector(library, {source, "fattura 12.pdf", "", "Rossi & C."})
+        Dim message As String = ""
+
+        ' A required field left empty stops the archiving.
+        Dim empty = SharepointWebServiceClass.FillSharePointDataVector(library, {source, "fattura 12.pdf", "", ""})
+        Assert.False(SharepointWebServiceClass.LibraryAddItems(SharepointWebServiceClass.listService, library, library & "\2024\Marzo", empty, False, True, message))
+        Assert.Contains("Cliente", message)
+
+        Assert.True(SharepointWebServiceClass.LibraryAddItems(SharepointWebServiceClass.listService, library, library & "\2024\Marzo", data, False, True, message), message)
+        Dim stored = Path.Combine(Setting("VELLELIO_SHAREPOINT_ROOT"), library, "2024", "Marzo", "fattura 12.pdf")
+        Assert.Equal("%PDF fattura 12", File.ReadAllText(stored))
+
+        Dim table As New DataTable
+        table.Columns.Add("NomeFileSuSharePoint", GetType(String))
+        table.Columns.Add("Cliente", GetType(String))
+        Dim filter As New SharepointWebServiceClass.CAMLFilterStructure With {.Operand1 = "NomeFileSuSharePoint", .Operator = SharepointWebServiceClass.CAMLOperatorsEnum.Eq, .Operand2 = "fattura 12.pdf"}
+        SharepointWebServiceClass.FolderGetItems(SharepointWebServiceClass.listService, library, "2024/Marzo", table, filter)
+        Assert.Equal(1, table.Rows.Count)
+        Assert.Equal("Rossi & C.", table.Rows(0)("Cliente"))
+        Assert.NotEqual("", SharepointWebServiceClass.FolderGetItemID(SharepointWebServiceClass.listService, library, "2024/Marzo", "fattura 12.pdf"))
+
+        ' The properties of the document change; the file stays.
+        data(3).Data = "Bianchi"
+        Assert.True(SharepointWebServiceClass.LibraryModifyItems(SharepointWebServiceClass.listService, library, library & "\2024\Marzo", data, False, True, message), message)
+        SharepointWebServiceClass.FolderGetItems(SharepointWebServiceClass.listService, library, "2024/Marzo", table, filter)
+        Assert.Equal("Bianchi", table.Rows(0)("Cliente"))
+        Dim list As New XmlDocument
+        list.Load(Path.Combine(Setting("VELLELIO_SHAREPOINT_ROOT"), "_lists", library & ".xml"))
+        Assert.Equal("Bianchi", list.SelectSingleNode("/List/Items/Item[Field[@Name='FileLeafRef']='fattura 12.pdf']/Field[@Name='Cliente']").InnerText)
+        Assert.True(File.Exists(stored))
+
+        ' Deleting the document removes it from the library.
+        Assert.True(SharepointWebServiceClass.LibraryDeleteItems(SharepointWebServiceClass.listService, library, "2024/Marzo", "fattura 12.pdf", True, message), message)
+        Assert.False(File.Exists(stored))
+        Assert.Equal("", SharepointWebServiceClass.FolderGetItemID(SharepointWebServiceClass.listService, library, "2024/Marzo", "fattura 12.pdf"))
+    End Sub
+
+End Class
