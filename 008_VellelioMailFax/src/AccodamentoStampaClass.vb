@@ -221,7 +221,7 @@ Public Class AccodamentoStampaClass
         If inizializzato Then Exit Sub
         ' The default is the first active print server in Sequenza order. If none match,
         ' defaultServer stays empty.
-        If dbSpool.SpoolServer.Load("ServerStampaTipo <> '' AND Attivo = 1", "Sequenza") > 0 Then
+        If dbSpool.SpoolServer.Load("StampaServerTipo <> '' AND Attivo = 1", "Sequenza") > 0 Then
             dbSpool.SpoolServer.MoveAt(0)
             defaultServer = dbSpool.SpoolServer.Row.Server
 

@@ -156,4 +156,24 @@ Public Class MailFaxTests
         Assert.Contains("Password errata", VellelioMailRemoteAccessUtilityClass.MessaggioDiErrore)
     End Sub
 
+    <Fact>
+    Public Sub OutlookContactsWithAnAddressFillTheRecipientBook()
+        ' SP8: the contacts folder of Outlook (its vCards) and its subfolders, read through New Outlook.Application.
+        Dim folder = NewFolder("outlook")
+        Directory.CreateDirectory(Path.Combine(folder, "Fornitori"))
+        IO.File.WriteAllText(Path.Combine(folder, "rossi.vcf"), "BEGIN:VCARD" & vbCrLf & "VERSION:3.0" & vbCrLf & "FN:Mario Rossi" & vbCrLf & "ORG:Rossi Srl;Acquisti" & vbCrLf &
+                             "EMAIL;TYPE=INTERNET:mario@rossi.example" & vbCrLf & "TEL;TYPE=WORK,FAX:+39 02 1234" & vbCrLf & "END:VCARD" & vbCrLf)
+        IO.File.WriteAllText(Path.Combine(folder, "senzamail.vcf"), "BEGIN:VCARD" & vbCrLf & "FN:Senza Mail" & vbCrLf & "END:VCARD" & vbCrLf)
+        IO.File.WriteAllText(Path.Combine(folder, "Fornitori", "verdi.vcf"), "BEGIN:VCARD" & vbCrLf & "FN:Luca Verdi" & vbCrLf & "EMAIL:luca@verdi.example" & vbCrLf & "END:VCARD" & vbCrLf)
+        Environment.SetEnvironmentVariable("VELLELIO_OUTLOOK_CONTACTS", folder)
+
+        Dim ds As New InterfacciaMailFaxDataset
+        OutlookClass.Riempi(ds)
+
+        Assert.Equal({"Mario Rossi", "Luca Verdi"}, ds.Outlook.Select(Function(r) r.Nome))
+        Assert.Equal("Rossi Srl", ds.Outlook(0).Società)
+        Assert.Equal("mario@rossi.example", ds.Outlook(0).EMail)
+        Assert.Equal("+39 02 1234", ds.Outlook(0).NumeroFaxUfficio)
+    End Sub
+
 End Class
