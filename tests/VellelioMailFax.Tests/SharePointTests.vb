@@ -73,4 +73,36 @@ Public Class SharePointTests
         Assert.Equal("", SharepointWebServiceClass.FolderGetItemID(SharepointWebServiceClass.listService, library, "2024/Marzo", "fattura 12.pdf"))
     End Sub
 
+    <Fact>
+    Public Sub LibraryFieldsUsersAndGroupsAreAdministeredOnTheSite()
+        ' SP22: the library gets the fields of SharePointTabelleDettaglio; a user joins a group of the site.
+        Dim library = "Ordini" & Guid.NewGuid.ToString("N").Substring(0, 8)
+        Execute("DELETE FROM SharePointTabelleDettaglio WHERE Tabella = @0", library)
+        AddField(library, 1, "PathOrigineFile", True)
+        AddField(library, 2, "NomeFileSuSharePoint", True)
+        AddField(library, 3, "NomeFilePadre", False)
+        AddField(library, 4, "Fornitore", False)
+        Dim connection = "Provider=SQLOLEDB.1;Data Source=" & Setting("VELLELIO_SQL_DATASOURCE") & ";Initial Catalog=SelveLia;User ID=" & Setting("VELLELIO_SQL_USER") & ";Password=" & Setting("VELLELIO_SQL_PASSWORD")
+        SharepointWebServiceClass.SharePointInitialize(connection, Setting("VELLELIO_SHAREPOINT_SITE"), False, "mailfax008")
+
+        Assert.True(SharepointWebServiceClass.LibraryCreate(SharepointWebServiceClass.listService, library, "Ordini", SharepointWebServiceClass.LibraryTemplateID, True))
+        Assert.True(SharepointWebServiceClass.LibraryAddFields(SharepointWebServiceClass.listService, SharepointWebServiceClass.viewService, "All Documents", library, True))
+        Dim fields = SharepointWebServiceClass.listService.GetList(library).SelectNodes("*[local-name()='Fields']/*[local-name()='Field']/@Name")
+        Assert.Equal({"PathOrigineFile", "NomeFileSuSharePoint", "NomeFilePadre", "Fornitore"}, fields.Cast(Of XmlNode).Select(Function(n) n.Value))
+        ' A second time the fields exist already: refused, with the error of each field.
+        Using operatore As New Operatore("", "")
+            Assert.False(SharepointWebServiceClass.LibraryAddFields(SharepointWebServiceClass.listService, SharepointWebServiceClass.viewService, "All Documents", library, True))
+            Assert.Contains("Fornitore", Assert.Single(operatore.Messaggi))
+        End Using
+
+        Dim login = "VELLELIO\u" & Guid.NewGuid.ToString("N").Substring(0, 8)
+        Assert.Contains("Members", SharepointWebServiceClass.GetGroups())
+        Assert.True(SharepointWebServiceClass.AddUser(SharepointWebServiceClass.userGroupService, "Members", "Utente di prova", login, "prova@vellelio.example", "", True))
+        Assert.Contains(login, SharepointWebServiceClass.GetUsers())
+        Assert.DoesNotContain("SHAREPOINT\system", SharepointWebServiceClass.GetUsers())
+
+        Assert.True(SharepointWebServiceClass.LibraryDelete(SharepointWebServiceClass.listService, library, True))
+        Assert.NotEqual("", SharepointWebServiceClass.LibraryExist(SharepointWebServiceClass.listService, library))
+    End Sub
+
 End Class
