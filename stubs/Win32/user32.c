@@ -12,7 +12,8 @@
  *   of Mono are managed controls with no native window procedure;
  * - BringWindowToTop: raises the X top-level window that holds the given Mono window handle;
  * - BlockInput: grabs (or releases) the X keyboard and pointer, so no other window gets input;
- * - InternetGetConnectedState: connected through the LAN when the kernel has a default route.
+ * - InternetGetConnectedState: connected through the LAN when the kernel has a default route;
+ * - GetScrollInfo, FindWindowExA, SendMessageA (006): see their section.
  */
 #define _GNU_SOURCE
 #include <dlfcn.h>
@@ -364,3 +365,18 @@ intptr_t SendMessage(void *hWnd, uint32_t msg, intptr_t wParam, void *lParam)
     if (msg == LVM_SUBITEMHITTEST && lParam) return list_view_hit_test(hWnd, (LVHITTESTINFO_T *)lParam);
     return 0;
 }
+
+/* ---------------------------------------------------------------- 006 Vellelio.UI */
+/*
+ * Under Mono the forms' controls are drawn by Mono itself: a window handle is not a native Win32
+ * window, so it has no standard scroll bar, no native child windows and no native window procedure.
+ * GetScrollInfo therefore reports that the window has no scroll bar (FALSE, the structure left as it
+ * is), FindWindowEx finds no child and SendMessageA (the list view's column messages) reaches no
+ * native procedure (0), as Windows does
+ * for a window without these parts.
+ */
+int GetScrollInfo(void *hWnd, int nBar, void *lpsi) { (void)hWnd; (void)nBar; (void)lpsi; return 0; }
+void *FindWindowExA(void *hWndParent, void *hWndChildAfter, const char *cls, const char *title)
+{ (void)hWndParent; (void)hWndChildAfter; (void)cls; (void)title; return NULL; }
+intptr_t SendMessageA(void *hWnd, uint32_t msg, uintptr_t wParam, intptr_t lParam)
+{ (void)hWnd; (void)msg; (void)wParam; (void)lParam; return 0; }

@@ -1,0 +1,72 @@
+Imports System.Globalization
+Imports System.Threading
+Imports Vellelio.UI.Common
+Imports Xunit
+
+''' <summary>
+''' UI10: what the data-entry controls make of what the user types (date shortcuts, decimals, times),
+''' in the Italian culture the programs run in.
+''' </summary>
+Public Class ControlsTests
+    Implements IDisposable
+
+    Private ReadOnly _culture As CultureInfo = Thread.CurrentThread.CurrentCulture
+
+    Public Sub New()
+        Thread.CurrentThread.CurrentCulture = New CultureInfo("it-IT")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Thread.CurrentThread.CurrentCulture = _culture
+    End Sub
+
+    <Fact>
+    Public Sub DateShortcutsBecomeDates()
+        Assert.Equal(Today.ToShortDateString, Extension.FdParseDate("o", False))
+        ' A day alone is that day of the current month; day and month are of the current year.
+        Assert.Equal(New Date(Today.Year, Today.Month, 5).ToShortDateString, Extension.FdParseDate("5", False))
+        Assert.Equal(New Date(Today.Year, 3, 5).ToShortDateString, Extension.FdParseDate("0503", False))
+        ' Two-digit years pivot at 30.
+        Assert.Equal("05/03/2029", Extension.FdParseDate("050329", False))
+        Assert.Equal("05/03/1930", Extension.FdParseDate("050330", False))
+        Assert.Equal("05/03/2024 12:30:00", Extension.FdParseDate("05032024 1230", True))
+        Assert.Equal("", Extension.FdParseDate("zz", False))
+        Assert.Equal("", Extension.FdParseDate("05032024  1230", True))
+    End Sub
+
+    <Fact>
+    Public Sub TimesAreReadFromDigits()
+        Assert.Equal("12:30:00", Extension.FdParseTime("1230"))
+        Assert.Equal("00:45:12", Extension.FdParseTime("4512"))
+        Assert.Equal("09:30:00", Extension.FdParseTime("930"))
+        Dim box As New FdTimeBoxExt
+        box.FdValue = New Date(2024, 1, 1, 8, 5, 9)
+        Assert.Equal(8, box.FdHours)
+        Assert.Equal(5, box.FdMinutes)
+    End Sub
+
+    <Fact>
+    Public Sub DecimalsAreFormattedAndKeptInRange()
+        Assert.Equal("1.234,5", FdDecimalBoxExt.FdFormatText("1234,5", 2, True, False))
+        Assert.Equal("1234,50", FdDecimalBoxExt.FdFormatText("1234,5", 2, False, True))
+        Assert.Equal("", FdDecimalBoxExt.FdFormatText("abc", 2, False, False))
+        Assert.False(FdDecimalBoxExt.FdIsOverRange("1,50", 2, 18))
+        Assert.True(FdDecimalBoxExt.FdIsOverRange("1,505", 2, 18))
+        Assert.True(FdDecimalBoxExt.FdIsOverRange("1000", 2, 5))
+
+        Dim box As New FdDecimalBoxExt With {.FdScale = 2, .FdThousandsSeparator = True}
+        box.FdValue = 1234.567D
+        Assert.Equal("1.234,57", box.Text)
+        Assert.Equal(1234.57D, box.FdValue)
+    End Sub
+
+    <Fact>
+    Public Sub IntegerBoxReadsWholeNumbersOnly()
+        Dim box As New FdIntegerBoxExt
+        box.FdValue = 42.9D
+        Assert.Equal("42", box.Text)
+        box.Text = "abc"
+        Assert.Equal(0D, box.FdValue)
+    End Sub
+
+End Class

@@ -1,0 +1,183 @@
+Imports System.Data.SqlClient
+Imports System.IO
+Imports Vellelio.Data
+Imports Xunit
+
+''' <summary>
+''' UI3, UI4, UI7 on table Negozi of OrologioFULL on the SQL Server stand-in that .ci/test starts
+''' (VELLELIO_SQL_DATASOURCE, VELLELIO_SQL_USER, VELLELIO_SQL_PASSWORD): FdSearchControl on a form,
+''' as the programs' search forms set it up (database, typed dataset, table, editor type).
+''' </summary>
+Public Class SearchTests
+    Implements IDisposable
+
+    Private ReadOnly _gruppo As String = "UI" & Guid.NewGuid.ToString("N").Substring(0, 10)
+    Private ReadOnly _form As New Form With {.Width = 900, .Height = 600}
+    Private ReadOnly _search As New FdSearchControl With {.Dock = DockStyle.Fill}
+    Private ReadOnly _messages As New MessageBoxes
+
+    Public Sub New()
+        For i As Integer = 1 To 3
+            Execute("INSERT INTO Negozi (Negozio, GruppoDiNegozi, Descrizione) VALUES (@0, @1, @2)", BaseKey() + i, _gruppo, "Negozio " & i)
+        Next
+        Execute("INSERT INTO Negozi (Negozio, GruppoDiNegozi, Descrizione) VALUES (@0, @1, @2)", BaseKey() + 9, _gruppo & "X", "Altro gruppo")
+        _form.Controls.Add(_search)
+        _form.Show()
+        ' As the programs' search forms do in Load: the source is set while the control is hidden,
+        ' and showing it makes it read the table.
+        _search.FdDatabase = New FdDatabase(ConnectionString())
+        _search.FdDataset = New OrologioFULL.DB.FdDataset
+        _search.FdTableName = "Negozi"
+        _search.FdTableName_Visualization = "Negozi"
+        _search.FdConfiguration = New FdSearchConfiguration
+        _search.FdSQLFilter = "GruppoDiNegozi = '" & _gruppo & "'"
+        _search.FdRecordEditorFormFullTypeName = GetType(NegozioEditorForm).FullName
+        _search.FdRecordEditorFormOpenMode = FdEditorBaseForm.OpenMode.Modal
+        _search.FdEditorFormConfirmCommit = False
+        _search.FdAllowModify = True
+        _search.FdAllowExport = True
+        _search.Visible = True
+        Application.DoEvents()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _messages.Dispose()
+        _form.Close()
+        _form.Dispose()
+        Execute("DELETE FROM Negozi WHERE GruppoDiNegozi = @0 OR GruppoDiNegozi = @1", _gruppo, _gruppo & "X")
+    End Sub
+
+    <Fact>
+    Public Sub SearchListsTheRowsOfTheFilter()
+        _search.FdPerformSearch()
+        Assert.Equal(3, _search.FdRowsCount)
+        Assert.Equal(3, _search.lsvSearchResults.Items.Count)
+        Dim descrizioni = Enumerable.Range(0, 3).Select(Function(i) _search.FdRowAt(i)("Descrizione").ToString).OrderBy(Function(d) d)
+        Assert.Equal({"Negozio 1", "Negozio 2", "Negozio 3"}, descrizioni)
+    End Sub
+
+    <Fact>
+    Public Sub EditorOpenedForARowCommitsTheEdit()
+        _search.FdPerformSearch()
+        Dim index = Enumerable.Range(0, 3).First(Function(i) _search.FdRowAt(i)("Descrizione").ToString = "Negozio 2")
+        _search.FdSelectItem(index)
+        Dim seen As NegozioEditorForm = Nothing
+        Dim answer As New Timer With {.Interval = 100}
+        AddHandler answer.Tick,
+            Sub()
+                Dim editor = Application.OpenForms.OfType(Of NegozioEditorForm).FirstOrDefault(Function(f) f.Visible)
+                If editor Is Nothing Then Return
+                answer.Stop()
+                seen = editor
+                editor.txtDescrizione.Text = "Negozio 2 modificato"
+                editor.PerformOk()
+            End Sub
+        answer.Start()
+        _search.FdModify()
+        answer.Dispose()
+
+        Assert.NotNull(seen)
+        Assert.Equal(FdEditorBaseForm.Mode.ModifyExistingRecord, seen.FdMode)
+        Assert.Equal("Negozio 2", seen.DescrizioneMostrata)
+        Assert.Equal("Negozio 2 modificato", Scalar("SELECT Descrizione FROM Negozi WHERE Negozio = @0", BaseKey() + 2))
+        ' After OK the search runs again and lists the new text.
+        Assert.Contains("Negozio 2 modificato", Enumerable.Range(0, _search.FdRowsCount).Select(Function(i) _search.FdRowAt(i)("Descrizione").ToString))
+    End Sub
+
+    <Fact>
+    Public Sub ListIsExportedToCsv()
+        _search.FdPerformSearch()
+        Dim folder = Path.Combine(Path.GetTempPath, "ui4-" & Guid.NewGuid.ToString("N"))
+        Directory.CreateDirectory(folder)
+        Try
+            Dim export As New FdExportForm
+            export.rdbCsv.Checked = True
+            export.rdbTutteLeRighe.Checked = True
+            export.rdbCampiTutti.Checked = True
+            export.chkLancioApplicazioneAssociata.Checked = False
+            export.txtPath.Text = folder
+            export.txtFileName.Text = "negozi.csv"
+            Assert.Equal("OK", _search.FdExport(export))
+
+            Dim lines = File.ReadAllLines(Path.Combine(folder, "negozi.csv"))
+            Assert.Equal(4, lines.Length)
+            Dim header = lines(0).Split(","c)
+            Dim descrizione = Array.IndexOf(header, "Descrizione")
+            Assert.True(descrizione >= 0)
+            Assert.Equal({"Negozio 1", "Negozio 2", "Negozio 3"}, lines.Skip(1).Select(Function(l) l.Split(","c)(descrizione)).OrderBy(Function(d) d))
+        Finally
+            Directory.Delete(folder, True)
+        End Try
+    End Sub
+
+    ''' <summary>Negozio keys of this run (the tests share the database).</summary>
+    Private Function BaseKey() As Integer
+        Return Math.Abs(_gruppo.GetHashCode Mod 100000) * 10 + 1000000
+    End Function
+
+    Private Shared Function Setting(ByVal name As String) As String
+        Dim value = Environment.GetEnvironmentVariable(name)
+        If String.IsNullOrEmpty(value) Then Throw New InvalidOperationException(name & " is not set: run the tests with bash .ci/test, which starts the SQL Server stand-in.")
+        Return value
+    End Function
+
+    Private Shared Function ConnectionString() As String
+        Return "Provider=SQLOLEDB.1;Persist Security Info=False;Initial Catalog=OrologioFULL;Data Source=" & Setting("VELLELIO_SQL_DATASOURCE") &
+            ";User ID=" & Setting("VELLELIO_SQL_USER") & ";Password=" & Setting("VELLELIO_SQL_PASSWORD")
+    End Function
+
+    Private Shared Function Open() As SqlConnection
+        Dim connection As New SqlConnection("Data Source=" & Setting("VELLELIO_SQL_DATASOURCE") & ";Initial Catalog=OrologioFULL;User ID=" & Setting("VELLELIO_SQL_USER") & ";Password=" & Setting("VELLELIO_SQL_PASSWORD"))
+        connection.Open()
+        Return connection
+    End Function
+
+    Private Shared Sub Execute(ByVal statement As String, ParamArray values() As Object)
+        Using connection = Open(), command As New SqlCommand(statement, connection)
+            For i As Integer = 0 To values.Length - 1
+                command.Parameters.AddWithValue("@" & i, values(i))
+            Next
+            command.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    Private Shared Function Scalar(ByVal statement As String, ParamArray values() As Object) As Object
+        Using connection = Open(), command As New SqlCommand(statement, connection)
+            For i As Integer = 0 To values.Length - 1
+                command.Parameters.AddWithValue("@" & i, values(i))
+            Next
+            Return command.ExecuteScalar()
+        End Using
+    End Function
+
+End Class
+
+''' <summary>
+''' A record editor as the programs write theirs: the description of a Negozi row, moved between row
+''' and screen with Common.Base.TextBoxMoveValue; the commit is FdEditorBaseForm's.
+''' </summary>
+Public Class NegozioEditorForm
+    Inherits FdEditorBaseForm
+
+    Public WithEvents txtDescrizione As New FdTextBoxExt With {.Location = New Point(10, 10), .Width = 300, .Name = "txtDescrizione", .MaxLength = 60, .FdMaxLengthManualSet = True}
+    Public DescrizioneMostrata As String
+
+    Public Sub New()
+        MyBase.New()
+        Me.Controls.Add(txtDescrizione)
+    End Sub
+
+    Protected Overrides Sub FdFromRowToVideo()
+        Common.Base.TextBoxMoveValue(Common.Base.DirectionEnum.FromRow, "Descrizione", FdWorkingRow, txtDescrizione)
+        DescrizioneMostrata = txtDescrizione.Text
+    End Sub
+
+    Protected Overrides Sub FdFromVideoToRow()
+        Common.Base.TextBoxMoveValue(Common.Base.DirectionEnum.ToRow, "Descrizione", FdWorkingRow, txtDescrizione)
+    End Sub
+
+    Public Sub PerformOk()
+        btnOK.PerformClick()
+    End Sub
+
+End Class
