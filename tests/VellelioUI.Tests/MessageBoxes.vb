@@ -18,7 +18,6 @@ Friend Class MessageBoxes
             If Not form.Visible Then Continue For
             If form.GetType.Name <> "FdMessageBoxForm_Fatto" AndAlso form.GetType.Name <> "FdMessageBoxForm" Then Continue For
             Texts.Add(form.Controls.Find("lblMessage", True)(0).Text)
-            System.IO.File.AppendAllText(System.IO.Path.Combine(System.IO.Path.GetTempPath, "ui006-messages.txt"), form.Controls.Find("lblMessage", True)(0).Text & vbLf)
             form.Controls.Find("pnlButtons", True)(0).Controls.OfType(Of Button).First.PerformClick()
         Next
     End Sub
