@@ -387,10 +387,11 @@ EsciCiSiamo:
 	'''			è stata trovata sul datset ma è presente nel database
 	''' </summary>
 	Private Function FdSearchWorkingRow(ByVal rowVisualization As DataRow, ByVal pk() As Object, ByVal columnName() As String) As DataRow
-		' The visualization row is returned unchanged only when both table names match. Otherwise
-		' the row is looked up in _dataset by primary key.
+		' The visualization row is returned unchanged only when it is a row of the working table
+		' (a search on the internal dataset). Otherwise, also for a database search listed in its
+		' own copy of the working table, the row is looked up in _dataset by primary key.
 		Dim rowWorking As DataRow
-		If FdTableName_Visualization = FdTableName Then
+		If rowVisualization.Table Is _dataset.Tables(_tableName) Then
 			Return rowVisualization
 		End If
 		' _dataset è sicuramente popolato, perchè senno non potrebbero esserci righe mostrate nelle search

@@ -56,7 +56,7 @@ Public Class SearchTests
         Assert.Equal({"Negozio 1", "Negozio 2", "Negozio 3"}, descrizioni)
     End Sub
 
-    <Fact(Skip:="UI7: the editor opens on the row and OK closes it, but the edit does not reach the database yet (006 README)")>
+    <Fact>
     Public Sub EditorOpenedForARowCommitsTheEdit()
         _search.FdPerformSearch()
         Dim index = Enumerable.Range(0, 3).First(Function(i) _search.FdRowAt(i)("Descrizione").ToString = "Negozio 2")
