@@ -750,10 +750,11 @@ FROM [ContabilitaConti] c
     INNER JOIN [ContabilitaMastri] m ON m.[Mastro] = c.[Mastro]
 GO
 
+-- 002 Utilities.GetGiacenza reads this view's text (006 FdViewGetSqlScript takes it from 'SELECT ', with its
+-- space) and puts its filter before 'GROUP BY '.
 CREATE VIEW [dbo].[vwMagazzinoGiacenza]
 AS
-SELECT
-    MagazzinoMovimenti.[Produttore],
+SELECT MagazzinoMovimenti.[Produttore],
     MagazzinoMovimenti.[Articolo],
     SUM(MagazzinoMovimenti.[GiacenzaIniziale]) AS [GiacenzaIniziale],
     SUM(MagazzinoMovimenti.[Entrate]) AS [Entrate],

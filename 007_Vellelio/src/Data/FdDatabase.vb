@@ -67,12 +67,14 @@ Namespace Data
         End Sub
 
         ''' <summary>
-        ''' True when the string's Provider is one of SQL Server's OLE DB providers.
+        ''' True when the string's Provider is one of SQL Server's OLE DB providers, or when it names
+        ''' no Provider (which OLE DB needs): then it is the SqlClient string that ConnectionString gives
+        ''' back for such a database, passed on by its callers to a new FdDatabase.
         ''' </summary>
         Private Shared Function IsSqlServerOleDbProvider(ByVal connectionString As String) As Boolean
             If connectionString Is Nothing Then Return False
             Dim match As System.Text.RegularExpressions.Match = System.Text.RegularExpressions.Regex.Match(connectionString, "(^|;)\s*Provider\s*=\s*""?(?<p>[^;""]*)", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
-            If Not match.Success Then Return False
+            If Not match.Success Then Return connectionString.Trim <> ""
             Dim provider As String = match.Groups("p").Value.Trim.ToUpperInvariant
             Return provider.StartsWith("SQLOLEDB") OrElse provider.StartsWith("SQLNCLI") OrElse provider.StartsWith("MSOLEDBSQL")
         End Function
