@@ -150,9 +150,9 @@ Public Class Globals
         ' The lookup is given the Articoli category, the label below, Env.Deposito and
         ' Env.Postazione, with False as the default. The result can therefore differ per deposit
         ' and workstation.
-        Dim tmpValue As Object = CBool(Utilities.Parameters.GetOptionalObject(database, TablePatameter, Parameters.Articoli.GetCategoryName(), _
+        Dim tmpValue As Object = CBool(Vellelio.Utilities.Parameters.GetOptionalObject(database, TablePatameter, Parameters.Articoli.GetCategoryName(), _
                          "Nascondi pulsante listini in componente search articolo", Env.Deposito, Env.Postazione, _
-                          Utilities.Parameters.ParameterTypes.Bool, False))
+                          Vellelio.Utilities.Parameters.ParameterTypes.Boolean, False))
         If Not tmpValue Is Nothing Then _nascondiListiniInComponeneteSearchArticolo = CBool(tmpValue)
         Return _nascondiListiniInComponeneteSearchArticolo
     End Function
@@ -167,9 +167,9 @@ Public Class Globals
         ' the next read.
         _nascondiInformazioniInComponeneteSearchArticolo = False
         ' Same lookup keys as the listini option, differing only in the label text.
-        Dim tmpValue As Object = CBool(Utilities.Parameters.GetOptionalObject(database, TablePatameter, Parameters.Articoli.GetCategoryName(), _
+        Dim tmpValue As Object = CBool(Vellelio.Utilities.Parameters.GetOptionalObject(database, TablePatameter, Parameters.Articoli.GetCategoryName(), _
                          "Nascondi pulsante informazioni in componente search articolo", Env.Deposito, Env.Postazione, _
-                          Utilities.Parameters.ParameterTypes.Bool, False))
+                          Vellelio.Utilities.Parameters.ParameterTypes.Boolean, False))
         If Not tmpValue Is Nothing Then _nascondiInformazioniInComponeneteSearchArticolo = CBool(tmpValue)
         Return _nascondiInformazioniInComponeneteSearchArticolo
     End Function

@@ -195,23 +195,23 @@ Public Class Env
     name = "Disattiva avvertimento su annulla in modifica record"
     ' The default is set first so that a missing parameter leaves the warning on. The stored
     ' option means "disable", so a stored True gives False here.
-    AdAlertOnCancelModifiedRecord = True
-    objectValue = Vellelio.Utilities.Parameters.GetOptionalObject(db, idb.Parametri, category, name, Deposito, Postazione, Vellelio.Utilities.Parameters.ParameterTypes.Booleano, False, "")
-    If objectValue IsNot Nothing Then AdAlertOnCancelModifiedRecord = Not CBool(objectValue)
+    Globals.AdAlertOnCancelModifiedRecord = True
+    objectValue = Vellelio.Utilities.Parameters.GetOptionalObject(db, idb.Parametri, category, name, Deposito, Postazione, Vellelio.Utilities.Parameters.ParameterTypes.Boolean, False, "")
+    If objectValue IsNot Nothing Then Globals.AdAlertOnCancelModifiedRecord = Not CBool(objectValue)
 
     name = "Disattiva avvertimento su annulla in creazione nuovo record"
-    AdAlertOnCancelNewRecord = True
-    objectValue = Vellelio.Utilities.Parameters.GetOptionalObject(db, idb.Parametri, category, name, Deposito, Postazione, Vellelio.Utilities.Parameters.ParameterTypes.Booleano, False, "")
-    If objectValue IsNot Nothing Then AdAlertOnCancelNewRecord = Not CBool(objectValue)
+    Globals.AdAlertOnCancelNewRecord = True
+    objectValue = Vellelio.Utilities.Parameters.GetOptionalObject(db, idb.Parametri, category, name, Deposito, Postazione, Vellelio.Utilities.Parameters.ParameterTypes.Boolean, False, "")
+    If objectValue IsNot Nothing Then Globals.AdAlertOnCancelNewRecord = Not CBool(objectValue)
 
     name = "In TaskBar anteponi l'ambiente di esecuzione"
-    objectValue = Vellelio.Utilities.Parameters.GetOptionalObject(db, idb.Parametri, category, name, Deposito, Postazione, Vellelio.Utilities.Parameters.ParameterTypes.Booleano, False, "")
+    objectValue = Vellelio.Utilities.Parameters.GetOptionalObject(db, idb.Parametri, category, name, Deposito, Postazione, Vellelio.Utilities.Parameters.ParameterTypes.Boolean, False, "")
     ' The length is read only when the show option exists; if it is absent, both values stay as
     ' they were.
     If objectValue IsNot Nothing Then
       ConfigurationEnvironmentShowInTaskBar = CBool(objectValue)
       name = "In TaskBar anteponi l'ambiente di esecuzione (n. caratteri)"
-      objectValue = Vellelio.Utilities.Parameters.GetOptionalObject(db, idb.Parametri, category, name, Deposito, Postazione, Vellelio.Utilities.Parameters.ParameterTypes.Intero, False, "")
+      objectValue = Vellelio.Utilities.Parameters.GetOptionalObject(db, idb.Parametri, category, name, Deposito, Postazione, Vellelio.Utilities.Parameters.ParameterTypes.Integer, False, "")
       If objectValue IsNot Nothing Then ConfigurationEnvironmentShowInTaskBarLength = CInt(objectValue)
     End If
 

@@ -2,7 +2,7 @@ Imports System.Data.Common
 Imports Vellelio.Utilities
 
 Partial Public Class Parameters
-    Inherits Utilities.Parameters
+    Inherits Vellelio.Utilities.Parameters
 
 #Region " MODELLI VENDITA "
 
@@ -148,68 +148,68 @@ Partial Public Class Parameters
         ''' Else, which passes the name to ErrorMessage.Errore. If that call returns, the function
         ''' ends with no Return and the caller gets the default value of ParameterTypes.
         ''' </summary>
-        Public Shared Function GetParameterType(ByVal parameterName As String) As Utilities.Parameters.ParameterTypes
+        Public Shared Function GetParameterType(ByVal parameterName As String) As Vellelio.Utilities.Parameters.ParameterTypes
 
             Select Case parameterName
                 Case DepositoEvasioneParameterName, DepositoAcquisizioneParameterName, OperazioneParameterName
-                    Return ParameterTypes.Stringa
+                    Return ParameterTypes.String
 
                 Case UniMisRigaModificabileParameterName, DescrizioneRigaModificabileParameterName, UsaPannelliArticoliParameterName
-                    Return ParameterTypes.Booleano
+                    Return ParameterTypes.Boolean
 
                 Case PannelliArticoliUtilizzoParameterName, PannelliArticoliVideataInizialeParameterName
-                    Return ParameterTypes.StringaDaScegliere
+                    Return ParameterTypes.String
 
                 Case GruppoArticoliPezziPerConfezioneParameterName
-                    Return ParameterTypes.StringaDaScegliere
+                    Return ParameterTypes.String
 
                 Case VenditaPerConfezioneParameterName, VenditaPerConfezioneFocusLottoParameterName
-                    Return ParameterTypes.Booleano
+                    Return ParameterTypes.Boolean
 
                 Case StampanteParameterName
-                    Return ParameterTypes.StringaDaScegliere
+                    Return ParameterTypes.String
 
                 Case NumeroCopieParameterName
-                    Return ParameterTypes.Stringa
+                    Return ParameterTypes.String
 
                 Case InfoNumeroAssegnatoParameterName
-                    Return ParameterTypes.Booleano
+                    Return ParameterTypes.Boolean
 
                 Case SerieDefaultParameterName
-                    Return ParameterTypes.StringaDaScegliere
+                    Return ParameterTypes.String
 
                 Case CodiceIvaPerMerceATitoloDiScontoParameterName
-                    Return ParameterTypes.Stringa
+                    Return ParameterTypes.String
 
                 Case GiorniSuggerimentoPrezzoStoricoParameterName
-                    Return ParameterTypes.Stringa
+                    Return ParameterTypes.String
 
                 Case ShowBarCodeParameterName, ShowRighelloTGCParameterName, FocusOnBarCodeParameterName, FocusOnArticoloParameterName, FocusSuStampaInChiusuraParameterName
-                    Return ParameterTypes.Booleano
+                    Return ParameterTypes.Boolean
 
                 Case AttivaBloccoTastieraSuCodArtParameterName, MantieniRigheDettaglioParameterName, EntraInCaricamentoSeDocumentoSenzaRigheParameterName
-                    Return ParameterTypes.Booleano
+                    Return ParameterTypes.Boolean
 
                 Case TrasportoAMezzoParameterName
-                    Return ParameterTypes.StringaDaScegliere
+                    Return ParameterTypes.String
 
                 Case FocusSuDescrizioneSeDescrizioneArticoloTerminaConSpazioParameterName
-                    Return ParameterTypes.Booleano
+                    Return ParameterTypes.Boolean
 
                 Case ImportazioneRigheContestoSuggeritoParameterName
-                    Return ParameterTypes.StringaDaScegliere
+                    Return ParameterTypes.String
 
                 Case ArchiviazioneArchiviaSuCartellaEsploraRisorseParameterName, ArchiviazioneArchiviaSuSharePointParameterName
-                    Return ParameterTypes.Booleano
+                    Return ParameterTypes.Boolean
 
                 Case ArchiviazioneDirectoryScansioneParameterName, ArchiviazioneDirectoryArchiviazioneParameterName, ArchiviazioneCostruzioneNomeFileParameterName
-                    Return ParameterTypes.StringaDaScegliere
+                    Return ParameterTypes.String
 
                 Case NonBloccareSeCodOpeIncoerenteConSegnoParameterName, NonAvvisareSeCodOpeIncoerenteConSegnoParameterName
-                    Return ParameterTypes.Booleano
+                    Return ParameterTypes.Boolean
 
                 Case InvioMailIdentificativoIndirizzoMailParameterName, InvioMailIdentificativoIndirizzoMailPECSoloPerInvioDaPecParameterName, InvioMailIndirizzoMittenteParameterName, InvioMailIndirizzoCCParameterName, InvioMailIndirizzoBCCParameterName
-                    Return ParameterTypes.StringaDaScegliere
+                    Return ParameterTypes.String
 
                 ' Matching is on the string value, not the constant's name. Editing the text of a
                 ' constant changes which Case it hits and which key it stands for.

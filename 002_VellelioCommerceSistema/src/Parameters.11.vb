@@ -68,83 +68,83 @@ Partial Public Class Parameters
         Public Shared Function GetParameterType(ByVal parameterName As String) As Parameters.ParameterTypes
             Select Case parameterName
                 Case DepositoEvasioneParameterName
-                    Return Parameters.ParameterTypes.Numeric
+                    Return Parameters.ParameterTypes.Integer
                 Case DepositoAcquisizioneParameterName
-                    Return Parameters.ParameterTypes.Numeric
+                    Return Parameters.ParameterTypes.Integer
                 Case UniMisRigaModificabileParameterName
-                    Return Parameters.ParameterTypes.Logical
+                    Return Parameters.ParameterTypes.Boolean
                 Case DescrizioneRigaModificabileParameterName
-                    Return Parameters.ParameterTypes.Logical
+                    Return Parameters.ParameterTypes.Boolean
                 Case OperazioneParameterName
-                    Return Parameters.ParameterTypes.Numeric
+                    Return Parameters.ParameterTypes.Integer
                 Case UsaPannelliArticoliParameterName
-                    Return Parameters.ParameterTypes.Logical
+                    Return Parameters.ParameterTypes.Boolean
                 Case PannelliArticoliUtilizzoParameterName
-                    Return Parameters.ParameterTypes.Alphanumeric
+                    Return Parameters.ParameterTypes.String
                 Case PannelliArticoliVideataInizialeParameterName
-                    Return Parameters.ParameterTypes.Alphanumeric
+                    Return Parameters.ParameterTypes.String
                 Case VenditaPerConfezioneParameterName
-                    Return Parameters.ParameterTypes.Logical
+                    Return Parameters.ParameterTypes.Boolean
                 Case VenditaPerConfezioneFocusLottoParameterName
-                    Return Parameters.ParameterTypes.Logical
+                    Return Parameters.ParameterTypes.Boolean
                 Case GruppoArticoliPezziPerConfezioneParameterName
-                    Return Parameters.ParameterTypes.Alphanumeric
+                    Return Parameters.ParameterTypes.String
                 Case StampanteParameterName
-                    Return Parameters.ParameterTypes.Alphanumeric
+                    Return Parameters.ParameterTypes.String
                 Case NumeroCopieParameterName
-                    Return Parameters.ParameterTypes.Numeric
+                    Return Parameters.ParameterTypes.Integer
                 Case InfoNumeroAssegnatoParameterName
-                    Return Parameters.ParameterTypes.Logical
+                    Return Parameters.ParameterTypes.Boolean
                 Case SerieDefaultParameterName
-                    Return Parameters.ParameterTypes.Alphanumeric
+                    Return Parameters.ParameterTypes.String
                 Case GiorniSuggerimentoPrezzoStoricoParameterName
-                    Return Parameters.ParameterTypes.Numeric
+                    Return Parameters.ParameterTypes.Integer
                 Case ShowBarCodeParameterName
-                    Return Parameters.ParameterTypes.Logical
+                    Return Parameters.ParameterTypes.Boolean
                 Case ShowRighelloTGCParameterName
-                    Return Parameters.ParameterTypes.Logical
+                    Return Parameters.ParameterTypes.Boolean
                 Case FocusOnBarCodeParameterName
-                    Return Parameters.ParameterTypes.Logical
+                    Return Parameters.ParameterTypes.Boolean
                 Case FocusOnArticoloParameterName
-                    Return Parameters.ParameterTypes.Logical
+                    Return Parameters.ParameterTypes.Boolean
                 Case TrasportoAMezzoParameterName
-                    Return Parameters.ParameterTypes.Alphanumeric
+                    Return Parameters.ParameterTypes.String
                 Case FocusSuDescrizioneSeDescrizioneArticoloTerminaConSpazioParameterName
-                    Return Parameters.ParameterTypes.Logical
+                    Return Parameters.ParameterTypes.Boolean
                 Case ImportazioneRigheContestoSuggeritoParameterName
-                    Return Parameters.ParameterTypes.Alphanumeric
+                    Return Parameters.ParameterTypes.String
                 Case NonBloccareSeCodOpeIncoerenteConSegnoParameterName
-                    Return Parameters.ParameterTypes.Logical
+                    Return Parameters.ParameterTypes.Boolean
                 Case NonAvvisareSeCodOpeIncoerenteConSegnoParameterName
-                    Return Parameters.ParameterTypes.Logical
+                    Return Parameters.ParameterTypes.Boolean
                 Case InvioMailIdentificativoIndirizzoMailParameterName
-                    Return Parameters.ParameterTypes.Alphanumeric
+                    Return Parameters.ParameterTypes.String
                 Case InvioMailIdentificativoIndirizzoMailPECSoloPerInvioDaPecParameterName
-                    Return Parameters.ParameterTypes.Alphanumeric
+                    Return Parameters.ParameterTypes.String
                 Case InvioMailIndirizzoMittenteParameterName
-                    Return Parameters.ParameterTypes.Alphanumeric
+                    Return Parameters.ParameterTypes.String
                 Case InvioMailIndirizzoCCParameterName
-                    Return Parameters.ParameterTypes.Alphanumeric
+                    Return Parameters.ParameterTypes.String
                 Case InvioMailIndirizzoBCCParameterName
-                    Return Parameters.ParameterTypes.Alphanumeric
+                    Return Parameters.ParameterTypes.String
                 Case FocusSuStampaInChiusuraParameterName
-                    Return Parameters.ParameterTypes.Logical
+                    Return Parameters.ParameterTypes.Boolean
                 Case AttivaBloccoTastieraSuCodArtParameterName
-                    Return Parameters.ParameterTypes.Logical
+                    Return Parameters.ParameterTypes.Boolean
                 Case ArchiviazioneArchiviaSuCartellaEsploraRisorseParameterName
-                    Return Parameters.ParameterTypes.Logical
+                    Return Parameters.ParameterTypes.Boolean
                 Case ArchiviazioneArchiviaSuSharePointParameterName
-                    Return Parameters.ParameterTypes.Logical
+                    Return Parameters.ParameterTypes.Boolean
                 Case ArchiviazioneDirectoryScansioneParameterName
-                    Return Parameters.ParameterTypes.Alphanumeric
+                    Return Parameters.ParameterTypes.String
                 Case ArchiviazioneDirectoryArchiviazioneParameterName
-                    Return Parameters.ParameterTypes.Alphanumeric
+                    Return Parameters.ParameterTypes.String
                 Case ArchiviazioneCostruzioneNomeFileParameterName
-                    Return Parameters.ParameterTypes.Alphanumeric
+                    Return Parameters.ParameterTypes.String
                 Case MantieniRigheDettaglioParameterName
-                    Return Parameters.ParameterTypes.Logical
+                    Return Parameters.ParameterTypes.Boolean
                 Case EntraInCaricamentoSeDocumentoSenzaRigheParameterName
-                    Return Parameters.ParameterTypes.Logical
+                    Return Parameters.ParameterTypes.Boolean
                 ' Every constant declared above has its own Case, and each is mapped to Numeric,
                 ' Logical or Alphanumeric. A new constant needs a Case here too, or it is reported
                 ' through ErrorMessage.Errore like any unknown name.
@@ -214,15 +214,15 @@ Partial Public Class Parameters
         Public Shared Function GetParameterType(ByVal parameterName As String) As Parameters.ParameterTypes
             Select Case parameterName
                 Case OrdiniSerieRimanenzaParameterName
-                    Return Parameters.ParameterTypes.Alphanumeric
+                    Return Parameters.ParameterTypes.String
                 Case OrdiniSerieParameterName
-                    Return Parameters.ParameterTypes.Alphanumeric
+                    Return Parameters.ParameterTypes.String
                 Case FattureSerieDaGenerareParameterName
-                    Return Parameters.ParameterTypes.Alphanumeric
+                    Return Parameters.ParameterTypes.String
                 Case BolleSerieDaGenerareParameterName
-                    Return Parameters.ParameterTypes.Alphanumeric
+                    Return Parameters.ParameterTypes.String
                 Case CodicePedaneEpalParameterName
-                    Return Parameters.ParameterTypes.Alphanumeric
+                    Return Parameters.ParameterTypes.String
                 Case Else
                     ErrorMessage.Errore(parameterName)
             End Select

@@ -18,77 +18,77 @@ Partial Public Class Parameters
         ' history days.
         Case DepositoEvasioneParameterName,
              DepositoAcquisizioneParameterName
-          Return ParameterTypes.Numeric
+          Return ParameterTypes.Integer
         Case UniMisRigaModificabileParameterName,
              DescrizioneRigaModificabileParameterName
-          Return ParameterTypes.Bool
+          Return ParameterTypes.Boolean
         Case OperazioneParameterName
-          Return ParameterTypes.Numeric
+          Return ParameterTypes.Integer
         Case UsaPannelliArticoliParameterName
-          Return ParameterTypes.Bool
+          Return ParameterTypes.Boolean
         Case PannelliArticoliUtilizzoParameterName
-          Return ParameterTypes.List
+          Return ParameterTypes.String
         Case PannelliArticoliVideataInizialeParameterName
-          Return ParameterTypes.List
+          Return ParameterTypes.String
         Case GruppoArticoliPezziPerConfezioneParameterName
-          Return ParameterTypes.List
+          Return ParameterTypes.String
         Case VenditaPerConfezioneParameterName,
              VenditaPerConfezioneFocusLottoParameterName
-          Return ParameterTypes.Bool
+          Return ParameterTypes.Boolean
         Case StampanteParameterName
-          Return ParameterTypes.List
+          Return ParameterTypes.String
         Case NumeroCopieParameterName
-          Return ParameterTypes.Numeric
+          Return ParameterTypes.Integer
         Case InfoNumeroAssegnatoParameterName
-          Return ParameterTypes.Bool
+          Return ParameterTypes.Boolean
         Case SerieDefaultParameterName
-          Return ParameterTypes.List
+          Return ParameterTypes.String
         Case GiorniSuggerimentoPrezzoStoricoParameterName
-          Return ParameterTypes.Numeric
+          Return ParameterTypes.Integer
         Case ShowBarCodeParameterName,
              ShowRighelloTGCParameterName,
              FocusOnBarCodeParameterName,
              FocusOnArticoloParameterName
-          Return ParameterTypes.Bool
+          Return ParameterTypes.Boolean
         Case TrasportoAMezzoParameterName
-          Return ParameterTypes.List
+          Return ParameterTypes.String
         Case SerieRicevutaFiscaleParameterName
-          Return ParameterTypes.List
+          Return ParameterTypes.String
         Case FocusSuDescrizioneSeDescrizioneArticoloTerminaConSpazioParameterName
-          Return ParameterTypes.Bool
+          Return ParameterTypes.Boolean
         Case ImportazioneRigheContestoSuggeritoParameterName
-          Return ParameterTypes.List
+          Return ParameterTypes.String
         Case NonBloccareSeCodOpeIncoerenteConSegnoParameterName,
              NonAvvisareSeCodOpeIncoerenteConSegnoParameterName
-          Return ParameterTypes.Bool
+          Return ParameterTypes.Boolean
         Case InvioMailIdentificativoIndirizzoMailParameterName
-          Return ParameterTypes.List
+          Return ParameterTypes.String
         Case InvioMailIdentificativoIndirizzoMailPECSoloPerInvioDaPecParameterName,
              InvioMailIndirizzoMittenteParameterName,
              InvioMailIndirizzoCCParameterName,
              InvioMailIndirizzoBCCParameterName
-          Return ParameterTypes.List
+          Return ParameterTypes.String
         Case FocusSuStampaInChiusuraParameterName
-          Return ParameterTypes.Bool
+          Return ParameterTypes.Boolean
         Case AttivaBloccoTastieraSuCodArtParameterName
-          Return ParameterTypes.Bool
+          Return ParameterTypes.Boolean
         Case MantieniRigheDettaglioParameterName
-          Return ParameterTypes.Bool
+          Return ParameterTypes.Boolean
         Case EntraInCaricamentoSeDocumentoSenzaRigheParameterName
-          Return ParameterTypes.Bool
+          Return ParameterTypes.Boolean
         Case SerieItaliaDaConvertireInFattureElenco
-          Return ParameterTypes.List
+          Return ParameterTypes.String
         Case SerieEsteroDaConvertireInFattureElenco
-          Return ParameterTypes.List
+          Return ParameterTypes.String
 
         ' Each archive flag is a Bool, so the folder and SharePoint choices can be switched on
         ' separately.
         Case ArchiviazioneArchiviaSuCartellaEsploraRisorseParameterName, ArchiviazioneArchiviaSuSharePointParameterName
-          Return ParameterTypes.Bool
+          Return ParameterTypes.Boolean
         Case ArchiviazioneDirectoryScansioneParameterName, ArchiviazioneDirectoryArchiviazioneParameterName
-          Return ParameterTypes.List
+          Return ParameterTypes.String
         Case ArchiviazioneCostruzioneNomeFileParameterName
-          Return ParameterTypes.List
+          Return ParameterTypes.String
 
         Case Else
           ' If ErrorMessage.Errore returns instead of throwing, the function ends without a

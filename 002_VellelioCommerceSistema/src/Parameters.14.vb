@@ -1,5 +1,5 @@
 Partial Public Class Parameters
-    Inherits Utilities.Parameters
+    Inherits Vellelio.Utilities.Parameters
 
 #Region "ZPersonalizzati"
     Partial Public Class ZPersonalizzati
@@ -12,52 +12,52 @@ Partial Public Class Parameters
         ''' with the same two-digit number, for example Descrizione07 and Valore07. Any other
         ''' string falls through to the error message.
         ''' </summary>
-        Public Shared Function GetParameterType(ByVal parameterName As String) As Utilities.Parameters.ParameterTypes
-            Dim ParameterType As Utilities.Parameters.ParameterTypes
+        Public Shared Function GetParameterType(ByVal parameterName As String) As Vellelio.Utilities.Parameters.ParameterTypes
+            Dim ParameterType As Vellelio.Utilities.Parameters.ParameterTypes
             ' The match is made against the constants themselves, not against copies of their
             ' text. Changing a constant's string therefore changes which incoming name is
             ' accepted, and no Case needs editing.
             Select Case parameterName
-                Case ZPersonalizzati.Descrizione01ParameterName : ParameterType = Utilities.Parameters.ParameterTypes.DB
-                Case ZPersonalizzati.Valore01ParameterName : ParameterType = Utilities.Parameters.ParameterTypes.DB
-                Case ZPersonalizzati.Descrizione02ParameterName : ParameterType = Utilities.Parameters.ParameterTypes.DB
-                Case ZPersonalizzati.Valore02ParameterName : ParameterType = Utilities.Parameters.ParameterTypes.DB
-                Case ZPersonalizzati.Descrizione03ParameterName : ParameterType = Utilities.Parameters.ParameterTypes.DB
-                Case ZPersonalizzati.Valore03ParameterName : ParameterType = Utilities.Parameters.ParameterTypes.DB
-                Case ZPersonalizzati.Descrizione04ParameterName : ParameterType = Utilities.Parameters.ParameterTypes.DB
-                Case ZPersonalizzati.Valore04ParameterName : ParameterType = Utilities.Parameters.ParameterTypes.DB
-                Case ZPersonalizzati.Descrizione05ParameterName : ParameterType = Utilities.Parameters.ParameterTypes.DB
-                Case ZPersonalizzati.Valore05ParameterName : ParameterType = Utilities.Parameters.ParameterTypes.DB
-                Case ZPersonalizzati.Descrizione06ParameterName : ParameterType = Utilities.Parameters.ParameterTypes.DB
-                Case ZPersonalizzati.Valore06ParameterName : ParameterType = Utilities.Parameters.ParameterTypes.DB
-                Case ZPersonalizzati.Descrizione07ParameterName : ParameterType = Utilities.Parameters.ParameterTypes.DB
-                Case ZPersonalizzati.Valore07ParameterName : ParameterType = Utilities.Parameters.ParameterTypes.DB
-                Case ZPersonalizzati.Descrizione08ParameterName : ParameterType = Utilities.Parameters.ParameterTypes.DB
-                Case ZPersonalizzati.Valore08ParameterName : ParameterType = Utilities.Parameters.ParameterTypes.DB
-                Case ZPersonalizzati.Descrizione09ParameterName : ParameterType = Utilities.Parameters.ParameterTypes.DB
-                Case ZPersonalizzati.Valore09ParameterName : ParameterType = Utilities.Parameters.ParameterTypes.DB
-                Case ZPersonalizzati.Descrizione10ParameterName : ParameterType = Utilities.Parameters.ParameterTypes.DB
-                Case ZPersonalizzati.Valore10ParameterName : ParameterType = Utilities.Parameters.ParameterTypes.DB
-                Case ZPersonalizzati.Descrizione11ParameterName : ParameterType = Utilities.Parameters.ParameterTypes.DB
-                Case ZPersonalizzati.Valore11ParameterName : ParameterType = Utilities.Parameters.ParameterTypes.DB
-                Case ZPersonalizzati.Descrizione12ParameterName : ParameterType = Utilities.Parameters.ParameterTypes.DB
-                Case ZPersonalizzati.Valore12ParameterName : ParameterType = Utilities.Parameters.ParameterTypes.DB
-                Case ZPersonalizzati.Descrizione13ParameterName : ParameterType = Utilities.Parameters.ParameterTypes.DB
-                Case ZPersonalizzati.Valore13ParameterName : ParameterType = Utilities.Parameters.ParameterTypes.DB
-                Case ZPersonalizzati.Descrizione14ParameterName : ParameterType = Utilities.Parameters.ParameterTypes.DB
-                Case ZPersonalizzati.Valore14ParameterName : ParameterType = Utilities.Parameters.ParameterTypes.DB
-                Case ZPersonalizzati.Descrizione15ParameterName : ParameterType = Utilities.Parameters.ParameterTypes.DB
-                Case ZPersonalizzati.Valore15ParameterName : ParameterType = Utilities.Parameters.ParameterTypes.DB
-                Case ZPersonalizzati.Descrizione16ParameterName : ParameterType = Utilities.Parameters.ParameterTypes.DB
-                Case ZPersonalizzati.Valore16ParameterName : ParameterType = Utilities.Parameters.ParameterTypes.DB
-                Case ZPersonalizzati.Descrizione17ParameterName : ParameterType = Utilities.Parameters.ParameterTypes.DB
-                Case ZPersonalizzati.Valore17ParameterName : ParameterType = Utilities.Parameters.ParameterTypes.DB
-                Case ZPersonalizzati.Descrizione18ParameterName : ParameterType = Utilities.Parameters.ParameterTypes.DB
-                Case ZPersonalizzati.Valore18ParameterName : ParameterType = Utilities.Parameters.ParameterTypes.DB
-                Case ZPersonalizzati.Descrizione19ParameterName : ParameterType = Utilities.Parameters.ParameterTypes.DB
-                Case ZPersonalizzati.Valore19ParameterName : ParameterType = Utilities.Parameters.ParameterTypes.DB
-                Case ZPersonalizzati.Descrizione20ParameterName : ParameterType = Utilities.Parameters.ParameterTypes.DB
-                Case ZPersonalizzati.Valore20ParameterName : ParameterType = Utilities.Parameters.ParameterTypes.DB
+                Case ZPersonalizzati.Descrizione01ParameterName : ParameterType = Vellelio.Utilities.Parameters.ParameterTypes.String
+                Case ZPersonalizzati.Valore01ParameterName : ParameterType = Vellelio.Utilities.Parameters.ParameterTypes.String
+                Case ZPersonalizzati.Descrizione02ParameterName : ParameterType = Vellelio.Utilities.Parameters.ParameterTypes.String
+                Case ZPersonalizzati.Valore02ParameterName : ParameterType = Vellelio.Utilities.Parameters.ParameterTypes.String
+                Case ZPersonalizzati.Descrizione03ParameterName : ParameterType = Vellelio.Utilities.Parameters.ParameterTypes.String
+                Case ZPersonalizzati.Valore03ParameterName : ParameterType = Vellelio.Utilities.Parameters.ParameterTypes.String
+                Case ZPersonalizzati.Descrizione04ParameterName : ParameterType = Vellelio.Utilities.Parameters.ParameterTypes.String
+                Case ZPersonalizzati.Valore04ParameterName : ParameterType = Vellelio.Utilities.Parameters.ParameterTypes.String
+                Case ZPersonalizzati.Descrizione05ParameterName : ParameterType = Vellelio.Utilities.Parameters.ParameterTypes.String
+                Case ZPersonalizzati.Valore05ParameterName : ParameterType = Vellelio.Utilities.Parameters.ParameterTypes.String
+                Case ZPersonalizzati.Descrizione06ParameterName : ParameterType = Vellelio.Utilities.Parameters.ParameterTypes.String
+                Case ZPersonalizzati.Valore06ParameterName : ParameterType = Vellelio.Utilities.Parameters.ParameterTypes.String
+                Case ZPersonalizzati.Descrizione07ParameterName : ParameterType = Vellelio.Utilities.Parameters.ParameterTypes.String
+                Case ZPersonalizzati.Valore07ParameterName : ParameterType = Vellelio.Utilities.Parameters.ParameterTypes.String
+                Case ZPersonalizzati.Descrizione08ParameterName : ParameterType = Vellelio.Utilities.Parameters.ParameterTypes.String
+                Case ZPersonalizzati.Valore08ParameterName : ParameterType = Vellelio.Utilities.Parameters.ParameterTypes.String
+                Case ZPersonalizzati.Descrizione09ParameterName : ParameterType = Vellelio.Utilities.Parameters.ParameterTypes.String
+                Case ZPersonalizzati.Valore09ParameterName : ParameterType = Vellelio.Utilities.Parameters.ParameterTypes.String
+                Case ZPersonalizzati.Descrizione10ParameterName : ParameterType = Vellelio.Utilities.Parameters.ParameterTypes.String
+                Case ZPersonalizzati.Valore10ParameterName : ParameterType = Vellelio.Utilities.Parameters.ParameterTypes.String
+                Case ZPersonalizzati.Descrizione11ParameterName : ParameterType = Vellelio.Utilities.Parameters.ParameterTypes.String
+                Case ZPersonalizzati.Valore11ParameterName : ParameterType = Vellelio.Utilities.Parameters.ParameterTypes.String
+                Case ZPersonalizzati.Descrizione12ParameterName : ParameterType = Vellelio.Utilities.Parameters.ParameterTypes.String
+                Case ZPersonalizzati.Valore12ParameterName : ParameterType = Vellelio.Utilities.Parameters.ParameterTypes.String
+                Case ZPersonalizzati.Descrizione13ParameterName : ParameterType = Vellelio.Utilities.Parameters.ParameterTypes.String
+                Case ZPersonalizzati.Valore13ParameterName : ParameterType = Vellelio.Utilities.Parameters.ParameterTypes.String
+                Case ZPersonalizzati.Descrizione14ParameterName : ParameterType = Vellelio.Utilities.Parameters.ParameterTypes.String
+                Case ZPersonalizzati.Valore14ParameterName : ParameterType = Vellelio.Utilities.Parameters.ParameterTypes.String
+                Case ZPersonalizzati.Descrizione15ParameterName : ParameterType = Vellelio.Utilities.Parameters.ParameterTypes.String
+                Case ZPersonalizzati.Valore15ParameterName : ParameterType = Vellelio.Utilities.Parameters.ParameterTypes.String
+                Case ZPersonalizzati.Descrizione16ParameterName : ParameterType = Vellelio.Utilities.Parameters.ParameterTypes.String
+                Case ZPersonalizzati.Valore16ParameterName : ParameterType = Vellelio.Utilities.Parameters.ParameterTypes.String
+                Case ZPersonalizzati.Descrizione17ParameterName : ParameterType = Vellelio.Utilities.Parameters.ParameterTypes.String
+                Case ZPersonalizzati.Valore17ParameterName : ParameterType = Vellelio.Utilities.Parameters.ParameterTypes.String
+                Case ZPersonalizzati.Descrizione18ParameterName : ParameterType = Vellelio.Utilities.Parameters.ParameterTypes.String
+                Case ZPersonalizzati.Valore18ParameterName : ParameterType = Vellelio.Utilities.Parameters.ParameterTypes.String
+                Case ZPersonalizzati.Descrizione19ParameterName : ParameterType = Vellelio.Utilities.Parameters.ParameterTypes.String
+                Case ZPersonalizzati.Valore19ParameterName : ParameterType = Vellelio.Utilities.Parameters.ParameterTypes.String
+                Case ZPersonalizzati.Descrizione20ParameterName : ParameterType = Vellelio.Utilities.Parameters.ParameterTypes.String
+                Case ZPersonalizzati.Valore20ParameterName : ParameterType = Vellelio.Utilities.Parameters.ParameterTypes.String
                 ' Any name without a Case here only raises the stop message. So a new
                 ' Descrizione/Valore pair added above needs its own Case line, or it will
                 ' never resolve to DB.

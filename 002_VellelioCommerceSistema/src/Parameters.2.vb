@@ -1,5 +1,5 @@
 Partial Public Class Parameters
-   Inherits Utilities.Parameters
+   Inherits Vellelio.Utilities.Parameters
 #Region "Parametri Cassa"
    Partial Public Class Cassa
 
@@ -7,7 +7,7 @@ Partial Public Class Parameters
          ' The Select compares the constant's text, not its identifier. Editing a string value
          ' changes which name is recognised, and any name without a Case here falls to Case Else.
          Select Case parameterName
-            Case StampanteScontriniParameterName : Return ParameterTypes.Stringa
+            Case StampanteScontriniParameterName : Return ParameterTypes.String
             Case Else
                ' Errore receives the unknown name. If it returns, the Select ends with no Return,
                ' and the function yields the default value of ParameterTypes.
@@ -32,11 +32,11 @@ Partial Public Class Parameters
          Select Case parameterName
             ' Both Mastro and Conto for the non-deductible account are keyed archive references,
             ' so each is typed ArchivioConChiave.
-            Case MastroIndetraibiliParameterName : Return ParameterTypes.ArchivioConChiave
-            Case ContoIndetraibiliParameterName : Return ParameterTypes.ArchivioConChiave
+            Case MastroIndetraibiliParameterName : Return ParameterTypes.Integer
+            Case ContoIndetraibiliParameterName : Return ParameterTypes.Integer
             ' This is the only date-typed setting in Cespiti.
             Case CespitiChiusiAlParameterName
-               Return ParameterTypes.Data
+               Return ParameterTypes.DateTime
             Case Else
                ' As in Cassa: if Errore returns, control leaves the Select without a Return, so
                ' the result is the default value of ParameterTypes.
@@ -77,16 +77,16 @@ Partial Public Class Parameters
       ''' </summary>
       Public Shared Function GetParameterType(ByVal parameterName As String) As ParameterTypes
          Select Case parameterName
-            Case PathImmagineParameterName : Return ParameterTypes.Stringa
-            Case PathFileParameterName : Return ParameterTypes.Stringa
-            Case UnitaDiMisuraParameterName : Return ParameterTypes.Stringa
-            Case MastroParameterName : Return ParameterTypes.ArchivioConChiave
-            Case NomeArchivioPerComponenteDiRicercaConGruppiParameterName : Return ParameterTypes.Stringa
-            Case ForzaAgenteSuContattiParameterName : Return ParameterTypes.Bool
-            Case ConsentiModificaPartiteParameterName : Return ParameterTypes.Bool
-            Case DropDownNumeroCaratteriParameterName : Return ParameterTypes.ArchivioConChiave
-            Case DropDownMaxHeightParameterName : Return ParameterTypes.ArchivioConChiave
-            Case IdentificativoCIGeCUPParameterName : Return ParameterTypes.Stringa
+            Case PathImmagineParameterName : Return ParameterTypes.String
+            Case PathFileParameterName : Return ParameterTypes.String
+            Case UnitaDiMisuraParameterName : Return ParameterTypes.String
+            Case MastroParameterName : Return ParameterTypes.Integer
+            Case NomeArchivioPerComponenteDiRicercaConGruppiParameterName : Return ParameterTypes.String
+            Case ForzaAgenteSuContattiParameterName : Return ParameterTypes.Boolean
+            Case ConsentiModificaPartiteParameterName : Return ParameterTypes.Boolean
+            Case DropDownNumeroCaratteriParameterName : Return ParameterTypes.Integer
+            Case DropDownMaxHeightParameterName : Return ParameterTypes.Integer
+            Case IdentificativoCIGeCUPParameterName : Return ParameterTypes.String
             Case Else
                ' If Errore returns, the function ends without a Return and yields the default
                ' value of ParameterTypes.

@@ -179,11 +179,11 @@ Partial Public Class Parameters
                 ' (MagazzinoRipresoAl, ContabilitaRipresaAl) and SchedeContabiliAlVoloFinoAl
                 ' further down are Date too.
                 Case GiornaleContabileStampatoFinoAlParameterName
-                        Return ParameterTypes.[Date]
+                        Return ParameterTypes.DateTime
                 Case LiquidazioneIvaAlParameterName
-                        Return ParameterTypes.[Date]
+                        Return ParameterTypes.DateTime
                 Case LiquidazioneIvaUltimaEseguitaIlParameterName
-                        Return ParameterTypes.[Date]
+                        Return ParameterTypes.DateTime
                 ' The display and print options for the accounting journal are all Boolean flags.
                 Case GiornaleContabileDescrizioneContoSuUnaSolaRigaParameterName
                         Return ParameterTypes.Boolean
@@ -200,9 +200,9 @@ Partial Public Class Parameters
                 Case GiornaleContabileUfficialeNascondiPiePaginaParameterName
                         Return ParameterTypes.Boolean
                 Case MagazzinoRipresoAlParameterName
-                        Return ParameterTypes.[Date]
+                        Return ParameterTypes.DateTime
                 Case ContabilitaRipresaAlParameterName
-                        Return ParameterTypes.[Date]
+                        Return ParameterTypes.DateTime
                 Case StampaInventarioParameterName
                         Return ParameterTypes.Boolean
                 Case EsercizioIvaPerAnnoSolareParameterName
@@ -212,13 +212,13 @@ Partial Public Class Parameters
                 ' The folder for payroll files is typed File, the same type used for the other
                 ' File options below.
                 Case CartellaFilePagheParameterName
-                        Return ParameterTypes.File
+                        Return ParameterTypes.String
                 Case AccettaMovimentiClienteSenzaPartiteParameterName
                         Return ParameterTypes.Boolean
                 Case AccettaMovimentiFornitoreSenzaPartiteParameterName
                         Return ParameterTypes.Boolean
                 Case SchedeContabiliAlVoloFinoAlParameterName
-                        Return ParameterTypes.[Date]
+                        Return ParameterTypes.DateTime
                 Case SelezionaAncheRBInGestioniFinanziarieParameterName
                         Return ParameterTypes.Boolean
                 Case RipresaSaldiConUnicoBottoneParameterName
@@ -231,7 +231,7 @@ Partial Public Class Parameters
                 Case ChiusuraStatoPatrimonialeContoParameterName
                         Return ParameterTypes.[String]
                 Case ChiusuraStatoPatrimonialeDescrizioneParameterName
-                        Return ParameterTypes.File
+                        Return ParameterTypes.String
                 Case ChiusuraStatoPatrimonialeUnMovimentoPerOgniContoParameterName
                         Return ParameterTypes.Boolean
                 Case ChiusuraProfittiEPerditeMastroParameterName
@@ -239,7 +239,7 @@ Partial Public Class Parameters
                 Case ChiusuraProfittiEPerditeContoParameterName
                         Return ParameterTypes.[String]
                 Case ChiusuraProfittiEPerditeDescrizioneParameterName
-                        Return ParameterTypes.File
+                        Return ParameterTypes.String
                 Case ChiusuraProfittiEPerditeUnMovimentoPerOgniContoParameterName
                         Return ParameterTypes.Boolean
                 Case AperturaStatoPatrimonialeMastroParameterName
@@ -247,7 +247,7 @@ Partial Public Class Parameters
                 Case AperturaStatoPatrimonialeContoParameterName
                         Return ParameterTypes.[String]
                 Case AperturaStatoPatrimonialeDescrizioneParameterName
-                        Return ParameterTypes.File
+                        Return ParameterTypes.String
                 Case AperturaStatoPatrimonialeUnMovimentoPerOgniContoParameterName
                         Return ParameterTypes.Boolean
                 ' The profit and loss result accounts follow the same Mastro/Conto pair rule as
@@ -265,13 +265,13 @@ Partial Public Class Parameters
                 ' The four imbalance entries for the accounting situation, debit and credit, each
                 ' for PP and SP, are all typed File.
                 Case SituazioneContabileSbilancioDarePPParameterName
-                        Return ParameterTypes.File
+                        Return ParameterTypes.String
                 Case SituazioneContabileSbilancioAverePPParameterName
-                        Return ParameterTypes.File
+                        Return ParameterTypes.String
                 Case SituazioneContabileSbilancioDareSPParameterName
-                        Return ParameterTypes.File
+                        Return ParameterTypes.String
                 Case SituazioneContabileSbilancioAvereSPParameterName
-                        Return ParameterTypes.File
+                        Return ParameterTypes.String
                 ' This count, the drop-down sizes, the day offset and the header height percentage
                 ' are numeric by name but typed String here. The settings screen is told String
                 ' for them, and any code reading them has to convert the value itself. Changing
@@ -283,17 +283,17 @@ Partial Public Class Parameters
                 Case MovimentiContabiliAmmessaModificaParameterName
                         Return ParameterTypes.Boolean
                 Case MovimentiContabiliParolaSaldoParameterName
-                        Return ParameterTypes.File
+                        Return ParameterTypes.String
                 Case MovimentiContabiliParolaAccontoParameterName
-                        Return ParameterTypes.File
+                        Return ParameterTypes.String
                 ' The suggested CEE codes for customers, suppliers and the dummy entry are typed
                 ' File, like the saldo and acconto words just above.
                 Case CeeClientiSuggeritoParameterName
-                        Return ParameterTypes.File
+                        Return ParameterTypes.String
                 Case CeeFornitoriSuggeritoParameterName
-                        Return ParameterTypes.File
+                        Return ParameterTypes.String
                 Case CeeFittizioSuggeritoParameterName
-                        Return ParameterTypes.File
+                        Return ParameterTypes.String
                 Case DropDownNumeroCaratteriParameterName
                         Return ParameterTypes.[String]
                 Case DropDownMaxHeightParameterName

@@ -43,12 +43,12 @@ Partial Public Class Parameters
             ' changes the only name that reaches its case, so every caller must pass the new
             ' text.
             Select Case parameterName
-                Case RaggruppamentoEffettiPerScadenzaParameterName : Return ParameterTypes.Logico
-                Case RaggruppamentoEffettiPerScadenzaPerClienteDescrizioneParameterName : Return ParameterTypes.Testo
-                Case RaggruppamentoEffettiGestionePiccoliEffettiParameterName : Return ParameterTypes.Logico
-                Case RaggruppamentoEffettiImportoLimitePiccoliEffettiParameterName : Return ParameterTypes.Numerico
-                Case SuggerimentoBancaClientiDettaglioParameterName : Return ParameterTypes.Testo
-                Case GestionePersonalizzataBancheSuDocumentiParameterName : Return ParameterTypes.Logico
+                Case RaggruppamentoEffettiPerScadenzaParameterName : Return ParameterTypes.Boolean
+                Case RaggruppamentoEffettiPerScadenzaPerClienteDescrizioneParameterName : Return ParameterTypes.String
+                Case RaggruppamentoEffettiGestionePiccoliEffettiParameterName : Return ParameterTypes.Boolean
+                Case RaggruppamentoEffettiImportoLimitePiccoliEffettiParameterName : Return ParameterTypes.Decimal
+                Case SuggerimentoBancaClientiDettaglioParameterName : Return ParameterTypes.String
+                Case GestionePersonalizzataBancheSuDocumentiParameterName : Return ParameterTypes.Boolean
                 Case Else
                     ' This is the only branch with no Return, so a new constant needs its own
                     ' Case line above it.
@@ -148,75 +148,75 @@ Partial Public Class Parameters
         Public Shared Function GetParameterType(ByVal parameterName As String) As Parameters.ParameterTypes
             Select Case parameterName
                 'Ditta
-                Case RagioneSocialeParameterName : Return ParameterTypes.Testo
-                Case RagioneSocialeAbbreviataParameterName : Return ParameterTypes.Testo
-                Case IndirizzoParameterName : Return ParameterTypes.Testo
-                Case CapParameterName : Return ParameterTypes.Testo
-                Case CittaParameterName : Return ParameterTypes.Testo
-                Case ProvinciaParameterName : Return ParameterTypes.Testo
-                Case RegistroImpreseParameterName : Return ParameterTypes.Testo
-                Case REAParameterName : Return ParameterTypes.Testo
-                Case PartitaIvaParameterName : Return ParameterTypes.Testo
-                Case CodiceFiscaleParameterName : Return ParameterTypes.Testo
-                Case CapitaleSocialeParameterName : Return ParameterTypes.Testo
-                Case CodiceDittaParameterName : Return ParameterTypes.Testo
-                Case MastroIvaVenditeParameterName : Return ParameterTypes.Mastro
-                Case MastroIvaAcquistiParameterName : Return ParameterTypes.Mastro
-                Case MastroPortafoglioEffettiParameterName : Return ParameterTypes.Mastro
+                Case RagioneSocialeParameterName : Return ParameterTypes.String
+                Case RagioneSocialeAbbreviataParameterName : Return ParameterTypes.String
+                Case IndirizzoParameterName : Return ParameterTypes.String
+                Case CapParameterName : Return ParameterTypes.String
+                Case CittaParameterName : Return ParameterTypes.String
+                Case ProvinciaParameterName : Return ParameterTypes.String
+                Case RegistroImpreseParameterName : Return ParameterTypes.String
+                Case REAParameterName : Return ParameterTypes.String
+                Case PartitaIvaParameterName : Return ParameterTypes.String
+                Case CodiceFiscaleParameterName : Return ParameterTypes.String
+                Case CapitaleSocialeParameterName : Return ParameterTypes.String
+                Case CodiceDittaParameterName : Return ParameterTypes.String
+                Case MastroIvaVenditeParameterName : Return ParameterTypes.Integer
+                Case MastroIvaAcquistiParameterName : Return ParameterTypes.Integer
+                Case MastroPortafoglioEffettiParameterName : Return ParameterTypes.Integer
                 ' Conto names use the Mastro type as well; this list has no separate type for
                 ' accounts.
-                Case ContoIvaVenditeParameterName : Return ParameterTypes.Mastro
-                Case ContoIvaAcquistiParameterName : Return ParameterTypes.Mastro
-                Case ContoPortafoglioEffettiParameterName : Return ParameterTypes.Mastro
-                Case ProduttoreDefaultParameterName : Return ParameterTypes.Testo
-                Case AttivitaParameterName : Return ParameterTypes.Testo
-                Case DescrizionePiePaginaDefaultParameterName : Return ParameterTypes.Testo
+                Case ContoIvaVenditeParameterName : Return ParameterTypes.Integer
+                Case ContoIvaAcquistiParameterName : Return ParameterTypes.Integer
+                Case ContoPortafoglioEffettiParameterName : Return ParameterTypes.Integer
+                Case ProduttoreDefaultParameterName : Return ParameterTypes.String
+                Case AttivitaParameterName : Return ParameterTypes.String
+                Case DescrizionePiePaginaDefaultParameterName : Return ParameterTypes.String
                     '	Ditta - Invio Fax
-                Case InvioFaxSpoolServerParameterName : Return ParameterTypes.Testo
-                Case InvioFaxMittenteParameterName : Return ParameterTypes.Testo
-                Case InvioFaxNumeroParameterName : Return ParameterTypes.Testo
-                Case InvioFaxNomeServerParameterName : Return ParameterTypes.Testo
+                Case InvioFaxSpoolServerParameterName : Return ParameterTypes.String
+                Case InvioFaxMittenteParameterName : Return ParameterTypes.String
+                Case InvioFaxNumeroParameterName : Return ParameterTypes.String
+                Case InvioFaxNomeServerParameterName : Return ParameterTypes.String
                     '	Ditta - Invio Email
-                Case InvioMailSpoolServerParameterName : Return ParameterTypes.Testo
-                Case InvioMailSmtpMittenteParameterName : Return ParameterTypes.Testo
-                Case InvioMailSmtpServerParameterName : Return ParameterTypes.Testo
-                Case InvioMailSmtpAutenticazioneParameterName : Return ParameterTypes.Testo
-                Case InvioMailSmtpUserNameParameterName : Return ParameterTypes.Testo
-                Case InvioMailSmtpPasswordParameterName : Return ParameterTypes.Testo
-                Case InvioMailSmtpFirmaParameterName : Return ParameterTypes.Testo
-                Case InvioMailAllegatoUtilizzaOutlookInteropParameterName : Return ParameterTypes.Logico
-                Case InvioMailAllegatoUtilizzaOutlookNomeFirmaParameterName : Return ParameterTypes.Testo
+                Case InvioMailSpoolServerParameterName : Return ParameterTypes.String
+                Case InvioMailSmtpMittenteParameterName : Return ParameterTypes.String
+                Case InvioMailSmtpServerParameterName : Return ParameterTypes.String
+                Case InvioMailSmtpAutenticazioneParameterName : Return ParameterTypes.String
+                Case InvioMailSmtpUserNameParameterName : Return ParameterTypes.String
+                Case InvioMailSmtpPasswordParameterName : Return ParameterTypes.String
+                Case InvioMailSmtpFirmaParameterName : Return ParameterTypes.String
+                Case InvioMailAllegatoUtilizzaOutlookInteropParameterName : Return ParameterTypes.Boolean
+                Case InvioMailAllegatoUtilizzaOutlookNomeFirmaParameterName : Return ParameterTypes.String
                     '   Ditta - Chiusura vacanze
-                Case ChiusuraPerFerieParameterName : Return ParameterTypes.Testo
-                Case ChiusuraPerFerieDalParameterName : Return ParameterTypes.DataOra
-                Case ChiusuraPerFerieAlParameterName : Return ParameterTypes.DataOra
+                Case ChiusuraPerFerieParameterName : Return ParameterTypes.String
+                Case ChiusuraPerFerieDalParameterName : Return ParameterTypes.DateTime
+                Case ChiusuraPerFerieAlParameterName : Return ParameterTypes.DateTime
                     '   Maschere
-                Case NascondiPulsanteEsportaInComponenteSearchParameterName : Return ParameterTypes.Logico
-                Case NascondiPulsanteConfiguraInComponenteSearchParameterName : Return ParameterTypes.Logico
+                Case NascondiPulsanteEsportaInComponenteSearchParameterName : Return ParameterTypes.Boolean
+                Case NascondiPulsanteConfiguraInComponenteSearchParameterName : Return ParameterTypes.Boolean
                     'Gestione annulla
-                Case DisattivaAvvertimentoSuAnnullaInNuovoRecordParameterName : Return ParameterTypes.Logico
-                Case DisattivaAvvertimentoSuAnnullaInModificaRecordParameterName : Return ParameterTypes.Logico
+                Case DisattivaAvvertimentoSuAnnullaInNuovoRecordParameterName : Return ParameterTypes.Boolean
+                Case DisattivaAvvertimentoSuAnnullaInModificaRecordParameterName : Return ParameterTypes.Boolean
                     'Gestione stampa
-                Case LogoTopA4ParameterName : Return ParameterTypes.Testo
+                Case LogoTopA4ParameterName : Return ParameterTypes.String
                     '  Dati derivati
-                Case ConfiguratoSpoolInvioMailParameterName : Return ParameterTypes.Logico
-                Case ConfiguratoSpoolInvioFaxParameterName : Return ParameterTypes.Logico
-                Case ConfiguratoSpoolArchiviaSuSharepointParameterName : Return ParameterTypes.Logico
-                Case ConfiguratoSpoolStampaInDifferitaParameterName : Return ParameterTypes.Logico
-                Case AvvisaSeWorkdateNonAutomaticaParameterName : Return ParameterTypes.Logico
-                Case AvvisaSeInAmbienteDiTestParameterName : Return ParameterTypes.Logico
-                Case AvvisaConSplashAllAvvioDiOgniProgrammaParameterName : Return ParameterTypes.Logico
-                Case CutoffDataParameterName : Return ParameterTypes.DataOra
+                Case ConfiguratoSpoolInvioMailParameterName : Return ParameterTypes.Boolean
+                Case ConfiguratoSpoolInvioFaxParameterName : Return ParameterTypes.Boolean
+                Case ConfiguratoSpoolArchiviaSuSharepointParameterName : Return ParameterTypes.Boolean
+                Case ConfiguratoSpoolStampaInDifferitaParameterName : Return ParameterTypes.Boolean
+                Case AvvisaSeWorkdateNonAutomaticaParameterName : Return ParameterTypes.Boolean
+                Case AvvisaSeInAmbienteDiTestParameterName : Return ParameterTypes.Boolean
+                Case AvvisaConSplashAllAvvioDiOgniProgrammaParameterName : Return ParameterTypes.Boolean
+                Case CutoffDataParameterName : Return ParameterTypes.DateTime
                     '   Parameter not moved into database
-                Case ConsentiStampaSuA3ParameterName : Return ParameterTypes.Logico
-                Case TaskBarAnteponiAmbienteDiEsecuzioneParameterName : Return ParameterTypes.Logico
+                Case ConsentiStampaSuA3ParameterName : Return ParameterTypes.Boolean
+                Case TaskBarAnteponiAmbienteDiEsecuzioneParameterName : Return ParameterTypes.Boolean
                 ' The character count for the taskbar prefix is typed as Mastro, not Numerico.
-                Case TaskBarAnteponiAmbienteDiEsecuzioneNumeroCaratteriParameterName : Return ParameterTypes.Mastro
-                Case VellelioComandiSQLAbilitatoInGestioneArchiviParameterName : Return ParameterTypes.Logico
+                Case TaskBarAnteponiAmbienteDiEsecuzioneNumeroCaratteriParameterName : Return ParameterTypes.Integer
+                Case VellelioComandiSQLAbilitatoInGestioneArchiviParameterName : Return ParameterTypes.Boolean
                     '  Attiva avvertimento per pc a 32bit che non hanno ancora adottato .NET Framework 4.0
-                Case AttivaControlloPresenzaNETFramework40ParameterName : Return ParameterTypes.Logico
+                Case AttivaControlloPresenzaNETFramework40ParameterName : Return ParameterTypes.Boolean
                     '   Propone COLLEGA DITTE > AVVIA PROCESSO DI AGGIORNAMENTO A VERSIONE 2015 anche quando non c'è il "blocco"
-                Case AttivaUpdateAVersione2015ParameterName : Return ParameterTypes.Logico
+                Case AttivaUpdateAVersione2015ParameterName : Return ParameterTypes.Boolean
                 ' Same handling as in DistinteEffettiRIBA: the name is passed to
                 ' ErrorMessage.Errore and no type is returned from this branch.
                 Case Else

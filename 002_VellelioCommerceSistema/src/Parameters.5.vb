@@ -35,11 +35,11 @@ Partial Public Class Parameters
             eCommerce.Banca1ContoTransitorioParameterName,
             eCommerce.Banca2ContoTransitorioParameterName,
             eCommerce.Banca3ContoTransitorioParameterName
-          Return Parameters.ParameterTypes.Digit
+          Return Parameters.ParameterTypes.Integer
 
         Case eCommerce.PathForzaturaAllineamentoParameterName,
             eCommerce.DestinatarioComunicazioniParameterName
-          Return Parameters.ParameterTypes.Stringa
+          Return Parameters.ParameterTypes.String
 
         Case eCommerce.ArticoliLunghezzaMassimaArticoloParameterName,
             eCommerce.ArticoliLunghezzaMassimaBarCodeParameterName,
@@ -48,10 +48,10 @@ Partial Public Class Parameters
             eCommerce.ArticoliListinoSito1PrezzoAlPubblicoIVAInclusaParameterName,
             eCommerce.ArticoliListinoSito2PrezzoNettoIVAEsclusaParameterName,
             eCommerce.ArticoliListinoAcquistoParameterName,
-            eCommerce.ArticoliIDCategoriaDiDefaultDalmasso24ParameterName,
-            eCommerce.ArticoliIDCategoriaDiDefaultCartameaParameterName,
+            eCommerce.ArticoliIDCategoriaDiDefaultAlbevia24ParameterName,
+            eCommerce.ArticoliIDCategoriaDiDefaultWeldeviaParameterName,
             eCommerce.ClientiIDCategoriaDiDefaultParameterName
-          Return Parameters.ParameterTypes.Digit
+          Return Parameters.ParameterTypes.Integer
 
         ' Order output settings alternate between a switch and its target. The enable flags are
         ' Boolean, while the printer name and the PDF folder are Stringa.
@@ -59,13 +59,13 @@ Partial Public Class Parameters
           Return Parameters.ParameterTypes.Boolean
 
         Case eCommerce.OrdiniStampanteParameterName
-          Return Parameters.ParameterTypes.Stringa
+          Return Parameters.ParameterTypes.String
 
         Case eCommerce.OrdiniSalvataggioInPDFAbilitatoParameterName
           Return Parameters.ParameterTypes.Boolean
 
         Case eCommerce.OrdiniSalvataggioInPDFPathParameterName
-          Return Parameters.ParameterTypes.Stringa
+          Return Parameters.ParameterTypes.String
 
         Case Else
 
@@ -167,13 +167,13 @@ Partial Public Class Parameters
             EDI.IdentificativoEDISuClienteFatturazioneParameterName,
             EDI.IdentificativoGLNDittaParameterName,
             EDI.PersonalizzazioneGDOSuClienteParameterName
-          Return Parameters.ParameterTypes.Stringa
+          Return Parameters.ParameterTypes.String
 
         Case EDI.DatiOrdineSullaRigaFatturaParameterName
           Return Parameters.ParameterTypes.Boolean
 
         Case EDI.PrefissoCodiceArticoloClienteParameterName
-          Return Parameters.ParameterTypes.Stringa
+          Return Parameters.ParameterTypes.String
 
         Case Else
 
@@ -222,7 +222,7 @@ Partial Public Class Parameters
       Select Case parameterName
 
         Case ELAManager.PathParameterName
-          Return Parameters.ParameterTypes.Stringa
+          Return Parameters.ParameterTypes.String
 
         Case ELAManager.UtilizzaELAManagerParameterName
           Return Parameters.ParameterTypes.Boolean
@@ -310,7 +310,7 @@ Partial Public Class Parameters
             EstrattiContoClienti.IdentificativoClientiDettaglioTipoRecordDaAggiungere1ParameterName,
             EstrattiContoClienti.IdentificativoClientiDettaglioTipoRecordDaAggiungere2ParameterName,
             EstrattiContoClienti.IdentificativoClientiDettaglioTipoRecordDaAggiungere3ParameterName
-          Return Parameters.ParameterTypes.Stringa
+          Return Parameters.ParameterTypes.String
 
         Case Else
 
@@ -377,7 +377,7 @@ Partial Public Class Parameters
             EstrattiContoFornitori.IdentificativoFornitoriDettaglioTipoRecordDaAggiungere1ParameterName,
             EstrattiContoFornitori.IdentificativoFornitoriDettaglioTipoRecordDaAggiungere2ParameterName,
             EstrattiContoFornitori.IdentificativoFornitoriDettaglioTipoRecordDaAggiungere3ParameterName
-          Return Parameters.ParameterTypes.Stringa
+          Return Parameters.ParameterTypes.String
 
         Case Else
 
@@ -453,13 +453,13 @@ Partial Public Class Parameters
         Case Fornitori.PathImmagineParameterName,
             Fornitori.PathFileParameterName,
             Fornitori.UnitaDiMisuraParameterName
-          Return Parameters.ParameterTypes.Stringa
+          Return Parameters.ParameterTypes.String
 
         Case Fornitori.MastroParameterName
-          Return Parameters.ParameterTypes.Digit
+          Return Parameters.ParameterTypes.Integer
 
         Case Fornitori.NomeArchivioPerComponenteDiRicercaConGruppiParameterName
-          Return Parameters.ParameterTypes.Stringa
+          Return Parameters.ParameterTypes.String
 
         Case Fornitori.ForzaResponsabileAcquistiSuContattiParameterName,
             Fornitori.ConsentiModificaPartiteParameterName
@@ -467,12 +467,12 @@ Partial Public Class Parameters
 
         Case Fornitori.DropDownNumeroCaratteriParameterName,
             Fornitori.DropDownMaxHeightParameterName
-          Return Parameters.ParameterTypes.Digit
+          Return Parameters.ParameterTypes.Integer
 
         ' This constant and ClientiFornitoriMaxCodiceInComuneParameterName are declared near the
         ' end of the class. Visual Basic resolves class members regardless of declaration order.
         Case Fornitori.SEPADescrizioneFissaTipoRecordParameterName
-          Return Parameters.ParameterTypes.Stringa
+          Return Parameters.ParameterTypes.String
 
         Case Fornitori.ClientiFornitoriMaxCodiceInComuneParameterName
           Return Parameters.ParameterTypes.Boolean
@@ -563,13 +563,13 @@ Partial Public Class Parameters
 
         Case ImportazioneArticoli.DirectoryXLSParameterName,
             ImportazioneArticoli.ImportazioniDaExcelPathParameterName
-          Return Parameters.ParameterTypes.Stringa
+          Return Parameters.ParameterTypes.String
 
         Case ImportazioneArticoli.ImportazioneDaExcelCodiceIvaDefaultParameterName
-          Return Parameters.ParameterTypes.Digit
+          Return Parameters.ParameterTypes.Integer
 
         Case ImportazioneArticoli.ImportazioniCampagnePathParameterName
-          Return Parameters.ParameterTypes.Stringa
+          Return Parameters.ParameterTypes.String
 
         Case Else
 

@@ -267,7 +267,7 @@ Partial Public Class Parameters
 
                 ' This is the only Date-typed setting among these categories.
                 Case MovimentiDalParameterName
-                    Return ParameterTypes.Date
+                    Return ParameterTypes.DateTime
 
                 Case ListinoPerValorizzazioneFifoParameterName
                     Return ParameterTypes.Integer

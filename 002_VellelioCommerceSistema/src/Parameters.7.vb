@@ -18,8 +18,8 @@ Partial Public Class Parameters
         ''' </summary>
         Public Shared Function GetParameterType(ByVal parameterName As String) As Parameters.ParameterTypes
             Select Case parameterName
-                Case GiorniStoricoParameterName : Return ParameterTypes.IntegerType
-                Case ElencoCodiciOperazioneParameterName : Return ParameterTypes.Text
+                Case GiorniStoricoParameterName : Return ParameterTypes.Integer
+                Case ElencoCodiciOperazioneParameterName : Return ParameterTypes.String
             End Select
             ' Reached only when no Case matched. The Function has no Return after this call. If
             ' the call comes back normally, the caller gets the default (zero) value of
@@ -40,8 +40,8 @@ Partial Public Class Parameters
 
         Public Shared Function GetParameterType(ByVal parameterName As String) As Parameters.ParameterTypes
             Select Case parameterName
-                Case UfficioAmministrativoFirmaParameterName : Return ParameterTypes.Text
-                Case GirocontoRitenuteDurantePrimaNotaParameterName : Return ParameterTypes.YesNo
+                Case UfficioAmministrativoFirmaParameterName : Return ParameterTypes.String
+                Case GirocontoRitenuteDurantePrimaNotaParameterName : Return ParameterTypes.Boolean
             End Select
             ErrorMessage.Errore(parameterName)
         End Function
@@ -77,26 +77,26 @@ Partial Public Class Parameters
 
         Public Shared Function GetParameterType(ByVal parameterName As String) As Parameters.ParameterTypes
             Select Case parameterName
-                Case NonStamparePartitaIvaSuRegistroVenditaParameterName : Return ParameterTypes.YesNo
-                Case NonStamparePartitaIvaSuRegistroAcquistoParameterName : Return ParameterTypes.YesNo
-                Case SuNumeroRegistroAcquistoAnteponiAnnoParameterName : Return ParameterTypes.YesNo
-                Case SuNumeroRegistroVenditaAnteponiAnnoParameterName : Return ParameterTypes.YesNo
-                Case SuNumeroRegistroAcquistoPosponiSerieParameterName : Return ParameterTypes.YesNo
-                Case SuNumeroRegistroVenditaPosponiSerieParameterName : Return ParameterTypes.YesNo
-                Case IvaDifferitaGestioneParameterName : Return ParameterTypes.YesNo
+                Case NonStamparePartitaIvaSuRegistroVenditaParameterName : Return ParameterTypes.Boolean
+                Case NonStamparePartitaIvaSuRegistroAcquistoParameterName : Return ParameterTypes.Boolean
+                Case SuNumeroRegistroAcquistoAnteponiAnnoParameterName : Return ParameterTypes.Boolean
+                Case SuNumeroRegistroVenditaAnteponiAnnoParameterName : Return ParameterTypes.Boolean
+                Case SuNumeroRegistroAcquistoPosponiSerieParameterName : Return ParameterTypes.Boolean
+                Case SuNumeroRegistroVenditaPosponiSerieParameterName : Return ParameterTypes.Boolean
+                Case IvaDifferitaGestioneParameterName : Return ParameterTypes.Boolean
                 ' The only setting in this file typed as MonetaryQuantity.
-                Case ImportoMassimoIvaDebitoDaNonVersareParameterName : Return ParameterTypes.MonetaryQuantity
-                Case ComunicazioniPeriodicheDichiaranteCodiceFiscaleParameterName : Return ParameterTypes.Text
+                Case ImportoMassimoIvaDebitoDaNonVersareParameterName : Return ParameterTypes.Decimal
+                Case ComunicazioniPeriodicheDichiaranteCodiceFiscaleParameterName : Return ParameterTypes.String
                 ' Stored as an integer, but the choices offered in GetParameterAdmittedValues are
                 ' the strings "1" to "7".
-                Case ComunicazioniPeriodicheDichiaranteCodiceCaricaParameterName : Return ParameterTypes.IntegerType
-                Case ComunicazioniPeriodicheDichiaranteCodiceFiscaleSocietaParameterName : Return ParameterTypes.Text
-                Case ComunicazioniPeriodichePathSalvataggioFileXMLParameterName : Return ParameterTypes.Text
-                Case ComunicazioniPeriodicheSoggettoIncaricatoCodiceFiscaleParameterName : Return ParameterTypes.Text
+                Case ComunicazioniPeriodicheDichiaranteCodiceCaricaParameterName : Return ParameterTypes.Integer
+                Case ComunicazioniPeriodicheDichiaranteCodiceFiscaleSocietaParameterName : Return ParameterTypes.String
+                Case ComunicazioniPeriodichePathSalvataggioFileXMLParameterName : Return ParameterTypes.String
+                Case ComunicazioniPeriodicheSoggettoIncaricatoCodiceFiscaleParameterName : Return ParameterTypes.String
                 ' The order of the Cases differs from the order of the declarations. Since every
                 ' name is distinct, the order has no effect.
-                Case ComunicazioniPeriodicheSoggettoIncaricatoParameterName : Return ParameterTypes.YesNo
-                Case ComunicazioniPeriodicheSoggettoIncaricatoImpegnoPresentazioneParameterName : Return ParameterTypes.IntegerType
+                Case ComunicazioniPeriodicheSoggettoIncaricatoParameterName : Return ParameterTypes.Boolean
+                Case ComunicazioniPeriodicheSoggettoIncaricatoImpegnoPresentazioneParameterName : Return ParameterTypes.Integer
             End Select
             ErrorMessage.Errore(parameterName)
         End Function
@@ -235,13 +235,13 @@ Partial Public Class Parameters
 
         Public Shared Function GetParameterType(ByVal parameterName As String) As Parameters.ParameterTypes
             Select Case parameterName
-                Case GenericoName : Return ParameterTypes.Text
-                Case DistinteRibaParameterName : Return ParameterTypes.Text
-                Case DistinteBonificiParameterName : Return ParameterTypes.Text
-                Case DocumentiEDIParameterName : Return ParameterTypes.Text
-                Case InvioFaxAllegatiParameterName : Return ParameterTypes.Text
-                Case InvioEmailAllegatiParameterName : Return ParameterTypes.Text
-                Case ArchiviazioneSuSharePointParameterName : Return ParameterTypes.Text
+                Case GenericoName : Return ParameterTypes.String
+                Case DistinteRibaParameterName : Return ParameterTypes.String
+                Case DistinteBonificiParameterName : Return ParameterTypes.String
+                Case DocumentiEDIParameterName : Return ParameterTypes.String
+                Case InvioFaxAllegatiParameterName : Return ParameterTypes.String
+                Case InvioEmailAllegatiParameterName : Return ParameterTypes.String
+                Case ArchiviazioneSuSharePointParameterName : Return ParameterTypes.String
             End Select
             ' Same fall-through as in the other categories: an unmatched name reaches this call
             ' with no Return after it.
@@ -270,14 +270,14 @@ Partial Public Class Parameters
 
         Public Shared Function GetParameterType(ByVal parameterName As String) As Parameters.ParameterTypes
             Select Case parameterName
-                Case TestoVariabileInsolutiParameterName : Return ParameterTypes.Text
-                Case FirmatarioParameterName : Return ParameterTypes.Text
-                Case ClientiEsponiTotaleDocumentoParameterName : Return ParameterTypes.YesNo
-                Case ClientiEliminaAnnoDocumentoParameterName : Return ParameterTypes.YesNo
-                Case FornitoriEsponiTotaleDocumentoParameterName : Return ParameterTypes.YesNo
-                Case FornitoriEliminaAnnoDocumentoParameterName : Return ParameterTypes.YesNo
-                Case AnnotazioneClienteSuScadenziarioParameterName : Return ParameterTypes.Text
-                Case AnnotazioneFornitoreSuScadenziarioParameterName : Return ParameterTypes.Text
+                Case TestoVariabileInsolutiParameterName : Return ParameterTypes.String
+                Case FirmatarioParameterName : Return ParameterTypes.String
+                Case ClientiEsponiTotaleDocumentoParameterName : Return ParameterTypes.Boolean
+                Case ClientiEliminaAnnoDocumentoParameterName : Return ParameterTypes.Boolean
+                Case FornitoriEsponiTotaleDocumentoParameterName : Return ParameterTypes.Boolean
+                Case FornitoriEliminaAnnoDocumentoParameterName : Return ParameterTypes.Boolean
+                Case AnnotazioneClienteSuScadenziarioParameterName : Return ParameterTypes.String
+                Case AnnotazioneFornitoreSuScadenziarioParameterName : Return ParameterTypes.String
             End Select
             ErrorMessage.Errore(parameterName)
         End Function
@@ -299,8 +299,8 @@ Partial Public Class Parameters
 
         Public Shared Function GetParameterType(ByVal parameterName As String) As Parameters.ParameterTypes
             Select Case parameterName
-                Case PrefissoParameterName : Return ParameterTypes.Text
-                Case SerieParameterName : Return ParameterTypes.Text
+                Case PrefissoParameterName : Return ParameterTypes.String
+                Case SerieParameterName : Return ParameterTypes.String
             End Select
             ErrorMessage.Errore(parameterName)
         End Function
@@ -330,11 +330,11 @@ Partial Public Class Parameters
 
         Public Shared Function GetParameterType(ByVal parameterName As String) As Parameters.ParameterTypes
             Select Case parameterName
-                Case SerieVenditaDaIncludereElencoParameterName : Return ParameterTypes.Text
-                Case SerieAcquistoDaIncludereElencoParameterName : Return ParameterTypes.Text
-                Case SerieVenditaAggiunteInTotaliElencoParameterName : Return ParameterTypes.Text
-                Case SerieAcquistoAggiunteInTotaliElencoParameterName : Return ParameterTypes.Text
-                Case CodiciIVADaEscludereElencoParameterName : Return ParameterTypes.Text
+                Case SerieVenditaDaIncludereElencoParameterName : Return ParameterTypes.String
+                Case SerieAcquistoDaIncludereElencoParameterName : Return ParameterTypes.String
+                Case SerieVenditaAggiunteInTotaliElencoParameterName : Return ParameterTypes.String
+                Case SerieAcquistoAggiunteInTotaliElencoParameterName : Return ParameterTypes.String
+                Case CodiciIVADaEscludereElencoParameterName : Return ParameterTypes.String
             End Select
             ErrorMessage.Errore(parameterName)
         End Function
@@ -358,9 +358,9 @@ Partial Public Class Parameters
         Public Shared Function GetParameterType(ByVal parameterName As String) As Parameters.ParameterTypes
             Select Case parameterName
                 ' IntegerType means the account number is kept as a number.
-                Case MastroIvaSplitPaymentParameterName : Return ParameterTypes.IntegerType
-                Case ContoIvaSplitPaymentParameterName : Return ParameterTypes.IntegerType
-                Case CodiciIvaSplitPaymentParameterName : Return ParameterTypes.Text
+                Case MastroIvaSplitPaymentParameterName : Return ParameterTypes.Integer
+                Case ContoIvaSplitPaymentParameterName : Return ParameterTypes.Integer
+                Case CodiciIvaSplitPaymentParameterName : Return ParameterTypes.String
             End Select
             ErrorMessage.Errore(parameterName)
         End Function
@@ -384,10 +384,10 @@ Partial Public Class Parameters
 
         Public Shared Function GetParameterType(ByVal parameterName As String) As Parameters.ParameterTypes
             Select Case parameterName
-                Case ElencoCodiciIvaDaEscludereParameterName : Return ParameterTypes.Text
-                Case ElencoCodiciIvaDaEscludereInIndagineDocumentiParameterName : Return ParameterTypes.Text
-                Case ElencoCodiciIvaPremiDiFineAnnoParameterName : Return ParameterTypes.Text
-                Case ElencoSerieDaNonSuggerireParameterName : Return ParameterTypes.Text
+                Case ElencoCodiciIvaDaEscludereParameterName : Return ParameterTypes.String
+                Case ElencoCodiciIvaDaEscludereInIndagineDocumentiParameterName : Return ParameterTypes.String
+                Case ElencoCodiciIvaPremiDiFineAnnoParameterName : Return ParameterTypes.String
+                Case ElencoSerieDaNonSuggerireParameterName : Return ParameterTypes.String
             End Select
             ErrorMessage.Errore(parameterName)
         End Function

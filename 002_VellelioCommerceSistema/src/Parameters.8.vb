@@ -15,33 +15,33 @@ Partial Public Class Parameters
         Public Shared Function GetParameterType(ByVal parameterName As String) As Vellelio.Utilities.Parameters.ParameterTypes
             Select Case parameterName
                 Case SalvataggioAutomaticoParameterName
-                    Return ParameterTypes.TwoChoices
+                    Return ParameterTypes.Boolean
                 Case IntervalloDiSalvataggioAutomaticoParameterName
-                    Return ParameterTypes.IntegerValue
+                    Return ParameterTypes.Integer
                 Case DocumentoPredefinitoParameterName
-                    Return ParameterTypes.IntegerValue
+                    Return ParameterTypes.Integer
                 Case TabelleSeparatePerGestioneParameterName
-                    Return ParameterTypes.TwoChoices
+                    Return ParameterTypes.Boolean
                 Case ProvvigioneSuArticoliParameterName
-                    Return ParameterTypes.TwoChoices
+                    Return ParameterTypes.Boolean
                 Case ProvvigioneSuValoreNettoParameterName
-                    Return ParameterTypes.TwoChoices
+                    Return ParameterTypes.Boolean
                 Case DisattivaMerceATitoloDiScontoParameterName
-                    Return ParameterTypes.TwoChoices
+                    Return ParameterTypes.Boolean
                 Case ArticoliPreferitiStoricoAcquistiDettaglioDescrizioneParameterName
                     ' The purchase and sales variants of each favourite-articles setting share the
                     ' same type, so keep the pairs in step when changing one.
-                    Return ParameterTypes.StringCollection
+                    Return ParameterTypes.String
                 Case ArticoliPreferitiStoricoAcquistiGiorniParameterName
-                    Return ParameterTypes.IntegerValue
+                    Return ParameterTypes.Integer
                 Case ArticoliPreferitiStoricoAcquistiPercentualeAltezzaSearchParameterName
-                    Return ParameterTypes.IntegerValue
+                    Return ParameterTypes.Integer
                 Case ArticoliPreferitiStoricoVenditeDettaglioDescrizioneParameterName
-                    Return ParameterTypes.StringCollection
+                    Return ParameterTypes.String
                 Case ArticoliPreferitiStoricoVenditeGiorniParameterName
-                    Return ParameterTypes.IntegerValue
+                    Return ParameterTypes.Integer
                 Case ArticoliPreferitiStoricoVenditePercentualeAltezzaSearchParameterName
-                    Return ParameterTypes.IntegerValue
+                    Return ParameterTypes.Integer
                 Case Else
                     ' Any name without its own Case above is passed to
                     ' Parameters.ErrorMessage.Errore, so a new constant needs a matching Case
@@ -108,80 +108,80 @@ Partial Public Class Parameters
         Public Shared Function GetParameterType(ByVal parameterName As String) As Vellelio.Utilities.Parameters.ParameterTypes
             Select Case parameterName
                 Case UniMisRigaModificabileParameterName
-                    Return ParameterTypes.TwoChoices
+                    Return ParameterTypes.Boolean
                 Case DescrizioneRigaModificabileParameterName
-                    Return ParameterTypes.TwoChoices
+                    Return ParameterTypes.Boolean
                 Case OperazioneParameterName
                     ' Operation code is read as an IntegerValue, not picked from a list.
-                    Return ParameterTypes.IntegerValue
+                    Return ParameterTypes.Integer
                 Case UsaPannelliArticoliParameterName
-                    Return ParameterTypes.TwoChoices
+                    Return ParameterTypes.Boolean
                 Case PannelliArticoliUtilizzoParameterName
                     ' StringCollection here has no entry in GetParameterAdmittedValues, so only
                     ' the default admitted values come back for it.
-                    Return ParameterTypes.StringCollection
+                    Return ParameterTypes.String
                 Case PannelliArticoliVideataInizialeParameterName
-                    Return ParameterTypes.StringCollection
+                    Return ParameterTypes.String
                 Case AcquistoPerConfezioneParameterName
-                    Return ParameterTypes.TwoChoices
+                    Return ParameterTypes.Boolean
                 Case AcquistoPerConfezioneFocusLottoParameterName
-                    Return ParameterTypes.TwoChoices
+                    Return ParameterTypes.Boolean
                 Case GruppoArticoliPezziPerConfezioneParameterName
                     ' Also StringCollection with no entry in GetParameterAdmittedValues.
-                    Return ParameterTypes.StringCollection
+                    Return ParameterTypes.String
                 Case StampanteParameterName
                     ' Its allowed values are the printers, as set in GetParameterAdmittedValues.
-                    Return ParameterTypes.StringCollection
+                    Return ParameterTypes.String
                 Case NumeroCopieParameterName
                     ' Copy count is read as an IntegerValue with no admitted-values list.
-                    Return ParameterTypes.IntegerValue
+                    Return ParameterTypes.Integer
                 Case InfoNumeroAssegnatoParameterName
-                    Return ParameterTypes.TwoChoices
+                    Return ParameterTypes.Boolean
                 Case SerieDefaultParameterName
                     ' Its allowed values come from the series table, filtered in
                     ' GetParameterAdmittedValues.
-                    Return ParameterTypes.StringCollection
+                    Return ParameterTypes.String
                 Case GiorniSuggerimentoPrezzoStoricoParameterName
                     ' Day span is read as an IntegerValue.
-                    Return ParameterTypes.IntegerValue
+                    Return ParameterTypes.Integer
                 Case ShowBarCodeParameterName
-                    Return ParameterTypes.TwoChoices
+                    Return ParameterTypes.Boolean
                 Case ShowRighelloTGCParameterName
-                    Return ParameterTypes.TwoChoices
+                    Return ParameterTypes.Boolean
                 Case FocusOnBarCodeParameterName
-                    Return ParameterTypes.TwoChoices
+                    Return ParameterTypes.Boolean
                 Case FocusOnArticoloParameterName
-                    Return ParameterTypes.TwoChoices
+                    Return ParameterTypes.Boolean
                 Case FocusSuDescrizioneSeDescrizioneArticoloTerminaConSpazioParameterName
-                    Return ParameterTypes.TwoChoices
+                    Return ParameterTypes.Boolean
                 Case ImportazioneRigheContestoSuggeritoParameterName
                     ' StringCollection with no entry in GetParameterAdmittedValues.
-                    Return ParameterTypes.StringCollection
+                    Return ParameterTypes.String
                 Case NonBloccareSeCodOpeIncoerenteConSegnoParameterName
-                    Return ParameterTypes.TwoChoices
+                    Return ParameterTypes.Boolean
                 Case NonAvvisareSeCodOpeIncoerenteConSegnoParameterName
-                    Return ParameterTypes.TwoChoices
+                    Return ParameterTypes.Boolean
                 Case FocusSuStampaInChiusuraParameterName
-                    Return ParameterTypes.TwoChoices
+                    Return ParameterTypes.Boolean
                 Case AttivaBloccoTastieraSuCodArtParameterName
-                    Return ParameterTypes.TwoChoices
+                    Return ParameterTypes.Boolean
                 Case ArchiviazioneArchiviaSuCartellaEsploraRisorseParameterName
-                    Return ParameterTypes.TwoChoices
+                    Return ParameterTypes.Boolean
                 Case ArchiviazioneArchiviaSuSharePointParameterName
-                    Return ParameterTypes.TwoChoices
+                    Return ParameterTypes.Boolean
                 Case ArchiviazioneDirectoryScansioneParameterName
                     ' Its admitted values mark it as a folder path.
-                    Return ParameterTypes.StringCollection
+                    Return ParameterTypes.String
                 Case ArchiviazioneDirectoryArchiviazioneParameterName
-                    Return ParameterTypes.StringCollection
+                    Return ParameterTypes.String
                 Case ArchiviazioneCostruzioneNomeFileParameterName
-                    Return ParameterTypes.StringCollection
+                    Return ParameterTypes.String
                 ' These two come after the archive settings here but are declared before them, and
                 ' Case order does not matter as long as the texts differ.
                 Case MantieniRigheDettaglioParameterName
-                    Return ParameterTypes.TwoChoices
+                    Return ParameterTypes.Boolean
                 Case EntraInCaricamentoSeDocumentoSenzaRigheParameterName
-                    Return ParameterTypes.TwoChoices
+                    Return ParameterTypes.Boolean
                 Case Else
                     ' Any name without its own Case above is passed to
                     ' Parameters.ErrorMessage.Errore, so a new constant must also be added to this

@@ -110,120 +110,120 @@ Partial Public Class Parameters
             ' not by position, that every constant has a case.
             Select Case parameterName
                 Case OperazioneParameterName
-                    Return ParameterTypes.IntParameter
+                    Return ParameterTypes.Integer
                 Case UniMisRigaModificabileParameterName
-                    Return ParameterTypes.BoolParameter
+                    Return ParameterTypes.Boolean
                 Case DescrizioneRigaModificabileParameterName
-                    Return ParameterTypes.BoolParameter
+                    Return ParameterTypes.Boolean
                 Case UsaPannelliArticoliParameterName
-                    Return ParameterTypes.BoolParameter
+                    Return ParameterTypes.Boolean
                 Case PannelliArticoliUtilizzoParameterName
-                    Return ParameterTypes.TextParameter
+                    Return ParameterTypes.String
                 Case PannelliArticoliVideataInizialeParameterName
-                    Return ParameterTypes.TextParameter
+                    Return ParameterTypes.String
                 Case AcquistoPerConfezioneParameterName
-                    Return ParameterTypes.BoolParameter
+                    Return ParameterTypes.Boolean
                 Case AcquistoPerConfezioneFocusLottoParameterName
-                    Return ParameterTypes.BoolParameter
+                    Return ParameterTypes.Boolean
                 Case GruppoArticoliPezziPerConfezioneParameterName
-                    Return ParameterTypes.TextParameter
+                    Return ParameterTypes.String
                 Case MastroFattureDaRicevereParameterName
-                    Return ParameterTypes.IntParameter
+                    Return ParameterTypes.Integer
                 Case ContoFattureDaRicevereParameterName
-                    Return ParameterTypes.IntParameter
+                    Return ParameterTypes.Integer
                 Case MastroNoteCreditoDaRicevereParameterName
-                    Return ParameterTypes.IntParameter
+                    Return ParameterTypes.Integer
                 Case ContoNoteCreditoDaRicevereParameterName
-                    Return ParameterTypes.IntParameter
+                    Return ParameterTypes.Integer
                 Case MastroFattureRiscontiAttiviParameterName
-                    Return ParameterTypes.IntParameter
+                    Return ParameterTypes.Integer
                 Case ContoFattureRiscontiAttiviParameterName
-                    Return ParameterTypes.IntParameter
+                    Return ParameterTypes.Integer
                 Case MastroNoteCreditoRiscontiAttiviParameterName
-                    Return ParameterTypes.IntParameter
+                    Return ParameterTypes.Integer
                 Case ContoNoteCreditoRiscontiAttiviParameterName
-                    Return ParameterTypes.IntParameter
+                    Return ParameterTypes.Integer
                 Case StampanteParameterName
-                    Return ParameterTypes.TextParameter
+                    Return ParameterTypes.String
                 Case NumeroCopieParameterName
-                    Return ParameterTypes.IntParameter
+                    Return ParameterTypes.Integer
                 Case InfoNumeroAssegnatoParameterName
-                    Return ParameterTypes.BoolParameter
+                    Return ParameterTypes.Boolean
                 Case SerieDefaultParameterName
-                    Return ParameterTypes.TextParameter
+                    Return ParameterTypes.String
                 Case GiorniSuggerimentoPrezzoStoricoParameterName
-                    Return ParameterTypes.IntParameter
+                    Return ParameterTypes.Integer
                 Case ShowBarCodeParameterName
-                    Return ParameterTypes.BoolParameter
+                    Return ParameterTypes.Boolean
                 Case ShowRighelloTGCParameterName
-                    Return ParameterTypes.BoolParameter
+                    Return ParameterTypes.Boolean
                 Case FocusOnBarCodeParameterName
-                    Return ParameterTypes.BoolParameter
+                    Return ParameterTypes.Boolean
                 Case FocusOnArticoloParameterName
-                    Return ParameterTypes.BoolParameter
+                    Return ParameterTypes.Boolean
                 Case RaggruppaContropartiteParameterName
-                    Return ParameterTypes.BoolParameter
+                    Return ParameterTypes.Boolean
                 Case FattureDaMailDestinatarioInoltroEmailNonAutorizzate
-                    Return ParameterTypes.TextParameter
+                    Return ParameterTypes.String
                 Case FattureDaMailUtentePopupRicezioneEmailAutorizzate
-                    Return ParameterTypes.TextParameter
+                    Return ParameterTypes.String
                 Case ArchiviazioneArchiviaSuCartellaEsploraRisorseParameterName
-                    Return ParameterTypes.BoolParameter
+                    Return ParameterTypes.Boolean
                 Case ArchiviazioneFatturaInBackgroundEtichettaBarcodeParameterName
-                    Return ParameterTypes.BoolParameter
+                    Return ParameterTypes.Boolean
                 Case ArchiviazioneArchiviaSuSharePointParameterName
-                    Return ParameterTypes.BoolParameter
+                    Return ParameterTypes.Boolean
                 Case ArchiviazioneDirectoryScansioneParameterName
-                    Return ParameterTypes.TextParameter
+                    Return ParameterTypes.String
                 Case ArchiviazioneDirectoryArchiviazioneParameterName
-                    Return ParameterTypes.TextParameter
+                    Return ParameterTypes.String
                 Case ArchiviazioneStampanteEtichetteParameterName
-                    Return ParameterTypes.TextParameter
+                    Return ParameterTypes.String
                 Case ArchiviazioneCostruzioneNomeFileParameterName
-                    Return ParameterTypes.TextParameter
+                    Return ParameterTypes.String
                 Case ArchiviazioneFatturaDaMailAbilitataParameterName
-                    Return ParameterTypes.BoolParameter
+                    Return ParameterTypes.Boolean
                 Case FocusSuDescrizioneSeDescrizioneArticoloTerminaConSpazioParameterName
-                    Return ParameterTypes.BoolParameter
+                    Return ParameterTypes.Boolean
                 Case ImportazioneRigheContestoSuggeritoParameterName
-                    Return ParameterTypes.TextParameter
+                    Return ParameterTypes.String
                 ' This is the only setting typed as a Double.
                 Case ProrataPercentualeParameterName
-                    Return ParameterTypes.DoubleParameter
+                    Return ParameterTypes.Decimal
                 Case ProrataMastroParameterName
-                    Return ParameterTypes.IntParameter
+                    Return ParameterTypes.Integer
                 Case ProrataContoParameterName
-                    Return ParameterTypes.IntParameter
+                    Return ParameterTypes.Integer
                 Case NonBloccareSeCodOpeIncoerenteConSegnoParameterName
-                    Return ParameterTypes.BoolParameter
+                    Return ParameterTypes.Boolean
                 Case NonAvvisareSeCodOpeIncoerenteConSegnoParameterName
-                    Return ParameterTypes.BoolParameter
+                    Return ParameterTypes.Boolean
                 Case InvioMailIdentificativoIndirizzoMailParameterName
-                    Return ParameterTypes.TextParameter
+                    Return ParameterTypes.String
                 Case InvioMailIdentificativoIndirizzoMailPECSoloPerInvioDaPecParameterName
-                    Return ParameterTypes.TextParameter
+                    Return ParameterTypes.String
                 Case InvioMailIdentificativoIndirizzoMailSenzaNotificaParameterName
-                    Return ParameterTypes.TextParameter
+                    Return ParameterTypes.String
                 Case InvioMailIdentificativoIndirizzoMailDaConsiderareSPAMParameterName
-                    Return ParameterTypes.TextParameter
+                    Return ParameterTypes.String
                 Case InvioMailIdentificativoIndirizzoMailSPAMDaInoltrareParameterName
-                    Return ParameterTypes.TextParameter
+                    Return ParameterTypes.String
                 Case FocusSuStampaInChiusuraParameterName
-                    Return ParameterTypes.BoolParameter
+                    Return ParameterTypes.Boolean
                 Case AttivaBloccoTastieraSuCodArtParameterName
-                    Return ParameterTypes.BoolParameter
+                    Return ParameterTypes.Boolean
                 Case MantieniRigheDettaglioParameterName
-                    Return ParameterTypes.BoolParameter
+                    Return ParameterTypes.Boolean
                 Case EntraInCaricamentoSeDocumentoSenzaRigheParameterName
-                    Return ParameterTypes.BoolParameter
+                    Return ParameterTypes.Boolean
                 Case EsportatoreAbitualeParameterName
-                    Return ParameterTypes.BoolParameter
+                    Return ParameterTypes.Boolean
                 Case EsportatoreAbitualeCodiciIVAParameterName
-                    Return ParameterTypes.TextParameter
+                    Return ParameterTypes.String
                 Case EsportatoreAbitualeSerieAmmesseParameterName
-                    Return ParameterTypes.TextParameter
+                    Return ParameterTypes.String
                 Case ReverseElencoCodiciIvaParameterName
-                    Return ParameterTypes.TextParameter
+                    Return ParameterTypes.String
                 ' A name with no case is passed to ErrorMessage.Errore. No Return runs on this
                 ' path, so if Errore returns, the function yields the default value of
                 ' ParameterTypes.

@@ -33,11 +33,11 @@ Partial Public Class Parameters
       ' ErrorMessage.Errore.
       Select Case parameterName
         Case DatiFattureDichiaranteCodiceFiscaleParameterName
-          Return Vellelio.Utilities.Parameters.ParameterTypes.StringWithList
+          Return Vellelio.Utilities.Parameters.ParameterTypes.String
         Case DatiFattureDichiaranteCodiceCaricaParameterName
-          Return Vellelio.Utilities.Parameters.ParameterTypes.IntegerWithList
+          Return Vellelio.Utilities.Parameters.ParameterTypes.Integer
         Case DatiFatturePathSalvataggioFileXMLParameterName
-          Return Vellelio.Utilities.Parameters.ParameterTypes.StringWithList
+          Return Vellelio.Utilities.Parameters.ParameterTypes.String
         Case Else
           ErrorMessage.Errore(parameterName)
       End Select
@@ -142,19 +142,19 @@ Partial Public Class Parameters
     Public Shared Function GetParameterType(ByVal parameterName As String) As Vellelio.Utilities.Parameters.ParameterTypes
       Select Case parameterName
         Case AbilitaInContabilitaGeneraleParameterName
-          Return Vellelio.Utilities.Parameters.ParameterTypes.YesNo
+          Return Vellelio.Utilities.Parameters.ParameterTypes.Boolean
         Case ContabilitaAnaliticaRipresaIlParameterName
-          Return Vellelio.Utilities.Parameters.ParameterTypes.DateIfManyAnyInt
+          Return Vellelio.Utilities.Parameters.ParameterTypes.DateTime
         Case MovimentiAnaliticaAmmessaModificaParameterName
-          Return Vellelio.Utilities.Parameters.ParameterTypes.YesNo
+          Return Vellelio.Utilities.Parameters.ParameterTypes.Boolean
         Case InContabilitaAvvertiSeMancaLaDimensione1ParameterName
-          Return Vellelio.Utilities.Parameters.ParameterTypes.YesNo
+          Return Vellelio.Utilities.Parameters.ParameterTypes.Boolean
         Case InContabilitaAvvertiSeMancaLaDimensione2ParameterName
-          Return Vellelio.Utilities.Parameters.ParameterTypes.YesNo
+          Return Vellelio.Utilities.Parameters.ParameterTypes.Boolean
         Case InContabilitaAvvertiSeMancaLaDimensione3ParameterName
-          Return Vellelio.Utilities.Parameters.ParameterTypes.YesNo
+          Return Vellelio.Utilities.Parameters.ParameterTypes.Boolean
         Case InContabilitaAvvertiSeMancaLaDimensione4ParameterName
-          Return Vellelio.Utilities.Parameters.ParameterTypes.YesNo
+          Return Vellelio.Utilities.Parameters.ParameterTypes.Boolean
         Case Else
           ErrorMessage.Errore(parameterName)
       End Select
@@ -234,60 +234,60 @@ Partial Public Class Parameters
       Select Case parameterName
 
         Case StampaDestinatarioPopupParameterName
-          Return Vellelio.Utilities.Parameters.ParameterTypes.StringWithList
+          Return Vellelio.Utilities.Parameters.ParameterTypes.String
         Case StampaStampanteNomeParameterName
-          Return Vellelio.Utilities.Parameters.ParameterTypes.StringWithList
+          Return Vellelio.Utilities.Parameters.ParameterTypes.String
         Case StampaCartellaLogParameterName
-          Return Vellelio.Utilities.Parameters.ParameterTypes.StringWithList
+          Return Vellelio.Utilities.Parameters.ParameterTypes.String
         Case StampaPulsazioniIntervalloMillisecondiParameterName
-          Return Vellelio.Utilities.Parameters.ParameterTypes.IntegerWithList
+          Return Vellelio.Utilities.Parameters.ParameterTypes.Integer
 
         Case ELAManagerCartellaLogParameterName
-          Return Vellelio.Utilities.Parameters.ParameterTypes.StringWithList
+          Return Vellelio.Utilities.Parameters.ParameterTypes.String
         Case ELAManagerPulsazioniIntervalloMillisecondiParameterName
-          Return Vellelio.Utilities.Parameters.ParameterTypes.IntegerWithList
+          Return Vellelio.Utilities.Parameters.ParameterTypes.Integer
         Case ELAManagerPathInterscambioFileParameterName
-          Return Vellelio.Utilities.Parameters.ParameterTypes.StringWithList
+          Return Vellelio.Utilities.Parameters.ParameterTypes.String
         Case ELAManagerIntervalloPuliziaDisplayMillisecondiParameterName
-          Return Vellelio.Utilities.Parameters.ParameterTypes.IntegerWithList
+          Return Vellelio.Utilities.Parameters.ParameterTypes.Integer
 
         Case InvioMailServerDaUtilizzareParameterName
-          Return Vellelio.Utilities.Parameters.ParameterTypes.StringWithList
+          Return Vellelio.Utilities.Parameters.ParameterTypes.String
         Case InvioMailAvviaSpoolDispatcherInBackgroundParameterName
-          Return Vellelio.Utilities.Parameters.ParameterTypes.StringWithList
+          Return Vellelio.Utilities.Parameters.ParameterTypes.String
         Case InvioMailAvviaSpoolDispatcherInBackgroundParametriParameterName
-          Return Vellelio.Utilities.Parameters.ParameterTypes.StringWithList
+          Return Vellelio.Utilities.Parameters.ParameterTypes.String
         Case InvioMailPathArchiviazioneParameterName
-          Return Vellelio.Utilities.Parameters.ParameterTypes.StringWithList
+          Return Vellelio.Utilities.Parameters.ParameterTypes.String
         Case InvioMailSecondiDiPausaTraMailParameterName
-          Return Vellelio.Utilities.Parameters.ParameterTypes.IntegerWithList
+          Return Vellelio.Utilities.Parameters.ParameterTypes.Integer
         Case InvioMailSenzaRispostaGiorniCancellazioneMailParameterName
-          Return Vellelio.Utilities.Parameters.ParameterTypes.IntegerWithList
+          Return Vellelio.Utilities.Parameters.ParameterTypes.Integer
         Case InvioMailSenzaRispostaGiorniCancellazioneAllegatiParameterName
-          Return Vellelio.Utilities.Parameters.ParameterTypes.IntegerWithList
+          Return Vellelio.Utilities.Parameters.ParameterTypes.Integer
         Case InvioMailConRispostaGiorniCancellazioneMailParameterName
-          Return Vellelio.Utilities.Parameters.ParameterTypes.IntegerWithList
+          Return Vellelio.Utilities.Parameters.ParameterTypes.Integer
         Case InvioMailConRispostaGiorniCancellazioneAllegatiParameterName
-          Return Vellelio.Utilities.Parameters.ParameterTypes.IntegerWithList
+          Return Vellelio.Utilities.Parameters.ParameterTypes.Integer
         Case InvioMailDestinatarioEmailNotificaParameterName
-          Return Vellelio.Utilities.Parameters.ParameterTypes.StringWithList
+          Return Vellelio.Utilities.Parameters.ParameterTypes.String
         Case InvioMailIncludiContattiNellaRicercaParameterName
-          Return Vellelio.Utilities.Parameters.ParameterTypes.YesNo
+          Return Vellelio.Utilities.Parameters.ParameterTypes.Boolean
         Case InvioMailElaboraECancellaMailRicevuteSenzaIDParameterName
-          Return Vellelio.Utilities.Parameters.ParameterTypes.YesNo
+          Return Vellelio.Utilities.Parameters.ParameterTypes.Boolean
 
         Case InvioFaxGiorniCancellazioneFaxParameterName
-          Return Vellelio.Utilities.Parameters.ParameterTypes.IntegerWithList
+          Return Vellelio.Utilities.Parameters.ParameterTypes.Integer
         Case InvioFaxGiorniCancellazioneAllegatiParameterName
-          Return Vellelio.Utilities.Parameters.ParameterTypes.IntegerWithList
+          Return Vellelio.Utilities.Parameters.ParameterTypes.Integer
 
         Case OraAvvioEsecuzioneCicloParameterName
-          Return Vellelio.Utilities.Parameters.ParameterTypes.StringWithList
+          Return Vellelio.Utilities.Parameters.ParameterTypes.String
         Case OraArrestoEsecuzioneCicloParameterName
-          Return Vellelio.Utilities.Parameters.ParameterTypes.StringWithList
+          Return Vellelio.Utilities.Parameters.ParameterTypes.String
 
         Case VellelioUpdateDestinatarioPopupNotifica
-          Return Vellelio.Utilities.Parameters.ParameterTypes.StringWithList
+          Return Vellelio.Utilities.Parameters.ParameterTypes.String
 
         Case Else
           ErrorMessage.Errore(parameterName)

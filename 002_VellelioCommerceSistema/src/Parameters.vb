@@ -11,51 +11,51 @@ Partial Public Class Parameters
         Public Shared Function GetParameterType(ByVal parameterName As String) As Vellelio.Utilities.Parameters.ParameterTypes
             Select Case parameterName
                 Case ArchiviazioneVisualizzaSempreFormAllegatiParameterName
-                    Return Utilities.Parameters.ParameterTypes.Boolean
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.Boolean
                 Case ArchiviazioneDaScannerNumeroPortaSerialeParameterName
-                    Return Utilities.Parameters.ParameterTypes.Integer
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.Integer
                 Case ArchiviazioneDaScannerNomePortaSerialeParameterName
-                    Return Utilities.Parameters.ParameterTypes.String
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.String
                 Case ArchiviazioneDaScannerPathDestinazioneScansioniParameterName
-                    Return Utilities.Parameters.ParameterTypes.String
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.String
                 Case ArchiviazioneDaScannerNomeStampanteEtichetteParameterName
-                    Return Utilities.Parameters.ParameterTypes.String
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.String
                 Case ArchiviazioneDaScannerPathArchiviazioneFattureAcquistoParameterName
-                    Return Utilities.Parameters.ParameterTypes.String
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.String
                 Case ArchiviazioneDaScannerCostruzioneNomeFileParameterName
-                    Return Utilities.Parameters.ParameterTypes.String
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.String
                 Case ArchiviazioneDaScannerTipoLettoreBarcodeParameterName
-                    Return Utilities.Parameters.ParameterTypes.String
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.String
                 Case ArchiviazioneDaScannerNumeroDaPronunciareParameterName
-                    Return Utilities.Parameters.ParameterTypes.String
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.String
                 Case ArchiviazioneDaScannerNumeroDaPronunciareIgnoraIPrimiCaratteriParameterName
                     ' The skip count is Integer, unlike the String setting just above it that it
                     ' applies to.
-                    Return Utilities.Parameters.ParameterTypes.Integer
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.Integer
                 Case ArchiviazioneAmbienteDiEsecuzioneUfficialeParameterName
-                    Return Utilities.Parameters.ParameterTypes.String
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.String
                 Case ArchiviazioneSostitutivaFattureVenditaDirectoryParameterName
-                    Return Utilities.Parameters.ParameterTypes.String
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.String
                 Case ArchiviazioneSostitutivaFattureAcquistoDirectoryParameterName
-                    Return Utilities.Parameters.ParameterTypes.String
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.String
                 Case ArchiviazioneSostitutivaFattureVenditaDataInizioParameterName
                     ' Both start dates are DateTime, so they must hold a valid date rather than
                     ' free text.
-                    Return Utilities.Parameters.ParameterTypes.DateTime
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.DateTime
                 Case ArchiviazioneSostitutivaFattureAcquistoDataInizioParameterName
-                    Return Utilities.Parameters.ParameterTypes.DateTime
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.DateTime
                 Case ArchiviazioneSostitutivaPINFirmaEMarcaParameterName
-                    Return Utilities.Parameters.ParameterTypes.String
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.String
                 Case ArchiviazioneSostitutivaPathInLocaleParameterName
-                    Return Utilities.Parameters.ParameterTypes.String
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.String
                 Case ArchiviazioneSostitutivaPathProgrammaPdfMergeParameterName
-                    Return Utilities.Parameters.ParameterTypes.String
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.String
                 Case ArchiviazioneSostitutivaGiornalePathInLocaleParameterName
-                    Return Utilities.Parameters.ParameterTypes.String
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.String
                 Case ArchiviazioneSostitutivaGiornalePathArchiviazioneParameterName
-                    Return Utilities.Parameters.ParameterTypes.String
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.String
                 Case ArchiviazioneSostitutivaGiornaleAbilitataParameterName
-                    Return Utilities.Parameters.ParameterTypes.Boolean
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.Boolean
                 Case Else
                     ' A name with no Case here goes to ErrorMessage.Errore. Each new Archiviazione
                     ' parameter therefore needs its own Case and type in this Select.
@@ -72,26 +72,26 @@ Partial Public Class Parameters
                     ' Printers = True with Path = False means the value is chosen among printers.
                     ' List is Nothing and the table fields are empty, so no fixed list or table
                     ' lookup is offered.
-                    Return New Utilities.Parameters.ParameterAdmittedValuesStruct With {.Customizable = True, .List = Nothing, .Printers = True, .TableColumnName = "", .TableName = "", .TableOrderBy = "", .TableWhere = "", .Path = False}
+                    Return New Vellelio.Utilities.Parameters.ParameterAdmittedValuesStruct With {.Customizable = True, .List = Nothing, .Printers = True, .TableColumnName = "", .TableName = "", .TableOrderBy = "", .TableWhere = "", .Path = False}
                 Case ArchiviazioneDaScannerPathDestinazioneScansioniParameterName
                     ' Path = True marks a file-system path. The same settings repeat for every
                     ' path parameter below, including the PDF merge program path, so Path covers
                     ' files as well as folders.
-                    Return New Utilities.Parameters.ParameterAdmittedValuesStruct With {.Customizable = True, .List = Nothing, .Printers = False, .TableColumnName = "", .TableName = "", .TableOrderBy = "", .TableWhere = "", .Path = True}
+                    Return New Vellelio.Utilities.Parameters.ParameterAdmittedValuesStruct With {.Customizable = True, .List = Nothing, .Printers = False, .TableColumnName = "", .TableName = "", .TableOrderBy = "", .TableWhere = "", .Path = True}
                 Case ArchiviazioneDaScannerPathArchiviazioneFattureAcquistoParameterName
-                    Return New Utilities.Parameters.ParameterAdmittedValuesStruct With {.Customizable = True, .List = Nothing, .Printers = False, .TableColumnName = "", .TableName = "", .TableOrderBy = "", .TableWhere = "", .Path = True}
+                    Return New Vellelio.Utilities.Parameters.ParameterAdmittedValuesStruct With {.Customizable = True, .List = Nothing, .Printers = False, .TableColumnName = "", .TableName = "", .TableOrderBy = "", .TableWhere = "", .Path = True}
                 Case ArchiviazioneSostitutivaPathInLocaleParameterName
-                    Return New Utilities.Parameters.ParameterAdmittedValuesStruct With {.Customizable = True, .List = Nothing, .Printers = False, .TableColumnName = "", .TableName = "", .TableOrderBy = "", .TableWhere = "", .Path = True}
+                    Return New Vellelio.Utilities.Parameters.ParameterAdmittedValuesStruct With {.Customizable = True, .List = Nothing, .Printers = False, .TableColumnName = "", .TableName = "", .TableOrderBy = "", .TableWhere = "", .Path = True}
                 Case ArchiviazioneSostitutivaPathProgrammaPdfMergeParameterName
-                    Return New Utilities.Parameters.ParameterAdmittedValuesStruct With {.Customizable = True, .List = Nothing, .Printers = False, .TableColumnName = "", .TableName = "", .TableOrderBy = "", .TableWhere = "", .Path = True}
+                    Return New Vellelio.Utilities.Parameters.ParameterAdmittedValuesStruct With {.Customizable = True, .List = Nothing, .Printers = False, .TableColumnName = "", .TableName = "", .TableOrderBy = "", .TableWhere = "", .Path = True}
                 Case ArchiviazioneSostitutivaGiornalePathInLocaleParameterName
-                    Return New Utilities.Parameters.ParameterAdmittedValuesStruct With {.Customizable = True, .List = Nothing, .Printers = False, .TableColumnName = "", .TableName = "", .TableOrderBy = "", .TableWhere = "", .Path = True}
+                    Return New Vellelio.Utilities.Parameters.ParameterAdmittedValuesStruct With {.Customizable = True, .List = Nothing, .Printers = False, .TableColumnName = "", .TableName = "", .TableOrderBy = "", .TableWhere = "", .Path = True}
                 Case ArchiviazioneSostitutivaGiornalePathArchiviazioneParameterName
-                    Return New Utilities.Parameters.ParameterAdmittedValuesStruct With {.Customizable = True, .List = Nothing, .Printers = False, .TableColumnName = "", .TableName = "", .TableOrderBy = "", .TableWhere = "", .Path = True}
+                    Return New Vellelio.Utilities.Parameters.ParameterAdmittedValuesStruct With {.Customizable = True, .List = Nothing, .Printers = False, .TableColumnName = "", .TableName = "", .TableOrderBy = "", .TableWhere = "", .Path = True}
                 Case ArchiviazioneSostitutivaFattureVenditaDirectoryParameterName
-                    Return New Utilities.Parameters.ParameterAdmittedValuesStruct With {.Customizable = True, .List = Nothing, .Printers = False, .TableColumnName = "", .TableName = "", .TableOrderBy = "", .TableWhere = "", .Path = True}
+                    Return New Vellelio.Utilities.Parameters.ParameterAdmittedValuesStruct With {.Customizable = True, .List = Nothing, .Printers = False, .TableColumnName = "", .TableName = "", .TableOrderBy = "", .TableWhere = "", .Path = True}
                 Case ArchiviazioneSostitutivaFattureAcquistoDirectoryParameterName
-                    Return New Utilities.Parameters.ParameterAdmittedValuesStruct With {.Customizable = True, .List = Nothing, .Printers = False, .TableColumnName = "", .TableName = "", .TableOrderBy = "", .TableWhere = "", .Path = True}
+                    Return New Vellelio.Utilities.Parameters.ParameterAdmittedValuesStruct With {.Customizable = True, .List = Nothing, .Printers = False, .TableColumnName = "", .TableName = "", .TableOrderBy = "", .TableWhere = "", .Path = True}
             End Select
         End Function
 
@@ -150,57 +150,57 @@ Partial Public Class Parameters
         Public Shared Function GetParameterType(ByVal parameterName As String) As Vellelio.Utilities.Parameters.ParameterTypes
             Select Case parameterName
                 Case PathImmagineParameterName
-                    Return Utilities.Parameters.ParameterTypes.String
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.String
                 Case PathFileParameterName
-                    Return Utilities.Parameters.ParameterTypes.String
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.String
                 Case UnitaDiMisuraParameterName
-                    Return Utilities.Parameters.ParameterTypes.String
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.String
                 Case EsponiDistintaBaseInFatturaParameterName
-                    Return Utilities.Parameters.ParameterTypes.String
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.String
                 Case NonEsporreDistintaBaseInFatturaParameterName
-                    Return Utilities.Parameters.ParameterTypes.String
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.String
                 Case DropDownAttivoParameterName
-                    Return Utilities.Parameters.ParameterTypes.Boolean
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.Boolean
                 Case DropDownNumeroCaratteriParameterName
                     ' The minimum character count and the pixel height are Integer, so they cannot
                     ' take fractional values.
-                    Return Utilities.Parameters.ParameterTypes.Integer
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.Integer
                 Case DropDownCarattereSpecialeObbligatorioParameterName
-                    Return Utilities.Parameters.ParameterTypes.Boolean
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.Boolean
                 Case DropDownVisualizzaElencoVuotoParameterName
-                    Return Utilities.Parameters.ParameterTypes.Boolean
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.Boolean
                 Case DropDownMaxHeightParameterName
-                    Return Utilities.Parameters.ParameterTypes.Integer
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.Integer
                 Case DropDownVisualizzaArticoliConStatusParameterName
-                    Return Utilities.Parameters.ParameterTypes.String
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.String
                 Case DropDownMaxRowsParameterName
-                    Return Utilities.Parameters.ParameterTypes.Integer
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.Integer
                 Case UtilizzaBarcodeConfezioniParameterName
-                    Return Utilities.Parameters.ParameterTypes.Boolean
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.Boolean
                 Case CatalogoAttivaParameterName
-                    Return Utilities.Parameters.ParameterTypes.Boolean
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.Boolean
                 Case CatalogoFirstNodeIDParameterName
-                    Return Utilities.Parameters.ParameterTypes.Integer
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.Integer
                 Case CatalogoConsentiEsportazioneParameterName
-                    Return Utilities.Parameters.ParameterTypes.Boolean
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.Boolean
                 Case CatalogoConsentiSceltaColonneParameterName
-                    Return Utilities.Parameters.ParameterTypes.Boolean
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.Boolean
                 Case NascondiPulsanteListiniInComponeneteSearchArticoloParameterName
-                    Return Utilities.Parameters.ParameterTypes.Boolean
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.Boolean
                 Case NascondiPulsanteInformazioniInComponeneteSearchArticoloParameterName
-                    Return Utilities.Parameters.ParameterTypes.Boolean
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.Boolean
                 Case NomeArchivioPerComponenteDiRicercaConGruppiParameterName
-                    Return Utilities.Parameters.ParameterTypes.String
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.String
                 Case BarCodeDisabilitaInvioParameterName
-                    Return Utilities.Parameters.ParameterTypes.Boolean
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.Boolean
                 Case AnaliticaSottocontoInfoArticoloParameterName
-                    Return Utilities.Parameters.ParameterTypes.String
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.String
                 Case ArticoliPreferitiDescrizioneSuAnagraficaDettaglioParameterName
-                    Return Utilities.Parameters.ParameterTypes.String
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.String
                 Case ArticoliPreferitiGiorniStoricoParameterName
-                    Return Utilities.Parameters.ParameterTypes.Integer
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.Integer
                 Case ArticoliPreferitiPercentualeAltezzaPannelloStoricoParameterName
-                    Return Utilities.Parameters.ParameterTypes.Integer
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.Integer
                 Case Else
                     ErrorMessage.Errore(parameterName)
             End Select
@@ -213,9 +213,9 @@ Partial Public Class Parameters
         Public Shared Function GetParameterAdmittedValues(ByVal parameterName As String) As Vellelio.Utilities.Parameters.ParameterAdmittedValuesStruct
             Select Case parameterName
                 Case PathImmagineParameterName
-                    Return New Utilities.Parameters.ParameterAdmittedValuesStruct With {.Customizable = True, .List = Nothing, .Printers = False, .TableColumnName = "", .TableName = "", .TableOrderBy = "", .TableWhere = "", .Path = True}
+                    Return New Vellelio.Utilities.Parameters.ParameterAdmittedValuesStruct With {.Customizable = True, .List = Nothing, .Printers = False, .TableColumnName = "", .TableName = "", .TableOrderBy = "", .TableWhere = "", .Path = True}
                 Case PathFileParameterName
-                    Return New Utilities.Parameters.ParameterAdmittedValuesStruct With {.Customizable = True, .List = Nothing, .Printers = False, .TableColumnName = "", .TableName = "", .TableOrderBy = "", .TableWhere = "", .Path = True}
+                    Return New Vellelio.Utilities.Parameters.ParameterAdmittedValuesStruct With {.Customizable = True, .List = Nothing, .Printers = False, .TableColumnName = "", .TableName = "", .TableOrderBy = "", .TableWhere = "", .Path = True}
             End Select
         End Function
 
@@ -262,9 +262,9 @@ Partial Public Class Parameters
         Public Shared Function GetParameterType(ByVal parameterName As String) As Vellelio.Utilities.Parameters.ParameterTypes
             Select Case parameterName
                 Case AggiungiNumeroOriginaleAllaDescrizioneContabileParameterName
-                    Return Utilities.Parameters.ParameterTypes.Boolean
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.Boolean
                 Case MastroSpeseBancarieParameterName
-                    Return Utilities.Parameters.ParameterTypes.Integer
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.Integer
                 ' The ABI-CAB-account values stay String because ABI and CAB are five-digit codes
                 ' that can start with zero. For example, 01234 held as Integer would become 1234.
                 Case Banca1_ABI_CAB_ContoCorrenteParameterName, _
@@ -273,7 +273,7 @@ Partial Public Class Parameters
                      Banca4_ABI_CAB_ContoCorrenteParameterName, _
                      Banca5_ABI_CAB_ContoCorrenteParameterName, _
                      Banca6_ABI_CAB_ContoCorrenteParameterName
-                    Return Utilities.Parameters.ParameterTypes.String
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.String
                 ' Fees use Decimal so that amounts such as 1.50 keep exact cents, which Single or
                 ' Double cannot guarantee.
                 Case Banca1_SpeseBonificoParameterName, _
@@ -282,7 +282,7 @@ Partial Public Class Parameters
                      Banca4_SpeseBonificoParameterName, _
                      Banca5_SpeseBonificoParameterName, _
                      Banca6_SpeseBonificoParameterName
-                    Return Utilities.Parameters.ParameterTypes.Decimal
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.Decimal
                 ' Like MastroSpeseBancarie, the expense accounts are Integer, so they can hold
                 ' only numeric codes.
                 Case Banca1_ContoSpeseBancarieParameterName, _
@@ -291,7 +291,7 @@ Partial Public Class Parameters
                      Banca4_ContoSpeseBancarieParameterName, _
                      Banca5_ContoSpeseBancarieParameterName, _
                      Banca6_ContoSpeseBancarieParameterName
-                    Return Utilities.Parameters.ParameterTypes.Integer
+                    Return Vellelio.Utilities.Parameters.ParameterTypes.Integer
                 Case Else
                     ErrorMessage.Errore(parameterName)
             End Select

@@ -168,9 +168,9 @@ Public Class SetupEnumerativi
         ''' These two describe the list itself, with ID 51. They are not among its selectable
         ''' values.
         ''' </summary>
-        <ComponentModel.Browsable(False)>
+        <System.ComponentModel.Browsable(False)>
         Public Const IDDescizione As String = "Tipo documenti da generare in viaggi"
-        <ComponentModel.Browsable(False)>
+        <System.ComponentModel.Browsable(False)>
         Public Const IDValore As Integer = 51
 
         Public Const Bolla As String = "Bolla"
@@ -188,7 +188,7 @@ Public Class SetupEnumerativi
                                                  ByVal cliente As Integer, _
                                                  ByVal contatto As Integer, _
                                                  ByVal IDRadice As Integer) As String
-            Dim q As New FdQuery(db, FdQuery.QueryTypes.Select)
+            Dim q As New FdQuery(db)
 
             ' The filter values are Integers turned into text with ToString, so only digits and an
             ' optional minus sign reach the SQL text.
@@ -266,16 +266,16 @@ Public Class SetupEnumerativi
         ''' Members take the values 0 to 3 in declaration order. Reordering or inserting members
         ''' changes the numbers of any values already held as integers.
         ''' </summary>
-        <ComponentModel.Description("770D")>
+        <System.ComponentModel.Description("770D")>
         SettesettantaD
 
-        <ComponentModel.Description("770D1")>
+        <System.ComponentModel.Description("770D1")>
         SettesettantaD1
 
-        <ComponentModel.Description("770D1_A")>
+        <System.ComponentModel.Description("770D1_A")>
         SettesettantaD1A
 
-        <ComponentModel.Description("NON SOGGETTO")>
+        <System.ComponentModel.Description("NON SOGGETTO")>
         NonSoggetto
 
     End Enum

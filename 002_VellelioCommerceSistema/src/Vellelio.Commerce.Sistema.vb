@@ -1215,7 +1215,7 @@ Public Class Utilities
 
         'se la variabile okParaturilizzi è true ho trovato la parametrizzazione che mi interessa e leggo i parametri nella tabella parametri
         If okParaturilizzi Then
-            Dim parametrizzazione As Object = Vellelio.Utilities.Parameters.GetOptionalObject(database, tabellaParametri, categoria, parametro, Env.Deposito, Env.Postazione, Vellelio.Utilities.Parameters.ParameterTypes.BooleanType, False, "")
+            Dim parametrizzazione As Object = Vellelio.Utilities.Parameters.GetOptionalObject(database, tabellaParametri, categoria, parametro, Env.Deposito, Env.Postazione, Vellelio.Utilities.Parameters.ParameterTypes.Boolean, False, "")
 
             If Not parametrizzazione Is Nothing Then
                 archiviaSharepoint = CBool(parametrizzazione)

@@ -262,7 +262,7 @@ Partial Class VellelioDescrizioniRichTextEditorForm
         'btnAggiornaAnteprima
         '
         Me.btnAggiornaAnteprima.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnAggiornaAnteprima.FdButtonType = Vellelio.UI.Enums.ButtonType.Standard
+        Me.btnAggiornaAnteprima.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnAggiornaAnteprima.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnAggiornaAnteprima.FdTranslate = True
         Me.btnAggiornaAnteprima.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -474,7 +474,7 @@ Partial Class VellelioDescrizioniRichTextEditorForm
         '
         'btnApriWordPad
         '
-        Me.btnApriWordPad.FdButtonType = Vellelio.UI.Enums.ButtonType.Standard
+        Me.btnApriWordPad.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnApriWordPad.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnApriWordPad.FdTranslate = True
         Me.btnApriWordPad.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -487,7 +487,7 @@ Partial Class VellelioDescrizioniRichTextEditorForm
         '
         'btnProvaInvio
         '
-        Me.btnProvaInvio.FdButtonType = Vellelio.UI.Enums.ButtonType.Standard
+        Me.btnProvaInvio.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnProvaInvio.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnProvaInvio.FdTranslate = True
         Me.btnProvaInvio.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -500,7 +500,7 @@ Partial Class VellelioDescrizioniRichTextEditorForm
         '
         'btnAggiornaEditor
         '
-        Me.btnAggiornaEditor.FdButtonType = Vellelio.UI.Enums.ButtonType.Standard
+        Me.btnAggiornaEditor.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnAggiornaEditor.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnAggiornaEditor.FdTranslate = True
         Me.btnAggiornaEditor.FlatStyle = System.Windows.Forms.FlatStyle.System

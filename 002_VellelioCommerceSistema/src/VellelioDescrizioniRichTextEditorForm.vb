@@ -331,7 +331,7 @@ Public Class VellelioDescrizioniRichTextEditorForm
 
         ' Duplicates are checked only when a new key is being written; in Modify the key
         ' controls are disabled.
-        If Me.FdMode = Vellelio.UI.FdEditorBaseForm.Mode.Duplicate OrElse Me.FdMode = Vellelio.UI.FdEditorBaseForm.Mode.Addnew Then
+        If Me.FdMode = Vellelio.UI.FdEditorBaseForm.Mode.DuplicateRecord OrElse Me.FdMode = Vellelio.UI.FdEditorBaseForm.Mode.CreateNewRecord Then
             If Me._dbCommerce.VellelioDescrizioniRichtext.Exists(Me.cmbCategoria.Text, Me.txtNome.Text, Me.cmbDeposito.SelectedValue, Me.cmbPostazione.SelectedValue) Then
                 MsgBox.Warning(Me, Shortcut.Traduci("Il record esiste già"), False)
                 Me.cmbCategoria.Focus()
@@ -390,8 +390,8 @@ Public Class VellelioDescrizioniRichTextEditorForm
 
         ' With a suggested name in Addnew, the name is forced from AdNomeSuggerito, defaults
         ' are applied, and the key combos are locked.
-        If Me._nomeSuggerito <> "" And Me.FdMode = Vellelio.UI.FdEditorBaseForm.Mode.Addnew Then
-            If direction = UI.Common.Base.DirectionEnum.DatarowToControl Then
+        If Me._nomeSuggerito <> "" And Me.FdMode = Vellelio.UI.FdEditorBaseForm.Mode.CreateNewRecord Then
+            If direction = UI.Common.Base.DirectionEnum.FromRow Then
                 Me.txtNome.Text = Me._nomeSuggerito
                 Me.txtNome.Enabled = False
                 Me.FdSetDefaults()
@@ -408,11 +408,11 @@ Public Class VellelioDescrizioniRichTextEditorForm
         TextBoxMoveValue(direction, Me._dbCommerce.vwVellelioDescrizioniRichText.SequenzaColumn.ColumnName, Me.FdWorkingRow, Me.txtSequenza)
         RichTextBoxMoveValue(direction, Me._dbCommerce.vwVellelioDescrizioniRichText.DescrizioneColumn.ColumnName, Me.FdWorkingRow, Me.txtDescrizioneRichText)
         ComboBoxMoveValue(direction, Me._dbCommerce.vwVellelioDescrizioniRichText.DepositoColumn.ColumnName, Me.FdWorkingRow, Me.cmbDeposito)
-        If direction = UI.Common.Base.DirectionEnum.DatarowToControl Then
+        If direction = UI.Common.Base.DirectionEnum.FromRow Then
             ComboBoxFromRow(Me._dbCommerce.vwVellelioDescrizioniRichText.DepositoColumn.ColumnName, Me.FdWorkingRow, Me.cmbDeposito)
             If Not Me.cmbDeposito.SelectedValue Is Nothing Then
                 Me.AdFillPostazioni()
-            ElseIf FdMode = Vellelio.UI.FdEditorBaseForm.Mode.Modify OrElse FdMode = Vellelio.UI.FdEditorBaseForm.Mode.Duplicate Then
+            ElseIf FdMode = Vellelio.UI.FdEditorBaseForm.Mode.ModifyExistingRecord OrElse FdMode = Vellelio.UI.FdEditorBaseForm.Mode.DuplicateRecord Then
                 MsgBox.Stop(Me, "Il deposito selezionato non esiste!", True)
             End If
         Else
@@ -432,9 +432,9 @@ Public Class VellelioDescrizioniRichTextEditorForm
     Protected Overrides Sub FdFromRowToVideo()
         If Not Me.IsHandleCreated Then Return
 
-        FdSetFields(UI.Common.Base.DirectionEnum.DatarowToControl)
+        FdSetFields(UI.Common.Base.DirectionEnum.FromRow)
 
-        If Me.FdMode = Vellelio.UI.FdEditorBaseForm.Mode.Modify Then
+        If Me.FdMode = Vellelio.UI.FdEditorBaseForm.Mode.ModifyExistingRecord Then
             Me.AdValidatePostazione()
         End If
         Me.FdUpdateUI()
@@ -447,7 +447,7 @@ Public Class VellelioDescrizioniRichTextEditorForm
     ''' <remarks></remarks>
     Protected Overrides Sub FdFromVideoToRow()
         Dim dataRow As DataRow = FdWorkingRow
-        FdSetFields(UI.Common.Base.DirectionEnum.ControlToDatarow)
+        FdSetFields(UI.Common.Base.DirectionEnum.ToRow)
     End Sub
 
     ''' <summary>
@@ -500,7 +500,7 @@ Public Class VellelioDescrizioniRichTextEditorForm
     ''' row position.
     ''' </summary>
     Protected Overrides Sub FdOnRecordIndexChanged(ByVal e As UI.FdRowEventArgs)
-        If Me.FdMode = Vellelio.UI.FdEditorBaseForm.Mode.Modify Then
+        If Me.FdMode = Vellelio.UI.FdEditorBaseForm.Mode.ModifyExistingRecord Then
             If Me._refreshOwnerOnRecordChangedIndex Then
                 Me.FdOwnerControl.FdPerformSearch(False, False)
                 Me._refreshOwnerOnRecordChangedIndex = False

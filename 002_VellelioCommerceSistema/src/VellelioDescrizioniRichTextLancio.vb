@@ -112,7 +112,7 @@ Public Class VellelioDescrizioniRichTextLancio
             ' item quoted by TraApici.
             filtroLocale = VellelioCommerce.DB.FdVellelioDescrizioniRichtextSchema.GetCategoriaColumnName() & " IN ( "
             For i = 0 To categorieSuggerite.Length - 1
-                filtroLocale &= Vellelio.Utilities.Types.Shortcut.TraApici(categorieSuggerite(i), "'", "'", True)
+                filtroLocale &= Shortcut.TraApici(categorieSuggerite(i), "'", "'", True)
                 ' A comma goes between items and the closing parenthesis only after the last one.
                 If i <> (categorieSuggerite.Length - 1) Then
                     filtroLocale &= " , "

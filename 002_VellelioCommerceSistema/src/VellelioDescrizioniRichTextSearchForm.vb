@@ -92,7 +92,7 @@ Public Class VellelioDescrizioniRichTextSearchForm
             ElseIf Not (Globals.ApplicationDatabase Is Nothing) Then
                 _dbCommerce.InitializeWithConnectionString(Globals.ApplicationDatabase.ConnectionString)
             Else
-                Throw New ApplicationException("Database non specificato per la form " & Vellelio.Utilities.Types.Shortcut.TraApici(Me.GetType().Name, "'", "'", True))
+                Throw New ApplicationException("Database non specificato per la form " & Shortcut.TraApici(Me.GetType().Name, "'", "'", True))
             End If
             ' This marks the instance as owned by the form, so Closed disposes it. An instance
             ' passed in by the caller is never disposed here.
@@ -119,7 +119,7 @@ Public Class VellelioDescrizioniRichTextSearchForm
             Dim sqlFilterLocal As String
             ' A suggested name restricts the list to exact matches on the name column, on top of
             ' the category filter.
-            sqlFilterLocal = VellelioCommerce.DB.FdVellelioDescrizioniRichtextSchema.GetNomeColumnName() & " = " & Vellelio.Utilities.Types.Shortcut.TraApici(_nomeSuggerito, "'", "'", True)
+            sqlFilterLocal = VellelioCommerce.DB.FdVellelioDescrizioniRichtextSchema.GetNomeColumnName() & " = " & Shortcut.TraApici(_nomeSuggerito, "'", "'", True)
             If Me.cntSearch.FdSQLFilter = String.Empty Then
                 Me.cntSearch.FdSQLFilter = sqlFilterLocal
             Else

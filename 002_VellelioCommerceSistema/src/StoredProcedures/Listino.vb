@@ -21,6 +21,12 @@ Namespace StoredProcedures
             Table = 0
             Selection = 1
             SingleRecord = 2
+            ' The names the callers pass (003 ListiniForm, SearchProduttoreArticoloCatalogoSearchForm,
+            ' SearchProduttoreArticoloConListiniSearchForm): each adds one criterion per row and reads
+            ' GetListOutPut(i) for row i, which is what Table gives.
+            Normal = Table
+            DirectCalls = Table
+            UltimoPrezzoEUltimoSconto = Table
         End Enum
         Public Enum ErrorType
             None = 0
@@ -268,10 +274,11 @@ Namespace StoredProcedures
                 Dim stringaValori As String = Me.GetListFromTable(Me._dataset.ListiniIn, separator)
 
                 'Preparo il command da inviare alla stored
-                conn.ConnectionString = Me._database.ConnectionString.Substring(Me._database.ConnectionString.IndexOf(";") + 1)
+                conn.ConnectionString = If(Me._database.ConnectionType = FdDatabase.ConnectionTypes.SqlClient, Me._database.ConnectionString, Me._database.ConnectionString.Substring(Me._database.ConnectionString.IndexOf(";") + 1))
                 ' The connection string set just above drops everything up to and including the
                 ' first semicolon of the database connection string. Without a semicolon IndexOf
-                ' gives -1 and the whole string is used.
+                ' gives -1 and the whole string is used. A SqlClient database (FdDatabase opens SQL
+                ' Server's OLE DB strings so) has no Provider part left: its string is used whole.
                 cmd.CommandText = "dbo.ListinoGlobaleDaQuery"
                 cmd.CommandType = CommandType.StoredProcedure
                 cmd.Connection = conn
@@ -302,7 +309,7 @@ Namespace StoredProcedures
                     Return False
                 End If
                 'Preparo il command da inviare alla stored
-                conn.ConnectionString = Me._database.ConnectionString.Substring(Me._database.ConnectionString.IndexOf(";") + 1)
+                conn.ConnectionString = If(Me._database.ConnectionType = FdDatabase.ConnectionTypes.SqlClient, Me._database.ConnectionString, Me._database.ConnectionString.Substring(Me._database.ConnectionString.IndexOf(";") + 1))
                 cmd.CommandText = "dbo.ListinoGlobale"
                 cmd.CommandType = CommandType.StoredProcedure
                 cmd.Connection = conn
