@@ -52,6 +52,7 @@ Public Module Shortcut
     ''' gives " 'abc' ", or "'abc'" when spaziPrePost is False. Nothing is escaped, so callers
     ''' must double embedded quotes first.
     ''' </summary>
+    <System.Runtime.CompilerServices.Extension()> _
     Public Function TraApici(ByVal frase As String, _
                              Optional ByVal carattere1 As String = "'", _
                              Optional ByVal carattere2 As String = "'", _

@@ -82,7 +82,7 @@ Partial Class ClipboardAsTableInSearchControlForm
         '
         Me.btnChiudi.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btnChiudi.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.btnChiudi.FdButtonType = Vellelio.UI.Enums.ButtonType.Standard
+        Me.btnChiudi.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnChiudi.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnChiudi.FdTranslate = True
         Me.btnChiudi.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -94,7 +94,7 @@ Partial Class ClipboardAsTableInSearchControlForm
         'btnClipBoardInTabella
         '
         Me.btnClipBoardInTabella.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnClipBoardInTabella.FdButtonType = Vellelio.UI.Enums.ButtonType.Standard
+        Me.btnClipBoardInTabella.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnClipBoardInTabella.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnClipBoardInTabella.FdTranslate = True
         Me.btnClipBoardInTabella.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -235,7 +235,7 @@ Partial Class ClipboardAsTableInSearchControlForm
         Me.cntSearch.FdHistoryManagedTablesNames = New String() {Nothing}
         Me.cntSearch.FdLastRowIntoView = False
         Me.cntSearch.FdRecordEditorFormFullTypeName = Nothing
-        Me.cntSearch.FdRecordEditorFormOpenMode = Vellelio.UI.FdEditorBaseForm.OpenMode.[New]
+        Me.cntSearch.FdRecordEditorFormOpenMode = Vellelio.UI.FdEditorBaseForm.OpenMode.Modal
         Me.cntSearch.FdRemoveFocusOnListviewAfterSearch = True
         Me.cntSearch.FdReportForm = Nothing
         Me.cntSearch.FdSelectLastRecordModified = True

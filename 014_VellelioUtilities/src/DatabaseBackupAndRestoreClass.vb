@@ -46,7 +46,7 @@ Public Class DatabaseBackupAndRestoreClass
     ''' Returns a connected server, or Nothing on any failure with the reason in
     ''' MessageConnectServer. Every caller checks for Nothing.
     ''' </summary>
-    Public Shared Function ConnectServer(ByVal serverAndInstanceName As String, ByVal authenticationType As Enums.AuthenticationTypeEnum, ByVal SQLUser As String, ByVal SQLPassword As String) As SQLServer2
+    Public Shared Function ConnectServer(ByVal serverAndInstanceName As String, ByVal authenticationType As Configuration.Enums.AuthenticationTypeEnum, ByVal SQLUser As String, ByVal SQLPassword As String) As SQLServer2
 
         Dim serverSQL As SQLServer2
 
@@ -63,7 +63,7 @@ Public Class DatabaseBackupAndRestoreClass
         Try
 
             ' With integrated security, SQLUser and SQLPassword are ignored.
-            If authenticationType = Enums.AuthenticationTypeEnum.IntegratedSecurity Then
+            If authenticationType = Configuration.Enums.AuthenticationTypeEnum.WindowsAuthentication Then
                 serverSQL.LoginSecure = True
 
             Else
@@ -107,7 +107,7 @@ Public Class DatabaseBackupAndRestoreClass
     ''' Returns True when the database was dropped and False on failure. If the database does
     ''' not exist, it returns returnValueWhenNotExist.
     ''' </summary>
-    Public Shared Function Delete(ByVal serverAndInstanceName As String, ByVal databaseName As String, ByVal authenticationType As Enums.AuthenticationTypeEnum, ByVal SQLUser As String, ByVal SQLPassword As String, ByVal returnValueWhenNotExist As Boolean, ByVal silentModeOnNotExist As Boolean, ByVal silentModeOnInformation As Boolean, ByVal silentModeOnError As Boolean, Optional ByVal parentForm As Form = Nothing) As Boolean
+    Public Shared Function Delete(ByVal serverAndInstanceName As String, ByVal databaseName As String, ByVal authenticationType As Configuration.Enums.AuthenticationTypeEnum, ByVal SQLUser As String, ByVal SQLPassword As String, ByVal returnValueWhenNotExist As Boolean, ByVal silentModeOnNotExist As Boolean, ByVal silentModeOnInformation As Boolean, ByVal silentModeOnError As Boolean, Optional ByVal parentForm As Form = Nothing) As Boolean
         MessageDelete = ""
         Dim wait As New WaitStandaloneClass
         wait.Show(parentForm, Traduci("Cancellazione database"), Traduci("Cancellazione del database") & CrLf() & TraApici(databaseName, "'", "'", True) & CrLf() & Traduci("in corso..."), 500, False, False, False, False)
@@ -171,7 +171,7 @@ Public Class DatabaseBackupAndRestoreClass
     ''' Returns True when created and False on failure. If the database already exists, it
     ''' returns returnValueWhenAlreadyExist.
     ''' </summary>
-    Public Shared Function Create(ByVal serverAndInstanceName As String, ByVal databaseName As String, ByVal authenticationType As Enums.AuthenticationTypeEnum, ByVal SQLUser As String, ByVal SQLPassword As String, ByVal returnValueWhenAlreadyExist As Boolean, ByVal silentModeOnAlreadyExist As Boolean, ByVal silentModeOnInformation As Boolean, ByVal silentModeOnError As Boolean, Optional ByVal parentForm As Form = Nothing) As Boolean
+    Public Shared Function Create(ByVal serverAndInstanceName As String, ByVal databaseName As String, ByVal authenticationType As Configuration.Enums.AuthenticationTypeEnum, ByVal SQLUser As String, ByVal SQLPassword As String, ByVal returnValueWhenAlreadyExist As Boolean, ByVal silentModeOnAlreadyExist As Boolean, ByVal silentModeOnInformation As Boolean, ByVal silentModeOnError As Boolean, Optional ByVal parentForm As Form = Nothing) As Boolean
         MessageCreate = ""
         Dim wait As New WaitStandaloneClass
         wait.Show(parentForm, "Creazione database", "Creazione del database" & CrLf() & TraApici(databaseName, "'", "'", True) & CrLf() & "in corso...", 500, False, False, False, False)
@@ -262,7 +262,7 @@ Public Class DatabaseBackupAndRestoreClass
 
 #Region "Backup"
 
-    Public Shared Function Backup(ByVal serverAndInstanceName As String, ByVal databaseName As String, ByVal authenticationType As Enums.AuthenticationTypeEnum, ByVal SQLUser As String, ByVal SQLpassword As String, ByVal silentModeOnInformation As Boolean, ByVal shrink As Boolean, ByVal backupPathAndFileName_AccessibleFromLocalMachineAndFromSQLServer As String, ByVal silentModeOnError As Boolean, Optional ByVal parentForm As Form = Nothing) As Boolean
+    Public Shared Function Backup(ByVal serverAndInstanceName As String, ByVal databaseName As String, ByVal authenticationType As Configuration.Enums.AuthenticationTypeEnum, ByVal SQLUser As String, ByVal SQLpassword As String, ByVal silentModeOnInformation As Boolean, ByVal shrink As Boolean, ByVal backupPathAndFileName_AccessibleFromLocalMachineAndFromSQLServer As String, ByVal silentModeOnError As Boolean, Optional ByVal parentForm As Form = Nothing) As Boolean
         MessageBackup = ""
 
         Dim wait As New WaitStandaloneClass
@@ -322,7 +322,7 @@ Public Class DatabaseBackupAndRestoreClass
 
 #Region "Restore"
 
-    Public Shared Function Restore(ByVal serverAndInstanceName As String, ByVal databaseName As String, ByVal authenticationType As Enums.AuthenticationTypeEnum, ByVal SQLUser As String, ByVal SQLpassword As String, ByVal silentModeOnInformation As Boolean, ByVal backupPathAndFileName_AccessibleFromLocalMachineAndFromSQLServer As String, ByVal silentModeOnError As Boolean, Optional ByVal backupPathAndFileNameRemote As String = "", Optional ByVal deleteAllTriggers As Boolean = False, Optional ByVal parentForm As Form = Nothing) As Boolean
+    Public Shared Function Restore(ByVal serverAndInstanceName As String, ByVal databaseName As String, ByVal authenticationType As Configuration.Enums.AuthenticationTypeEnum, ByVal SQLUser As String, ByVal SQLpassword As String, ByVal silentModeOnInformation As Boolean, ByVal backupPathAndFileName_AccessibleFromLocalMachineAndFromSQLServer As String, ByVal silentModeOnError As Boolean, Optional ByVal backupPathAndFileNameRemote As String = "", Optional ByVal deleteAllTriggers As Boolean = False, Optional ByVal parentForm As Form = Nothing) As Boolean
         MessageRestore = ""
         SetZipProgramPathLocal()
 
@@ -448,7 +448,7 @@ Public Class DatabaseBackupAndRestoreClass
 
 #Region "Shrink"
 
-    Public Shared Function Shrink(ByVal serverAndInstanceName As String, ByVal databaseName As String, ByVal authenticationType As Enums.AuthenticationTypeEnum, ByVal SQLUser As String, ByVal SQLpassword As String, ByVal silentModeOnInformation As Boolean, ByVal silentModeOnError As Boolean, Optional ByVal parentForm As Form = Nothing) As Boolean
+    Public Shared Function Shrink(ByVal serverAndInstanceName As String, ByVal databaseName As String, ByVal authenticationType As Configuration.Enums.AuthenticationTypeEnum, ByVal SQLUser As String, ByVal SQLpassword As String, ByVal silentModeOnInformation As Boolean, ByVal silentModeOnError As Boolean, Optional ByVal parentForm As Form = Nothing) As Boolean
         MessageShrink = ""
         Dim wait As New WaitStandaloneClass
         wait.Show(parentForm, "Compattazione database", "Compattazione del database" & CrLf() & TraApici(databaseName, "'", "'", True) & CrLf() & "in corso...", 500, False, False, False, False)
@@ -803,7 +803,7 @@ Public Class DatabaseBackupAndRestoreClass
     Public Shared Sub SetZipProgramPathLocal()
         Dim ProgramFiles As String = Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)
         ' Example: "C:\Program Files" becomes "C:\Program Files (x86)\Vellelio\7Zip\7za.exe".
-        If Env.ProductRelease = Env.ProductReleaseEnum.R2008 Then
+        If Env.ProductRelease = Env.ProductReleaseEnum.VS2015 Then
             ProgramFiles &= " (x86)"
         End If
         _zipProgramPathLocal = Path.Combine(ProgramFiles, "Vellelio\7Zip\7za.exe")

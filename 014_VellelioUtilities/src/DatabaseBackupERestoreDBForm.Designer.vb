@@ -125,7 +125,7 @@ Partial Class DatabaseBackupERestoreDBForm
         'btnBackup
         '
         Me.btnBackup.Enabled = False
-        Me.btnBackup.FdButtonType = Vellelio.UI.Enums.ButtonType.Normal
+        Me.btnBackup.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnBackup.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnBackup.FdTooltipText = ""
         Me.btnBackup.FdTranslate = True
@@ -140,7 +140,7 @@ Partial Class DatabaseBackupERestoreDBForm
         'btnRestore
         '
         Me.btnRestore.Enabled = False
-        Me.btnRestore.FdButtonType = Vellelio.UI.Enums.ButtonType.Normal
+        Me.btnRestore.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnRestore.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnRestore.FdTooltipText = ""
         Me.btnRestore.FdTranslate = True
@@ -241,7 +241,7 @@ Partial Class DatabaseBackupERestoreDBForm
         'btnChiudi
         '
         Me.btnChiudi.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.btnChiudi.FdButtonType = Vellelio.UI.Enums.ButtonType.Normal
+        Me.btnChiudi.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnChiudi.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnChiudi.FdTooltipText = ""
         Me.btnChiudi.FdTranslate = True
@@ -264,7 +264,7 @@ Partial Class DatabaseBackupERestoreDBForm
         '
         'btnEseguiConnessioni
         '
-        Me.btnEseguiConnessioni.FdButtonType = Vellelio.UI.Enums.ButtonType.Normal
+        Me.btnEseguiConnessioni.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnEseguiConnessioni.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnEseguiConnessioni.FdTooltipText = ""
         Me.btnEseguiConnessioni.FdTranslate = True
@@ -535,7 +535,7 @@ Partial Class DatabaseBackupERestoreDBForm
         '
         'btnAggiorna
         '
-        Me.btnAggiorna.FdButtonType = Vellelio.UI.Enums.ButtonType.Normal
+        Me.btnAggiorna.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnAggiorna.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnAggiorna.FdTooltipText = ""
         Me.btnAggiorna.FdTranslate = True
@@ -548,7 +548,7 @@ Partial Class DatabaseBackupERestoreDBForm
         '
         'btnCambiaVisualizzazione
         '
-        Me.btnCambiaVisualizzazione.FdButtonType = Vellelio.UI.Enums.ButtonType.Normal
+        Me.btnCambiaVisualizzazione.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnCambiaVisualizzazione.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnCambiaVisualizzazione.FdTooltipText = ""
         Me.btnCambiaVisualizzazione.FdTranslate = True

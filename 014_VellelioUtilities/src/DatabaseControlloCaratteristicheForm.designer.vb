@@ -130,7 +130,7 @@ Partial Class DatabaseControlloCaratteristicheForm
     '
     'btnCreaRowGuid
     '
-    Me.btnCreaRowGuid.FdButtonType = Vellelio.UI.Enums.ButtonType.None
+    Me.btnCreaRowGuid.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
     Me.btnCreaRowGuid.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
     Me.btnCreaRowGuid.FdTranslate = True
     Me.btnCreaRowGuid.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -142,7 +142,7 @@ Partial Class DatabaseControlloCaratteristicheForm
     '
     'btnCancellaAutoNodo
     '
-    Me.btnCancellaAutoNodo.FdButtonType = Vellelio.UI.Enums.ButtonType.None
+    Me.btnCancellaAutoNodo.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
     Me.btnCancellaAutoNodo.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
     Me.btnCancellaAutoNodo.FdTranslate = True
     Me.btnCancellaAutoNodo.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -154,7 +154,7 @@ Partial Class DatabaseControlloCaratteristicheForm
     '
     'btnCheckRowguid
     '
-    Me.btnCheckRowguid.FdButtonType = Vellelio.UI.Enums.ButtonType.None
+    Me.btnCheckRowguid.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
     Me.btnCheckRowguid.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
     Me.btnCheckRowguid.FdTranslate = True
     Me.btnCheckRowguid.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -166,7 +166,7 @@ Partial Class DatabaseControlloCaratteristicheForm
     '
     'btnCreaUtentiEDate
     '
-    Me.btnCreaUtentiEDate.FdButtonType = Vellelio.UI.Enums.ButtonType.None
+    Me.btnCreaUtentiEDate.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
     Me.btnCreaUtentiEDate.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
     Me.btnCreaUtentiEDate.FdTranslate = True
     Me.btnCreaUtentiEDate.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -178,7 +178,7 @@ Partial Class DatabaseControlloCaratteristicheForm
     '
     'btnCreaAutoNodo
     '
-    Me.btnCreaAutoNodo.FdButtonType = Vellelio.UI.Enums.ButtonType.None
+    Me.btnCreaAutoNodo.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
     Me.btnCreaAutoNodo.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
     Me.btnCreaAutoNodo.FdTranslate = True
     Me.btnCreaAutoNodo.FlatStyle = System.Windows.Forms.FlatStyle.System

@@ -64,11 +64,11 @@ Public Class DatabaseFunctions
         RileggiModificati(db, tabelle, tabelleCambiate)
     End Sub
     Private Shared Sub SalvaModifiche(mioDB As Object, ByRef tabelleCambiate() As DataTable, Optional soloLaTabella As Object = Nothing)
-        Dim tutteLeTabelle() As DataTable = FdDataSet.GetDataTablesParentChildSorted(mioDB.DataSet)
+        Dim tutteLeTabelle() As DataTable = Vellelio.Data.FdDataSet.GetDataTablesParentChildSorted(mioDB.DataSet)
         VeraSalvaModifiche(tutteLeTabelle, tabelleCambiate, soloLaTabella)
     End Sub
     Private Shared Sub SalvaModifiche(dst As DataSet, ByRef tabelleCambiate() As DataTable, Optional soloLaTabella As FdTable = Nothing)
-        Dim tutteLeTabelle() As DataTable = FdDataSet.GetDataTablesParentChildSorted(dst)
+        Dim tutteLeTabelle() As DataTable = Vellelio.Data.FdDataSet.GetDataTablesParentChildSorted(dst)
         VeraSalvaModifiche(tutteLeTabelle, tabelleCambiate, soloLaTabella)
     End Sub
     Private Shared Sub VeraSalvaModifiche(tutteLeTabelle() As DataTable, ByRef tabelleCambiate() As DataTable, Optional soloLaTabella As Object = Nothing)
@@ -257,7 +257,7 @@ Public Class DatabaseFunctions
         If windowsAuthentication Then
             mioDBSystem = ConnectSQLDBSystem(istanza, database, Enums.AuthenticationTypeEnum.WindowsAuthentication, SQLUtente, SQLPassword)
         Else
-            mioDBSystem = ConnectSQLDBSystem(istanza, database, Enums.AuthenticationTypeEnum.SQLAuthentication, SQLUtente, SQLPassword)
+            mioDBSystem = ConnectSQLDBSystem(istanza, database, Enums.AuthenticationTypeEnum.SQLServerAuthentication, SQLUtente, SQLPassword)
         End If
         Return mioDBSystem
     End Function
@@ -276,7 +276,7 @@ Public Class DatabaseFunctions
 
             ' With SQL authentication, the integrated security part is replaced by the given
             ' login and password.
-            If authenticationType = Enums.AuthenticationTypeEnum.SQLAuthentication Then
+            If authenticationType = Enums.AuthenticationTypeEnum.SQLServerAuthentication Then
                 strParams = strParams.Replace("Integrated Security=SSPI;", "Password=" + SQLPassword + ";User ID=" + SQLUtente + ";")
                 strParams = strParams.Replace("Persist Security Info=False;", "Persist Security Info=True;")
             End If
@@ -299,7 +299,7 @@ Public Class DatabaseFunctions
         If windowsAuthentication Then
             Return GetConnectionString(istanza, database, Enums.AuthenticationTypeEnum.WindowsAuthentication, SQLUtente, SQLPassword)
         Else
-            Return GetConnectionString(istanza, database, Enums.AuthenticationTypeEnum.SQLAuthentication, SQLUtente, SQLPassword)
+            Return GetConnectionString(istanza, database, Enums.AuthenticationTypeEnum.SQLServerAuthentication, SQLUtente, SQLPassword)
         End If
     End Function
     ''' <summary>
@@ -313,7 +313,7 @@ Public Class DatabaseFunctions
             strParams = strParams.Replace("Server", istanza)
             strParams = strParams.Replace("DataBase", database)
 
-            If authenticationType = Enums.AuthenticationTypeEnum.SQLAuthentication Then
+            If authenticationType = Enums.AuthenticationTypeEnum.SQLServerAuthentication Then
                 strParams = strParams.Replace("Integrated Security=SSPI;", "Password=" + SQLPassword + ";User ID=" + SQLUtente + ";")
                 strParams = strParams.Replace("Persist Security Info=False;", "Persist Security Info=True;")
             End If

@@ -4,6 +4,11 @@ Imports System.IO
 
 Public Class Encryption64
 
+    ''' <summary>
+    ''' Key of the values this library keeps encrypted (parameters, share credentials).
+    ''' </summary>
+    Friend Const ChiaveVellelio As String = "Vellelio"
+
     Public Shared Function Decrypt(ByVal stringToDecrypt As String, ByVal sEncryptionKey As String) As String
         Dim Key() As Byte = {}
         Dim IV() As Byte = {&H12, &H34, &H56, &H78, &H90, &HAB, &HCD, &HEF}

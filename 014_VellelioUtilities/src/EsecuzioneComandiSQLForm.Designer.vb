@@ -124,7 +124,7 @@ Partial Class EsecuzioneComandiSQLForm
         Me.cntSearch.FdMaxSelectionEnforce = 999999999
         Me.cntSearch.FdQueryCommandTextStopMessageWithNoWhere1Equals1 = true
         Me.cntSearch.FdRecordEditorFormFullTypeName = Nothing
-        Me.cntSearch.FdRecordEditorFormOpenMode = CType(Vellelio.UI.FdEditorBaseForm.OpenMode.Modify, Vellelio.UI.FdEditorBaseForm.OpenMode)
+        Me.cntSearch.FdRecordEditorFormOpenMode = CType(Vellelio.UI.FdEditorBaseForm.OpenMode.Modal, Vellelio.UI.FdEditorBaseForm.OpenMode)
         Me.cntSearch.FdRemoveFocusOnListviewAfterSearch = true
         Me.cntSearch.FdReportForm = Nothing
         Me.cntSearch.FdSearchResults = Nothing
@@ -191,7 +191,7 @@ Partial Class EsecuzioneComandiSQLForm
         '
         Me.btnAnnulla.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btnAnnulla.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.btnAnnulla.FdButtonType = Vellelio.UI.Enums.ButtonType.Volatile
+        Me.btnAnnulla.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnAnnulla.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnAnnulla.FdTranslate = true
         Me.btnAnnulla.Location = New System.Drawing.Point(936, 8)
@@ -202,7 +202,7 @@ Partial Class EsecuzioneComandiSQLForm
         'btnConferma
         '
         Me.btnConferma.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnConferma.FdButtonType = Vellelio.UI.Enums.ButtonType.Volatile
+        Me.btnConferma.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnConferma.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnConferma.FdTranslate = true
         Me.btnConferma.Location = New System.Drawing.Point(852, 8)

@@ -55,7 +55,7 @@ Public Class EsecuzioneComandiSQLForm
         cntSearch.FdTableName = FdVellelioComandiSQLSchema.GetTableName
         cntSearch.FdForcePerformSearchOnLoad = True
         cntSearch.FdShowAllColumnsAtFirstVisualizationAdaptedInWidthAndHeader = True
-        cntSearch.FdConfiguration = Common.Base.ReadFromDocumentsAndSettings(cntSearch.FdTableName, _contesto, "", Common.Base.ProfonditaDiLetturaXMLEnum.Alta, True, False)
+        cntSearch.FdConfiguration = Common.Base.ReadFromDocumentsAndSettings(cntSearch.FdTableName, _contesto, "", Common.Base.ProfonditaDiLetturaXMLEnum.Sviluppatore, True, False)
         cntSearch.Visible = True
     End Sub
 
@@ -102,7 +102,7 @@ Public Class EsecuzioneComandiSQLForm
         frmVisualizzaQueryComandiSQL.AdSQLCommand = PreparaComandoSQL()
         frmVisualizzaQueryComandiSQL.AdTableName = cntSearch.FdGetSelectedRowAt(cntSearch.FdSelectedRowsIndex(0)).Item("Nome").ToString
         frmVisualizzaQueryComandiSQL.AdContext = "ComandiSQL " & cntSearch.FdGetSelectedRowAt(cntSearch.FdSelectedRowsIndex(0)).Item("Categoria").ToString
-        Common.Base.WriteToDocumentsAndSettings(Me, "", Me._contesto, "", True, False)
+        Common.Base.WriteToDocumentsAndSettings(Me.cntSearch, "", Me._contesto, "", True, False)
         frmVisualizzaQueryComandiSQL.AdDatabase = _database
         frmVisualizzaQueryComandiSQL.AdDataset = _dataset
         frmVisualizzaQueryComandiSQL.ShowDialog(Me)

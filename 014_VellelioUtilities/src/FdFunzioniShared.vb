@@ -682,6 +682,9 @@ Public Class FdFunzioniShared
             'Conversione triplette per mezzo del metodo privato disposto sotto
             InputCorrente = TreCifre(Gruppi(i).PadLeft(3, "0"c), i, Gruppi.Length)
             'Aggiunta del suffisso relativo al gruppo
+            ' A group of "000" above the units adds no word: 1000000 is "unmilione", not
+            ' "unmilionemila".
+            If i > 0 AndAlso Gruppi(i).PadLeft(3, "0"c) = "000" Then Continue For
             Select Case i
                 Case 0
                     'una terna (da NNN)
@@ -781,9 +784,10 @@ Public Class FdFunzioniShared
                     ' "000" group inside a larger number, or "100", adds nothing.
                     If numeroGruppi = 1 And Output = "" Then Output = "zero"
                 Case "01"
-                    ' At indice 0 a final one is "uno". From indice 2 upward it is "un", as in
-                    ' "unmilione".
-                    If indice = 0 Then Output &= "uno" Else If indice = 1 Then Output &= "" Else Output &= "un"
+                    ' At indice 0 and 1 a final one is "uno", as in "ventunomila" (a thousands
+                    ' group of "001" is "mille", written by Intero). From indice 2 upward it is
+                    ' "un", as in "unmilione".
+                    If indice <= 1 Then Output &= "uno" Else Output &= "un"
                 Case "02"
                     Output &= "due"
                 Case "03"
@@ -854,7 +858,7 @@ Public Class FdFunzioniShared
                 Case "0"
                     'nessuna unità da aggiungere (esempio: 20, 30, ...)
                 Case "1"
-                    If indice = 0 Then Output &= "uno" Else If indice = 1 Then Output &= "" Else Output &= "un"
+                    If indice <= 1 Then Output &= "uno" Else Output &= "un"
                 Case "2"
                     Output &= "due"
                 Case "3"

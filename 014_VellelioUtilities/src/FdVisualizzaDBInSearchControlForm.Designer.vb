@@ -69,7 +69,7 @@ Partial Class FdVisualizzaDBInSearchControlForm
         '
         Me.btnChiudi.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btnChiudi.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.btnChiudi.FdButtonType = Vellelio.UI.Enums.ButtonType.Normal
+        Me.btnChiudi.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnChiudi.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnChiudi.FdTranslate = True
         Me.btnChiudi.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -80,7 +80,7 @@ Partial Class FdVisualizzaDBInSearchControlForm
         '
         'btnTabella
         '
-        Me.btnTabella.FdButtonType = Vellelio.UI.Enums.ButtonType.Normal
+        Me.btnTabella.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnTabella.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnTabella.FdTranslate = True
         Me.btnTabella.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -112,7 +112,7 @@ Partial Class FdVisualizzaDBInSearchControlForm
         '
         'btnVista
         '
-        Me.btnVista.FdButtonType = Vellelio.UI.Enums.ButtonType.Normal
+        Me.btnVista.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnVista.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnVista.FdTranslate = True
         Me.btnVista.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -124,7 +124,7 @@ Partial Class FdVisualizzaDBInSearchControlForm
         '
         'btnQuery
         '
-        Me.btnQuery.FdButtonType = Vellelio.UI.Enums.ButtonType.Normal
+        Me.btnQuery.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnQuery.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnQuery.FdTranslate = True
         Me.btnQuery.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -195,7 +195,7 @@ Partial Class FdVisualizzaDBInSearchControlForm
         Me.cntSearch.FdMaxSelectionEnforce = 999999999
         Me.cntSearch.FdQueryCommandTextStopMessageWithNoWhere1Equals1 = True
         Me.cntSearch.FdRecordEditorFormFullTypeName = Nothing
-        Me.cntSearch.FdRecordEditorFormOpenMode = Vellelio.UI.FdEditorBaseForm.OpenMode.Normal
+        Me.cntSearch.FdRecordEditorFormOpenMode = Vellelio.UI.FdEditorBaseForm.OpenMode.Modal
         Me.cntSearch.FdRemoveFocusOnListviewAfterSearch = True
         Me.cntSearch.FdReportForm = Nothing
         Me.cntSearch.FdSearchResults = Nothing

@@ -139,13 +139,13 @@ Public Class FdVisualizzaDBInSearchControlForm
         cntSearch.FdTableName = nomeTabella
         ' Read after FdTableName is set, so the saved settings for this name and the "Overview"
         ' context are used.
-        cntSearch.FdConfiguration = ReadFromDocumentsAndSettings(nomeTabella, contesto, "", ProfonditaDiLetturaXMLEnum.Completa, True, False)
+        cntSearch.FdConfiguration = ReadFromDocumentsAndSettings(nomeTabella, contesto, "", ProfonditaDiLetturaXMLEnum.Sviluppatore, True, False)
         cntSearch.Visible = True
         cntSearch.FdSQLFilter = ""
     End Sub
 
     Private Sub btnVisualizzaQuery_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnQuery.Click
-        VellelioComandiSQLLancio.Lancio(FdEditorBaseForm.OpenMode.Normal, _
+        VellelioComandiSQLLancio.Lancio(FdEditorBaseForm.OpenMode.Modal, _
             dbLocale, GetType(VellelioComandiSQLEditorForm).FullName, Me, GetTableName(), "", "Indagine comandi SQL", String.Empty)
     End Sub
 

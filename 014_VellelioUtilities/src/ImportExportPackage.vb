@@ -131,7 +131,7 @@ Public Class ImportExportPackage
                                      ByVal authenticationType As AuthenticationTypeEnum, _
                                      Optional ByVal SQLUtente As String = "", _
                                      Optional ByVal SQLpassword As String = "")
-        Dim db As AdDBSelveLia = ConnectSQLDBSystem(istanza, database, authenticationType, SQLUtente, SQLpassword)
+        Dim db As AdDBSelveLia = DatabaseFunctions.ConnectSQLDBSystem(istanza, database, authenticationType, SQLUtente, SQLpassword)
         ShowExportForm(db)
     End Sub
     Public Shared Sub ShowExportForm(ByVal istanza As String, _
@@ -143,9 +143,9 @@ Public Class ImportExportPackage
         ' True selects integrated security; False means a SQL Server login with SQLUtente and
         ' SQLpassword.
         If isConnectionTrust = True Then
-            authenticationType = AuthenticationTypeEnum.IntegratedSecurity
+            authenticationType = AuthenticationTypeEnum.WindowsAuthentication
         Else
-            authenticationType = AuthenticationTypeEnum.SqlServer
+            authenticationType = AuthenticationTypeEnum.SQLServerAuthentication
         End If
         ShowExportForm(istanza, database, authenticationType, SQLUtente, SQLpassword)
     End Sub
@@ -190,7 +190,7 @@ Public Class ImportExportPackage
                                          Optional ByVal SQLpassword As String = "", _
                                          Optional ByVal silentMode As Boolean = False) As Boolean
         Dim returnValue As Boolean = False
-        Dim db As AdDBSelveLia = ConnectSQLDBSystem(istanza, database, authenticationType, SQLUtente, SQLpassword)
+        Dim db As AdDBSelveLia = DatabaseFunctions.ConnectSQLDBSystem(istanza, database, authenticationType, SQLUtente, SQLpassword)
         ' A failed connection is the only case that returns False.
         If Not db Is Nothing Then
             Return ShowImportForm(db, silentMode)
@@ -207,9 +207,9 @@ Public Class ImportExportPackage
                                      Optional ByVal silentMode As Boolean = False) As Boolean
         Dim authenticationType As AuthenticationTypeEnum
         If isConnectionTrust = True Then
-            authenticationType = AuthenticationTypeEnum.IntegratedSecurity
+            authenticationType = AuthenticationTypeEnum.WindowsAuthentication
         Else
-            authenticationType = AuthenticationTypeEnum.SqlServer
+            authenticationType = AuthenticationTypeEnum.SQLServerAuthentication
         End If
         Return ShowImportForm(istanza, database, authenticationType, SQLUtente, SQLpassword, silentMode)
     End Function
@@ -221,9 +221,9 @@ Public Class ImportExportPackage
         fileOpenDlg.DefaultExt = "xml"
         fileOpenDlg.Multiselect = True
         ' For any other release InitialDirectory is left unset.
-        If Env.ProductRelease = Configuration.Env.ProductReleaseEnum.Vellelio310 Then
+        If Env.ProductRelease = Configuration.Env.ProductReleaseEnum.VS2003 Then
             fileOpenDlg.InitialDirectory = DefaultDirectory2003
-        ElseIf Env.ProductRelease = Configuration.Env.ProductReleaseEnum.Vellelio2015 Then
+        ElseIf Env.ProductRelease = Configuration.Env.ProductReleaseEnum.VS2015 Then
             fileOpenDlg.InitialDirectory = DefaultDirectory2015
         End If
         fileOpenDlg.Title = "Selezionare il file da importare"

@@ -14,6 +14,35 @@ Public Class LetturaDaSerialeConInterrompi
     Private finitoNormalmente As Boolean
 
     ''' <summary>
+    ''' Starts the reading: opens the port (porta: COM1, /dev/ttyS0, ...; 8 data bits, no
+    ''' parity, one stop bit), reads records of 59 characters on a separate thread and shows the
+    ''' wait dialog with its Abort button over owner. Every record is handed on by ElaboraRiga;
+    ''' the record STOP ends the reading with ElaborazioneCompletata, Abort with
+    ''' ElaborazioneInterrotta (the timer checks both every 200 milliseconds).
+    ''' </summary>
+    Public Sub Avvia(ByVal owner As System.Windows.Forms.Form, ByVal porta As String, ByVal velocita As Integer)
+        finitoNormalmente = False
+        readRs232 = New ThreadPerLetturaAsincrona
+        readRs232.rs232.Port = porta
+        readRs232.rs232.BaudRate = velocita
+        readRs232.rs232.Open()
+        AddHandler ThreadPerLetturaAsincrona.LettaRiga, AddressOf LettaRiga
+        threadReadRs232 = New System.Threading.Thread(AddressOf readRs232.LeggiSeriale)
+        threadReadRs232.IsBackground = True
+        threadReadRs232.Start()
+        wait = New Vellelio.UI.FdWaitDialog
+        wait.FdTitle = "Lettura da seriale"
+        wait.FdMessage = "Lettura in corso dalla porta " & porta & "..."
+        wait.FdShowProgressBar = False
+        wait.FdShowButtonAbort = True
+        wait.FdShow(owner)
+        timerAbort = New System.Windows.Forms.Timer
+        timerAbort.Interval = 200
+        AddHandler timerAbort.Tick, AddressOf WaitStop
+        timerAbort.Enabled = True
+    End Sub
+
+    ''' <summary>
     ''' Esegue stop nel caso lanci eccezioni di chiude per segnalare 
     ''' agli ascoltatori l'interruzione.
     ''' </summary>

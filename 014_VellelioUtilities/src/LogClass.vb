@@ -594,7 +594,7 @@ Public Class LogClass
                     End If
                 Next
             Else
-                Vellelio.Utilities.MsgBox.Stop(Nothing, "ERRORE nella creazione di una tabella di Log" & Vellelio.Utilities.Shortcut.CrLfDoppio & "il numero delle colonne è diverso da quello dei campi da scrivere", True)
+                Vellelio.MsgBox.Stop(Nothing, "ERRORE nella creazione di una tabella di Log" & Vellelio.Shortcut.CrLfDoppio & "il numero delle colonne è diverso da quello dei campi da scrivere", True)
             End If
         Else
             If TabellaColonne.Length = Valori.Length Then
@@ -602,7 +602,7 @@ Public Class LogClass
                     TabellaColonne(i).Valore = Valori(i)
                 Next
             Else
-                Vellelio.Utilities.MsgBox.Stop(Nothing, "ERRORE nella creazione di una tabella di Log" & Vellelio.Utilities.Shortcut.CrLfDoppio & "il numero delle colonne è diverso da quello dei campi da scrivere", True)
+                Vellelio.MsgBox.Stop(Nothing, "ERRORE nella creazione di una tabella di Log" & Vellelio.Shortcut.CrLfDoppio & "il numero delle colonne è diverso da quello dei campi da scrivere", True)
             End If
         End If
 

@@ -20,9 +20,9 @@ Partial Public Class PackageDeployClass
         If IO.File.Exists(FileName) = False Then
             Dim strMessage As String = Shortcut.Traduci("Non è stato trovato il file 'VellelioPackage.xml' nella directory") & Shortcut.TraApici(packagePathProvenienza, , , True)
             If exitOnError = True Then
-                MsgBox_Fatto.Error(, strMessage)
+                MsgBox_Fatto.Error(Nothing, strMessage)
             Else
-                MsgBox_Fatto.Warning(, strMessage)
+                MsgBox_Fatto.Warning(Nothing, strMessage)
                 Return ""
             End If
         End If
@@ -57,14 +57,14 @@ Partial Public Class PackageDeployClass
                 If fileDateModifyNewer.AddMinutes(-2) > CDate(packageVersion.Replace(".", ":")) Then
                     MsgBox_Fatto.AutoSize = True
                     If exitIfExistNewerFile Then
-                        MsgBox_Fatto.Warning(, Shortcut.Traduci("Sono stati rilevati dei file con data di creazione successiva alla versione del package.") & Shortcut.CrLfDoppio & _
+                        MsgBox_Fatto.Warning(Nothing, Shortcut.Traduci("Sono stati rilevati dei file con data di creazione successiva alla versione del package.") & Shortcut.CrLfDoppio & _
                                               Shortcut.Traduci("Ricompilare il package e riprovare.") _
                                               )
                         Return ""
                     Else
                         Dim result As Windows.Forms.DialogResult = MsgBox_Fatto.Question(Nothing, Shortcut.Traduci("Sono stati rilevati dei file con data di creazione successiva alla versione del package.") & Shortcut.CrLf & _
                                                                             Shortcut.Traduci("Aggiornare la versione del package a questa data?"), _
-                                                                            MsgBox_Fatto.QuestionBoxDefaultButton.Button1, True _
+                                                                            MsgBox_Fatto.QuestionBoxDefaultButton.Yes, True _
                                                                             )
                         If result = Windows.Forms.DialogResult.Yes Then
                             ' The new version is the newest file time plus two minutes, e.g. a

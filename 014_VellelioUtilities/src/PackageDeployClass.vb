@@ -52,9 +52,9 @@ Partial Public Class PackageDeployClass
         If Not db.CfgMnemoniciDatabases.Read(mnemonicoDatabase) Then
             Dim strMessage As String = Shortcut.Traduci("Lo mnemonico database") & Shortcut.TraApici(packageMnemonicoDatabase, , , True) & Shortcut.Traduci("non è stato trovato sul database nella tabella 'CfgMnemoniciDatabases'")
             If exitOnError = True Then
-                MsgBox_Fatto.Error(, strMessage)
+                MsgBox_Fatto.Error(Nothing, strMessage)
             Else
-                MsgBox_Fatto.Warning(, strMessage)
+                MsgBox_Fatto.Warning(Nothing, strMessage)
                 Return False
             End If
         End If
@@ -63,7 +63,7 @@ Partial Public Class PackageDeployClass
 
         Dim dbDeploy As New AdDBSelveLia
         'Utilizzo sempre lo stesso SQLUser, se non è specificato di default utilizzo quello dell'utente per non modificare la stringa di connessione ottenuta da 'db'
-        If Configuration.Env.User.Settings.AuthenticationType = Configuration.Enums.AuthenticationTypeEnum.SQLServer Then
+        If Configuration.Env.User.Settings.AuthenticationType = Configuration.Enums.AuthenticationTypeEnum.SQLServerAuthentication Then
             Dim utilizzoUtenteSQL As String = Configuration.Env.User.Name
             If Configuration.Env.User.Settings.SQLUser <> String.Empty Then
                 utilizzoUtenteSQL = Configuration.Env.User.Settings.SQLUser
@@ -122,9 +122,9 @@ Partial Public Class PackageDeployClass
         Else
             Dim Message As String = Shortcut.Traduci("Impossibile aggiornare i database con utilizzo") & Shortcut.TraApici(packageUtilizzo, , , True) & Shortcut.CrLfDoppio & packageMessage
             If exitOnError = True Then
-                MsgBox_Fatto.Error(, Message)
+                MsgBox_Fatto.Error(Nothing, Message)
             Else
-                MsgBox_Fatto.Warning(, Message)
+                MsgBox_Fatto.Warning(Nothing, Message)
                 Return False
             End If
         End If

@@ -116,7 +116,7 @@ Partial Class SearchXMLSelectionForm
         Me.cntSearch.FdMaxSelectionEnforce = 999999999
         Me.cntSearch.FdQueryCommandTextStopMessageWithNoWhere1Equals1 = True
         Me.cntSearch.FdRecordEditorFormFullTypeName = Nothing
-        Me.cntSearch.FdRecordEditorFormOpenMode = Vellelio.UI.FdEditorBaseForm.OpenMode.SearchModal
+        Me.cntSearch.FdRecordEditorFormOpenMode = Vellelio.UI.FdEditorBaseForm.OpenMode.Modal
         Me.cntSearch.FdRemoveFocusOnListviewAfterSearch = True
         Me.cntSearch.FdReportForm = Nothing
         Me.cntSearch.FdSearchResults = Nothing

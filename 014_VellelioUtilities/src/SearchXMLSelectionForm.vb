@@ -11,9 +11,9 @@ Public Class SearchXMLSelectionForm : Inherits UI.FdExtensionBaseForm
 
     Private _datasetSource As DataSet
 
-    Private _datasetDestination As New FdDataset
+    Private _datasetDestination As New SelveLia.DB.FdDataset
 
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public Property AdDatabase() As FdDatabase
         Get
             Return Me.cntSearch.FdDatabase
@@ -50,7 +50,7 @@ Public Class SearchXMLSelectionForm : Inherits UI.FdExtensionBaseForm
         End Set
     End Property
 
-    Public ReadOnly Property AdDatasetDestination() As FdDataset
+    Public ReadOnly Property AdDatasetDestination() As SelveLia.DB.FdDataset
         Get
             Return _datasetDestination
         End Get
@@ -60,7 +60,7 @@ Public Class SearchXMLSelectionForm : Inherits UI.FdExtensionBaseForm
     Private Sub SearchXMLSearchForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' With no database, searches run only on the internal dataset.
         Me.cntSearch.FdDatabase = Nothing
-        Me.cntSearch.FdQuerySuDatasetInterno = UI.FdSearchControl.FdQuerySuDatasetInternoEnum.Si
+        Me.cntSearch.FdQuerySuDatasetInterno = UI.FdSearchControl.FdQuerySuDatasetInternoEnum.AltreFonti
         ' The control works on its own copy of the source, so clearing or searching it never
         ' changes _datasetSource.
         Me.cntSearch.FdDataset = New DataSet
@@ -78,7 +78,7 @@ Public Class SearchXMLSelectionForm : Inherits UI.FdExtensionBaseForm
         End If
         ' The saved layout is keyed by table name and context, so changing AdContext reads and
         ' writes a different layout.
-        Me.cntSearch.FdConfiguration = Base.ReadFromDocumentsAndSettings(Me.cntSearch.FdTableName, _context, "", Base.ProfonditaDiLetturaXMLEnum.Contesto, True, False)
+        Me.cntSearch.FdConfiguration = Base.ReadFromDocumentsAndSettings(Me.cntSearch.FdTableName, _context, "", Base.ProfonditaDiLetturaXMLEnum.Sviluppatore, True, False)
         Me.cntSearch.Visible = True
     End Sub
 
@@ -99,7 +99,7 @@ Public Class SearchXMLSelectionForm : Inherits UI.FdExtensionBaseForm
             ' Cleared first, so confirming again never adds the same rows twice.
             _datasetDestination.SearchXML.Clear()
             For index As Integer = 0 To Me.cntSearch.lsvSearchResults.SelectedItems.Count - 1
-                Dim r As FdDataset.SearchXMLRow
+                Dim r As SelveLia.DB.FdDataset.SearchXMLRow
                 r = _datasetDestination.SearchXML.NewSearchXMLRow()
                 Dim [select] As String
                 ' The filter uses the on-screen text of the selected item, so it works only on

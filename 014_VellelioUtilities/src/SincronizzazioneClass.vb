@@ -176,7 +176,7 @@ Public Class SincronizzazioneClass
                 Case TipoDiPubblicazioneEnum.Merge.ToString
                     If reinit Then ReinizializzaSottoscrizioneMerge(nomePubblicazione, nomeDBPubblicazione, publisher, silentMode)
                     nomeProgramma = Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)
-                    If Env.ProductRelease = Env.ProductReleaseEnum.X64 Then
+                    If Env.ProductRelease = Env.ProductReleaseEnum.VS2015 Then
                         nomeProgramma = nomeProgramma & " (x86)"
                     End If
                     nomeProgramma = nomeProgramma & "\Microsoft SQL Server\90\COM\REPLMERG.EXE "
@@ -257,9 +257,9 @@ Public Class SincronizzazioneClass
                     '300 : the value of 300 seconds (the default value)..
                     parametri = parametri & " -QueryTimeOut 3000 "
 
-                Case TipoDiPubblicazioneEnum.Transactional.ToString
+                Case TipoDiPubblicazioneEnum.Transazionale.ToString
                     nomeProgramma = Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)
-                    If Env.ProductRelease = Env.ProductReleaseEnum.X64 Then
+                    If Env.ProductRelease = Env.ProductReleaseEnum.VS2015 Then
                         nomeProgramma = nomeProgramma & " (x86)"
                     End If
                     nomeProgramma = nomeProgramma & "\Microsoft SQL Server\90\COM\DISTRIB.EXE "
@@ -312,7 +312,7 @@ Public Class SincronizzazioneClass
 
                     MsgBox.Warning(Nothing, "Sincronizzazione di tipo 'Snapshot' non ancora implementata", False)
 
-                Case TipoDiPubblicazioneEnum.TransactionalUpdatable.ToString
+                Case TipoDiPubblicazioneEnum.TransazionaleAggiornabile.ToString
 
                     MsgBox.Warning(Nothing, "Sincronizzazione di tipo 'Transazionale aggiornabile' non ancora implementata", False)
 

@@ -189,7 +189,7 @@ Partial Class VellelioComandiSQLEditorForm
         'btnSuggesciSELECTstandard
         '
         Me.btnSuggesciSELECTstandard.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnSuggesciSELECTstandard.FdButtonType = Vellelio.UI.Enums.ButtonType.Standard
+        Me.btnSuggesciSELECTstandard.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnSuggesciSELECTstandard.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnSuggesciSELECTstandard.FdTranslate = True
         Me.btnSuggesciSELECTstandard.Location = New System.Drawing.Point(704, 128)
@@ -201,7 +201,7 @@ Partial Class VellelioComandiSQLEditorForm
         'btnSuggerisciConteggioRighe
         '
         Me.btnSuggerisciConteggioRighe.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnSuggerisciConteggioRighe.FdButtonType = Vellelio.UI.Enums.ButtonType.Standard
+        Me.btnSuggerisciConteggioRighe.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnSuggerisciConteggioRighe.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnSuggerisciConteggioRighe.FdTranslate = True
         Me.btnSuggerisciConteggioRighe.Location = New System.Drawing.Point(704, 184)
@@ -213,7 +213,7 @@ Partial Class VellelioComandiSQLEditorForm
         'btnSuggesciSELECTAnnidata
         '
         Me.btnSuggesciSELECTAnnidata.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnSuggesciSELECTAnnidata.FdButtonType = Vellelio.UI.Enums.ButtonType.Standard
+        Me.btnSuggesciSELECTAnnidata.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnSuggesciSELECTAnnidata.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnSuggesciSELECTAnnidata.FdTranslate = True
         Me.btnSuggesciSELECTAnnidata.Location = New System.Drawing.Point(704, 156)
@@ -369,7 +369,7 @@ Partial Class VellelioComandiSQLEditorForm
         'btnVisualizzaComando
         '
         Me.btnVisualizzaComando.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnVisualizzaComando.FdButtonType = Vellelio.UI.Enums.ButtonType.Standard
+        Me.btnVisualizzaComando.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnVisualizzaComando.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnVisualizzaComando.FdTranslate = True
         Me.btnVisualizzaComando.FlatStyle = System.Windows.Forms.FlatStyle.System

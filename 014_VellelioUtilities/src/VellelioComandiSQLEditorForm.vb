@@ -123,12 +123,12 @@ Public Class VellelioComandiSQLEditorForm
 
         ' The duplicate check runs only when adding. In edit mode the key boxes can be made
         ' read-only through FdDisableKeyControls, so the key cannot change there.
-        Dim isAdd As Boolean = FdMode = Mode.Add OrElse FdMode = Mode.Insert
+        Dim isAdd As Boolean = FdMode = Mode.CreateNewRecord
 
         If isAdd Then
             ' The key is category, name, deposito and postazione. A record differing in only one
             ' of them is not a duplicate.
-            If FdDatabase.Exists(_comandiSQL.Table, txtCategoria.Text, txtNome.Text, txtDeposito.Text, txtPostazione.Text) Then
+            If FdDatabase.Exists(_comandiSQL.Table, New Object() {txtCategoria.Text, txtNome.Text, txtDeposito.Text, txtPostazione.Text}) Then
                 MsgBox_Fatto.Warning(Me, Traduci("Il record esiste già"), False)
                 txtCategoria.Focus()
                 Return False
@@ -196,13 +196,13 @@ Public Class VellelioComandiSQLEditorForm
     Protected Overrides Sub FdFromRowToVideo()
         ' Skipped until the window handle exists. The fields are filled on a later call.
         If Not Me.IsHandleCreated Then Return
-        FdSetFields(Vellelio.UI.Common.Base.DirectionEnum.FromRowToVideo)
+        FdSetFields(Vellelio.UI.Common.Base.DirectionEnum.FromRow)
         FdUpdateUI()
     End Sub
 
     Protected Overrides Sub FdFromVideoToRow()
         With FdWorkingRow
-            FdSetFields(Vellelio.UI.Common.Base.DirectionEnum.FromVideoToRow)
+            FdSetFields(Vellelio.UI.Common.Base.DirectionEnum.ToRow)
         End With
     End Sub
 #End Region

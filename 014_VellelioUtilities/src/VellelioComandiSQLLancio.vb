@@ -57,7 +57,7 @@ Public Class VellelioComandiSQLLancio
         ' The saved layout is keyed by FdTableName and _contesto, so FdTableName must be set
         ' first; SearchForm_Closed writes it back under the same keys, and changing either
         ' loses the layouts already saved.
-        _form.FdConfiguration = Common.Base.ReadFromDocumentsAndSettings(_form.FdTableName, _contesto, "", Common.Base.ProfonditaDiLetturaXMLEnum.Estesa, True, False)
+        _form.FdConfiguration = Common.Base.ReadFromDocumentsAndSettings(_form.FdTableName, _contesto, "", Common.Base.ProfonditaDiLetturaXMLEnum.Sviluppatore, True, False)
 
         _form.FdSQLFilter = SQLFilter
         ' An empty title keeps the form's default text.

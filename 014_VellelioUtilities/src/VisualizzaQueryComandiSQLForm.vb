@@ -23,7 +23,7 @@ Public Class VisualizzaQueryComandiSQLForm
     '''' <summary>
     '''' Database utilizzato
     '''' </summary>
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public Property AdDatabase() As Data.FdDatabase
         Get
             Return Me._database
@@ -36,7 +36,7 @@ Public Class VisualizzaQueryComandiSQLForm
     '''' <summary>
     '''' DataSet utilizzato
     '''' </summary>
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public Property AdDataset() As DataSet
         Get
             Return Me._dataset
@@ -95,7 +95,7 @@ Public Class VisualizzaQueryComandiSQLForm
             '----- tenta di caricare le impostazioni memorizzate
             Me.cntSearch.FdConfiguration = Vellelio.UI.Common.Base.ReadFromDocumentsAndSettings(Me.cntSearch.FdTableName, _
                                                                                             Me._context, "", _
-                                                                                            Vellelio.UI.Common.Base.ProfonditaDiLetturaXMLEnum.ProfonditaDiLetturaCompleta, True, False)
+                                                                                            Vellelio.UI.Common.Base.ProfonditaDiLetturaXMLEnum.Sviluppatore, True, False)
             ' The grid stays hidden, as set in the designer, until the command is accepted and its
             ' settings are loaded.
             Me.cntSearch.Visible = True

@@ -6,6 +6,12 @@ Public Class IOFileClass
     Public Enum TipoFileEnum As Integer
         Semplice = 0
         Triplo = 1
+        ''' <summary>
+        ''' A signed settings file (014 reads its INI files with these two). Like Triplo, they are
+        ''' checked with Triple DES, the cipher ScriviFile signs every file with.
+        ''' </summary>
+        Ini = 2
+        FileBase64 = 3
     End Enum
     Private _accessoPubblico As Byte()
     Private _accessoPrivato As Byte()

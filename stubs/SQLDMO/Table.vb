@@ -40,6 +40,12 @@ Public Class Table2
 
     Public Property Name As String = ""
     Public Property SystemObject As Boolean
+    ''' <summary>The object id of the table (sysobjects.id).</summary>
+    Public ReadOnly Property ID As Integer
+        Get
+            Return ObjectId
+        End Get
+    End Property
     ''' <summary>The server here keeps ANSI_NULLS on and has no full-text search.</summary>
     Public ReadOnly Property AnsiNullsStatus As Boolean = True
     Public ReadOnly Property FullTextCatalogName As String = ""

@@ -1,0 +1,55 @@
+Imports System.Data.SqlClient
+
+''' <summary>
+''' The SQL Server stand-in that .ci/test starts (VELLELIO_SQL_DATASOURCE, VELLELIO_SQL_USER,
+''' VELLELIO_SQL_PASSWORD), with the databases of the parts' schema scripts.
+''' </summary>
+Friend Module StandIn
+
+    Function Setting(ByVal name As String) As String
+        Dim value = Environment.GetEnvironmentVariable(name)
+        If String.IsNullOrEmpty(value) Then Throw New InvalidOperationException(name & " is not set: run the tests with bash .ci/test, which starts the SQL Server stand-in.")
+        Return value
+    End Function
+
+    ''' <summary>An OLE DB string for catalog, as the programs' settings hold them (FdDatabase opens it through SqlClient).</summary>
+    Function ConnectionString(ByVal catalog As String) As String
+        Return "Provider=SQLOLEDB.1;Persist Security Info=False;Initial Catalog=" & catalog & ";Data Source=" & Setting("VELLELIO_SQL_DATASOURCE") &
+            ";User ID=" & Setting("VELLELIO_SQL_USER") & ";Password=" & Setting("VELLELIO_SQL_PASSWORD")
+    End Function
+
+    ''' <summary>Runs one batch on catalog, its values as parameters @0, @1...</summary>
+    Sub Execute(ByVal catalog As String, ByVal statement As String, ParamArray values() As Object)
+        Using connection As New SqlConnection("Data Source=" & Setting("VELLELIO_SQL_DATASOURCE") & ";Initial Catalog=" & catalog & ";User ID=" & Setting("VELLELIO_SQL_USER") & ";Password=" & Setting("VELLELIO_SQL_PASSWORD"))
+            connection.Open()
+            Using command As New SqlCommand(statement, connection)
+                For i As Integer = 0 To values.Length - 1
+                    command.Parameters.AddWithValue("@" & i, values(i))
+                Next
+                command.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    ''' <summary>The rows of a query on catalog, its values as parameters @0, @1...</summary>
+    Function Query(ByVal catalog As String, ByVal statement As String, ParamArray values() As Object) As DataTable
+        Using connection As New SqlConnection("Data Source=" & Setting("VELLELIO_SQL_DATASOURCE") & ";Initial Catalog=" & catalog & ";User ID=" & Setting("VELLELIO_SQL_USER") & ";Password=" & Setting("VELLELIO_SQL_PASSWORD"))
+            Using command As New SqlCommand(statement, connection)
+                For i As Integer = 0 To values.Length - 1
+                    command.Parameters.AddWithValue("@" & i, values(i))
+                Next
+                Dim table As New DataTable
+                Using adapter As New SqlDataAdapter(command)
+                    adapter.Fill(table)
+                End Using
+                Return table
+            End Using
+        End Using
+    End Function
+
+    ''' <summary>A name no other test run has used: the tests share the server.</summary>
+    Function NewName(ByVal prefix As String) As String
+        Return prefix & Guid.NewGuid.ToString("N").Substring(0, 12)
+    End Function
+
+End Module

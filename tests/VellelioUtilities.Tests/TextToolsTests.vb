@@ -1,0 +1,53 @@
+Imports System.IO
+Imports System.Text
+Imports Vellelio.Utilities
+Imports Xunit
+
+''' <summary>
+''' UT14: numbers in words, the fixed-width text writer and the log file with its outcome in the
+''' name (012 writes its label runs with it).
+''' </summary>
+Public Class TextToolsTests
+
+    <Theory>
+    <InlineData(21, "ventuno")>
+    <InlineData(1234, "milleduecentotrentaquattro")>
+    <InlineData(21000, "ventunomila")>
+    <InlineData(1000000, "unmilione")>
+    <InlineData(2000500, "duemilionicinquecento")>
+    <InlineData(101001, "centounomilauno")>
+    Public Sub NumbersAreWrittenInItalianWords(ByVal number As Integer, ByVal words As String)
+        Assert.Equal(words, FdFunzioniShared.ConvertiNumeroInLettere(number, "", "", "", ",", False))
+    End Sub
+
+    <Fact>
+    Public Sub TheWriterPadsEachFieldToItsWidth()
+        Dim file = Path.GetTempFileName()
+        Using writer As New TextFileWriter
+            writer.Open(file, False, Encoding.UTF8)
+            writer.WriteString("42", 5, "0"c, TextFileWriter.FillTypeEnum.Left, False)
+            writer.WriteString("Rossi", 8, TextFileWriter.FillTypeEnum.Right)
+            writer.WriteString("Bianchissimo", 6)
+            writer.WriteDate(New Date(2024, 3, 5), "yyyyMMdd")
+            writer.WriteLineEnd()
+        End Using
+        Assert.Equal("00042Rossi   Bianch20240305" & vbCrLf, IO.File.ReadAllText(file))
+    End Sub
+
+    <Fact>
+    Public Sub TheLogFileIsRenamedWithTheWorstOutcome()
+        Dim folder = Path.Combine(Path.GetTempPath(), StandIn.NewName("log014"))
+        Directory.CreateDirectory(folder)
+        LogClass.Start(True, "Prova", "Prova.log", folder, False, 70, #1/1/2000#, True)
+        LogClass.ScriviErrore("Articolo non trovato")
+        LogClass.Esito = LogClass.EsitoEnum.ERRORE
+        LogClass.Esito = LogClass.EsitoEnum.WARNING
+
+        Assert.Equal({"ERRORE - Prova.log"}, Directory.GetFiles(folder).Select(Function(f) Path.GetFileName(f)).ToArray())
+        Dim text = IO.File.ReadAllText(Path.Combine(folder, "ERRORE - Prova.log"))
+        Assert.Contains("Prova - Avvio registrazione log", text)
+        Assert.Contains("ERRORE", text)
+        Assert.Contains("Articolo non trovato", text)
+    End Sub
+
+End Class
