@@ -3,7 +3,8 @@ Imports System.Globalization
 ''' <summary>
 ''' Example host of 002 (a library): starts a commerce program as such a program does (its database use,
 ''' then 002's Env.Initialize, which starts Vellelio.Configuration.Env and reads the workstation, its
-''' depot and the company from the commerce database) and calls 002's jobs. Optional arguments:
+''' depot and the company from the commerce database) and calls 002's jobs: the A4 logo of the
+''' workstation, an IBAN, the tax code checks. Optional arguments:
 ''' serie=CODE hands out the next number of that series and commits it; listino=N produttore=P
 ''' articolo=A prices the article on list N through dbo.ListinoGlobale.
 ''' </summary>
@@ -21,6 +22,7 @@ Module Program
 
         Say("Postazione {0}, deposito {1}, reparto {2}, paese {3}, nodo {4}", Env.Postazione, Env.Deposito, Env.Reparto, Env.Paese, Env.Nodo)
         Say("Ditta {0}", Ditta.codiceDitta)
+        Say("Logo {0} byte", Utilities.GetLogoTopA4(Globals.DB).Length)
         Say("IBAN {0}", CalcoloIBANClass.CalcolaIBAN("05428", "11101", "123456"))
         Say("Codice fiscale RSSMRA85T10A562S {0}, partita IVA 12345678903 {1}", Utilities.CheckCodiceFiscale("RSSMRA85T10A562S"), Utilities.CheckPartitaIva("12345678903"))
 

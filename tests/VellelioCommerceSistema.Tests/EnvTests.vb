@@ -3,14 +3,14 @@ Imports Vellelio.Configuration
 Imports Xunit
 
 ''' <summary>
-''' SI1, SI2: a commerce program's start (002_VellelioCommerceSistema/example) in a process of its own, with a
+''' SI1, SI2, SI5 (logo), SI11: a commerce program's start (002_VellelioCommerceSistema/example) in a process of its own, with a
 ''' user settings file under its application-data folder: 004's start on SelveLia, then 002's on the
 ''' commerce database of the stand-in (workstation, depot, company). The program asks no licence file.
 ''' </summary>
 Public Class EnvTests
 
     <Fact>
-    Public Sub InitializeReadsTheWorkstationItsDepotAndTheCompany()
+    Public Sub InitializeReadsTheWorkstationItsDepotAndTheCompanyAndTheLogoIsTheWorkstations()
         ' The user si1 in the environment SI1, whose commerce database is VellelioCommerce on the stand-in,
         ' and its workstation there (Postazione = user name).
         Dim commerce = "Provider=SQLOLEDB.1;Integrated Security=SSPI;Persist Security Info=False;Initial Catalog=VellelioCommerce;Data Source=" & Setting("VELLELIO_SQL_DATASOURCE")
@@ -26,6 +26,12 @@ Public Class EnvTests
                 "si1", "SI1", New Date(2024, 1, 1), "IT", "Utente")
         Execute("VellelioCommerce", "DELETE FROM Postazioni WHERE Postazione = @0", "si1")
         Execute("VellelioCommerce", "INSERT INTO Postazioni (Postazione, Deposito, Reparto, Sequenza) VALUES (@0, 1, 3, 9)", "si1")
+        ' Its A4 logo: named by a parameter of the workstation, the image kept for its depot.
+        Const Logo As String = "Nome del file di logo su carta A4 (proporzione 1:9.10)"
+        Execute("VellelioCommerce", "DELETE FROM Parametri WHERE Parametro = @0 AND Postazione = @1", Logo, "si1")
+        Execute("VellelioCommerce", "INSERT INTO Parametri (Categoria, Parametro, Deposito, Postazione, ValoreStringa) VALUES (@0, @1, 1, @2, @3)", "Ditta", Logo, "si1", "LogoSI1")
+        Execute("VellelioCommerce", "DELETE FROM VellelioFilesBinary WHERE Nome = @0", "LogoSI1")
+        Execute("VellelioCommerce", "INSERT INTO VellelioFilesBinary (Categoria, Nome, Deposito, Postazione, Dati) VALUES (@0, @1, 1, @2, @3)", "Loghi", "LogoSI1", "Sistema", New Byte() {1, 2, 3})
 
         Dim home = Path.Combine(Path.GetTempPath, "si1-" & Guid.NewGuid.ToString("N"))
         Try
@@ -47,6 +53,7 @@ Public Class EnvTests
                 Assert.Equal("Postazione si1, deposito 1, reparto 3, paese IT, nodo 0", lines(0))
                 ' The company code of the parameters (1002) with the enterprise of the database's owner.
                 Assert.Equal("Ditta 1002 Vellelio", lines(1))
+                Assert.Equal("Logo 3 byte", lines(2))
             End Using
         Finally
             If Directory.Exists(home) Then Directory.Delete(home, True)

@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports Vellelio.Commerce.Sistema
 Imports Xunit
 
-''' <summary>SI4: the numbers of a document series on the stand-in.</summary>
+''' <summary>SI4: the series of a workstation and the numbers of a series, on the stand-in.</summary>
 Public Class SerieTests
 
     <Fact>
@@ -28,6 +28,27 @@ Public Class SerieTests
         ' A used-up series gives no number.
         Execute("VellelioCommerce", "UPDATE SerieDettaglio SET UltimoNumeroUsato = NumeroFinale WHERE Serie = @0", serie)
         Assert.Equal("", Utilities.GetSerialNumber(db, New VellelioCommerce.DB.FdDataset, serie, False))
+    End Sub
+
+    <Fact>
+    Public Sub GetSeriePerPostazioneGivesTheOnlyActiveSeriesOfAWorkstationForAUse()
+        Dim key = NewKey()
+        Dim postazione = "S" & key
+        Const Serie As String = "INSERT INTO Serie (Serie, Utilizzo, Attivo, ConsentiNumeroManuale) VALUES (@0, @1, @2, @3)"
+        Const Abbinamento As String = "INSERT INTO Postazioni_Serie (Postazione, Serie, Attivo) VALUES (@0, @1, @2)"
+        Execute("VellelioCommerce", Serie, "A" & key, "Fatture vendita", True, False)
+        Execute("VellelioCommerce", Serie, "B" & key, "Fatture vendita", False, False)
+        Execute("VellelioCommerce", Serie, "C" & key, "Bolle vendita", True, False)
+        Execute("VellelioCommerce", Serie, "D" & key, "Fatture vendita", True, False)
+        Execute("VellelioCommerce", Abbinamento, postazione, "A" & key, True)
+        Execute("VellelioCommerce", Abbinamento, postazione, "B" & key, True)
+        Execute("VellelioCommerce", Abbinamento, postazione, "C" & key, True)
+        Execute("VellelioCommerce", Abbinamento, postazione, "D" & key, False)
+        Dim db = CommerceDatabase()
+
+        ' B is not active, C has another use, D is not active on the workstation.
+        Assert.Equal("A" & key, Utilities.GetSeriePerPostazione(db, "Fatture vendita", False, "", postazione, False))
+        Assert.Equal("Bolle vendita", Utilities.GetUtilizzoPerSerie(db, "C" & key))
     End Sub
 
     Private Shared Function UltimoNumeroUsato(ByVal serie As String, ByVal progressivo As Integer) As Integer
