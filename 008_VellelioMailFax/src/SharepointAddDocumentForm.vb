@@ -30,6 +30,7 @@ Public Class SharepointAddDocumentForm
         btnCercaFile = New Button With {.Text = "...", .Size = New Drawing.Size(30, 22)}
         Controls.Add(pnlCampi)
         pnlCampi.BringToFront()
+        Name = "SharepointAddDocumentForm"
         ClientSize = New Drawing.Size(640, 420)
         StartPosition = FormStartPosition.CenterParent
         Text = "Archiviazione documento su SharePoint"

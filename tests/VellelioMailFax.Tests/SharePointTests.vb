@@ -105,4 +105,29 @@ Public Class SharePointTests
         Assert.NotEqual("", SharepointWebServiceClass.LibraryExist(SharepointWebServiceClass.listService, library))
     End Sub
 
+    <Fact>
+    Public Sub DocumentArchivedFromTheAddDocumentFormReachesTheLibrary()
+        ' SP10 as 013 ImmediataSharePoint reaches it: the form of a new document, its fields filled from the
+        ' library's definition and the file; OK archives it (and says so).
+        Dim library = "Report" & Guid.NewGuid.ToString("N").Substring(0, 8)
+        Execute("DELETE FROM SharePointTabelleDettaglio WHERE Tabella = @0", library)
+        AddField(library, 1, "PathOrigineFile", True)
+        AddField(library, 2, "NomeFileSuSharePoint", True)
+        AddField(library, 3, "NomeFilePadre", False)
+        AddField(library, 4, "Note", False)
+        Dim connection = "Provider=SQLOLEDB.1;Data Source=" & Setting("VELLELIO_SQL_DATASOURCE") & ";Initial Catalog=SelveLia;User ID=" & Setting("VELLELIO_SQL_USER") & ";Password=" & Setting("VELLELIO_SQL_PASSWORD")
+        SharepointWebServiceClass.SharePointInitialize(connection, Setting("VELLELIO_SHAREPOINT_SITE"), False, "mailfax008")
+        Assert.True(SharepointWebServiceClass.LibraryCreate(SharepointWebServiceClass.listService, library, "Report", SharepointWebServiceClass.LibraryTemplateID, True))
+        Assert.True(SharepointWebServiceClass.FolderCreate(SharepointWebServiceClass.dwsService, library, "Vendite", True))
+        Dim source = Path.Combine(NewFolder("sharepoint"), "venduto.pdf")
+        File.WriteAllText(source, "%PDF venduto")
+
+        Using operatore As New Operatore("SharepointAddDocumentForm", "btnOK")
+            SharepointWebServiceClass.ShowAddDocumentForm(connection, Setting("VELLELIO_SHAREPOINT_SITE"), False, "mailfax008", library, "Vendite", source)
+            Assert.Contains("Archiviazione del documento eseguita correttamente", Assert.Single(operatore.Messaggi))
+        End Using
+        Assert.Equal("%PDF venduto", File.ReadAllText(Path.Combine(Setting("VELLELIO_SHAREPOINT_ROOT"), library, "Vendite", "venduto.pdf")))
+        Assert.NotEqual("", SharepointWebServiceClass.FolderGetItemID(SharepointWebServiceClass.listService, library, "Vendite", "venduto.pdf"))
+    End Sub
+
 End Class

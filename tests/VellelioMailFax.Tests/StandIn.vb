@@ -135,7 +135,18 @@ Friend Module StandIn
             _timer.Start()
         End Sub
 
+        Private _ticks As Integer
+
         Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs) Handles _timer.Tick
+            ' A form still open after a minute is one the test did not expect: it is closed, so the test fails instead of waiting.
+            _ticks += 1
+            If _ticks > 300 Then
+                For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                    Messaggi.Add("chiusa: " & form.Name)
+                    form.Close()
+                Next
+                Return
+            End If
             For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
                 If form.GetType.Name.Contains("MessageBox") AndAlso form.Visible Then
                     Messaggi.Add(String.Join(" ", form.Controls.Cast(Of Control)().SelectMany(Function(c) Testi(c))))
