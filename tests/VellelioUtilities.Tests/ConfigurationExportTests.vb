@@ -1,0 +1,31 @@
+Imports System.IO
+Imports SelveLia.DB
+Imports Vellelio.Utilities
+Imports Xunit
+
+''' <summary>
+''' UT6 and UT9: a system database reached by instance, name and SQL login; its saved search-control
+''' configurations exported to an XML file and read back.
+''' </summary>
+Public Class ConfigurationExportTests
+
+    <Fact>
+    Public Sub TheSearchConfigurationsOfAUserAreExportedToXmlAndReadBack()
+        Dim utente = StandIn.NewName("u014")
+        For Each contesto In {"Indagine", "Overview"}
+            StandIn.Execute("SelveLia", "INSERT INTO SearchXML (Utente, UtilizzoDatabase, NomeTabella, Contesto, Dati) VALUES (@0, 'VellelioOrologio', 'Individui', @1, '<FdSearchConfiguration />')", utente, contesto)
+        Next
+        Dim db As AdDBSelveLia = DatabaseFunctions.ConnectSQLDBSystem(StandIn.Setting("VELLELIO_SQL_DATASOURCE"), "SelveLia", Vellelio.Configuration.Enums.AuthenticationTypeEnum.SQLServerAuthentication,
+                                                                       StandIn.Setting("VELLELIO_SQL_USER"), StandIn.Setting("VELLELIO_SQL_PASSWORD"))
+        Dim file = Path.Combine(Path.GetTempPath(), utente & ".xml")
+
+        Assert.True(ImportExportXMLConfiguration.WriteFileXML(db, "Utente = '" & utente & "'", file, True))
+
+        Dim read As New FdDataset
+        read.ReadXml(file)
+        Dim rows = read.SearchXML.Rows.Cast(Of FdDataset.SearchXMLRow)().ToList()
+        Assert.Equal({"Indagine", "Overview"}, rows.Select(Function(r) r.Contesto).OrderBy(Function(c) c).ToArray())
+        Assert.All(rows, Sub(r) Assert.Equal(utente, r.Utente))
+    End Sub
+
+End Class
