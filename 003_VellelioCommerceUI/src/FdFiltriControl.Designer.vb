@@ -61,7 +61,7 @@ Partial Class FdFiltriControl
         'btnSelezionaNessuno
         '
         Me.btnSelezionaNessuno.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnSelezionaNessuno.FdButtonType = Vellelio.UI.Enums.ButtonType.Standard
+        Me.btnSelezionaNessuno.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnSelezionaNessuno.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnSelezionaNessuno.FdTranslate = True
         Me.btnSelezionaNessuno.FlatStyle = System.Windows.Forms.FlatStyle.[System]
@@ -74,7 +74,7 @@ Partial Class FdFiltriControl
         'btnSelezionaTutti
         '
         Me.btnSelezionaTutti.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.btnSelezionaTutti.FdButtonType = Vellelio.UI.Enums.ButtonType.Standard
+        Me.btnSelezionaTutti.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnSelezionaTutti.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnSelezionaTutti.FdTranslate = True
         Me.btnSelezionaTutti.FlatStyle = System.Windows.Forms.FlatStyle.[System]
@@ -87,7 +87,7 @@ Partial Class FdFiltriControl
         'btnCancella
         '
         Me.btnCancella.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnCancella.FdButtonType = Vellelio.UI.Enums.ButtonType.Standard
+        Me.btnCancella.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnCancella.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnCancella.FdTranslate = True
         Me.btnCancella.FlatStyle = System.Windows.Forms.FlatStyle.[System]

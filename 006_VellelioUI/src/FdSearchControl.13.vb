@@ -613,11 +613,16 @@ Partial Public Class FdSearchControl
             ' The horizontal position is restored first. EnsureVisible then sets the vertical
             ' position to the last or first row.
             SendMessageColPos(lsvSearchResults.Handle, LVM_SCROLL, posizioneScrollOrizzontale, 0)
-            If _lastRowIntoView Then
-                Me.lsvSearchResults.EnsureVisible(Me.lsvSearchResults.Items.Count - 1)
-            Else
-                Me.lsvSearchResults.EnsureVisible(0)
-            End If
+            ' Mono's ListView, just made visible after a fill, can work out a scroll value below its
+            ' minimum and throw: the rows stay where they are.
+            Try
+                If _lastRowIntoView Then
+                    Me.lsvSearchResults.EnsureVisible(Me.lsvSearchResults.Items.Count - 1)
+                Else
+                    Me.lsvSearchResults.EnsureVisible(0)
+                End If
+            Catch ex As ArgumentOutOfRangeException
+            End Try
         End If
     End Sub
 

@@ -112,7 +112,7 @@ Partial Class EsportaTimbratureGrezzeForm
     Me.cntSearch.FdNonEseguireIlSortSullaTabellaInMemoriaACausaDellaPresenzaNellaClausolaORDERBYDiColonneComplesse = False
     Me.cntSearch.FdQueryCommandTextStopMessageWithNoWhere1Equals1 = True
     Me.cntSearch.FdRecordEditorFormFullTypeName = Nothing
-    Me.cntSearch.FdRecordEditorFormOpenMode = Vellelio.UI.FdEditorBaseForm.OpenMode.NotSet
+    Me.cntSearch.FdRecordEditorFormOpenMode = Vellelio.UI.FdEditorBaseForm.OpenMode.Modal
     Me.cntSearch.FdRemoveFocusOnListviewAfterSearch = True
     Me.cntSearch.FdReportForm = Nothing
     Me.cntSearch.FdSearchResults = Nothing
@@ -153,7 +153,7 @@ Partial Class EsportaTimbratureGrezzeForm
     Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
     Me.ClientSize = New System.Drawing.Size(992, 373)
     Me.Controls.Add(Me.cntSearch)
-    Me.FdSetFirstStatusAction = Vellelio.UI.FdFormBase.FdSetFirstStatusActions.UseMaximized
+    Me.FdSetFirstStatusAction = Vellelio.UI.FdFormBase.FdSetFirstStatusActions.OnLoad
     Me.FdShowLogo = False
     Me.FdShowStatusBar = False
     Me.Name = "EsportaTimbratureGrezzeForm"

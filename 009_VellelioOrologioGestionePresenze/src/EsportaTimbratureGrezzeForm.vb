@@ -39,7 +39,7 @@ Public Class EsportaTimbratureGrezzeForm
     cntSearch.FdAddRecordMenuSeparator()
     _mniMarcaComeEsportateLeTimbratureSelezionate = cntSearch.FdAddRecordMenuItem(_mniMarcaComeEsportateLeTimbratureSelezionateText, AddressOf MarcaTimbrature)
 
-    cntSearch.FdConfiguration = Base.ReadFromDocumentsAndSettings(Globale.db.vwIndividuiTimbratureJoinIndividuiENegozi.Table.TableName, contesto, "", Base.ProfonditaDiLetturaXMLEnum.Completa, True, False)
+    cntSearch.FdConfiguration = Base.ReadFromDocumentsAndSettings(Globale.db.vwIndividuiTimbratureJoinIndividuiENegozi.Table.TableName, contesto, "", Base.ProfonditaDiLetturaXMLEnum.Sviluppatore, True, False)
 
     cntSearch.Visible = True
 

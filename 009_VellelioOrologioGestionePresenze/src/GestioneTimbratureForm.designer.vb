@@ -143,7 +143,7 @@ Partial Class GestioneTimbratureForm
         Me.cntSearchNegozi.FdNonEseguireIlSortSullaTabellaInMemoriaACausaDellaPresenzaNellaClausolaORDERBYDiColonneComplesse = False
         Me.cntSearchNegozi.FdQueryCommandTextStopMessageWithNoWhere1Equals1 = True
         Me.cntSearchNegozi.FdRecordEditorFormFullTypeName = Nothing
-        Me.cntSearchNegozi.FdRecordEditorFormOpenMode = Vellelio.UI.FdEditorBaseForm.OpenMode.Preview
+        Me.cntSearchNegozi.FdRecordEditorFormOpenMode = Vellelio.UI.FdEditorBaseForm.OpenMode.Modal
         Me.cntSearchNegozi.FdRemoveFocusOnListviewAfterSearch = True
         Me.cntSearchNegozi.FdReportForm = Nothing
         Me.cntSearchNegozi.FdSearchResults = Nothing
@@ -242,7 +242,7 @@ Partial Class GestioneTimbratureForm
         Me.cntSearchIndividui.FdNonEseguireIlSortSullaTabellaInMemoriaACausaDellaPresenzaNellaClausolaORDERBYDiColonneComplesse = False
         Me.cntSearchIndividui.FdQueryCommandTextStopMessageWithNoWhere1Equals1 = True
         Me.cntSearchIndividui.FdRecordEditorFormFullTypeName = Nothing
-        Me.cntSearchIndividui.FdRecordEditorFormOpenMode = Vellelio.UI.FdEditorBaseForm.OpenMode.Preview
+        Me.cntSearchIndividui.FdRecordEditorFormOpenMode = Vellelio.UI.FdEditorBaseForm.OpenMode.Modal
         Me.cntSearchIndividui.FdRemoveFocusOnListviewAfterSearch = True
         Me.cntSearchIndividui.FdReportForm = Nothing
         Me.cntSearchIndividui.FdSearchResults = Nothing
@@ -478,7 +478,7 @@ Partial Class GestioneTimbratureForm
         Me.cntGruppi.FdListViewBackColorError = System.Drawing.Color.OrangeRed
         Me.cntGruppi.FdSetErrorText = ""
         Me.cntGruppi.FdSetLabel = "Gruppi (definiti sul negozio abituale)"
-        Me.cntGruppi.FdShowButtons = Vellelio.Commerce.UI.FdFiltriControlExt.BottoniAVideoEnum.Tutti
+        Me.cntGruppi.FdShowButtons = Vellelio.Commerce.UI.FdFiltriControlExt.BottoniAVideoEnum.EntrambiBottoni
         Me.cntGruppi.Location = New System.Drawing.Point(0, 0)
         Me.cntGruppi.Name = "cntGruppi"
         Me.cntGruppi.Size = New System.Drawing.Size(240, 200)
@@ -492,7 +492,7 @@ Partial Class GestioneTimbratureForm
         Me.cntNegozioTimbrature.FdMultiSelect = False
         Me.cntNegozioTimbrature.FdSetErrorText = ""
         Me.cntNegozioTimbrature.FdSetLabel = "Selezione timbrature per negozio"
-        Me.cntNegozioTimbrature.FdShowButtons = Vellelio.Commerce.UI.FdFiltriControlExt.BottoniAVideoEnum.Nessuno_Container_chiede_se_resettarli
+        Me.cntNegozioTimbrature.FdShowButtons = Vellelio.Commerce.UI.FdFiltriControlExt.BottoniAVideoEnum.NessunBottone
         Me.cntNegozioTimbrature.Location = New System.Drawing.Point(0, 532)
         Me.cntNegozioTimbrature.Name = "cntNegozioTimbrature"
         Me.cntNegozioTimbrature.Size = New System.Drawing.Size(240, 80)
@@ -521,7 +521,7 @@ Partial Class GestioneTimbratureForm
         Me.Controls.Add(Me.grbStampaMensile)
         Me.Controls.Add(Me.cntSearchNegozi)
         Me.FdDataSavingMode = Vellelio.UI.FdExtensionBaseForm.DataSavingMode.None
-        Me.FdSetFirstStatusAction = Vellelio.UI.FdFormBase.FdSetFirstStatusActions.Dimensions_and_Location
+        Me.FdSetFirstStatusAction = Vellelio.UI.FdFormBase.FdSetFirstStatusActions.OnLoad
         Me.FdShowLogo = False
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Name = "GestioneTimbratureForm"

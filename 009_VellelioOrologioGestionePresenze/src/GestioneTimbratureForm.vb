@@ -45,7 +45,7 @@ Public Class GestioneTimbratureForm
         cntSearchNegozi.FdTableName = db.Negozi.Table.TableName
         ' The configuration key is the table name plus _contesto, the same pair written back on
         ' Closed.
-        cntSearchNegozi.FdConfiguration = ReadFromDocumentsAndSettings(cntSearchNegozi.FdTableName, _contesto, , ProfonditaDiLetturaXMLEnum.Ambiente_e_Comune_Solo_Lettura_Se_esiste_Ricorsivo, True)
+        cntSearchNegozi.FdConfiguration = ReadFromDocumentsAndSettings(cntSearchNegozi.FdTableName, _contesto, , ProfonditaDiLetturaXMLEnum.Sviluppatore, True)
         cntSearchNegozi.Visible = True
         ' lsvSearchResults is an inner control, so its event is attached by hand here and detached
         ' on Closed.
@@ -55,7 +55,7 @@ Public Class GestioneTimbratureForm
         cntSearchIndividui.FdDatabase = db.Database
         cntSearchIndividui.FdDataset = db.DataSet
         cntSearchIndividui.FdTableName = db.Individui.Table.TableName
-        cntSearchIndividui.FdConfiguration = ReadFromDocumentsAndSettings(cntSearchIndividui.FdTableName, _contesto, , ProfonditaDiLetturaXMLEnum.Ambiente_e_Comune_Solo_Lettura_Se_esiste_Ricorsivo, True)
+        cntSearchIndividui.FdConfiguration = ReadFromDocumentsAndSettings(cntSearchIndividui.FdTableName, _contesto, , ProfonditaDiLetturaXMLEnum.Sviluppatore, True)
         cntSearchIndividui.Visible = True
         AddHandler cntSearchIndividui.lsvSearchResults.SelectedIndexChanged, AddressOf cntSearchIndividui_SelectedIndexChanged
 
@@ -324,7 +324,7 @@ Public Class GestioneTimbratureForm
         Dim aForm As Library.PresentiForm
 
         aForm = New Library.PresentiForm
-        aForm.Chiamante = Library.PresentiForm.ChiamanteEnum.GestioneTimbrature
+        aForm.Chiamante = Library.PresentiForm.ChiamanteEnum.Ufficio
         aForm.dtpDal.FdValue = Today.AddDays(-2)
         aForm.dtpAl.FdValue = Today
         aForm.ShowDialog(Me)

@@ -16,9 +16,13 @@ Public Class Globale
     CALENDARIO
   End Enum
 
-  Public Shared legenda1 As String
-  Public Shared legenda2 As String
-  Public Shared oreMensili As String
+  ''' <summary>
+  ''' Legend and hours box of the monthly printout, the same on every person's block: what the two
+  ''' colours of FunzioniSharedComuniGiornalieraMensileClass mean, and the box for the month's hours.
+  ''' </summary>
+  Public Shared legenda1 As String = ColoriSuReportEnum.MANCA.ToString & " (':'): entrata o uscita mancante"
+  Public Shared legenda2 As String = ColoriSuReportEnum.USCITAINFERIORE.ToString & ": uscita precedente all'entrata"
+  Public Shared oreMensili As String = "Totale ore del mese:"
 
   ''' <summary>
   ''' Full registry path of the value that caps Crystal Reports print jobs, under HKEY_LOCAL_MACHINE

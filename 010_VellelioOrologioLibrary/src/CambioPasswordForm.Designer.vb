@@ -125,7 +125,7 @@ Partial Class CambioPasswordForm
         Me.Controls.Add(Me.btnAnnulla)
         Me.Controls.Add(Me.btnConferma)
         Me.Controls.Add(Me.lblNuovaPassword)
-        Me.FdSetFirstStatusAction = Vellelio.UI.FdFormBase.FdSetFirstStatusActions.SetToolBox
+        Me.FdSetFirstStatusAction = Vellelio.UI.FdFormBase.FdSetFirstStatusActions.OnLoad
         Me.FdShowLogo = False
         Me.FdShowStatusBar = False
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle

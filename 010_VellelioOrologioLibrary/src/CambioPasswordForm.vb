@@ -14,7 +14,7 @@ Public Class CambioPasswordForm
     Private Sub btnConferma_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnConferma.Click
         ' On a mismatch nothing reaches the database.
         If Me.txtNuovaPassword.Text <> Me.txtNuovaPassword2.Text Then
-            MsgBox("Le due password inserite non coincidono", MsgBoxStyle.Exclamation)
+            Interaction.MsgBox("Le due password inserite non coincidono", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
         Dim Lunghezza As Integer

@@ -44,7 +44,7 @@ Public Class Globale
     End Property
 
     Public Shared Sub FillGruppi(ByVal cntGruppi As Vellelio.Commerce.UI.FdFiltriControlExt)
-        cntGruppi.FdInitialize(FdFiltriControlExt.StyleEnum.Standard, Color.Orange, True)
+        cntGruppi.FdInitialize(FdFiltriControlExt.StyleEnum.VisualizzaTitolo, Color.Orange, True)
         cntGruppi.FdGetListView.Columns.Add(cntGruppi.FdGetLabel, cntGruppi.Width - 22, HorizontalAlignment.Left) ' 22=larghezza della scrollbar
         dbRO.GruppiDiNegozi.Load("", "GruppoDiNegozi")
         cntGruppi.FdInizioOperazioniSuItems()

@@ -62,12 +62,12 @@ Partial Class GruppiDiNegoziEditorForm
         '
         'btnOK
         '
-        Me.btnOK.FdButtonType = Vellelio.UI.Enums.ButtonType.OK
+        Me.btnOK.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnOK.Location = New System.Drawing.Point(6738, 3)
         '
         'btnCancel
         '
-        Me.btnCancel.FdButtonType = Vellelio.UI.Enums.ButtonType.OK
+        Me.btnCancel.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnCancel.Location = New System.Drawing.Point(6818, 3)
         '
         'chkCaricamentoRicorsivo
@@ -162,7 +162,7 @@ Partial Class GruppiDiNegoziEditorForm
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.ClientSize = New System.Drawing.Size(1016, 112)
         Me.Controls.Add(Me.pnlMain)
-        Me.FdSetFirstStatusAction = Vellelio.UI.FdFormBase.FdSetFirstStatusActions.FocusOnFirstField
+        Me.FdSetFirstStatusAction = Vellelio.UI.FdFormBase.FdSetFirstStatusActions.OnLoad
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "GruppiDiNegoziEditorForm"
         Me.Text = "Negozi"

@@ -106,7 +106,7 @@ Public Class GruppiDiNegoziEditorForm
         End If
         ' The existence check runs only for new codes; in Edit mode the record keeps its existing
         ' code.
-        If Me.FdMode = FdEditorBaseForm.Mode.Insert OrElse Me.FdMode = FdEditorBaseForm.Mode.Duplicate Then
+        If Me.FdMode = FdEditorBaseForm.Mode.CreateNewRecord OrElse Me.FdMode = FdEditorBaseForm.Mode.DuplicateRecord Then
             If Me._dbOrologio.GruppiDiNegozi.Exists(Me.txtGruppoDiNegozi.Text) Then
                 MsgBox_Fatto.Warning(Me, Shortcut.Traduci("Il record esiste già"), False)
                 Me.txtGruppoDiNegozi.Focus()
@@ -146,13 +146,13 @@ Public Class GruppiDiNegoziEditorForm
         If Not Me.IsHandleCreated Then
             Exit Sub
         End If
-        Me.FdSetFields(Base.DirectionEnum.Get)
+        Me.FdSetFields(Base.DirectionEnum.FromRow)
         Me.FdUpdateUI()
     End Sub
 
     Protected Overrides Sub FdFromVideoToRow()
         Dim wkrRow As DataRow = Me.FdWorkingRow
-        Me.FdSetFields(Base.DirectionEnum.Save)
+        Me.FdSetFields(Base.DirectionEnum.ToRow)
     End Sub
 
     Protected Overrides Function FdCommitChanges() As Boolean
@@ -165,12 +165,12 @@ Public Class GruppiDiNegoziEditorForm
                 Me.FdDataset.Tables(Me.FdTableName).Rows.Find(New Object() {Me.txtGruppoDiNegozi.Text})
             ' Ricerca la riga appena inserita o modificata
 
-            If Me.FdMode = FdEditorBaseForm.Mode.Edit Then
+            If Me.FdMode = FdEditorBaseForm.Mode.ModifyExistingRecord Then
                 ' Aggiorna la select con il valore eventualmente modificato
                 If Me._refreshOwnerOnRecordChangedIndex Then
                     With Me.FdOwnerControl
                    ' Direttamente nella current su listview
-                        .FdUpdateListViewRow(Me.FdCurrentRowIndex, wkrRow)
+                        .FdUpdateListViewRow(Me.FdCurrentElementIndex, wkrRow)
                         ' Aggiorna tutta la selezione
                         Me._isUpdateListOnEdit = True
                     End With
@@ -200,12 +200,12 @@ Public Class GruppiDiNegoziEditorForm
     End Sub
 
     Protected Overrides Sub FdOnRecordIndexChanged(ByVal e As FdRowEventArgs)
-        If Me.FdMode = FdEditorBaseForm.Mode.Edit Then
+        If Me.FdMode = FdEditorBaseForm.Mode.ModifyExistingRecord Then
             ' Si è spostato su un altro record nella videata del dettaglio
             ' adegua la selezione principale alla stessa riga
             Me.FdOwnerControl.FdSelectItem(e.RowPosition)
 
-        ElseIf Me.FdMode = FdEditorBaseForm.Mode.Insert Then
+        ElseIf Me.FdMode = FdEditorBaseForm.Mode.CreateNewRecord Then
             ' Verifica di essere sull'ultima riga
             If Me.FdOwnerControl.FdRowsCount > 0 Then
                 Me.FdOwnerControl.lsvSearchResults.EnsureVisible(Me.FdOwnerControl.FdRowsCount - 1)

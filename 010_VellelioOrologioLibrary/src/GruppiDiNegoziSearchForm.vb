@@ -7,7 +7,7 @@ Public Class GruppiDiNegoziSearchForm
 #Region "Proprietà Ad -ApplicationDeveloper- Specifiche"
 
 
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public Property AdDatabase() As Vellelio.Data.FdDatabase
         Get
             Return cntSearch.FdDatabase
@@ -93,7 +93,7 @@ Public Class GruppiDiNegoziSearchForm
 
         ' Saved settings are keyed by table name and context, so this must follow the FdTableName
         ' assignment. Closed writes them back under the same key.
-        cntSearch.FdConfiguration = Vellelio.UI.Common.Base.ReadFromDocumentsAndSettings(cntSearch.FdTableName, _context, "", Vellelio.UI.Common.Base.ProfonditaDiLetturaXMLEnum.Completa, True, False)
+        cntSearch.FdConfiguration = Vellelio.UI.Common.Base.ReadFromDocumentsAndSettings(cntSearch.FdTableName, _context, "", Vellelio.UI.Common.Base.ProfonditaDiLetturaXMLEnum.Sviluppatore, True, False)
 
         ' The control is hidden in the designer and shown only once database, table and settings
         ' are in place.

@@ -35,7 +35,7 @@ Partial Public Class IndividuiEditorForm
   ' Non modificarla nell'editor del codice.
   <System.Diagnostics.DebuggerStepThrough()> _
   Private Sub InitializeComponent()
-    Dim resources As ComponentModel.ComponentResourceManager = New ComponentModel.ComponentResourceManager(GetType(IndividuiEditorForm))
+    Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(IndividuiEditorForm))
     Me.lblIndividuo = New Vellelio.UI.FdLabelExt()
     Me.lblNome = New Vellelio.UI.FdLabelExt()
     Me.pnlMain = New System.Windows.Forms.Panel()
@@ -268,7 +268,7 @@ Partial Public Class IndividuiEditorForm
     Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
     Me.ClientSize = New System.Drawing.Size(1016, 184)
     Me.Controls.Add(Me.pnlMain)
-    Me.FdSetFirstStatusAction = Vellelio.UI.FdFormBase.FdSetFirstStatusActions.GoFirst
+    Me.FdSetFirstStatusAction = Vellelio.UI.FdFormBase.FdSetFirstStatusActions.OnLoad
     Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
     Me.Name = "IndividuiEditorForm"
     Me.Text = "Individui"

@@ -184,7 +184,7 @@ Public Class IndividuiEditorForm
     '********************************************
     '* Controllo chiave primaria
     '********************************************
-    If FdMode = Mode.NewRecord OrElse FdMode = Mode.View Then
+    If FdMode = Mode.DuplicateRecord OrElse FdMode = Mode.CreateNewRecord Then
       If _dbOrologio.Individui.Exists(CInt(txtIndividuo.FdValue)) Then
         MsgBox_Fatto.Warning(Me, Traduci("Il record esiste già"), False)
         txtIndividuo.Focus()
@@ -237,10 +237,10 @@ Public Class IndividuiEditorForm
   Protected Overrides Sub FdFromRowToVideo()
     If Not Me.IsHandleCreated Then Exit Sub
 
-    FdSetFields(Common.Base.DirectionEnum.Leggi)
+    FdSetFields(Common.Base.DirectionEnum.FromRow)
 
     ' The shop description is looked up only in Edit and NewRecord mode.
-    If FdMode = Mode.Edit Or FdMode = Mode.NewRecord Then
+    If FdMode = Mode.ModifyExistingRecord Or FdMode = Mode.DuplicateRecord Then
       AdDecodeNegozioAbituale()
     End If
 
@@ -251,7 +251,7 @@ Public Class IndividuiEditorForm
   Protected Overrides Sub FdFromVideoToRow()
     Dim DR As DataRow = FdWorkingRow
 
-    FdSetFields(Common.Base.DirectionEnum.Scrivi)
+    FdSetFields(Common.Base.DirectionEnum.ToRow)
 
   End Sub
 
@@ -267,9 +267,9 @@ Public Class IndividuiEditorForm
       Utilities.DatabaseFunctions.CommitDatabase(FdDatabase, FdDataset)
       ' The saved row is found again by its primary key, the ID as Integer.
       Dim dr As DataRow = FdDataset.Tables(FdTableName).Rows.Find(New Object() {CInt(txtIndividuo.FdValue)})
-      If FdMode = Mode.Edit Then
+      If FdMode = Mode.ModifyExistingRecord Then
         If _refreshOwnerOnRecordChangedIndex Then
-          FdOwnerControl.FdUpdateListViewRow(FdCurrentRowIndex(False, False), dr)
+          FdOwnerControl.FdUpdateListViewRow(FdCurrentElementIndex, dr)
           _isUpdateListOnEdit = True
         End If
       End If
@@ -301,9 +301,9 @@ Public Class IndividuiEditorForm
   ''' item; the count check avoids index -1 on an empty list.
   ''' </summary>
   Protected Overrides Sub FdOnRecordIndexChanged(ByVal e As FdRowEventArgs)
-    If FdMode = Mode.Edit Then
+    If FdMode = Mode.ModifyExistingRecord Then
       FdOwnerControl.FdSelectItem(e.RowPosition)
-    ElseIf FdMode = Mode.View Then
+    ElseIf FdMode = Mode.CreateNewRecord Then
       If FdOwnerControl.FdRowsCount > 0 Then
         FdOwnerControl.lsvSearchResults.EnsureVisible(FdOwnerControl.FdRowsCount - 1)
       End If

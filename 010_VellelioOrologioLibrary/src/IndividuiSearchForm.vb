@@ -88,7 +88,7 @@ Public Class IndividuiSearchForm
 
         ' Settings are keyed by table name and context, and Closed writes them back with the same
         ' keys, so each AdContext keeps its own.
-        cntSearch.FdConfiguration = Base.ReadFromDocumentsAndSettings(cntSearch.FdTableName, _context, "", Base.ProfonditaDiLetturaXMLEnum.Completa, True, False)
+        cntSearch.FdConfiguration = Base.ReadFromDocumentsAndSettings(cntSearch.FdTableName, _context, "", Base.ProfonditaDiLetturaXMLEnum.Sviluppatore, True, False)
 
         cntSearch.Visible = True
     End Sub

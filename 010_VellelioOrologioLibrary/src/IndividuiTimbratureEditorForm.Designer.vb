@@ -70,12 +70,12 @@ Partial Class IndividuiTimbratureEditorForm
         '
         'btnOK
         '
-        Me.btnOK.FdButtonType = Vellelio.UI.Enums.ButtonType.Normal
+        Me.btnOK.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnOK.Location = New System.Drawing.Point(800, 3)
         '
         'btnCancel
         '
-        Me.btnCancel.FdButtonType = Vellelio.UI.Enums.ButtonType.Normal
+        Me.btnCancel.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnCancel.Location = New System.Drawing.Point(16458, 3)
         '
         'chkCaricamentoRicorsivo
@@ -162,7 +162,7 @@ Partial Class IndividuiTimbratureEditorForm
         '
         'btnSearchNegozio
         '
-        Me.btnSearchNegozio.FdButtonType = Vellelio.UI.Enums.ButtonType.Search
+        Me.btnSearchNegozio.FdButtonType = Vellelio.UI.Enums.ButtonType.Indagine
         Me.btnSearchNegozio.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnSearchNegozio.FdTranslate = True
         Me.btnSearchNegozio.FlatStyle = System.Windows.Forms.FlatStyle.Popup
@@ -186,7 +186,7 @@ Partial Class IndividuiTimbratureEditorForm
         '
         'btnSearchIndividuo
         '
-        Me.btnSearchIndividuo.FdButtonType = Vellelio.UI.Enums.ButtonType.Search
+        Me.btnSearchIndividuo.FdButtonType = Vellelio.UI.Enums.ButtonType.Indagine
         Me.btnSearchIndividuo.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnSearchIndividuo.FdTranslate = True
         Me.btnSearchIndividuo.FlatStyle = System.Windows.Forms.FlatStyle.Popup
@@ -367,7 +367,7 @@ Partial Class IndividuiTimbratureEditorForm
         '
         'btnSearchCodiceIButton
         '
-        Me.btnSearchCodiceIButton.FdButtonType = Vellelio.UI.Enums.ButtonType.Search
+        Me.btnSearchCodiceIButton.FdButtonType = Vellelio.UI.Enums.ButtonType.Indagine
         Me.btnSearchCodiceIButton.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnSearchCodiceIButton.FdTranslate = True
         Me.btnSearchCodiceIButton.FlatStyle = System.Windows.Forms.FlatStyle.Popup
@@ -390,7 +390,7 @@ Partial Class IndividuiTimbratureEditorForm
         '
         'btnSearchCodiceLettore
         '
-        Me.btnSearchCodiceLettore.FdButtonType = Vellelio.UI.Enums.ButtonType.Search
+        Me.btnSearchCodiceLettore.FdButtonType = Vellelio.UI.Enums.ButtonType.Indagine
         Me.btnSearchCodiceLettore.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnSearchCodiceLettore.FdTranslate = True
         Me.btnSearchCodiceLettore.FlatStyle = System.Windows.Forms.FlatStyle.Popup
@@ -416,7 +416,7 @@ Partial Class IndividuiTimbratureEditorForm
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.ClientSize = New System.Drawing.Size(1016, 246)
         Me.Controls.Add(Me.pnlMain)
-        Me.FdSetFirstStatusAction = Vellelio.UI.FdFormBase.FdSetFirstStatusActions.FirstControl
+        Me.FdSetFirstStatusAction = Vellelio.UI.FdFormBase.FdSetFirstStatusActions.OnLoad
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "IndividuiTimbratureEditorForm"
         Me.Text = "Timbrature individui"

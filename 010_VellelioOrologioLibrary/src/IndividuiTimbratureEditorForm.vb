@@ -32,7 +32,7 @@ Public Class IndividuiTimbratureEditorForm
     ''' <summary>
     ''' Hidden from the designer's property grid; it is set in code before the form loads.
     ''' </summary>
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Friend Property AdWidth() As Integer
         Get
             Return _width
@@ -196,7 +196,7 @@ Public Class IndividuiTimbratureEditorForm
         End If
 
         'Esistenza 
-        If FdMode = Mode.editInsert OrElse FdMode = Mode.modeInsert Then
+        If FdMode = Mode.DuplicateRecord OrElse FdMode = Mode.CreateNewRecord Then
             ' The duplicate check runs only when inserting, on the Individuo and tick key. Editing
             ' cannot change the key, because the key controls are disabled in that mode.
             If _dbOrologio.IndividuiTimbrature.Exists(Convert.ToInt32(txtIndividuo.FdValue), txtTick.FdValue) Then
@@ -298,7 +298,7 @@ Public Class IndividuiTimbratureEditorForm
            FdWorkingRow, txtTick)
 
         'Se è un nuovo record imposta un nuovo tick
-        If FdMode = Mode.editInsert Then
+        If FdMode = Mode.DuplicateRecord Then
             ' FdSetFields runs in both directions, so in editInsert every call replaces the tick
             ' with the current Now.Ticks. The tick saved with a new record is the one taken on the
             ' last video-to-row move, not the one first shown.
@@ -307,7 +307,7 @@ Public Class IndividuiTimbratureEditorForm
         End If
 
         ' Data
-        If direction = Common.Base.DirectionEnum.rowToVideo Then
+        If direction = Common.Base.DirectionEnum.FromRow Then
             Common.Base.TextBoxMoveValue(direction, _
                 _dbOrologio.vwIndividuiTimbrature.DataOraColumn.ColumnName, _
                 FdWorkingRow, dtpData)
@@ -352,11 +352,11 @@ Public Class IndividuiTimbratureEditorForm
         ' that case.
         If Not IsHandleCreated Then Return
 
-        FdSetFields(Common.Base.DirectionEnum.rowToVideo)
+        FdSetFields(Common.Base.DirectionEnum.FromRow)
 
         ' Descriptions are decoded only in these two modes. In other modes the description boxes
         ' keep their earlier text.
-        If FdMode = Mode.modeEdit Or FdMode = Mode.editInsert Then
+        If FdMode = Mode.ModifyExistingRecord Or FdMode = Mode.DuplicateRecord Then
             AdDecodeNegozio()
             AdDecodeIndividuo()
         End If
@@ -365,7 +365,7 @@ Public Class IndividuiTimbratureEditorForm
     End Sub
 
     Protected Overrides Sub FdFromVideoToRow()
-        FdSetFields(Common.Base.DirectionEnum.videoToRow)
+        FdSetFields(Common.Base.DirectionEnum.ToRow)
     End Sub
 
     Protected Overrides Function FdCommitChanges() As Boolean
@@ -378,9 +378,9 @@ Public Class IndividuiTimbratureEditorForm
             ' Int32, then the tick. A mismatch or a changed tick leaves newRow as Nothing.
             newRow = FdDataset.Tables(FdTableName).Rows.Find(New Object() {Convert.ToInt32(txtIndividuo.FdValue), txtTick.FdValue})
 
-            If FdMode = Mode.modeEdit Then
+            If FdMode = Mode.ModifyExistingRecord Then
                 If _refreshOwnerOnRecordChangedIndex Then
-                    FdOwnerControl.FdUpdateListViewRow(FdCurrentRowIndex(False, False), newRow)
+                    FdOwnerControl.FdUpdateListViewRow(FdCurrentElementIndex, newRow)
 
                     _isUpdateListOnEdit = True
                 End If
@@ -406,7 +406,7 @@ Public Class IndividuiTimbratureEditorForm
         tDataRow = FdDataset.Tables(FdTableName)
 
         'enum entrata/uscita
-        Common.Base.ComboBoxBindToEnum(Me.cmbEntrataUscita, GetType(IndividuiTimbrature.EntrataUscitaEnum), Common.Base.ComboBoxEnumBindType.value, False)
+        Common.Base.ComboBoxBindToEnum(Me.cmbEntrataUscita, GetType(IndividuiTimbrature.EntrataUscitaEnum), Common.Base.ComboBoxEnumBindType.BindToName, False)
         ' The default direction is the first column of the first enum item. With an empty list,
         ' the column keeps its previous default.
         If Me.cmbEntrataUscita.Items.Count > 0 Then
@@ -427,9 +427,9 @@ Public Class IndividuiTimbratureEditorForm
     Protected Overrides Sub FdOnRecordIndexChanged(ByVal e As FdRowEventArgs)
         ' In edit mode the owner list follows the current record. In insert mode the list is
         ' scrolled to its last row.
-        If FdMode = Mode.modeEdit Then
+        If FdMode = Mode.ModifyExistingRecord Then
             FdOwnerControl.FdSelectItem(e.RowPosition)
-        ElseIf FdMode = Mode.modeInsert Then
+        ElseIf FdMode = Mode.CreateNewRecord Then
             If FdOwnerControl.FdRowsCount > 0 Then
                 FdOwnerControl.lsvSearchResults.EnsureVisible(FdOwnerControl.FdRowsCount - 1)
             End If

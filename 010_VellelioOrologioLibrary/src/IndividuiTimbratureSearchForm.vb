@@ -18,7 +18,7 @@ Public Class IndividuiTimbratureSearchForm
     ''' Read only at Load to pick the connection string; Load then replaces it with AdDBOrologio's
     ''' database.
     ''' </summary>
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public Property AdDatabase() As Data.FdDatabase
         Get
             Return Me.cntSearch.FdDatabase
@@ -111,7 +111,7 @@ Public Class IndividuiTimbratureSearchForm
 
         ' Layout is keyed by table name and context, the same pair used when saving on close, so
         ' it must run after FdTableName is set.
-        Me.cntSearch.FdConfiguration = UI.Common.Base.ReadFromDocumentsAndSettings(Me.cntSearch.FdTableName, _context, "", UI.Common.Base.ProfonditaDiLetturaXMLEnum.FdConStruttura, True, False)
+        Me.cntSearch.FdConfiguration = UI.Common.Base.ReadFromDocumentsAndSettings(Me.cntSearch.FdTableName, _context, "", UI.Common.Base.ProfonditaDiLetturaXMLEnum.Sviluppatore, True, False)
 
         ' The control stays hidden until its database, tables and layout are set.
         Me.cntSearch.Visible = True

@@ -67,12 +67,12 @@ Partial Class LettoriEditorForm
         '
         'btnOK
         '
-        Me.btnOK.FdButtonType = Vellelio.UI.Enums.ButtonType.NonSpecificato
+        Me.btnOK.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnOK.Location = New System.Drawing.Point(5698, 3)
         '
         'btnCancel
         '
-        Me.btnCancel.FdButtonType = Vellelio.UI.Enums.ButtonType.NonSpecificato
+        Me.btnCancel.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnCancel.Location = New System.Drawing.Point(5778, 3)
         '
         'chkCaricamentoRicorsivo
@@ -147,7 +147,7 @@ Partial Class LettoriEditorForm
         '
         'btnSearchNegozio
         '
-        Me.btnSearchNegozio.FdButtonType = Vellelio.UI.Enums.ButtonType.Ricerca
+        Me.btnSearchNegozio.FdButtonType = Vellelio.UI.Enums.ButtonType.Indagine
         Me.btnSearchNegozio.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnSearchNegozio.FdTranslate = True
         Me.btnSearchNegozio.FlatStyle = System.Windows.Forms.FlatStyle.Popup
@@ -203,7 +203,7 @@ Partial Class LettoriEditorForm
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.ClientSize = New System.Drawing.Size(1016, 114)
         Me.Controls.Add(Me.pnlMain)
-        Me.FdSetFirstStatusAction = Vellelio.UI.FdFormBase.FdSetFirstStatusActions.BeforeConstraintsSetting
+        Me.FdSetFirstStatusAction = Vellelio.UI.FdFormBase.FdSetFirstStatusActions.OnLoad
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "LettoriEditorForm"
         Me.Text = "Lettori"

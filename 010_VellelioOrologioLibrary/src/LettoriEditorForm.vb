@@ -35,7 +35,7 @@ Public Class LettoriEditorForm
         End Set
     End Property
 
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Friend Property AdWidth() As Integer
         Get
             Return _width
@@ -128,7 +128,7 @@ Public Class LettoriEditorForm
 
         ' The duplicate check runs only for new records. In edit mode the code is read-only, so it
         ' cannot collide.
-        If Me.FdMode = FdEditorBaseForm.Mode.ModeNew OrElse Me.FdMode = FdEditorBaseForm.Mode.ModeNewFromContext Then
+        If Me.FdMode = FdEditorBaseForm.Mode.CreateNewRecord OrElse Me.FdMode = FdEditorBaseForm.Mode.DuplicateRecord Then
             If _dbOrologio.Lettori.Exists(Me.txtCodiceLettore.Text) Then
                 MsgBox_Fatto.Warning(Me, Traduci("Il record esiste già"), False)
 
@@ -171,10 +171,10 @@ Public Class LettoriEditorForm
     Protected Overrides Sub FdFromRowToVideo()
         If Not Me.IsHandleCreated Then Exit Sub
 
-        FdSetFields(Common.Base.DirectionEnum.RowToVideo)
+        FdSetFields(Common.Base.DirectionEnum.FromRow)
 
         ' The shop is decoded only in modes where the loaded row already carries one.
-        If Me.FdMode = FdEditorBaseForm.Mode.ModeNewFromContext OrElse Me.FdMode = FdEditorBaseForm.Mode.ModeEdit Then
+        If Me.FdMode = FdEditorBaseForm.Mode.DuplicateRecord OrElse Me.FdMode = FdEditorBaseForm.Mode.ModifyExistingRecord Then
             AdDecodeNegozio()
         End If
 
@@ -185,7 +185,7 @@ Public Class LettoriEditorForm
         ' Assegna alla riga di lavoro i valori della form
         With Me.FdWorkingRow
 
-            Me.FdSetFields(Common.Base.DirectionEnum.VideoToRow)
+            Me.FdSetFields(Common.Base.DirectionEnum.ToRow)
 
         End With
     End Sub
@@ -195,15 +195,15 @@ Public Class LettoriEditorForm
 
         Dim row As DataRow
         Try
-            DatabaseFunctions.CommitDatabase(Me.FdDatabase, Me.FdDataset)
+            Utilities.DatabaseFunctions.CommitDatabase(Me.FdDatabase, Me.FdDataset)
 
             ' The code is the key value used for the lookup, so the table needs a single-column
             ' primary key.
             row = Me.FdDataset.Tables(Me.FdTableName).Rows.Find(New Object() {Me.txtCodiceLettore.Text})
 
-            If Me.FdMode = Mode.ModeEdit Then
+            If Me.FdMode = Mode.ModifyExistingRecord Then
                 If Me._refreshOwnerOnRecordChangedIndex Then
-                    Me.FdOwnerControl.FdUpdateListViewRow(Me.FdCurrentRowIndex, row)
+                    Me.FdOwnerControl.FdUpdateListViewRow(Me.FdCurrentElementIndex, row)
                     Me._isUpdateListOnEdit = True
                 End If
             End If
@@ -230,9 +230,9 @@ Public Class LettoriEditorForm
     End Sub
 
     Protected Overrides Sub FdOnRecordIndexChanged(ByVal e As FdRowEventArgs)
-        If Me.FdMode = Mode.ModeEdit Then
+        If Me.FdMode = Mode.ModifyExistingRecord Then
             Me.FdOwnerControl.FdSelectItem(e.RowPosition)
-        ElseIf Me.FdMode = Mode.ModeNew Then
+        ElseIf Me.FdMode = Mode.CreateNewRecord Then
             ' Scrolls to the last item, where the new record appears; an empty list is skipped.
             If Me.FdOwnerControl.FdRowsCount > 0 Then Me.FdOwnerControl.lsvSearchResults.EnsureVisible(Me.FdOwnerControl.FdRowsCount - 1)
         End If

@@ -120,7 +120,7 @@ Partial Class LettoriSearchForm
         Me.cntSearch.FdNonEseguireIlSortSullaTabellaInMemoriaACausaDellaPresenzaNellaClausolaORDERBYDiColonneComplesse = False
         Me.cntSearch.FdQueryCommandTextStopMessageWithNoWhere1Equals1 = True
         Me.cntSearch.FdRecordEditorFormFullTypeName = Nothing
-        Me.cntSearch.FdRecordEditorFormOpenMode = Vellelio.UI.FdEditorBaseForm.OpenMode.AUndefined
+        Me.cntSearch.FdRecordEditorFormOpenMode = Vellelio.UI.FdEditorBaseForm.OpenMode.Modal
         Me.cntSearch.FdRemoveFocusOnListviewAfterSearch = True
         Me.cntSearch.FdReportForm = Nothing
         Me.cntSearch.FdSearchResults = Nothing
@@ -179,7 +179,7 @@ Partial Class LettoriSearchForm
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.ClientSize = New System.Drawing.Size(1016, 739)
         Me.Controls.Add(Me.pnlMain)
-        Me.FdSetFirstStatusAction = Vellelio.UI.FdFormBase.FdSetFirstStatusActions.SolidaliInControllo
+        Me.FdSetFirstStatusAction = Vellelio.UI.FdFormBase.FdSetFirstStatusActions.OnLoad
         Me.FdShowLogo = False
         Me.MinimumSize = New System.Drawing.Size(704, 528)
         Me.Name = "LettoriSearchForm"

@@ -130,7 +130,7 @@ Public Class LettoriSearchForm
 
         ' Settings are keyed by table name and context, so this must follow the FdTableName
         ' assignment. Closed writes them back under the same key.
-        cntSearch.FdConfiguration = Vellelio.UI.Common.Base.ReadFromDocumentsAndSettings(cntSearch.FdTableName, _context, "", Vellelio.UI.Common.Base.ProfonditaDiLetturaXMLEnum.Completa, True, False)
+        cntSearch.FdConfiguration = Vellelio.UI.Common.Base.ReadFromDocumentsAndSettings(cntSearch.FdTableName, _context, "", Vellelio.UI.Common.Base.ProfonditaDiLetturaXMLEnum.Sviluppatore, True, False)
         ' The control starts hidden and is shown only once it is fully configured.
         cntSearch.Visible = True
     End Sub

@@ -190,7 +190,7 @@ Partial Class MainForm
         Me.Controls.Add(Me.btnLettori)
         Me.Controls.Add(Me.btnIndividui)
         Me.Controls.Add(Me.btniButton)
-        Me.FdSetFirstStatusAction = Vellelio.UI.FdFormBase.FdSetFirstStatusActions.Year
+        Me.FdSetFirstStatusAction = Vellelio.UI.FdFormBase.FdSetFirstStatusActions.OnLoad
         Me.FdShowLogo = False
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Name = "MainForm"

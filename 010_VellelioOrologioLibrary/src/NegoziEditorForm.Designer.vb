@@ -68,12 +68,12 @@ Inherits Vellelio.UI.FdEditorBaseForm
         '
         'btnOK
         '
-        Me.btnOK.FdButtonType = Vellelio.UI.Enums.ButtonType.None
+        Me.btnOK.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnOK.Location = New System.Drawing.Point(7258, 3)
         '
         'btnCancel
         '
-        Me.btnCancel.FdButtonType = Vellelio.UI.Enums.ButtonType.None
+        Me.btnCancel.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnCancel.Location = New System.Drawing.Point(7338, 3)
         '
         'chkCaricamentoRicorsivo
@@ -152,7 +152,7 @@ Inherits Vellelio.UI.FdEditorBaseForm
         '
         'btnSearchGruppoDiNegozi
         '
-        Me.btnSearchGruppoDiNegozi.FdButtonType = Vellelio.UI.Enums.ButtonType.Search
+        Me.btnSearchGruppoDiNegozi.FdButtonType = Vellelio.UI.Enums.ButtonType.Indagine
         Me.btnSearchGruppoDiNegozi.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnSearchGruppoDiNegozi.FdTranslate = True
         Me.btnSearchGruppoDiNegozi.FlatStyle = System.Windows.Forms.FlatStyle.Popup
@@ -218,7 +218,7 @@ Inherits Vellelio.UI.FdEditorBaseForm
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.ClientSize = New System.Drawing.Size(1016, 135)
         Me.Controls.Add(Me.pnlMain)
-        Me.FdSetFirstStatusAction = Vellelio.UI.FdFormBase.FdSetFirstStatusActions.Record
+        Me.FdSetFirstStatusAction = Vellelio.UI.FdFormBase.FdSetFirstStatusActions.OnLoad
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "NegoziEditorForm"
         Me.Text = "Negozi"

@@ -168,7 +168,7 @@ Public Class NegoziEditorForm
 
         ' In rewrite mode the record already exists, so Exists would always match the record being
         ' edited.
-        If (FdMode = FdEditorBaseForm.Mode.NewRecord Or FdMode = FdEditorBaseForm.Mode.DuplicateRecord) Then
+        If (FdMode = FdEditorBaseForm.Mode.CreateNewRecord Or FdMode = FdEditorBaseForm.Mode.DuplicateRecord) Then
             If _dbOrologio.Negozi.Exists(CInt(txtNegozio.FdValue)) Then
                 MsgBox_Fatto.Warning(Me, Shortcut.Traduci("Il record esiste già"), False)
                 txtNegozio.Focus()
@@ -231,11 +231,11 @@ Public Class NegoziEditorForm
 
 
         ' Trasferimento del record verso le variabili video
-        FdSetFields(Common.Base.DirectionEnum.FromRowToVideo)
+        FdSetFields(Common.Base.DirectionEnum.FromRow)
 
         ' Only rewrite and duplicate modes decode the group loaded from the row; new-record mode
         ' does not.
-        If FdMode = FdEditorBaseForm.Mode.RewriteRecord Or FdMode = FdEditorBaseForm.Mode.DuplicateRecord Then
+        If FdMode = FdEditorBaseForm.Mode.ModifyExistingRecord Or FdMode = FdEditorBaseForm.Mode.DuplicateRecord Then
             ' Decodifiche
             AdDecodeGruppoDiNegozi()
         End If
@@ -252,7 +252,7 @@ Public Class NegoziEditorForm
         Dim Row As DataRow = FdWorkingRow
 
         ' Trasferimento delle variabili video verso il record
-        FdSetFields(Common.Base.DirectionEnum.FromVideoToRow)
+        FdSetFields(Common.Base.DirectionEnum.ToRow)
 
     End Sub
 #End Region
@@ -263,7 +263,7 @@ Public Class NegoziEditorForm
         Try
 
             ' Aggiorno il database
-            DatabaseFunctions.CommitDatabase(FdDatabase, FdDataset)
+            Utilities.DatabaseFunctions.CommitDatabase(FdDatabase, FdDataset)
 
             ' Ricerco la nuova posizione del record in memoria dopo la modifica
             ' per permettere il riposizionamento sullo stesso record se la modifica
@@ -273,9 +273,9 @@ Public Class NegoziEditorForm
                 ' number alone being the table key.
                 Dim Row As DataRow = .Find(CInt(txtNegozio.FdValue))
 
-                If FdMode = FdEditorBaseForm.Mode.RewriteRecord Then
+                If FdMode = FdEditorBaseForm.Mode.ModifyExistingRecord Then
                     If _refreshOwnerOnRecordChangedIndex Then
-                        FdOwnerControl.FdUpdateListViewRow(FdCurrentRowIndex, Row)
+                        FdOwnerControl.FdUpdateListViewRow(FdCurrentElementIndex, Row)
                         _isUpdateListOnEdit = True
                     End If
                 End If
@@ -317,11 +317,11 @@ Public Class NegoziEditorForm
 
 #Region " FdOnRecordIndexChanged "
     Protected Overrides Sub FdOnRecordIndexChanged(ByVal e As Vellelio.UI.FdRowEventArgs)
-        If FdMode = FdEditorBaseForm.Mode.RewriteRecord Then
+        If FdMode = FdEditorBaseForm.Mode.ModifyExistingRecord Then
             ' Keeps the owner list selection on the record being browsed.
             FdOwnerControl.FdSelectItem(e.RowPosition)
 
-        ElseIf FdMode = FdEditorBaseForm.Mode.NewRecord Then
+        ElseIf FdMode = FdEditorBaseForm.Mode.CreateNewRecord Then
             ' Viene scrollata la listview di riferimento
             If FdOwnerControl.FdRowsCount > 0 Then
                 ' Scrolls to the last row of the owner list. The count check keeps EnsureVisible

@@ -177,7 +177,7 @@ Partial Class NegoziSearchForm
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.ClientSize = New System.Drawing.Size(1016, 739)
         Me.Controls.Add(Me.pnlMain)
-        Me.FdSetFirstStatusAction = Vellelio.UI.FdFormBase.FdSetFirstStatusActions.EnumFdFormSetFirstStatusPosizioneLayout
+        Me.FdSetFirstStatusAction = Vellelio.UI.FdFormBase.FdSetFirstStatusActions.OnLoad
         Me.FdShowLogo = False
         Me.MinimumSize = New System.Drawing.Size(704, 528)
         Me.Name = "NegoziSearchForm"

@@ -101,7 +101,7 @@ Partial Class NuovoUtenteForm
         Me.Controls.Add(Me.btnAnnulla)
         Me.Controls.Add(Me.btnConferma)
         Me.Controls.Add(Me.lblNomeUtente)
-        Me.FdSetFirstStatusAction = Vellelio.UI.FdFormBase.FdSetFirstStatusActions.FdShowMainMessage
+        Me.FdSetFirstStatusAction = Vellelio.UI.FdFormBase.FdSetFirstStatusActions.OnLoad
         Me.FdShowLogo = False
         Me.FdShowStatusBar = False
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle

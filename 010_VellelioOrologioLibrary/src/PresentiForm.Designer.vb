@@ -301,7 +301,7 @@ Partial Class PresentiForm
         Me.cntGruppi.FdListViewBackColorError = System.Drawing.Color.OrangeRed
         Me.cntGruppi.FdSetErrorText = ""
         Me.cntGruppi.FdSetLabel = "Gruppi (definiti sul negozio abituale)"
-        Me.cntGruppi.FdShowButtons = Vellelio.Commerce.UI.FdFiltriControlExt.BottoniAVideoEnum.Invertedi
+        Me.cntGruppi.FdShowButtons = Vellelio.Commerce.UI.FdFiltriControlExt.BottoniAVideoEnum.EntrambiBottoni
         Me.cntGruppi.Location = New System.Drawing.Point(0, 0)
         Me.cntGruppi.Name = "cntGruppi"
         Me.cntGruppi.Size = New System.Drawing.Size(192, 310)
@@ -315,8 +315,8 @@ Partial Class PresentiForm
         Me.Controls.Add(Me.cntSearchPresenti)
         Me.Controls.Add(Me.cntGruppi)
         Me.Controls.Add(Me.pnlBottom)
-        Me.FdDataSavingMode = Vellelio.UI.FdExtensionBaseForm.DataSavingMode.Document
-        Me.FdSetFirstStatusAction = Vellelio.UI.FdFormBase.FdSetFirstStatusActions.SearchOnPriInput
+        Me.FdDataSavingMode = Vellelio.UI.FdExtensionBaseForm.DataSavingMode.Manual
+        Me.FdSetFirstStatusAction = Vellelio.UI.FdFormBase.FdSetFirstStatusActions.OnLoad
         Me.FdShowLogo = False
         Me.Name = "PresentiForm"
         Me.ShowInTaskbar = False

@@ -35,7 +35,7 @@ Public Class PresentiForm
         cntSearchPresenti.FdSQLSort = "NegozioAbituale, Individuo"
         ' Shop mode fixes the list to today and to this shop and hides the filters.
         If Chiamante = ChiamanteEnum.Negozio Then
-            FdDataSavingMode = FdExtensionBaseForm.DataSavingMode.OraPC
+            FdDataSavingMode = Vellelio.UI.FdExtensionBaseForm.DataSavingMode.None
             Me.MaximizeBox = False
             Me.MinimizeBox = False
             dtpDal.FdValue = Today
@@ -58,7 +58,7 @@ Public Class PresentiForm
             dbRO.Negozi.Load()
             Me.WindowState = FormWindowState.Maximized
         End If
-        cntSearchPresenti.FdConfiguration = Vellelio.UI.Common.Base.ReadFromDocumentsAndSettings(ds.Presenti.TableName, contesto, "", Vellelio.UI.Common.Base.ProfonditaDiLetturaXMLEnum.Completa, True, False)
+        cntSearchPresenti.FdConfiguration = Vellelio.UI.Common.Base.ReadFromDocumentsAndSettings(ds.Presenti.TableName, contesto, "", Vellelio.UI.Common.Base.ProfonditaDiLetturaXMLEnum.Sviluppatore, True, False)
         cntSearchPresenti.Visible = True
         If Chiamante = ChiamanteEnum.Negozio Then
             ' The shop screen hides its search button, so it searches at once.
@@ -103,11 +103,11 @@ Public Class PresentiForm
         Else
             filtriCentrale = where & " AND " & CrLf()
         End If
-        filtriCentrale &= "DataOra BETWEEN " & SQLDateToStringTraApici(dtpDal.FdValue) & CrLf()
+        filtriCentrale &= "DataOra BETWEEN " & Env.SQLDateToStringTraApici(dtpDal.FdValue) & CrLf()
         Dim strnDataOra As String
         ' Extends the end of the range to the last second of the "Al" day, so 10-03 00:00 becomes
         ' 10-03 23:59:59 and that whole day is included.
-        strnDataOra = "AND " & SQLDateTimeToStringTraApici(dtpAl.FdValue.AddHours(23).AddMinutes(59).AddSeconds(59)) & CrLf()
+        strnDataOra = "AND " & Env.SQLDateTimeToStringTraApici(dtpAl.FdValue.AddHours(23).AddMinutes(59).AddSeconds(59)) & CrLf()
         filtriCentrale &= strnDataOra
         If cntSearchPresenti.FdGetSQLFilter("", False, False) <> "" Then
             filtriCentrale &= "AND " & cntSearchPresenti.FdGetSQLFilter("", False, False) & CrLf()

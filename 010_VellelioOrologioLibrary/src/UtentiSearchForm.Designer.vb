@@ -120,7 +120,7 @@ Partial Class UtentiSearchForm
         Me.cntSearchUtenti.FdNonEseguireIlSortSullaTabellaInMemoriaACausaDellaPresenzaNellaClausolaORDERBYDiColonneComplesse = False
         Me.cntSearchUtenti.FdQueryCommandTextStopMessageWithNoWhere1Equals1 = True
         Me.cntSearchUtenti.FdRecordEditorFormFullTypeName = Nothing
-        Me.cntSearchUtenti.FdRecordEditorFormOpenMode = Vellelio.UI.FdEditorBaseForm.OpenMode.ShowOnlyEnabledProperties
+        Me.cntSearchUtenti.FdRecordEditorFormOpenMode = Vellelio.UI.FdEditorBaseForm.OpenMode.Modal
         Me.cntSearchUtenti.FdRemoveFocusOnListviewAfterSearch = True
         Me.cntSearchUtenti.FdReportForm = Nothing
         Me.cntSearchUtenti.FdSearchResults = Nothing
@@ -161,7 +161,7 @@ Partial Class UtentiSearchForm
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(992, 373)
         Me.Controls.Add(Me.cntSearchUtenti)
-        Me.FdSetFirstStatusAction = Vellelio.UI.FdFormBase.FdSetFirstStatusActions.StartSearch
+        Me.FdSetFirstStatusAction = Vellelio.UI.FdFormBase.FdSetFirstStatusActions.OnLoad
         Me.FdShowLogo = False
         Me.Name = "UtentiSearchForm"
         Me.Text = "Presenze individui"

@@ -15,7 +15,7 @@ Public Class UtentiSearchForm
             .FdDataset = dbSys.DataSet
             .FdTableName = dbSys.CfgNomiUtenti_AmbientiDiEsecuzione.Table.TableName
             .FdRecordEditorFormFullTypeName = GetType(iButtonEditorForm).FullName
-            .FdConfiguration = Vellelio.UI.Common.Base.ReadFromDocumentsAndSettings(.FdTableName, _contesto, "", Vellelio.UI.Common.Base.ProfonditaDiLetturaXMLEnum.Tutti, True, False)
+            .FdConfiguration = Vellelio.UI.Common.Base.ReadFromDocumentsAndSettings(.FdTableName, _contesto, "", Vellelio.UI.Common.Base.ProfonditaDiLetturaXMLEnum.Sviluppatore, True, False)
             .Visible = True
         End With
 

@@ -63,12 +63,12 @@ Partial Class iButtonEditorForm
         '
         'btnOK
         '
-        Me.btnOK.FdButtonType = Vellelio.UI.Enums.ButtonType.OK
+        Me.btnOK.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnOK.Location = New System.Drawing.Point(1000, 3)
         '
         'btnCancel
         '
-        Me.btnCancel.FdButtonType = Vellelio.UI.Enums.ButtonType.OK
+        Me.btnCancel.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnCancel.Location = New System.Drawing.Point(7858, 3)
         '
         'chkCaricamentoRicorsivo
@@ -143,7 +143,7 @@ Partial Class iButtonEditorForm
         '
         'btnSearchIndividuo
         '
-        Me.btnSearchIndividuo.FdButtonType = Vellelio.UI.Enums.ButtonType.Search
+        Me.btnSearchIndividuo.FdButtonType = Vellelio.UI.Enums.ButtonType.Indagine
         Me.btnSearchIndividuo.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnSearchIndividuo.FdTranslate = True
         Me.btnSearchIndividuo.FlatStyle = System.Windows.Forms.FlatStyle.Popup
@@ -199,7 +199,7 @@ Partial Class iButtonEditorForm
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.ClientSize = New System.Drawing.Size(1016, 114)
         Me.Controls.Add(Me.pnlMain)
-        Me.FdSetFirstStatusAction = Vellelio.UI.FdFormBase.FdSetFirstStatusActions.SaveStatusOnly
+        Me.FdSetFirstStatusAction = Vellelio.UI.FdFormBase.FdSetFirstStatusActions.OnLoad
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "iButtonEditorForm"
         Me.Text = "iButton"

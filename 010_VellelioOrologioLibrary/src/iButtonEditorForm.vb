@@ -103,7 +103,7 @@ Public Class iButtonEditorForm
             MsgBox_Fatto.Warning(Me, Traduci("Il campo") & " " & lblCodiceIButton.Text & " " & Traduci("non può contenere degli spazi"), False)
             txtCodiceIButton.Focus()
             Return False
-        ElseIf (Me.FdMode = Vellelio.UI.FdEditorBaseForm.Mode.View_Mode OrElse Me.FdMode = Vellelio.UI.FdEditorBaseForm.Mode.Insert_Mode) AndAlso _dbOrologio.IButton.Exists(txtCodiceIButton.Text) Then
+        ElseIf (Me.FdMode = Vellelio.UI.FdEditorBaseForm.Mode.DuplicateRecord OrElse Me.FdMode = Vellelio.UI.FdEditorBaseForm.Mode.CreateNewRecord) AndAlso _dbOrologio.IButton.Exists(txtCodiceIButton.Text) Then
             MsgBox_Fatto.Warning(Me, Traduci("Il record esiste già"), False)
             txtCodiceIButton.Focus()
             Return False
@@ -112,8 +112,8 @@ Public Class iButtonEditorForm
     End Function
 
     Protected Overrides Sub FdSetConstraints()
-        TextBoxSetConstraints(Me.FdDatabase, _dbOrologio.vwiButton.CodiceIButtonColumn.ColumnName, FdTableName, txtCodiceIButton)
-        TextBoxSetConstraints(Me.FdDatabase, _dbOrologio.vwiButton.IndividuoColumn.ColumnName, FdTableName, txtIndividuo)
+        Common.Base.TextBoxSetConstraints(Me.FdDatabase, _dbOrologio.vwiButton.CodiceIButtonColumn.ColumnName, FdTableName, txtCodiceIButton)
+        Common.Base.TextBoxSetConstraints(Me.FdDatabase, _dbOrologio.vwiButton.IndividuoColumn.ColumnName, FdTableName, txtIndividuo)
     End Sub
 
     Protected Overrides Sub FdEnableKeyControls()
@@ -127,18 +127,18 @@ Public Class iButtonEditorForm
     End Sub
 
     Private Sub FdSetFields(ByVal direction As Common.Base.DirectionEnum)
-        TextBoxMoveValue(direction, _dbOrologio.vwiButton.CodiceIButtonColumn.ColumnName, Me.FdWorkingRow, txtCodiceIButton)
-        TextBoxMoveValue(direction, _dbOrologio.vwiButton.IndividuoColumn.ColumnName, Me.FdWorkingRow, txtIndividuo)
+        Common.Base.TextBoxMoveValue(direction, _dbOrologio.vwiButton.CodiceIButtonColumn.ColumnName, Me.FdWorkingRow, txtCodiceIButton)
+        Common.Base.TextBoxMoveValue(direction, _dbOrologio.vwiButton.IndividuoColumn.ColumnName, Me.FdWorkingRow, txtIndividuo)
     End Sub
 
     Protected Overrides Sub FdFromRowToVideo()
         ' Field transfer is skipped until the window handle exists.
         If Not IsHandleCreated Then Exit Sub
 
-        Me.FdSetFields(Common.Base.DirectionEnum.TableToVideo)
+        Me.FdSetFields(Common.Base.DirectionEnum.FromRow)
 
         ' The person's name is decoded only for existing records, in Edit_Mode or View_Mode.
-        If FdMode = FdEditorBaseForm.Mode.Edit_Mode Or FdMode = FdEditorBaseForm.Mode.View_Mode Then
+        If FdMode = FdEditorBaseForm.Mode.ModifyExistingRecord Or FdMode = FdEditorBaseForm.Mode.DuplicateRecord Then
             Me.AdDecodeIndividuo()
         End If
 
@@ -149,7 +149,7 @@ Public Class iButtonEditorForm
     Protected Overrides Sub FdFromVideoToRow()
 
         Dim dr As DataRow = FdWorkingRow
-        FdSetFields(Common.Base.DirectionEnum.VideoToTable)
+        FdSetFields(Common.Base.DirectionEnum.ToRow)
 
     End Sub
 
@@ -158,13 +158,13 @@ Public Class iButtonEditorForm
         Dim dr As DataRow
 
         Try
-            CommitDatabase(Me.FdDatabase, Me.FdDataset)
+            Utilities.DatabaseFunctions.CommitDatabase(Me.FdDatabase, Me.FdDataset)
             ' Find with a single value requires the table's primary key to be the code column
             ' alone.
             dr = Me.FdDataset.Tables(Me.FdTableName).Rows.Find(New Object() {txtCodiceIButton.Text})
-            If FdMode = Mode.Edit_Mode Then
+            If FdMode = Mode.ModifyExistingRecord Then
                 If _refreshOwnerOnRecordChangedIndex Then
-                    FdOwnerControl.FdUpdateListViewRow(Me.FdCurrentRowIndex, dr)
+                    FdOwnerControl.FdUpdateListViewRow(Me.FdCurrentElementIndex, dr)
                     ' This makes OnClosed rerun the owner's search and reselect the row.
                     Me._isUpdateListOnEdit = True
                 End If
@@ -195,9 +195,9 @@ Public Class iButtonEditorForm
     End Sub
 
     Protected Overrides Sub FdOnRecordIndexChanged(ByVal e As FdRowEventArgs)
-        If FdMode = Mode.Edit_Mode Then
+        If FdMode = Mode.ModifyExistingRecord Then
             Me.FdOwnerControl.FdSelectItem(e.RowPosition)
-        ElseIf Me.FdMode = Mode.Insert_Mode Then
+        ElseIf Me.FdMode = Mode.CreateNewRecord Then
             ' This guard avoids passing -1 to EnsureVisible when the list is empty.
             If FdOwnerControl.FdRowsCount > 0 Then
                 FdOwnerControl.lsvSearchResults.EnsureVisible(FdOwnerControl.FdRowsCount - 1)

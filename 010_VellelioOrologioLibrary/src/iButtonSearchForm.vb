@@ -22,7 +22,7 @@ Public Class iButtonSearchForm
     ''' Imposta/Restituisce il database utilizzato dal FundEngine per effettuare le indagini.
     ''' </summary>
     ''' <value>Una istanza di DB.Database utilizzata a scopo di indagine.</value>
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public Property AdDatabase() As Vellelio.Data.FdDatabase
         Get
             Return cntSearch.FdDatabase
@@ -115,7 +115,7 @@ Public Class iButtonSearchForm
 
         ' Settings are keyed by table name and context; Closed writes them back with the same
         ' keys, so both must stay in step.
-        cntSearch.FdConfiguration = Vellelio.UI.Common.Base.ReadFromDocumentsAndSettings(cntSearch.FdTableName, _context, "", Vellelio.UI.Common.Base.ProfonditaDiLetturaXMLEnum.Completa, True, False)
+        cntSearch.FdConfiguration = Vellelio.UI.Common.Base.ReadFromDocumentsAndSettings(cntSearch.FdTableName, _context, "", Vellelio.UI.Common.Base.ProfonditaDiLetturaXMLEnum.Sviluppatore, True, False)
 
         cntSearch.Visible = True
     End Sub

@@ -25,7 +25,8 @@ Module Main
         Dim NomeProcesso As String = Process.GetCurrentProcess().ProcessName
         Dim NomeProcesso64 As String = NomeProcesso.Replace("32Bit", "64Bit")
         Dim Processi32() As Process = Process.GetProcessesByName(NomeProcesso)
-        Dim Processi64() As Process = Process.GetProcessesByName(NomeProcesso64)
+        ' The 64-bit name is looked up only when it differs, else the running process counts twice.
+        Dim Processi64() As Process = If(NomeProcesso64 = NomeProcesso, New Process() {}, Process.GetProcessesByName(NomeProcesso64))
 
         ' The running process is counted in these lists, so the limit is 1.
         If Processi32.Length + Processi64.Length > 1 Then

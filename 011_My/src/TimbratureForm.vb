@@ -128,7 +128,7 @@ Public Class TimbratureForm
         If _
         MsgBox_Fatto.Question(Me, _
                               "Con questa azione verrà chiuso il programma di rilevazione delle timbrature" & Shortcut.CrLfDoppio & _
-                              "Confermi di voler chiudere questo programma?", MsgBox_Fatto.QuestionBoxDefaultButton.Button2) = _
+                              "Confermi di voler chiudere questo programma?", MsgBox_Fatto.QuestionBoxDefaultButton.No) = _
         DialogResult.Yes Then
             Me.Close()
         End If
@@ -287,14 +287,14 @@ Public Class TimbratureForm
             txtSoggetto.Text = db.Individui.Row.Nome & " " & db.Individui.Row.Cognome
 
 
-            ' Most recent punch of this person at this shop from Main.OraServer on; no row means
-            ' the next punch is an entry.
+            ' Most recent punch of this person at this shop from today (server time) on; no row
+            ' means the next punch is an entry.
             queryIndividui.CommandText = "SELECT TOP 1 * "
             queryIndividui.CommandText &= " FROM IndividuiTimbrature "
             queryIndividui.CommandText &= " WHERE Individuo = " & db.IButton.Row.Individuo.ToString
             queryIndividui.CommandText &= " AND Negozio = " & db.Negozi.Row.Negozio.ToString
             queryIndividui.CommandText &= " AND DataOra >= '" & _
-             Main.OraServer.ToString(Env.SQLDateFormat) & "' "
+             Now.AddSeconds(DifferenzaSecondi).ToString(Env.SQLDateFormat) & "' "
             queryIndividui.CommandText &= " ORDER BY DataOra DESC "
             queryIndividui.Execute()
 
@@ -350,20 +350,19 @@ Public Class TimbratureForm
     ''' </summary>
     Private Sub NessunButton(ByVal sender As Object, ByVal e As EventArgs)
         If letto Then
-            If Not globale.dbRO.IButton.Read(Vellelio.iButton.UltimoButtonLetto) Then
+            ' A key that can't be read again, or now belongs to someone else, writes no punch.
+            If Not globale.dbRO.IButton.Read(Vellelio.iButton.UltimoButtonLetto) OrElse _
+               Not db.IButton.Row.Individuo = dbRO.IButton.Row.Individuo Then
 
-                If Not db.IButton.Row.Individuo = dbRO.IButton.Row.Individuo Then
-
-                    txtAcquisita.ForeColor = Color.Red
-                    txtAcquisita.BackColor = Color.Yellow
-                    txtAcquisita.Text = "TIMBRATURA NON ACQUISITA (Incoerenza)"
-                    txtErrore.Text = "Ripetere la timbratura. (forse la connessione ad Internet è assente)"
-                    timerSenzaAzioni = 0
-                    timbraturaAcquisita = 8
-                    letto = False
-                    Vellelio.iButton.UltimoButtonLetto = ""
-
-                End If
+                txtAcquisita.ForeColor = Color.Red
+                txtAcquisita.BackColor = Color.Yellow
+                txtAcquisita.Text = "TIMBRATURA NON ACQUISITA (Incoerenza)"
+                txtErrore.Text = "Ripetere la timbratura. (forse la connessione ad Internet è assente)"
+                timerSenzaAzioni = 0
+                timbraturaAcquisita = 8
+                letto = False
+                Vellelio.iButton.UltimoButtonLetto = ""
+                Exit Sub
 
             End If
 
@@ -461,7 +460,7 @@ Public Class TimbratureForm
         iButton.InterrompiAscolto()
         timerInterno.Enabled = False
         Dim frm As New Vellelio.Orologio.Library.PresentiForm
-        frm.Chiamante = Vellelio.Orologio.Library.PresentiForm.ChiamanteEnum.TimbratureServizioSuPC
+        frm.Chiamante = Vellelio.Orologio.Library.PresentiForm.ChiamanteEnum.Negozio
         frm.ShowDialog(Me)
         iButton.PoniInAscolto(intervalloTimerIButtonInMillisecondi, tipiDiIButtonDaAscoltare)
         timerInterno.Enabled = True

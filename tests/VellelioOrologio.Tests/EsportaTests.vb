@@ -1,0 +1,59 @@
+Imports System.Reflection
+Imports Vellelio.Orologio.GestionePresenze
+Imports Xunit
+
+''' <summary>
+''' OR6: raw punches of 009 (EsportaTimbratureGrezzeForm): a filter is required; the chosen punches
+''' are marked exported with the date asked (InserimentoDataMarcaturaForm), the others stay not
+''' exported (Estratta 01/01/2000).
+''' </summary>
+<Collection("Forms")>
+Public Class EsportaTests
+
+    Private ReadOnly negozio As Integer = NewKey()
+    Private ReadOnly individuo As Integer = NewKey()
+
+    Public Sub New()
+        Ufficio.Avvia()
+        AddShopAndPerson(negozio, individuo, "Rossi")
+        For ora As Integer = 8 To 10
+            AddPunch(individuo, negozio, New Date(2024, 4, 2, ora, 0, 0), If(ora = 9, "U", "E"))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub TheChosenPunchesAreMarkedExportedWithTheDateAsked()
+        OnUiThread(Sub()
+                       Using risposte As New Risposte
+                           risposte.Altri("InserimentoDataMarcaturaForm") =
+                               Sub(f)
+                                   Dim data = CType(f, InserimentoDataMarcaturaForm)
+                                   data.dtpData.FdValue = New Date(2024, 4, 30)
+                                   data.btnConferma.PerformClick()
+                               End Sub
+                           Dim form As New EsportaTimbratureGrezzeForm
+                           form.Show()
+                           Pump()
+                           ' Without a filter nothing is searched.
+                           form.cntSearch.FdPerformSearch(False, False)
+                           Assert.Equal(0, form.cntSearch.FdRowsCount)
+
+                           form.cntSearch.FdSQLFilter = "Individuo = " & individuo
+                           form.cntSearch.FdPerformSearch(False, False)
+                           Assert.Equal(3, form.cntSearch.FdRowsCount)
+                           form.cntSearch.lsvSearchResults.Items(0).Selected = True
+                           form.cntSearch.lsvSearchResults.Items(2).Selected = True
+                           Dim scelti = {form.cntSearch.FdSelectedRowAt(0)("Tick"), form.cntSearch.FdSelectedRowAt(1)("Tick")}.Select(Function(t) CDec(t)).ToArray()
+                           Dim marca = CType(GetType(EsportaTimbratureGrezzeForm).GetField("_mniMarcaComeEsportateLeTimbratureSelezionate", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(form), MenuItem)
+                           marca.PerformClick()
+
+                           For Each r In Rows("OrologioFULL", "SELECT Tick, Estratta FROM IndividuiTimbrature WHERE Individuo = @0", individuo)
+                               Assert.Equal(If(scelti.Contains(CDec(r("Tick"))), New Date(2024, 4, 30), New Date(2000, 1, 1)), CDate(r("Estratta")))
+                           Next
+                           Assert.Empty(risposte.Seen)
+                           form.Close()
+                       End Using
+                   End Sub)
+    End Sub
+
+End Class

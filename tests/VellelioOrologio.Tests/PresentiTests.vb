@@ -1,0 +1,69 @@
+Imports Vellelio.Orologio.Library
+Imports Xunit
+
+''' <summary>
+''' OR2, OR3: who is present (010 PresentiForm), from the shop kiosk (today, its own shop) and from
+''' the office (shop groups and a date range); green = in, orange ("Rosso") = left.
+''' </summary>
+<Collection("Forms")>
+Public Class PresentiTests
+
+    Private ReadOnly negozio As Integer = NewKey()
+    Private ReadOnly dentro As Integer = NewKey()
+    Private ReadOnly uscito As Integer = NewKey()
+    Private ReadOnly assente As Integer = NewKey()
+
+    Public Sub New()
+        Ufficio.Avvia()
+        AddShopAndPerson(negozio, dentro, "Dentro")
+        AddPerson(uscito, negozio, "Uscito")
+        AddPerson(assente, negozio, "Assente")
+        AddPunch(dentro, negozio, Today.AddHours(8), "E")
+        AddPunch(uscito, negozio, Today.AddHours(8).AddMinutes(5), "E")
+        AddPunch(uscito, negozio, Today.AddHours(12), "U")
+    End Sub
+
+    ''' <summary>The listed rows: surname, entries, exits, colour.</summary>
+    Private Shared Function Elenco(ByVal form As PresentiForm) As String()
+        Dim righe As New List(Of String)
+        For i As Integer = 0 To form.cntSearchPresenti.FdRowsCount - 1
+            Dim r = form.cntSearchPresenti.FdRowAt(i)
+            righe.Add(String.Join(" ", {r("Cognome"), r("E1"), r("U1"), r("Colore")}.Select(Function(v) v.ToString()).Where(Function(v) v <> "")))
+        Next
+        Return righe.ToArray()
+    End Function
+
+    <Fact>
+    Public Sub TheOfficeViewListsWhoIsInByShopGroup()
+        OnUiThread(Sub()
+                       Using risposte As New Risposte
+                           Dim form As New PresentiForm With {.Chiamante = PresentiForm.ChiamanteEnum.Ufficio}
+                           form.Show()
+                           Pump()
+                           form.dtpDal.FdValue = Today
+                           form.dtpAl.FdValue = Today
+                           Dim gruppo = form.cntGruppi.lsvElenco.Items.Cast(Of ListViewItem).First(Function(i) i.Tag.ToString = "G" & negozio)
+                           gruppo.Checked = True
+                           form.cntSearchPresenti.FdPerformSearch(False, False)
+                           Assert.Equal({"Assente", "Dentro 08:00 Verde", "Uscito 08:05 12:00 Rosso"}, Elenco(form).OrderBy(Function(s) s).ToArray())
+                           form.Close()
+                       End Using
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheKioskViewListsWhoClockedInTodayAtItsShop()
+        OnUiThread(Sub()
+                       Using risposte As New Risposte
+                           Vellelio.Orologio.Library.Globale.negozio = negozio
+                           Dim form As New PresentiForm With {.Chiamante = PresentiForm.ChiamanteEnum.Negozio}
+                           form.Show()
+                           Pump()
+                           Assert.Equal({"Assente", "Dentro 08:00 Verde", "Uscito 08:05 12:00 Rosso"}, Elenco(form).OrderBy(Function(s) s).ToArray())
+                           Assert.False(form.cntGruppi.Visible)
+                           form.Close()
+                       End Using
+                   End Sub)
+    End Sub
+
+End Class
