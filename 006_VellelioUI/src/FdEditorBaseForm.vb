@@ -22,6 +22,13 @@ Public Class FdEditorBaseForm
         Modal
         SDI
         MDI
+        ' Further names of Modal that 003's and 012's designers and managers set.
+        Normal = Modal
+        View = Modal
+        None = Modal
+        Anagrafico = Modal
+        New_Record = Modal
+        Query = Modal
     End Enum
 
     ''' <summary>
@@ -32,6 +39,13 @@ Public Class FdEditorBaseForm
         ModifyExistingRecord
         DuplicateRecord
         VisualizeRecord
+        ' Further names that 002's and 003's editors read (each file keeps its own three).
+        Insert = CreateNewRecord
+        Addnew = CreateNewRecord
+        Modify = ModifyExistingRecord
+        Update = ModifyExistingRecord
+        Duplicate = DuplicateRecord
+        Copy = DuplicateRecord
     End Enum
 
     Public Event FdRecursion(ByVal sender As Object, ByVal e As FdRecursionEventArgs)

@@ -59,7 +59,7 @@ Public Class FdLeggiSalvaImpostazioniForm
         MyBase.OnLoad(e)
         btnCancella.Enabled = abilitaIlTastoCancella
         Common.Base.ConnettiDBLocale()
-        Using query As New Vellelio.Data.FdQuery(New Vellelio.Data.FdDatabase(Common.Base.DbLocale.Database.ConnectionString))
+        Using query As New Vellelio.Data.FdQuery(Common.Base.DbLocale.Database)
             query.CommandText = "SELECT Utente, Contesto, Dati FROM SearchXML WHERE NomeTabella = @tabella AND UtilizzoDatabase = @uso ORDER BY Utente, Contesto"
             query.CreateParameter("@tabella", tabella)
             query.CreateParameter("@uso", Vellelio.Configuration.Env.ApplicationDatabaseUse)

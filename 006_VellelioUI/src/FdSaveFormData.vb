@@ -149,7 +149,7 @@ Public Class FdSaveFormData
     Public Shared Function GetUsers(ByVal data As FdSaveFormData) As String()
         Common.Base.ConnettiDBLocale()
         Dim users As New List(Of String)
-        Using query As New Vellelio.Data.FdQuery(New Vellelio.Data.FdDatabase(Common.Base.DbLocale.Database.ConnectionString))
+        Using query As New Vellelio.Data.FdQuery(Common.Base.DbLocale.Database)
             query.CommandText = "SELECT Utente FROM SearchXML WHERE UtilizzoDatabase = @uso AND NomeTabella = @nome AND Contesto = @contesto AND Utente <> @utente ORDER BY Utente"
             query.CreateParameter("@uso", Vellelio.Configuration.Env.ApplicationDatabaseUse)
             query.CreateParameter("@nome", data.StructureName)
