@@ -48,6 +48,8 @@ Public Class EnvTests
             Assert.Equal(New Date(2024, 3, 15), CDate(Scalar("SelveLia", "SELECT WorkDate FROM CfgNomiUtenti_AmbientiDiEsecuzione WHERE NomeUtente = @0", _user)))
         Finally
             form.Close()
+            ' The work date is Env's, shared by the other tests: back to automatic.
+            Env.WorkdateChange(Today, True, Me)
         End Try
     End Sub
 

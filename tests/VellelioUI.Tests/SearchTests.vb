@@ -110,6 +110,71 @@ Public Class SearchTests
         End Try
     End Sub
 
+    ''' <summary>UI15: the maximum rows chosen in the settings menu limit the next search.</summary>
+    <Fact>
+    Public Sub MaximumRowsLimitTheSearch()
+        Using Answer(Of FdMaxRecordsForm)(
+            Sub(f)
+                f.rdbSetMaxRecords.Checked = True
+                f.chkWarnIfMoreThanSetValue.Checked = False
+                f.txtMaxShowRecords.Text = "2"
+                ' The safety limit of the parameters (not read here: the search has its own configuration).
+                f.txtMaxRecordsSystem.FdValue = 100000
+                f.btnOK.PerformClick()
+            End Sub)
+            _search.mniSettingsMaxRecords.PerformClick()
+        End Using
+        Assert.Equal(2, _search.FdConfiguration.MaxRecords)
+        _search.FdPerformSearch()
+        Assert.Equal(2, _search.lsvSearchResults.Items.Count)
+    End Sub
+
+    ''' <summary>UI16: with an automatic refresh the list shows, by itself, a row added meanwhile.</summary>
+    <Fact>
+    Public Sub AutomaticRefreshListsNewRows()
+        _search.FdPerformSearch()
+        Using Answer(Of FdRefreshAutomaticForm)(
+            Sub(f)
+                f.txtSecondi.FdValue = 5
+                f.btnOK.PerformClick()
+            End Sub)
+            _search.mniRefreshAutomatic.PerformClick()
+        End Using
+        Assert.Equal(5, _search.FdConfiguration.RefreshAutomaticSeconds)
+        Execute("INSERT INTO Negozi (Negozio, GruppoDiNegozi, Descrizione) VALUES (@0, @1, @2)", BaseKey() + 4, _gruppo, "Negozio 4")
+        Dim until = Now.AddSeconds(12)
+        Do While _search.lsvSearchResults.Items.Count < 4 AndAlso Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(50)
+        Loop
+        Assert.Equal(4, _search.lsvSearchResults.Items.Count)
+    End Sub
+
+    ''' <summary>UI8: the modal search form returns the row the user selects and confirms.</summary>
+    <Fact>
+    Public Sub SearchFormReturnsTheSelectedRow()
+        Using form As New FdSearchForm
+            form.FdDatabase = New FdDatabase(ConnectionString())
+            form.FdDataset = New OrologioFULL.DB.FdDataset
+            form.FdTableName = "Negozi"
+            form.FdTableName_Visualization = "Negozi"
+            form.FdConfiguration = New FdSearchConfiguration
+            form.FdSQLFilter = "GruppoDiNegozi = '" & _gruppo & "'"
+            form.FdShowConfirmButton = True
+            Using Answer(Of FdSearchForm)(
+                Sub(f)
+                    f.cntSearch.FdPerformSearch()
+                    Dim index = Enumerable.Range(0, 3).First(Function(i) f.cntSearch.FdRowAt(i)("Descrizione").ToString = "Negozio 3")
+                    f.cntSearch.FdSelectItem(index)
+                    Raise(f.cntSearch.tlbMain, "OnButtonClick", New ToolBarButtonClickEventArgs(f.cntSearch.tbbConfirm))
+                End Sub)
+                Assert.Equal(DialogResult.OK, form.ShowDialog())
+            End Using
+            Assert.Equal(1, form.FdSelectedRowsCount)
+            Assert.Equal("Negozio 3", form.FdSelectedRowAt(0)("Descrizione"))
+        End Using
+    End Sub
+
     ''' <summary>Negozio keys of this run (the tests share the database).</summary>
     Private Function BaseKey() As Integer
         Return Math.Abs(_gruppo.GetHashCode Mod 100000) * 10 + 1000000
