@@ -69,4 +69,31 @@ Public Class ControlsTests
         Assert.Equal(0D, box.FdValue)
     End Sub
 
+    ''' <summary>UI32: row fields to controls and back, and the rounding 009's timesheets use.</summary>
+    <Fact>
+    Public Sub RowFieldsMoveToControlsAndBack()
+        Dim table As New DataTable
+        table.Columns.Add("Attivo", GetType(Boolean))
+        table.Columns.Add("Data", GetType(Date))
+        Dim row = table.Rows.Add(True, New Date(2024, 3, 5))
+        Dim check As New CheckBox
+        Dim picker As New DateTimePicker
+        Base.CheckBoxMoveValue(Base.DirectionEnum.FromRow, "Attivo", row, check)
+        Base.DateTimePickerMoveValue(Base.DirectionEnum.FromRow, "Data", row, picker)
+        Assert.True(check.Checked)
+        Assert.Equal(New Date(2024, 3, 5), picker.Value.Date)
+        check.Checked = False
+        picker.Value = New Date(2025, 1, 2)
+        Base.CheckBoxMoveValue(Base.DirectionEnum.ToRow, "Attivo", row, check)
+        Base.DateTimePickerMoveValue(Base.DirectionEnum.ToRow, "Data", row, picker, True)
+        Assert.False(CBool(row("Attivo")))
+        Assert.Equal(New Date(2025, 1, 2), CDate(row("Data")))
+
+        Assert.Equal(1.23D, MathClass.Arrotonda(1.239D, 2, MathClass.TipoArrotondamentoEnum.Zero))
+        Assert.Equal(1.24D, MathClass.Arrotonda(1.231D, 2, MathClass.TipoArrotondamentoEnum.Nove))
+        Assert.Equal(1.24D, MathClass.Arrotonda(1.235D, 2, MathClass.TipoArrotondamentoEnum.Cinque))
+        Assert.Equal(-3D, MathClass.Arrotonda(-2.5D, 0, MathClass.TipoArrotondamentoEnum.Cinque))
+        Assert.Equal(2D, MathClass.Arrotonda(13D / 6D, 0, MathClass.TipoArrotondamentoEnum.Zero))
+    End Sub
+
 End Class
