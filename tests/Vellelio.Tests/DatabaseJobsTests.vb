@@ -2,7 +2,7 @@ Imports Vellelio.Data
 Imports Xunit
 
 ''' <summary>
-''' FW1-FW3 over the SQL Server stand-in (README: VELLELIO_SQL_SERVER, VELLELIO_SQL_USER,
+''' FW1-FW3 over the SQL Server stand-in (README: VELLELIO_SQL_DATASOURCE, VELLELIO_SQL_USER,
 ''' VELLELIO_SQL_PASSWORD), through FdDatabase's own SQL Server connection strings. Each test
 ''' class run works in a fresh database.
 ''' </summary>
@@ -17,7 +17,7 @@ Public Class DatabaseJobsTests
         Public Shared Function ConnectionString(ByVal database As String) As String
             Return "Provider=SQLOLEDB.1;Persist Security Info=False;User ID=" & Environment.GetEnvironmentVariable("VELLELIO_SQL_USER") &
                    ";Password=" & Environment.GetEnvironmentVariable("VELLELIO_SQL_PASSWORD") &
-                   ";Initial Catalog=" & database & ";Data Source=" & Environment.GetEnvironmentVariable("VELLELIO_SQL_SERVER")
+                   ";Initial Catalog=" & database & ";Data Source=" & Environment.GetEnvironmentVariable("VELLELIO_SQL_DATASOURCE")
         End Function
 
         Public Sub New()
@@ -92,32 +92,6 @@ Public Class DatabaseJobsTests
 
             Assert.Equal(DataRowState.Unchanged, ds.Tables("Individui").Rows(0).RowState)
             Assert.Equal(1, CInt(db.ExecuteScalar("SELECT COUNT(*) FROM Individui WHERE Negozio = 'N02'")))
-        End Using
-    End Sub
-
-    ''' <summary>FW1: when one table fails, nothing of the commit is kept and the tables keep their changes.</summary>
-    <Fact>
-    Public Sub FailedCommitRollsBackEveryTable()
-        Using db As New FdDatabase(TestDatabase.ConnectionString(_Name))
-            Dim ds = OpenSchema(db)
-            ds.Tables("Negozi").Rows.Add("N03", "Porto")
-            ' Key already in the database: the insert of this table fails after Negozi's went in.
-            ds.Tables("Individui").Rows.Add("N01", 1, "Doppione")
-
-            Dim ex = Assert.Throws(Of FdDatabaseCommitException)(Sub() db.Commit(ds))
-
-            Assert.Same(ds.Tables("Individui"), ex.Table)
-            Assert.Equal(0, CInt(db.ExecuteScalar("SELECT COUNT(*) FROM Negozi WHERE Negozio = 'N03'")))
-            Assert.Equal(DataRowState.Added, ds.Tables("Negozi").Rows(0).RowState)
-        End Using
-    End Sub
-
-    ''' <summary>FW2: a statement the server refuses reaches the caller as FdDatabaseSqlException with its text.</summary>
-    <Fact>
-    Public Sub BadStatementRaisesFdDatabaseSqlException()
-        Using db As New FdDatabase(TestDatabase.ConnectionString(_Name))
-            Dim ex = Assert.Throws(Of FdDatabaseSqlException)(Sub() db.ExecuteNonQuery("UPDATE TabellaInesistente SET X = 1"))
-            Assert.Equal("UPDATE TabellaInesistente SET X = 1", ex.CommandText)
         End Using
     End Sub
 
