@@ -13,7 +13,8 @@
  * - BringWindowToTop: raises the X top-level window that holds the given Mono window handle;
  * - BlockInput: grabs (or releases) the X keyboard and pointer, so no other window gets input;
  * - InternetGetConnectedState: connected through the LAN when the kernel has a default route;
- * - GetScrollInfo, FindWindowExA, SendMessageA (006): see their section.
+ * - GetScrollInfo, FindWindowExA, SendMessageA (006): see their section;
+ * - GetWindow, InvalidateRect (001): the screen repainted by exposing every X window.
  */
 #define _GNU_SOURCE
 #include <dlfcn.h>
@@ -229,6 +230,66 @@ int BringWindowToTop(void *hWnd)
         window = parent;
     }
     raise(x_display, window);
+    flush(x_display);
+    return 1;
+}
+
+/* GetWindow: 001 (Util.Graphics.RefreshScreen) asks for the owner of no window (hWnd 0), which has
+   none: 0, as Windows answers. */
+int GetWindow(int hWnd, int uCmd)
+{
+    (void)hWnd; (void)uCmd;
+    return 0;
+}
+
+typedef struct { int64_t left, top, right, bottom; } rect64_t;
+typedef int (*x_clear_area_t)(void *, unsigned long, int, int, unsigned int, unsigned int, int);
+/* Xlib's XWindowAttributes, for the window class and map state. */
+typedef struct {
+    int x, y, width, height, border_width, depth;
+    void *visual;
+    unsigned long root;
+    int class_, bit_gravity, win_gravity, backing_store;
+    unsigned long backing_planes, backing_pixel;
+    int save_under;
+    unsigned long colormap;
+    int map_installed, map_state;
+    long all_event_masks, your_event_mask, do_not_propagate_mask;
+    int override_redirect;
+    void *screen;
+} x_window_attributes_t;
+typedef int (*x_get_window_attributes_t)(void *, unsigned long, x_window_attributes_t *);
+
+static x_get_window_attributes_t x_get_window_attributes;
+
+static void expose_tree(x_query_tree_t query_tree, x_clear_area_t clear_area, x_free_t xfree, unsigned long window)
+{
+    unsigned long root = 0, parent = 0, *children = NULL;
+    unsigned int count = 0;
+    x_window_attributes_t attributes;
+    /* Only mapped InputOutput windows can be cleared (InputOnly ones would be an X error). */
+    if (!x_get_window_attributes(x_display, window, &attributes) || attributes.map_state != 2 /* IsViewable */) return;
+    if (attributes.class_ == 1 /* InputOutput */) clear_area(x_display, window, 0, 0, 0, 0, 1 /* exposures */);
+    if (!query_tree(x_display, window, &root, &parent, &children, &count)) return;
+    for (unsigned int i = 0; i < count; i++) expose_tree(query_tree, clear_area, xfree, children[i]);
+    if (children) xfree(children);
+}
+
+/* InvalidateRect as 001 declares it (RECT and the other values as 64-bit Longs, the RECT by value):
+   hWnd 0 repaints every window of the screen, which is how 001 wipes its reversible (XOR) frames.
+   Each X window is cleared with exposures, so its client (Mono's WinForms here) paints it again;
+   the rectangle and bErase change nothing, the whole window is repainted. */
+int64_t InvalidateRect(int64_t hWnd, rect64_t lpRect, int64_t bErase)
+{
+    (void)lpRect; (void)bErase;
+    x_query_tree_t query_tree = (x_query_tree_t)x_symbol("XQueryTree");
+    x_clear_area_t clear_area = (x_clear_area_t)x_symbol("XClearArea");
+    x_default_root_window_t root_window = (x_default_root_window_t)x_symbol("XDefaultRootWindow");
+    x_display_t flush = (x_display_t)x_symbol("XFlush");
+    x_free_t xfree = (x_free_t)x_symbol("XFree");
+    x_get_window_attributes = (x_get_window_attributes_t)x_symbol("XGetWindowAttributes");
+    if (!x_open() || !query_tree || !clear_area || !root_window || !flush || !xfree || !x_get_window_attributes) return 0;
+    expose_tree(query_tree, clear_area, xfree, hWnd ? (unsigned long)hWnd : root_window(x_display));
     flush(x_display);
     return 1;
 }

@@ -130,8 +130,8 @@ Namespace Serialization
 			Dim objBP As Reflection.PropertyInfo
 			' A control that implements ICustomTypeDescriptor, such as ContainerBase, supplies
 			' this list itself, so only the properties it exposes are saved.
-			Dim properties As ComponentModel.PropertyDescriptorCollection = ComponentModel.TypeDescriptor.GetProperties(obj)
-			Dim propertyName As ComponentModel.PropertyDescriptor
+			Dim properties As System.ComponentModel.PropertyDescriptorCollection = System.ComponentModel.TypeDescriptor.GetProperties(obj)
+			Dim propertyName As System.ComponentModel.PropertyDescriptor
 			For Each propertyName In properties
 				' On save the name must match exactly, including case. If a control property has a
 				' different type from ours, SetValue throws.
@@ -146,9 +146,9 @@ Namespace Serialization
 		Public Shared Sub DeSerialize(ByVal obj As Control, ByVal serializedData As String)
 			Dim bp As New BaseProperties()
 			bp = Serializer.XMLDeSerialize(serializedData, GetType(BaseProperties))
-			Dim objProp As ComponentModel.PropertyDescriptor
-			Dim properties As ComponentModel.PropertyDescriptorCollection _
-			 = ComponentModel.TypeDescriptor.GetProperties(obj)
+			Dim objProp As System.ComponentModel.PropertyDescriptor
+			Dim properties As System.ComponentModel.PropertyDescriptorCollection _
+			 = System.ComponentModel.TypeDescriptor.GetProperties(obj)
 
 			Dim propertyInfo As Reflection.PropertyInfo
 			' Every public property is pushed back to the control. This includes the XmlIgnore

@@ -250,7 +250,7 @@ Namespace UI
 		End Property
 
 		<DefaultValue(True), Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)> _
-		Public ReadOnly Property AdIsTabOrderActive() As Boolean
+		Public ReadOnly Property AdIsTabOrderActive() As Boolean Implements IObjectBase.AdIsTabOrderActive
 			Get
 				' Returns False in design mode or when there is no parent.
 				If Not Me.DesignMode Then
@@ -264,7 +264,7 @@ Namespace UI
 		End Property
 
 		<DefaultValue(True), Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)> _
-		Protected Friend ReadOnly Property AdIsDesigneMode() As Boolean
+		Protected Friend ReadOnly Property AdIsDesigneMode() As Boolean Implements IObjectBase.AdIsDesigneMode
 			Get
 				' Returns the parent's value, or False in design mode or when there is no parent.
 				If Not Me.DesignMode Then
@@ -280,7 +280,7 @@ Namespace UI
 		End Property
 
 		<DefaultValue(True), Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)> _
-		Public ReadOnly Property AdControlManager() As ControlManager
+		Public ReadOnly Property AdControlManager() As ControlManager Implements IObjectBase.AdControlManager
 			Get
 				' Nothing when there is no parent.
 				If Me.Parent IsNot Nothing Then

@@ -186,7 +186,7 @@ Namespace UI
         ''' is no parent. Otherwise it reads the parent, which must implement IObjectInternal or the
         ''' cast throws.
         ''' </summary>
-        Public ReadOnly Property AdIsTabOrderActive() As Boolean
+        Public ReadOnly Property AdIsTabOrderActive() As Boolean Implements IObjectBase.AdIsTabOrderActive
             Get
                 Return If(Me.DesignMode OrElse Not AdIsDesigneMode OrElse Me.Parent Is Nothing, False, (CType(Me.Parent, IObjectInternal).AdIsTabOrderActive))
             End Get
@@ -205,7 +205,7 @@ Namespace UI
         ''' Keeps the last value read from the parent. A control taken off its parent still reports
         ''' that value, and one that never had a parent reports False.
         ''' </summary>
-        Public ReadOnly Property AdIsDesigneMode() As Boolean
+        Public ReadOnly Property AdIsDesigneMode() As Boolean Implements IObjectBase.AdIsDesigneMode
             Get
                 If Not Me.Parent Is Nothing Then
                     Me._isDesigneMode = CType(Me.Parent, IObjectBase).AdIsDesigneMode
@@ -228,10 +228,10 @@ Namespace UI
                 ' name leaves the old one in place.
                 If Me.AdIsDesigneMode AndAlso Me.AdMustVeriFyControlsName Then
                     If (value = String.Empty) Then
-                        Throw New ApplicationException(Configuration.Translate("E' necessario inserire un nome valido."))
+                        Throw New ApplicationException(Shortcut.Traduci("E' necessario inserire un nome valido."))
                     End If
                     If Not Vellelio.Commerce.Videate.Util.Components.IsCorrectControlName(Me, value) Then
-                        Throw New ApplicationException(Configuration.Translate("Il nome non è valido, oppure esiste già un oggetto con questo nome."))
+                        Throw New ApplicationException(Shortcut.Traduci("Il nome non è valido, oppure esiste già un oggetto con questo nome."))
                     End If
                 End If
 
@@ -240,7 +240,7 @@ Namespace UI
         End Property
 
         <Browsable(False)> _
-        Public ReadOnly Property AdControlManager() As Design.ControlManager
+        Public ReadOnly Property AdControlManager() As Design.ControlManager Implements IObjectBase.AdControlManager
             Get
                 Return If(Parent Is Nothing, Nothing, CType(Parent, IObjectInternal).AdControlManager)
             End Get

@@ -9,6 +9,9 @@ Namespace UI
 #Region "[PROPERTY]"
 
         ReadOnly Property AdIsAmbientCreationComplete() As Boolean
+        ReadOnly Property AdIsDesigneMode() As Boolean
+        ReadOnly Property AdIsTabOrderActive() As Boolean
+        ReadOnly Property AdControlManager() As Design.ControlManager
 
 #End Region
 

@@ -190,6 +190,46 @@ Namespace Util
         End Function
 
         ''' <summary>
+        ''' Crea i controlli dei record di dettaglio (vwUISceltaArticoliPannelliDettaglio) di un pannello,
+        ''' o di tutti i pannelli se panelName è Nothing, in ordine di Progressivo: ogni controllo è un
+        ''' DesignerControl con nel Tag la sua classe (nome e proprietà da vwUISceltaArticoliClassi) e
+        ''' le proprietà del record applicate sopra quelle della classe
+        ''' </summary>
+        ''' <param name="dataset">Dataset con le tabelle vwUISceltaArticoliPannelliDettaglio e vwUISceltaArticoliClassi caricate</param>
+        ''' <param name="panelName">Nome del pannello, Nothing per tutti</param>
+        ''' <returns>ObjectInfo con il control e la PanelName del record</returns>
+        Public Shared Function CreateObjects(dataset As DataSet, panelName As String) As ObjectInfo()
+            Dim _detailTable As DataTable = dataset.Tables(FdvwUISceltaArticoliPannelliDettaglioSchema.GetTableName)
+            Dim _classTable As DataTable = dataset.Tables(FdvwUISceltaArticoliClassiSchema.GetTableName)
+            Dim _filter As String = String.Empty
+            Dim _objects As New List(Of ObjectInfo)
+
+            If panelName IsNot Nothing Then
+                _filter = FdvwUISceltaArticoliPannelliDettaglioSchema.GetPannelloColumnName & " = " & Shortcut.TraApici(panelName, "'", "'", True)
+            End If
+
+            For Each _detailRow As DataRow In _detailTable.Select(_filter, "Progressivo")
+                Dim _control As Control = CreateObject(GetType(Vellelio.Commerce.Videate.UI.DesignerControl).AssemblyQualifiedName)
+                Dim _dragDropInfo As New DataDragDropBaseInfo
+                _dragDropInfo.ClassName = CStr(_detailRow("Classe"))
+                _dragDropInfo.ObjTypeName = GetType(Vellelio.Commerce.Videate.UI.DesignerControl).AssemblyQualifiedName
+
+                Dim _classRows As DataRow() = _classTable.Select("Classe = " & Shortcut.TraApici(_dragDropInfo.ClassName, "'", "'", True))
+                If _classRows.Length > 0 AndAlso Not _classRows(0).IsNull("Proprieta") Then
+                    _dragDropInfo.ClassSerializedValues = CStr(_classRows(0)("Proprieta"))
+                End If
+                _control.Tag = _dragDropInfo
+
+                ComponentProperties.DeSerialize(_control, CStr(_detailRow("Proprieta")))
+                CType(_control, IObject).AdControlCreationCompleted(True)
+
+                _objects.Add(New ObjectInfo(CStr(_detailRow(FdvwUISceltaArticoliPannelliDettaglioSchema.GetPannelloColumnName)), _control))
+            Next
+
+            Return _objects.ToArray()
+        End Function
+
+        ''' <summary>
         ''' Creazione del layout di un singolo pannello
         ''' </summary>
         ''' <param name="container">ContainerControl nel quale inserire la controlCollection appartenente al pannello indicato</param>
@@ -223,13 +263,13 @@ Namespace Util
         ''' <param name="dataset">FdDataset</param>
         ''' <param name="container">Container in cui inserire i controlli caricati</param>
         ''' <remarks></remarks>
-        Public Shared Sub FillDesignerEditor(database As FdDatabase, dataset As FdDataset, container As ContainerBase)
+        Public Shared Sub FillDesignerEditor(database As FdDatabase, dataset As VellelioCommerce.DB.FdDataset, container As ContainerBase)
 
             ' Does nothing outside design mode. In design mode it needs at least one row in
             ' vwUISceltaArticoliPannelli, because row 0 holds the panel's properties.
             Dim _control As Control
-            Dim _classRow As FdDataset.vwUISceltaArticoliClassiRow
-            Dim _detailRow As FdDataset.vwUISceltaArticoliPannelliDettaglioRow
+            Dim _classRow As VellelioCommerce.DB.FdDataset.vwUISceltaArticoliClassiRow
+            Dim _detailRow As VellelioCommerce.DB.FdDataset.vwUISceltaArticoliPannelliDettaglioRow
             Dim _dragDropInfo As DataDragDropBaseInfo
 
             ' Lo eseguo solo in design mode affinchè il designer ToolBox non carichi anche i componenti
@@ -266,7 +306,7 @@ Namespace Util
                     ' Looks up the class among the rows already loaded, with the class name quoted
                     ' for the Select filter. The database is read only when no loaded row matches.
                     If dataset.vwUISceltaArticoliClassi.Select("Classe = " & Shortcut.TraApici(_detailRow.Classe, "'", "'", True)).Length > 0 Then _
-                    _classRow = CType(dataset.vwUISceltaArticoliClassi.Select("Classe = " & Shortcut.TraApici(_detailRow.Classe, "'", "'", True))(0), FdDataset.vwUISceltaArticoliClassiRow)
+                    _classRow = CType(dataset.vwUISceltaArticoliClassi.Select("Classe = " & Shortcut.TraApici(_detailRow.Classe, "'", "'", True))(0), VellelioCommerce.DB.FdDataset.vwUISceltaArticoliClassiRow)
 
 
                     If _classRow Is Nothing Then _
@@ -342,8 +382,8 @@ Namespace Util
         End Function
 
         ''' <summary>
-        ''' Shared cache: once set, GetBaseParentContainer returns this same container for every
-        ''' later call, whatever control is passed.
+        ''' Shared cache: the outermost container last found, returned for every control under it
+        ''' (and for controls already taken off their parent).
         ''' </summary>
         Private Shared _baseContainer As ContainerBase
 
@@ -355,7 +395,11 @@ Namespace Util
         ''' <remarks></remarks>
         Public Shared Function GetBaseParentContainer(control As Control) As ContainerBase
             If control Is Nothing Then Return Nothing
-            If _baseContainer Is Nothing Then
+            ' The cache holds the work space of one designer or viewer: a control placed under
+            ' another one (a second designer, or the same form opened again) climbs again. A control
+            ' already taken off its parent still gets the cached container.
+            If _baseContainer Is Nothing OrElse (control.Parent IsNot Nothing AndAlso control IsNot _baseContainer _
+                                                 AndAlso Not _baseContainer.Contains(control)) Then
                 ' Climbs while the parent implements IContainer. When the cache is empty,
                 ' control.Parent must not be Nothing.
                 If Not control.Parent.[GetType]().[GetInterface](GetType(Vellelio.Commerce.Videate.UI.IContainer).ToString(), True) Is Nothing Then
@@ -379,10 +423,10 @@ Namespace Util
         Public Shared Function GetToolboxName(t As Type) As String
 
             ' in mancanza di attributi specificati si usa il nome della classe
-            Dim datas As Object() = t.GetCustomAttributes(GetType(ToolBoxItemAttribute), True)
+            Dim datas As Object() = t.GetCustomAttributes(GetType(ComponentModel.ToolBoxItemAttribute), True)
             ' Inherited attributes are included, and only the first one found is used.
             If datas.Length <> 0 Then
-                Return (CType(datas.GetValue(0), ToolBoxItemAttribute)).GetToolboxItemVisualizedName(t)
+                Return (CType(datas.GetValue(0), ComponentModel.ToolBoxItemAttribute)).GetToolboxItemVisualizedName(t)
             End If
             Return t.Name
         End Function

@@ -48,6 +48,8 @@ Namespace Util
         ''' </remarks>
         Public Shared Function ToByteArray(ByVal image As Image) As Byte()
 
+            ' No image gives no bytes, as .NET's ImageConverter answers (Mono's answers a text).
+            If image Is Nothing Then Return New Byte() {}
             Dim converter As New ImageConverter()
             ' Produces the image's encoded bytes, which FromByteArray can turn back into an Image.
             Return CType(converter.ConvertTo(image, GetType(Byte())), Byte())

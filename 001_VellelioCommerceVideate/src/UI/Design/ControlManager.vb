@@ -156,7 +156,7 @@ Namespace UI.Design
         ''' </summary>
         Friend Sub AddControl(ByVal control As Control)
             If control Is Util.Components.GetBaseParentContainer(control) = False Then
-                DetachEventsManager.DetachEvents(control, "Paint")
+                DetachEventsManager.DetachEvents(control, New String() {"Paint"})
             End If
 
             _managedObjectsInfo.Add(control, New ControlManager.StartObjInfo)
@@ -976,10 +976,10 @@ Namespace UI.Design
 
                         ' The location entry opens the macro (StartMacro) and the size entry
                         ' closes it (EndMacro), so the location entry must be stored first.
-                        Dim restoLocationAction As New HistoryManager.StoreActionEventArgs(HistoryManager.ActionType.ChangeLocationLot, _
+                        Dim restoLocationAction As New HistoryManager.StoreActionEventArgs(HistoryManager.ActionType.ChangeLocation, _
                                                                      _historyLocationInfo, HistoryManager.StoreType.StartMacro, HistoryManager.PriorityType.Hight)
 
-                        Dim resizeSizeAction As New HistoryManager.StoreActionEventArgs(HistoryManager.ActionType.ResizeLot, _
+                        Dim resizeSizeAction As New HistoryManager.StoreActionEventArgs(HistoryManager.ActionType.ChangeSize, _
                                                                                _historySizeInfo, HistoryManager.StoreType.EndMacro, HistoryManager.PriorityType.Low)
 
                         CType(Util.Components.GetBaseParentContainer(c).Parent, GUPanel).AdOnStoreAction(restoLocationAction)
@@ -1552,7 +1552,8 @@ Namespace UI.Design
         Private Sub AdSetDragEffect(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
             If Not CType(sender, IObjectBase).AdIsTabOrderActive Then
                 If e.Data.GetDataPresent("ControlDrag") Then
-                    If e.KeyState = 1 Then
+                    ' Mono reports no mouse button in KeyState (0) while a control is dragged.
+                    If e.KeyState = 1 OrElse e.KeyState = 0 Then
                         e.Effect = DragDropEffects.Move
                     ElseIf (e.KeyState And 8) = 8 Then
                         ' If the CTRL key is pressed, display the copy cursor.
@@ -1605,7 +1606,7 @@ Namespace UI.Design
 
                     Next
 
-                    Dim locationAction As New HistoryManager.StoreActionEventArgs(HistoryManager.ActionType.ChangeLocationLot, historyMove)
+                    Dim locationAction As New HistoryManager.StoreActionEventArgs(HistoryManager.ActionType.ChangeLocation, historyMove)
                     CType(Util.Components.GetBaseParentContainer(c).Parent, GUPanel).AdOnStoreAction(locationAction)
                 ElseIf e.Effect = DragDropEffects.Copy Then
                     CType(c, IContainer).AdSetMustVeriFyControlsNameFlag(False)
@@ -1679,7 +1680,7 @@ Namespace UI.Design
                     Me.SetControlCreationComplete(ctlTemp)
                 Next
 
-                Dim addAction As New HistoryManager.StoreActionEventArgs(HistoryManager.ActionType.AddLot, commandInfoHistory)
+                Dim addAction As New HistoryManager.StoreActionEventArgs(HistoryManager.ActionType.Create, commandInfoHistory)
 
                 CType(Util.Components.GetBaseParentContainer(c).Parent, GUPanel).AdOnStoreAction(addAction)
                 controlAdded = Nothing
@@ -1900,7 +1901,7 @@ Namespace UI.Design
                 Dim cont As IContainer = CType(contObj, IContainer)
 
                 cont.AdMultiselect = False
-                Dim deleteAction As New HistoryManager.StoreActionEventArgs(HistoryManager.ActionType.DeleteLot, objInfo)
+                Dim deleteAction As New HistoryManager.StoreActionEventArgs(HistoryManager.ActionType.Delete, objInfo)
                 CType(Util.Components.GetBaseParentContainer(contObj).Parent, GUPanel).AdOnStoreAction(deleteAction)
                 'Select the was not canceled
                 If contObj.Controls.Count > 0 Then
@@ -1957,7 +1958,7 @@ Namespace UI.Design
                 End If
             Next
             If isObjectMoved Then
-                Dim stordAction As New HistoryManager.StoreActionEventArgs(HistoryManager.ActionType.ChangeLocationLot, objInfo)
+                Dim stordAction As New HistoryManager.StoreActionEventArgs(HistoryManager.ActionType.ChangeLocation, objInfo)
                 CType(Util.Components.GetBaseParentContainer(contObj).Parent, GUPanel).AdOnStoreAction(stordAction)
                 SelectControl(CType(contObj, IContainer).AdChildCurrentControl, True, False)
 

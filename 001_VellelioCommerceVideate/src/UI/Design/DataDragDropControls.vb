@@ -286,9 +286,9 @@ Namespace UI.Design
                 ' A non-atomic delete opens a macro with StartMacro. The matching EndMacro is
                 ' stored by PasteInstances when it is also called with isAtomicAction False.
                 If (isAtomicAction) Then
-                    info = New HistoryManager.StoreActionEventArgs(HistoryManager.ActionType.DeleteObject, arr)
+                    info = New HistoryManager.StoreActionEventArgs(HistoryManager.ActionType.Delete, arr)
                 Else
-                    info = New HistoryManager.StoreActionEventArgs(HistoryManager.ActionType.DeleteObject, arr, HistoryManager.StoreType.StartMacro, HistoryManager.PriorityType.Low)
+                    info = New HistoryManager.StoreActionEventArgs(HistoryManager.ActionType.Delete, arr, HistoryManager.StoreType.StartMacro, HistoryManager.PriorityType.Low)
                 End If
                 DirectCast(Util.Components.GetBaseParentContainer(mainSelectedControl).Parent, GUPanel).AdOnStoreAction(info)
             Else
@@ -415,7 +415,7 @@ Namespace UI.Design
                     End If
 
                     With DirectCast(ctrl, IObjectInternal)
-                        .AdControlManager.SelectControl(ctrl) = True
+                        .AdControlManager.IsSelected(ctrl) = True
                     End With
                     ' This is the source screen location in client coordinates. Screen (500, 300)
                     ' with the client origin at screen (400, 200) gives (100, 100).
@@ -459,9 +459,9 @@ Namespace UI.Design
                 Dim storeInfo As HistoryManager.StoreActionEventArgs
 
                 If (isAtomicAction) Then
-                    storeInfo = New HistoryManager.StoreActionEventArgs(HistoryManager.ActionType.InsertObject, historyInfo)
+                    storeInfo = New HistoryManager.StoreActionEventArgs(HistoryManager.ActionType.Create, historyInfo)
                 Else
-                    storeInfo = New HistoryManager.StoreActionEventArgs(HistoryManager.ActionType.InsertObject, historyInfo, HistoryManager.StoreType.EndMacro, HistoryManager.PriorityType.Hight)
+                    storeInfo = New HistoryManager.StoreActionEventArgs(HistoryManager.ActionType.Create, historyInfo, HistoryManager.StoreType.EndMacro, HistoryManager.PriorityType.Hight)
                 End If
                 ' ctrl is the last control created; the GUPanel above its base parent container
                 ' receives the record.

@@ -114,7 +114,7 @@ Partial Class DesignerEditor
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents pnlWorkSpace As Vellelio.Commerce.Videate.UI.Design.ContainerBase
+    Friend WithEvents pnlWorkSpace As Vellelio.Commerce.Videate.UI.ContainerBase
     Friend WithEvents pnlGraphicUnit As Vellelio.Commerce.Videate.UI.Design.GUPanel
     Friend WithEvents cntVRuler As Vellelio.Commerce.Videate.UI.Design.VRulerControl
     Friend WithEvents cntHRuler As Vellelio.Commerce.Videate.UI.Design.HRulerControl

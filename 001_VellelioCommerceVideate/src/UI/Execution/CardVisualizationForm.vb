@@ -442,7 +442,7 @@ Namespace UI.Execution
         Private Function AdFillGUIPanel(ByVal dataSetDestination As DataSet, ByVal panelName As String) As Boolean
 
             Dim filled As Integer
-            filled = _database.Fill(dataSetDestination.Tables(FdvwUISceltaArticoliPannelliSchema.GetTableName), panelName)
+            filled = _database.Fill(dataSetDestination.Tables(FdvwUISceltaArticoliPannelliSchema.GetTableName), New Object() {panelName})
 
             If filled > 0 Then
 

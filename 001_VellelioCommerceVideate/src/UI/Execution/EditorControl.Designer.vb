@@ -18,12 +18,12 @@ Partial Class EditorControl
     'NOTA: la procedura che segue è richiesta da Progettazione Windows Form
     'Può essere modificata in Progettazione Windows Form.  
     'Non modificarla mediante l'editor del codice.
-    Friend WithEvents pnlContainer As Vellelio.UI.GUPanel
-    Friend WithEvents pnlWorkSpace As VellelioCommerce.UI.ContainerBase
+    Friend WithEvents pnlContainer As Vellelio.Commerce.Videate.UI.Design.GUPanel
+    Friend WithEvents pnlWorkSpace As Vellelio.Commerce.Videate.UI.ContainerBase
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.pnlContainer = New Vellelio.UI.GUPanel
-        Me.pnlWorkSpace = New VellelioCommerce.UI.ContainerBase
+        Me.pnlContainer = New Vellelio.Commerce.Videate.UI.Design.GUPanel
+        Me.pnlWorkSpace = New Vellelio.Commerce.Videate.UI.ContainerBase
         Me.pnlContainer.SuspendLayout()
         Me.SuspendLayout()
         '

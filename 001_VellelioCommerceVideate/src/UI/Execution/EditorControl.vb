@@ -20,13 +20,13 @@ Friend Class EditorControl
     ''' <summary>
     ''' Letto dal designer nelle impostazioni della videata
     ''' </summary>
-    Public Property AdPanel() As Vellelio.UI.GUPanel
+    Public Property AdPanel() As Vellelio.Commerce.Videate.UI.Design.GUPanel
         Get
             ' The setter only swaps this reference; the panel added to Controls in
             ' InitializeComponent stays there and keeps hosting pnlWorkSpace.
             Return pnlContainer
         End Get
-        Set(ByVal value As Vellelio.UI.GUPanel)
+        Set(ByVal value As Vellelio.Commerce.Videate.UI.Design.GUPanel)
             pnlContainer = value
         End Set
     End Property
@@ -34,12 +34,12 @@ Friend Class EditorControl
     ''' <summary>
     ''' Letto dal designer per gestirne gli oggetti
     ''' </summary>
-    Public Shadows Property AdWorkSpace() As VellelioCommerce.UI.ContainerBase
+    Public Shadows Property AdWorkSpace() As Vellelio.Commerce.Videate.UI.ContainerBase
         Get
             ' Same here: assigning a new workspace does not move it into pnlContainer.
             Return pnlWorkSpace
         End Get
-        Set(ByVal value As VellelioCommerce.UI.ContainerBase)
+        Set(ByVal value As Vellelio.Commerce.Videate.UI.ContainerBase)
             pnlWorkSpace = value
         End Set
     End Property

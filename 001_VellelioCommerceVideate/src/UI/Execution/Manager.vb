@@ -143,11 +143,11 @@ Namespace UI.Execution
         Public Sub ClearDataSource()
             ' This instance is used only for its table names; each table must exist in AdDataRead,
             ' or Tables(name) gives Nothing and Clear throws.
-            Dim objFdDataset As New FdDataset
+            Dim objFdDataset As New VellelioCommerce.DB.FdDataset
             'ripulisce i dataset
-            _frmVisualization.AdDataRead.Tables(objFdDataset.UISceltaArticoliClassi.TableName).Clear()
-            _frmVisualization.AdDataRead.Tables(objFdDataset.UISceltaArticoliPannelli.TableName).Clear()
-            _frmVisualization.AdDataRead.Tables(objFdDataset.UISceltaArticoliPannelliDettaglio.TableName).Clear()
+            _frmVisualization.AdDataRead.Tables(objFdDataset.vwUISceltaArticoliClassi.TableName).Clear()
+            _frmVisualization.AdDataRead.Tables(objFdDataset.vwUISceltaArticoliPannelli.TableName).Clear()
+            _frmVisualization.AdDataRead.Tables(objFdDataset.vwUISceltaArticoliPannelliDettaglio.TableName).Clear()
             _frmVisualization.AdDataRead.Tables(objFdDataset.UISceltaArticoliUtilizzi.TableName).Clear()
             'ripulisce la UI
             _frmVisualization.ClearUI()

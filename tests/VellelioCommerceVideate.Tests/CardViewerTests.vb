@@ -1,0 +1,117 @@
+Imports System.Reflection
+Imports Vellelio.Commerce.Videate.Common.Structs
+Imports Vellelio.Commerce.Videate.Serialization
+Imports Vellelio.Commerce.Videate.UI
+Imports Vellelio.Commerce.Videate.UI.Design
+Imports Vellelio.Commerce.Videate.UI.Execution
+Imports Xunit
+
+''' <summary>
+''' VD4: the card viewer (Manager.OpenForm) built from the panel rows of a utilizzo on the stand-in: the
+''' startup panel, a button leading to another panel, and there the article button the user picks.
+''' </summary>
+Public Class CardViewerTests
+
+    <Fact>
+    Public Sub TheViewerReturnsTheProducerAndArticleOfTheClickedButton()
+        Dim key As String = NewKey()
+        Dim utilizzo As String = "VD4-" & key
+        Dim info As DataDragDropBaseInfo = DesignerTests.ButtonClass()
+        info.ClassName = "VD4-" & key
+        Execute("INSERT INTO UISceltaArticoliClassi (Classe, Proprieta) VALUES (@0, @1)", info.ClassName, info.ClassSerializedValues)
+        Using workSpace As New ContainerBase
+            Dim startup As String = "VD4S-" & key, others As String = "VD4A-" & key
+            Execute("INSERT INTO UISceltaArticoliPannelli (Pannello, Descrizione, Utilizzo, Startup, Proprieta) VALUES (@0, @0, @1, 1, @2)", startup, utilizzo, BaseProperties.Serialize(workSpace))
+            Execute("INSERT INTO UISceltaArticoliPannelli (Pannello, Descrizione, Utilizzo, Startup, Proprieta) VALUES (@0, @0, @1, 0, @2)", others, utilizzo, BaseProperties.Serialize(workSpace))
+            Detail(startup, 1, info, "Altri", New Point(10, 10), Sub(button) button.Panel = others)
+            Detail(startup, 2, info, "Chiudi", New Point(10, 100), Sub(button) button.IsCloseButton = True)
+            Detail(others, 1, info, "Vite", New Point(10, 10), Sub(button) button.Article = New LinkableArticle("PRD" & key, "VITE"))
+            Detail(others, 2, info, "Dado", New Point(150, 10), Sub(button) button.Article = New LinkableArticle("PRD" & key, "DADO"))
+        End Using
+
+        Using manager As New Manager(CommerceDatabase(), New VellelioCommerce.DB.FdDataset, utilizzo)
+            Dim shown As New List(Of String)
+            AddHandler manager.WorkSpaceFilled, Sub(workSpace) shown.Add(workSpace.Name)
+            AddHandler manager._frmVisualization.Shown,
+                Sub(sender, e)
+                    Click(Find(manager._frmVisualization, "Altri"))
+                    Click(Find(manager._frmVisualization, "Dado"))
+                End Sub
+
+            Assert.Equal(DialogResult.OK, manager.OpenForm(Nothing))
+            Assert.Equal({"VD4S-" & key, "VD4A-" & key}, shown)
+            Assert.Equal("PRD" & key, manager.ReturnProducer)
+            Assert.Equal("DADO", manager.ReturnArticle)
+            Assert.Equal("PRD" & key & " - DADO", manager.ReturnText)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' VD6: a button with an image shows it full size in a form of its own, closed by a click on the
+    ''' picture; the close button then ends the viewer with Cancel.
+    ''' </summary>
+    <Fact>
+    Public Sub AnImageButtonShowsTheImageFullSize()
+        Dim key As String = NewKey()
+        Dim utilizzo As String = "VD6-" & key, panel As String = "VD6-" & key
+        Dim info As DataDragDropBaseInfo = DesignerTests.ButtonClass()
+        info.ClassName = "VD6-" & key
+        Dim picture As String = IO.Path.Combine(IO.Path.GetTempPath, "vd6-" & key & ".png")
+        Using image As New Bitmap(320, 200)
+            image.Save(picture, Imaging.ImageFormat.Png)
+        End Using
+        Execute("INSERT INTO UISceltaArticoliClassi (Classe, Proprieta) VALUES (@0, @1)", info.ClassName, info.ClassSerializedValues)
+        Using workSpace As New ContainerBase
+            Execute("INSERT INTO UISceltaArticoliPannelli (Pannello, Descrizione, Utilizzo, Startup, Proprieta) VALUES (@0, @0, @1, 1, @2)", panel, utilizzo, BaseProperties.Serialize(workSpace))
+        End Using
+        Detail(panel, 1, info, "Foto", New Point(10, 10), Sub(button) button.ImageEdit = picture)
+        Detail(panel, 2, info, "Chiudi", New Point(10, 100), Sub(button) button.IsCloseButton = True)
+
+        Dim shownSize As Size = Size.Empty
+        Using manager As New Manager(CommerceDatabase(), New VellelioCommerce.DB.FdDataset, utilizzo), watch As New Timer With {.Interval = 100}
+            AddHandler watch.Tick,
+                Sub()
+                    Dim viewer = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Visible AndAlso f.GetType.Name = "ImageEditorForm")
+                    If viewer Is Nothing Then Return
+                    watch.Stop()
+                    Dim foto = CType(viewer.Controls.Find("pcbFoto", True)(0), PictureBox)
+                    shownSize = foto.Image.Size
+                    Click(foto)
+                End Sub
+            AddHandler manager._frmVisualization.Shown,
+                Sub(sender, e)
+                    watch.Start()
+                    Click(Find(manager._frmVisualization, "Foto"))
+                    Click(Find(manager._frmVisualization, "Chiudi"))
+                End Sub
+
+            Assert.Equal(DialogResult.Cancel, manager.OpenForm(Nothing))
+        End Using
+        Assert.Equal(New Size(320, 200), shownSize)
+        IO.File.Delete(picture)
+    End Sub
+
+    ''' <summary>A detail row: a button of the class at a place, with its link, as the designer saves it.</summary>
+    Private Shared Sub Detail(ByVal panel As String, ByVal progressivo As Integer, ByVal info As DataDragDropBaseInfo, ByVal name As String,
+                              ByVal location As Point, ByVal link As Action(Of DesignerControl))
+        Using button As New DesignerControl With {.Tag = info}
+            ClassProperties.DeSerialize(button, info.ClassSerializedValues)
+            button.Name = name
+            button.Location = location
+            link(button)
+            Execute("INSERT INTO UISceltaArticoliPannelliDettaglio (Pannello, Progressivo, Classe, Proprieta) VALUES (@0, @1, @2, @3)",
+                    panel, progressivo, info.ClassName, ComponentProperties.Serialize(button))
+        End Using
+    End Sub
+
+    Private Shared Function Find(ByVal viewer As Form, ByVal name As String) As Control
+        Return viewer.Controls.Find(name, True)(0)
+    End Function
+
+    ''' <summary>A click on a control (what a click on a button's caption raises on the button).</summary>
+    Private Shared Sub Click(ByVal target As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, New Object() {EventArgs.Empty})
+        Application.DoEvents()
+    End Sub
+
+End Class
