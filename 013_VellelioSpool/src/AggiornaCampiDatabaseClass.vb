@@ -53,7 +53,7 @@ Public Class AggiornaCampiDatabaseClass
 
     stringaDiConnessione = struttura.selveLiaDatabase.CfgMnemoniciDatabases.GetStringaDiConnessioneInString
 
-    If Env.User.Settings.AuthenticationType = Enums.AuthenticationTypeEnum.sql Then
+    If Env.User.Settings.AuthenticationType = Enums.AuthenticationTypeEnum.SQLServerAuthentication Then
       stringaDiConnessione = stringaDiConnessione.Replace("Integrated Security=SSPI;", "Password=" & Env.User.Settings.SQLPassword & ";User ID=" & Env.User.Settings.SQLUser & ";")
       stringaDiConnessione = stringaDiConnessione.Replace("Persist Security Info=False;", "Persist Security Info=True;")
     End If

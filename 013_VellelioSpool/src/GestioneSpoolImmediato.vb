@@ -235,9 +235,9 @@ Public Module GestioneSpoolImmediato
             ' Cancellation is recognised only from the English or Italian message text. Any
             ' other text is reported as a print error.
             If ex.Message.ToLower().IndexOf("cancelled") <> -1 Or ex.Message.ToLower().IndexOf("cancellato") <> -1 Then
-                MsgBox_Fatto.Information(, Traduci("Il report è stato annullato dall'utente"))
+                MsgBox_Fatto.Information(Nothing, Traduci("Il report è stato annullato dall'utente"))
             Else
-                MsgBox_Fatto.Warning(, Traduci("Il report non è stato stampato. Il messaggio di errore è:" & CrLfDoppio() & ex.Message))
+                MsgBox_Fatto.Warning(Nothing, Traduci("Il report non è stato stampato. Il messaggio di errore è:" & CrLfDoppio() & ex.Message))
             End If
         End Try
 
@@ -376,13 +376,13 @@ Public Module GestioneSpoolImmediato
         If Not richiestaDialog Then
             '--> Calcolo del path da assegnare per l'output
             If Not IO.Directory.Exists(directory) Then
-                MsgBox_Fatto.Error(, Traduci("La directory") & CrLf() & TraApici(directory, "'", "'", True) & CrLf() & Traduci("scelta per il file di output non esiste."))
+                MsgBox_Fatto.Error(Nothing, Traduci("La directory") & CrLf() & TraApici(directory, "'", "'", True) & CrLf() & Traduci("scelta per il file di output non esiste."))
                 Return False
             End If
             ' A name starting with "." would be an extension with no name, for example ".pdf",
             ' so it is refused.
             If nomeFile.StartsWith(".") Then
-                MsgBox_Fatto.Error(, Traduci("Il nome del file di output non è valido") & TraApici(nomeFile, "'", "'", True))
+                MsgBox_Fatto.Error(Nothing, Traduci("Il nome del file di output non è valido") & TraApici(nomeFile, "'", "'", True))
                 Return False
             End If
             ' Path.Combine ignores directory when nomeFile is already a rooted path.
@@ -392,7 +392,7 @@ Public Module GestioneSpoolImmediato
             ' An empty extension passes it, because IndexOf of "" is 0. The exact comparison
             ' below is what accepts or rejects the extension.
             If " .PDF .XLS .XLSX .DOC .DOCX .RTF .RPT .HTM ".IndexOf(estensionePassata.ToUpper) = -1 Then
-                MsgBox_Fatto.Error(, Traduci("L'estensione") & TraApici(estensionePassata, "'", "'", True) & Traduci("scelta per il file di output non è ammessa."))
+                MsgBox_Fatto.Error(Nothing, Traduci("L'estensione") & TraApici(estensionePassata, "'", "'", True) & Traduci("scelta per il file di output non è ammessa."))
                 Return False
             End If
             Dim fd As String = estensionePassata.ToUpper
@@ -413,7 +413,7 @@ Public Module GestioneSpoolImmediato
             ElseIf fd = ".HTM" Then
                 saveFileD.FilterIndex = 8
             Else
-                MsgBox_Fatto.Error(, Traduci("L'estensione") & TraApici(estensionePassata, "'", "'", True) & Traduci("scelta per il file di output non è ammessa."))
+                MsgBox_Fatto.Error(Nothing, Traduci("L'estensione") & TraApici(estensionePassata, "'", "'", True) & Traduci("scelta per il file di output non è ammessa."))
                 Return False
             End If
         Else
@@ -534,7 +534,7 @@ Public Module GestioneSpoolImmediato
                             ' An existing folder of that name is never overwritten. The export
                             ' stays in the temporary subfolder and the user is told so.
                             If IO.Directory.Exists(NuovaDirectoryConFile) Then
-                                MsgBox_Fatto.Information(, Traduci("Il file") & TraApici(IO.Path.GetFileName(saveFileD.FileName), "'", "'", True) & Traduci("ha immagini e una directory con il suo nome esiste già.") & CrLfDoppio() & Traduci("Il file con le sue immagini restano nella directory temporanea"))
+                                MsgBox_Fatto.Information(Nothing, Traduci("Il file") & TraApici(IO.Path.GetFileName(saveFileD.FileName), "'", "'", True) & Traduci("ha immagini e una directory con il suo nome esiste già.") & CrLfDoppio() & Traduci("Il file con le sue immagini restano nella directory temporanea"))
                             Else
                                 IO.Directory.Move(ffoFormatoFile.HTMLBaseFolderName & "\" & nomeUnivoco, NuovaDirectoryConFile)
                             End If
@@ -555,7 +555,7 @@ Public Module GestioneSpoolImmediato
                 If Not silentMode Then
                     Dim s As String = ""
                     s = Traduci("Errore nella creazione del file") & TraApici(saveFileD.FileName, "'", "'", True) & CrLf() & Traduci("Possibile causa: si sta tentando di sovrascrivere un file aperto.") & CrLfDoppio() & Traduci("Messaggio di sistema:") & CrLf() & ex.Message
-                    MsgBox_Fatto.Warning(, s)
+                    MsgBox_Fatto.Warning(Nothing, s)
                 End If
                 report.Close()
                 If nomeStampanteDefault <> nomeStampante Then FunzioniSharedClass.SetPrinterDefault(nomeStampanteDefault, True)
@@ -608,7 +608,7 @@ Public Module GestioneSpoolImmediato
             Try
                 IO.Directory.CreateDirectory(myAttachmentPdfPath)
             Catch ex As Exception
-                MsgBox_Fatto.Stop(, Traduci("Funzione di invio mail. Il tentativo di creare la directory è fallito") & TraApici(myAttachmentPdfPath, "'", "'", True), True)
+                MsgBox_Fatto.Stop(Nothing, Traduci("Funzione di invio mail. Il tentativo di creare la directory è fallito") & TraApici(myAttachmentPdfPath, "'", "'", True), True)
             End Try
         End If
 
@@ -628,17 +628,17 @@ Public Module GestioneSpoolImmediato
                 Try
                     IO.File.Delete(myAttachmentPdfNameAndPath)
                 Catch ex As Exception
-                    MsgBox_Fatto.Stop(, Traduci("Impossibile cancellare il file precedente") & TraApici(myAttachmentPdfNameAndPath, "'", "'", True), True)
+                    MsgBox_Fatto.Stop(Nothing, Traduci("Impossibile cancellare il file precedente") & TraApici(myAttachmentPdfNameAndPath, "'", "'", True), True)
                 End Try
             Else
                 If cancellaFilePreesistentiConStessoNome Then
                     Try
                         IO.File.Delete(myAttachmentPdfNameAndPath)
                     Catch ex As Exception
-                        MsgBox_Fatto.Stop(, Traduci("Impossibile cancellare il file precedente") & TraApici(myAttachmentPdfNameAndPath, "'", "'", True), True)
+                        MsgBox_Fatto.Stop(Nothing, Traduci("Impossibile cancellare il file precedente") & TraApici(myAttachmentPdfNameAndPath, "'", "'", True), True)
                     End Try
                 Else
-                    MsgBox_Fatto.Stop(, Traduci("Il percorso ed il nome file indicati per l'allegato esistono già") & TraApici(myAttachmentPdfNameAndPath, "'", "'", True), True)
+                    MsgBox_Fatto.Stop(Nothing, Traduci("Il percorso ed il nome file indicati per l'allegato esistono già") & TraApici(myAttachmentPdfNameAndPath, "'", "'", True), True)
                 End If
             End If
         End If
@@ -673,7 +673,7 @@ Public Module GestioneSpoolImmediato
         If destinatari <> "" Then
             Dim tmpDestinatariMailNewRowEspositore As InterfacciaMailFaxDataset.DestinatariMailRow = Globale.dstInterfacciaMailFax.DestinatariMail.NewRow
             tmpDestinatariMailNewRowEspositore.Nome = destinatari
-            tmpDestinatariMailNewRowEspositore.Tipo = InterfacciaMailFaxClass.TipoDestinatarioEnum.Espositore.ToString
+            tmpDestinatariMailNewRowEspositore.Tipo = InterfacciaMailFaxClass.TipoDestinatarioEnum.[To].ToString
             Globale.dstInterfacciaMailFax.DestinatariMail.Rows.Add(tmpDestinatariMailNewRowEspositore)
         End If
         If CC <> "" Then
@@ -714,9 +714,9 @@ Public Module GestioneSpoolImmediato
         ' With richiestaDialog the main mail form opens for editing. Otherwise the send-only
         ' form is used.
         If richiestaDialog Then
-            formDaVisualizzare = InterfacciaMailFaxClass.FormDaVisualizzareEnum.Main
+            formDaVisualizzare = InterfacciaMailFaxClass.FormDaVisualizzareEnum.CompilazioneMail
         Else
-            formDaVisualizzare = InterfacciaMailFaxClass.FormDaVisualizzareEnum.Solo_Invio
+            formDaVisualizzare = InterfacciaMailFaxClass.FormDaVisualizzareEnum.InviaMailInDifferitaSenzaVisualizzareForm
         End If
         ' The wait is closed only when an editable form will show. It is shown again only if
         ' Attiva returns True.
@@ -758,7 +758,7 @@ Public Module GestioneSpoolImmediato
             Try
                 IO.Directory.CreateDirectory(myAttachmentPdfPath)
             Catch ex As Exception
-                MsgBox_Fatto.Stop(, Traduci("Funzione di invio fax. Il tentativo di creare la directory è fallito") & TraApici(myAttachmentPdfPath, "'", "'", True), True)
+                MsgBox_Fatto.Stop(Nothing, Traduci("Funzione di invio fax. Il tentativo di creare la directory è fallito") & TraApici(myAttachmentPdfPath, "'", "'", True), True)
             End Try
         End If
 
@@ -775,12 +775,12 @@ Public Module GestioneSpoolImmediato
                 Try
                     IO.File.Delete(myAttachmentPdfNameAndPath)
                 Catch ex As Exception
-                    MsgBox_Fatto.Stop(, Traduci("Impossibile cancellare il file precedente") & TraApici(myAttachmentPdfNameAndPath, "'", "'", True), True)
+                    MsgBox_Fatto.Stop(Nothing, Traduci("Impossibile cancellare il file precedente") & TraApici(myAttachmentPdfNameAndPath, "'", "'", True), True)
                 End Try
             Else
                 ' Unlike the mail path, the fax path has no option to overwrite a file in a
                 ' caller's folder. It only reports it.
-                MsgBox_Fatto.Stop(, Traduci("Il percorso ed il nome file indicati per l'allegato esistono già") & TraApici(myAttachmentPdfNameAndPath, "'", "'", True), True)
+                MsgBox_Fatto.Stop(Nothing, Traduci("Il percorso ed il nome file indicati per l'allegato esistono già") & TraApici(myAttachmentPdfNameAndPath, "'", "'", True), True)
             End If
         End If
 
@@ -811,7 +811,7 @@ Public Module GestioneSpoolImmediato
         ' The wait is closed unconditionally. It is shown again only when richiestaDialog is
         ' set and Attiva returns True.
         If Not wait Is Nothing Then wait.Close(True)
-        Dim ritorno As Boolean = InterfacciaMailFaxClass.Attiva(parentForm, Globale.dstInterfacciaMailFax, InterfacciaMailFaxClass.FormDaVisualizzareEnum.Invio_Fax, connectionString, False, True, True, True)
+        Dim ritorno As Boolean = InterfacciaMailFaxClass.Attiva(parentForm, Globale.dstInterfacciaMailFax, InterfacciaMailFaxClass.FormDaVisualizzareEnum.CompilazioneFax, connectionString, False, True, True, True)
         If ritorno And richiestaDialog And Not wait Is Nothing Then wait.ShowWithPreviousSettings()
         Return ritorno
     End Function
@@ -845,7 +845,7 @@ Public Module GestioneSpoolImmediato
             Try
                 IO.Directory.CreateDirectory(myAttachmentPdfPath)
             Catch ex As Exception
-                MsgBox_Fatto.Stop(, Traduci("Funzione di archiviazione su SharePoint. Il tentativo di creare la directory è fallito") & TraApici(myAttachmentPdfPath, "'", "'", True), True)
+                MsgBox_Fatto.Stop(Nothing, Traduci("Funzione di archiviazione su SharePoint. Il tentativo di creare la directory è fallito") & TraApici(myAttachmentPdfPath, "'", "'", True), True)
             End Try
         End If
 
@@ -864,10 +864,10 @@ Public Module GestioneSpoolImmediato
                     Try
                         IO.File.Delete(pathCompletoFileSalvatoSuDisco)
                     Catch ex As Exception
-                        MsgBox_Fatto.Stop(, Traduci("Impossibile cancellare il file precedenteo") & TraApici(pathCompletoFileSalvatoSuDisco, "'", "'", True), True)
+                        MsgBox_Fatto.Stop(Nothing, Traduci("Impossibile cancellare il file precedenteo") & TraApici(pathCompletoFileSalvatoSuDisco, "'", "'", True), True)
                     End Try
                 Else
-                    MsgBox_Fatto.Stop(, Traduci("Il percorso ed il nome file indicati per l'allegato esistono già") & TraApici(pathCompletoFileSalvatoSuDisco, "'", "'", True), True)
+                    MsgBox_Fatto.Stop(Nothing, Traduci("Il percorso ed il nome file indicati per l'allegato esistono già") & TraApici(pathCompletoFileSalvatoSuDisco, "'", "'", True), True)
                 End If
             End If
 
@@ -892,6 +892,8 @@ Public Module GestioneSpoolImmediato
         Dim key As New MailFax.SharepointWebServiceClass.SpoolSharepointKeysStructure
         Vellelio.MailFax.SharepointWebServiceClass.ShowSelectSpoolForm(connectionString, True, key, pathCompletoFileSalvatoSuDisco)
         If Not wait Is Nothing Then wait.ShowWithPreviousSettings()
+        ' The archive form gives no outcome: as for printing, it is taken as done.
+        Return True
     End Function
 
     ''' <summary>Funzione che esporta il contenuto di un 'DataSet' o di una sua tabella in un file di excel nello standard 'XML'.</summary>
@@ -906,7 +908,7 @@ Public Module GestioneSpoolImmediato
         ' This path takes no report, so it does its own DataSet check instead of calling
         ' ControlliPreliminari.
         If ds Is Nothing Then
-            MsgBox_Fatto.Warning(, Traduci("L'operazione richiesta non può essere eseguita poichè il 'DataSet' non è stato inizializzato"))
+            MsgBox_Fatto.Warning(Nothing, Traduci("L'operazione richiesta non può essere eseguita poichè il 'DataSet' non è stato inizializzato"))
             Return False
         Else
             '----> Creazione delle elaborazione
@@ -917,7 +919,7 @@ Public Module GestioneSpoolImmediato
                 FdEsportaDatasetClass.CreaFileXLSInFormatoXML(ds, directory, nomeFile, richiestaDialog, Nothing, False, False, True, False, wait)
                 Return True
             Catch ex As Exception
-                MsgBox_Fatto.Error(, Traduci("Si è verificato il seguente errore durante l'esportazione dei dati grezzi") & ":" & CrLfDoppio() & ex.Message)
+                MsgBox_Fatto.Error(Nothing, Traduci("Si è verificato il seguente errore durante l'esportazione dei dati grezzi") & ":" & CrLfDoppio() & ex.Message)
                 Return False
             End Try
         End If
@@ -1115,7 +1117,7 @@ Public Module GestioneSpoolImmediato
 
     ''' <summary>Normalmente questa funzione non e' gestita dallo spooler ma questo permette di demandare questa incombenza al programma prima di chiamare la funzione.</summary>
     Public Function ImmediataStampaInDifferita(ByVal reportInput As ReportClass, ByVal nomeStampante As String, ByVal ds As DataSet, Optional ByVal nomeFile As String = "", Optional ByVal directory As String = "", Optional ByVal richiestaDialog As Boolean = True) As Boolean
-        MsgBox_Fatto.Information(, Traduci("Stampa in differita NON GESTITO"))
+        MsgBox_Fatto.Information(Nothing, Traduci("Stampa in differita NON GESTITO"))
     End Function
 
     ''' <summary>Effettua i controlli preliminari all'intervento sul report</summary>
@@ -1127,10 +1129,10 @@ Public Module GestioneSpoolImmediato
         ' Every report action depends on this check: a missing report or DataSet is reported
         ' to the user and the action stops with False.
         If report Is Nothing Then
-            MsgBox_Fatto.Warning(, Traduci("L'operazione richiesta non può essere eseguita poichè l'oggetto 'Report' non è stato istanziato"))
+            MsgBox_Fatto.Warning(Nothing, Traduci("L'operazione richiesta non può essere eseguita poichè l'oggetto 'Report' non è stato istanziato"))
             Return False
         ElseIf ds Is Nothing Then
-            MsgBox_Fatto.Warning(, Traduci("L'operazione richiesta non può essere eseguita poichè l'oggetto 'DataSet' non è stato istanziato"))
+            MsgBox_Fatto.Warning(Nothing, Traduci("L'operazione richiesta non può essere eseguita poichè l'oggetto 'DataSet' non è stato istanziato"))
             Return False
         End If
         Return True

@@ -100,7 +100,7 @@ Partial Class ImpostaStampanteAParametroForm
 		'
 		Me.btnConferma.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
 		Me.btnConferma.DialogResult = System.Windows.Forms.DialogResult.Cancel
-		Me.btnConferma.FdButtonType = Vellelio.UI.Enums.ButtonType.Ok
+		Me.btnConferma.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
 		Me.btnConferma.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
 		Me.btnConferma.FdTranslate = True
 		Me.btnConferma.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -115,7 +115,7 @@ Partial Class ImpostaStampanteAParametroForm
 		'
 		Me.btnAnnulla.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
 		Me.btnAnnulla.DialogResult = System.Windows.Forms.DialogResult.Cancel
-		Me.btnAnnulla.FdButtonType = Vellelio.UI.Enums.ButtonType.Ok
+		Me.btnAnnulla.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
 		Me.btnAnnulla.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
 		Me.btnAnnulla.FdTranslate = True
 		Me.btnAnnulla.FlatStyle = System.Windows.Forms.FlatStyle.System

@@ -174,7 +174,7 @@ Partial Class InviaPopupForm
         'btnInvia
         '
         Me.btnInvia.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnInvia.FdButtonType = Vellelio.UI.Enums.ButtonType.Normal
+        Me.btnInvia.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnInvia.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnInvia.FdTranslate = True
         Me.btnInvia.Location = New System.Drawing.Point(424, 568)
@@ -187,7 +187,7 @@ Partial Class InviaPopupForm
         '
         Me.btnAnnulla.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btnAnnulla.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.btnAnnulla.FdButtonType = Vellelio.UI.Enums.ButtonType.Normal
+        Me.btnAnnulla.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnAnnulla.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnAnnulla.FdTranslate = True
         Me.btnAnnulla.Location = New System.Drawing.Point(548, 568)

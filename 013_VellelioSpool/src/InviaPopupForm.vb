@@ -130,7 +130,7 @@ Public Class InviaPopupForm
 
     Private Sub InviaPopupForm_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
 
-        Common.Base.ComboBoxBindToEnum(cmbColore, GetType(FdColoriPopUpEnum), Common.Base.ComboBoxEnumBindType.Description, True)
+        Common.Base.ComboBoxBindToEnum(cmbColore, GetType(FdColoriPopUpEnum), Common.Base.ComboBoxEnumBindType.BindToDescription, True)
         ReadVellelioUsers()
 
         Dim indice As Integer
@@ -291,11 +291,11 @@ Public Class InviaPopupForm
             backColoreFinestra = SystemColors.Control
         Else
             Select Case CType(cmbColore.SelectedValue, FdColoriPopUpEnum)
-                Case FdColoriPopUpEnum.Informazione
+                Case FdColoriPopUpEnum.Verde
                     backColoreFinestra = System.Drawing.Color.FromArgb(192, 255, 192)
-                Case FdColoriPopUpEnum.Errore
+                Case FdColoriPopUpEnum.Rosso
                     backColoreFinestra = System.Drawing.Color.FromArgb(255, 192, 192)
-                Case FdColoriPopUpEnum.Attenzione
+                Case FdColoriPopUpEnum.Giallo
                     backColoreFinestra = System.Drawing.Color.LemonChiffon
             End Select
         End If

@@ -212,7 +212,7 @@ Partial Class InvioMailAllegatoForm
         '
         Me.btnConferma.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnConferma.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.btnConferma.FdButtonType = Vellelio.UI.Enums.ButtonType.Generic
+        Me.btnConferma.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnConferma.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnConferma.FdTranslate = True
         Me.btnConferma.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -227,7 +227,7 @@ Partial Class InvioMailAllegatoForm
         '
         Me.btnAnnulla.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btnAnnulla.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.btnAnnulla.FdButtonType = Vellelio.UI.Enums.ButtonType.Generic
+        Me.btnAnnulla.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnAnnulla.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnAnnulla.FdTranslate = True
         Me.btnAnnulla.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -241,7 +241,7 @@ Partial Class InvioMailAllegatoForm
         'btnBrowse
         '
         Me.btnBrowse.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnBrowse.FdButtonType = Vellelio.UI.Enums.ButtonType.Generic
+        Me.btnBrowse.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnBrowse.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnBrowse.FdTranslate = True
         Me.btnBrowse.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -393,7 +393,7 @@ Partial Class InvioMailAllegatoForm
         '
         'btnClienti
         '
-        Me.btnClienti.FdButtonType = Vellelio.UI.Enums.ButtonType.Generic
+        Me.btnClienti.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnClienti.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnClienti.FdTranslate = True
         Me.btnClienti.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -406,7 +406,7 @@ Partial Class InvioMailAllegatoForm
         'btnFornitori
         '
         Me.btnFornitori.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnFornitori.FdButtonType = Vellelio.UI.Enums.ButtonType.Generic
+        Me.btnFornitori.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnFornitori.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnFornitori.FdTranslate = True
         Me.btnFornitori.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -419,7 +419,7 @@ Partial Class InvioMailAllegatoForm
         'btnOutlook
         '
         Me.btnOutlook.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnOutlook.FdButtonType = Vellelio.UI.Enums.ButtonType.Generic
+        Me.btnOutlook.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnOutlook.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnOutlook.FdTranslate = True
         Me.btnOutlook.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -476,7 +476,7 @@ Partial Class InvioMailAllegatoForm
         '
         'btnInserisciCostante
         '
-        Me.btnInserisciCostante.FdButtonType = Vellelio.UI.Enums.ButtonType.Generic
+        Me.btnInserisciCostante.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnInserisciCostante.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnInserisciCostante.FdTranslate = True
         Me.btnInserisciCostante.FlatStyle = System.Windows.Forms.FlatStyle.System

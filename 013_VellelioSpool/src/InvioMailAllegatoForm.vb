@@ -446,7 +446,7 @@ Public Class InvioMailAllegatoForm
         End If
         ' The column layout comes from the saved profile keyed by table name and context. It is
         ' written back after the search window closes, whatever the result.
-        _searchForm.cntSearch.FdConfiguration = Common.Base.ReadFromDocumentsAndSettings(_nomeTabella, _contesto, "", Common.Base.ProfonditaDiLetturaXMLEnum.PressDB, True, False)
+        _searchForm.cntSearch.FdConfiguration = Common.Base.ReadFromDocumentsAndSettings(_nomeTabella, _contesto, "", Common.Base.ProfonditaDiLetturaXMLEnum.Sviluppatore, True, False)
 
 
         If _searchForm.ShowDialog(Me.ParentForm) = Windows.Forms.DialogResult.OK Then

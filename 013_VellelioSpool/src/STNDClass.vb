@@ -223,7 +223,7 @@ Public Class STNDClass
                                 ' then restored with its previous settings.
                                 wait.Close(True)
                                 If MsgBox_Fatto.Question(controlloStampe.FdFormPadre, Shortcut.Traduci("Vuoi terminare l'invio delle (eventuali) prossime mail relative ai dati selezionati in elenco?"), _
-                                                      MsgBox_Fatto.QuestionBoxDefaultButton.Button2, False) = DialogResult.No Then
+                                                      MsgBox_Fatto.QuestionBoxDefaultButton.No, False) = DialogResult.No Then
                                     terminaInvioMail = False
                                 End If
                                 wait.ShowWithPreviousSettings()

@@ -66,7 +66,7 @@ Partial Class SpoolImmediatoControl
         '
         'btnPrint
         '
-        Me.btnPrint.FdButtonType = ButtonType.ClosePrint
+        Me.btnPrint.FdButtonType = ButtonType.Normale
         Me.btnPrint.FdIterationAcceleration = CType(0, Decimal)
         Me.btnPrint.FdTranslate = True
         Me.btnPrint.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -79,7 +79,7 @@ Partial Class SpoolImmediatoControl
         '
         'btnVisualize
         '
-        Me.btnVisualize.FdButtonType = ButtonType.ClosePrint
+        Me.btnVisualize.FdButtonType = ButtonType.Normale
         Me.btnVisualize.FdIterationAcceleration = CType(0, Decimal)
         Me.btnVisualize.FdTranslate = True
         Me.btnVisualize.FlatStyle = System.Windows.Forms.FlatStyle.System

@@ -54,7 +54,7 @@ Public Class VisualizzaConversazioniPopUpForm
         dtpDal.FdValue = Today.AddDays(-15)
 
         cntSearch.FdDatabase = _db.Database
-        Dim FdDataset As New FdDataset
+        Dim FdDataset As New SelveLia.DB.FdDataset
         cntSearch.FdDataset = FdDataset
         cntSearch.FdTableName = _db.SpoolPopUp.Table.TableName
 
@@ -104,7 +104,7 @@ Public Class VisualizzaConversazioniPopUpForm
             Query.CommandText = "SELECT DISTINCT NomeUtente "
             Query.CommandText &= " FROM CfgNomiUtenti_AmbientiDiEsecuzione "
             Query.CommandText &= " WHERE" _
-                             & " Personalita <> " & Shortcut.TraApici(Enums.PersonalitaEnum.AgenteInternetMail.ToString, "'", "'", True)
+                             & " Personalita <> " & Shortcut.TraApici(Configuration.Enums.PersonalitaEnum.Sistema.ToString, "'", "'", True)
 
             Query.Execute()
             cmbUtente.Items.Clear()

@@ -16,6 +16,7 @@ Public Class VisualizzaPopUpClass
     Private Shared _dbInizializzato As Boolean = False
     Private Shared _spoolServerInesistente As Boolean = False
     Private Shared _mutex As New System.Threading.Mutex
+    Private Shared _pulsazioni As System.Threading.Timer
 #End Region
 
 #Region " Proprieta "
@@ -73,6 +74,10 @@ Public Class VisualizzaPopUpClass
     ''' </summary>
     Public Shared Function Inizializza(ByVal chiamante As String, ByVal db As SelveLia.DB.AdDBSelveLia, ByVal nomeServer As String) As Boolean
 
+        ' A new start replaces the pulses of the previous one.
+        If _pulsazioni IsNot Nothing Then _pulsazioni.Dispose()
+        _pulsazioni = Nothing
+
         Globale.NomeServer = nomeServer
 
         Try
@@ -103,6 +108,12 @@ Public Class VisualizzaPopUpClass
 
                     popUpPulsazioniConta = 1
 
+                    ' The checks read the station's pop-ups through this database, whose
+                    ' SpoolServer row holds the server's default timing.
+                    _db = db
+                    _query = New FdQuery(db.Database, 30)
+                    _pulsazioni = New System.Threading.Timer(AddressOf Pulsazione, Nothing, PulsazioniIntervalloMillisecondi, PulsazioniIntervalloMillisecondi)
+
                     Return True
 
 
@@ -132,6 +143,29 @@ Public Class VisualizzaPopUpClass
     ''' an omitted one becomes the enum's zero value. The form is modal and is disposed once
     ''' closed.
     ''' </summary>
+    ''' <summary>
+    ''' One pulse every PulsazioniIntervalloMillisecondi. Every PopUpPulsazioni pulses, or at the
+    ''' next pulse while more messages wait, CheckELancio runs in its own thread; a pulse that finds
+    ''' the previous check still running does nothing.
+    ''' </summary>
+    Private Shared Sub Pulsazione(ByVal stato As Object)
+        _mutex.WaitOne()
+        Try
+            If _threadSeparato IsNot Nothing AndAlso _threadSeparato.IsAlive Then Exit Sub
+            If popUpPulsazioniConta < PopUpPulsazioni AndAlso Not PiuDiUnMessaggioInCoda Then
+                popUpPulsazioniConta += 1
+                Exit Sub
+            End If
+            popUpPulsazioniConta = 1
+            _eseguireInThreadSeparato = New VisualizzaPopUpClassDaEseguireInThreadSeparatoClass
+            _threadSeparato = New System.Threading.Thread(AddressOf _eseguireInThreadSeparato.CheckELancio)
+            _threadSeparato.IsBackground = True
+            _threadSeparato.Start()
+        Finally
+            _mutex.ReleaseMutex()
+        End Try
+    End Sub
+
     Public Shared Function Invia(ByVal db As SelveLia.DB.AdDBSelveLia, ByVal mittente As String, Optional ByVal destinatario As String = "", Optional ByVal titolo As String = "", Optional ByVal oggetto As String = "", Optional ByVal testo As String = "", Optional ByVal colore As FdColoriPopUpEnum = Nothing) As Boolean
 
         Dim f As New InviaPopupForm

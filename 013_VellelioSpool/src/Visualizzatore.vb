@@ -82,11 +82,11 @@ Public Class Visualizzatore
                 btnContinua.Visible = True
             End If
 
-            FdBringWindowToTop(Me)
+            Me.FdBringWindowToTop()
 
         Else
             TopMost = _originalTopMost
-            FdBringWindowToTop(Me)
+            Me.FdBringWindowToTop()
         End If
 
         ' Must be created and named before ReadZoomValue, because the saved zoom is looked up
