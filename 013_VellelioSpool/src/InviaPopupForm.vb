@@ -130,7 +130,7 @@ Public Class InviaPopupForm
 
     Private Sub InviaPopupForm_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
 
-        Common.Base.ComboBoxBindToEnum(cmbColore, GetType(FdColoriPopUpEnum), Common.Base.ComboBoxEnumBindType.BindToDescription, True)
+        Common.Base.ComboBoxBindToEnum(cmbColore, GetType(FdColoriPopUpEnum), Common.Base.ComboBoxEnumBindType.BindToValue, True)
         ReadVellelioUsers()
 
         Dim indice As Integer
@@ -155,7 +155,9 @@ Public Class InviaPopupForm
 
         ' When left unset, _colore is the enum's zero value. Setting SelectedValue can raise
         ' SelectedIndexChanged, which recolours the window.
-        cmbColore.SelectedValue = _colore
+        ' The list holds the colours' numbers (BindToValue): Mono's combo matches the value by Equals,
+        ' which an enum never is to an Integer.
+        cmbColore.SelectedValue = CInt(_colore)
 
         ' dichiaro un menu popup e lo assegnamo alla proprietà.
 

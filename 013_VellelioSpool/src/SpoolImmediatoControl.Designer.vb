@@ -1,6 +1,7 @@
 Imports Vellelio.UI
 Imports Vellelio.UI.Enums
 
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class SpoolImmediatoControl
     Inherits System.Windows.Forms.UserControl
 
