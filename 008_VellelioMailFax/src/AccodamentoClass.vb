@@ -13,6 +13,8 @@ Public Class AccodamentoClass
         AllineamentoDatiTabelle
         eCommerce
         PopUp
+        ''' <summary>A station with no spool operation set (013 InviaPopupForm warns that it gets no pop-ups).</summary>
+        NonDefinito
     End Enum
 
     Public Enum StampaServerTipoEnum

@@ -122,13 +122,16 @@ Public Class SpoolTests
         Dim oggetto = "Riunione " & Guid.NewGuid.ToString("N")
         Execute("DELETE FROM SpoolPopUp WHERE Destinatario = @0", destinatario)
 
-        ' The sender checks the recipient preset in the form and sends.
+        ' The sender sends to the recipient preset in the form, then closes it.
         Dim risposte As New Dictionary(Of String, Action(Of Form)) From {
-            {"InviaPopupForm", Sub(f) Operatore.Trova(Of Button)(f, "btnInvia").PerformClick()}}
+            {"InviaPopupForm",
+             Sub(f)
+                 Operatore.Trova(Of Button)(f, "btnInvia").PerformClick()
+                 Operatore.Trova(Of Button)(f, "btnAnnulla").PerformClick()
+             End Sub}}
         Using operatore As New Operatore(risposte)
             VisualizzaPopUpClass.Invia(SelveLiaDB(), Utente, destinatario, "Avviso", oggetto, "Alle 15 in sala riunioni.", PopupManagementClass.FdColoriPopUpEnum.Giallo)
-            ' The recipient has no spool server yet: queued all the same, with a warning.
-            Assert.Contains(destinatario, operatore.Messaggi.Single())
+            Assert.Contains("Messaggio accodato correttamente", operatore.Messaggi.Single())
         End Using
         Dim coda = Query("SELECT * FROM SpoolPopUp WHERE Destinatario = @0", destinatario)
         Assert.Equal(1, coda.Rows.Count)

@@ -54,10 +54,7 @@ Namespace Data
         Public Sub New(ByVal connectionString As String, ByVal connectionType As ConnectionTypes)
             ' SQL Server through OLE DB (SQLOLEDB, SQLNCLI, MSOLEDBSQL) goes through SqlClient, which
             ' takes the same string once Provider= is stripped (SetConnectionString).
-            If connectionType = ConnectionTypes.OleDb AndAlso IsSqlServerOleDbProvider(connectionString) Then
-                connectionType = ConnectionTypes.SqlClient
-                _oleDbConnectionString = connectionString
-            End If
+            If connectionType = ConnectionTypes.OleDb AndAlso IsSqlServerOleDbProvider(connectionString) Then connectionType = ConnectionTypes.SqlClient
             _ConnectionType = connectionType
             InitializeConnection(connectionString)
             _IDbCommand = CreateCommand()
@@ -132,15 +129,8 @@ Namespace Data
             End Get
         End Property
 
-        ''' <summary>
-        ''' The OLE DB string of SQL Server given to the constructor, kept as given (with its Provider)
-        ''' so that a new FdDatabase made from ConnectionString opens the same way.
-        ''' </summary>
-        Private _oleDbConnectionString As String
-
         Public ReadOnly Property ConnectionString() As String
             Get
-                If _oleDbConnectionString IsNot Nothing Then Return _oleDbConnectionString
                 Return _IDbConnection.ConnectionString
             End Get
         End Property
