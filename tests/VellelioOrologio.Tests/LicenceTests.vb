@@ -1,9 +1,10 @@
 Imports Xunit
 
 ''' <summary>
-''' OR16's gate: 009 and 011 started as processes (StartProgram "009"/"011": their own Main) in a
+''' OR16: 009 and 011 started as processes (StartProgram "009"/"011": their own Main) in a
 ''' folder without licence file stop at the licence question; declining it ends them with the exit
-''' code the code gives (Environment.Exit(-1), 255 as a process exit status).
+''' code the code gives (Environment.Exit(-1), 255 as a process exit status). Accepting it imports the
+''' file picked (FunzioniSharedClass.ImportazioneDellaLicenza), which refuses a file that is no licence.
 ''' </summary>
 <Collection("Forms")>
 Public Class LicenceTests
@@ -19,6 +20,32 @@ Public Class LicenceTests
             Assert.StartsWith(question, run.Output(0))
         End Using
         Assert.Empty(IO.Directory.GetFiles(folder))
+    End Sub
+
+    ''' <summary>"Sì" to the question: the file picked is read as a licence; one that is not is refused and nothing is installed.</summary>
+    <Fact>
+    Public Sub AFileThatIsNotALicenceIsRefusedAndNothingIsInstalled()
+        Dim folder = NewFolder("licenza")
+        Dim file = IO.Path.Combine(folder, "VellelioLicenzaTimbrature_prova.txt")
+        IO.File.WriteAllText(file, String.Join(vbCrLf, {"QUJD", "REVG", "R0hJ", "TE1O"}))
+        Dim importata As Boolean = True
+        Dim visti As List(Of String) = Nothing
+        OnUiThread(Sub()
+                       Using risposte As New Risposte
+                           ' Mono's open-file dialog: the file name typed, then "Open".
+                           risposte.Altri("DialogForm") =
+                               Sub(f)
+                                   f.Controls.OfType(Of ComboBox)().First(Function(c) c.Text = "" AndAlso c.Items.Count = 0).Text = file
+                                   f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
+                               End Sub
+                           importata = Vellelio.Orologio.Library.FunzioniSharedClass.ImportazioneDellaLicenza(Vellelio.Orologio.Library.Globale.MessaggioApplicazioneIButton)
+                           visti = risposte.Seen
+                       End Using
+                   End Sub)
+        Assert.False(importata)
+        Assert.Equal({"Quello selezionato non è un file di licenza valido, è stato manomesso oppure è corrotto"}, visti)
+        Assert.Equal({file}, IO.Directory.GetFiles(folder))
+        Assert.False(IO.File.Exists(IO.Path.Combine(IO.Directory.GetCurrentDirectory(), "Connessione.txt_Criptato")))
     End Sub
 
 End Class
