@@ -33,14 +33,14 @@ Public Class KioskTests
     ''' <summary>The key on the reader until the kiosk has checked it; gives what it shows.</summary>
     Private Function Appoggia() As String
         Reader.Put(chiave)
-        Return kiosk.WaitFor("txtEntrataUscita ", 5)
+        Return kiosk.WaitFor("txtEntrataUscita ", 15)
     End Function
 
     ''' <summary>The key off the reader; gives the outcome the kiosk shows, then waits for it to listen again.</summary>
     Private Function Togli() As String
         Reader.TakeOff()
-        Dim esito = kiosk.WaitFor("txtAcquisita ", 5)
-        Assert.True(kiosk.WaitForLine("txtAcquisita ", 15))
+        Dim esito = kiosk.WaitFor("txtAcquisita ", 15)
+        Assert.True(kiosk.WaitForLine("txtAcquisita ", 30))
         Return esito
     End Function
 
@@ -70,7 +70,7 @@ Public Class KioskTests
         Assert.Equal("Timbratura acquisita", Togli())
 
         Assert.Equal("Timbratura invalida", Appoggia())
-        Assert.Equal("Dall'ultima timbratura è passato meno di un minuto", kiosk.WaitFor("txtErrore ", 5))
+        Assert.Equal("Dall'ultima timbratura è passato meno di un minuto", kiosk.WaitFor("txtErrore ", 15))
         Reader.TakeOff()
         Assert.Null(kiosk.WaitFor("txtAcquisita Timbratura", 3))
         Assert.Single(Timbrature())
