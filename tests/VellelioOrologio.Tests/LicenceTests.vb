@@ -35,8 +35,13 @@ Public Class LicenceTests
                            ' Mono's open-file dialog: the file name typed, then "Open".
                            risposte.Altri("DialogForm") =
                                Sub(f)
-                                   f.Controls.OfType(Of ComboBox)().First(Function(c) c.Text = "" AndAlso c.Items.Count = 0).Text = file
-                                   f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
+                                   Dim nome = f.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle <> ComboBoxStyle.DropDownList)
+                                   If nome Is Nothing Then
+                                       f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Cancel").PerformClick()
+                                   Else
+                                       nome.Text = file
+                                       f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
+                                   End If
                                End Sub
                            importata = Vellelio.Orologio.Library.FunzioniSharedClass.ImportazioneDellaLicenza(Vellelio.Orologio.Library.Globale.MessaggioApplicazioneIButton)
                            visti = risposte.Seen

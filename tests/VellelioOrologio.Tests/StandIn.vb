@@ -101,8 +101,10 @@ Friend Module StandIn
         ui.SetApartmentState(ApartmentState.STA)
         ui.CurrentCulture = New Globalization.CultureInfo("it-IT")
         ui.CurrentUICulture = ui.CurrentCulture
+        ui.IsBackground = True
         ui.Start()
-        ui.Join()
+        ' A dialog nobody answers would hold the run: the test fails instead.
+        If Not ui.Join(TimeSpan.FromMinutes(3)) Then Throw New TimeoutException("The forms did not finish in 3 minutes (a dialog left open?).")
         If failure IsNot Nothing Then failure.Throw()
     End Sub
 
