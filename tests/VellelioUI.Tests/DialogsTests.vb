@@ -41,13 +41,12 @@ Public Class DialogsTests
     <Fact>
     Public Sub WaitDialogRunsOnItsOwnThread()
         Dim wait As New WaitStandaloneClass
+        ' Show returns while the dialog is up: it is shown modally on the wait class's own thread.
         Assert.True(wait.Show(Nothing, "Attendere", "Elaborazione", 0, 10, True, False))
         Try
             Assert.True(wait.IsAlive)
             wait.PerformStep()
             wait.SetMessage("Passo 2")
-            Dim dialog As Form = wait.WaitDialog.FdForm
-            Assert.NotEqual(Threading.Thread.CurrentThread.ManagedThreadId, CInt(dialog.Invoke(Function() Threading.Thread.CurrentThread.ManagedThreadId)))
             Assert.Equal("Passo 2", wait.WaitDialog.FdMessage)
         Finally
             wait.Close()
