@@ -102,7 +102,7 @@ Partial Class DescrizioneAllegatoForm
         '
         Me.btnAnnulla.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btnAnnulla.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.btnAnnulla.FdButtonType = Vellelio.UI.Enums.ButtonType.Normal
+        Me.btnAnnulla.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnAnnulla.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnAnnulla.FdTranslate = True
         Me.btnAnnulla.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -116,7 +116,7 @@ Partial Class DescrizioneAllegatoForm
         'btnAllega
         '
         Me.btnAllega.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnAllega.FdButtonType = Vellelio.UI.Enums.ButtonType.Normal
+        Me.btnAllega.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnAllega.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnAllega.FdTranslate = True
         Me.btnAllega.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -152,7 +152,7 @@ Partial Class DescrizioneAllegatoForm
         'btnCambiaFileDaAllegare
         '
         Me.btnCambiaFileDaAllegare.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnCambiaFileDaAllegare.FdButtonType = Vellelio.UI.Enums.ButtonType.Normal
+        Me.btnCambiaFileDaAllegare.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnCambiaFileDaAllegare.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnCambiaFileDaAllegare.FdTranslate = True
         Me.btnCambiaFileDaAllegare.FlatStyle = System.Windows.Forms.FlatStyle.System

@@ -107,7 +107,7 @@ Partial Class VisualizzaDocumentiForm
         '
         Me.btnChiudi.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btnChiudi.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.btnChiudi.FdButtonType = Vellelio.UI.Enums.ButtonType.Standard
+        Me.btnChiudi.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnChiudi.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnChiudi.FdTranslate = True
         Me.btnChiudi.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -121,7 +121,7 @@ Partial Class VisualizzaDocumentiForm
         'btnAllega
         '
         Me.btnAllega.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnAllega.FdButtonType = Vellelio.UI.Enums.ButtonType.Standard
+        Me.btnAllega.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnAllega.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnAllega.FdTranslate = True
         Me.btnAllega.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -135,7 +135,7 @@ Partial Class VisualizzaDocumentiForm
         'btnVisualizza
         '
         Me.btnVisualizza.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnVisualizza.FdButtonType = Vellelio.UI.Enums.ButtonType.Standard
+        Me.btnVisualizza.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnVisualizza.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnVisualizza.FdTranslate = True
         Me.btnVisualizza.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -234,7 +234,7 @@ Partial Class VisualizzaDocumentiForm
         Me.cntSearchDocumenti.FdNonEseguireIlSortSullaTabellaInMemoriaACausaDellaPresenzaNellaClausolaORDERBYDiColonneComplesse = False
         Me.cntSearchDocumenti.FdQueryCommandTextStopMessageWithNoWhere1Equals1 = True
         Me.cntSearchDocumenti.FdRecordEditorFormFullTypeName = Nothing
-        Me.cntSearchDocumenti.FdRecordEditorFormOpenMode = Vellelio.UI.FdEditorBaseForm.OpenMode.query
+        Me.cntSearchDocumenti.FdRecordEditorFormOpenMode = Vellelio.UI.FdEditorBaseForm.OpenMode.Modal
         Me.cntSearchDocumenti.FdRemoveFocusOnListviewAfterSearch = True
         Me.cntSearchDocumenti.FdReportForm = Nothing
         Me.cntSearchDocumenti.FdSearchResults = Nothing

@@ -64,7 +64,7 @@ Partial Public Class VisualizzaDocumentiForm
 
     ' Saved settings are applied before the first search so the columns open as the user left
     ' them.
-    cntSearchDocumenti.FdConfiguration = ReadFromDocumentsAndSettings(cntSearchDocumenti.FdTableName, contesto, "", ProfonditaDiLetturaXMLEnum.Completa, True, False)
+    cntSearchDocumenti.FdConfiguration = ReadFromDocumentsAndSettings(cntSearchDocumenti.FdTableName, contesto, "", ProfonditaDiLetturaXMLEnum.Sviluppatore, True, False)
 
     Me.cntSearchDocumenti.Visible = True
 

@@ -93,7 +93,7 @@ Public Class VisualizzazioneClass
                 dt.Columns.Add(ColumnNameCreationUser, Type.GetType("System.String"))
                 dt.Columns.Add(ColumnNameCreationDate, Type.GetType("System.DateTime"))
                 Dim chiave(0) As DataColumn
-                chiave(0) = dt.Columns.Item("NomeFileSuSharePoint")
+                chiave(0) = dt.Columns.Item(ColumnNameFileName)
                 dt.PrimaryKey = chiave
                 dt.TableName = "Allegati"
                 'leggo tutti gli allegati con il loro path

@@ -657,7 +657,7 @@ CREATE TABLE [dbo].[SharePointEtichette] (
     [Cartella] nvarchar(60) NOT NULL,
     [Serie] nvarchar(60) NOT NULL,
     [Numero] nvarchar(60) NOT NULL,
-    [Parametri] nvarchar(60) NOT NULL,
+    [Parametri] nvarchar(max) NOT NULL,
     [UtenteCreazione] nvarchar(30) NULL,
     [DataCreazione] datetime NULL,
     [UtenteModifica] nvarchar(30) NULL,

@@ -915,7 +915,7 @@ Partial Public Class FdDataset
             Me.columnNumero.AllowDBNull = false
             Me.columnNumero.MaxLength = 60
             Me.columnParametri.AllowDBNull = false
-            Me.columnParametri.MaxLength = 60
+            Me.columnParametri.MaxLength = 2147483647
             Me.columnUtenteCreazione.MaxLength = 30
             Me.columnUtenteModifica.MaxLength = 30
         End Sub

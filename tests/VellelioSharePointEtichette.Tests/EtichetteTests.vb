@@ -1,0 +1,186 @@
+Imports System.Drawing
+Imports System.IO
+Imports System.Windows.Forms
+Imports SelveLia.DB
+Imports Vellelio.MailFax
+Imports Vellelio.SharePoint.Etichette
+Imports Vellelio.Utilities
+Imports Xunit
+
+''' <summary>
+''' SP17-SP19: purchase invoices archived in a folder or on the SharePoint stand-in with their
+''' SharePointEtichette records, the label data set of a record, the viewer of a record's documents.
+''' </summary>
+Public Class EtichetteTests
+
+    Private Const Tabella As String = "FattureAcquisto"
+
+    Private Shared Function NuovoNumero() As String
+        Threading.Thread.Sleep(1)
+        Return (Date.Now.Ticks Mod 10000000000L).ToString
+    End Function
+
+    Private Shared Function Fattura(ByVal numero As String, ByVal anno As String) As StruttureClass.FattureStruttura
+        Return New StruttureClass.FattureStruttura With {
+            .PathOrigineFile = "", .NomeFileSuSharePoint = "", .NomeFilePadre = "", .Serie = "FA", .Numero = numero, .Anno = anno,
+            .DataRegistrazione = "15/03/2024", .NumeroOriginale = "F-778", .DataOriginale = "10/03/2024", .Descrizione = "Fattura di acquisto",
+            .Annotazioni = "", .Conto = "40100012", .RagioneSociale = "Rossi | Bianchi s.r.l.", .Indirizzo = "Via Po 3", .Cap = "20100",
+            .Citta = "Milano", .Provincia = "MI", .Paese = "IT"}
+    End Function
+
+    Private Shared Function NuovoFile(ByVal nome As String, ByVal testo As String) As String
+        Dim file = Path.Combine(NewFolder("scanner"), nome)
+        IO.File.WriteAllText(file, testo)
+        Return file
+    End Function
+
+    Private Shared Function SelveLiaDB() As AdDBSelveLia
+        Dim db As New AdDBSelveLia
+        db.InitializeWithConnectionString(StandIn.SelveLia)
+        Return db
+    End Function
+
+    ''' <summary>The decoded Parametri of the document's records, in the order they were written.</summary>
+    Private Shared Function Records(ByVal numero As String) As List(Of String())
+        Return Query("SELECT Parametri FROM SharePointEtichette WHERE AmbienteDiEsecuzione = @0 AND Serie = 'FA' AND Numero = @1 ORDER BY Tick", Ambiente, numero).
+            Rows.Cast(Of DataRow).Select(Function(r) EtichettaClass.FdGetStringaParametriDecodificata(CStr(r(0)))).ToList()
+    End Function
+
+    ''' <summary>A scanned invoice moved into the archive folder, its record, and an attachment placed beside it.</summary>
+    Private Shared Function ArchiviaInCartella(ByVal numero As String) As String
+        Dim message As String = ""
+        Dim destinazione = Path.Combine(NewFolder("archivio"), "2024", "FA_" & numero & ".pdf")
+        Dim scansione = NuovoFile("scan.pdf", "%PDF fattura " & numero)
+        Assert.True(ArchiviazioneClass.ArchiviaSuEsploraRisorseDocumentoGenerico(scansione, destinazione, True, True, message), message)
+        Assert.False(File.Exists(scansione))
+
+        Dim struttura = Fattura(numero, "2024")
+        struttura.PathOrigineFile = destinazione
+        struttura.NomeFileSuSharePoint = Path.GetFileName(destinazione)
+        Dim vecchio As String = ""
+        Assert.True(EtichettaClass.FdGeneraRecordFattureSuDB(SelveLiaDB(), Ambiente, Tabella, struttura, vecchio, True, message) > 0, message)
+        Return destinazione
+    End Function
+
+    <Fact>
+    Public Sub InvoiceArchivedInAFolderLeavesItsRecordAndItsAttachmentsRecord()
+        Login()
+        Dim numero = NuovoNumero()
+        Dim destinazione = ArchiviaInCartella(numero)
+        Assert.Equal("%PDF fattura " & numero, File.ReadAllText(destinazione))
+
+        Dim bolla = NuovoFile("bolla.pdf", "%PDF bolla")
+        Assert.True(ArchiviazioneClass.AllegaDocumento(StandIn.SelveLia, Ambiente, "FA", numero, bolla, "Bolla di consegna", False, False, True, ""))
+
+        Dim righe = Records(numero)
+        Assert.Equal(2, righe.Count)
+        Dim padre = righe(0), figlio = righe(1)
+        Assert.Equal(StruttureClass.NumeroCampiFattureStruttura, padre.Length)
+        Assert.Equal({destinazione, "FA_" & numero & ".pdf", "", "FA", numero, "2024"}, padre.Take(6))
+        Assert.Equal("Rossi | Bianchi s.r.l.", padre(StruttureClass.FattureRagioneSocialePosition))
+        ' The attachment lies beside the invoice; its record names the invoice as its parent.
+        Dim allegato = Path.Combine(Path.GetDirectoryName(destinazione), "bolla.pdf")
+        Assert.Equal({allegato, "bolla.pdf", "FA_" & numero & ".pdf"}, figlio.Take(3))
+        Assert.Equal("Bolla di consegna", figlio(StruttureClass.DocumentiDescrizionePosition))
+        Assert.Equal("%PDF bolla", File.ReadAllText(allegato))
+        Assert.True(File.Exists(bolla))
+    End Sub
+
+    <Fact>
+    Public Sub InvoiceArchivedOnSharePointLeavesItsRecordWithItsNameInTheLibrary()
+        Login()
+        Dim numero = NuovoNumero()
+        Dim cartella = "A" & numero
+        Dim sito = Setting("VELLELIO_SHAREPOINT_SITE")
+        ' The site as its administrator leaves it: the library of purchase invoices with its fields
+        ' (SharePointTabelleDettaglio) and the folder of the year, named for the environment (SpoolSharePoint).
+        Execute("DELETE FROM SharePointTabelleDettaglio WHERE Tabella = @0", Tabella)
+        Dim campi = {"PathOrigineFile", "NomeFileSuSharePoint", "NomeFilePadre", "Serie", "Numero"}
+        For i = 0 To campi.Length - 1
+            Execute("INSERT INTO SharePointTabelleDettaglio (Tabella, Progressivo, Sequenza, Nome, Tipo, Descrizione, Richiesto, InDefaultView, TextLunghezzaMassima, TextDefault, NumberValoreMinimo, NumberValoreMassimo, NumberDecimaliNumero, NumberDefault, DateTimeSoloData, DateTimeDefault, BooleanDefault) " &
+                    "VALUES (@0, @1, @1, @2, 'Text', @2, @3, 1, 255, '', 0, 0, 0, 0, 0, @4, 0)", Tabella, i + 1, campi(i), i <> 2, New Date(2024, 1, 1))
+        Next
+        Execute("INSERT INTO SpoolSharePoint (AmbienteDiEsecuzione, Tabella, Cartella, Sequenza, Descrizione, Sito, NomeUtente) VALUES (@0, @1, @2, 0, 'Fatture di acquisto', @3, @4)",
+                Ambiente, Tabella, cartella, sito, Utente)
+        SharepointWebServiceClass.SharePointInitialize(StandIn.SelveLia, sito, True, Utente)
+        If SharepointWebServiceClass.LibraryExist(SharepointWebServiceClass.listService, Tabella) <> "" Then
+            Assert.True(SharepointWebServiceClass.LibraryCreate(SharepointWebServiceClass.listService, Tabella, "Fatture di acquisto", SharepointWebServiceClass.LibraryTemplateID, True))
+        End If
+        Assert.True(SharepointWebServiceClass.FolderCreate(SharepointWebServiceClass.dwsService, Tabella, cartella, True))
+
+        ' The label's record comes first (no file yet); archiving the scanned file by its tick uploads it
+        ' and writes its path and name back into the record.
+        Dim message As String = ""
+        Dim vecchio As String = ""
+        Dim tick = EtichettaClass.FdGeneraRecordFattureSuDB(SelveLiaDB(), Ambiente, Tabella, Fattura(numero, cartella), vecchio, True, message)
+        Assert.True(tick > 0, message)
+        Dim scansione = NuovoFile("scan.pdf", "%PDF fattura " & numero)
+        Assert.True(ArchiviazioneClass.ArchiviaSuSharepointDocumentoGenerico(StandIn.SelveLia, tick, scansione, True, False, True, True, message, ""), message)
+
+        Dim nome = "FA_" & numero & ".pdf"
+        Assert.Equal("%PDF fattura " & numero, File.ReadAllText(Path.Combine(Setting("VELLELIO_SHAREPOINT_ROOT"), Tabella, cartella, nome)))
+        Assert.False(File.Exists(scansione))
+        Dim record = Assert.Single(Records(numero))
+        Assert.Equal({scansione, nome, "", "FA", numero, cartella}, record.Take(6))
+        Assert.NotEqual("", SharepointWebServiceClass.FolderGetItemID(SharepointWebServiceClass.listService, Tabella, cartella, nome))
+    End Sub
+
+    <Fact>
+    Public Sub LabelDatasetCarriesTheBarcodeImageOfItsTick()
+        Login()
+        Dim numero = NuovoNumero()
+        Dim db = SelveLiaDB()
+        Dim message As String = ""
+        Dim vecchio As String = ""
+        Dim tick = EtichettaClass.FdGeneraRecordFattureSuDB(db, Ambiente, Tabella, Fattura(numero, "2024"), vecchio, True, message)
+        Assert.True(tick > 0, message)
+
+        Dim ds = EtichettaClass.FdFillDataset(db, tick)
+        Dim etichetta = Assert.Single(ds.Etichetta.Rows.Cast(Of SharePointEtichettaDataset.EtichettaRow))
+        Assert.Equal("FA - " & numero, etichetta.ChiaveDocumento)
+        Assert.Equal("FA-" & numero & "-15/03/2024", etichetta.Riga1)
+        Assert.Equal("F-778-10/03/2024   40100012", etichetta.Riga2)
+        Assert.Equal(tick.ToString("0,000"), etichetta.BarcodeInString)
+        Assert.Equal(EAN_UCC_128Class.GeneraImmagineBarcode(tick.ToString, 1, 80), etichetta.Barcode)
+        Using immagine = Image.FromStream(New MemoryStream(etichetta.Barcode))
+            Assert.Equal(80, immagine.Height)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ViewerListsTheAttachmentsOfARecord()
+        Login()
+        Dim numero = NuovoNumero()
+        Dim destinazione = ArchiviaInCartella(numero)
+        Assert.True(ArchiviazioneClass.AllegaDocumento(StandIn.SelveLia, Ambiente, "FA", numero, NuovoFile("bolla.pdf", "%PDF bolla"), "Bolla", False, False, True, ""))
+        Assert.True(ArchiviazioneClass.AllegaDocumento(StandIn.SelveLia, Ambiente, "FA", numero, NuovoFile("ordine.pdf", "%PDF ordine"), "Ordine", False, False, True, ""))
+
+        Dim documento As String = Nothing
+        Dim allegati As New List(Of String)
+        MentreAperta("VisualizzaDocumentiForm",
+            Sub(form)
+                documento = form.Controls.Find("txtDocumento", True).Single().Text
+                Dim elenco = CType(form.Controls.Find("cntSearchDocumenti", True).Single(), Vellelio.UI.FdSearchControl)
+                For i = 0 To elenco.FdRowsCount - 1
+                    allegati.Add(elenco.FdRowAt(i)(VisualizzazioneClass.ColumnNameFileName) & " " & elenco.FdRowAt(i)(VisualizzazioneClass.ColumnNameDescription) & " " & elenco.FdRowAt(i)(VisualizzazioneClass.ColumnNameArchiviationPath))
+                Next
+            End Sub,
+            Sub() VisualizzazioneClass.VisualizzaDocumenti(StandIn.SelveLia, Ambiente, "FA", numero, False),
+            "FdLeggiSalvaImpostazioniForm")
+
+        Dim cartella = Path.GetDirectoryName(destinazione)
+        Assert.Equal("FA_" & numero & ".pdf", documento)
+        Assert.Equal({"bolla.pdf Bolla " & Path.Combine(cartella, "bolla.pdf"), "ordine.pdf Ordine " & Path.Combine(cartella, "ordine.pdf")}, allegati.OrderBy(Function(a) a))
+    End Sub
+
+    <Fact>
+    Public Sub ParametersHoldingTheSeparatorsComeBackWhole()
+        ' The record's Parametri as the encoder writes them and the label decoder reads them: values that
+        ' hold the usual separators and empty values keep their place.
+        Dim valori = {"C:\Archivio\a|b.pdf", "", "x;y~z^", "§¤", ""}
+        Dim stringa = Vellelio.UI.Common.ParametriInUnicaStringaConSeparatori.VettoreInStringa(valori)
+        Assert.Equal(valori, EtichettaClass.FdGetStringaParametriDecodificata(stringa))
+        Assert.Equal(valori, Vellelio.UI.Common.ParametriInUnicaStringaConSeparatori.StringaInVettore(stringa))
+    End Sub
+
+End Class
