@@ -57,6 +57,8 @@ Friend Module StandIn
     Sub Login()
         If _initialized Then Return
         Execute("DELETE FROM CfgNomiUtenti_AmbientiDiEsecuzione WHERE NomeUtente = @0", Utente)
+        ' A user new to the program: no list layouts saved yet.
+        Execute("DELETE FROM SearchXML WHERE Utente = @0", Utente)
         Execute("DELETE FROM CfgAmbientiDiEsecuzione_MnemoniciDatabases WHERE AmbienteDiEsecuzione = @0", Ambiente)
         Execute("DELETE FROM CfgMnemoniciDatabases WHERE MnemonicoDatabase = @0", Ambiente & "SelveLia")
         Execute("DELETE FROM CfgAmbientiDiEsecuzione WHERE AmbienteDiEsecuzione = @0", Ambiente)
@@ -91,35 +93,62 @@ Friend Module StandIn
 
     ''' <summary>
     ''' While the program shows a form modally, runs azione once on the form named when it is open and
-    ''' visible in its modal loop, then closes it, as a user would after looking at it; the dialogs of the types named in
-    ''' declinati are closed when they come up (the user declines them). A form still open after a minute is
+    ''' visible in its modal loop, then closes it, as a user would after looking at it; the dialogs of the
+    ''' types named in declinati are closed when they come up (the user declines them). The operator
+    ''' watches from a thread of its own and acts on the forms' thread. A form still open after a minute is
     ''' closed, so that the test fails instead of waiting.
     ''' </summary>
     Sub MentreAperta(ByVal formName As String, ByVal azione As Action(Of Form), ByVal mostra As Action, ParamArray declinati() As String)
-        Dim ticks = 0
         Dim fatto = False
         Dim errore As Exception = Nothing
-        Using timer As New Timer With {.Interval = 200}
-            AddHandler timer.Tick,
+        Dim fine = Date.Now.AddMinutes(1)
+        Dim inCima As Form = Nothing
+        Dim chiudi = Sub(f As Form)
+                         If Not f.IsDisposed Then f.Close()
+                     End Sub
+        Using finito As New Threading.ManualResetEvent(False)
+            Dim operatore As New Threading.Thread(
                 Sub()
-                    ticks += 1
-                    For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                        If Not form.Visible OrElse Not form.Modal Then Continue For
-                        If form.Name = formName AndAlso Not fatto Then
-                            fatto = True
-                            Try
-                                azione(form)
-                            Catch ex As Exception
-                                errore = ex
-                            End Try
-                            form.Close()
-                        ElseIf declinati.Contains(form.GetType.Name) OrElse ticks > 300 Then
-                            form.Close()
-                        End If
-                    Next
-                End Sub
-            timer.Start()
-            mostra()
+                    Do Until finito.WaitOne(200)
+                        Dim forms As List(Of Form)
+                        Try
+                            forms = Application.OpenForms.Cast(Of Form)().ToList()
+                        Catch ex As InvalidOperationException
+                            Continue Do
+                        End Try
+                        Dim aperte = forms.Where(Function(x) Not x.IsDisposed AndAlso x.IsHandleCreated AndAlso x.Visible AndAlso x.Modal).ToList()
+                        For Each f In aperte
+                            If declinati.Contains(f.GetType.Name) OrElse Date.Now > fine Then
+                                f.BeginInvoke(chiudi, f)
+                            ElseIf f.Name = formName AndAlso Not fatto AndAlso f Is aperte.Last() Then
+                                ' Looked at once it has stayed on top for two rounds (its Load and the dialogs that
+                                ' opens are over).
+                                If f IsNot inCima Then
+                                    inCima = f
+                                    Continue For
+                                End If
+                                fatto = True
+                                f.BeginInvoke(New MethodInvoker(
+                                    Sub()
+                                        Try
+                                            azione(f)
+                                        Catch ex As Exception
+                                            errore = ex
+                                        End Try
+                                        chiudi(f)
+                                    End Sub))
+                            End If
+                        Next
+                        If aperte.Count = 0 OrElse aperte.Last() IsNot inCima Then inCima = Nothing
+                    Loop
+                End Sub) With {.IsBackground = True}
+            operatore.Start()
+            Try
+                mostra()
+            Finally
+                finito.Set()
+                operatore.Join()
+            End Try
         End Using
         If errore IsNot Nothing Then Throw New Exception("On " & formName & ": " & errore.Message, errore)
         If Not fatto Then Throw New InvalidOperationException(formName & " was not shown.")
