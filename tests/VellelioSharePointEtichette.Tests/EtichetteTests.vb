@@ -148,6 +148,40 @@ Public Class EtichetteTests
     End Sub
 
     <Fact>
+    Public Sub LabelPrintedOnTheLabelPrinterCarriesItsKeyAndTick()
+        ' The label printer of the run (.ci/test): a cups-pdf queue, which writes each page into the PDF folder
+        ' of the user who printed.
+        Dim chiave = "FA - " & NuovoNumero()
+        Dim tick = CDec(Date.Now.Ticks)
+        Dim inizio = Date.Now.AddSeconds(-2)
+        StampaEtichettaClass.Stampa_SerieNumero("Etichette", chiave, tick)
+
+        Dim cartella = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Dim testo As String = Nothing
+        Dim scadenza = Date.Now.AddSeconds(60)
+        Do While testo Is Nothing AndAlso Date.Now < scadenza
+            Threading.Thread.Sleep(500)
+            If Not Directory.Exists(cartella) Then Continue Do
+            testo = New DirectoryInfo(cartella).GetFiles("*.pdf").Where(Function(f) f.LastWriteTime >= inizio).
+                Select(Function(f) TestoDelPdf(f.FullName)).FirstOrDefault(Function(t) t.Contains(chiave))
+        Loop
+        Assert.NotNull(testo)
+        Assert.Contains("SharePointEtichette_SerieNumeroReport", testo)
+        Assert.Contains(tick.ToString("0,000"), testo)
+    End Sub
+
+    ''' <summary>The text of a PDF, by Ghostscript (which cups-pdf stands on).</summary>
+    Private Shared Function TestoDelPdf(ByVal file As String) As String
+        Dim gs As New ProcessStartInfo("gs", "-q -dNOPAUSE -dBATCH -sDEVICE=txtwrite -sOutputFile=- """ & file & """") With {
+            .UseShellExecute = False, .RedirectStandardOutput = True}
+        Using processo = Process.Start(gs)
+            Dim testo = processo.StandardOutput.ReadToEnd()
+            processo.WaitForExit()
+            Return testo
+        End Using
+    End Function
+
+    <Fact>
     Public Sub ViewerListsTheAttachmentsOfARecord()
         Login()
         Dim numero = NuovoNumero()
