@@ -234,7 +234,7 @@ Partial Class VisualizzaDocumentiForm
         Me.cntSearchDocumenti.FdNonEseguireIlSortSullaTabellaInMemoriaACausaDellaPresenzaNellaClausolaORDERBYDiColonneComplesse = False
         Me.cntSearchDocumenti.FdQueryCommandTextStopMessageWithNoWhere1Equals1 = True
         Me.cntSearchDocumenti.FdRecordEditorFormFullTypeName = Nothing
-        Me.cntSearchDocumenti.FdRecordEditorFormOpenMode = Vellelio.UI.FdEditorBaseForm.OpenMode.Modal
+        Me.cntSearchDocumenti.FdRecordEditorFormOpenMode = Vellelio.UI.FdEditorBaseForm.OpenMode.query
         Me.cntSearchDocumenti.FdRemoveFocusOnListviewAfterSearch = True
         Me.cntSearchDocumenti.FdReportForm = Nothing
         Me.cntSearchDocumenti.FdSearchResults = Nothing
