@@ -7,7 +7,7 @@ Imports Vellelio.Configuration.Common
 Imports Vellelio.UI
 Imports VellelioCommerce.DB
 
-<ComponentModel.ToolboxItem(True)> _
+<System.ComponentModel.ToolboxItem(True)> _
 Friend Class ArticoloImmaginiControl
     Inherits System.Windows.Forms.UserControl
 
@@ -75,7 +75,7 @@ Friend Class ArticoloImmaginiControl
 
         _queryImmagini.MoveAt(index)
 
-        Dim objectPath As String = _queryImmagini.Row("Dato").ToString()
+        Dim objectPath As String = _queryImmagini.Row(FdvwArticoliDettaglioSchema.GetDatoStringaColumnName()).ToString()
         Dim return_imageValue As Boolean = False
 
         If (IO.File.Exists(objectPath)) Then

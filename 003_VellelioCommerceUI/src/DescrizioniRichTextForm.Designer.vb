@@ -184,7 +184,7 @@ Imports Vellelio.Spool
         'btnAggiornaAnteprima
         '
         Me.btnAggiornaAnteprima.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right
-        Me.btnAggiornaAnteprima.FdButtonType = Vellelio.UI.Enums.ButtonType.Normal
+        Me.btnAggiornaAnteprima.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnAggiornaAnteprima.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnAggiornaAnteprima.FdTranslate = True
         Me.btnAggiornaAnteprima.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -226,7 +226,7 @@ Imports Vellelio.Spool
         '
         Me.btnAnnulla.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right
         Me.btnAnnulla.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.btnAnnulla.FdButtonType = Vellelio.UI.Enums.ButtonType.Normal
+        Me.btnAnnulla.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnAnnulla.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnAnnulla.FdTranslate = True
         Me.btnAnnulla.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -242,7 +242,7 @@ Imports Vellelio.Spool
         '
         Me.btnConferma.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right
         Me.btnConferma.DialogResult = System.Windows.Forms.DialogResult.OK
-        Me.btnConferma.FdButtonType = Vellelio.UI.Enums.ButtonType.Normal
+        Me.btnConferma.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnConferma.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnConferma.FdTranslate = True
         Me.btnConferma.FlatStyle = System.Windows.Forms.FlatStyle.System

@@ -60,7 +60,7 @@ Partial Class FdElencoOrdinabileControl
         'btnGiu
         '
         Me.btnGiu.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnGiu.FdButtonType = Vellelio.UI.Enums.ButtonType.Default_
+        Me.btnGiu.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnGiu.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnGiu.FdTranslate = True
         Me.btnGiu.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -74,7 +74,7 @@ Partial Class FdElencoOrdinabileControl
         'btnSu
         '
         Me.btnSu.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.btnSu.FdButtonType = Vellelio.UI.Enums.ButtonType.Default_
+        Me.btnSu.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnSu.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnSu.FdTranslate = True
         Me.btnSu.FlatStyle = System.Windows.Forms.FlatStyle.System

@@ -15,7 +15,7 @@ Public Class FdSceltaInsiemiControl
     Private _selezioneEseguita As Boolean
     Private _isVisibleChanging As Boolean = True
 
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public Property FdComandoSQL() As String
         Get
             Return _comandoSQL
@@ -26,7 +26,7 @@ Public Class FdSceltaInsiemiControl
     End Property
 
 
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public Property FdSelezioneEseguita() As Boolean
         Get
             Return _selezioneEseguita
@@ -107,14 +107,14 @@ Public Class FdSceltaInsiemiControl
     ''' <summary>
     ''' Returns the description text of the selected node, not its numeric ID.
     ''' </summary>
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public ReadOnly Property FdGetSelectedNodeID() As String
         Get
             Return elementoSelezionato
         End Get
     End Property
 
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public ReadOnly Property FdGetSelectedNodeLevel() As Integer
         Get
             Return nodoSelezionatoLivello
@@ -124,7 +124,7 @@ Public Class FdSceltaInsiemiControl
     ''' <summary>
     ''' Comma-separated IDs, "0" until a selection is made.
     ''' </summary>
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public ReadOnly Property FdGetSelectedNodeAndProgenyID() As String
         Get
             Return famigliaNodi
@@ -135,7 +135,7 @@ Public Class FdSceltaInsiemiControl
     ''' <summary>
     ''' Returns the instance the control itself edits, not a copy.
     ''' </summary>
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public ReadOnly Property FdGetHashInsiemiAggiunti() As Collections.Hashtable
         Get
             Return hashInsiemiAggiunti
@@ -144,14 +144,14 @@ Public Class FdSceltaInsiemiControl
     End Property
 
 
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public ReadOnly Property FdGetModifiedState() As Boolean
         Get
             Return modificato
         End Get
     End Property
 
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public WriteOnly Property FdSetModifiedState() As Boolean
         Set(ByVal value As Boolean)
             modificato = value
@@ -163,10 +163,10 @@ Public Class FdSceltaInsiemiControl
 #Region "PROPRIETA PUBBLICHE BROWSABLE"
 
 
-    <ComponentModel.Description("Visualizza uno o più insiemi nell'elenco dei nodi selezionati")> _
-        <ComponentModel.Category("Vellelio")> _
-        <ComponentModel.Browsable(True)> _
-        <ComponentModel.DefaultValue(True)> _
+    <System.ComponentModel.Description("Visualizza uno o più insiemi nell'elenco dei nodi selezionati")> _
+        <System.ComponentModel.Category("Vellelio")> _
+        <System.ComponentModel.Browsable(True)> _
+        <System.ComponentModel.DefaultValue(True)> _
     Public Property FdMultipleSelectionOfGroups() As Boolean
         Get
             ' The field stores the opposite of the property.
@@ -176,10 +176,10 @@ Public Class FdSceltaInsiemiControl
             visualizzaUnSoloInsieme = Not value
         End Set
     End Property
-    <ComponentModel.Description("Visualizza uno o più insiemi nell'elenco dei nodi selezionati")> _
-    <ComponentModel.Category("Vellelio")> _
-     <ComponentModel.Browsable(True)> _
-     <ComponentModel.DefaultValue(True)> _
+    <System.ComponentModel.Description("Visualizza uno o più insiemi nell'elenco dei nodi selezionati")> _
+    <System.ComponentModel.Category("Vellelio")> _
+     <System.ComponentModel.Browsable(True)> _
+     <System.ComponentModel.DefaultValue(True)> _
     Public Property FdMultipleSelectionOfItems() As Boolean
         Get
             Return selezioneMultiplaArticoli
@@ -190,10 +190,10 @@ Public Class FdSceltaInsiemiControl
         End Set
     End Property
 
-    <ComponentModel.Description("Visualizza gli elementi che appartengono ai nodi figli del nodo selezionato")> _
-    <ComponentModel.Browsable(True)> _
-    <ComponentModel.Category("Vellelio")> _
-    <ComponentModel.DefaultValue(False)> _
+    <System.ComponentModel.Description("Visualizza gli elementi che appartengono ai nodi figli del nodo selezionato")> _
+    <System.ComponentModel.Browsable(True)> _
+    <System.ComponentModel.Category("Vellelio")> _
+    <System.ComponentModel.DefaultValue(False)> _
     Public Property FdShowElementsOfChildrenNodes() As Boolean
         Get
             Return visualizzaElementiDeiNodiFigli
@@ -203,10 +203,10 @@ Public Class FdSceltaInsiemiControl
         End Set
     End Property
 
-    <ComponentModel.Description("Visualizza tutti gli articoli se il nodo radice è selezionato")> _
-    <ComponentModel.Browsable(True)> _
-        <ComponentModel.Category("Vellelio")> _
-        <ComponentModel.DefaultValue(False)> _
+    <System.ComponentModel.Description("Visualizza tutti gli articoli se il nodo radice è selezionato")> _
+    <System.ComponentModel.Browsable(True)> _
+        <System.ComponentModel.Category("Vellelio")> _
+        <System.ComponentModel.DefaultValue(False)> _
     Public Property FdListAllItemsIfRootNodeIsSelected() As Boolean
         Get
             Return elencaTuttiGliArticoli
@@ -216,10 +216,10 @@ Public Class FdSceltaInsiemiControl
         End Set
     End Property
 
-    <ComponentModel.Description("Aggiungi gli insiemi con un doppio click")> _
-    <ComponentModel.Browsable(True)> _
-    <ComponentModel.Category("Vellelio")> _
-    <ComponentModel.DefaultValue(True)> _
+    <System.ComponentModel.Description("Aggiungi gli insiemi con un doppio click")> _
+    <System.ComponentModel.Browsable(True)> _
+    <System.ComponentModel.Category("Vellelio")> _
+    <System.ComponentModel.DefaultValue(True)> _
     Public Property FdAddGroupsWithDoubleClick() As Boolean
         Get
             Return disabilitaSelezioneConDoppioClick
@@ -232,10 +232,10 @@ Public Class FdSceltaInsiemiControl
         End Set
     End Property
 
-    <ComponentModel.Description("Visualizza un campo aggiuntivo nel listview (es: 'Descrizione')")> _
-        <ComponentModel.Browsable(True)> _
+    <System.ComponentModel.Description("Visualizza un campo aggiuntivo nel listview (es: 'Descrizione')")> _
+        <System.ComponentModel.Browsable(True)> _
         <System.ComponentModel.DefaultValue(False)> _
-        <ComponentModel.Category("Vellelio")> _
+        <System.ComponentModel.Category("Vellelio")> _
     Public Property FdShow3rdField() As Boolean
         Get
             Return Me.visualizzaTerzoCampo
@@ -245,10 +245,10 @@ Public Class FdSceltaInsiemiControl
         End Set
     End Property
 
-    <ComponentModel.Description("Visualizza un bottone per resettare il contenuto delle listview")> _
-    <ComponentModel.Browsable(True)> _
+    <System.ComponentModel.Description("Visualizza un bottone per resettare il contenuto delle listview")> _
+    <System.ComponentModel.Browsable(True)> _
         <System.ComponentModel.DefaultValue(False)> _
-        <ComponentModel.Category("Vellelio")> _
+        <System.ComponentModel.Category("Vellelio")> _
     Public Property FdShowResetButton() As Boolean
         Get
             Return visualizzaBottoneReset
@@ -261,10 +261,10 @@ Public Class FdSceltaInsiemiControl
         End Set
     End Property
 
-    <ComponentModel.Description("Imposta l'etichetta del tree view control")> _
-    <ComponentModel.Browsable(True)> _
-    <ComponentModel.Category("Vellelio")> _
-    <ComponentModel.DefaultValue("")> _
+    <System.ComponentModel.Description("Imposta l'etichetta del tree view control")> _
+    <System.ComponentModel.Browsable(True)> _
+    <System.ComponentModel.Category("Vellelio")> _
+    <System.ComponentModel.DefaultValue("")> _
     Public Property FdTreeviewLabel() As String
         Get
             Return Me.cntGroups.FdTreeviewLabel
@@ -276,7 +276,7 @@ Public Class FdSceltaInsiemiControl
 
 #End Region
 
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public Property FdCntGroups() As Vellelio.UI.FdTreeEditorControl
         Get
             Return Me.cntGroups
@@ -285,7 +285,7 @@ Public Class FdSceltaInsiemiControl
             Me.cntGroups = value
         End Set
     End Property
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public Property FdLsvElenco() As Vellelio.UI.FdListView
         Get
             Return Me.lsvElenco
@@ -295,7 +295,7 @@ Public Class FdSceltaInsiemiControl
         End Set
     End Property
 
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public Property FdLsvInsiemi() As ListBox
         Get
             Return Me.lstInsiemi

@@ -300,7 +300,7 @@ Public Class FdSearchAndEditWithGroupsControl
 
     ' Must run after FdTableName is assigned, because the saved settings are keyed by table name
     ' and context.
-    cntSearch.FdConfiguration = (ReadFromDocumentsAndSettings(cntSearch.FdTableName, _context, "", ProfonditaDiLetturaXMLEnum.Completa, True, False))
+    cntSearch.FdConfiguration = (ReadFromDocumentsAndSettings(cntSearch.FdTableName, _context, "", ProfonditaDiLetturaXMLEnum.Sviluppatore, True, False))
     cntSearch.Visible = True
 
   End Sub

@@ -144,10 +144,10 @@ Partial Class FdSearchWithGroupsControl
         Me.cntGroups.FdAllowNew = False
         Me.cntGroups.FdAllowSave = False
         Me.cntGroups.FdAllowVisualizationModeChange = False
-        Me.cntGroups.FdDoubleClickFilter = Vellelio.UI.FdTreeEditorControl.DoubleClickFilter.None
+        Me.cntGroups.FdDoubleClickFilter = Vellelio.UI.FdTreeEditorControl.DoubleClickFilter.AllElements
         Me.cntGroups.FdLastUsedID = -1
         Me.cntGroups.FdRootNodeID = 0
-        Me.cntGroups.FdSelectedRowContents = Vellelio.UI.FdTreeEditorControl.SelectedRowContents.None
+        Me.cntGroups.FdSelectedRowContents = Vellelio.UI.FdTreeEditorControl.SelectedRowContents.SelectedTreeNode
         Me.cntGroups.FdShowDetails = False
         Me.cntGroups.FdSortByDescription = False
         Me.cntGroups.FdTreeviewLabel = ""

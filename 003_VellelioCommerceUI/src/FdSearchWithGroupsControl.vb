@@ -424,7 +424,7 @@ Partial Public Class FdSearchWithGroupsControl
         cntSearch.FdTableName = _dsQuery.Tables(0).TableName
         ' Settings are keyed by table name and context, so list mode and group mode each keep
         ' their own saved columns.
-        cntSearch.FdConfiguration = Vellelio.UI.Common.Base.ReadFromDocumentsAndSettings(cntSearch.FdTableName, _context, "", Base.ProfonditaDiLetturaXMLEnum.Medium, True, False)
+        cntSearch.FdConfiguration = Vellelio.UI.Common.Base.ReadFromDocumentsAndSettings(cntSearch.FdTableName, _context, "", Base.ProfonditaDiLetturaXMLEnum.Sistema, True, False)
 
         'Visualizzazione del pulsante 'Visualizza Gruppi' e 'Visualizza Anagrafica'
         If _consentiRicercaPerGruppi AndAlso (_tabellaPerTreeView IsNot Nothing AndAlso _tabellaPerTreeView.Rows.Count > 0) Then

@@ -34,7 +34,7 @@ Partial Public Class IndagineInformazioniSearchForm
 
 #Region " Proprieta "
 
-  <ComponentModel.Browsable(False)> _
+  <System.ComponentModel.Browsable(False)> _
     Public Property AdDatabase() As FdDatabase
     Get
       Return cntTestataDettaglio.AdDatabase
@@ -53,7 +53,7 @@ Partial Public Class IndagineInformazioniSearchForm
     End Set
   End Property
 
-  <ComponentModel.Browsable(False)> _
+  <System.ComponentModel.Browsable(False)> _
     Public Property AdDBCommerce() As AdDBVellelioCommerce
     Get
       Return _dbCommerce
@@ -63,14 +63,14 @@ Partial Public Class IndagineInformazioniSearchForm
     End Set
   End Property
 
-  <ComponentModel.Browsable(True)> _
+  <System.ComponentModel.Browsable(True)> _
     Public WriteOnly Property FdShowTouchKeyboardOnSearchFields As Boolean
     Set(ByVal value As Boolean)
       _showTouchKeyboardOnSearchFields = value
     End Set
   End Property
 
-  <ComponentModel.Browsable(True)> _
+  <System.ComponentModel.Browsable(True)> _
   Public Property AdPercentHeaderHeight As Integer
     Get
       Return _adPercentHeaderHeight
@@ -107,7 +107,7 @@ Partial Public Class IndagineInformazioniSearchForm
     ' from _dbCommerce, so this must come after _dbCommerce is set above.
     Me.rdbClienti.Checked = True
 
-    Me.FdDataSavingMode = DataSavingMode.Automatic
+    Me.FdDataSavingMode = DataSavingMode.AutomaticWithoutPopup
     ' Set only after the first configuration, so the initial setup skips AdResetToNothing and
     ' later radio changes reset the control first.
     _loaded = True

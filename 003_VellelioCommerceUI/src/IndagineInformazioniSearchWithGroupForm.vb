@@ -145,7 +145,7 @@ Partial Public Class IndagineInformazioniSearchWithGroupForm
             Me.rdbClienti.Checked = True
             Me.FdPerformLoad()
             ' Set after the first load so loading itself is not treated as editing.
-            Me.FdDataSavingMode = Vellelio.UI.FdExtensionBaseForm.DataSavingMode.OnEditing
+            Me.FdDataSavingMode = Vellelio.UI.FdExtensionBaseForm.DataSavingMode.AutomaticWithoutPopup
             _loaded = True
         End If
     End Sub
@@ -334,7 +334,7 @@ Partial Public Class IndagineInformazioniSearchWithGroupForm
             cntTestataSearch.FdContext = _context
 
             'carica info dettaglio
-            Dim configurationDettaglio As Vellelio.UI.FdSearchConfiguration = Vellelio.UI.Common.Base.ReadFromDocumentsAndSettings(TabellaDettaglio, _contextDetail, "", Vellelio.UI.Common.Base.ProfonditaDiLetturaXMLEnum.SoloFiltriENOFiltri, True, False)
+            Dim configurationDettaglio As Vellelio.UI.FdSearchConfiguration = Vellelio.UI.Common.Base.ReadFromDocumentsAndSettings(TabellaDettaglio, _contextDetail, "", Vellelio.UI.Common.Base.ProfonditaDiLetturaXMLEnum.Sviluppatore, True, False)
             'componente dettaglio
             cntDettaglioSearch.FdDatabase = _dbCommerce.Database
             cntDettaglioSearch.FdDataset = _dbCommerce.DataSet

@@ -74,7 +74,7 @@ Partial Public Class ListiniForm
 		cntListini.FdTableName = _listinoSearcher.GetListOutPut.TableName
 
 		cntListini.FdConfiguration = Vellelio.UI.Common.Base.ReadFromDocumentsAndSettings(cntListini.FdTableName, _
-		  _context, "", Vellelio.UI.Common.Base.ProfonditaDiLetturaXMLEnum.DefaultInfoSet, True, False)
+		  _context, "", Vellelio.UI.Common.Base.ProfonditaDiLetturaXMLEnum.Sviluppatore, True, False)
 
 		cntListini.Visible = True
 		' Execute fills the output table before the grid search, so FdSearchBegin has rows to fill

@@ -170,7 +170,7 @@ Public Class SearchArticleByGroupsForm
             cntGroups.FdDataTable = _dataset.Tables(_groupsTableName)
             ' When no saved configuration is found, a default one is used, so _cfg is never
             ' Nothing when the list is set up.
-            _cfg = ReadFromDocumentsAndSettings(_articlesInGroupTableName, _context, "", Base.ProfonditaDiLetturaXMLEnum.Completa, True, False)
+            _cfg = ReadFromDocumentsAndSettings(_articlesInGroupTableName, _context, "", Base.ProfonditaDiLetturaXMLEnum.Sviluppatore, True, False)
             If _cfg Is Nothing Then
                 _cfg = New Vellelio.UI.FdSearchConfiguration
             End If
@@ -230,22 +230,22 @@ Public Class SearchArticleByGroupsForm
         If Not Me.DesignMode Then
 
             If _dataset Is Nothing Then
-                Vellelio.Common.Windows.Forms.MsgBox_Fatto.Error(Me, Vellelio.Framework.Shortcut.Traduci("Attenzione!") & " " & _
-                                                Vellelio.Framework.Shortcut.Traduci("Non è stato impostato il dataset per la lettura dei dati (AdDataset) per la form") & Shortcut.TraApici(Me.Name, "'", "'", True), True)
+                MsgBox_Fatto.Error(Me, Shortcut.Traduci("Attenzione!") & " " & _
+                                                Shortcut.Traduci("Non è stato impostato il dataset per la lettura dei dati (AdDataset) per la form") & Shortcut.TraApici(Me.Name, "'", "'", True), True)
             End If
             If _database Is Nothing Then
-                Vellelio.Common.Windows.Forms.MsgBox_Fatto.Error(Me, Vellelio.Framework.Shortcut.Traduci("Attenzione!") & " " & _
-                                               Vellelio.Framework.Shortcut.Traduci("Non è stato impostato il database per la lettura dei dati (AdDataBase) per la form") & Shortcut.TraApici(Me.Name, "'", "'", True), True)
+                MsgBox_Fatto.Error(Me, Shortcut.Traduci("Attenzione!") & " " & _
+                                               Shortcut.Traduci("Non è stato impostato il database per la lettura dei dati (AdDataBase) per la form") & Shortcut.TraApici(Me.Name, "'", "'", True), True)
             End If
             ' In Visual Basic a Nothing string equals String.Empty, so a table name that was never
             ' set is caught here too.
             If _groupsTableName = String.Empty Then
-                Vellelio.Common.Windows.Forms.MsgBox_Fatto.Error(Me, Vellelio.Framework.Shortcut.Traduci("Attenzione!") & " " & _
-                                               Vellelio.Framework.Shortcut.Traduci("Non è stato impostato il nome della tabella per la lettura degli insiemi (AdGroupsTableName) per la form") & Shortcut.TraApici(Me.Name, "'", "'", True), True)
+                MsgBox_Fatto.Error(Me, Shortcut.Traduci("Attenzione!") & " " & _
+                                               Shortcut.Traduci("Non è stato impostato il nome della tabella per la lettura degli insiemi (AdGroupsTableName) per la form") & Shortcut.TraApici(Me.Name, "'", "'", True), True)
             End If
             If _articlesInGroupTableName = String.Empty Then
-                Vellelio.Common.Windows.Forms.MsgBox_Fatto.Error(Me, Vellelio.Framework.Shortcut.Traduci("Attenzione!") & " " & _
-                                               Vellelio.Framework.Shortcut.Traduci("Non è stato impostato il nome della tabella per la lettura degli articoli appartenenti ad un insieme (AdArticlesInGroupTableName) per la form") & Shortcut.TraApici(Me.Name, "'", "'", True), True)
+                MsgBox_Fatto.Error(Me, Shortcut.Traduci("Attenzione!") & " " & _
+                                               Shortcut.Traduci("Non è stato impostato il nome della tabella per la lettura degli articoli appartenenti ad un insieme (AdArticlesInGroupTableName) per la form") & Shortcut.TraApici(Me.Name, "'", "'", True), True)
             End If
         End If
         MyBase.OnLoad(e)

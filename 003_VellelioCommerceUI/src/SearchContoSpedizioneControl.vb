@@ -43,7 +43,7 @@ Public Class SearchContoSpedizioneControl
 
 #Region " Properties "
 
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public Property AdContoColumnName() As String
         Get
             Return _contoColumnName
@@ -53,7 +53,7 @@ Public Class SearchContoSpedizioneControl
         End Set
     End Property
 
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public Property AdContattoColumnName() As String
         Get
             Return _contattoColumnName
@@ -63,7 +63,7 @@ Public Class SearchContoSpedizioneControl
         End Set
     End Property
 
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public Property AdPseudonimoColumnName() As String
         Get
             Return _pseudonimoColumnName
@@ -73,7 +73,7 @@ Public Class SearchContoSpedizioneControl
         End Set
     End Property
 
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public Property AdContoDettaglioTableName() As String
         Get
             Return _contoDettaglioTableName
@@ -83,7 +83,7 @@ Public Class SearchContoSpedizioneControl
         End Set
     End Property
 
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public Property AdContattoDettaglioTableName() As String
         Get
             Return _contattoDettaglioTableName
@@ -93,7 +93,7 @@ Public Class SearchContoSpedizioneControl
         End Set
     End Property
 
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public Property AdSoggettiTipoRecordColumnName() As String
         Get
             Return _soggettiTipoRecordColumnName
@@ -103,7 +103,7 @@ Public Class SearchContoSpedizioneControl
         End Set
     End Property
 
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public Property AdSoggettiDettaglioTipoRecordTableName() As String
         Get
             Return _soggettiDettaglioTipoRecordTableName
@@ -113,7 +113,7 @@ Public Class SearchContoSpedizioneControl
         End Set
     End Property
 
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public Property AdCanModifyInformation() As Boolean
         Get
             Return _canModifyInformation
@@ -126,7 +126,7 @@ Public Class SearchContoSpedizioneControl
     ''' <summary>
     ''' Compared with exact, case-sensitive strings in AdHeaderSelectionChanged.
     ''' </summary>
-    <ComponentModel.Browsable(False)> _
+    <System.ComponentModel.Browsable(False)> _
     Public Property AdSerieUtilizzo() As String
         Get
             Return _utilizzo

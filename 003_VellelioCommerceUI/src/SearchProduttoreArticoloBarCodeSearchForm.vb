@@ -112,7 +112,7 @@ Public Class SearchProduttoreArticoloBarCodeSearchForm
             cntSearch.FdShowClearFieldsButton = True
             cntSearch.FdAllowQueryMaxSelection = True
             cntSearch.FdAllowSearch = True
-            cntSearch.FdQuerySuDatasetInterno = Vellelio.UI.FdSearchControl.FdQuerySuDatasetInternoEnum.NO
+            cntSearch.FdQuerySuDatasetInterno = Vellelio.UI.FdSearchControl.FdQuerySuDatasetInternoEnum.Database
 
         Else
 
@@ -123,7 +123,7 @@ Public Class SearchProduttoreArticoloBarCodeSearchForm
             cntSearch.FdAllowSearch = False
             ' Without reload, searching is forced onto the rows already in the dataset, and the
             ' search is marked as done so the control does not query the database.
-            cntSearch.FdQuerySuDatasetInterno = Vellelio.UI.FdSearchControl.FdQuerySuDatasetInternoEnum.Forza
+            cntSearch.FdQuerySuDatasetInterno = Vellelio.UI.FdSearchControl.FdQuerySuDatasetInternoEnum.AltreFonti
             cntSearch.FdQuerySuDatasetInternoEseguita = True
 
         End If
@@ -155,7 +155,7 @@ Public Class SearchProduttoreArticoloBarCodeSearchForm
         ' Settings are keyed by FdTableName and _context, so this must run after FdTableName is
         ' set. Closed writes them back under the same keys, and a different context keeps separate
         ' settings.
-        cntSearch.FdConfiguration = Base.ReadFromDocumentsAndSettings(cntSearch.FdTableName, _context, "", Base.ProfonditaDiLetturaXMLEnum.Inferiore, True, False)
+        cntSearch.FdConfiguration = Base.ReadFromDocumentsAndSettings(cntSearch.FdTableName, _context, "", Base.ProfonditaDiLetturaXMLEnum.Utente, True, False)
 
         'Impostazione dopo il load del filtro
         cntSearch.Visible = True

@@ -91,10 +91,10 @@ Partial Class SearchProduttoreArticoloCatalogoSearchForm
         Me.cntGroups.FdAllowNew = False
         Me.cntGroups.FdAllowSave = False
         Me.cntGroups.FdAllowVisualizationModeChange = False
-        Me.cntGroups.FdDoubleClickFilter = Vellelio.UI.FdTreeEditorControl.DoubleClickFilter.UselessNodesRemoved
+        Me.cntGroups.FdDoubleClickFilter = Vellelio.UI.FdTreeEditorControl.DoubleClickFilter.AllElements
         Me.cntGroups.FdLastUsedID = -1
         Me.cntGroups.FdRootNodeID = 0
-        Me.cntGroups.FdSelectedRowContents = Vellelio.UI.FdTreeEditorControl.SelectedRowContents.FdBase
+        Me.cntGroups.FdSelectedRowContents = Vellelio.UI.FdTreeEditorControl.SelectedRowContents.SelectedTreeNode
         Me.cntGroups.FdShowDetails = False
         Me.cntGroups.FdSortByDescription = False
         Me.cntGroups.FdTreeviewLabel = "Gruppi disponibili"
@@ -258,7 +258,7 @@ Partial Class SearchProduttoreArticoloCatalogoSearchForm
         '
         'btnSearchListinoPersonalizzato
         '
-        Me.btnSearchListinoPersonalizzato.FdButtonType = Vellelio.UI.Enums.ButtonType.FdStandardButton
+        Me.btnSearchListinoPersonalizzato.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnSearchListinoPersonalizzato.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnSearchListinoPersonalizzato.FdTooltipText = ""
         Me.btnSearchListinoPersonalizzato.FdTranslate = True

@@ -416,7 +416,7 @@ Public Class SearchProduttoreArticoloCatalogoSearchForm
                                                              param, _
                                                              Env.Deposito, _
                                                              Env.Postazione, _
-                                                             Utilities.Parameters.ParameterTypes.BooleanType, _
+                                                             Vellelio.Utilities.Parameters.ParameterTypes.Boolean, _
                                                              False, _
                                                              "")
         If Not value Is Nothing Then
@@ -425,19 +425,19 @@ Public Class SearchProduttoreArticoloCatalogoSearchForm
 
         '######### gestione listino 1
         param = "Listino al pubblico"
-        _IDListino1 = Utilities.Parameters.GetInteger(_dbCommerce.Database, _
+        _IDListino1 = Vellelio.Utilities.Parameters.GetInteger(_dbCommerce.Database, _
                                                          _dbCommerce.Parametri.Table, _
                                                          category, _
                                                          param, _
                                                          Env.Deposito, Env.Postazione)
         param = "Descrizione listino al pubblico in indagine articoli"
-        listinoName = Utilities.Parameters.GetOptionalObject(_dbCommerce.Database, _
+        listinoName = Vellelio.Utilities.Parameters.GetOptionalObject(_dbCommerce.Database, _
                                                              _dbCommerce.Parametri.Table, _
                                                              category, _
                                                              param, _
                                                              Env.Deposito, _
                                                              Env.Postazione, _
-                                                             Utilities.Parameters.ParameterTypes.StringType, _
+                                                             Vellelio.Utilities.Parameters.ParameterTypes.String, _
                                                              False, _
                                                              "")
         If Not listinoName Is Nothing Then
@@ -451,13 +451,13 @@ Public Class SearchProduttoreArticoloCatalogoSearchForm
         _prefixFieldListino1 = chkListino1.Text.Replace(" ", "_")
 
         param = "Visualizza listino al pubblico in indagine articoli"
-        visibility = Utilities.Parameters.GetOptionalObject(_dbCommerce.Database, _
+        visibility = Vellelio.Utilities.Parameters.GetOptionalObject(_dbCommerce.Database, _
                                                             _dbCommerce.Parametri.Table, _
                                                             category, _
                                                             param, _
                                                             Env.Deposito, _
                                                             Env.Postazione, _
-                                                            Utilities.Parameters.ParameterTypes.BooleanType, _
+                                                            Vellelio.Utilities.Parameters.ParameterTypes.Boolean, _
                                                             False, _
                                                             "")
         ' A missing parameter leaves the selector visible.
@@ -475,19 +475,19 @@ Public Class SearchProduttoreArticoloCatalogoSearchForm
 
         '######### gestione listino 11
         param = "Listino d'acquisto"
-        _IDListino11 = Utilities.Parameters.GetInteger(_dbCommerce.Database, _
+        _IDListino11 = Vellelio.Utilities.Parameters.GetInteger(_dbCommerce.Database, _
                                                          _dbCommerce.Parametri.Table, _
                                                          category, _
                                                          param, _
                                                          Env.Deposito, Env.Postazione)
         param = "Descrizione listino d'acquisto in indagine articoli"
-        listinoName = Utilities.Parameters.GetOptionalObject(_dbCommerce.Database, _
+        listinoName = Vellelio.Utilities.Parameters.GetOptionalObject(_dbCommerce.Database, _
                                                              _dbCommerce.Parametri.Table, _
                                                              category, _
                                                              param, _
                                                              Env.Deposito, _
                                                              Env.Postazione, _
-                                                             Utilities.Parameters.ParameterTypes.StringType, _
+                                                             Vellelio.Utilities.Parameters.ParameterTypes.String, _
                                                              False, _
                                                              "")
         If Not listinoName Is Nothing Then
@@ -496,13 +496,13 @@ Public Class SearchProduttoreArticoloCatalogoSearchForm
         _prefixFieldListino11 = chkListino11.Text.Replace(" ", "_")
 
         param = "Visualizza listino d'acquisto in indagine articoli"
-        visibility = Utilities.Parameters.GetOptionalObject(_dbCommerce.Database, _
+        visibility = Vellelio.Utilities.Parameters.GetOptionalObject(_dbCommerce.Database, _
                                                             _dbCommerce.Parametri.Table, _
                                                             category, _
                                                             param, _
                                                             Env.Deposito, _
                                                             Env.Postazione, _
-                                                            Utilities.Parameters.ParameterTypes.BooleanType, _
+                                                            Vellelio.Utilities.Parameters.ParameterTypes.Boolean, _
                                                             False, _
                                                             "")
         chkListino11.Visible = True
@@ -519,19 +519,19 @@ Public Class SearchProduttoreArticoloCatalogoSearchForm
         category = Parameters.Listini.GetCategoryName
 
         param = "Listino di vendita"
-        _IDListino21 = Utilities.Parameters.GetInteger(_dbCommerce.Database, _
+        _IDListino21 = Vellelio.Utilities.Parameters.GetInteger(_dbCommerce.Database, _
                                                          _dbCommerce.Parametri.Table, _
                                                          category, _
                                                          param, _
                                                          Env.Deposito, Env.Postazione)
         param = "Descrizione listino di vendita in indagine articoli"
-        listinoName = Utilities.Parameters.GetOptionalObject(_dbCommerce.Database, _
+        listinoName = Vellelio.Utilities.Parameters.GetOptionalObject(_dbCommerce.Database, _
                                                              _dbCommerce.Parametri.Table, _
                                                              category, _
                                                              param, _
                                                              Env.Deposito, _
                                                              Env.Postazione, _
-                                                             Utilities.Parameters.ParameterTypes.StringType, _
+                                                             Vellelio.Utilities.Parameters.ParameterTypes.String, _
                                                              False, _
                                                              "")
         If Not listinoName Is Nothing Then
@@ -540,13 +540,13 @@ Public Class SearchProduttoreArticoloCatalogoSearchForm
         _prefixFieldListino21 = chkListino21.Text.Replace(" ", "_")
 
         param = "Visualizza listino di vendita in indagine articoli"
-        visibility = Utilities.Parameters.GetOptionalObject(_dbCommerce.Database, _
+        visibility = Vellelio.Utilities.Parameters.GetOptionalObject(_dbCommerce.Database, _
                                                             _dbCommerce.Parametri.Table, _
                                                             category, _
                                                             param, _
                                                             Env.Deposito, _
                                                             Env.Postazione, _
-                                                            Utilities.Parameters.ParameterTypes.BooleanType, _
+                                                            Vellelio.Utilities.Parameters.ParameterTypes.Boolean, _
                                                             False, _
                                                             "")
         chkListino21.Visible = True
@@ -561,13 +561,13 @@ Public Class SearchProduttoreArticoloCatalogoSearchForm
 
         'gestione listino personalizzato
         param = "Visualizza listino personalizzato in indagine articoli"
-        visibility = Utilities.Parameters.GetOptionalObject(_dbCommerce.Database, _
+        visibility = Vellelio.Utilities.Parameters.GetOptionalObject(_dbCommerce.Database, _
                                                     _dbCommerce.Parametri.Table, _
                                                     category, _
                                                     param, _
                                                     Env.Deposito, _
                                                     Env.Postazione, _
-                                                    Utilities.Parameters.ParameterTypes.BooleanType, _
+                                                    Vellelio.Utilities.Parameters.ParameterTypes.Boolean, _
                                                     False, _
                                                     "")
         lblListinoPersonalizzato.Visible = True
@@ -668,7 +668,7 @@ Public Class SearchProduttoreArticoloCatalogoSearchForm
                                                              param, _
                                                              Env.Deposito, _
                                                              Env.Postazione, _
-                                                             Utilities.Parameters.ParameterTypes.BooleanType, _
+                                                             Vellelio.Utilities.Parameters.ParameterTypes.Boolean, _
                                                              False, _
                                                              "")
 
@@ -684,7 +684,7 @@ Public Class SearchProduttoreArticoloCatalogoSearchForm
                                                              param, _
                                                              Env.Deposito, _
                                                              Env.Postazione, _
-                                                             Utilities.Parameters.ParameterTypes.BooleanType, _
+                                                             Vellelio.Utilities.Parameters.ParameterTypes.Boolean, _
                                                              False, _
                                                              "")
 

@@ -124,8 +124,8 @@ Public Class SearchProduttoreArticoloConListiniSearchForm
 
     ' When the parameter is missing the default True stays, so lists are unchecked after every
     ' search.
-    Dim Deselect As Object = Utilities.Parameters.GetOptionalObject(_database, _datasetSearch.Tables("Parametri"), sconti, "Deseleziona listini ad ogni ricerca in indagine articoli", BeldeDex.Env.Deposito, BeldeDex.Env.Postazione, _
-                                                                    Utilities.Parameters.ParameterTypes.BooleanValue, False, "")
+    Dim Deselect As Object = Vellelio.Utilities.Parameters.GetOptionalObject(_database, _datasetSearch.Tables("Parametri"), sconti, "Deseleziona listini ad ogni ricerca in indagine articoli", BeldeDex.Env.Deposito, BeldeDex.Env.Postazione, _
+                                                                    Vellelio.Utilities.Parameters.ParameterTypes.Boolean, False, "")
 
     ' Esiste il parametro / preferenza associabile al controllo?
 
@@ -137,11 +137,11 @@ Public Class SearchProduttoreArticoloConListiniSearchForm
     Dim descrizioneListino1 As Object
     Dim visibility As Object
 
-    _IDListino1 = Utilities.Parameters.GetInteger(_database, _datasetSearch.Tables("Parametri"), sconti, "Listino al pubblico", BeldeDex.Env.Deposito, BeldeDex.Env.Postazione)
+    _IDListino1 = Vellelio.Utilities.Parameters.GetInteger(_database, _datasetSearch.Tables("Parametri"), sconti, "Listino al pubblico", BeldeDex.Env.Deposito, BeldeDex.Env.Postazione)
 
-    descrizioneListino1 = Utilities.Parameters.GetOptionalObject( _
+    descrizioneListino1 = Vellelio.Utilities.Parameters.GetOptionalObject( _
                              _database, _datasetSearch.Tables("Parametri"), sconti, "Descrizione listino al pubblico in indagine articoli", BeldeDex.Env.Deposito, BeldeDex.Env.Postazione, _
-                             Utilities.Parameters.ParameterTypes.StringValue, False, "")
+                             Vellelio.Utilities.Parameters.ParameterTypes.String, False, "")
 
 
     ' Esiste il parametro / preferenza associabile al controllo? ?
@@ -153,8 +153,8 @@ Public Class SearchProduttoreArticoloConListiniSearchForm
     _prefixFieldListino1 = Me.chkListino1.Text.Replace(" ", "_")
 
     ' >>>  VISIBILITY
-    visibility = Utilities.Parameters.GetOptionalObject(_database, _datasetSearch.Tables("Parametri"), sconti, "Visualizza listino al pubblico in indagine articoli", BeldeDex.Env.Deposito, BeldeDex.Env.Postazione, _
-                                                             Utilities.Parameters.ParameterTypes.BooleanValue, False, "")
+    visibility = Vellelio.Utilities.Parameters.GetOptionalObject(_database, _datasetSearch.Tables("Parametri"), sconti, "Visualizza listino al pubblico in indagine articoli", BeldeDex.Env.Deposito, BeldeDex.Env.Postazione, _
+                                                             Vellelio.Utilities.Parameters.ParameterTypes.Boolean, False, "")
 
     ' Each list is visible by default and hidden only when its parameter exists and is False.
     Me.chkListino1.Visible = True
@@ -166,19 +166,19 @@ Public Class SearchProduttoreArticoloConListiniSearchForm
 
     Dim descrizioneListino11 As Object
 
-    _IDListino11 = Utilities.Parameters.GetInteger(_database, _datasetSearch.Tables("Parametri"), sconti, "Listino d'acquisto", BeldeDex.Env.Deposito, BeldeDex.Env.Postazione)
+    _IDListino11 = Vellelio.Utilities.Parameters.GetInteger(_database, _datasetSearch.Tables("Parametri"), sconti, "Listino d'acquisto", BeldeDex.Env.Deposito, BeldeDex.Env.Postazione)
 
-    descrizioneListino11 = Utilities.Parameters.GetOptionalObject( _
+    descrizioneListino11 = Vellelio.Utilities.Parameters.GetOptionalObject( _
                              _database, _datasetSearch.Tables("Parametri"), sconti, "Descrizione listino d'acquisto in indagine articoli", BeldeDex.Env.Deposito, BeldeDex.Env.Postazione, _
-                             Utilities.Parameters.ParameterTypes.StringValue, False, "")
+                             Vellelio.Utilities.Parameters.ParameterTypes.String, False, "")
 
     ' Esiste il parametro / preferenza associabile al controllo? ?
     If descrizioneListino11 IsNot Nothing Then Me.chkListino11.Text = descrizioneListino11.ToString
     _prefixFieldListino11 = Me.chkListino11.Text.Replace(" ", "_")
 
     ' >>>  VISIBILITY
-    visibility = Utilities.Parameters.GetOptionalObject(_database, _datasetSearch.Tables("Parametri"), sconti, "Visualizza listino d'acquisto in indagine articoli", BeldeDex.Env.Deposito, BeldeDex.Env.Postazione, _
-                                                             Utilities.Parameters.ParameterTypes.BooleanValue, False, "")
+    visibility = Vellelio.Utilities.Parameters.GetOptionalObject(_database, _datasetSearch.Tables("Parametri"), sconti, "Visualizza listino d'acquisto in indagine articoli", BeldeDex.Env.Deposito, BeldeDex.Env.Postazione, _
+                                                             Vellelio.Utilities.Parameters.ParameterTypes.Boolean, False, "")
 
     Me.chkListino11.Visible = True
     If visibility IsNot Nothing Then Me.chkListino11.Visible = CType(visibility, Boolean)
@@ -192,19 +192,19 @@ Public Class SearchProduttoreArticoloConListiniSearchForm
 
     Dim descrizioneListino21 As Object
 
-    _IDListino21 = Utilities.Parameters.GetInteger(_database, _datasetSearch.Tables("Parametri"), sconti, "Listino di vendita", BeldeDex.Env.Deposito, BeldeDex.Env.Postazione)
+    _IDListino21 = Vellelio.Utilities.Parameters.GetInteger(_database, _datasetSearch.Tables("Parametri"), sconti, "Listino di vendita", BeldeDex.Env.Deposito, BeldeDex.Env.Postazione)
 
-    descrizioneListino21 = Utilities.Parameters.GetOptionalObject( _
+    descrizioneListino21 = Vellelio.Utilities.Parameters.GetOptionalObject( _
                              _database, _datasetSearch.Tables("Parametri"), sconti, "Descrizione listino di vendita in indagine articoli", BeldeDex.Env.Deposito, BeldeDex.Env.Postazione, _
-                             Utilities.Parameters.ParameterTypes.StringValue, False, "")
+                             Vellelio.Utilities.Parameters.ParameterTypes.String, False, "")
 
     ' Esiste il parametro / preferenza associabile al controllo? ?
     If descrizioneListino21 IsNot Nothing Then Me.chkListino21.Text = descrizioneListino21.ToString
     _prefixFieldListino21 = Me.chkListino21.Text.Replace(" ", "_")
 
     ' >>>  VISIBILITY
-    visibility = Utilities.Parameters.GetOptionalObject(_database, _datasetSearch.Tables("Parametri"), sconti, "Visualizza listino di vendita in indagine articoli", BeldeDex.Env.Deposito, BeldeDex.Env.Postazione, _
-                                                             Utilities.Parameters.ParameterTypes.BooleanValue, False, "")
+    visibility = Vellelio.Utilities.Parameters.GetOptionalObject(_database, _datasetSearch.Tables("Parametri"), sconti, "Visualizza listino di vendita in indagine articoli", BeldeDex.Env.Deposito, BeldeDex.Env.Postazione, _
+                                                             Vellelio.Utilities.Parameters.ParameterTypes.Boolean, False, "")
 
     Me.chkListino21.Visible = True
     If visibility IsNot Nothing Then Me.chkListino21.Visible = CType(visibility, Boolean)
@@ -214,8 +214,8 @@ Public Class SearchProduttoreArticoloConListiniSearchForm
       cntNoWidth += Me.chkListino21.Width
     End If
 
-    visibility = Utilities.Parameters.GetOptionalObject(_database, _datasetSearch.Tables("Parametri"), sconti, "Visualizza listino personalizzato in indagine articoli", BeldeDex.Env.Deposito, BeldeDex.Env.Postazione, _
-                                                             Utilities.Parameters.ParameterTypes.BooleanValue, False, "")
+    visibility = Vellelio.Utilities.Parameters.GetOptionalObject(_database, _datasetSearch.Tables("Parametri"), sconti, "Visualizza listino personalizzato in indagine articoli", BeldeDex.Env.Deposito, BeldeDex.Env.Postazione, _
+                                                             Vellelio.Utilities.Parameters.ParameterTypes.Boolean, False, "")
 
     ' The four custom-list controls are shown or hidden together; the label's Visible is then
     ' used as the flag for the whole group.

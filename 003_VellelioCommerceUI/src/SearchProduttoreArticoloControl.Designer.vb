@@ -113,7 +113,7 @@ Partial Public Class SearchProduttoreArticoloControl
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btnSearchBarCode.CausesValidation = False
-        Me.btnSearchBarCode.FdButtonType = Vellelio.UI.Enums.ButtonType.CustomButton
+        Me.btnSearchBarCode.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnSearchBarCode.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnSearchBarCode.FdTooltipText = ""
         Me.btnSearchBarCode.FdTranslate = True
@@ -151,7 +151,7 @@ Partial Public Class SearchProduttoreArticoloControl
         '
         'btnListino
         '
-        Me.btnListino.FdButtonType = Vellelio.UI.Enums.ButtonType.CustomButton
+        Me.btnListino.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnListino.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnListino.FdTooltipText = ""
         Me.btnListino.FdTranslate = True
@@ -165,7 +165,7 @@ Partial Public Class SearchProduttoreArticoloControl
         '
         'btnInfo
         '
-        Me.btnInfo.FdButtonType = Vellelio.UI.Enums.ButtonType.CustomButton
+        Me.btnInfo.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnInfo.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnInfo.FdTooltipText = ""
         Me.btnInfo.FdTranslate = True
@@ -181,7 +181,7 @@ Partial Public Class SearchProduttoreArticoloControl
         '
         Me.btnSearchProducer.AllowDrop = True
         Me.btnSearchProducer.CausesValidation = False
-        Me.btnSearchProducer.FdButtonType = Vellelio.UI.Enums.ButtonType.CustomButton
+        Me.btnSearchProducer.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnSearchProducer.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnSearchProducer.FdTooltipText = ""
         Me.btnSearchProducer.FdTranslate = True
@@ -281,7 +281,7 @@ Partial Public Class SearchProduttoreArticoloControl
         'btnSearchArticle
         '
         Me.btnSearchArticle.CausesValidation = False
-        Me.btnSearchArticle.FdButtonType = Vellelio.UI.Enums.ButtonType.CustomButton
+        Me.btnSearchArticle.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnSearchArticle.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnSearchArticle.FdTooltipText = ""
         Me.btnSearchArticle.FdTranslate = True
@@ -296,7 +296,7 @@ Partial Public Class SearchProduttoreArticoloControl
         'btnSearchArticleByGroups
         '
         Me.btnSearchArticleByGroups.CausesValidation = False
-        Me.btnSearchArticleByGroups.FdButtonType = Vellelio.UI.Enums.ButtonType.CustomButton
+        Me.btnSearchArticleByGroups.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnSearchArticleByGroups.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnSearchArticleByGroups.FdTooltipText = ""
         Me.btnSearchArticleByGroups.FdTranslate = True
@@ -311,7 +311,7 @@ Partial Public Class SearchProduttoreArticoloControl
         'btnSearchArticleByCards
         '
         Me.btnSearchArticleByCards.CausesValidation = False
-        Me.btnSearchArticleByCards.FdButtonType = Vellelio.UI.Enums.ButtonType.CustomButton
+        Me.btnSearchArticleByCards.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
         Me.btnSearchArticleByCards.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
         Me.btnSearchArticleByCards.FdTooltipText = ""
         Me.btnSearchArticleByCards.FdTranslate = True

@@ -190,7 +190,7 @@ Public Class SearchProduttoreArticolo_ArticoliPreferitiForm
         Me.cntSearchPreferiti.FdTableName = FdvwArticoliSchema.GetTableName
         Me.cntSearchPreferiti.FdRecordEditorFormFullTypeName = GetType(ArticoliPreferiti_AggiungiNuovoArticoloForm).FullName
         Me.cntSearchPreferiti.FdSQLFilter = Me.PreferitiClausolaIN()
-        Me.cntSearchPreferiti.FdConfiguration = Vellelio.UI.Common.Base.ReadFromDocumentsAndSettings(Me.cntSearchPreferiti.FdTableName, Me._contestoArticoliPreferiti, "", Vellelio.UI.Common.Base.ProfonditaDiLetturaXMLEnum.Configurazione, True, False)
+        Me.cntSearchPreferiti.FdConfiguration = Vellelio.UI.Common.Base.ReadFromDocumentsAndSettings(Me.cntSearchPreferiti.FdTableName, Me._contestoArticoliPreferiti, "", Vellelio.UI.Common.Base.ProfonditaDiLetturaXMLEnum.Sviluppatore, True, False)
         Me.cntSearchPreferiti.Visible = True
     End Sub
 
@@ -685,7 +685,7 @@ Public Class SearchProduttoreArticolo_ArticoliPreferitiForm
         Me.cntSearchStorico.FdDataset = Me._dsQueryStorico
         Me.cntSearchStorico.FdTableName = FdvwArticoliSchema.GetTableName
         Me.cntSearchStorico.FdSQLFilter = ""
-        Me.cntSearchStorico.FdConfiguration = Vellelio.UI.Common.Base.ReadFromDocumentsAndSettings(Me.cntSearchStorico.FdTableName, Me._contestoArticoliStorico, "", Vellelio.UI.Common.Base.ProfonditaDiLetturaXMLEnum.Configurazione, True, False)
+        Me.cntSearchStorico.FdConfiguration = Vellelio.UI.Common.Base.ReadFromDocumentsAndSettings(Me.cntSearchStorico.FdTableName, Me._contestoArticoliStorico, "", Vellelio.UI.Common.Base.ProfonditaDiLetturaXMLEnum.Sviluppatore, True, False)
         Me.cntSearchStorico.Visible = True
     End Sub
 

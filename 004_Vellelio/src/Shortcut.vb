@@ -15,6 +15,7 @@ Public Module Shortcut
 
 #Region " Traduzioni "
 
+    <System.Runtime.CompilerServices.Extension()> _
     Public Function Traduci(ByVal frase As String) As String
         Return Language.Translate(frase, "")
     End Function

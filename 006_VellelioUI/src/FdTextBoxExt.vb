@@ -223,6 +223,14 @@ Public Class FdTextBoxExt
         End Get
     End Property
 
+    ''' <summary>
+    ''' Read by the owner of the box (003's article entry control): validate the text again also
+    ''' when it is unchanged (a barcode read twice).
+    ''' </summary>
+    <Category("Vellelio")> _
+    <DefaultValue(False)> _
+    Public Property FdValidationUnmodified() As Boolean
+
     <Category("Vellelio")> _
     <DefaultValue(False)> _
     <Description("Abilita la visualizzazione dell'elenco a discesa")> _

@@ -269,7 +269,7 @@ Namespace Info
 			'
 			'btnVisualizza
 			'
-			Me.btnVisualizza.FdButtonType = Vellelio.UI.Enums.ButtonType.Normal
+			Me.btnVisualizza.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
 			Me.btnVisualizza.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
 			Me.btnVisualizza.FdTranslate = True
 			Me.btnVisualizza.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -282,7 +282,7 @@ Namespace Info
 			'
 			'btnBrowsePath
 			'
-			Me.btnBrowsePath.FdButtonType = Vellelio.UI.Enums.ButtonType.Normal
+			Me.btnBrowsePath.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
 			Me.btnBrowsePath.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
 			Me.btnBrowsePath.FdTranslate = True
 			Me.btnBrowsePath.FlatStyle = System.Windows.Forms.FlatStyle.System

@@ -283,7 +283,7 @@ Namespace Info
             ' Outside INSERT, the type flags must be recomputed from the bound combo before the If
             ' chain below picks which typed column to read. clearData is False so the values just
             ' loaded are not wiped.
-            If direction = Vellelio.UI.Common.Base.DirectionEnum.ObjectToVideo Then
+            If direction = Vellelio.UI.Common.Base.DirectionEnum.FromRow Then
                 If Me.FdMode <> Mode.INSERT Then
                     AdPerformValueChanged(False)
                 End If
@@ -306,7 +306,7 @@ Namespace Info
                 Else
                     Vellelio.UI.Common.Base.TextBoxFromRow(FdvwArticoliDettaglioSchema.GetDatoStringaColumnName, FdWorkingRow, txtDatoString)
                 End If
-            ElseIf direction = Vellelio.UI.Common.Base.DirectionEnum.VideoToObject Then
+            ElseIf direction = Vellelio.UI.Common.Base.DirectionEnum.ToRow Then
                 ' All five typed value columns are cleared first, so only the column matching the
                 ' current type holds a value. Without this, changing a record's type would leave
                 ' the old value in its old column. Date, time and date/time records all share the
@@ -406,7 +406,7 @@ Namespace Info
 			End If
 
 
-			FdSetFields(Vellelio.UI.Common.Base.DirectionEnum.ObjectToVideo)
+			FdSetFields(Vellelio.UI.Common.Base.DirectionEnum.FromRow)
 
 			If _isImage Then
 				VisualizzaImmaggine(txtDatoString.Text)
@@ -427,7 +427,7 @@ Namespace Info
 		''' della stessa funzione</remarks>
 		Protected Overrides Sub FdFromVideoToRow()
 
-			FdSetFields(Vellelio.UI.Common.Base.DirectionEnum.VideoToObject)
+			FdSetFields(Vellelio.UI.Common.Base.DirectionEnum.ToRow)
 
 		End Sub
 
@@ -438,7 +438,7 @@ Namespace Info
 		Protected Overrides Function FdCommitChanges() As Boolean
 			If Me.FdDatabase IsNot Nothing Then
 				Try
-					DatabaseFunctions.CommitDatabase(FdDatabase, Me.FdDataset)
+					Vellelio.Utilities.DatabaseFunctions.CommitDatabase(FdDatabase, Me.FdDataset)
 				Catch ex As Exception
                     MsgBox.Warning(Me, ex.Message, False)
 					Me.DialogResult = DialogResult.None
@@ -490,24 +490,24 @@ Namespace Info
 			Me.FdAlertOnCancelModifiedRecord = True
 			' The parameter states whether to disable the warning, so its value is negated. When
 			' the parameter is absent, the warning stays on.
-			value = Utilities.Parameters.GetOptionalObject(_databaseReader, Me.FdDataset.Tables("vwParametri"), _
+			value = Vellelio.Utilities.Parameters.GetOptionalObject(_databaseReader, Me.FdDataset.Tables("vwParametri"), _
 				  Sistema.Parameters.Ditta.GetCategoryName, _
 				  "Disattiva avvertimento su annulla in modifica record", _
 				  Sistema.Env.Deposito, _
 				  Sistema.Env.Postazione, _
-				  Utilities.Parameters.ParameterTypes.Boolean, _
+				  Vellelio.Utilities.Parameters.ParameterTypes.Boolean, _
 				  False, "")
 
 			If value IsNot Nothing Then Me.FdAlertOnCancelModifiedRecord = Not CType(value, Boolean)
 
 			value = Nothing
 			Me.FdAlertOnCancelNewRecord = True
-			value = Utilities.Parameters.GetOptionalObject(_databaseReader, Me.FdDataset.Tables("vwParametri"), _
+			value = Vellelio.Utilities.Parameters.GetOptionalObject(_databaseReader, Me.FdDataset.Tables("vwParametri"), _
 				  Sistema.Parameters.Ditta.GetCategoryName, _
 				  "Disattiva avvertimento su annulla in creazione nuovo record", _
 				  Sistema.Env.Deposito, _
 				  Sistema.Env.Postazione, _
-				  Utilities.Parameters.ParameterTypes.Boolean, _
+				  Vellelio.Utilities.Parameters.ParameterTypes.Boolean, _
 				  False, "")
 
 			If value IsNot Nothing Then Me.FdAlertOnCancelNewRecord = Not CType(value, Boolean)
@@ -605,7 +605,7 @@ Namespace Info
             End If
             ' The starting folder comes from the PathFoto or PathFile parameter for the current
             ' deposit and workstation.
-            FindDialog.InitialDirectory = Utilities.Parameters.GetString(_databaseReader, _
+            FindDialog.InitialDirectory = Vellelio.Utilities.Parameters.GetString(_databaseReader, _
             FdDataset.Tables(FdParametriSchema.GetTableName), Sistema.Parameters.Articoli.GetCategoryName, xCaption, Sistema.Env.Deposito, Sistema.Env.Postazione)
             If FindDialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
                 txtDatoString.Text = FindDialog.FileName

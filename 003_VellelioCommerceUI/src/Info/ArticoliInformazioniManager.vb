@@ -36,7 +36,7 @@ Namespace Info
 
             fdSearchForm.FdTableName = articoloDettaglioTableName
             fdSearchForm.Text = String.Format("Informazioni relative al produttore '{0}' - articolo '{1}'", rowSelected(produttoreColumnName).ToString(), rowSelected(articoloColumnName).ToString())
-            fdSearchForm.FdRecordEditorFormFullTypeName = GetType(Commerce.UI.ArticoliInformazioniEditorBaseForm).FullName
+            fdSearchForm.FdRecordEditorFormFullTypeName = GetType(Commerce.UI.Info.ArticoliInformazioniEditorBaseForm).FullName
 
             fdSearchForm.FdDatabase = database
             fdSearchForm.FdDataset = dataset
@@ -49,7 +49,7 @@ Namespace Info
 
             ' Preferences are read before the dialog and written back from cntSearch after it
             ' closes, under the same table name and context.
-            fdSearchForm.FdConfiguration = Vellelio.UI.Common.Base.ReadFromDocumentsAndSettings(articoloDettaglioTableName, context, "", Vellelio.UI.Common.Base.ProfonditaDiLetturaXMLEnum.LetturaPreferenzeUserEDefault, True, False)
+            fdSearchForm.FdConfiguration = Vellelio.UI.Common.Base.ReadFromDocumentsAndSettings(articoloDettaglioTableName, context, "", Vellelio.UI.Common.Base.ProfonditaDiLetturaXMLEnum.Sviluppatore, True, False)
             ' Single quotes are doubled inside the SQL literal, so O'Neil becomes 'O''Neil'. Both
             ' producer and article must match.
             fdSearchForm.FdSQLFilter = String.Format("{0}='{1}' AND ", produttoreColumnName, rowSelected(produttoreColumnName).ToString().Replace("'", "''"))
@@ -156,7 +156,7 @@ Namespace Info
             Dim searchControl As FdSearchControl = DirectCast(e.ContextMenu.SourceControl.Parent, FdSearchControl)
             Dim rowDettagliArticolo As DataRow = searchControl.FdSelectedRowAt(0)
             Dim dataset As DataSet = searchControl.FdDataset
-            rowTipoRecord = Globals.ApplicationDatabase.Read(dataset.Tables(FdvwArticoliDettaglioTipoRecordSchema.GetTableName()), rowDettagliArticolo(FdvwArticoliDettaglioSchema.GetDettaglioTipoRecordColumnName()))
+            rowTipoRecord = Sistema.Globals.ApplicationDatabase.Read(dataset.Tables(FdvwArticoliDettaglioTipoRecordSchema.GetTableName()), rowDettagliArticolo(FdvwArticoliDettaglioSchema.GetDettaglioTipoRecordColumnName()))
             If (Not rowTipoRecord Is Nothing) Then
                 ' Enabled is set again here because an earlier popup for an unknown type may have
                 ' disabled the item.

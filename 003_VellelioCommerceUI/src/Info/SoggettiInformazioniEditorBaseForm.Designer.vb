@@ -302,7 +302,7 @@ Namespace Info
             '
             'btnVisualizza
             '
-            Me.btnVisualizza.FdButtonType = Vellelio.UI.Enums.ButtonType.Tool
+            Me.btnVisualizza.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
             Me.btnVisualizza.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
             Me.btnVisualizza.FdTranslate = True
             Me.btnVisualizza.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -315,7 +315,7 @@ Namespace Info
             '
             'btnBrowsePath
             '
-            Me.btnBrowsePath.FdButtonType = Vellelio.UI.Enums.ButtonType.Tool
+            Me.btnBrowsePath.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
             Me.btnBrowsePath.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
             Me.btnBrowsePath.FdTranslate = True
             Me.btnBrowsePath.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -456,7 +456,7 @@ Namespace Info
             '
             'btnRT
             '
-            Me.btnRT.FdButtonType = Vellelio.UI.Enums.ButtonType.Tool
+            Me.btnRT.FdButtonType = Vellelio.UI.Enums.ButtonType.Normale
             Me.btnRT.FdIterationAcceleration = New Decimal(New Integer() {0, 0, 0, 0})
             Me.btnRT.FdTranslate = True
             Me.btnRT.FlatStyle = System.Windows.Forms.FlatStyle.System

@@ -205,7 +205,7 @@ Namespace Info
                         ' The default button is No. Answering Yes accepts this address and moves
                         ' on to the next one.
                         If MsgBox_Fatto.Question(Me, Shortcut.Traduci("Anche se l'indirizzo mail non è valido") & Shortcut.CrLfDoppio() & _
-                                                 Shortcut.Traduci("Vuoi proseguire comunque?"), MsgBox_Fatto.QuestionBoxDefaultButton.Button2) = DialogResult.No Then
+                                                 Shortcut.Traduci("Vuoi proseguire comunque?"), MsgBox_Fatto.QuestionBoxDefaultButton.No) = DialogResult.No Then
                             txtDatoString.Focus()
                             Return False
                         End If
@@ -287,7 +287,7 @@ Namespace Info
             Base.ComboBoxMoveValue(direction, FdvwClientiDettaglioSchema.GetDettaglioTipoRecordColumnName(), FdWorkingRow, cmbDettaglioTipoRecord)
             Base.CheckBoxMoveValue(direction, FdvwClientiDettaglioSchema.GetAttivoColumnName(), FdWorkingRow, chkAttivo)
 
-            If direction = Vellelio.UI.Common.Base.DirectionEnum.Load Then
+            If direction = Vellelio.UI.Common.Base.DirectionEnum.FromRow Then
 
                 ' The type flags must be set from the combo before the chain below picks the
                 ' column. Insert mode does this instead in OnLoad, after the base load.
@@ -314,7 +314,7 @@ Namespace Info
                     Base.TextBoxFromRow(FdvwClientiDettaglioSchema.GetDatoStringaColumnName(), FdWorkingRow, txtDatoString)
                 End If
 
-            ElseIf direction = Vellelio.UI.Common.Base.DirectionEnum.Save Then
+            ElseIf direction = Vellelio.UI.Common.Base.DirectionEnum.ToRow Then
 
                 ' All value columns are cleared first, so after a type change no value from the
                 ' old type stays in the row.
@@ -423,7 +423,7 @@ Namespace Info
                 End If
             End If
 
-            FdSetFields(Base.DirectionEnum.Load)
+            FdSetFields(Base.DirectionEnum.FromRow)
 
             ' For images the preview is loaded from the stored path, and for files the open button
             ' is shown. The file itself is not checked here.
@@ -439,7 +439,7 @@ Namespace Info
 
         Protected Overrides Sub FdFromVideoToRow()
 
-            FdSetFields(Base.DirectionEnum.Save)
+            FdSetFields(Base.DirectionEnum.ToRow)
 
         End Sub
 
@@ -518,7 +518,7 @@ Namespace Info
             FdAlertOnCancelModifiedRecord = True
 
             booleanReturned = Vellelio.Utilities.Parameters.GetOptionalObject(_databaseReader, FdDataset.Tables("vwParametri"), categoryName, parameterName, _
-                Commerce.Sistema.Env.Deposito, Commerce.Sistema.Env.Postazione, Utilities.Parameters.ParameterTypes.Boolean, False, "")
+                Commerce.Sistema.Env.Deposito, Commerce.Sistema.Env.Postazione, Vellelio.Utilities.Parameters.ParameterTypes.Boolean, False, "")
 
             If Not booleanReturned Is Nothing Then
                 FdAlertOnCancelModifiedRecord = Not CBool(booleanReturned)
@@ -531,7 +531,7 @@ Namespace Info
             FdAlertOnCancelNewRecord = True
 
             booleanReturned = Vellelio.Utilities.Parameters.GetOptionalObject(_databaseReader, FdDataset.Tables("vwParametri"), categoryName, parameterName, _
-                Commerce.Sistema.Env.Deposito, Commerce.Sistema.Env.Postazione, Utilities.Parameters.ParameterTypes.Boolean, False, "")
+                Commerce.Sistema.Env.Deposito, Commerce.Sistema.Env.Postazione, Vellelio.Utilities.Parameters.ParameterTypes.Boolean, False, "")
 
             If Not booleanReturned Is Nothing Then
                 FdAlertOnCancelNewRecord = Not CBool(booleanReturned)

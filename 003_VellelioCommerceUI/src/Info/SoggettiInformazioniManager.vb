@@ -80,7 +80,7 @@ Public Class SoggettiInformazioniManager
         form.FdShowConfirmButton = False
         form.FdRecordEditorFormOpenMode = FdEditorBaseForm.OpenMode.View
         form.WindowState = FormWindowState.Maximized
-        form.FdConfiguration = Base.ReadFromDocumentsAndSettings(soggettoDettaglioTableName, context, "", Base.ProfonditaDiLetturaXMLEnum.Completa, True, False)
+        form.FdConfiguration = Base.ReadFromDocumentsAndSettings(soggettoDettaglioTableName, context, "", Base.ProfonditaDiLetturaXMLEnum.Sviluppatore, True, False)
         ' Values are inserted without quotes, so conto and contatto must be numeric. For example,
         ' conto 12 and contatto 0 give "conto=12 AND contatto=0".
         form.FdSQLFilter = String.Format("{0}={1} AND ", contoColumnName, rowSelected(contoColumnName))
@@ -212,9 +212,9 @@ Public Class SoggettiInformazioniManager
         Dim row As DataRow = Cntl.FdSelectedRowAt(0)
         Dim DS As DataSet = Cntl.FdDataset
 
-        ' This lookup goes through Globals.ApplicationDatabase, not the database passed to
+        ' This lookup goes through Sistema.Globals.ApplicationDatabase, not the database passed to
         ' VisualizeInfo. The click handler instead uses DataTable.Select on the dataset.
-        Dim tipoRecordRow As DataRow = Globals.ApplicationDatabase.Read(DS.Tables(_soggettiDettaglioTipoRecordTableName), row(FdvwClientiDettaglioSchema.GetDettaglioTipoRecordColumnName()))
+        Dim tipoRecordRow As DataRow = Sistema.Globals.ApplicationDatabase.Read(DS.Tables(_soggettiDettaglioTipoRecordTableName), row(FdvwClientiDettaglioSchema.GetDettaglioTipoRecordColumnName()))
         ''Imposto il nome del Menu 
         If Not tipoRecordRow Is Nothing Then
 
