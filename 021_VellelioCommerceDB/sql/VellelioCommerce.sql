@@ -163,6 +163,7 @@ CREATE TABLE [dbo].[Articoli] (
     [ContoFattureAcquisto] int NULL,
     [MastroNCAcquisto] int NULL,
     [ContoNCAcquisto] int NULL,
+    [RighelloTGC] nvarchar(30) NULL,
     CONSTRAINT [PK_Articoli] PRIMARY KEY ([Produttore], [Articolo])
 )
 GO
@@ -690,7 +691,8 @@ SELECT
     [MastroFattureAcquisto],
     [ContoFattureAcquisto],
     [MastroNCAcquisto],
-    [ContoNCAcquisto]
+    [ContoNCAcquisto],
+    [RighelloTGC]
 FROM [Articoli]
 GO
 
