@@ -1,0 +1,53 @@
+Imports Vellelio.Commerce.UI
+Imports Xunit
+
+''' <summary>
+''' CU5: the info records of an article (Info.ArticoliInformazioniManager), listed in the search form they open, on the commerce data layer
+''' (021's AdDBVellelioCommerce) as a program hands it in.
+''' </summary>
+Public Class InfoTests
+    Implements IDisposable
+
+    Private ReadOnly _produttore As String = NewCode("I")
+    Private ReadOnly _commerce As New VellelioCommerce.DB.AdDBVellelioCommerce
+    Private ReadOnly _messages As New MessageBoxes
+
+    Public Sub New()
+        UseCommerceEnvironment()
+        _commerce.InitializeWithConnectionString(ConnectionString("VellelioCommerce"))
+        Commerce("INSERT INTO Articoli (Produttore, Articolo, Descrizione, Status) VALUES (@0, 'BORSA', 'Borsa', 'Attivo')", _produttore)
+        Commerce("INSERT INTO ArticoliDettaglio (Produttore, Articolo, Progressivo, DettaglioTipoRecord, DatoStringa, Sequenza, Attivo) VALUES (@0, 'BORSA', 1, 'Note', 'Pelle', 1, 1), (@0, 'BORSA', 2, 'Note', 'Nera', 2, 1)", _produttore)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _messages.Dispose()
+        Commerce("DELETE FROM ArticoliDettaglio WHERE Produttore = @0", _produttore)
+        Commerce("DELETE FROM Articoli WHERE Produttore = @0", _produttore)
+    End Sub
+
+    ''' <summary>
+    ''' The rows the info form lists (column) with the search it runs when it opens (within 20
+    ''' seconds); the form is then closed.
+    ''' </summary>
+    Private Function Listed(ByVal show As Action, ByVal column As String) As String()
+        Dim rows As String() = Nothing
+        Dim until = Now.AddSeconds(20)
+        Using Answer(Of Vellelio.UI.FdSearchForm)(
+            Sub(f)
+                Dim search = Find(Of Vellelio.UI.FdSearchControl)(f, "cntSearch")
+                rows = Enumerable.Range(0, search.FdRowsCount).Select(Function(i) search.FdRowAt(i)(column).ToString).OrderBy(Function(t) t).ToArray
+                f.Close()
+            End Sub, Function(f) SearchShown(f) AndAlso (Find(Of Vellelio.UI.FdSearchControl)(f, "cntSearch").FdRowsCount > 0 OrElse Now > until))
+            show()
+        End Using
+        Return rows
+    End Function
+
+    <Fact>
+    Public Sub TheArticlesInfoRecordsAreListed()
+        _commerce.Database.Load(_commerce.Articoli.Table, "Produttore = '" & _produttore & "'")
+        Dim articolo As DataRow = _commerce.Articoli.Table.Rows(0)
+        Assert.Equal({"Nera", "Pelle"}, Listed(Sub() Info.ArticoliInformazioniManager.VisualizeInfoArticolo(_commerce.Database, _commerce.DataSet, articolo, "InfoArticolo", True), "DatoStringa"))
+    End Sub
+
+End Class
