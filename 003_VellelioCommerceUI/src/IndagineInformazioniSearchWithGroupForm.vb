@@ -145,7 +145,7 @@ Partial Public Class IndagineInformazioniSearchWithGroupForm
             Me.rdbClienti.Checked = True
             Me.FdPerformLoad()
             ' Set after the first load so loading itself is not treated as editing.
-            Me.FdDataSavingMode = Vellelio.UI.FdExtensionBaseForm.DataSavingMode.AutomaticWithoutPopup
+            Me.FdDataSavingMode = Vellelio.UI.FdExtensionBaseForm.DataSavingMode.None
             _loaded = True
         End If
     End Sub
