@@ -6402,6 +6402,9 @@ Partial Public Class FdDataset
             MyBase.Columns.Add(Me.columnMastroNCAcquisto)
             Me.columnContoNCAcquisto = New Global.System.Data.DataColumn("ContoNCAcquisto", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnContoNCAcquisto)
+            ' The article's size ruler (RighelliTGC), as in the database's table: 003's entry control reads it,
+            ' and 006's search wants the table's columns to be the database's.
+            MyBase.Columns.Add("RighelloTGC", GetType(String)).MaxLength = 30
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnProduttore, Me.columnArticolo}, true))
             Me.columnProduttore.AllowDBNull = false
             Me.columnProduttore.MaxLength = 30
