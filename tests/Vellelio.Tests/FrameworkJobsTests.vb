@@ -234,4 +234,38 @@ Public Class FrameworkJobsTests
         End Using
     End Sub
 
+    ''' <summary>FW20: a process is found by its executable's file name in a console session (SESSIONNAME unset or
+    ''' "Console"); any other session name is a terminal session. A process with no main window (Mono gives none)
+    ''' is not brought to the foreground.</summary>
+    <Fact>
+    Public Sub ProcessIsFoundByItsExecutableNameInTheConsoleSession()
+        Dim folder = Path.Combine(Path.GetTempPath(), "fw20-" & Guid.NewGuid.ToString("N"))
+        Directory.CreateDirectory(folder)
+        ' A short name of this run only (Linux keeps 15 characters of a process name).
+        Dim name = "fw20_" & Process.GetCurrentProcess.Id
+        File.Copy("/bin/sleep", Path.Combine(folder, name))
+        Dim session = Environment.GetEnvironmentVariable("SESSIONNAME")
+        Dim child = Process.Start(Path.Combine(folder, name), "30")
+        Try
+            Environment.SetEnvironmentVariable("SESSIONNAME", Nothing)
+            Assert.Equal(Vellelio.Diagnostics.FdSession.SessionTypes.Console, Vellelio.Diagnostics.FdSession.Type)
+            Environment.SetEnvironmentVariable("SESSIONNAME", "RDP-Tcp#0")
+            Assert.Equal(Vellelio.Diagnostics.FdSession.SessionTypes.Terminal, Vellelio.Diagnostics.FdSession.Type)
+            Environment.SetEnvironmentVariable("SESSIONNAME", "Console")
+            Assert.Equal(Vellelio.Diagnostics.FdSession.SessionTypes.Console, Vellelio.Diagnostics.FdSession.Type)
+
+            Dim found = Vellelio.Diagnostics.FdProcess.GetProcessByExecutableName(name & ".exe")
+            Assert.Equal(child.Id, found.Id)
+            ' The only match is index 0: the next index finds nothing.
+            Assert.Null(Vellelio.Diagnostics.FdProcess.GetProcessByExecutableName(name & ".exe", 1))
+            Assert.False(Vellelio.Diagnostics.FdProcess.SetForeground(name & ".exe"))
+            Assert.False(Vellelio.Diagnostics.FdProcess.SetForeground("fw20_nessuno.exe"))
+        Finally
+            Environment.SetEnvironmentVariable("SESSIONNAME", session)
+            child.Kill()
+            child.WaitForExit()
+            Directory.Delete(folder, True)
+        End Try
+    End Sub
+
 End Class
