@@ -145,7 +145,7 @@ Partial Public Class IndagineInformazioniSearchWithGroupForm
             Me.rdbClienti.Checked = True
             Me.FdPerformLoad()
             ' Set after the first load so loading itself is not treated as editing.
-            Me.FdDataSavingMode = Vellelio.UI.FdExtensionBaseForm.DataSavingMode.None
+            Me.FdDataSavingMode = Vellelio.UI.FdExtensionBaseForm.DataSavingMode.AutomaticWithoutPopup
             _loaded = True
         End If
     End Sub

@@ -385,7 +385,7 @@ Partial Class SearchProduttoreArticolo_ArticoliPreferitiForm
         Me.Controls.Add(Me.pnlPreferiti)
         Me.Controls.Add(Me.splOrizzontale)
         Me.Controls.Add(Me.pnlStorico)
-        Me.FdDataSavingMode = Vellelio.UI.FdExtensionBaseForm.DataSavingMode.None
+        Me.FdDataSavingMode = Vellelio.UI.FdExtensionBaseForm.DataSavingMode.AutomaticWithoutPopup
         Me.FdShowLogo = False
         Me.MinimumSize = New System.Drawing.Size(704, 528)
         Me.Name = "SearchProduttoreArticolo_ArticoliPreferitiForm"

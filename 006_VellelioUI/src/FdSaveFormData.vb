@@ -63,7 +63,7 @@ Public Class FdSaveFormData
     ''' </summary>
     Public Sub New(ByVal formName As String, ByVal structureName As String, ByVal dummyName As String)
         If dummyName <> "" Then _formName = dummyName Else _formName = formName
-        _structureName = structureName
+        _structureName = Key(structureName)
     End Sub
 
     Public Property FormName() As String
@@ -95,7 +95,15 @@ Public Class FdSaveFormData
     Private Shared Function GetStructureName(ByVal form As FdExtensionBaseForm) As String
         Dim structureName As String = form.GetType.FullName
         If form.FdDataSavingModeContext <> "" Then structureName &= "_" & form.FdDataSavingModeContext
-        Return structureName
+        Return Key(structureName)
+    End Function
+
+    ''' <summary>
+    ''' The structure name as SearchXML.NomeTabella keeps it (60 characters): a longer one keeps its last 60.
+    ''' </summary>
+    Private Shared Function Key(ByVal structureName As String) As String
+        If structureName.Length <= 60 Then Return structureName
+        Return structureName.Substring(structureName.Length - 60)
     End Function
 
     ''' <summary>
