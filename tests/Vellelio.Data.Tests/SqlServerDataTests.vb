@@ -131,6 +131,23 @@ Public Class SqlServerDataTests
     End Sub
 
     <Fact>
+    Public Sub ACommitAfterAFailedOneOnTheSameDatabaseGoesThrough()
+        Using db As New FdDatabase(_server.ConnectionString)
+            ' A table without a key: the command builder refuses it, and the commit fails.
+            db.ExecuteNonQuery("CREATE TABLE Note (Testo nvarchar(50) NULL)")
+            Dim note = db.FillSchema("Note")
+            note.Rows.Add("senza chiave")
+            Assert.Throws(Of FdDatabaseCommitException)(Sub() db.Commit(note))
+
+            Dim negozi = db.FillSchema("Negozi")
+            negozi.Rows.Add(3, "Porto")
+            db.Commit(negozi)
+
+            Assert.Equal(1, Count("SELECT COUNT(*) FROM Negozi WHERE Negozio = 3"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TopOneOrderedDescendingGivesTheLastClocking()
         ' The kiosk's query for the last clocking of the day (011 TimbratureForm).
         Using q = _server.Query("SELECT TOP 1 * FROM IndividuiTimbrature WHERE Individuo = 7 AND Negozio = 1 AND DataOra >= '25/12/2024 00:00:00' ORDER BY DataOra DESC")

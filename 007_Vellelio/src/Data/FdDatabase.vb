@@ -703,16 +703,17 @@ Namespace Data
 
             ' *** Loop through the changes retrieved and update the database ***
             For Each changes In changeTables
-                ' *** Set the DataAdapter commands ***
-                ' Need to build the command data adapter "foreach time",
-                ' because the changes datatable can be different each time.
-                BuildCommandSelectTable(changes.TableName)
-
-                ' Refresh CommandBuilder
-                RefreshCommandBuilder()
-
                 ' *** Update the datatable ***
+                ' Commands built inside the Try: a table the builder refuses rolls the transaction back too.
                 Try
+                    ' *** Set the DataAdapter commands ***
+                    ' Need to build the command data adapter "foreach time",
+                    ' because the changes datatable can be different each time.
+                    BuildCommandSelectTable(changes.TableName)
+
+                    ' Refresh CommandBuilder
+                    RefreshCommandBuilder()
+
                     ' The select command must name this table before RefreshCommandBuilder runs,
                     ' because the builder derives the generated commands from it. Only the changes
                     ' copy is sent, so rows in the caller's table keep their state until the
