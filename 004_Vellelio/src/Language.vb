@@ -152,6 +152,7 @@ Public Class Language
         ' Rebuilt when it has no database, then loaded and positioned on the chosen language for
         ' Translate's prefixes.
         If lingue.Database Is Nothing Then lingue = New SelveLia.DB.FdLingue(Configuration.Env.ConfigurationDatabase, Configuration.Env.ConfigurationDataset.Lingue)
+        If lingueFrasiTradotte.Database Is Nothing Then lingueFrasiTradotte = New SelveLia.DB.FdLingueFrasiTradotte(Configuration.Env.ConfigurationDatabase, Configuration.Env.ConfigurationDataset.LingueFrasiTradotte)
         lingue.Load()
         lingue.Find(language)
 

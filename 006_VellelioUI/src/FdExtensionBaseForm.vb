@@ -1291,7 +1291,7 @@ Public Class FdExtensionBaseForm
                     ' Path.Combine, which returns it unchanged because it is rooted.
                     If Value.IndexOf(":\") = -1 Or Value.StartsWith("\\") = True Then
                         helpFileName = Trim(Reflection.Assembly.GetExecutingAssembly.Location)
-                        helpFileName = helpFileName.Substring(0, helpFileName.LastIndexOf("\"))
+                        helpFileName = helpFileName.Substring(0, helpFileName.LastIndexOf(IO.Path.DirectorySeparatorChar))
                         _fdHelpFileName = System.IO.Path.Combine(helpFileName, Value)
                     Else
                         _fdHelpFileName = Value

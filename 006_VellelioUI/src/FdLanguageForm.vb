@@ -57,7 +57,7 @@ Partial Public Class FdLanguageForm
         chkModificaPersistente.Text = Shortcut.Traduci("Modifica persistente")
 
         'Carico le lingue anche se in teoria non è necessario
-        cmbLanguage.DataSource = Language.lingue.Table
+        cmbLanguage.DataSource = Language.lingue.Table.Copy
         cmbLanguage.DisplayMember = FdLingueSchema.GetDescrizioneColumnName()
         cmbLanguage.ValueMember = FdLingueSchema.GetLinguaColumnName()
 

@@ -1,0 +1,352 @@
+Imports System.Globalization
+Imports System.IO
+Imports System.Threading
+Imports Xunit
+
+''' <summary>
+''' The small dialogs of 006 opened as their callers open them and answered as a user would (UI14,
+''' UI17, UI18, UI19, UI22, UI23, UI25, UI31, UI38), in the Italian culture the programs run in.
+''' </summary>
+Public Class DialogJobsTests
+    Implements IDisposable
+
+    Private ReadOnly _messages As New MessageBoxes
+    Private ReadOnly _culture As CultureInfo = Thread.CurrentThread.CurrentCulture
+
+    Public Sub New()
+        Thread.CurrentThread.CurrentCulture = New CultureInfo("it-IT")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _messages.Dispose()
+        Thread.CurrentThread.CurrentCulture = _culture
+    End Sub
+
+    ''' <summary>UI14: OK closes the question with OK and the check box is read back.</summary>
+    <Fact>
+    Public Sub QuestionFormAnswersOkWithItsCheckBox()
+        Using question As New FdQuestionForm With {.FdMessage = "Sovrascrivere il file?"}
+            Using Answer(Of FdQuestionForm)(
+                Sub(f)
+                    f.chkDontAskAgain.Checked = True
+                    f.btnOK.PerformClick()
+                End Sub)
+                Assert.Equal(DialogResult.OK, question.ShowDialog())
+            End Using
+            Assert.True(question.FdChecked)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' UI17: a double click with no row selected warns and keeps the dialog open; a double click on a row
+    ''' copies its format string (the pattern column of the date list) and closes with OK.
+    ''' </summary>
+    <Fact>
+    Public Sub FormatStringsFormCopiesThePickedFormat()
+        Dim standard As String = Nothing
+        Using form As New FdFormatStringsForm
+            Using Answer(Of FdFormatStringsForm)(
+                Sub(f)
+                    Raise(f.lsvNumericStandard, "OnDoubleClick", EventArgs.Empty)
+                    Dim item = f.lsvNumericStandard.Items.Cast(Of ListViewItem).First(Function(i) i.SubItems(1).Text = "N4")
+                    standard = item.SubItems(2).Text
+                    f.tbcStringFormats.SelectedTab = f.tbpDateTime
+                    f.lsvDateTime.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "dd/MM/yyyy").Selected = True
+                    Raise(f.lsvDateTime, "OnDoubleClick", EventArgs.Empty)
+                End Sub)
+                Assert.Equal(DialogResult.OK, form.ShowDialog())
+            End Using
+        End Using
+        Assert.StartsWith("Non è stata selezionata la riga", _messages.Texts.Single)
+        Assert.Equal("123.456.789,0000", standard)
+        Assert.Equal("dd/MM/yyyy", Clipboard.GetText)
+    End Sub
+
+    ''' <summary>
+    ''' UI18: the help panel of the status bar lists the program's guides of the working folder and
+    ''' the form's own help file; the one double-clicked is handed on to be opened.
+    ''' </summary>
+    <Fact>
+    Public Sub HelpPanelOpensThePickedGuide()
+        Dim name = Vellelio.Configuration.Env.ApplicazioneNome
+        Dim form As New FdExtensionBaseForm
+        Using opener As New Opener
+            Try
+                ' The guides are looked for in the working folder, the opener's.
+                File.WriteAllText(Path.Combine(opener.Folder, "Programma_Guida1.pdf"), "")
+                opener.Expect(Path.Combine(opener.Folder, "Programma_Guida2.pdf"))
+                File.WriteAllText(Path.Combine(opener.Folder, "Vendite.pdf"), "")
+                ' As Env.Initialize names the program: its guides are <program>_Guida*.*
+                Vellelio.Configuration.Env.ApplicazioneNome = "Programma.exe"
+                form.FdHelpFileName = Path.Combine(opener.Folder, "Vendite.pdf")
+                form.Show()
+                Dim listed As String() = Nothing
+                Using Answer(Of FdHelpSelectForm)(
+                    Sub(f)
+                        listed = f.lsvHelpFiles.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).OrderBy(Function(t) t).ToArray
+                        f.lsvHelpFiles.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "Programma_Guida2.pdf").Selected = True
+                        Raise(f.lsvHelpFiles, "OnDoubleClick", EventArgs.Empty)
+                        f.Close()
+                    End Sub)
+                    Raise(form.stbMain, "OnPanelClick", New StatusBarPanelClickEventArgs(form.stpMainHelp, MouseButtons.Left, 1, 0, 0))
+                End Using
+                Assert.Equal({"Programma_Guida1.pdf", "Programma_Guida2.pdf", "Vendite.pdf"}, listed)
+                Assert.Equal(1, opener.Runs(1))
+            Finally
+                form.Close()
+                Vellelio.Configuration.Env.ApplicazioneNome = name
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' UI19: the language panel opens the language dialog; a choice applies at once (Cancel goes
+    ''' back to the language of the start), OK with "persistent" also stores it for the user.
+    ''' </summary>
+    <Fact>
+    Public Sub LanguagePanelChangesTheLanguage()
+        Dim user = UseNewUser()
+        Scalar("SelveLia", "DELETE FROM LingueFrasiTradotte WHERE Lingua = @0", "DE")
+        Scalar("SelveLia", "DELETE FROM Lingue WHERE Lingua = @0", "DE")
+        Scalar("SelveLia", "INSERT INTO Lingue (Lingua, Descrizione) VALUES (@0, @1)", "DE", "Deutsch")
+        Scalar("SelveLia", "INSERT INTO LingueFrasiTradotte (Lingua, Progressivo, Frase, Traduzione, Automatico) VALUES (@0, 1, @1, @2, 0)", "DE", "Lingua in uso", "Sprache")
+        Dim form As New FdExtensionBaseForm With {.FdLanguageAllowChange = True}
+        Dim label As String = Nothing
+        Dim changes = 0
+        Dim changed As FdLanguageForm.LanguageChangedEventHandler = Sub() changes += 1
+        AddHandler FdLanguageForm.LanguageChanged, changed
+        Try
+            form.Show()
+            Dim startLanguage = Vellelio.Configuration.Env.LanguageUsed
+            Using Answer(Of FdLanguageForm)(
+                Sub(f)
+                    f.cmbLanguage.SelectedValue = "DE"
+                    f.btnCancel.PerformClick()
+                End Sub)
+                Raise(form.stbMain, "OnPanelClick", New StatusBarPanelClickEventArgs(form.stpMainLanguage, MouseButtons.Left, 1, 0, 0))
+            End Using
+            Assert.Equal(startLanguage, Vellelio.Configuration.Env.LanguageUsed)
+            Assert.Equal(0, changes)
+            Using Answer(Of FdLanguageForm)(
+                Sub(f)
+                    f.cmbLanguage.SelectedValue = "DE"
+                    label = f.lblUsedLanguage.Text
+                    f.chkModificaPersistente.Checked = True
+                    f.btnOK.PerformClick()
+                End Sub)
+                Raise(form.stbMain, "OnPanelClick", New StatusBarPanelClickEventArgs(form.stpMainLanguage, MouseButtons.Left, 1, 0, 0))
+            End Using
+            Assert.Equal("Sprache", label)
+            Assert.Equal("DE", Vellelio.Configuration.Env.LanguageUsed)
+            Assert.Equal("DE", form.stpMainLanguage.Text)
+            Assert.Equal(1, changes)
+            Assert.Equal("DE", Scalar("SelveLia", "SELECT Lingua FROM CfgNomiUtenti_AmbientiDiEsecuzione WHERE NomeUtente = @0", user))
+        Finally
+            RemoveHandler FdLanguageForm.LanguageChanged, changed
+            form.Close()
+            Vellelio.Configuration.Env.LanguageUsed = "IT"
+            Vellelio.Language.Change("IT", False)
+            Scalar("SelveLia", "DELETE FROM LingueFrasiTradotte WHERE Lingua = @0", "DE")
+            Scalar("SelveLia", "DELETE FROM Lingue WHERE Lingua = @0", "DE")
+            ForgetUser(user)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' UI22: the middle button of a date box opens the calendar on the box's date; the day picked
+    ''' comes back into the box, which is marked modified.
+    ''' </summary>
+    <Fact>
+    Public Sub CalendarPicksTheDateOfADateBox()
+        Dim form As New Form
+        Dim box As New FdDateBoxExt
+        form.Controls.Add(box)
+        form.Show()
+        Try
+            box.Text = "5/3/2024"
+            Dim shown As Date
+            Using Answer(Of FdCalendarEditorForm)(
+                Sub(f)
+                    shown = f.cntCalendar.SelectionStart
+                    Raise(f.cntCalendar, "OnDateSelected", New DateRangeEventArgs(New Date(2024, 3, 20), New Date(2024, 3, 20)))
+                End Sub)
+                Raise(box, "OnMouseDown", New MouseEventArgs(MouseButtons.Middle, 1, 2, 2, 0))
+            End Using
+            Assert.Equal(New Date(2024, 3, 5), shown)
+            Assert.Equal(New Date(2024, 3, 20), box.FdValue)
+            Assert.True(box.FdModified)
+        Finally
+            form.Close()
+        End Try
+    End Sub
+
+    ''' <summary>UI23: OK on an empty date warns and stays open, unless a null date is allowed.</summary>
+    <Fact>
+    Public Sub DateModifyFormRefusesAnEmptyDate()
+        Using form As New FdDateModifyForm
+            Using Answer(Of FdDateModifyForm)(
+                Sub(f)
+                    f.btnOk.PerformClick()
+                    f.dtpData.FdValue = New Date(2024, 3, 5)
+                    f.btnOk.PerformClick()
+                End Sub)
+                Assert.Equal(DialogResult.OK, form.ShowDialog())
+            End Using
+            Assert.Equal("Valori nulli non ammessi", _messages.Texts.Single)
+            Assert.Equal(New Date(2024, 3, 5), form.dtpData.FdValue)
+        End Using
+        Using form As New FdDateModifyForm With {.FdAllowNullValue = True}
+            Using Answer(Of FdDateModifyForm)(Sub(f) f.btnOk.PerformClick())
+                Assert.Equal(DialogResult.OK, form.ShowDialog())
+            End Using
+        End Using
+        Assert.Single(_messages.Texts)
+    End Sub
+
+    ''' <summary>
+    ''' UI25: the data set viewer shows the table asked for, exports the data set to an Excel
+    ''' workbook and the shown table to an Excel sheet, and Avanti returns True.
+    ''' </summary>
+    <Fact>
+    Public Sub DatasetViewerExportsToExcel()
+        Dim ds As New DataSet
+        ds.Tables.Add("Negozi").Columns.Add("Codice", GetType(Integer))
+        ds.Tables.Add("Articoli").Columns.Add("Descrizione")
+        ds.Tables("Articoli").Rows.Add("Vite M4")
+        ds.Tables("Articoli").Rows.Add("Dado M4")
+        Dim folder = Directory.CreateDirectory(Path.Combine(Path.GetTempPath, "dataset" & Guid.NewGuid.ToString("N"))).FullName
+        Dim shown As DataTable = Nothing
+        Try
+            Using Answer(Of FdVisualizzaDataset)(
+                Sub(f)
+                    shown = CType(f.dgrMain.DataSource, DataTable)
+                    Using AnswerSaveDialog(Path.Combine(folder, "Dataset.xls"))
+                        f.btnEsportaDataset.PerformClick()
+                    End Using
+                    Using AnswerSaveDialog(Path.Combine(folder, "Tabella.xls"))
+                        f.btnEsportaTabella.PerformClick()
+                    End Using
+                    f.btnAvanti.PerformClick()
+                End Sub)
+                Assert.True(FdVisualizzaDataset.Visualizza(ds, "Articoli"))
+            End Using
+            Assert.Same(ds.Tables("Articoli"), shown)
+            Dim workbook = File.ReadAllText(Path.Combine(folder, "Dataset.xls"))
+            Assert.Contains("ss:Name=""Negozi""", workbook)
+            Assert.Contains("Dado M4", workbook)
+            Assert.Contains("<td>Vite M4</td>", File.ReadAllText(Path.Combine(folder, "Tabella.xls")))
+            Assert.Equal("Operazione completata", _messages.Texts.Single)
+        Finally
+            Directory.Delete(folder, True)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' UI31: the middle button of a decimal box opens the calculator on the box's value; the result
+    ''' comes back cut to the box's decimals.
+    ''' </summary>
+    <Fact>
+    Public Sub CalculatorComputesTheValueOfADecimalBox()
+        Dim form As New Form
+        Dim box As New FdDecimalBoxExt With {.FdScale = 2, .FdPrecision = 18}
+        form.Controls.Add(box)
+        form.Show()
+        Try
+            box.FdValue = 10D
+            Using Answer(Of FdCalculatorForm)(
+                Sub(f)
+                    For Each key In {"cmdDivide", "cmd3", "cmdEqual"}
+                        CType(f.Controls.Find(key, True)(0), Button).PerformClick()
+                    Next
+                    f.btnOk.PerformClick()
+                End Sub)
+                Raise(box, "OnMouseDown", New MouseEventArgs(MouseButtons.Middle, 1, 2, 2, 0))
+            End Using
+            Assert.Equal(3.33D, box.FdValue)
+            Assert.True(box.FdModified)
+        Finally
+            form.Close()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' UI38: a new mail is handed on as its mailto: address, a web page as its http:// address; a page
+    ''' that can't be opened gives a warning and False.
+    ''' </summary>
+    <Fact>
+    Public Sub MailAndPagesAreHandedOnAsAddresses()
+        Using opener As New Opener
+            opener.Expect("mailto:mario@example.com?subject=Ordine 12&body=Da spedire&")
+            opener.Expect("http://www.example.com")
+            FdMailExt.NewMail("mario@example.com", "<SOGGETTO>Ordine 12<CORPO>Da spedire")
+            Assert.Equal(1, opener.Runs(1))
+            Assert.True(FdWWWExt.OpenPage("www.example.com"))
+            Assert.Equal(2, opener.Runs(2))
+            Assert.False(FdWWWExt.OpenPage("www.example.org"))
+            Assert.StartsWith("Non è possibile avviare", _messages.Texts.Single)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Answers the next save dialog that opens (Mono's file dialog) with a file name and Save, as
+    ''' a user types it; dispose to stop.
+    ''' </summary>
+    Private Shared Function AnswerSaveDialog(ByVal fileName As String) As IDisposable
+        Dim flags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+        Dim timer As New Windows.Forms.Timer With {.Interval = 100}
+        AddHandler timer.Tick,
+            Sub()
+                Dim form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Visible AndAlso f.GetType.Name = "DialogForm")
+                If form Is Nothing Then Return
+                timer.Stop()
+                Dim dialog = form.GetType.GetField("owner", flags).GetValue(form)
+                CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(dialog), ComboBox).Text = fileName
+                CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(dialog), Button).PerformClick()
+            End Sub
+        timer.Start()
+        Return timer
+    End Function
+
+    ''' <summary>
+    ''' Mono's Process.Start runs what it is given as a program (found as a path, in the working folder
+    ''' or on PATH) and hands nothing to a desktop opener. Recorders named as what the program is expected
+    ''' to hand on, in a working folder of their own, write down that they were run; dispose to put the
+    ''' working folder back.
+    ''' </summary>
+    Private Class Opener
+        Implements IDisposable
+
+        Public ReadOnly Folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath, "opener" & Guid.NewGuid.ToString("N"))).FullName
+        Private ReadOnly _current As String = Directory.GetCurrentDirectory
+
+        Public Sub New()
+            Directory.SetCurrentDirectory(Folder)
+        End Sub
+
+        ''' <summary>A recorder run by the name (a path, or a name looked up in the working folder).</summary>
+        Public Sub Expect(ByVal name As String)
+            Dim recorder = Path.Combine(Folder, name)
+            Directory.CreateDirectory(Path.GetDirectoryName(recorder))
+            File.WriteAllText(recorder, "#!/bin/sh" & vbLf & "echo ran >> """ & Path.Combine(Folder, "log") & """" & vbLf)
+            Process.Start("chmod", "+x """ & recorder & """").WaitForExit()
+        End Sub
+
+        ''' <summary>How many recorders have run, once there are count of them (5 s at most).</summary>
+        Public Function Runs(ByVal count As Integer) As Integer
+            Dim log = Path.Combine(Folder, "log")
+            Dim until = Now.AddSeconds(5)
+            Do
+                Dim lines = If(File.Exists(log), File.ReadAllLines(log).Length, 0)
+                If lines >= count OrElse Now > until Then Return lines
+                Threading.Thread.Sleep(50)
+            Loop
+        End Function
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Directory.SetCurrentDirectory(_current)
+            Directory.Delete(Folder, True)
+        End Sub
+
+    End Class
+
+End Class
