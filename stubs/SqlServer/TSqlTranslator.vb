@@ -353,6 +353,10 @@ Friend Class TSqlTranslator
                     replacement.AddRange(args(0)) : replacement.Add(Raw(",")) : replacement.AddRange(args(1))
                     replacement.Add(Raw(")"))
                 Else
+                    ' A datetime string may give its milliseconds after a colon (hh:mi:ss:mmm).
+                    If args(0).Count = 1 AndAlso args(0)(0).Kind = TokKind.Str AndAlso type.Cast.StartsWith("timestamp") Then
+                        args(0)(0).Value = System.Text.RegularExpressions.Regex.Replace(args(0)(0).Value, "(\d:\d\d:\d\d):(\d{1,3})\s*$", "$1.$2")
+                    End If
                     replacement.AddRange(args(0))
                 End If
                 replacement.Add(Raw("AS")) : replacement.Add(Raw(type.Cast)) : replacement.Add(Raw(")"))

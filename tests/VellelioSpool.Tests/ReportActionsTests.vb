@@ -1,0 +1,149 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports Vellelio.MailFax
+Imports Vellelio.Spool
+Imports Xunit
+
+''' <summary>
+''' The report actions of 013 from their starts: the preview (SP3), the raw data export (SP11), the
+''' deferred print and its queue (SP12), the reply written back to its source record (SP21).
+''' </summary>
+Public Class ReportActionsTests
+
+    Private Shared Function Dati(ByVal testo As String) As StampaPorzioneDiSchermoDataset
+        Dim ds As New StampaPorzioneDiSchermoDataset
+        ds.Testata.AddTestataRow(0, "Ordine")
+        ds.Dettaglio.AddDettaglioRow(0, testo, Nothing)
+        Return ds
+    End Function
+
+    <Fact>
+    Public Sub PreviewShowsTheReportAndTellsContinueFromInterrupt()
+        Dim visti As New List(Of String)
+        ' The user reads the rows in the viewer, then continues; the second time interrupts.
+        Dim guarda = Function(pulsante As String) New Dictionary(Of String, Action(Of Form)) From {
+            {"Visualizzatore",
+             Sub(f)
+                 ' The viewer shows one table of the report at a time: the rows are in Dettaglio.
+                 Dim tabelle = Operatore.Trova(Of Control)(f, "cntCrystalReportViewer").Controls.OfType(Of ToolStrip)().Single().Items.OfType(Of ToolStripComboBox)().First(Function(c) c.Items.Contains("Dettaglio"))
+                 tabelle.SelectedItem = "Dettaglio"
+                 Dim griglia = Operatore.Trova(Of DataGridView)(f, "grid")
+                 visti.AddRange(griglia.Rows.Cast(Of DataGridViewRow)().SelectMany(Function(r) r.Cells.Cast(Of DataGridViewCell)()).Select(Function(c) CStr(If(c.Value, "").ToString)))
+                 Operatore.Trova(Of Button)(f, pulsante).PerformClick()
+             End Sub}}
+
+        Using operatore As New Operatore(guarda("btnContinua"))
+            Assert.True(GestioneSpoolImmediato.ImmediataVisualizza(New StampaPorzioneDiSchermoVerticaleReport, "", Dati("Riga in anteprima")))
+            Assert.Empty(operatore.Messaggi)
+        End Using
+        Assert.Contains("Riga in anteprima", visti)
+
+        Using operatore As New Operatore(guarda("btnInterrompi"))
+            Assert.False(GestioneSpoolImmediato.ImmediataVisualizza(New StampaPorzioneDiSchermoVerticaleReport, "", Dati("Riga interrotta")))
+        End Using
+        Assert.Contains("Riga interrotta", visti)
+    End Sub
+
+    <Fact>
+    Public Sub RawDataAreExportedAsAnExcelXmlWorkbookOneSheetATable()
+        Dim cartella = NewFolder("grezzi")
+        ' The extension given is replaced by the workbook's own.
+        Assert.True(GestioneSpoolImmediato.ImmediataEsportaDatiGrezzi(Dati("Riga grezza 7"), cartella, "dati.xlsx", False))
+
+        Dim libro = System.Xml.Linq.XDocument.Load(Path.Combine(cartella, "dati.xls"))
+        Dim ss As System.Xml.Linq.XNamespace = "urn:schemas-microsoft-com:office:spreadsheet"
+        Dim fogli = libro.Root.Elements(ss + "Worksheet").ToDictionary(Function(w) w.Attribute(ss + "Name").Value)
+        Assert.Contains("Testata", fogli.Keys)
+        Dim righe = fogli("Dettaglio").Descendants(ss + "Row").Select(Function(r) r.Elements(ss + "Cell").Select(Function(c) c.Value).ToList()).ToList()
+        Assert.Equal({"Common", "Nome", "Immagine"}, righe(0))
+        Assert.Equal("Riga grezza 7", righe(1)(1))
+
+        ' Without a DataSet nothing is written and the user is told.
+        Using operatore As New Operatore()
+            Assert.False(GestioneSpoolImmediato.ImmediataEsportaDatiGrezzi(Nothing, cartella, "vuoto", False))
+            Assert.Contains("'DataSet'", operatore.Messaggi.Single())
+        End Using
+        Assert.Equal(1, Directory.GetFiles(cartella).Length)
+    End Sub
+
+    <Fact>
+    Public Sub DeferredPrintIsLeftToTheProgramAndAFileIsQueuedOnTheDefaultPrintServer()
+        Login()
+        ' The action bar's deferred print is not handled by the spool: the user is told so.
+        Using operatore As New Operatore()
+            Assert.False(GestioneSpoolImmediato.ImmediataStampaInDifferita(New StampaPorzioneDiSchermoVerticaleReport, "PDF", Dati("Riga")))
+            Assert.Contains("NON GESTITO", operatore.Messaggi.Single())
+        End Using
+
+        ' The program queues the file itself, on the first active print server (no server named).
+        Const server As String = "Stampe013"
+        AddSpoolServer(server, "")
+        Execute("UPDATE SpoolServer SET StampaServerTipo = 'Windows', StampaServerNome = @1, Sequenza = -1 WHERE Server = @0", server, server)
+        Execute("DELETE FROM SpoolStampanti WHERE Server = @0", server)
+        Execute("INSERT INTO SpoolStampanti (Server, Stampante, Tipo, Descrizione, Attiva) VALUES (@0, 'PDF', 'Windows', 'Ufficio', 1)", server)
+        Dim file = Path.Combine(NewFolder("differita"), "ordine.pdf")
+        IO.File.WriteAllText(file, "%PDF ordine in differita")
+
+        Dim id = AccodamentoStampaClass.Accoda("", "PDF", "Ordine 42", file, Utente, copieNumero:=2)
+
+        Dim stampa = Query("SELECT * FROM SpoolStampe WHERE ID = @0", id)
+        Assert.Equal(1, stampa.Rows.Count)
+        Assert.Equal(server, stampa.Rows(0)("Server"))
+        Assert.Equal("PDF", stampa.Rows(0)("Stampante"))
+        Assert.Equal(2, stampa.Rows(0)("CopieNumero"))
+        Assert.Equal("Ordine 42", stampa.Rows(0)("Descrizione"))
+        Dim dettaglio = Query("SELECT * FROM SpoolStampeDettaglio WHERE ID = @0", id)
+        Assert.Equal(file, dettaglio.Rows.Cast(Of DataRow).Single()("PathENomeOriginale"))
+        Assert.Equal(IO.File.ReadAllBytes(file), CType(dettaglio.Rows(0)("Dati"), Byte()))
+    End Sub
+
+    <Fact>
+    Public Sub ReplyToAQueuedMailIsWrittenBackToItsSourceRecord()
+        Login()
+        AddSpoolServer(Utente, "")
+        Dim categoria = "Risposta" & Guid.NewGuid.ToString("N").Substring(0, 8)
+        For Each deposito In {1, 2}
+            QueryOn("VellelioCommerce", "INSERT INTO Parametri (Categoria, Parametro, Deposito, Postazione, ValoreStringa) VALUES (@0, 'Ordine', @1, 'P1', 'inviato')", categoria, deposito)
+        Next
+
+        ' The mail carries, for its reply, the record it is about and the values to write there.
+        Dim risposta As New AccodamentoClass.RispostaStruttura With {
+            .ambiente = "Spool013", .utilizzo = "VellelioCommerce", .nomeTabella = "Parametri",
+            .nomeCampoChiave1 = "Categoria", .valoreCampoChiave1 = "'" & categoria & "'",
+            .nomeCampoChiave2 = "Deposito", .valoreCampoChiave2 = "1",
+            .nomeCampoStringa = "ValoreStringa", .valoreCampoStringa = "confermato",
+            .nomeCampoIntero = "ValoreIntero", .valoreCampoIntero = 42,
+            .nomeCampoBooleano = "ValoreBooleano", .valoreCampoBooleano = True,
+            .nomeCampoData = "ValoreData", .valoreCampoData = New Date(2024, 3, 15, 10, 20, 30)}
+        Dim mail As New AccodamentoClass.AccodamentoEmailStruttura With {
+            .ServerSpool = Utente, .Utente = Utente, .DataOraEseguiIlAlle = Now, .MailDestinatario = "cliente@example.org",
+            .MailOggetto = "Ordine " & categoria, .MailTesto = "Confermi?", .Allegati = New AccodamentoClass.AllegatiStruttura() {}}
+        Dim messaggio As String = ""
+        Dim id = AccodamentoEmailClass.Accoda(mail, risposta, True, messaggio)
+        Assert.True(id > 0, messaggio)
+
+        ' The reply arrives: the queued mail gives back what to write, and where.
+        Dim db = SelveLiaDB()
+        Assert.True(db.SpoolMail.Read(id))
+        Dim struttura = AggiornaCampiDatabaseClass.SpoolMailRecord_InStrutturaAggiornaAlVolo(db.SpoolMail.Row)
+        struttura.selveLiaDatabase = db
+        Dim esito = AggiornaCampiDatabaseClass.Aggiorna(struttura)
+        Assert.True(esito = "Aggiornamento tabella Parametri eseguito con successo", esito)
+
+        Dim righe = QueryOn("VellelioCommerce", "SELECT * FROM Parametri WHERE Categoria = @0 ORDER BY Deposito", categoria)
+        Assert.Equal("confermato", righe.Rows(0)("ValoreStringa"))
+        Assert.Equal(42, righe.Rows(0)("ValoreIntero"))
+        Assert.Equal(True, righe.Rows(0)("ValoreBooleano"))
+        Assert.Equal(New Date(2024, 3, 15, 10, 20, 30), righe.Rows(0)("ValoreData"))
+        Assert.Equal("inviato", righe.Rows(1)("ValoreStringa"))
+
+        ' A key that matches no record, or more records than allowed, writes nothing.
+        struttura.valoreCampoChiave2 = "3"
+        Assert.Contains("Nessun record selezionato", AggiornaCampiDatabaseClass.Aggiorna(struttura))
+        struttura.nomeCampoChiave2 = ""
+        struttura.valoreCampoStringa = "sovrascritto"
+        Assert.Contains("Troppi record selezionati per l'aggiornamento (2)", AggiornaCampiDatabaseClass.Aggiorna(struttura))
+        Assert.Equal(0, QueryOn("VellelioCommerce", "SELECT * FROM Parametri WHERE Categoria = @0 AND ValoreStringa = 'sovrascritto'", categoria).Rows.Count)
+    End Sub
+
+End Class
