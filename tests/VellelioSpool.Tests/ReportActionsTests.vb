@@ -5,7 +5,7 @@ Imports Vellelio.Spool
 Imports Xunit
 
 ''' <summary>
-''' The report actions of 013 from their starts: the preview (SP3), the raw data export (SP11), the
+''' The report actions of 013 from their starts: the action bar of a report form (SP1), the preview (SP3), the raw data export (SP11), the
 ''' deferred print and its queue (SP12), the reply written back to its source record (SP21).
 ''' </summary>
 Public Class ReportActionsTests
@@ -15,6 +15,64 @@ Public Class ReportActionsTests
         ds.Testata.AddTestataRow(0, "Ordine")
         ds.Dettaglio.AddDettaglioRow(0, testo, Nothing)
         Return ds
+    End Function
+
+    <Fact>
+    Public Sub ActionBarOfAReportFormPrintsAndSavesItsReport()
+        Login()
+        Dim intestazione = "Schermata " & (Date.Now.Ticks Mod 100000000).ToString()
+        Dim cartella = NewFolder("barra")
+        ' The report form of the screen-portion print, with its captured image, as its caller opens it.
+        Using form As New StampaPorzioneDiSchermoForm, operatore As New Operatore()
+            form.pcbImmagine.Image = New Bitmap(160, 90)
+            form.Show()
+            Application.DoEvents()
+            form.txtIntestazione.Text = intestazione
+            Dim controllo = Operatore.Trova(Of StampeParametrizzateTestataDettaglioControl)(form, "cntStampeParametrizzateTestataDettaglioControl")
+            controllo.cntSpoolPrintControl.FdDefaultPrinter = "PDF"
+
+            ' Print: the action bar's button, on the printer chosen beside it (cups-pdf).
+            Dim inizio = Date.Now.AddSeconds(-2)
+            Operatore.Trova(Of Button)(controllo, "btnPrint").PerformClick()
+            Assert.Contains(intestazione, StampatoDa(inizio, intestazione))
+
+            ' Save as: "Salva su file" chosen on the action bar's save button, into the folder and file set on
+            ' the control.
+            controllo.FdSalvaSuFileDirectory = cartella
+            controllo.FdSalvaSuFileNomeFile = "schermata.pdf"
+            controllo.FdSalvaSuFileRichiestaDialog = False
+            controllo.cntSpoolImmediatoControl.FdPerformSaveFile(GestioneSpoolImmediato.TipoSalvaSuFileEnum.SalvaSuFile)
+            Assert.Contains(intestazione & ") Tj", File.ReadAllText(Path.Combine(cartella, "schermata.pdf")))
+
+            ' The same from the program's code (FdPrint), now in the Word format chosen by the file's name.
+            controllo.FdSalvaSuFileNomeFile = "schermata.doc"
+            controllo.FdPrint(GestioneSpoolImmediato.AzioneImmediataEnum.SalvaSuFile, GestioneSpoolImmediato.TipoSalvaSuFileEnum.SalvaSuFile)
+            Assert.Contains(intestazione, File.ReadAllText(Path.Combine(cartella, "schermata.doc")))
+            Assert.Empty(operatore.Messaggi)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' The text of the PDF that cups-pdf wrote for this user since inizio with testo in it (by Ghostscript,
+    ''' which cups-pdf stands on), or Nothing after a minute.
+    ''' </summary>
+    Private Shared Function StampatoDa(ByVal inizio As Date, ByVal testo As String) As String
+        Dim cartella = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Dim scadenza = Date.Now.AddSeconds(60)
+        Do While Date.Now < scadenza
+            Threading.Thread.Sleep(500)
+            If Not Directory.Exists(cartella) Then Continue Do
+            For Each pdf In New DirectoryInfo(cartella).GetFiles("*.pdf").Where(Function(f) f.LastWriteTime >= inizio)
+                Dim gs As New ProcessStartInfo("gs", "-q -dNOPAUSE -dBATCH -sDEVICE=txtwrite -sOutputFile=- """ & pdf.FullName & """") With {
+                    .UseShellExecute = False, .RedirectStandardOutput = True}
+                Using processo = Process.Start(gs)
+                    Dim letto = processo.StandardOutput.ReadToEnd()
+                    processo.WaitForExit()
+                    If letto.Contains(testo) Then Return letto
+                End Using
+            Next
+        Loop
+        Return Nothing
     End Function
 
     <Fact>

@@ -83,6 +83,8 @@ Friend Module StandIn
             .AliasUser = Utente,
             .MenuSelectionOnly = False}, file)
         Vellelio.Configuration.Env.Reset()
+        ' The programs with report forms are the commerce ones.
+        Vellelio.Configuration.Env.ApplicationDatabaseUse = "VellelioCommerce"
         Vellelio.Configuration.DatabaseClass.databasesForExecutionEnvironmentInUse_Loaded = False
         Vellelio.Configuration.Env.User.LoadUserSettings(file)
         Vellelio.Configuration.Env.User.Name = Vellelio.Configuration.Env.User.Settings.AliasUser
