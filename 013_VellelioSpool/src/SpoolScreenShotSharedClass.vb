@@ -42,7 +42,9 @@ Public Class SpoolScreenShotSharedClass
           immFinale = CombinaImmagini(immFinale, CType(myCaptureImage.m_bmDesktop_vettore(i).Clone, System.Drawing.Bitmap))
         Next
       Else
-        immFinale = CType(myCaptureImage.m_bmDesktop_vettore(0).Clone, System.Drawing.Bitmap)
+        ' A single capture is kept in m_bmDesktop: the capture form fills m_bmDesktop_vettore only in
+        ' multiselect mode.
+        immFinale = CType(myCaptureImage.m_bmDesktop.Clone, System.Drawing.Bitmap)
 
       End If
 
