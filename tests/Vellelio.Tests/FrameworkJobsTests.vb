@@ -234,36 +234,75 @@ Public Class FrameworkJobsTests
         End Using
     End Sub
 
-    ''' <summary>FW20: a process is found by its executable's file name in a console session (SESSIONNAME unset or
-    ''' "Console"); any other session name is a terminal session. A process with no main window (Mono gives none)
-    ''' is not brought to the foreground.</summary>
+    ''' <summary>FW20 (as FW11's console joins it): a single-instance console button starts its program, and while
+    ''' it runs finds it by its executable's file name in the console session (SESSIONNAME unset or "Console";
+    ''' another name is a terminal session) and starts no second one. Mono gives the process no main window,
+    ''' so it is not brought to the foreground: the button says the program is already active.</summary>
     <Fact>
-    Public Sub ProcessIsFoundByItsExecutableNameInTheConsoleSession()
+    Public Sub SingleInstanceButtonFindsItsRunningProgramAndStartsNoOther()
         Dim folder = Path.Combine(Path.GetTempPath(), "fw20-" & Guid.NewGuid.ToString("N"))
         Directory.CreateDirectory(folder)
         ' A short name of this run only (Linux keeps 15 characters of a process name).
         Dim name = "fw20_" & Process.GetCurrentProcess.Id
         File.Copy("/bin/sleep", Path.Combine(folder, name))
+        Dim schema As New Vellelio.Console.FdConsoleSchema
+        Dim row = schema.Buttons.NewButtonsRow()
+        row.Text = "Programma"
+        row.Application = Path.Combine(folder, name)
+        row.Parameters = "30"
+        row.MultiInstance = False
+        schema.Buttons.AddButtonsRow(row)
         Dim session = Environment.GetEnvironmentVariable("SESSIONNAME")
-        Dim child = Process.Start(Path.Combine(folder, name), "30")
+        Dim message As String = Nothing
         Try
-            Environment.SetEnvironmentVariable("SESSIONNAME", Nothing)
-            Assert.Equal(Vellelio.Diagnostics.FdSession.SessionTypes.Console, Vellelio.Diagnostics.FdSession.Type)
             Environment.SetEnvironmentVariable("SESSIONNAME", "RDP-Tcp#0")
             Assert.Equal(Vellelio.Diagnostics.FdSession.SessionTypes.Terminal, Vellelio.Diagnostics.FdSession.Type)
             Environment.SetEnvironmentVariable("SESSIONNAME", "Console")
             Assert.Equal(Vellelio.Diagnostics.FdSession.SessionTypes.Console, Vellelio.Diagnostics.FdSession.Type)
+            Environment.SetEnvironmentVariable("SESSIONNAME", Nothing)
+            Assert.Equal(Vellelio.Diagnostics.FdSession.SessionTypes.Console, Vellelio.Diagnostics.FdSession.Type)
 
-            Dim found = Vellelio.Diagnostics.FdProcess.GetProcessByExecutableName(name & ".exe")
-            Assert.Equal(child.Id, found.Id)
-            ' The only match is index 0: the next index finds nothing.
-            Assert.Null(Vellelio.Diagnostics.FdProcess.GetProcessByExecutableName(name & ".exe", 1))
-            Assert.False(Vellelio.Diagnostics.FdProcess.SetForeground(name & ".exe"))
-            Assert.False(Vellelio.Diagnostics.FdProcess.SetForeground("fw20_nessuno.exe"))
+            Using form As New Form
+                Vellelio.Console.FdConsoleButtons.Create(schema.Buttons, form, Sub(s, e) Vellelio.Console.FdConsoleButtons.OpenApplication(DirectCast(s, Button)))
+                form.Show()
+                Dim button = DirectCast(form.Controls(0), Button)
+                button.PerformClick()
+                ' Until the started program has its own name (just after the fork it has its parent's).
+                Dim started As Process = Nothing
+                For i = 1 To 50
+                    started = Vellelio.Diagnostics.FdProcess.GetProcessByExecutableName(name & ".exe")
+                    If started IsNot Nothing Then Exit For
+                    Threading.Thread.Sleep(100)
+                Next
+                Assert.NotNull(started)
+
+                Dim timer As New Timer With {.Interval = 100}
+                AddHandler timer.Tick,
+                    Sub()
+                        For Each box As Form In Application.OpenForms.Cast(Of Form).ToArray
+                            If box.GetType.Name = "MessageBoxForm" AndAlso box.Visible Then
+                                timer.Stop()
+                                message = CStr(box.GetType.GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(box))
+                                box.Controls.OfType(Of Button).First.PerformClick()
+                            End If
+                        Next
+                    End Sub
+                timer.Start()
+                button.PerformClick()
+                timer.Dispose()
+                Vellelio.Console.FdConsoleButtons.Clear()
+
+                Assert.Equal({started.Id}, Process.GetProcessesByName(name).Select(Function(p) p.Id))
+                ' The only match is index 0: the next index finds nothing.
+                Assert.Null(Vellelio.Diagnostics.FdProcess.GetProcessByExecutableName(name & ".exe", 1))
+            End Using
+            Assert.Equal("L'applicazione è già attiva.", message)
         Finally
             Environment.SetEnvironmentVariable("SESSIONNAME", session)
-            child.Kill()
-            child.WaitForExit()
+            For Each p In Process.GetProcessesByName(name)
+                p.Kill()
+                p.WaitForExit()
+            Next
             Directory.Delete(folder, True)
         End Try
     End Sub
