@@ -295,7 +295,9 @@ int64_t InvalidateRect(int64_t hWnd, rect64_t lpRect, int64_t bErase)
 }
 
 /* While blocked, this library's own X connection holds the keyboard and pointer grabs, and it
-   never reads the events they bring. */
+   never reads the events they bring. The release is synced: input is free when it returns. */
+typedef int (*x_sync_t)(void *, int);
+
 int BlockInput(int fBlockIt)
 {
     x_default_root_window_t root_window = (x_default_root_window_t)x_symbol("XDefaultRootWindow");
@@ -303,8 +305,8 @@ int BlockInput(int fBlockIt)
     x_grab_pointer_t grab_pointer = (x_grab_pointer_t)x_symbol("XGrabPointer");
     x_ungrab_t ungrab_keyboard = (x_ungrab_t)x_symbol("XUngrabKeyboard");
     x_ungrab_t ungrab_pointer = (x_ungrab_t)x_symbol("XUngrabPointer");
-    x_display_t flush = (x_display_t)x_symbol("XFlush");
-    if (!x_open() || !root_window || !grab_keyboard || !grab_pointer || !ungrab_keyboard || !ungrab_pointer || !flush) return 0;
+    x_sync_t sync = (x_sync_t)x_symbol("XSync");
+    if (!x_open() || !root_window || !grab_keyboard || !grab_pointer || !ungrab_keyboard || !ungrab_pointer || !sync) return 0;
     int ok = 1;
     if (fBlockIt) {
         unsigned long root = root_window(x_display);
@@ -315,7 +317,7 @@ int BlockInput(int fBlockIt)
         ungrab_keyboard(x_display, 0);
         ungrab_pointer(x_display, 0);
     }
-    flush(x_display);
+    sync(x_display, 0);
     return ok;
 }
 

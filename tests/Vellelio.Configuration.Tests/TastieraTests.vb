@@ -24,15 +24,22 @@ Public Class TastieraTests
     Private Shared Function XUngrabKeyboard(ByVal display As IntPtr, ByVal time As IntPtr) As Integer
     End Function
     <DllImport("libX11.so.6")>
+    Private Shared Function XSync(ByVal display As IntPtr, ByVal discard As Integer) As Integer
+    End Function
+    <DllImport("libX11.so.6")>
     Private Shared Function XCloseDisplay(ByVal display As IntPtr) As Integer
     End Function
 
-    ''' <summary>Whether another X client gets the keyboard now (GrabSuccess), released at once.</summary>
+    ''' <summary>Whether another X client gets the keyboard now (GrabSuccess), released at once (synced: the
+    ''' server handles the clients' requests in no fixed order).</summary>
     Private Shared Function KeyboardFree() As Boolean
         Dim display = XOpenDisplay(IntPtr.Zero)
         Try
             Dim free = XGrabKeyboard(display, XDefaultRootWindow(display), 0, 1, 1, IntPtr.Zero) = 0
-            If free Then XUngrabKeyboard(display, IntPtr.Zero)
+            If free Then
+                XUngrabKeyboard(display, IntPtr.Zero)
+                XSync(display, 0)
+            End If
             Return free
         Finally
             XCloseDisplay(display)
