@@ -106,11 +106,11 @@ GO
 
 CREATE TABLE [dbo].[ClientiInsiemiStrutture] (
     [ID] int NOT NULL,
-    [IDPadre] int NULL,
+    [IDPadre] int NOT NULL,
     [IDRadice] int NOT NULL,
-    [Progressivo] int NULL,
-    [Descrizione] nvarchar(100) NULL,
-    [Livello] int NULL,
+    [Progressivo] int NOT NULL,
+    [Descrizione] nvarchar(100) NOT NULL,
+    [Livello] int NOT NULL,
     CONSTRAINT [PK_ClientiInsiemiStrutture] PRIMARY KEY ([ID])
 )
 GO
@@ -125,11 +125,11 @@ GO
 
 CREATE TABLE [dbo].[FornitoriInsiemiStrutture] (
     [ID] int NOT NULL,
-    [IDPadre] int NULL,
+    [IDPadre] int NOT NULL,
     [IDRadice] int NOT NULL,
-    [Progressivo] int NULL,
-    [Descrizione] nvarchar(100) NULL,
-    [Livello] int NULL,
+    [Progressivo] int NOT NULL,
+    [Descrizione] nvarchar(100) NOT NULL,
+    [Livello] int NOT NULL,
     CONSTRAINT [PK_FornitoriInsiemiStrutture] PRIMARY KEY ([ID])
 )
 GO
@@ -282,11 +282,11 @@ GO
 
 CREATE TABLE [dbo].[ArticoliInsiemiStrutture] (
     [ID] int NOT NULL,
-    [IDPadre] int NULL,
+    [IDPadre] int NOT NULL,
     [IDRadice] int NOT NULL,
-    [Progressivo] int NULL,
-    [Descrizione] nvarchar(100) NULL,
-    [Livello] int NULL,
+    [Progressivo] int NOT NULL,
+    [Descrizione] nvarchar(100) NOT NULL,
+    [Livello] int NOT NULL,
     CONSTRAINT [PK_ArticoliInsiemiStrutture] PRIMARY KEY ([ID])
 )
 GO

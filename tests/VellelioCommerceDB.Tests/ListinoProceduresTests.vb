@@ -57,9 +57,9 @@ Public Class ListinoProceduresTests
         Esegui(conn, Riga, l, p, a, New Date(2023, 1, 1), New Date(2023, 12, 31), 90D, 0D, 0D, 2D)
         Esegui(conn, Riga, l, p, a, New Date(2024, 1, 1), New Date(2024, 12, 31), 100D, 10D, 5D, 3D)
         Esegui(conn, Riga, l + 1, p, a, New Date(2024, 1, 1), New Date(2024, 12, 31), 80D, 0D, 0D, 1D)
-        Esegui(conn, "INSERT INTO ClientiInsiemiStrutture (ID, IDRadice, Descrizione) VALUES (@p0, @p0, N'Clienti')", l)
+        Esegui(conn, "INSERT INTO ClientiInsiemiStrutture (ID, IDPadre, IDRadice, Progressivo, Descrizione, Livello) VALUES (@p0, 0, @p0, 1, N'Clienti', 1)", l)
         Esegui(conn, "INSERT INTO Clienti_ClientiInsiemiStrutture (ID, Cliente, Contatto) VALUES (@p0, @p0, 0)", l)
-        Esegui(conn, "INSERT INTO ArticoliInsiemiStrutture (ID, IDRadice, Descrizione) VALUES (@p0, @p0, N'Articoli')", l + 1)
+        Esegui(conn, "INSERT INTO ArticoliInsiemiStrutture (ID, IDPadre, IDRadice, Progressivo, Descrizione, Livello) VALUES (@p0, 0, @p0, 1, N'Articoli', 1)", l + 1)
         Esegui(conn, "INSERT INTO Articoli_ArticoliInsiemiStrutture (ID, Produttore, Articolo) VALUES (@p0, @p1, @p2)", l + 1, p, a)
         Const Condizione As String = "INSERT INTO Condizioni_ClientiInsiemi_ArticoliInsiemi (IDCliente, IDArticolo, FasciaQuantita, Dal, Al, Descrizione, Sconto1, Sconto2, Sconto3, MolPrezzo, DivQuantita, Provvigione, ScontiComplementari) VALUES (@p0, @p1, @p2, @p3, @p4, N'Gruppi', @p5, 0, 0, 1, 1, 0, 1)"
         Esegui(conn, Condizione, l, l + 1, 0D, New Date(2024, 1, 1), New Date(2024, 12, 31), 4D)

@@ -66,7 +66,7 @@ Public Class ArchiviTests
     <Fact>
     Public Sub GetInsiemeClienteGivesTheGroupOfACustomerUnderARoot()
         Dim id = NewKey()
-        Execute("VellelioCommerce", "INSERT INTO ClientiInsiemiStrutture (ID, IDRadice, Descrizione) VALUES (@0, @1, @2)", id, id, "Grossisti")
+        Execute("VellelioCommerce", "INSERT INTO ClientiInsiemiStrutture (ID, IDPadre, IDRadice, Progressivo, Descrizione, Livello) VALUES (@0, 0, @1, 1, @2, 1)", id, id, "Grossisti")
         Execute("VellelioCommerce", "INSERT INTO Clienti_ClientiInsiemiStrutture (ID, Cliente, Contatto) VALUES (@0, @1, 0)", id, id)
 
         Assert.Equal("Grossisti", SetupEnumerativi.TipoDocumentiDaGenerareInViaggi.GetInsiemeCliente(CommerceDatabase(), id, 0, id))

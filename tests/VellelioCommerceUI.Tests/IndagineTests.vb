@@ -1,0 +1,54 @@
+Imports Vellelio.Commerce.UI
+Imports Xunit
+
+''' <summary>
+''' CU6: the enquiry (IndagineInformazioniManager.Lancio) over the customers of a group: in the group view the
+''' group picked in the tree lists its customers only, and the first one's info records below.
+''' </summary>
+Public Class IndagineTests
+    Implements IDisposable
+
+    Private ReadOnly _gruppo As Integer = NewKey()
+    Private ReadOnly _messages As New MessageBoxes
+
+    Public Sub New()
+        UseCommerceEnvironment()
+        Commerce("INSERT INTO Clienti (Cliente, Contatto, RagioneSociale) VALUES (@0, 0, 'Nel gruppo'), (@1, 0, 'Fuori dal gruppo')", _gruppo, _gruppo + 1)
+        Commerce("INSERT INTO ClientiInsiemiStrutture (ID, IDPadre, IDRadice, Progressivo, Descrizione, Livello) VALUES (@0, 0, @0, 1, 'Grossisti', 1)", _gruppo)
+        Commerce("INSERT INTO Clienti_ClientiInsiemiStrutture (ID, Cliente, Contatto) VALUES (@0, @0, 0)", _gruppo)
+        Commerce("INSERT INTO ClientiDettaglio (Cliente, Contatto, Progressivo, DettaglioTipoRecord, DatoStringa, Attivo) VALUES (@0, 0, 1, 'Note', 'Paga puntuale', 1)", _gruppo)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _messages.Dispose()
+        Commerce("DELETE FROM ClientiDettaglio WHERE Cliente = @0", _gruppo)
+        Commerce("DELETE FROM Clienti_ClientiInsiemiStrutture WHERE ID = @0", _gruppo)
+        Commerce("DELETE FROM ClientiInsiemiStrutture WHERE ID = @0", _gruppo)
+        Commerce("DELETE FROM Clienti WHERE Cliente IN (@0, @1)", _gruppo, _gruppo + 1)
+    End Sub
+
+    <Fact>
+    Public Sub TheGroupPickedListsItsCustomersAndTheFirstOnesInfoRecords()
+        Dim customers As String() = Nothing, info As String() = Nothing
+        ' The form is ready when its Load has set its saving mode (its last step).
+        Using Answer(Of IndagineInformazioniSearchWithGroupForm)(
+            Sub(f)
+                Dim header = Find(Of Vellelio.UI.FdSearchControl)(f, "cntSearch")
+                Raise(header.tlbMain, "OnButtonClick", New ToolBarButtonClickEventArgs(header.tbbCustomAction))
+                Dim groups = Find(Of Vellelio.UI.FdTreeEditorControl)(f, "cntGroups")
+                groups.FdTreeView.SelectedNode = groups.FdFindNodeByID(_gruppo)
+                customers = Enumerable.Range(0, header.FdRowsCount).Select(Function(i) header.FdRowAt(i)("RagioneSociale").ToString).ToArray
+                Dim detail = Find(Of Vellelio.UI.FdSearchControl)(f, "cntDettaglioSearch")
+                info = Enumerable.Range(0, detail.FdRowsCount).Select(Function(i) detail.FdRowAt(i)("DatoStringa").ToString).ToArray
+                f.Close()
+            End Sub, Function(f) f.FdDataSavingMode = Vellelio.UI.FdExtensionBaseForm.DataSavingMode.AutomaticWithoutPopup)
+            ' The root of all groups is not among the test's rows: the user lets the tree create it.
+            Using Answer(Of Form)(Sub(f) f.DialogResult = DialogResult.Yes, Function(f) f.GetType.Name = "MessageBoxForm")
+                IndagineInformazioniManager.Lancio(CommerceDatabase(), Nothing)
+            End Using
+        End Using
+        Assert.Equal({"Nel gruppo"}, customers)
+        Assert.Equal({"Paga puntuale"}, info)
+    End Sub
+
+End Class
