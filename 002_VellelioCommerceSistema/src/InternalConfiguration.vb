@@ -172,6 +172,10 @@ Partial Public Class InternalConfiguration
             Me.Columns.Add("ValoreData", GetType(Date))
             Me.Columns.Add("ValoreDecimale", GetType(Decimal))
             Me.Columns.Add("ValoreBooleano", GetType(Boolean))
+            Me.Columns.Add("UtenteCreazione", GetType(String))
+            Me.Columns.Add("DataCreazione", GetType(Date))
+            Me.Columns.Add("UtenteModifica", GetType(String))
+            Me.Columns.Add("DataModifica", GetType(Date))
             Me.PrimaryKey = New Global.System.Data.DataColumn() {Me.Columns("Categoria"), Me.Columns("Parametro"), Me.Columns("Deposito"), Me.Columns("Postazione")}
         End Sub
 

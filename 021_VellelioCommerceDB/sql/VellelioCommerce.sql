@@ -25,6 +25,10 @@ CREATE TABLE [dbo].[Parametri] (
     [ValoreData] datetime NULL,
     [ValoreDecimale] decimal(18, 5) NULL,
     [ValoreBooleano] bit NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
     CONSTRAINT [PK_Parametri] PRIMARY KEY ([Categoria], [Parametro], [Deposito], [Postazione])
 )
 GO

@@ -2283,6 +2283,11 @@ Partial Public Class FdDataset
             MyBase.Columns.Add(Me.columnValoreDecimale)
             Me.columnValoreBooleano = New Global.System.Data.DataColumn("ValoreBooleano", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnValoreBooleano)
+            ' The audit columns of the table, stamped by 014's DatabaseFunctions.CommitTables.
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("UtenteCreazione", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("DataCreazione", GetType(Date), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("UtenteModifica", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("DataModifica", GetType(Date), Nothing, Global.System.Data.MappingType.Element))
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCategoria, Me.columnParametro, Me.columnDeposito, Me.columnPostazione}, true))
             Me.columnCategoria.AllowDBNull = false
             Me.columnCategoria.MaxLength = 60

@@ -80,6 +80,7 @@ Public Class SpoolTests
         Dim installate = PrinterSettings.InstalledPrinters.Cast(Of String)().OrderBy(Function(p) p, StringComparer.OrdinalIgnoreCase).ToList()
         Assert.True(installate.Count >= 2, "CUPS with two printers (bash .ci/test)")
         Dim scelta = installate(1)
+        Dim parametro = "Stampante" & Guid.NewGuid.ToString("N").Substring(0, 8)
 
         Using form As New Form, controllo As New SpoolPrintControl
             form.Controls.Add(controllo)
@@ -90,7 +91,27 @@ Public Class SpoolTests
             controllo.FdDefaultPrinter = scelta
             Assert.Equal(scelta, controllo.FdPrinterName)
 
+            ' The printer stored for the station is no longer installed: the user chooses another one,
+            ' which is kept in the parameters of VellelioCommerce for this station.
+            controllo.FdPrinterToSetDefaultCategoria = "Spool013"
+            controllo.FdPrinterToSetDefaultParametro = parametro
+            Dim risposte As New Dictionary(Of String, Action(Of Form)) From {
+                {"ImpostaStampanteAParametroForm",
+                 Sub(f)
+                     Operatore.Trova(Of ComboBox)(f, "cmbPrinters").SelectedIndex = 0
+                     Operatore.Trova(Of Button)(f, "btnConferma").PerformClick()
+                 End Sub}}
+            Using operatore As New Operatore(risposte) With {.RispostaMessaggi = "Sì"}
+                Assert.True(controllo.FdSetDefaultPrinterName("Stampante dismessa", SpoolPrintControl.TipoNomeStampanteEnum.UgualeA))
+                Assert.Equal(2, operatore.Messaggi.Count)
+            End Using
+            Assert.Equal(installate(0), controllo.FdPrinterName)
         End Using
+
+        Dim riga = QueryOn("VellelioCommerce", "SELECT ValoreStringa, Deposito FROM Parametri WHERE Categoria = @0 AND Parametro = @1 AND Postazione = @2", "Spool013", parametro, Utente)
+        Assert.Equal(1, riga.Rows.Count)
+        Assert.Equal(installate(0), riga.Rows(0)("ValoreStringa"))
+        Assert.Equal(-1, riga.Rows(0)("Deposito"))
     End Sub
 
     <Fact>
