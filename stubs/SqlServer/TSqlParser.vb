@@ -229,7 +229,7 @@ Friend Class TSqlParser
     Private Shared ReadOnly StartWords As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
         "SELECT", "INSERT", "UPDATE", "DELETE", "SET", "DECLARE", "EXEC", "EXECUTE", "USE", "CREATE", "ALTER",
         "DROP", "IF", "BEGIN", "COMMIT", "ROLLBACK", "SAVE", "PRINT", "RETURN", "TRUNCATE", "GRANT", "REVOKE",
-        "DENY", "WHILE", "RAISERROR", "BREAK", "CONTINUE", "KILL"}
+        "DENY", "WHILE", "RAISERROR", "BREAK", "CONTINUE", "KILL", "ENABLE", "DISABLE"}
 
     Public Sub New(tokens As List(Of Tok))
         _t = tokens
