@@ -531,7 +531,7 @@ Public Class DatabaseBackupAndRestoreClass
 
                     If Not UnzipFile(sourceZipPathAndFile, destinationDirectory) Then
                         wait.Close(True)
-                        MessageCopyBackupFile = MessageZip
+                        MessageCopyBackupFile = MessageUnzip
                         If Not silentModeOnError Then MsgBox.Warning(parentForm, MessageCopyBackupFile, False)
                         Return False
                     End If

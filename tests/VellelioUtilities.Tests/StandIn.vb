@@ -47,6 +47,43 @@ Friend Module StandIn
         End Using
     End Function
 
+    ''' <summary>
+    ''' A new user in an environment of its own (the name of both) whose mnemonic, of that name too,
+    ''' reaches SelveLia on the stand-in for the database use SelveLia, loaded into Env as
+    ''' Env.Initialize loads it (settings with the SQL login, then the user's environment).
+    ''' </summary>
+    Function UseNewUser(ByVal prefix As String) As String
+        Dim user = NewName(prefix)
+        Execute("SelveLia", "INSERT INTO CfgAmbientiDiEsecuzione (AmbienteDiEsecuzione, Descrizione, MostraInStatusBar) VALUES (@0, @0, 1)", user)
+        Execute("SelveLia", "INSERT INTO CfgMnemoniciDatabases (MnemonicoDatabase, Descrizione, TipoConnessione, StringaDiConnessione, UtilizzoDatabase, Attivo, Aggiornabile, Owner) VALUES (@0, @0, 0, @1, 'SelveLia', 1, 1, 'Vellelio')",
+                user, "Provider=SQLOLEDB.1;Integrated Security=SSPI;Persist Security Info=False;Initial Catalog=SelveLia;Data Source=" & Setting("VELLELIO_SQL_DATASOURCE"))
+        Execute("SelveLia", "INSERT INTO CfgAmbientiDiEsecuzione_MnemoniciDatabases (AmbienteDiEsecuzione, MnemonicoDatabase) VALUES (@0, @0)", user)
+        Execute("SelveLia", "INSERT INTO CfgNomiUtenti_AmbientiDiEsecuzione (NomeUtente, AmbienteDiEsecuzione, AmbienteDiEsecuzioneInUso, Attivo, SelezioneSoloDaMenu, LoginAliasAmmesso, CambioDiIdentitaAmmesso, WorkDate, WorkDateManual, Lingua, Personalita) VALUES (@0, @0, 1, 1, 0, 1, 0, @1, 0, 'IT', 'Utente')",
+                user, New Date(2024, 1, 1))
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath, user & ".xml")
+        Vellelio.Configuration.SettingsClass.Save(New Vellelio.Configuration.SettingsClass With {
+            .ServerName = Setting("VELLELIO_SQL_DATASOURCE"), .ConfigurationDatabaseName = "SelveLia",
+            .AuthenticationType = Vellelio.Configuration.Enums.AuthenticationTypeEnum.SQLServerAuthentication,
+            .SQLUser = Setting("VELLELIO_SQL_USER"), .SQLPassword = Setting("VELLELIO_SQL_PASSWORD"),
+            .AliasUser = user, .MenuSelectionOnly = False}, file)
+        Vellelio.Configuration.Env.Reset()
+        Vellelio.Configuration.DatabaseClass.databasesForExecutionEnvironmentInUse_Loaded = False
+        Vellelio.Configuration.Env.User.LoadUserSettings(file)
+        Vellelio.Configuration.Env.User.Name = user
+        IO.File.Delete(file)
+        Return user
+    End Function
+
+    ''' <summary>Removes the rows of UseNewUser and what the user saved.</summary>
+    Sub ForgetUser(ByVal user As String)
+        For Each table In {"SearchXML WHERE Utente", "CfgNomiUtenti_AmbientiDiEsecuzione WHERE NomeUtente", "CfgAmbientiDiEsecuzione_MnemoniciDatabases WHERE AmbienteDiEsecuzione",
+                           "CfgMnemoniciDatabases WHERE MnemonicoDatabase", "CfgAmbientiDiEsecuzione WHERE AmbienteDiEsecuzione"}
+            Execute("SelveLia", "DELETE FROM " & table & " = @0", user)
+        Next
+        Vellelio.Configuration.Env.Reset()
+        Vellelio.Configuration.DatabaseClass.databasesForExecutionEnvironmentInUse_Loaded = False
+    End Sub
+
     ''' <summary>A name no other test run has used: the tests share the server.</summary>
     Function NewName(ByVal prefix As String) As String
         Return prefix & Guid.NewGuid.ToString("N").Substring(0, 12)

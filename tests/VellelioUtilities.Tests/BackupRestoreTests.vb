@@ -1,0 +1,69 @@
+Imports System.IO
+Imports Vellelio.Utilities
+Imports Xunit
+
+''' <summary>
+''' UT2 as far as it runs here: the SQL Server stand-in has no BACKUP/RESTORE DATABASE, so SQL-DMO's
+''' Backup2/Restore2 are code-only, and so is the zipped backup (7za.exe is looked for under Mono's empty
+''' ProgramFiles, a relative path with backslashes that Mono does not map). What runs: the restore's
+''' first step (the backup copied from the server's folder into the agent's) and the adaptation of the
+''' restored database (ConfiguraDatabase: connection strings moved to the agent, relations dropped,
+''' tables emptied).
+''' </summary>
+Public Class BackupRestoreTests
+
+    <Fact>
+    Public Sub TheBackupIsCopiedForTheAgentAndTheRestoredDatabaseIsAdapted()
+        Dim name = StandIn.NewName("ut2")
+        Dim folder = Path.Combine(Path.GetTempPath, name)
+        Dim server = Path.Combine(folder, "server")
+        Directory.CreateDirectory(server)
+        Try
+            File.WriteAllText(Path.Combine(server, "Commerce.bak"), "backup " & name)
+            Dim agent = Path.Combine(folder, "agente", "Commerce.bak")
+            Assert.True(DatabaseBackupAndRestoreClass.CopyBackupFile(Path.Combine(server, "Commerce.bak"), agent, True, True), DatabaseBackupAndRestoreClass.MessageCopyBackupFile)
+            Assert.Equal("backup " & name, File.ReadAllText(agent))
+            ' No backup on the server: nothing to restore.
+            Assert.False(DatabaseBackupAndRestoreClass.CopyBackupFile(Path.Combine(server, "Manca.bak"), Path.Combine(folder, "agente", "Manca.bak"), True, True))
+        Finally
+            Directory.Delete(folder, True)
+        End Try
+
+        ' The restored database, as the server's copy came: mnemonics naming the server, a key table,
+        ' orders with their rows.
+        StandIn.Execute("master", "CREATE DATABASE " & name)
+        StandIn.Execute(name, "CREATE TABLE CfgMnemoniciDatabases (rowguid uniqueidentifier NULL, MnemonicoDatabase nvarchar(60) NOT NULL PRIMARY KEY, Descrizione nvarchar(60) NULL, TipoConnessione int NULL, StringaDiConnessione nvarchar(1000) NULL, UtilizzoDatabase nvarchar(60) NULL, Attivo bit NULL, Aggiornabile bit NULL, Owner nvarchar(30) NULL, FormatoData nvarchar(30) NULL, UtenteCreazione nvarchar(30) NULL, DataCreazione datetime NULL, UtenteModifica nvarchar(30) NULL, DataModifica datetime NULL, __AutoNodo int NULL)")
+        StandIn.Execute(name, "INSERT INTO CfgMnemoniciDatabases (MnemonicoDatabase, StringaDiConnessione) VALUES ('Commerce', 'Provider=SQLOLEDB.1;Initial Catalog=CommerceSede;Data Source=SRVSEDE'), ('Altro', 'Provider=SQLOLEDB.1;Initial Catalog=Altro;Data Source=SRVALTRO')")
+        StandIn.Execute(name, "CREATE TABLE ChiaviAgente (Chiave nvarchar(30) NOT NULL PRIMARY KEY)")
+        StandIn.Execute(name, "INSERT INTO ChiaviAgente (Chiave) VALUES ('A')")
+        StandIn.Execute(name, "CREATE TABLE Ordini (Ordine int NOT NULL PRIMARY KEY, Agente nvarchar(10) NULL)")
+        StandIn.Execute(name, "CREATE TABLE OrdiniRighe (Ordine int NOT NULL, Riga int NOT NULL, PRIMARY KEY (Ordine, Riga), CONSTRAINT FK_OrdiniRighe_Ordini FOREIGN KEY (Ordine) REFERENCES Ordini (Ordine))")
+        StandIn.Execute(name, "INSERT INTO Ordini (Ordine, Agente) VALUES (1, 'A01'), (2, 'A02')")
+        StandIn.Execute(name, "INSERT INTO OrdiniRighe (Ordine, Riga) VALUES (1, 1), (1, 2), (2, 1)")
+
+        ' [DATABASE_CHANGES] DATABASE=CommerceSede;CommerceAgente, the server instance to the agent's;
+        ' [RELATIONS_TO_DELETE] OrdiniRighe;FK_OrdiniRighe_Ordini; [TABLES_TO_DELETE] the other agents'
+        ' rows, then all orders (truncated).
+        Dim db As New SelveLia.DB.AdDBSelveLia
+        db.InitializeWithConnectionString(StandIn.ConnectionString(name))
+        DatabaseDataElaborationClass.CambiaStringheDiConnessione(db,
+            {New DatabaseDataElaborationClass.ServerChangesStructure With {.oldServer = "SRVSEDE", .newServer = "(local)"}},
+            {New DatabaseDataElaborationClass.DatabaseChangesStructure With {.oldDatabase = "CommerceSede", .newDatabase = "CommerceAgente"}})
+        Dim result = DatabaseDataElaborationClass.SvuotaTabelle(db, {"OrdiniRighe;FK_OrdiniRighe_Ordini"},
+            {New DatabaseDataElaborationClass.RelationToDeleteStructure With {.table = "OrdiniRighe", .relation = "FK_OrdiniRighe_Ordini"}},
+            {New DatabaseDataElaborationClass.TablesToDeleteStructure With {.tableName = "OrdiniRighe", .tableWhere = "Ordine <> 1"},
+             New DatabaseDataElaborationClass.TablesToDeleteStructure With {.tableName = "Ordini", .tableWhere = ""}},
+            "ChiaviAgente", False, True)
+
+        Assert.Equal("", result)
+        Dim strings = StandIn.Query(name, "SELECT MnemonicoDatabase, StringaDiConnessione FROM CfgMnemoniciDatabases ORDER BY MnemonicoDatabase")
+        Assert.Equal("Provider=SQLOLEDB.1;Initial Catalog=Altro;Data Source=SRVALTRO", strings.Rows(0)(1))
+        Assert.Equal("Provider=SQLOLEDB.1;Initial Catalog=CommerceAgente;Data Source=(local)", strings.Rows(1)(1))
+        Assert.Equal(0, StandIn.Query(name, "SELECT name FROM sys.foreign_keys WHERE name = 'FK_OrdiniRighe_Ordini'").Rows.Count)
+        Assert.Equal({1, 2}, StandIn.Query(name, "SELECT Riga FROM OrdiniRighe ORDER BY Riga").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))))
+        Assert.Equal(0, StandIn.Query(name, "SELECT Ordine FROM Ordini").Rows.Count)
+        ' The key table is back under its own name.
+        Assert.Equal("A", StandIn.Query(name, "SELECT Chiave FROM ChiaviAgente").Rows(0)(0))
+    End Sub
+
+End Class
