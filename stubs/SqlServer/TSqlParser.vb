@@ -333,6 +333,7 @@ Friend Class TSqlParser
     Private Shared Function Continues(t As Tok, kind As String, prev As Tok, nextTok As Tok, seenSet As Boolean, seenRows As Boolean) As Boolean
         If prev IsNot Nothing AndAlso prev.IsWord("ON") AndAlso t.IsWord("DELETE", "UPDATE") Then Return True
         If prev IsNot Nothing AndAlso prev.IsWord("FOR") Then Return True
+        If t.IsWord("ENABLE", "DISABLE") AndAlso (nextTok Is Nothing OrElse Not nextTok.IsWord("TRIGGER")) Then Return True
         If kind = "GRANT" OrElse kind = "REVOKE" OrElse kind = "DENY" Then Return True
         ' ALTER TABLE t ALTER COLUMN ... / DROP COLUMN | CONSTRAINT ...
         If kind = "ALTER" AndAlso t.IsWord("ALTER", "DROP") AndAlso nextTok IsNot Nothing AndAlso nextTok.IsWord("COLUMN", "CONSTRAINT") Then Return True
