@@ -64,11 +64,15 @@ Partial Public Class WaitStandaloneClass
         Me._waitStandaloneThread.SetApartmentState(Threading.ApartmentState.STA)
         Me._waitStandaloneThread.Start()
 
-        ' The caller goes on only once the dialog exists on its thread.
+        ' The caller goes on only once the dialog exists on its thread, with its window owned by that thread:
+        ' until then InvokeRequired is False and a Close from here would hide the window from this thread
+        ' (under Mono that deadlocks with the dialog's thread, or leaves the dialog open).
         Dim attesa As Integer = 0
-        While Not Me.IsAlive AndAlso Me._waitStandaloneThread.IsAlive AndAlso attesa < 10000
+        Dim dialog As FdWaitDialog = Me.WaitDialog
+        While Not (Me.IsAlive AndAlso dialog IsNot Nothing AndAlso dialog.FdForm.InvokeRequired) AndAlso Me._waitStandaloneThread.IsAlive AndAlso attesa < 10000
             Threading.Thread.Sleep(20)
             attesa += 20
+            dialog = Me.WaitDialog
         End While
         Return Me.IsAlive
     End Function

@@ -71,7 +71,12 @@ Public Class CardViewerTests
         Using manager As New Manager(CommerceDatabase(), New VellelioCommerce.DB.FdDataset, utilizzo), watch As New Timer With {.Interval = 100}
             AddHandler watch.Tick,
                 Sub()
-                    Dim viewer = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Visible AndAlso f.GetType.Name = "ImageEditorForm")
+                    Dim viewer As Form
+                    Try
+                        viewer = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Visible AndAlso f.GetType.Name = "ImageEditorForm")
+                    Catch ex As InvalidOperationException
+                        Return ' a form opened or closed meanwhile (Mono's list is shared by the threads): next tick
+                    End Try
                     If viewer Is Nothing Then Return
                     watch.Stop()
                     Dim foto = CType(viewer.Controls.Find("pcbFoto", True)(0), PictureBox)
