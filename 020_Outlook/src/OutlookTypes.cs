@@ -3,7 +3,8 @@
  * the VB callers name and that the fragment lacks, declared from those uses only. Members are those
  * the callers use: 008 OutlookClass (New Application, GetNamespace, GetDefaultFolder, the contacts
  * folder's Items and Folders, the contact fields it copies) and 006 MailGestoreDiDefaultClass
- * (Application.Version after CreateObject("Outlook.Application")). The interfaces and enumerations
+ * (Application.Version after CreateObject("Outlook.Application"); Apri's new mail: CreateItem, its
+ * recipients, subject, body, attachments, Display, Send and the Send event). The interfaces and enumerations
  * that only the task item classes and UserProperties name are declared without members.
  */
 namespace Outlook
@@ -19,7 +20,60 @@ namespace Outlook
     {
         string Version { get; }
         NameSpace GetNamespace(string Type);
+        object CreateItem(OlItemType ItemType);
     }
+
+    public enum OlItemType
+    {
+        olMailItem = 0
+    }
+
+    public enum OlMailRecipientType
+    {
+        olOriginator = 0,
+        olTo = 1,
+        olCC = 2,
+        olBCC = 3
+    }
+
+    public interface _MailItem
+    {
+        Recipients Recipients { get; }
+        Attachments Attachments { get; }
+        string Subject { get; set; }
+        string Body { get; set; }
+        string HTMLBody { get; set; }
+        void Display(object Modal);
+        void Send();
+    }
+
+    /// <summary>Raised when the mail is sent (by the user or by Send); Cancel true stops the send.</summary>
+    public delegate void ItemEvents_10_SendEventHandler(ref bool Cancel);
+
+    public interface ItemEvents_10_Event
+    {
+        event ItemEvents_10_SendEventHandler Send;
+    }
+
+    public interface MailItem : _MailItem, ItemEvents_10_Event { }
+
+    public interface Recipients
+    {
+        Recipient Add(string Name);
+    }
+
+    /// <summary>Type is an OlMailRecipientType value (To, CC, BCC).</summary>
+    public interface Recipient
+    {
+        int Type { get; set; }
+    }
+
+    public interface Attachments
+    {
+        Attachment Add(object Source);
+    }
+
+    public interface Attachment { }
 
     public interface NameSpace
     {

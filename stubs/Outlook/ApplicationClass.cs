@@ -14,5 +14,7 @@ namespace Outlook
         public string Version => server.Version;
 
         public NameSpace GetNamespace(string Type) => server.GetNamespace(Type);
+
+        public object CreateItem(OlItemType ItemType) => server.CreateItem(ItemType);
     }
 }

@@ -1,7 +1,8 @@
 ' Stand-in for Outlook (the COM server "Outlook.Application", not on Linux): what CreateObject("Outlook.Application")
 ' and New Outlook.Application (stubs/Outlook/ApplicationClass.cs) reach. The contacts folder is a folder of vCard
 ' files (.vcf, one contact each; its subfolders are the contact subfolders): the folder named by the environment
-' variable VELLELIO_OUTLOOK_CONTACTS, else <ApplicationData>/Outlook/Contacts. Members are those 006 and 008 call.
+' variable VELLELIO_OUTLOOK_CONTACTS, else <ApplicationData>/Outlook/Contacts. A new mail is OutlookMail.vb's.
+' Members are those 006 and 008 call.
 Imports System.IO
 Imports System.Runtime.InteropServices
 
@@ -20,6 +21,11 @@ Namespace OutlookStandIn
         Public Function GetNamespace(ByVal type As String) As Outlook.NameSpace Implements Outlook.Application.GetNamespace
             If Not String.Equals(type, "MAPI", StringComparison.OrdinalIgnoreCase) Then Throw New ArgumentException("Only the MAPI namespace exists.", NameOf(type))
             Return New MapiNamespace
+        End Function
+
+        ''' <summary>A new mail message (OutlookMail.vb), the only item kind asked for.</summary>
+        Public Function CreateItem(ByVal itemType As Outlook.OlItemType) As Object Implements Outlook.Application.CreateItem
+            Return New MailMessageItem
         End Function
 
     End Class

@@ -210,58 +210,54 @@ Public Class MailGestoreDiDefaultClass
     End Function
 
     ''' <summary>
-    ''' Opens a message in the user's default mail program through Simple MAPI (007 FdSimpleMAPI):
-    ''' recipients, subject, text (plain: Simple MAPI carries no HTML) and attached files. Unless
-    ''' invioImmediato the program's own send window is shown, where the user may still cancel. False
-    ''' when the message is not sent (cancelled, refused, or no mail program); mostraErrori tells the user
-    ''' why.
+    ''' Opens a new message in the user's mail program (Outlook) with the recipients (To, CC, BCC:
+    ''' each element may hold several addresses separated by ";" or ","), subject, text and attached
+    ''' files. The placeholder IndirizzoMailGenerico in the text becomes the list of the recipients.
+    ''' With invioDiretto the message is sent at once, else it is shown to the user, and modale waits
+    ''' until the user has sent or closed it. False when the send was cancelled.
     ''' </summary>
-    Public Shared Function Apri(ByVal destinatari() As String, ByVal cc() As String, ByVal bcc() As String, ByVal oggetto As String, ByVal testo As String, ByVal allegati() As String, ByVal invioImmediato As Boolean, ByVal formato As BodyFormat, ByVal mostraErrori As Boolean) As Boolean
-        Dim messaggio As New Vellelio.SimpleMAPI.FdMessage
-        Dim destinatariMapi As New List(Of Vellelio.SimpleMAPI.FdRecipientDescriptor)
-        Dim classi() As Vellelio.SimpleMAPI.FdRecipientClasses = {Vellelio.SimpleMAPI.FdRecipientClasses.MAPI_TO, Vellelio.SimpleMAPI.FdRecipientClasses.MAPI_CC, Vellelio.SimpleMAPI.FdRecipientClasses.MAPI_BCC}
+    Public Shared Function Apri(ByVal destinatari() As String, ByVal cc() As String, ByVal bcc() As String,
+                                ByVal oggetto As String, ByVal testo As String, ByVal allegati() As String,
+                                ByVal invioDiretto As Boolean, ByVal formatoTesto As BodyFormat, ByVal modale As Boolean) As Boolean
+
+        Dim appOutlook As Outlook.Application = CType(CreateObject("Outlook.Application"), Outlook.Application)
+        Dim mail As Outlook.MailItem = CType(appOutlook.CreateItem(Outlook.OlItemType.olMailItem), Outlook.MailItem)
+
         Dim elenchi()() As String = {destinatari, cc, bcc}
-        For i As Integer = 0 To 2
+        Dim tipi() As Outlook.OlMailRecipientType = {Outlook.OlMailRecipientType.olTo, Outlook.OlMailRecipientType.olCC, Outlook.OlMailRecipientType.olBCC}
+        Dim elencoDestinatari() As String = New String() {}
+        For i As Integer = 0 To elenchi.Length - 1
             If elenchi(i) Is Nothing Then Continue For
-            For Each indirizzo As String In elenchi(i)
-                If indirizzo.Trim = "" Then Continue For
-                Dim destinatario As New Vellelio.SimpleMAPI.FdRecipientDescriptor
-                destinatario.RecipientClass = classi(i)
-                destinatario.Name = indirizzo.Trim
-                destinatario.Address = "SMTP:" & indirizzo.Trim
-                destinatariMapi.Add(destinatario)
+            Dim indirizzi() As String = PreparaElencoIndirizziDaVettore(elenchi(i))
+            If i = 0 Then elencoDestinatari = indirizzi
+            For Each indirizzo As String In indirizzi
+                mail.Recipients.Add(indirizzo).Type = tipi(i)
             Next
         Next
-        Dim files As New List(Of Vellelio.SimpleMAPI.FdFileDescriptor)
+
+        mail.Subject = oggetto
+        testo = ModificaTesto(testo, String.Join(DestinatarioInTestoSeparatore, elencoDestinatari))
+        If formatoTesto = BodyFormat.HTML Then
+            mail.HTMLBody = testo
+        Else
+            mail.Body = testo
+        End If
         If allegati IsNot Nothing Then
             For Each allegato As String In allegati
-                Dim file As New Vellelio.SimpleMAPI.FdFileDescriptor
-                file.Position = -1
-                file.PathName = allegato
-                file.FileName = Path.GetFileName(allegato)
-                files.Add(file)
+                mail.Attachments.Add(allegato)
             Next
         End If
-        messaggio.Subject = oggetto
-        messaggio.NoteText = testo
-        messaggio.RecipientCount = destinatariMapi.Count
-        messaggio.Recipients = destinatariMapi.ToArray
-        messaggio.FileCount = files.Count
-        messaggio.Files = files.ToArray
 
-        Dim flags As Vellelio.SimpleMAPI.FdSimpleMAPI.SendFlags = Vellelio.SimpleMAPI.FdSimpleMAPI.SendFlags.MAPI_LOGON_UI
-        If Not invioImmediato Then flags = flags Or Vellelio.SimpleMAPI.FdSimpleMAPI.SendFlags.MAPI_DIALOG
-        Dim esito As String
-        Try
-            Dim ritorno = Vellelio.SimpleMAPI.FdSimpleMAPI.WrapperMAPISendMail(0, messaggio, flags)
-            If ritorno = Vellelio.SimpleMAPI.FdSimpleMAPI.SendReturnValues.SUCCESS_SUCCESS Then Return True
-            If ritorno = Vellelio.SimpleMAPI.FdSimpleMAPI.SendReturnValues.MAPI_E_USER_ABORT Then Return False
-            esito = ritorno.ToString
-        Catch ex As Exception
-            esito = ex.Message
-        End Try
-        If mostraErrori Then Vellelio.MsgBox_Fatto.Warning(Nothing, Vellelio.Shortcut.Traduci("Il programma di posta predefinito non ha inviato il messaggio") & ":" & Shortcut.CrLfDoppio() & esito)
-        Return False
+        _errorOnSend = False
+        AddHandler CType(mail, Outlook.ItemEvents_10_Event).Send, AddressOf MailSend
+        If invioDiretto Then
+            CType(mail, Outlook._MailItem).Send()
+        Else
+            mail.Display(modale)
+        End If
+
+        Return Not _errorOnSend
+
     End Function
 
 End Class

@@ -1,0 +1,47 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports Vellelio.Spool
+Imports Xunit
+
+''' <summary>
+''' SP5 (006's UI37): a report mailed with its PDF through the user's own mail program, the Outlook stand-in,
+''' whose message window the user sends from and whose outbox is a folder of .eml files.
+''' </summary>
+Public Class MailAllegatoTests
+
+    <Fact>
+    Public Sub ReportMailedThroughTheUsersMailProgramCarriesItsPdf()
+        Dim cartella = NewFolder("mailallegato")
+        Dim outbox = Path.Combine(cartella, "outbox")
+        Environment.SetEnvironmentVariable("VELLELIO_OUTLOOK_OUTBOX", outbox)
+        Dim ds As New StampaPorzioneDiSchermoDataset
+        ds.Testata.AddTestataRow(0, "Ordine")
+        ds.Dettaglio.AddDettaglioRow(0, "Riga allegata", Nothing)
+        Dim mostrato As String = Nothing
+        Try
+            Using operatore As New Operatore(New Dictionary(Of String, Action(Of Form)) From {
+                {"MailWindow", Sub(f)
+                                   mostrato = Operatore.Trova(Of TextBox)(f, "txtMessaggio").Text
+                                   Operatore.Trova(Of Button)(f, "btnInvia").PerformClick()
+                               End Sub}})
+                Assert.True(GestioneSpoolImmediato.ImmediataInvioMailAllegato(Nothing, New StampaPorzioneDiSchermoVerticaleReport, FunzioniSharedClass.GetPrinterDefault(True),
+                    ds, "cliente@example.org, ufficio@example.org", cartella, "ordine.pdf", False, "Ordine 42", "Gentile @indirizzoMail, in allegato l'ordine.", True, "agente@example.org"))
+                Assert.Empty(operatore.Messaggi)
+            End Using
+            ' Deleted after the send, as asked (cancellaFileDopoInvio): the mail keeps its copy.
+            Assert.False(File.Exists(Path.Combine(cartella, "ordine.pdf")))
+            Assert.Contains("Allegati: ordine.pdf", mostrato)
+
+            Dim eml = File.ReadAllText(Directory.GetFiles(outbox, "*.eml").Single)
+            Assert.Matches("(?m)^To: .*cliente@example\.org.*ufficio@example\.org", eml)
+            Assert.Matches("(?m)^Cc: .*agente@example\.org", eml)
+            Assert.Contains("Subject: Ordine 42", eml)
+            Assert.Contains("Gentile cliente@example.org; ufficio@example.org, in allegato l'ordine.", eml)
+            Assert.Contains("ordine.pdf", eml)
+        Finally
+            Environment.SetEnvironmentVariable("VELLELIO_OUTLOOK_OUTBOX", Nothing)
+            Directory.Delete(cartella, True)
+        End Try
+    End Sub
+
+End Class
