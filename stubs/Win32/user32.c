@@ -13,7 +13,7 @@
  * - BringWindowToTop: raises the X top-level window that holds the given Mono window handle;
  * - BlockInput: grabs (or releases) the X keyboard and pointer, so no other window gets input;
  * - InternetGetConnectedState: connected through the LAN when the kernel has a default route;
- * - GetScrollInfo, FindWindowExA, SendMessageA (006): see their section;
+ * - GetScrollInfo, FindWindowExA, SendMessageA LVM_GETCOLUMN (006): see their section;
  * - GetWindow, InvalidateRect (001): the screen repainted by exposing every X window.
  */
 #define _GNU_SOURCE
@@ -387,7 +387,8 @@ static int unbox_int(void *boxed)
     return boxed ? *(int *)mono_unbox(boxed) : -1;
 }
 
-static int list_view_hit_test(void *hWnd, LVHITTESTINFO_T *info)
+/* The managed control (Mono's WinForms) behind a window handle, through Control.FromHandle; NULL if none. */
+static void *control_from_handle(void *hWnd)
 {
     mono_image_loaded_t image_loaded = (mono_image_loaded_t)dlsym(RTLD_DEFAULT, "mono_image_loaded");
     mono_class_from_name_t class_from_name = (mono_class_from_name_t)dlsym(RTLD_DEFAULT, "mono_class_from_name");
@@ -396,14 +397,19 @@ static int list_view_hit_test(void *hWnd, LVHITTESTINFO_T *info)
     mono_class_of = (mono_object_get_class_t)dlsym(RTLD_DEFAULT, "mono_object_get_class");
     mono_unbox = (mono_object_unbox_t)dlsym(RTLD_DEFAULT, "mono_object_unbox");
     mono_parent = (mono_class_get_parent_t)dlsym(RTLD_DEFAULT, "mono_class_get_parent");
-    if (!image_loaded || !class_from_name || !mono_method || !mono_invoke || !mono_class_of || !mono_unbox || !mono_parent) return -1;
+    if (!image_loaded || !class_from_name || !mono_method || !mono_invoke || !mono_class_of || !mono_unbox || !mono_parent) return NULL;
     void *image = image_loaded("System.Windows.Forms");
     void *control_class = image ? class_from_name(image, "System.Windows.Forms", "Control") : NULL;
-    if (!control_class) return -1;
+    if (!control_class) return NULL;
 
     void *handle = hWnd;
     void *args1[1] = { &handle };
-    void *list = call(control_class, NULL, "FromHandle", 1, args1);
+    return call(control_class, NULL, "FromHandle", 1, args1);
+}
+
+static int list_view_hit_test(void *hWnd, LVHITTESTINFO_T *info)
+{
+    void *list = control_from_handle(hWnd);
     void *args2[2] = { &info->pt.x, &info->pt.y };
     void *hit = list ? call(NULL, list, "HitTest", 2, args2) : NULL;
     if (!hit) return -1;
@@ -434,12 +440,33 @@ intptr_t SendMessage(void *hWnd, uint32_t msg, intptr_t wParam, void *lParam)
  * Under Mono the forms' controls are drawn by Mono itself: a window handle is not a native Win32
  * window, so it has no standard scroll bar, no native child windows and no native window procedure.
  * GetScrollInfo therefore reports that the window has no scroll bar (FALSE, the structure left as it
- * is), FindWindowEx finds no child and SendMessageA (the list view's column messages) reaches no
- * native procedure (0), as Windows does
- * for a window without these parts.
+ * is) and FindWindowEx finds no child, as Windows does for a window without these parts.
+ * SendMessageA answers LVM_GETCOLUMN (the width and display position of a column, which the search
+ * control saves in its column layout) from Mono's ListView behind the handle, as the hit test above;
+ * other messages reach no native procedure (0).
  */
 int GetScrollInfo(void *hWnd, int nBar, void *lpsi) { (void)hWnd; (void)nBar; (void)lpsi; return 0; }
 void *FindWindowExA(void *hWndParent, void *hWndChildAfter, const char *cls, const char *title)
 { (void)hWndParent; (void)hWndChildAfter; (void)cls; (void)title; return NULL; }
+
+#define LVM_GETCOLUMN 0x105Fu
+#define LVCF_WIDTH 0x2
+#define LVCF_ORDER 0x20
+
+typedef struct { int mask, fmt, cx; char *pszText; int cchTextMax, iSubItem, iImage, iOrder; } LVCOLUMN_T;
+
 intptr_t SendMessageA(void *hWnd, uint32_t msg, uintptr_t wParam, intptr_t lParam)
-{ (void)hWnd; (void)msg; (void)wParam; (void)lParam; return 0; }
+{
+    if (msg != LVM_GETCOLUMN || !lParam) return 0;
+    LVCOLUMN_T *column = (LVCOLUMN_T *)lParam;
+    void *list = control_from_handle(hWnd);
+    void *columns = list ? call(NULL, list, "get_Columns", 0, NULL) : NULL;
+    int index = (int)wParam;
+    void *args[1] = { &index };
+    /* IList's indexer: the collection's own get_Item has an int and a string overload. */
+    void *header = columns ? call(NULL, columns, "System.Collections.IList.get_Item", 1, args) : NULL;
+    if (!header) return 0;
+    if (column->mask & LVCF_WIDTH) column->cx = unbox_int(call(NULL, header, "get_Width", 0, NULL));
+    if (column->mask & LVCF_ORDER) column->iOrder = unbox_int(call(NULL, header, "get_DisplayIndex", 0, NULL));
+    return 1;
+}

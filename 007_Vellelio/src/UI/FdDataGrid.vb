@@ -1232,6 +1232,8 @@ Public Class FdDataGrid
 				' has no such non-public instance property, MissingMemberException is thrown on
 				' first use.
 				_FdHorizontalOffsetPropertyInfo = Me.GetType.BaseType.GetProperty(_FdHorizontalOffsetPropertyName, System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.GetProperty)
+				' Mono's DataGrid names it HorizPixelOffset (read-only: see the setter below).
+				If _FdHorizontalOffsetPropertyInfo Is Nothing Then _FdHorizontalOffsetPropertyInfo = GetType(DataGrid).GetProperty("HorizPixelOffset", System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic)
 				If _FdHorizontalOffsetPropertyInfo Is Nothing Then
 					Throw New MissingMemberException(Me.GetType.BaseType.Name, _FdHorizontalOffsetPropertyName)
 				End If
@@ -1248,7 +1250,12 @@ Public Class FdDataGrid
 			Return CInt(FdHorizontalOffsetPropertyInfo.GetValue(Me, Nothing))
 		End Get
 		Set(ByVal Value As Integer)
-			FdHorizontalOffsetPropertyInfo.SetValue(Me, Value, Nothing)
+			If FdHorizontalOffsetPropertyInfo.CanWrite Then
+				FdHorizontalOffsetPropertyInfo.SetValue(Me, Value, Nothing)
+			Else
+				' Mono's grid moves its offset by scrolling to the pixel.
+				GetType(DataGrid).GetMethod("ScrollToColumnInPixels", System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic).Invoke(Me, New Object() {Value})
+			End If
 		End Set
 	End Property
 #End Region
