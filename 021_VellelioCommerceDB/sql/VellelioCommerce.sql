@@ -449,6 +449,18 @@ CREATE TABLE [dbo].[RighelliTGCDettaglio] (
 )
 GO
 
+CREATE TABLE [dbo].[VellelioTabelleStorico] (
+    [rowguid] uniqueidentifier NULL,
+    [Tabella] nvarchar(60) NOT NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
+    [UtenteModifica] nvarchar(30) NULL,
+    [DataModifica] datetime NULL,
+    [__AutoNodo] int NULL,
+    CONSTRAINT [PK_VellelioTabelleStorico] PRIMARY KEY ([Tabella])
+)
+GO
+
 CREATE TABLE [dbo].[VellelioDataset] (
     [DataSet] nvarchar(60) NOT NULL,
     CONSTRAINT [PK_VellelioDataset] PRIMARY KEY ([DataSet])

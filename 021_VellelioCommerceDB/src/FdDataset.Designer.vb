@@ -1286,6 +1286,18 @@ Partial Public Class FdDataset
         MyBase.Tables.Add(Me.tablevwSerieDettaglio)
         Me.tablevwDocAllStatus = New vwDocAllStatusDataTable()
         MyBase.Tables.Add(Me.tablevwDocAllStatus)
+        ' The tables whose changes are kept in history (Tabella), as in SelveLia and OrologioFULL: 006's search
+        ' control enables its history menu for a table listed here, and warns when a dataset lacks it.
+        Dim tableVellelioTabelleStorico As New Global.System.Data.DataTable("VellelioTabelleStorico")
+        tableVellelioTabelleStorico.Columns.Add("rowguid", GetType(Global.System.Guid))
+        tableVellelioTabelleStorico.Columns.Add("Tabella", GetType(String)).MaxLength = 60
+        tableVellelioTabelleStorico.Columns.Add("UtenteCreazione", GetType(String)).MaxLength = 30
+        tableVellelioTabelleStorico.Columns.Add("DataCreazione", GetType(Date))
+        tableVellelioTabelleStorico.Columns.Add("UtenteModifica", GetType(String)).MaxLength = 30
+        tableVellelioTabelleStorico.Columns.Add("DataModifica", GetType(Date))
+        tableVellelioTabelleStorico.Columns.Add("__AutoNodo", GetType(Integer))
+        tableVellelioTabelleStorico.PrimaryKey = New Global.System.Data.DataColumn() {tableVellelioTabelleStorico.Columns("Tabella")}
+        MyBase.Tables.Add(tableVellelioTabelleStorico)
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
