@@ -2,7 +2,7 @@ Namespace Configuration
 
 	Partial Public Class ApplicationClass
 		Private _configurationDatabase As Vellelio.Data.FdDatabase
-		Private _configurationDataset As dbTables
+		Private _configurationDataset As SelveLia.DB.FdDataset
 
 		Friend ReadOnly Property ConfigurationDatabase As Vellelio.Data.FdDatabase
 			Get
@@ -10,7 +10,7 @@ Namespace Configuration
 			End Get
 		End Property
 
-		Friend ReadOnly Property ConfigurationDataset As dbTables
+		Friend ReadOnly Property ConfigurationDataset As SelveLia.DB.FdDataset
 			Get
 				Return _configurationDataset
 			End Get
@@ -18,22 +18,22 @@ Namespace Configuration
 
 
 		''' <summary>
-		''' Setting the language also calls User.SetLingua, so assigning the current code again
+		''' Setting the language also calls Language.Change, so assigning the current code again
 		''' still runs it.
 		''' </summary>
 		Friend Property LanguageUsed As String
 			Get
-				Return User.Language
+				Return Env.LanguageUsed
 			End Get
 			Set(value As String)
-				User.Language = value
-				User.SetLingua()
+				Env.LanguageUsed = value
+				Language.Change(Env.LanguageUsed, False)
 			End Set
 		End Property
 		Friend ReadOnly Property IsDialectedConfiguration As Boolean
 			Get
 				' Every provider except SQL Server counts as dialected.
-				Return ConfigurationDatabase.Settings.Provider <> Vellelio.Data.FdDatabase.DbProviders.SqlServer
+				Return ConfigurationDatabase.ConnectionType <> Vellelio.Data.FdDatabase.ConnectionTypes.SqlClient
 			End Get
 		End Property
 		''' <summary>
@@ -41,7 +41,7 @@ Namespace Configuration
 		''' </summary>
 		Friend ReadOnly Property CurrentConfigurationDatabaseIsUp As Boolean
 			Get
-				Return User.Name <> ""
+				Return Env.User.Name <> ""
 			End Get
 		End Property
 	End Class
