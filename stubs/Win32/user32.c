@@ -14,7 +14,8 @@
  * - BlockInput: grabs (or releases) the X keyboard and pointer, so no other window gets input;
  * - InternetGetConnectedState: connected through the LAN when the kernel has a default route;
  * - GetScrollInfo, FindWindowExA, SendMessageA LVM_GETCOLUMN (006): see their section;
- * - GetWindow, InvalidateRect (001): the screen repainted by exposing every X window.
+ * - GetWindow, InvalidateRect (001): the screen repainted by exposing every X window;
+ * - GetWindowLongA (006 VellelioGridBaseControl): see its section.
  */
 #define _GNU_SOURCE
 #include <dlfcn.h>
@@ -469,4 +470,31 @@ intptr_t SendMessageA(void *hWnd, uint32_t msg, uintptr_t wParam, intptr_t lPara
     if (column->mask & LVCF_WIDTH) column->cx = unbox_int(call(NULL, header, "get_Width", 0, NULL));
     if (column->mask & LVCF_ORDER) column->iOrder = unbox_int(call(NULL, header, "get_DisplayIndex", 0, NULL));
     return 1;
+}
+
+/* ---------------------------------------------------------------- 006 VellelioGridBaseControl */
+/*
+ * GetWindowLongA(GWL_STYLE): the grid asks whether its row panel shows the vertical scroll bar
+ * (WS_VSCROLL). Mono's scroll bars are managed controls, so the style is read from the control behind
+ * the handle (Control.FromHandle, then VerticalScroll/HorizontalScroll.Visible of a ScrollableControl);
+ * other indexes, and handles of no such control, give 0.
+ */
+#define GWL_STYLE (-16)
+#define WS_VSCROLL 0x00200000
+#define WS_HSCROLL 0x00100000
+
+static int scroll_visible(void *control, const char *getter)
+{
+    void *properties = call(NULL, control, getter, 0, NULL);
+    void *visible = properties ? call(NULL, properties, "get_Visible", 0, NULL) : NULL;
+    return visible ? *(unsigned char *)mono_unbox(visible) != 0 : 0;
+}
+
+int32_t GetWindowLongA(void *hWnd, int nIndex)
+{
+    if (nIndex != GWL_STYLE) return 0;
+    void *control = control_from_handle(hWnd);
+    if (!control) return 0;
+    return (scroll_visible(control, "get_VerticalScroll") ? WS_VSCROLL : 0) |
+           (scroll_visible(control, "get_HorizontalScroll") ? WS_HSCROLL : 0);
 }
