@@ -189,7 +189,7 @@ CREATE VIEW sys.sql_modules AS
              WHERE n.nspname = 'dbo' AND c.relkind = 'v') v ON m.type = 'V' AND lower(v.relname) = lower(m.name);
 
 CREATE VIEW sys.sysobjects AS
-  SELECT name, object_id AS id, type AS xtype, type, parent_object_id AS parent_obj, 1 AS uid FROM sys.objects;
+  SELECT name, object_id AS id, type AS xtype, type, parent_object_id AS parent_obj, 1 AS uid, 0 AS category FROM sys.objects;
 CREATE VIEW sys.tables AS SELECT name, object_id, schema_id, type, type_desc, is_ms_shipped FROM sys.objects WHERE type = 'U';
 CREATE VIEW sys.views AS SELECT name, object_id, schema_id, type, type_desc, is_ms_shipped FROM sys.objects WHERE type = 'V';
 CREATE VIEW sys.procedures AS SELECT name, object_id, schema_id, type, type_desc, is_ms_shipped FROM sys.objects WHERE type = 'P';
@@ -347,6 +347,37 @@ CREATE OR REPLACE FUNCTION sys.is_srvrolemember(role text) RETURNS int LANGUAGE 
   SELECT CASE WHEN lower(role) = 'sysadmin' THEN (SELECT rolsuper::int FROM pg_roles WHERE rolname = session_user) ELSE 0 END $$;
 CREATE OR REPLACE FUNCTION sys.has_dbaccess(name text) RETURNS int LANGUAGE sql STABLE AS $$
   SELECT has_database_privilege(session_user, d.datname, 'CONNECT')::int FROM pg_database d WHERE lower(d.datname) = lower(name) LIMIT 1 $$;
+-- CREATE TRIGGER name ON table FOR|AFTER events AS ...: the trigger is made on the table, but its T-SQL body
+-- is not run by the stand-in; firing it raises an error rather than skipping the body.
+CREATE OR REPLACE FUNCTION sys.tsql_trigger_not_run() RETURNS trigger LANGUAGE plpgsql AS $$
+BEGIN
+  RAISE EXCEPTION USING ERRCODE = '0A000', MESSAGE = format('The T-SQL body of trigger ''%s'' is not run by the stand-in.', TG_NAME);
+END $$;
+CREATE OR REPLACE FUNCTION sys.create_trigger(p_name text, p_table text, p_events text[]) RETURNS void LANGUAGE plpgsql AS $$
+DECLARE r record;
+BEGIN
+  SELECT c.oid INTO r FROM pg_class c JOIN pg_namespace n ON n.oid = c.relnamespace
+  WHERE n.nspname = 'dbo' AND c.relkind IN ('r', 'p') AND lower(c.relname) = lower(p_table);
+  IF NOT FOUND THEN
+    RAISE EXCEPTION USING ERRCODE = '42P01', MESSAGE = format('Invalid object name ''%s''.', p_table);
+  END IF;
+  IF p_events <@ ARRAY['INSERT', 'UPDATE', 'DELETE'] IS NOT TRUE OR cardinality(p_events) = 0 THEN
+    RAISE EXCEPTION USING ERRCODE = '42601', MESSAGE = 'Incorrect syntax near ''TRIGGER''.';
+  END IF;
+  EXECUTE format('CREATE TRIGGER %I AFTER %s ON %s FOR EACH STATEMENT EXECUTE FUNCTION sys.tsql_trigger_not_run()',
+                 p_name, array_to_string(p_events, ' OR '), r.oid::regclass);
+END $$;
+-- DROP TRIGGER [dbo].name: PostgreSQL names the trigger's table too.
+CREATE OR REPLACE FUNCTION sys.drop_trigger(p_name text) RETURNS void LANGUAGE plpgsql AS $$
+DECLARE r record;
+BEGIN
+  SELECT t.tgname, t.tgrelid INTO r FROM pg_trigger t JOIN pg_class c ON c.oid = t.tgrelid JOIN pg_namespace n ON n.oid = c.relnamespace
+  WHERE n.nspname = 'dbo' AND NOT t.tgisinternal AND lower(t.tgname) = lower(p_name);
+  IF NOT FOUND THEN
+    RAISE EXCEPTION USING ERRCODE = '42704', MESSAGE = format('Cannot drop the trigger ''%s'', because it does not exist or you do not have permission.', p_name);
+  END IF;
+  EXECUTE format('DROP TRIGGER %I ON %s', r.tgname, r.tgrelid::regclass);
+END $$;
 -- ALTER TABLE t DROP CONSTRAINT name: a constraint, or a default named as SQL Server names it.
 CREATE OR REPLACE FUNCTION sys.drop_constraint(p_table text, p_name text) RETURNS void LANGUAGE plpgsql AS $$
 DECLARE r record;

@@ -523,6 +523,7 @@ Friend Class Session
                         RunDdl(Ddl.Clean(s.Tokens), ctx)
                         SaveModule(s, "V", ctx)
                     Case "PROC", "PROCEDURE" : SaveModule(s, "P", ctx)
+                    Case "TRIGGER" : CreateTrigger(s)
                     Case Else : RunDdl(Ddl.Clean(s.Tokens), ctx)
                 End Select
             Case "ALTER"
@@ -549,6 +550,8 @@ Friend Class Session
                     LoginStatement("sys.drop_login", s, ctx)
                 ElseIf s.Word(1) = "PROC" OrElse s.Word(1) = "PROCEDURE" Then
                     DropModule(s, "P")
+                ElseIf s.Word(1) = "TRIGGER" Then
+                    DropTriggers(s)
                 ElseIf s.Word(1) = "VIEW" Then
                     RunDdl(Ddl.Drop(s.Tokens), ctx)
                     DropModule(s, "V")
@@ -1014,6 +1017,37 @@ Friend Class Session
             Dim tr As New Translation With {.Sql = "SELECT sys.drop_module($1, $2)"}
             tr.Params.Add(New PgParam With {.Value = item(item.Count - 1).Value, .Type = NpgsqlDbType.Text})
             tr.Params.Add(New PgParam With {.Value = type, .Type = NpgsqlDbType.Text})
+            RunPg(tr, False)
+        Next
+        Catalog.Changed()
+    End Sub
+
+    ''' <summary>CREATE TRIGGER [schema.]name ON [schema.]table FOR|AFTER INSERT, UPDATE, DELETE ... AS body: the
+    ''' trigger on the table, whose body the stand-in does not run (sys.create_trigger).</summary>
+    Private Sub CreateTrigger(s As TSqlStatement)
+        Dim t = s.Tokens
+        Dim nameEnd = Session.NameEnd(t, 2)
+        If nameEnd >= t.Count OrElse Not t(nameEnd).IsWord("ON") Then Throw New TSqlException(102, "Incorrect syntax near 'TRIGGER'.", 15)
+        Dim tableEnd = Session.NameEnd(t, nameEnd + 1)
+        Dim events As New List(Of String)
+        Dim i = tableEnd
+        While i < t.Count AndAlso Not t(i).IsWord("AS")
+            If t(i).IsWord("INSERT", "UPDATE", "DELETE") Then events.Add(t(i).Value.ToUpperInvariant())
+            i += 1
+        End While
+        Dim tr As New Translation With {.Sql = "SELECT sys.create_trigger($1, $2, $3)"}
+        tr.Params.Add(New PgParam With {.Value = t(nameEnd - 1).Value, .Type = NpgsqlDbType.Text})
+        tr.Params.Add(New PgParam With {.Value = t(tableEnd - 1).Value, .Type = NpgsqlDbType.Text})
+        tr.Params.Add(New PgParam With {.Value = events.ToArray(), .Type = NpgsqlDbType.Array Or NpgsqlDbType.Text})
+        RunPg(tr, False)
+        Catalog.Changed()
+    End Sub
+
+    ''' <summary>DROP TRIGGER [schema.]name, ...: PostgreSQL names the table too (sys.drop_trigger finds it).</summary>
+    Private Sub DropTriggers(s As TSqlStatement)
+        For Each item In SplitTopLevel(s.Tokens.GetRange(2, s.Tokens.Count - 2))
+            Dim tr As New Translation With {.Sql = "SELECT sys.drop_trigger($1)"}
+            tr.Params.Add(New PgParam With {.Value = item(item.Count - 1).Value, .Type = NpgsqlDbType.Text})
             RunPg(tr, False)
         Next
         Catalog.Changed()

@@ -125,3 +125,31 @@ Public Class HistoryTests
     End Sub
 
 End Class
+
+''' <summary>
+''' UI35: FdHistoryCommonClass drops the three history triggers of every user table and no other trigger.
+''' </summary>
+Public Class HistoryTriggersTests
+
+    <Fact>
+    Public Sub TheHistoryTriggersOfEveryTableAreDropped()
+        Dim catalog = "UI35" & Guid.NewGuid.ToString("N").Substring(0, 10)
+        Scalar("SelveLia", "CREATE DATABASE " & catalog)
+        Try
+            Scalar(catalog, "CREATE TABLE Ordini (Ordine int NOT NULL PRIMARY KEY, Descrizione nvarchar(60) NULL)")
+            For Each name In {"Ordini__Storico_Aggiorna", "Ordini__Storico_Inserisci", "Ordini__Storico_Cancella", "Ordini_Altro"}
+                Scalar(catalog, "CREATE TRIGGER [dbo].[" & name & "] ON [dbo].[Ordini] AFTER INSERT, UPDATE, DELETE AS SET NOCOUNT ON")
+            Next
+            Assert.Equal(4, CInt(Scalar(catalog, "SELECT COUNT(*) FROM sys.triggers WHERE parent_id = OBJECT_ID('Ordini')")))
+
+            Dim message As String = Nothing
+            Assert.True(FdHistoryCommonClass.CancellaTriggersInTutteLeTabelle(New FdDatabase(ConnectionString(catalog)), True, True, message), message)
+
+            Assert.Equal("Ordini_Altro", Scalar(catalog, "SELECT name FROM sys.triggers"))
+            Assert.Equal(1, CInt(Scalar(catalog, "SELECT COUNT(*) FROM sys.triggers")))
+        Finally
+            Scalar("SelveLia", "DROP DATABASE " & catalog)
+        End Try
+    End Sub
+
+End Class
