@@ -212,10 +212,10 @@ Public Class FdVisualizzaDataset
         dgrMain.TableStyles.Clear()
         ' The grid stays hidden while the columns are resized, so it redraws once at the end.
         dgrMain.Visible = False
+        dgrMain.TableStyles.Add(dgridstyle)
         Dim i As Integer
         For i = 0 To dsInterno.Tables(cmbNomeTabelle.Text).Columns.Count - 1
             lunghezzaMassima = CampoPiuLungo(g, dsInterno, cmbNomeTabelle.Text, i)
-            dgrMain.TableStyles.Add(dgridstyle)
             dgrMain.TableStyles(0).GridColumnStyles(i).Width = lunghezzaMassima
         Next
         dgrMain.Visible = True

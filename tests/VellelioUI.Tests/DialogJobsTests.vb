@@ -242,6 +242,39 @@ Public Class DialogJobsTests
     End Sub
 
     ''' <summary>
+    ''' UI25: "Adatta larghezza colonne" gives each column of the shown table the width of its widest
+    ''' cell and a space, and shows the grid again.
+    ''' </summary>
+    <Fact>
+    Public Sub DatasetViewerFitsTheColumns()
+        Dim ds As New DataSet
+        Dim table = ds.Tables.Add("Articoli")
+        table.Columns.Add("Codice")
+        table.Columns.Add("Descrizione")
+        table.Columns.Add("Prezzo", GetType(Decimal))
+        table.Rows.Add("V4", "Vite a testa esagonale M4", 0.12D)
+        table.Rows.Add("D4", "Dado M4", 1250.5D)
+        Dim widths As Integer() = Nothing
+        Dim expected As Integer() = Nothing
+        Dim visible = False
+        Using Answer(Of FdVisualizzaDataset)(
+            Sub(f)
+                f.btnAdattaLarghezzaColonne.PerformClick()
+                widths = f.dgrMain.TableStyles("Articoli").GridColumnStyles.Cast(Of DataGridColumnStyle).Select(Function(c) c.Width).ToArray
+                visible = f.dgrMain.Visible
+                Using g = f.dgrMain.CreateGraphics
+                    Dim space = CInt(Math.Ceiling(g.MeasureString(" ", f.dgrMain.Font).Width))
+                    expected = {"V4", "Vite a testa esagonale M4", "1250,5"}.Select(Function(t) CInt(Math.Ceiling(g.MeasureString(t, f.dgrMain.Font).Width)) + space).ToArray
+                End Using
+                f.btnChiudi.PerformClick()
+            End Sub)
+            Assert.True(FdVisualizzaDataset.Visualizza(ds, "Articoli"))
+        End Using
+        Assert.Equal(expected, widths)
+        Assert.True(visible)
+    End Sub
+
+    ''' <summary>
     ''' UI31: the middle button of a decimal box opens the calculator on the box's value; the result
     ''' comes back cut to the box's decimals.
     ''' </summary>
