@@ -69,12 +69,16 @@ Public Class DialogJobsTests
     <Fact>
     Public Sub HelpPanelOpensThePickedGuide()
         Dim name = Vellelio.Configuration.Env.ApplicazioneNome
+        Dim searchPath = Environment.GetEnvironmentVariable("PATH")
         Dim form As New FdExtensionBaseForm
         Using opener As New Opener
             Try
                 ' The guides are looked for in the working folder, the opener's.
                 File.WriteAllText(Path.Combine(opener.Folder, "Programma_Guida1.pdf"), "")
-                opener.Expect(Path.Combine(opener.Folder, "Programma_Guida2.pdf"))
+                File.WriteAllText(Path.Combine(opener.Folder, "Programma_Guida2.pdf"), "%PDF-1.4")
+                ' The desktop's opener, a recorder first on PATH.
+                opener.Expect("bin/xdg-open")
+                Environment.SetEnvironmentVariable("PATH", Path.Combine(opener.Folder, "bin") & ":" & searchPath)
                 File.WriteAllText(Path.Combine(opener.Folder, "Vendite.pdf"), "")
                 ' As Env.Initialize names the program: its guides are <program>_Guida*.*
                 Vellelio.Configuration.Env.ApplicazioneNome = "Programma.exe"
@@ -92,7 +96,9 @@ Public Class DialogJobsTests
                 End Using
                 Assert.Equal({"Programma_Guida1.pdf", "Programma_Guida2.pdf", "Vendite.pdf"}, listed)
                 Assert.Equal(1, opener.Runs(1))
+                Assert.Equal(Path.Combine(opener.Folder, "Programma_Guida2.pdf"), File.ReadAllText(Path.Combine(opener.Folder, "log")).Trim)
             Finally
+                Environment.SetEnvironmentVariable("PATH", searchPath)
                 form.Close()
                 Vellelio.Configuration.Env.ApplicazioneNome = name
             End Try
@@ -360,7 +366,7 @@ Public Class DialogJobsTests
         Public Sub Expect(ByVal name As String)
             Dim recorder = Path.Combine(Folder, name)
             Directory.CreateDirectory(Path.GetDirectoryName(recorder))
-            File.WriteAllText(recorder, "#!/bin/sh" & vbLf & "echo ran >> """ & Path.Combine(Folder, "log") & """" & vbLf)
+            File.WriteAllText(recorder, "#!/bin/sh" & vbLf & "echo ""$@"" >> """ & Path.Combine(Folder, "log") & """" & vbLf)
             Process.Start("chmod", "+x """ & recorder & """").WaitForExit()
         End Sub
 

@@ -2699,7 +2699,12 @@ ReplaceAll:
             End If
         Else
             ' Any other file opens with the program Windows associates with its type.
-            Process.Start(fileToShow)
+            Try
+                Process.Start(fileToShow)
+            Catch ex As System.ComponentModel.Win32Exception When Environment.OSVersion.Platform = PlatformID.Unix
+                ' Mono runs no desktop opener for a document: it is handed to the desktop's xdg-open.
+                Process.Start("xdg-open", """" & fileToShow & """")
+            End Try
         End If
     End Sub
 End Module
