@@ -69,12 +69,16 @@ Public Class DialogJobsTests
     <Fact>
     Public Sub HelpPanelOpensThePickedGuide()
         Dim name = Vellelio.Configuration.Env.ApplicazioneNome
+        Dim searchPath = Environment.GetEnvironmentVariable("PATH")
         Dim form As New FdExtensionBaseForm
         Using opener As New Opener
             Try
                 ' The guides are looked for in the working folder, the opener's.
                 File.WriteAllText(Path.Combine(opener.Folder, "Programma_Guida1.pdf"), "")
-                opener.Expect(Path.Combine(opener.Folder, "Programma_Guida2.pdf"))
+                File.WriteAllText(Path.Combine(opener.Folder, "Programma_Guida2.pdf"), "%PDF-1.4")
+                ' The desktop's opener, a recorder first on PATH.
+                opener.Expect("bin/xdg-open")
+                Environment.SetEnvironmentVariable("PATH", Path.Combine(opener.Folder, "bin") & ":" & searchPath)
                 File.WriteAllText(Path.Combine(opener.Folder, "Vendite.pdf"), "")
                 ' As Env.Initialize names the program: its guides are <program>_Guida*.*
                 Vellelio.Configuration.Env.ApplicazioneNome = "Programma.exe"
@@ -92,7 +96,9 @@ Public Class DialogJobsTests
                 End Using
                 Assert.Equal({"Programma_Guida1.pdf", "Programma_Guida2.pdf", "Vendite.pdf"}, listed)
                 Assert.Equal(1, opener.Runs(1))
+                Assert.Equal(Path.Combine(opener.Folder, "Programma_Guida2.pdf"), File.ReadAllText(Path.Combine(opener.Folder, "log")).Trim)
             Finally
+                Environment.SetEnvironmentVariable("PATH", searchPath)
                 form.Close()
                 Vellelio.Configuration.Env.ApplicazioneNome = name
             End Try
@@ -242,6 +248,39 @@ Public Class DialogJobsTests
     End Sub
 
     ''' <summary>
+    ''' UI25: "Adatta larghezza colonne" gives each column of the shown table the width of its widest
+    ''' cell and a space, and shows the grid again.
+    ''' </summary>
+    <Fact>
+    Public Sub DatasetViewerFitsTheColumns()
+        Dim ds As New DataSet
+        Dim table = ds.Tables.Add("Articoli")
+        table.Columns.Add("Codice")
+        table.Columns.Add("Descrizione")
+        table.Columns.Add("Prezzo", GetType(Decimal))
+        table.Rows.Add("V4", "Vite a testa esagonale M4", 0.12D)
+        table.Rows.Add("D4", "Dado M4", 1250.5D)
+        Dim widths As Integer() = Nothing
+        Dim expected As Integer() = Nothing
+        Dim visible = False
+        Using Answer(Of FdVisualizzaDataset)(
+            Sub(f)
+                f.btnAdattaLarghezzaColonne.PerformClick()
+                widths = f.dgrMain.TableStyles("Articoli").GridColumnStyles.Cast(Of DataGridColumnStyle).Select(Function(c) c.Width).ToArray
+                visible = f.dgrMain.Visible
+                Using g = f.dgrMain.CreateGraphics
+                    Dim space = CInt(Math.Ceiling(g.MeasureString(" ", f.dgrMain.Font).Width))
+                    expected = {"V4", "Vite a testa esagonale M4", "1250,5"}.Select(Function(t) CInt(Math.Ceiling(g.MeasureString(t, f.dgrMain.Font).Width)) + space).ToArray
+                End Using
+                f.btnChiudi.PerformClick()
+            End Sub)
+            Assert.True(FdVisualizzaDataset.Visualizza(ds, "Articoli"))
+        End Using
+        Assert.Equal(expected, widths)
+        Assert.True(visible)
+    End Sub
+
+    ''' <summary>
     ''' UI31: the middle button of a decimal box opens the calculator on the box's value; the result
     ''' comes back cut to the box's decimals.
     ''' </summary>
@@ -327,7 +366,7 @@ Public Class DialogJobsTests
         Public Sub Expect(ByVal name As String)
             Dim recorder = Path.Combine(Folder, name)
             Directory.CreateDirectory(Path.GetDirectoryName(recorder))
-            File.WriteAllText(recorder, "#!/bin/sh" & vbLf & "echo ran >> """ & Path.Combine(Folder, "log") & """" & vbLf)
+            File.WriteAllText(recorder, "#!/bin/sh" & vbLf & "echo ""$@"" >> """ & Path.Combine(Folder, "log") & """" & vbLf)
             Process.Start("chmod", "+x """ & recorder & """").WaitForExit()
         End Sub
 
