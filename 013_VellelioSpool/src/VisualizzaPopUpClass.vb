@@ -139,11 +139,6 @@ Public Class VisualizzaPopUpClass
     End Function
 
     ''' <summary>
-    ''' Empty strings leave the form's own defaults in place. The colour is always assigned, so
-    ''' an omitted one becomes the enum's zero value. The form is modal and is disposed once
-    ''' closed.
-    ''' </summary>
-    ''' <summary>
     ''' One pulse every PulsazioniIntervalloMillisecondi. Every PopUpPulsazioni pulses, or at the
     ''' next pulse while more messages wait, CheckELancio runs in its own thread; a pulse that finds
     ''' the previous check still running does nothing.
@@ -166,6 +161,11 @@ Public Class VisualizzaPopUpClass
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Empty strings leave the form's own defaults in place. The colour is always assigned, so
+    ''' an omitted one becomes the enum's zero value. The form is modal and is disposed once
+    ''' closed.
+    ''' </summary>
     Public Shared Function Invia(ByVal db As SelveLia.DB.AdDBSelveLia, ByVal mittente As String, Optional ByVal destinatario As String = "", Optional ByVal titolo As String = "", Optional ByVal oggetto As String = "", Optional ByVal testo As String = "", Optional ByVal colore As FdColoriPopUpEnum = Nothing) As Boolean
 
         Dim f As New InviaPopupForm
