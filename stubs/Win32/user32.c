@@ -6,7 +6,6 @@
  *   GetMenuItemID, DrawMenuBar): one menu table per window handle, starting from the items a
  *   Windows system menu has; Mono draws its own title bar, so DrawMenuBar has nothing to draw;
  * - GetKeyState: lock-key toggles from the X keyboard indicators, pressed state from the X keymap;
- * - GetQueueStatus: reports no pending input (Mono's own queue is not visible from here);
  * - SendMessage LVM_SUBITEMHITTEST: asks Mono's WinForms for the ListView behind the handle
  *   (Control.FromHandle, ListView.HitTest) through Mono's embedding API, since the list views
  *   of Mono are managed controls with no native window procedure;
@@ -320,12 +319,6 @@ int BlockInput(int fBlockIt)
     }
     sync(x_display, 0);
     return ok;
-}
-
-uint32_t GetQueueStatus(uint32_t flags)
-{
-    (void)flags;
-    return 0;
 }
 
 /* ---------------------------------------------------------------- wininet */
