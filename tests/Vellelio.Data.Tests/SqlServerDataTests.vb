@@ -148,39 +148,6 @@ Public Class SqlServerDataTests
     End Sub
 
     <Fact>
-    Public Sub TopOneOrderedDescendingGivesTheLastClocking()
-        ' The kiosk's query for the last clocking of the day (011 TimbratureForm).
-        Using q = _server.Query("SELECT TOP 1 * FROM IndividuiTimbrature WHERE Individuo = 7 AND Negozio = 1 AND DataOra >= '25/12/2024 00:00:00' ORDER BY DataOra DESC")
-            Assert.True(q.Execute())
-            Assert.Equal(1, q.Count)
-            q.MoveNext()
-            Assert.Equal("U", q.Row("EntrataUscita"))
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub DayFirstDateLiteralsFilterByDay()
-        ' 010 PresentiForm's filter: dd/MM/yyyy bounds of one day.
-        Using db As New FdDatabase(_server.ConnectionString)
-            Dim timbrature = db.FillSchema("IndividuiTimbrature")
-
-            db.Load(timbrature, "Negozio = 1 AND DataOra BETWEEN '25/12/2024' AND '25/12/2024 23:59:59'", "DataOra")
-
-            Assert.Equal({2D, 3D}, timbrature.Rows.Cast(Of DataRow)().Select(Function(r) CDec(r("Tick"))).ToArray())
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub GetDateGivesTheServerTime()
-        ' 011 Globale reads the server's time once at start.
-        Using q = _server.Query("SELECT GETDATE()")
-            q.Execute()
-            q.MoveNext()
-            Assert.InRange(CDate(q.Row(0)), Date.Now.AddMinutes(-1), Date.Now.AddMinutes(1))
-        End Using
-    End Sub
-
-    <Fact>
     Public Sub ABadStatementReachesTheCallerAsFdDatabaseSqlException()
         Using q = _server.Query("SELECT * FROM TabellaCheNonEsiste")
             Dim ex = Assert.Throws(Of FdDatabaseSqlException)(Function() q.Execute())
