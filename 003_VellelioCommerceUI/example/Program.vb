@@ -74,8 +74,7 @@ Friend Class ExampleForm
     End Sub
 
     Private Function Cliente() As DataRow
-        _commerce.Database.Load(_commerce.DataSet.Tables("vwClienti"), "Conto = " & CInt(_conto.Value) & " AND Contatto = 0")
-        Return _commerce.DataSet.Tables("vwClienti").Rows(0)
+        Return _commerce.Database.Read(_commerce.DataSet.vwClienti, CInt(_conto.Value), 0)
     End Function
 
 End Class

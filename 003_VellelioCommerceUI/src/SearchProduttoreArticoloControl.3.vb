@@ -200,7 +200,7 @@ Partial Public Class SearchProduttoreArticoloControl
 
         Dim table As DataTable = _dataset.Tables(_producerTableName)
         Dim row As DataRow = Nothing
-        If _database.Load(table, AdJoinFilter(String.Format("{0} = '{1}'", ProduttoreColumnName, txtProducer.FdTextT_SqlFormatted), _filterProducer)) = 1 Then
+        If AdLoadWhere(table, {ProduttoreColumnName}, {txtProducer.Text}, _filterProducer, String.Empty) = 1 Then
             row = table.Rows(0)
         Else
             row = AdSearchRow(txtProducer, _producerTableName, _
@@ -272,13 +272,16 @@ Partial Public Class SearchProduttoreArticoloControl
 
             Dim codice As String = testo.Replace("'", "''")
             Dim filtro As String = String.Format("{0} = '{1}'", ArticoloColumnName, codice)
+            Dim table As DataTable = _dataset.Tables(_articleTableName)
+            Dim trovati As Integer
             If _useProducer AndAlso txtProducer.Text.Trim <> String.Empty Then
                 filtro = String.Format("{0} = '{1}' AND ", ProduttoreColumnName, txtProducer.FdTextT_SqlFormatted) & filtro
+                trovati = AdLoadWhere(table, {ProduttoreColumnName, ArticoloColumnName}, {txtProducer.Text, testo}, _filterArticle, String.Empty)
+            Else
+                trovati = AdLoadWhere(table, {ArticoloColumnName}, {testo}, _filterArticle, String.Empty)
             End If
+            ' The same code of several producers: the search opens on them (its filter is text).
             filtro = AdJoinFilter(filtro, _filterArticle)
-
-            Dim table As DataTable = _dataset.Tables(_articleTableName)
-            Dim trovati As Integer = _database.Load(table, filtro)
             _articleMultipleSelectedIndex = 0
             If trovati = 1 Then Return AdAcceptArticle(table.Rows(0))
             If trovati = 0 Then
@@ -409,10 +412,7 @@ Partial Public Class SearchProduttoreArticoloControl
 
     ''' <summary>The article's row of the article table (Nothing when not there).</summary>
     Private Function AdReadArticle(ByVal produttore As String, ByVal articolo As String) As DataRow
-        Dim table As DataTable = _dataset.Tables(_articleTableName)
-        Dim filtro As String = String.Format("{0} = '{1}' AND {2} = '{3}'", ProduttoreColumnName, produttore.Replace("'", "''"), ArticoloColumnName, articolo.Replace("'", "''"))
-        If _database.Load(table, filtro) = 0 Then Return Nothing
-        Return table.Rows(0)
+        Return AdReadRow(_dataset.Tables(_articleTableName), {ProduttoreColumnName, ArticoloColumnName}, produttore, articolo)
     End Function
 
     ''' <summary>An article chosen in a dialog is taken and the host moves the focus on.</summary>
@@ -502,8 +502,7 @@ Partial Public Class SearchProduttoreArticoloControl
 
         _isValidatingBarCode = True
         Try
-            _filterBarCode = String.Format("{0} = '{1}'", BarCodeColumnName, txtBarCode.FdTextT_SqlFormatted)
-            AdLoadBarCodes(_dstBarCode, _filterBarCode)
+            AdLoadBarCodes(_dstBarCode, String.Empty, txtBarCode.Text)
             Dim row As SearchProduttoreArticoloDataset.ArticoliBarCodeRow = Nothing
             If _dstBarCode.ArticoliBarCode.Count = 1 Then
                 row = _dstBarCode.ArticoliBarCode(0)
@@ -552,6 +551,11 @@ Partial Public Class SearchProduttoreArticoloControl
     ''' data set's columns; DescrizioneArticolo is the article's Descrizione on the database).
     ''' </summary>
     Private Sub AdLoadBarCodes(ByVal dst As SearchProduttoreArticoloDataset, ByVal filtro As String)
+        AdLoadBarCodes(dst, filtro, Nothing)
+    End Sub
+
+    ''' <summary>As AdLoadBarCodes(dst, filtro), or with a barCode the one barcode read by its key.</summary>
+    Private Sub AdLoadBarCodes(ByVal dst As SearchProduttoreArticoloDataset, ByVal filtro As String, ByVal barCode As String)
         dst.ArticoliBarCode.Clear()
         Dim filtroDb As String = filtro.Replace("DescrizioneArticolo", DescrizioneColumnName)
         Dim tabelle As New List(Of String)
@@ -561,7 +565,12 @@ Partial Public Class SearchProduttoreArticoloControl
             Dim table As DataTable = _dataset.Tables(tableName)
             ' The columns only the packs have can't be asked of the articles' barcodes.
             If tableName = _barCodeTableName AndAlso (filtroDb.Contains(BarCodePezziConfezioneColumnName) OrElse filtroDb.Contains(DescrizioneConfezioneColumnName)) Then Continue For
-            _database.Load(table, filtroDb)
+            If barCode Is Nothing Then
+                _database.Load(table, filtroDb)
+            Else
+                table.Clear()
+                AdReadRow(table, {BarCodeColumnName}, barCode)
+            End If
             For Each source As DataRow In table.Rows
                 If dst.ArticoliBarCode.Rows.Find(source(BarCodeColumnName)) IsNot Nothing Then Continue For
                 Dim row As SearchProduttoreArticoloDataset.ArticoliBarCodeRow = dst.ArticoliBarCode.NewArticoliBarCodeRow
@@ -612,8 +621,7 @@ Partial Public Class SearchProduttoreArticoloControl
             If Not _useRighelloTGC OrElse rowArticolo Is Nothing OrElse Not rowArticolo.Table.Columns.Contains(RighelloTGCColumnName) _
                OrElse rowArticolo.IsNull(RighelloTGCColumnName) Then Exit Sub
             Dim table As DataTable = _dataset.Tables(_righelloTGCDettaglioTableName)
-            _filterRighelloTGC = String.Format("{0} = '{1}'", RighelloTGCColumnName, rowArticolo(RighelloTGCColumnName).ToString.Replace("'", "''"))
-            _database.Load(table, _filterRighelloTGC, RighelloTGCSequenzaColumnName)
+            AdLoadWhere(table, {RighelloTGCColumnName}, {rowArticolo(RighelloTGCColumnName)}, String.Empty, RighelloTGCSequenzaColumnName)
             cmbRighelloTGC.DisplayMember = RighelloTGCDescrizioneColumnName
             cmbRighelloTGC.ValueMember = RighelloTGCProgressivoColumnName
             cmbRighelloTGC.DataSource = table
@@ -651,10 +659,8 @@ Partial Public Class SearchProduttoreArticoloControl
         If Not btnListino.Visible Then Exit Sub
 
         If txtProducer.Text <> String.Empty OrElse txtArticle.Text <> String.Empty Then
-            Dim filterArticolo As String = String.Format("{0}= '{1}'", ProduttoreColumnName, txtProducer.Text.Replace("'", "''"))
-            filterArticolo += String.Format(" AND {0}= '{1}'", ArticoloColumnName, txtArticle.FdTextT_SqlFormatted)
-            If _database.Load(_dataset.Tables.Item(_articleTableName), filterArticolo) = 1 Then
-                Dim rowArticolo As DataRow = _dataset.Tables(_articleTableName).Rows(0)
+            Dim rowArticolo As DataRow = AdReadRow(_dataset.Tables(_articleTableName), {ProduttoreColumnName, ArticoloColumnName}, txtProducer.Text, txtArticle.Text)
+            If rowArticolo IsNot Nothing Then
                 Using frm As New ListiniForm
                     frm.AdProduttore = rowArticolo(ProduttoreColumnName).ToString
                     frm.AdArticolo = rowArticolo(ArticoloColumnName).ToString
@@ -675,6 +681,45 @@ Partial Public Class SearchProduttoreArticoloControl
         Dim copia As DataTable = row.Table.Clone()
         copia.ImportRow(row)
         Return copia.Rows(0)
+    End Function
+
+    ''' <summary>
+    ''' Empties the table and loads the rows whose columns equal the values, given as parameters
+    ''' (FdQuery), within the host's filter (text) when there is one, in the order given. Returns
+    ''' the rows read.
+    ''' </summary>
+    Private Function AdLoadWhere(ByVal table As DataTable, ByVal colonne() As String, ByVal valori() As Object, ByVal filtro As String, ByVal ordine As String) As Integer
+        Using query As New Vellelio.Data.FdQuery(_database)
+            query.CommandText = "SELECT * FROM [" & table.TableName & "] WHERE "
+            For i As Integer = 0 To colonne.Length - 1
+                If i > 0 Then query.CommandText &= " AND "
+                query.CommandText &= colonne(i) & " = "
+                query.AddParameter(valori(i))
+            Next
+            If filtro <> String.Empty Then query.CommandText &= " AND (" & filtro & ")"
+            If ordine <> String.Empty Then query.CommandText &= " ORDER BY " & ordine
+            query.Execute()
+            table.Clear()
+            table.Merge(query.Table, False, MissingSchemaAction.Add)
+            Return query.Count
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' The row of the key (FdDatabase.Read; the values in the order of the key's columns named).
+    ''' A table with no key yet takes them as its key, and first the database's columns when it
+    ''' has none.
+    ''' </summary>
+    Private Function AdReadRow(ByVal table As DataTable, ByVal colonneChiave() As String, ByVal ParamArray chiave() As Object) As DataRow
+        If table.PrimaryKey.Length = 0 Then
+            If table.Columns.Count = 0 Then
+                For Each column As DataColumn In _database.FillSchema(table.TableName).Columns
+                    table.Columns.Add(column.ColumnName, column.DataType)
+                Next
+            End If
+            table.PrimaryKey = Array.ConvertAll(colonneChiave, Function(nome) table.Columns(nome))
+        End If
+        Return _database.Read(table, chiave)
     End Function
 
     Private Shared Function AdJoinFilter(ByVal filtro As String, ByVal altro As String) As String
