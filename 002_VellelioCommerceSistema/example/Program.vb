@@ -6,7 +6,8 @@ Imports System.Globalization
 ''' depot and the company from the commerce database) and calls 002's jobs: the A4 logo of the
 ''' workstation, an IBAN, the tax code checks. Optional arguments:
 ''' serie=CODE hands out the next number of that series and commits it; listino=N produttore=P
-''' articolo=A prices the article on list N through dbo.ListinoGlobale.
+''' articolo=A prices the article on list N through dbo.ListinoGlobale (cliente=C quantita=Q: for customer C,
+''' contact 0, with the discounts of its group and the article's for Q pieces).
 ''' </summary>
 Module Program
 
@@ -36,10 +37,13 @@ Module Program
         End If
         If options.ContainsKey("listino") Then
             Using listino As New StoredProcedures.Listino(db)
-                listino.AddSearchCriteria(CInt(options("listino")), CInt(options("listino")), options("produttore"), options("articolo"), 0, 0, 0, 1, Vellelio.Configuration.Env.Workdate)
+                Dim cliente As Integer = If(options.ContainsKey("cliente"), CInt(options("cliente")), 0)
+                Dim quantita As Decimal = If(options.ContainsKey("quantita"), Decimal.Parse(options("quantita"), CultureInfo.InvariantCulture), 1D)
+                listino.AddSearchCriteria(CInt(options("listino")), CInt(options("listino")), options("produttore"), options("articolo"), cliente, 0, 0, quantita, Vellelio.Configuration.Env.Workdate)
                 If listino.Execute() Then
                     Dim row As StoredProcedures.StoredProceduresSchema.ListiniOutRow = listino.GetRowOutPut(listino.GetListOutPut.Count - 1)
                     Say("Listino {0}: prezzo {1}, netto {2}", options("listino"), row.LI_Prezzo, StoredProcedures.Listino.GetPrezzoNetto(row, True, True, True, True, True, 2))
+                    If cliente > 0 Then Say("Cliente {0}, quantita {1}: sconti di gruppo {2} + {3} + {4}", cliente, quantita, row.GR_Sconto1, row.GR_Sconto2, row.GR_Sconto3)
                 End If
             End Using
         End If

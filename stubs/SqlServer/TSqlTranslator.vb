@@ -274,7 +274,8 @@ Friend Class TSqlTranslator
         Throw New TSqlException(102, "Incorrect syntax: missing ')'.")
     End Function
 
-    ' Db.dbo.T and Db..T name the current database: the part is dropped.
+    ' Db.dbo.T and Db..T name the current database: the part is dropped. dbo.T.c (schema, table of that
+    ' schema, column) stays as written, as SQL Server reads a three-part column.
     Private Sub RewriteDatabaseQualifiers(t As List(Of Tok))
         For i = t.Count - 4 To 0 Step -1
             If t(i).IsName AndAlso t(i + 1).IsOp(".") AndAlso (i = 0 OrElse Not t(i - 1).IsOp(".")) Then
@@ -283,6 +284,9 @@ Friend Class TSqlTranslator
                     t.RemoveRange(i, 2)
                     t.Insert(i, New Tok(TokKind.Word, "dbo"))
                 ElseIf i + 4 < t.Count AndAlso t(i + 2).IsName AndAlso t(i + 3).IsOp(".") AndAlso t(i + 4).IsName Then
+                    Dim rel As RelationNames = Nothing
+                    If Not t(i).Value.Equals(_database, StringComparison.OrdinalIgnoreCase) AndAlso _names.Relations.TryGetValue(t(i + 2).Value.ToLowerInvariant(), rel) AndAlso
+                       rel.Schema.Equals(t(i).Value, StringComparison.OrdinalIgnoreCase) Then Continue For
                     CheckDatabase(t(i).Value)
                     t.RemoveRange(i, 2)
                 End If

@@ -89,4 +89,32 @@ Public Class ListinoTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AddSearchCriteriaForACustomerFindsTheGroupsAndPricesWithTheDiscountsOfTheQuantityBand()
+        ' The customer's group and the article's group (each under a root of its own), their condition in two
+        ' bands: from 0 pieces 3%, from 10 pieces 6% + 2%.
+        Dim key = NewKey()
+        Dim produttore = "G" & key
+        For Each gruppi In {"ClientiInsiemiStrutture", "ArticoliInsiemiStrutture"}
+            Execute("VellelioCommerce", "INSERT INTO " & gruppi & " (ID, IDPadre, IDRadice, Progressivo, Descrizione, Livello) VALUES (@0, 0, @0, 1, 'SI7', 1), (@1, @0, @0, 1, 'SI7 sotto', 2)", key, key + 1)
+        Next
+        Execute("VellelioCommerce", "INSERT INTO Clienti_ClientiInsiemiStrutture (ID, Cliente, Contatto) VALUES (@0, @1, 0)", key + 1, key)
+        Execute("VellelioCommerce", "INSERT INTO Articoli_ArticoliInsiemiStrutture (ID, Produttore, Articolo) VALUES (@0, @1, 'A1')", key + 1, produttore)
+        Execute("VellelioCommerce", "INSERT INTO Condizioni_ClientiInsiemi_ArticoliInsiemi (IDCliente, IDArticolo, FasciaQuantita, Dal, Al, Descrizione, Sconto1, Sconto2, Sconto3, MolPrezzo, DivQuantita, Provvigione, ScontiComplementari) " &
+                "VALUES (@0, @0, 0, @1, @2, 'Base', 3, 0, 0, 1, 1, 2, 1), (@0, @0, 10, @1, @2, 'Da 10 pezzi', 6, 2, 0, 1, 1, 2, 1)", key + 1, Today.AddDays(-10), Today.AddDays(10))
+
+        Using listino As New Listino(CommerceDatabase(), Listino.ExecutionType.Normal)
+            listino.AddSearchCriteria(key, key, produttore, "A1", key, 0, 0, 1, Today)
+            listino.AddSearchCriteria(key, key, produttore, "A1", key, 0, 0, 12, Today)
+            ' A customer in no group: no group discount.
+            listino.AddSearchCriteria(key, key, produttore, "A1", key + 1, 0, 0, 12, Today)
+            Assert.True(listino.Execute())
+            Dim righe = listino.GetListOutPut
+            Assert.Equal({key, key, 0}, righe.Select(Function(r) r.IDRadiceCliente).ToArray)
+            Assert.Equal({key, key, 0}, righe.Select(Function(r) r.IDRadiceArticolo).ToArray)
+            Assert.Equal({3D, 6D, 0D}, righe.Select(Function(r) r.GR_Sconto1).ToArray)
+            Assert.Equal({0D, 2D, 0D}, righe.Select(Function(r) r.GR_Sconto2).ToArray)
+        End Using
+    End Sub
+
 End Class
