@@ -1499,3 +1499,18 @@ INSERT INTO [CfgNomiUtenti_AmbientiDiEsecuzione] ([NomeUtente], [AmbienteDiEsecu
 INSERT INTO [Lingue] ([Lingua], [Descrizione], [DescrizioneBase], [AntePerInesistente], [AntePerStringEmpty]) VALUES (N'IT', N'Italiano', N'Italiano', N'', N'')
 INSERT INTO [VellelioVersione] ([Chiave], [Versione], [Modificato]) VALUES (1, N'01-11-2007', 0)
 GO
+
+-- The developer's layout (Utente 'Sviluppatore') of 003 ListiniForm, which reads its list of ListiniOut in
+-- context 'SearchProduttoreArticolo' down to that level (006 Common.Base.ReadFromDocumentsAndSettings): the
+-- columns a user sees the first time, an FdSearchConfiguration as 006 stores it (members left out keep their
+-- defaults).
+INSERT INTO [SearchXML] ([Utente], [UtilizzoDatabase], [NomeTabella], [Contesto], [Dati]) VALUES (N'Sviluppatore', N'VellelioCommerce', N'ListiniOut', N'SearchProduttoreArticolo', N'<FdSearchConfiguration><ColumnConfigs>
+<ColumnConfig><ColumnName>ListinoStandard</ColumnName><Index>0</Index><Text>Listino</Text><Width>60</Width><TextAlign>Right</TextAlign></ColumnConfig>
+<ColumnConfig><ColumnName>DescrizioneListino</ColumnName><Index>1</Index><Text>Descrizione</Text><Width>200</Width></ColumnConfig>
+<ColumnConfig><ColumnName>LI_Prezzo</ColumnName><Index>2</Index><Text>Prezzo</Text><Width>90</Width><TextAlign>Right</TextAlign></ColumnConfig>
+<ColumnConfig><ColumnName>LI_Sconto1</ColumnName><Index>3</Index><Text>Sconto 1</Text><Width>70</Width><TextAlign>Right</TextAlign></ColumnConfig>
+<ColumnConfig><ColumnName>LI_Sconto2</ColumnName><Index>4</Index><Text>Sconto 2</Text><Width>70</Width><TextAlign>Right</TextAlign></ColumnConfig>
+<ColumnConfig><ColumnName>LI_DataDaPrezzo</ColumnName><Index>5</Index><Text>Dal</Text><Width>80</Width><Format>DATE</Format></ColumnConfig>
+<ColumnConfig><ColumnName>LI_DataAPrezzo</ColumnName><Index>6</Index><Text>Al</Text><Width>80</Width><Format>DATE</Format></ColumnConfig>
+</ColumnConfigs></FdSearchConfiguration>')
+GO

@@ -28,25 +28,31 @@ Public Class ListiniTests
     End Sub
 
     <Fact>
-    Public Sub TheArticlesPriceOnEachListIsListedWithTheListsDescription()
-        Dim form As New ListiniForm With {.AdProduttore = _produttore, .AdArticolo = "GIACCA"}
-        Try
-            form.Show()
-            Application.DoEvents()
-            Dim search = Find(Of Vellelio.UI.FdSearchControl)(form, "cntListini")
-            Dim rows = Enumerable.Range(0, search.FdRowsCount).Select(Function(i) search.FdRowAt(i)).
-                Where(Function(r) CInt(r("ListinoStandard")) >= _listino AndAlso CInt(r("ListinoStandard")) <= _listino + 1).
-                OrderBy(Function(r) CInt(r("ListinoStandard"))).ToList
-            Assert.Equal(2, rows.Count)
-            Assert.Equal("Pubblico", rows(0)("DescrizioneListino"))
-            Assert.Equal(120D, CDec(rows(0)("LI_Prezzo")))
-            Assert.Equal("Rivenditori", rows(1)("DescrizioneListino"))
-            Assert.Equal(80D, CDec(rows(1)("LI_Prezzo")))
-            Assert.Equal(10D, CDec(rows(1)("LI_Sconto1")))
-        Finally
-            ' Closing a form shown without a dialog disposes it.
-            form.Close()
-        End Try
+    Public Sub TheArticlesPriceOnEachListIsShownWithTheListsDescriptionTheFirstTime()
+        ' The entry control's price-list button opens the form (ShowDialog) for the article typed in; the user has
+        ' no layout of the list of their own yet: the developer's one of SelveLia gives the columns.
+        Dim columns As String() = Nothing, rows As String() = Nothing
+        Using host As New Form, control As New SearchProduttoreArticoloControl With {.AdShowListinoButton = True}
+            control.AdDatabase = CommerceDatabase()
+            control.AdDataset = New DataSet
+            host.Controls.Add(control)
+            host.Show()
+            control.Visible = True
+            control.AdTextBoxProducer.Text = _produttore
+            control.AdTextBoxArticle.Text = "GIACCA"
+            Using Answer(Of ListiniForm)(
+                Sub(f)
+                    Dim list = Find(Of Vellelio.UI.FdSearchControl)(f, "cntListini").lsvSearchResults
+                    columns = list.Columns.Cast(Of ColumnHeader).Select(Function(c) c.Text).ToArray
+                    rows = list.Items.Cast(Of ListViewItem).Select(Function(i) String.Join("|", i.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(c) c.Text))).
+                        Where(Function(r) r.StartsWith(_listino & "|") OrElse r.StartsWith(_listino + 1 & "|")).OrderBy(Function(r) r).ToArray
+                    f.Close()
+                End Sub)
+                control.FdButtonListinoPerformClick()
+            End Using
+        End Using
+        Assert.Equal({"Listino", "Descrizione", "Prezzo", "Sconto 1", "Sconto 2", "Dal", "Al"}, columns)
+        Assert.Equal({_listino & "|Pubblico|120|0|0|01-01-2000|31-12-2099", _listino + 1 & "|Rivenditori|80|10|0|01-01-2000|31-12-2099"}, rows)
     End Sub
 
 End Class
