@@ -208,7 +208,11 @@ Partial Public Class FdSearchControl
         If D.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             lsvSearchResults.SelectedItems.Clear()
             lsvSearchResults.Items(D.posizione).Selected = True
-            lsvSearchResults.EnsureVisible(D.posizione)
+            ' As in FdSelectItem: Mono's ListView may throw where the row can't be scrolled to.
+            Try
+                lsvSearchResults.EnsureVisible(D.posizione)
+            Catch ex As ArgumentOutOfRangeException
+            End Try
 
         End If
     End Sub

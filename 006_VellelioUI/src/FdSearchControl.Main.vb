@@ -485,7 +485,11 @@ Partial Public Class FdSearchControl
       If (lsvSearchResults.Items.Count > value) Then
         lsvSearchResults.SelectedItems.Clear()
         lsvSearchResults.Items.Item(value).Selected = True
-        lsvSearchResults.EnsureVisible(value)
+        ' Mono's ListView can work out a scroll value below its minimum here and throw: the row stays selected where it is.
+        Try
+          lsvSearchResults.EnsureVisible(value)
+        Catch ex As ArgumentOutOfRangeException
+        End Try
       End If
     End If
   End Sub
@@ -513,7 +517,11 @@ Partial Public Class FdSearchControl
     FdSelectItem(value)
     If (value > 0) AndAlso (lsvSearchResults.Items.Count > value) Then
       lsvSearchResults.SelectedItems.Item(0).Focused = True
-      lsvSearchResults.EnsureVisible(value)
+      ' As in FdSelectItem: Mono's ListView may throw where the row can't be scrolled to.
+      Try
+        lsvSearchResults.EnsureVisible(value)
+      Catch ex As ArgumentOutOfRangeException
+      End Try
     End If
   End Sub
 

@@ -3,7 +3,7 @@ Imports Xunit
 
 ''' <summary>
 ''' CU6: the enquiry (IndagineInformazioniManager.Lancio) over the customers of a group: in the group view the
-''' group picked in the tree lists its customers only, and the first one's info records below.
+''' group picked in the tree lists its customers only, and the first one's info records below, the first time and the next.
 ''' </summary>
 Public Class IndagineTests
     Implements IDisposable
@@ -28,27 +28,30 @@ Public Class IndagineTests
     End Sub
 
     <Fact>
-    Public Sub TheGroupPickedListsItsCustomersAndTheFirstOnesInfoRecords()
-        Dim customers As String() = Nothing, info As String() = Nothing
-        ' The form is ready when its Load has set its saving mode (its last step).
-        Using Answer(Of IndagineInformazioniSearchWithGroupForm)(
-            Sub(f)
-                Dim header = Find(Of Vellelio.UI.FdSearchControl)(f, "cntSearch")
-                Raise(header.tlbMain, "OnButtonClick", New ToolBarButtonClickEventArgs(header.tbbCustomAction))
-                Dim groups = Find(Of Vellelio.UI.FdTreeEditorControl)(f, "cntGroups")
-                groups.FdTreeView.SelectedNode = groups.FdFindNodeByID(_gruppo)
-                customers = Enumerable.Range(0, header.FdRowsCount).Select(Function(i) header.FdRowAt(i)("RagioneSociale").ToString).ToArray
-                Dim detail = Find(Of Vellelio.UI.FdSearchControl)(f, "cntDettaglioSearch")
-                info = Enumerable.Range(0, detail.FdRowsCount).Select(Function(i) detail.FdRowAt(i)("DatoStringa").ToString).ToArray
-                f.Close()
-            End Sub, Function(f) f.FdDataSavingMode = Vellelio.UI.FdExtensionBaseForm.DataSavingMode.AutomaticWithoutPopup)
-            ' The root of all groups is not among the test's rows: the user lets the tree create it.
-            Using Answer(Of Form)(Sub(f) f.DialogResult = DialogResult.Yes, Function(f) f.GetType.Name = "MessageBoxForm")
-                IndagineInformazioniManager.Lancio(CommerceDatabase(), Nothing)
+    Public Sub TheGroupPickedListsItsCustomersAndTheFirstOnesInfoRecordsEachTimeTheEnquiryIsOpened()
+        ' The second time the user's layouts saved by the first are read back.
+        For use = 1 To 2
+            Dim customers As String() = Nothing, info As String() = Nothing
+            ' The form is ready when its Load has set its saving mode (its last step).
+            Using Answer(Of IndagineInformazioniSearchWithGroupForm)(
+                Sub(f)
+                    Dim header = Find(Of Vellelio.UI.FdSearchControl)(f, "cntSearch")
+                    Raise(header.tlbMain, "OnButtonClick", New ToolBarButtonClickEventArgs(header.tbbCustomAction))
+                    Dim groups = Find(Of Vellelio.UI.FdTreeEditorControl)(f, "cntGroups")
+                    groups.FdTreeView.SelectedNode = groups.FdFindNodeByID(_gruppo)
+                    customers = Enumerable.Range(0, header.FdRowsCount).Select(Function(i) header.FdRowAt(i)("RagioneSociale").ToString).ToArray
+                    Dim detail = Find(Of Vellelio.UI.FdSearchControl)(f, "cntDettaglioSearch")
+                    info = Enumerable.Range(0, detail.FdRowsCount).Select(Function(i) detail.FdRowAt(i)("DatoStringa").ToString).ToArray
+                    f.Close()
+                End Sub, Function(f) f.FdDataSavingMode = Vellelio.UI.FdExtensionBaseForm.DataSavingMode.AutomaticWithoutPopup)
+                ' The root of all groups is not among the test's rows: the user lets the tree create it.
+                Using Answer(Of Form)(Sub(f) f.DialogResult = DialogResult.Yes, Function(f) f.GetType.Name = "MessageBoxForm")
+                    IndagineInformazioniManager.Lancio(CommerceDatabase(), Nothing)
+                End Using
             End Using
-        End Using
-        Assert.Equal({"Nel gruppo"}, customers)
-        Assert.Equal({"Paga puntuale"}, info)
+            Assert.Equal({"Nel gruppo"}, customers)
+            Assert.Equal({"Paga puntuale"}, info)
+        Next
     End Sub
 
 End Class
