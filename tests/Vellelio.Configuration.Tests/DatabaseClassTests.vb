@@ -24,7 +24,7 @@ Public Class DatabaseClassTests
     Public Sub MnemonicGivesTheConnectionStringStoredForTheUsersEnvironment()
         ' User cf8 in two environments: CF8 (in use) and CF8Prova, each with its own mnemonic for the
         ' database use VellelioOrologio.
-        Execute("DELETE FROM CfgNomiUtenti_AmbientiDiEsecuzione WHERE NomeUtente = @0", "cf8")
+        Execute("SelveLia", "DELETE FROM CfgNomiUtenti_AmbientiDiEsecuzione WHERE NomeUtente = @0", "cf8")
         AddUserEnvironment("cf8", "CF8", "CF8Orologio", "VellelioOrologio", "OrologioFULL", True)
         AddUserEnvironment("cf8", "CF8Prova", "CF8Prova", "VellelioOrologio", "Prova", False)
 

@@ -83,11 +83,11 @@ Public Class StartUpTests
     <Fact>
     Public Sub MessagesAreTranslatedIntoTheUsersLanguage()
         AddUserEnvironment("cf16", "CF16", "CF16Orologio", "VellelioOrologio", "OrologioFULL", True, "EN")
-        Execute("DELETE FROM LingueFrasiTradotte WHERE Lingua = @0", "EN")
-        Execute("DELETE FROM Lingue WHERE Lingua = @0", "EN")
-        Execute("INSERT INTO Lingue (Lingua, Descrizione, AntePerInesistente, AntePerStringEmpty) VALUES (@0, @1, @2, @3)", "EN", "English", "(EN?)", "(EN-)")
-        Execute("INSERT INTO LingueFrasiTradotte (Lingua, Progressivo, Frase, Traduzione, Automatico) VALUES (@0, 1, @1, @2, 0)", "EN", "La versione del database", "The database version")
-        Execute("INSERT INTO LingueFrasiTradotte (Lingua, Progressivo, Frase, Traduzione, Automatico) VALUES (@0, 2, @1, @2, 0)", "EN", "non coincide con quella del dataset", "differs from the dataset version")
+        Execute("SelveLia", "DELETE FROM LingueFrasiTradotte WHERE Lingua = @0", "EN")
+        Execute("SelveLia", "DELETE FROM Lingue WHERE Lingua = @0", "EN")
+        Execute("SelveLia", "INSERT INTO Lingue (Lingua, Descrizione, AntePerInesistente, AntePerStringEmpty) VALUES (@0, @1, @2, @3)", "EN", "English", "(EN?)", "(EN-)")
+        Execute("SelveLia", "INSERT INTO LingueFrasiTradotte (Lingua, Progressivo, Frase, Traduzione, Automatico) VALUES (@0, 1, @1, @2, 0)", "EN", "La versione del database", "The database version")
+        Execute("SelveLia", "INSERT INTO LingueFrasiTradotte (Lingua, Progressivo, Frase, Traduzione, Automatico) VALUES (@0, 2, @1, @2, 0)", "EN", "non coincide con quella del dataset", "differs from the dataset version")
 
         Dim run = Start(NewSettings("cf16", True), False, "-", "02-02-2002")
 
@@ -100,11 +100,11 @@ Public Class StartUpTests
     Public Sub StartFromThePackageCacheOfAnOlderPackageEndsWithExitCode0()
         Dim program = Path.GetFileName(GetType(StartUpProgram).Assembly.Location)
         For Each table In {"VellelioPackagesBinaryDettaglio", "VellelioPackagesBinary", "PackagesDeploy"}
-            Execute("DELETE FROM " & table & " WHERE Utilizzo = @0", "CF5")
+            Execute("SelveLia", "DELETE FROM " & table & " WHERE Utilizzo = @0", "CF5")
         Next
-        Execute("INSERT INTO VellelioPackagesBinaryDettaglio (Utilizzo, Package, Nome, Dati) VALUES (@0, @1, @2, @3)", "CF5", "Orologio", program, New Byte() {0})
-        Execute("INSERT INTO VellelioPackagesBinary (Utilizzo, Package, Versione) VALUES (@0, @1, @2)", "CF5", "Orologio", "2.0")
-        Execute("INSERT INTO PackagesDeploy (Utilizzo, Package, ProvenienzaPath, PathCache) VALUES (@0, @1, @2, @3)", "CF5", "Orologio", "Orologio", "Orologio")
+        Execute("SelveLia", "INSERT INTO VellelioPackagesBinaryDettaglio (Utilizzo, Package, Nome, Dati) VALUES (@0, @1, @2, @3)", "CF5", "Orologio", program, New Byte() {0})
+        Execute("SelveLia", "INSERT INTO VellelioPackagesBinary (Utilizzo, Package, Versione) VALUES (@0, @1, @2)", "CF5", "Orologio", "2.0")
+        Execute("SelveLia", "INSERT INTO PackagesDeploy (Utilizzo, Package, ProvenienzaPath, PathCache) VALUES (@0, @1, @2, @3)", "CF5", "Orologio", "Orologio", "Orologio")
         Dim cache = Path.Combine(NewFolder("cf5"), "Vellelio", "PackageCache", "Orologio")
         Try
             Directory.CreateDirectory(cache)
@@ -121,7 +121,7 @@ Public Class StartUpTests
         Finally
             Directory.Delete(Path.GetDirectoryName(Path.GetDirectoryName(Path.GetDirectoryName(cache))), True)
             For Each table In {"VellelioPackagesBinaryDettaglio", "VellelioPackagesBinary", "PackagesDeploy"}
-                Execute("DELETE FROM " & table & " WHERE Utilizzo = @0", "CF5")
+                Execute("SelveLia", "DELETE FROM " & table & " WHERE Utilizzo = @0", "CF5")
             Next
         End Try
     End Sub
@@ -129,15 +129,15 @@ Public Class StartUpTests
     <Fact>
     Public Sub StartOfAProgramDeniedToAllEndsWithExitCode0()
         Dim program = Path.GetFileNameWithoutExtension(GetType(StartUpProgram).Assembly.Location)
-        Execute("DELETE FROM PackagesPermessiProgrammi WHERE Applicazione = @0", program)
-        Execute("INSERT INTO PackagesPermessiProgrammi (Applicazione, Utente, Permetti) VALUES (@0, @1, 0)", program, "All")
+        Execute("SelveLia", "DELETE FROM PackagesPermessiProgrammi WHERE Applicazione = @0", program)
+        Execute("SelveLia", "INSERT INTO PackagesPermessiProgrammi (Applicazione, Utente, Permetti) VALUES (@0, @1, 0)", program, "All")
         Try
             Dim run = Start(NewSettings("cf1", True), False, "-", "01-11-2007")
 
             Assert.Equal({"MessageBox Non è ammesso l'accesso all'esecuzione di questo programma"}, run.Item2)
             Assert.Equal(0, run.Item1)
         Finally
-            Execute("DELETE FROM PackagesPermessiProgrammi WHERE Applicazione = @0", program)
+            Execute("SelveLia", "DELETE FROM PackagesPermessiProgrammi WHERE Applicazione = @0", program)
         End Try
     End Sub
 

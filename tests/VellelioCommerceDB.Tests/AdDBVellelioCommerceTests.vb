@@ -9,7 +9,7 @@ Public Class AdDBVellelioCommerceTests
 
     Private Shared Function Open() As AdDBVellelioCommerce
         Dim db As New AdDBVellelioCommerce
-        db.InitializeWithConnectionString(StandIn.ConnectionString())
+        db.InitializeWithConnectionString(StandIn.ConnectionString("VellelioCommerce"))
         Return db
     End Function
 

@@ -33,7 +33,7 @@ Public Class ListinoProceduresTests
 
     Private Shared Function Connessione() As SqlConnection
         Dim db As New AdDBVellelioCommerce
-        db.InitializeWithConnectionString(StandIn.ConnectionString())
+        db.InitializeWithConnectionString(StandIn.ConnectionString("VellelioCommerce"))
         Dim cs = db.Database.ConnectionString
         Return New SqlConnection(cs.Substring(cs.IndexOf(";") + 1))
     End Function

@@ -1,45 +1,16 @@
-Imports System.Data.SqlClient
 Imports System.IO
 Imports Vellelio.Configuration
 
 <Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' The databases VellelioCommerce and SelveLia of the SQL Server stand-in that .ci/test starts
-''' (VELLELIO_SQL_DATASOURCE, VELLELIO_SQL_USER, VELLELIO_SQL_PASSWORD), a user loaded into Env as
-''' Env.Initialize loads one (its environment reaches the commerce database, Globals.ApplicationDatabase),
-''' and dialogs answered by a timer as a user would answer them. The tests share the databases: each
-''' writes rows with keys of its own.
+''' The commerce tests' own part of the stand-ins (tests/Shared): a user loaded into Env as Env.Initialize
+''' loads one (its environment reaches the commerce database, Globals.ApplicationDatabase), and dialogs
+''' answered by a timer as a user would answer them.
 ''' </summary>
-Friend Module StandIn
+Friend Module CommerceUIStandIn
 
-    Function Setting(ByVal name As String) As String
-        Dim value = Environment.GetEnvironmentVariable(name)
-        If String.IsNullOrEmpty(value) Then Throw New InvalidOperationException(name & " is not set: run the tests with bash .ci/test, which starts the SQL Server stand-in.")
-        Return value
-    End Function
-
-    ''' <summary>An OLE DB string of the programs for catalog (FdDatabase opens it through SqlClient).</summary>
-    Function ConnectionString(ByVal catalog As String) As String
-        Return "Provider=SQLOLEDB.1;Persist Security Info=True;Initial Catalog=" & catalog & ";Data Source=" & Setting("VELLELIO_SQL_DATASOURCE") &
-            ";User ID=" & Setting("VELLELIO_SQL_USER") & ";Password=" & Setting("VELLELIO_SQL_PASSWORD")
-    End Function
-
-    Function CommerceDatabase() As Vellelio.Data.FdDatabase
-        Return New Vellelio.Data.FdDatabase(ConnectionString("VellelioCommerce"))
-    End Function
-
-    ''' <summary>Runs one statement on the catalog, its values as parameters @0, @1...</summary>
-    Function Scalar(ByVal catalog As String, ByVal statement As String, ParamArray values() As Object) As Object
-        Using connection As New SqlConnection(ConnectionString(catalog).Replace("Provider=SQLOLEDB.1;", "")), command As New SqlCommand(statement, connection)
-            connection.Open()
-            For i As Integer = 0 To values.Length - 1
-                command.Parameters.AddWithValue("@" & i, values(i))
-            Next
-            Return command.ExecuteScalar()
-        End Using
-    End Function
-
+    ''' <summary>Runs one statement on the commerce database, its values as parameters @0, @1...</summary>
     Sub Commerce(ByVal statement As String, ParamArray values() As Object)
         Scalar("VellelioCommerce", statement, values)
     End Sub
@@ -47,10 +18,6 @@ Friend Module StandIn
     ''' <summary>A key (text) no other test run has used.</summary>
     Function NewCode(ByVal prefix As String) As String
         Return prefix & Guid.NewGuid.ToString("N").Substring(0, 8).ToUpperInvariant
-    End Function
-
-    Function NewKey() As Integer
-        Return CInt(DateTime.UtcNow.Ticks Mod 900000000L) + 100000000
     End Function
 
     Private _user As String
@@ -74,11 +41,7 @@ Friend Module StandIn
                user, New Date(2024, 1, 1))
         Scalar("VellelioCommerce", "INSERT INTO Postazioni (Postazione, Deposito, Reparto, Sequenza) VALUES (@0, 1, 1, 99)", user)
         Dim home = Path.Combine(Path.GetTempPath, user)
-        SettingsClass.Save(New SettingsClass With {
-            .ServerName = Setting("VELLELIO_SQL_DATASOURCE"), .ConfigurationDatabaseName = "SelveLia",
-            .AuthenticationType = Vellelio.Configuration.Enums.AuthenticationTypeEnum.SQLServerAuthentication,
-            .SQLUser = Setting("VELLELIO_SQL_USER"), .SQLPassword = Setting("VELLELIO_SQL_PASSWORD"),
-            .AliasUser = user, .MenuSelectionOnly = False}, Path.Combine(home, "Vellelio", "Vellelio310System.xml"))
+        SettingsClass.Save(NewSettings(user), Path.Combine(home, "Vellelio", "Vellelio310System.xml"))
         Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", home)
         Env.ApplicationDatabaseUse = "VellelioCommerce"
         Env.CheckApplicationDatasetVersion = False

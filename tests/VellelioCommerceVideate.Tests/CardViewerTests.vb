@@ -18,11 +18,11 @@ Public Class CardViewerTests
         Dim utilizzo As String = "VD4-" & key
         Dim info As DataDragDropBaseInfo = DesignerTests.ButtonClass()
         info.ClassName = "VD4-" & key
-        Execute("INSERT INTO UISceltaArticoliClassi (Classe, Proprieta) VALUES (@0, @1)", info.ClassName, info.ClassSerializedValues)
+        Execute("VellelioCommerce", "INSERT INTO UISceltaArticoliClassi (Classe, Proprieta) VALUES (@0, @1)", info.ClassName, info.ClassSerializedValues)
         Using workSpace As New ContainerBase
             Dim startup As String = "VD4S-" & key, others As String = "VD4A-" & key
-            Execute("INSERT INTO UISceltaArticoliPannelli (Pannello, Descrizione, Utilizzo, Startup, Proprieta) VALUES (@0, @0, @1, 1, @2)", startup, utilizzo, BaseProperties.Serialize(workSpace))
-            Execute("INSERT INTO UISceltaArticoliPannelli (Pannello, Descrizione, Utilizzo, Startup, Proprieta) VALUES (@0, @0, @1, 0, @2)", others, utilizzo, BaseProperties.Serialize(workSpace))
+            Execute("VellelioCommerce", "INSERT INTO UISceltaArticoliPannelli (Pannello, Descrizione, Utilizzo, Startup, Proprieta) VALUES (@0, @0, @1, 1, @2)", startup, utilizzo, BaseProperties.Serialize(workSpace))
+            Execute("VellelioCommerce", "INSERT INTO UISceltaArticoliPannelli (Pannello, Descrizione, Utilizzo, Startup, Proprieta) VALUES (@0, @0, @1, 0, @2)", others, utilizzo, BaseProperties.Serialize(workSpace))
             Detail(startup, 1, info, "Altri", New Point(10, 10), Sub(button) button.Panel = others)
             Detail(startup, 2, info, "Chiudi", New Point(10, 100), Sub(button) button.IsCloseButton = True)
             Detail(others, 1, info, "Vite", New Point(10, 10), Sub(button) button.Article = New LinkableArticle("PRD" & key, "VITE"))
@@ -60,9 +60,9 @@ Public Class CardViewerTests
         Using image As New Bitmap(320, 200)
             image.Save(picture, Imaging.ImageFormat.Png)
         End Using
-        Execute("INSERT INTO UISceltaArticoliClassi (Classe, Proprieta) VALUES (@0, @1)", info.ClassName, info.ClassSerializedValues)
+        Execute("VellelioCommerce", "INSERT INTO UISceltaArticoliClassi (Classe, Proprieta) VALUES (@0, @1)", info.ClassName, info.ClassSerializedValues)
         Using workSpace As New ContainerBase
-            Execute("INSERT INTO UISceltaArticoliPannelli (Pannello, Descrizione, Utilizzo, Startup, Proprieta) VALUES (@0, @0, @1, 1, @2)", panel, utilizzo, BaseProperties.Serialize(workSpace))
+            Execute("VellelioCommerce", "INSERT INTO UISceltaArticoliPannelli (Pannello, Descrizione, Utilizzo, Startup, Proprieta) VALUES (@0, @0, @1, 1, @2)", panel, utilizzo, BaseProperties.Serialize(workSpace))
         End Using
         Detail(panel, 1, info, "Foto", New Point(10, 10), Sub(button) button.ImageEdit = picture)
         Detail(panel, 2, info, "Chiudi", New Point(10, 100), Sub(button) button.IsCloseButton = True)
@@ -104,7 +104,7 @@ Public Class CardViewerTests
             button.Name = name
             button.Location = location
             link(button)
-            Execute("INSERT INTO UISceltaArticoliPannelliDettaglio (Pannello, Progressivo, Classe, Proprieta) VALUES (@0, @1, @2, @3)",
+            Execute("VellelioCommerce", "INSERT INTO UISceltaArticoliPannelliDettaglio (Pannello, Progressivo, Classe, Proprieta) VALUES (@0, @1, @2, @3)",
                     panel, progressivo, info.ClassName, ComponentProperties.Serialize(button))
         End Using
     End Sub

@@ -19,8 +19,8 @@ Public Class PropertyEditorTests
     <Fact>
     Public Sub SearchEditorReturnsTheArticleOfTheDoubleClickedRow()
         Dim producer As String = "VD5-" & NewKey()
-        Execute("INSERT INTO Articoli (Produttore, Articolo, Descrizione) VALUES (@0, @1, @2)", producer, "BULL", "Bullone")
-        Execute("INSERT INTO Articoli (Produttore, Articolo, Descrizione) VALUES (@0, @1, @2)", producer, "RON", "Rondella")
+        Execute("VellelioCommerce", "INSERT INTO Articoli (Produttore, Articolo, Descrizione) VALUES (@0, @1, @2)", producer, "BULL", "Bullone")
+        Execute("VellelioCommerce", "INSERT INTO Articoli (Produttore, Articolo, Descrizione) VALUES (@0, @1, @2)", producer, "RON", "Rondella")
         Globals.CommerceDatabase = CommerceDatabase()
         ' The editor's first use: no column layout saved by an earlier one.
         Dim layout = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "Vellelio\SearchFormConfigurations\Articoli_Designer.xml")

@@ -71,7 +71,7 @@ Public Class MailFaxTests
             Assert.Empty(operatore.Messaggi)
         End Using
 
-        Dim mail = Query("SELECT * FROM SpoolMail WHERE MailOggetto = @0", oggetto)
+        Dim mail = Query("SelveLia", "SELECT * FROM SpoolMail WHERE MailOggetto = @0", oggetto)
         Assert.Equal(1, mail.Rows.Count)
         Dim riga = mail.Rows(0)
         Assert.Equal(Utente, riga("ServerSpool"))
@@ -83,7 +83,7 @@ Public Class MailFaxTests
         Assert.Equal("spool@vellelio.example", riga("MailMittente"))
         ' The queued text names its recipient in place of the placeholder.
         Assert.Equal("Gentile cliente@example.org, in allegato il documento.", riga("MailTesto"))
-        Dim dettaglio = Query("SELECT * FROM SpoolMailDettaglio WHERE ID = @0", riga("ID"))
+        Dim dettaglio = Query("SelveLia", "SELECT * FROM SpoolMailDettaglio WHERE ID = @0", riga("ID"))
         Assert.Equal(1, dettaglio.Rows.Count)
         Assert.Equal(1, dettaglio.Rows(0)("Progressivo"))
         Assert.Equal(allegato, dettaglio.Rows(0)("PathENomeOriginale"))
@@ -106,7 +106,7 @@ Public Class MailFaxTests
             Assert.Single(operatore.Messaggi)
         End Using
 
-        Dim fax = Query("SELECT * FROM SpoolFax WHERE FaxDestinatarioNumeroFax = @0", Globale.SpurgaNumeroFax(numero))
+        Dim fax = Query("SelveLia", "SELECT * FROM SpoolFax WHERE FaxDestinatarioNumeroFax = @0", Globale.SpurgaNumeroFax(numero))
         Assert.Equal(1, fax.Rows.Count)
         Dim riga = fax.Rows(0)
         Assert.Equal("Cliente Rossi", riga("FaxDestinatarioNome"))
@@ -117,7 +117,7 @@ Public Class MailFaxTests
         Assert.Equal(copertina, riga("FaxCopertina"))
         ' The time to send is the real one, written with the detail rows (not the placeholder of the first commit).
         Assert.True(CDate(riga("DataOraEseguiIlAlle")) < Now.AddHours(1))
-        Dim dettaglio = Query("SELECT * FROM SpoolFaxDettaglio WHERE ID = @0 ORDER BY Progressivo", riga("ID"))
+        Dim dettaglio = Query("SelveLia", "SELECT * FROM SpoolFaxDettaglio WHERE ID = @0 ORDER BY Progressivo", riga("ID"))
         Assert.Equal(2, dettaglio.Rows.Count)
         Assert.False(CBool(dettaglio.Rows(0)("Copertina")))
         Assert.Equal(Encoding.UTF8.GetBytes("contenuto del preventivo"), CType(dettaglio.Rows(0)("Dati"), Byte()))

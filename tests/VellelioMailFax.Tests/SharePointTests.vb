@@ -11,14 +11,14 @@ Imports Xunit
 Public Class SharePointTests
 
     Private Shared Sub AddField(ByVal library As String, ByVal progressivo As Integer, ByVal nome As String, ByVal richiesto As Boolean)
-        Execute("INSERT INTO SharePointTabelleDettaglio (Tabella, Progressivo, Sequenza, Nome, Tipo, Descrizione, Richiesto, InDefaultView, TextLunghezzaMassima, TextDefault, NumberValoreMinimo, NumberValoreMassimo, NumberDecimaliNumero, NumberDefault, DateTimeSoloData, DateTimeDefault, BooleanDefault) " &
+        Execute("SelveLia", "INSERT INTO SharePointTabelleDettaglio (Tabella, Progressivo, Sequenza, Nome, Tipo, Descrizione, Richiesto, InDefaultView, TextLunghezzaMassima, TextDefault, NumberValoreMinimo, NumberValoreMassimo, NumberDecimaliNumero, NumberDefault, DateTimeSoloData, DateTimeDefault, BooleanDefault) " &
                 "VALUES (@0, @1, @1, @2, 'Text', @2, @3, 1, 255, '', 0, 0, 0, 0, 0, @4, 0)", library, progressivo, nome, richiesto, New Date(2024, 1, 1))
     End Sub
 
     <Fact>
     Public Sub DocumentArchivedOnALibraryFolderKeepsItsFileAndItsPropertiesUpdate()
         Dim library = "Fatture" & Guid.NewGuid.ToString("N").Substring(0, 8)
-        Execute("DELETE FROM SharePointTabelleDettaglio WHERE Tabella = @0", library)
+        Execute("SelveLia", "DELETE FROM SharePointTabelleDettaglio WHERE Tabella = @0", library)
         AddField(library, 1, "PathOrigineFile", True)
         AddField(library, 2, "NomeFileSuSharePoint", True)
         AddField(library, 3, "NomeFilePadre", False)
@@ -77,7 +77,7 @@ Public Class SharePointTests
     Public Sub LibraryFieldsUsersAndGroupsAreAdministeredOnTheSite()
         ' SP22: the library gets the fields of SharePointTabelleDettaglio; a user joins a group of the site.
         Dim library = "Ordini" & Guid.NewGuid.ToString("N").Substring(0, 8)
-        Execute("DELETE FROM SharePointTabelleDettaglio WHERE Tabella = @0", library)
+        Execute("SelveLia", "DELETE FROM SharePointTabelleDettaglio WHERE Tabella = @0", library)
         AddField(library, 1, "PathOrigineFile", True)
         AddField(library, 2, "NomeFileSuSharePoint", True)
         AddField(library, 3, "NomeFilePadre", False)
@@ -110,7 +110,7 @@ Public Class SharePointTests
         ' SP10 as 013 ImmediataSharePoint reaches it: the form of a new document, its fields filled from the
         ' library's definition and the file; OK archives it (and says so).
         Dim library = "Report" & Guid.NewGuid.ToString("N").Substring(0, 8)
-        Execute("DELETE FROM SharePointTabelleDettaglio WHERE Tabella = @0", library)
+        Execute("SelveLia", "DELETE FROM SharePointTabelleDettaglio WHERE Tabella = @0", library)
         AddField(library, 1, "PathOrigineFile", True)
         AddField(library, 2, "NomeFileSuSharePoint", True)
         AddField(library, 3, "NomeFilePadre", False)

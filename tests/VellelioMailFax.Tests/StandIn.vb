@@ -1,5 +1,3 @@
-Imports System.Data.SqlClient
-Imports System.IO
 Imports System.Windows.Forms
 
 <Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
@@ -9,46 +7,9 @@ Imports System.Windows.Forms
 ''' servers of .ci/mail.sh (VELLELIO_SMTP_HOST, VELLELIO_MAILDIR, VELLELIO_POP3_*) and the SharePoint
 ''' stand-in (VELLELIO_SHAREPOINT_*); the user of these tests and its environment, as Env.Initialize leaves them.
 ''' </summary>
-Friend Module StandIn
+Friend Module MailFaxStandIn
 
     Public Const Utente As String = "mailfax008"
-
-    Function Setting(ByVal name As String) As String
-        Dim value = Environment.GetEnvironmentVariable(name)
-        If String.IsNullOrEmpty(value) Then Throw New InvalidOperationException(name & " is not set: run the tests with bash .ci/test, which starts the hosts.")
-        Return value
-    End Function
-
-    Function SelveLiaConnectionString() As String
-        Return "Data Source=" & Setting("VELLELIO_SQL_DATASOURCE") & ";Initial Catalog=SelveLia;User ID=" & Setting("VELLELIO_SQL_USER") & ";Password=" & Setting("VELLELIO_SQL_PASSWORD")
-    End Function
-
-    ''' <summary>Runs one statement on SelveLia, its values as parameters @0, @1...</summary>
-    Sub Execute(ByVal statement As String, ParamArray values() As Object)
-        Using connection As New SqlConnection(SelveLiaConnectionString())
-            connection.Open()
-            Using command As New SqlCommand(statement, connection)
-                For i As Integer = 0 To values.Length - 1
-                    command.Parameters.AddWithValue("@" & i, values(i))
-                Next
-                command.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
-
-    Function Query(ByVal statement As String, ParamArray values() As Object) As DataTable
-        Using connection As New SqlConnection(SelveLiaConnectionString())
-            connection.Open()
-            Using command As New SqlCommand(statement, connection)
-                For i As Integer = 0 To values.Length - 1
-                    command.Parameters.AddWithValue("@" & i, values(i))
-                Next
-                Dim table As New DataTable
-                table.Load(command.ExecuteReader())
-                Return table
-            End Using
-        End Using
-    End Function
 
     Private _initialized As Boolean
 
@@ -58,30 +19,8 @@ Friend Module StandIn
     ''' </summary>
     Sub Login()
         If _initialized Then Return
-        Execute("DELETE FROM CfgNomiUtenti_AmbientiDiEsecuzione WHERE NomeUtente = @0", Utente)
-        Execute("DELETE FROM CfgAmbientiDiEsecuzione_MnemoniciDatabases WHERE AmbienteDiEsecuzione = @0", "MailFax008")
-        Execute("DELETE FROM CfgMnemoniciDatabases WHERE MnemonicoDatabase = @0", "MailFax008SelveLia")
-        Execute("DELETE FROM CfgAmbientiDiEsecuzione WHERE AmbienteDiEsecuzione = @0", "MailFax008")
-        Execute("INSERT INTO CfgAmbientiDiEsecuzione (AmbienteDiEsecuzione, Descrizione, MostraInStatusBar) VALUES (@0, @0, 1)", "MailFax008")
-        Execute("INSERT INTO CfgMnemoniciDatabases (MnemonicoDatabase, Descrizione, TipoConnessione, StringaDiConnessione, UtilizzoDatabase, Attivo, Aggiornabile, Owner) VALUES (@0, @0, 0, @1, @2, 1, 1, @3)",
-                "MailFax008SelveLia", "Provider=SQLOLEDB.1;Integrated Security=SSPI;Persist Security Info=False;Initial Catalog=SelveLia;Data Source=" & Setting("VELLELIO_SQL_DATASOURCE"), "SelveLia", "Vellelio")
-        Execute("INSERT INTO CfgAmbientiDiEsecuzione_MnemoniciDatabases (AmbienteDiEsecuzione, MnemonicoDatabase) VALUES (@0, @1)", "MailFax008", "MailFax008SelveLia")
-        Execute("INSERT INTO CfgNomiUtenti_AmbientiDiEsecuzione (NomeUtente, AmbienteDiEsecuzione, AmbienteDiEsecuzioneInUso, Attivo, SelezioneSoloDaMenu, LoginAliasAmmesso, CambioDiIdentitaAmmesso, WorkDate, WorkDateManual, Lingua, Personalita) VALUES (@0, @1, 1, 1, 0, 1, 0, @2, 0, @3, @4)",
-                Utente, "MailFax008", New Date(2024, 1, 1), "IT", "Utente")
-
-        Dim file = Path.Combine(NewFolder("settings"), "Vellelio310System.xml")
-        Vellelio.Configuration.SettingsClass.Save(New Vellelio.Configuration.SettingsClass With {
-            .ServerName = Setting("VELLELIO_SQL_DATASOURCE"),
-            .ConfigurationDatabaseName = "SelveLia",
-            .AuthenticationType = Vellelio.Configuration.Enums.AuthenticationTypeEnum.SQLServerAuthentication,
-            .SQLUser = Setting("VELLELIO_SQL_USER"),
-            .SQLPassword = Setting("VELLELIO_SQL_PASSWORD"),
-            .AliasUser = Utente,
-            .MenuSelectionOnly = False}, file)
-        Vellelio.Configuration.Env.Reset()
-        Vellelio.Configuration.DatabaseClass.databasesForExecutionEnvironmentInUse_Loaded = False
-        Vellelio.Configuration.Env.User.LoadUserSettings(file)
-        Vellelio.Configuration.Env.User.Name = Vellelio.Configuration.Env.User.Settings.AliasUser
+        AddUserEnvironment(Utente, "MailFax008", "MailFax008SelveLia", "SelveLia", "SelveLia", True)
+        LoadUser(Utente)
         _initialized = True
     End Sub
 
@@ -90,7 +29,7 @@ Friend Module StandIn
     ''' this run, without authentication (type 2), and cover as its fax cover page.
     ''' </summary>
     Sub AddSpoolServer(ByVal server As String, ByVal cover As String)
-        Execute("DELETE FROM SpoolServer WHERE Server = @0", server)
+        Execute("SelveLia", "DELETE FROM SpoolServer WHERE Server = @0", server)
         Dim columns As New Dictionary(Of String, Object) From {
             {"Server", server}, {"Sequenza", 0}, {"OperativitaTipo", "InvioAutomaticoDocumenti"}, {"PulsazioniIntervalloMillisecondi", 1000},
             {"AdobeReaderPath", ""}, {"PopUpPulsazioni", 1}, {"PopUpGestoreNome", ""}, {"PopUpMovimentoMillisecondi", 0}, {"PopUpPausaMillisecondi", 0},
@@ -106,15 +45,9 @@ Friend Module StandIn
             {"FaxInvioPulsazioni", 1}, {"FaxInviatiCheckPulsazioni", 1}, {"FaxProcessiDaChiudere", ""}, {"FaxInattivitaProcessKillPulsazioni", 1},
             {"StampaServerTipo", ""}, {"StampaServerNome", ""}, {"StampaInvioPulsazioni", 1}, {"Attivo", True}}
         Dim names = columns.Keys.ToArray()
-        Execute("INSERT INTO SpoolServer (" & String.Join(", ", names) & ") VALUES (" & String.Join(", ", names.Select(Function(n, i) "@" & i)) & ")",
+        Execute("SelveLia", "INSERT INTO SpoolServer (" & String.Join(", ", names) & ") VALUES (" & String.Join(", ", names.Select(Function(n, i) "@" & i)) & ")",
                 names.Select(Function(n) columns(n)).ToArray())
     End Sub
-
-    Function NewFolder(ByVal prefix As String) As String
-        Dim folder = Path.Combine(Path.GetTempPath, prefix & "-" & Guid.NewGuid.ToString("N"))
-        Directory.CreateDirectory(folder)
-        Return folder
-    End Function
 
     ''' <summary>
     ''' While a form of the program is shown modally, clicks once on the button named when its form is open

@@ -1,60 +1,22 @@
-Imports System.Data.SqlClient
 Imports System.IO
 Imports System.Runtime.ExceptionServices
 Imports System.Threading
 
 ''' <summary>
-''' What the tests stand on: the SQL Server stand-in that .ci/test starts (VELLELIO_SQL_DATASOURCE,
-''' VELLELIO_SQL_USER, VELLELIO_SQL_PASSWORD) with the databases of 019 and 016, the iButton reader
-''' stand-in (stubs/iButtonReader) on a port folder of this run, and a UI thread for the forms.
+''' What the tests stand on besides tests/Shared/StandIn.vb: rows of 019's database on the SQL Server
+''' stand-in, the iButton reader stand-in (stubs/iButtonReader) on a port folder of this run, and a UI
+''' thread for the forms.
 ''' </summary>
-Friend Module StandIn
+Friend Module OrologioStandIn
 
-    Function Setting(ByVal name As String) As String
-        Dim value = Environment.GetEnvironmentVariable(name)
-        If String.IsNullOrEmpty(value) Then Throw New InvalidOperationException(name & " is not set: run the tests with bash .ci/test, which starts the SQL Server stand-in.")
-        Return value
-    End Function
-
-    ''' <summary>The OLE DB string the programs use (FdDatabase opens it through SqlClient).</summary>
-    Function ConnectionString(ByVal database As String) As String
-        Return "Provider=SQLOLEDB.1;Persist Security Info=False;Initial Catalog=" & database & ";Data Source=" & Setting("VELLELIO_SQL_DATASOURCE") &
-            ";User ID=" & Setting("VELLELIO_SQL_USER") & ";Password=" & Setting("VELLELIO_SQL_PASSWORD")
-    End Function
-
-    ''' <summary>Runs one statement on database, its values as parameters @0, @1...; gives the first value read.</summary>
+    ''' <summary>Scalar under the name these tests call it by: runs one statement on database; gives the first value read.</summary>
     Function Sql(ByVal database As String, ByVal statement As String, ParamArray values() As Object) As Object
-        Using connection As New SqlConnection("Data Source=" & Setting("VELLELIO_SQL_DATASOURCE") & ";Initial Catalog=" & database & ";User ID=" & Setting("VELLELIO_SQL_USER") & ";Password=" & Setting("VELLELIO_SQL_PASSWORD"))
-            connection.Open()
-            Using command As New SqlCommand(statement, connection)
-                For i As Integer = 0 To values.Length - 1
-                    command.Parameters.AddWithValue("@" & i, values(i))
-                Next
-                Return command.ExecuteScalar()
-            End Using
-        End Using
+        Return Scalar(database, statement, values)
     End Function
 
     ''' <summary>The rows a query on database gives, its values as parameters @0, @1...</summary>
-    Function Rows(ByVal database As String, ByVal query As String, ParamArray values() As Object) As DataRow()
-        Using connection As New SqlConnection("Data Source=" & Setting("VELLELIO_SQL_DATASOURCE") & ";Initial Catalog=" & database & ";User ID=" & Setting("VELLELIO_SQL_USER") & ";Password=" & Setting("VELLELIO_SQL_PASSWORD"))
-            Using command As New SqlCommand(query, connection)
-                For i As Integer = 0 To values.Length - 1
-                    command.Parameters.AddWithValue("@" & i, values(i))
-                Next
-                Dim table As New DataTable
-                Using adapter As New SqlDataAdapter(command)
-                    adapter.Fill(table)
-                End Using
-                Return table.Select()
-            End Using
-        End Using
-    End Function
-
-    ''' <summary>A key no other test or run has used: the tests share the databases.</summary>
-    Function NewKey() As Integer
-        Thread.Sleep(2)
-        Return CInt(DateTime.UtcNow.Ticks \ 10000 Mod 900000000L) + 100000000
+    Function Rows(ByVal database As String, ByVal statement As String, ParamArray values() As Object) As DataRow()
+        Return Query(database, statement, values).Select()
     End Function
 
     ''' <summary>A shop group, a shop in it and a person whose usual shop it is.</summary>
@@ -72,12 +34,6 @@ Friend Module StandIn
         Sql("OrologioFULL", "INSERT INTO IndividuiTimbrature (Individuo, Tick, DataOra, CodiceLettore, CodiceIButton, Negozio, EntrataUscita, Estratta) VALUES (@0, @1, @2, @3, @4, @5, @6, @7)",
             individuo, CDec(dataOra.Ticks), dataOra, "L", "K", negozio, entrataUscita, New Date(2000, 1, 1))
     End Sub
-
-    Function NewFolder(ByVal prefix As String) As String
-        Dim folder = Path.Combine(Path.GetTempPath, prefix & "-" & Guid.NewGuid.ToString("N"))
-        Directory.CreateDirectory(folder)
-        Return folder
-    End Function
 
     ''' <summary>
     ''' Runs body on a thread of its own (the forms it makes live and are pumped there), in the

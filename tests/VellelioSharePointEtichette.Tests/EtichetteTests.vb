@@ -36,13 +36,13 @@ Public Class EtichetteTests
 
     Private Shared Function SelveLiaDB() As AdDBSelveLia
         Dim db As New AdDBSelveLia
-        db.InitializeWithConnectionString(StandIn.SelveLia)
+        db.InitializeWithConnectionString(ConnectionString("SelveLia"))
         Return db
     End Function
 
     ''' <summary>The decoded Parametri of the document's records, in the order they were written.</summary>
     Private Shared Function Records(ByVal numero As String) As List(Of String())
-        Return Query("SELECT Parametri FROM SharePointEtichette WHERE AmbienteDiEsecuzione = @0 AND Serie = 'FA' AND Numero = @1 ORDER BY Tick", Ambiente, numero).
+        Return Query("SelveLia", "SELECT Parametri FROM SharePointEtichette WHERE AmbienteDiEsecuzione = @0 AND Serie = 'FA' AND Numero = @1 ORDER BY Tick", Ambiente, numero).
             Rows.Cast(Of DataRow).Select(Function(r) EtichettaClass.FdGetStringaParametriDecodificata(CStr(r(0)))).ToList()
     End Function
 
@@ -70,7 +70,7 @@ Public Class EtichetteTests
         Assert.Equal("%PDF fattura " & numero, File.ReadAllText(destinazione))
 
         Dim bolla = NuovoFile("bolla.pdf", "%PDF bolla")
-        Assert.True(ArchiviazioneClass.AllegaDocumento(StandIn.SelveLia, Ambiente, "FA", numero, bolla, "Bolla di consegna", False, False, True, ""))
+        Assert.True(ArchiviazioneClass.AllegaDocumento(ConnectionString("SelveLia"), Ambiente, "FA", numero, bolla, "Bolla di consegna", False, False, True, ""))
 
         Dim righe = Records(numero)
         Assert.Equal(2, righe.Count)
@@ -94,15 +94,15 @@ Public Class EtichetteTests
         Dim sito = Setting("VELLELIO_SHAREPOINT_SITE")
         ' The site as its administrator leaves it: the library of purchase invoices with its fields
         ' (SharePointTabelleDettaglio) and the folder of the year, named for the environment (SpoolSharePoint).
-        Execute("DELETE FROM SharePointTabelleDettaglio WHERE Tabella = @0", Tabella)
+        Execute("SelveLia", "DELETE FROM SharePointTabelleDettaglio WHERE Tabella = @0", Tabella)
         Dim campi = {"PathOrigineFile", "NomeFileSuSharePoint", "NomeFilePadre", "Serie", "Numero"}
         For i = 0 To campi.Length - 1
-            Execute("INSERT INTO SharePointTabelleDettaglio (Tabella, Progressivo, Sequenza, Nome, Tipo, Descrizione, Richiesto, InDefaultView, TextLunghezzaMassima, TextDefault, NumberValoreMinimo, NumberValoreMassimo, NumberDecimaliNumero, NumberDefault, DateTimeSoloData, DateTimeDefault, BooleanDefault) " &
+            Execute("SelveLia", "INSERT INTO SharePointTabelleDettaglio (Tabella, Progressivo, Sequenza, Nome, Tipo, Descrizione, Richiesto, InDefaultView, TextLunghezzaMassima, TextDefault, NumberValoreMinimo, NumberValoreMassimo, NumberDecimaliNumero, NumberDefault, DateTimeSoloData, DateTimeDefault, BooleanDefault) " &
                     "VALUES (@0, @1, @1, @2, 'Text', @2, @3, 1, 255, '', 0, 0, 0, 0, 0, @4, 0)", Tabella, i + 1, campi(i), i <> 2, New Date(2024, 1, 1))
         Next
-        Execute("INSERT INTO SpoolSharePoint (AmbienteDiEsecuzione, Tabella, Cartella, Sequenza, Descrizione, Sito, NomeUtente) VALUES (@0, @1, @2, 0, 'Fatture di acquisto', @3, @4)",
+        Execute("SelveLia", "INSERT INTO SpoolSharePoint (AmbienteDiEsecuzione, Tabella, Cartella, Sequenza, Descrizione, Sito, NomeUtente) VALUES (@0, @1, @2, 0, 'Fatture di acquisto', @3, @4)",
                 Ambiente, Tabella, cartella, sito, Utente)
-        SharepointWebServiceClass.SharePointInitialize(StandIn.SelveLia, sito, True, Utente)
+        SharepointWebServiceClass.SharePointInitialize(ConnectionString("SelveLia"), sito, True, Utente)
         If SharepointWebServiceClass.LibraryExist(SharepointWebServiceClass.listService, Tabella) <> "" Then
             Assert.True(SharepointWebServiceClass.LibraryCreate(SharepointWebServiceClass.listService, Tabella, "Fatture di acquisto", SharepointWebServiceClass.LibraryTemplateID, True))
         End If
@@ -115,7 +115,7 @@ Public Class EtichetteTests
         Dim tick = EtichettaClass.FdGeneraRecordFattureSuDB(SelveLiaDB(), Ambiente, Tabella, Fattura(numero, cartella), vecchio, True, message)
         Assert.True(tick > 0, message)
         Dim scansione = NuovoFile("scan.pdf", "%PDF fattura " & numero)
-        Assert.True(ArchiviazioneClass.ArchiviaSuSharepointDocumentoGenerico(StandIn.SelveLia, tick, scansione, True, False, True, True, message, ""), message)
+        Assert.True(ArchiviazioneClass.ArchiviaSuSharepointDocumentoGenerico(ConnectionString("SelveLia"), tick, scansione, True, False, True, True, message, ""), message)
 
         Dim nome = "FA_" & numero & ".pdf"
         Assert.Equal("%PDF fattura " & numero, File.ReadAllText(Path.Combine(Setting("VELLELIO_SHAREPOINT_ROOT"), Tabella, cartella, nome)))
@@ -186,8 +186,8 @@ Public Class EtichetteTests
         Login()
         Dim numero = NuovoNumero()
         Dim destinazione = ArchiviaInCartella(numero)
-        Assert.True(ArchiviazioneClass.AllegaDocumento(StandIn.SelveLia, Ambiente, "FA", numero, NuovoFile("bolla.pdf", "%PDF bolla"), "Bolla", False, False, True, ""))
-        Assert.True(ArchiviazioneClass.AllegaDocumento(StandIn.SelveLia, Ambiente, "FA", numero, NuovoFile("ordine.pdf", "%PDF ordine"), "Ordine", False, False, True, ""))
+        Assert.True(ArchiviazioneClass.AllegaDocumento(ConnectionString("SelveLia"), Ambiente, "FA", numero, NuovoFile("bolla.pdf", "%PDF bolla"), "Bolla", False, False, True, ""))
+        Assert.True(ArchiviazioneClass.AllegaDocumento(ConnectionString("SelveLia"), Ambiente, "FA", numero, NuovoFile("ordine.pdf", "%PDF ordine"), "Ordine", False, False, True, ""))
 
         Dim documento As String = Nothing
         Dim allegati As New List(Of String)
@@ -199,7 +199,7 @@ Public Class EtichetteTests
                     allegati.Add(elenco.FdRowAt(i)(VisualizzazioneClass.ColumnNameFileName) & " " & elenco.FdRowAt(i)(VisualizzazioneClass.ColumnNameDescription) & " " & elenco.FdRowAt(i)(VisualizzazioneClass.ColumnNameArchiviationPath))
                 Next
             End Sub,
-            Sub() VisualizzazioneClass.VisualizzaDocumenti(StandIn.SelveLia, Ambiente, "FA", numero, False),
+            Sub() VisualizzazioneClass.VisualizzaDocumenti(ConnectionString("SelveLia"), Ambiente, "FA", numero, False),
             "FdLeggiSalvaImpostazioniForm")
 
         Dim cartella = Path.GetDirectoryName(destinazione)

@@ -136,21 +136,21 @@ Public Class ReportActionsTests
         ' The program queues the file itself, on the first active print server (no server named).
         Const server As String = "Stampe013"
         AddSpoolServer(server, "")
-        Execute("UPDATE SpoolServer SET StampaServerTipo = 'Windows', StampaServerNome = @1, Sequenza = -1 WHERE Server = @0", server, server)
-        Execute("DELETE FROM SpoolStampanti WHERE Server = @0", server)
-        Execute("INSERT INTO SpoolStampanti (Server, Stampante, Tipo, Descrizione, Attiva) VALUES (@0, 'PDF', 'Windows', 'Ufficio', 1)", server)
+        Execute("SelveLia", "UPDATE SpoolServer SET StampaServerTipo = 'Windows', StampaServerNome = @1, Sequenza = -1 WHERE Server = @0", server, server)
+        Execute("SelveLia", "DELETE FROM SpoolStampanti WHERE Server = @0", server)
+        Execute("SelveLia", "INSERT INTO SpoolStampanti (Server, Stampante, Tipo, Descrizione, Attiva) VALUES (@0, 'PDF', 'Windows', 'Ufficio', 1)", server)
         Dim file = Path.Combine(NewFolder("differita"), "ordine.pdf")
         IO.File.WriteAllText(file, "%PDF ordine in differita")
 
         Dim id = AccodamentoStampaClass.Accoda("", "PDF", "Ordine 42", file, Utente, copieNumero:=2)
 
-        Dim stampa = Query("SELECT * FROM SpoolStampe WHERE ID = @0", id)
+        Dim stampa = Query("SelveLia", "SELECT * FROM SpoolStampe WHERE ID = @0", id)
         Assert.Equal(1, stampa.Rows.Count)
         Assert.Equal(server, stampa.Rows(0)("Server"))
         Assert.Equal("PDF", stampa.Rows(0)("Stampante"))
         Assert.Equal(2, stampa.Rows(0)("CopieNumero"))
         Assert.Equal("Ordine 42", stampa.Rows(0)("Descrizione"))
-        Dim dettaglio = Query("SELECT * FROM SpoolStampeDettaglio WHERE ID = @0", id)
+        Dim dettaglio = Query("SelveLia", "SELECT * FROM SpoolStampeDettaglio WHERE ID = @0", id)
         Assert.Equal(file, dettaglio.Rows.Cast(Of DataRow).Single()("PathENomeOriginale"))
         Assert.Equal(IO.File.ReadAllBytes(file), CType(dettaglio.Rows(0)("Dati"), Byte()))
     End Sub
@@ -161,7 +161,7 @@ Public Class ReportActionsTests
         AddSpoolServer(Utente, "")
         Dim categoria = "Risposta" & Guid.NewGuid.ToString("N").Substring(0, 8)
         For Each deposito In {1, 2}
-            QueryOn("VellelioCommerce", "INSERT INTO Parametri (Categoria, Parametro, Deposito, Postazione, ValoreStringa) VALUES (@0, 'Ordine', @1, 'P1', 'inviato')", categoria, deposito)
+            Execute("VellelioCommerce", "INSERT INTO Parametri (Categoria, Parametro, Deposito, Postazione, ValoreStringa) VALUES (@0, 'Ordine', @1, 'P1', 'inviato')", categoria, deposito)
         Next
 
         ' The mail carries, for its reply, the record it is about and the values to write there.
@@ -188,7 +188,7 @@ Public Class ReportActionsTests
         Dim esito = AggiornaCampiDatabaseClass.Aggiorna(struttura)
         Assert.True(esito = "Aggiornamento tabella Parametri eseguito con successo", esito)
 
-        Dim righe = QueryOn("VellelioCommerce", "SELECT * FROM Parametri WHERE Categoria = @0 ORDER BY Deposito", categoria)
+        Dim righe = Query("VellelioCommerce", "SELECT * FROM Parametri WHERE Categoria = @0 ORDER BY Deposito", categoria)
         Assert.Equal("confermato", righe.Rows(0)("ValoreStringa"))
         Assert.Equal(42, righe.Rows(0)("ValoreIntero"))
         Assert.Equal(True, righe.Rows(0)("ValoreBooleano"))
@@ -201,7 +201,7 @@ Public Class ReportActionsTests
         struttura.nomeCampoChiave2 = ""
         struttura.valoreCampoStringa = "sovrascritto"
         Assert.Contains("Troppi record selezionati per l'aggiornamento (2)", AggiornaCampiDatabaseClass.Aggiorna(struttura))
-        Assert.Equal(0, QueryOn("VellelioCommerce", "SELECT * FROM Parametri WHERE Categoria = @0 AND ValoreStringa = 'sovrascritto'", categoria).Rows.Count)
+        Assert.Equal(0, Query("VellelioCommerce", "SELECT * FROM Parametri WHERE Categoria = @0 AND ValoreStringa = 'sovrascritto'", categoria).Rows.Count)
     End Sub
 
 End Class

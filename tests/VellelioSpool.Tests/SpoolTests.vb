@@ -60,12 +60,12 @@ Public Class SpoolTests
             Assert.Empty(operatore.Messaggi)
         End Using
 
-        Dim mail = Query("SELECT * FROM SpoolMail WHERE MailOggetto = @0", oggetto)
+        Dim mail = Query("SelveLia", "SELECT * FROM SpoolMail WHERE MailOggetto = @0", oggetto)
         Assert.Equal(1, mail.Rows.Count)
         Assert.Equal(Utente, mail.Rows(0)("ServerSpool"))
         Assert.Equal("cliente@example.org", mail.Rows(0)("MailDestinatario"))
         Assert.Equal("agente@example.org", mail.Rows(0)("MailCC"))
-        Dim dettaglio = Query("SELECT * FROM SpoolMailDettaglio WHERE ID = @0", mail.Rows(0)("ID"))
+        Dim dettaglio = Query("SelveLia", "SELECT * FROM SpoolMailDettaglio WHERE ID = @0", mail.Rows(0)("ID"))
         Assert.Equal(1, dettaglio.Rows.Count)
         Dim allegato = Path.Combine(cartella, "ordine.pdf")
         Assert.Equal(allegato, dettaglio.Rows(0)("PathENomeOriginale"))
@@ -108,7 +108,7 @@ Public Class SpoolTests
             Assert.Equal(installate(0), controllo.FdPrinterName)
         End Using
 
-        Dim riga = QueryOn("VellelioCommerce", "SELECT ValoreStringa, Deposito FROM Parametri WHERE Categoria = @0 AND Parametro = @1 AND Postazione = @2", "Spool013", parametro, Utente)
+        Dim riga = Query("VellelioCommerce", "SELECT ValoreStringa, Deposito FROM Parametri WHERE Categoria = @0 AND Parametro = @1 AND Postazione = @2", "Spool013", parametro, Utente)
         Assert.Equal(1, riga.Rows.Count)
         Assert.Equal(installate(0), riga.Rows(0)("ValoreStringa"))
         Assert.Equal(-1, riga.Rows(0)("Deposito"))
@@ -120,7 +120,7 @@ Public Class SpoolTests
         Const destinatario As String = "spool013b"
         AddUser(destinatario)
         Dim oggetto = "Riunione " & Guid.NewGuid.ToString("N")
-        Execute("DELETE FROM SpoolPopUp WHERE Destinatario = @0", destinatario)
+        Execute("SelveLia", "DELETE FROM SpoolPopUp WHERE Destinatario = @0", destinatario)
 
         ' The sender sends to the recipient preset in the form, then closes it.
         Dim risposte As New Dictionary(Of String, Action(Of Form)) From {
@@ -133,7 +133,7 @@ Public Class SpoolTests
             VisualizzaPopUpClass.Invia(SelveLiaDB(), Utente, destinatario, "Avviso", oggetto, "Alle 15 in sala riunioni.", PopupManagementClass.FdColoriPopUpEnum.Giallo)
             Assert.Contains("Messaggio accodato correttamente", operatore.Messaggi.Single())
         End Using
-        Dim coda = Query("SELECT * FROM SpoolPopUp WHERE Destinatario = @0", destinatario)
+        Dim coda = Query("SelveLia", "SELECT * FROM SpoolPopUp WHERE Destinatario = @0", destinatario)
         Assert.Equal(1, coda.Rows.Count)
         Assert.Equal(oggetto, coda.Rows(0)("Oggetto"))
         Assert.Equal("Giallo", coda.Rows(0)("Colore"))
@@ -151,7 +151,7 @@ Public Class SpoolTests
             Assert.False(VisualizzaPopUpClass.Inizializza("Altro gestore", SelveLiaDB(), destinatario))
             Assert.True(VisualizzaPopUpClass.Inizializza("Vellelio.MenuUI", SelveLiaDB(), destinatario))
             Dim limite = Now.AddSeconds(20)
-            Do While (Not File.Exists(ricevuto) OrElse Query("SELECT * FROM SpoolPopUp WHERE Destinatario = @0 AND Ricevuto IS NOT NULL", destinatario).Rows.Count = 0) AndAlso Now < limite
+            Do While (Not File.Exists(ricevuto) OrElse Query("SelveLia", "SELECT * FROM SpoolPopUp WHERE Destinatario = @0 AND Ricevuto IS NOT NULL", destinatario).Rows.Count = 0) AndAlso Now < limite
                 Threading.Thread.Sleep(200)
             Loop
         Finally
@@ -167,7 +167,7 @@ Public Class SpoolTests
         Assert.Equal(PopupManagementClass.FdColoriPopUpEnum.Giallo, popup.colore)
         ' The server's timing stands for the message's own zero.
         Assert.Equal(3000, popup.pausaMillisecondi)
-        Assert.Equal(1, Query("SELECT * FROM SpoolPopUp WHERE Destinatario = @0 AND Ricevuto IS NOT NULL", destinatario).Rows.Count)
+        Assert.Equal(1, Query("SelveLia", "SELECT * FROM SpoolPopUp WHERE Destinatario = @0 AND Ricevuto IS NOT NULL", destinatario).Rows.Count)
     End Sub
 
 End Class

@@ -1,5 +1,3 @@
-Imports System.Data.SqlClient
-Imports System.IO
 Imports System.Windows.Forms
 
 <Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
@@ -9,47 +7,14 @@ Imports System.Windows.Forms
 ''' (VELLELIO_SQL_*), CUPS with its PDF printers; the user of these tests and its environment, as
 ''' Env.Initialize leaves them.
 ''' </summary>
-Friend Module StandIn
+Friend Module SpoolStandIn
 
     Public Const Utente As String = "spool013"
 
-    Function Setting(ByVal name As String) As String
-        Dim value = Environment.GetEnvironmentVariable(name)
-        If String.IsNullOrEmpty(value) Then Throw New InvalidOperationException(name & " is not set: run the tests with bash .ci/test, which starts the hosts.")
-        Return value
-    End Function
-
-    Function ConnectionString(ByVal catalog As String) As String
-        Return "Data Source=" & Setting("VELLELIO_SQL_DATASOURCE") & ";Initial Catalog=" & catalog & ";User ID=" & Setting("VELLELIO_SQL_USER") & ";Password=" & Setting("VELLELIO_SQL_PASSWORD")
-    End Function
-
-    ''' <summary>Runs one statement on SelveLia, its values as parameters @0, @1...</summary>
-    Sub Execute(ByVal statement As String, ParamArray values() As Object)
-        Query(statement, values)
-    End Sub
-
-    Function Query(ByVal statement As String, ParamArray values() As Object) As DataTable
-        Return QueryOn("SelveLia", statement, values)
-    End Function
-
-    Function QueryOn(ByVal catalog As String, ByVal statement As String, ParamArray values() As Object) As DataTable
-        Using connection As New SqlConnection(ConnectionString(catalog))
-            connection.Open()
-            Using command As New SqlCommand(statement, connection)
-                For i As Integer = 0 To values.Length - 1
-                    command.Parameters.AddWithValue("@" & i, values(i))
-                Next
-                Dim table As New DataTable
-                table.Load(command.ExecuteReader())
-                Return table
-            End Using
-        End Using
-    End Function
-
     ''' <summary>A user of environment Spool013 (personality Utente).</summary>
     Sub AddUser(ByVal user As String)
-        Execute("DELETE FROM CfgNomiUtenti_AmbientiDiEsecuzione WHERE NomeUtente = @0", user)
-        Execute("INSERT INTO CfgNomiUtenti_AmbientiDiEsecuzione (NomeUtente, AmbienteDiEsecuzione, AmbienteDiEsecuzioneInUso, Attivo, SelezioneSoloDaMenu, LoginAliasAmmesso, CambioDiIdentitaAmmesso, WorkDate, WorkDateManual, Lingua, Personalita) VALUES (@0, @1, 1, 1, 0, 1, 0, @2, 0, @3, @4)",
+        Execute("SelveLia", "DELETE FROM CfgNomiUtenti_AmbientiDiEsecuzione WHERE NomeUtente = @0", user)
+        Execute("SelveLia", "INSERT INTO CfgNomiUtenti_AmbientiDiEsecuzione (NomeUtente, AmbienteDiEsecuzione, AmbienteDiEsecuzioneInUso, Attivo, SelezioneSoloDaMenu, LoginAliasAmmesso, CambioDiIdentitaAmmesso, WorkDate, WorkDateManual, Lingua, Personalita) VALUES (@0, @1, 1, 1, 0, 1, 0, @2, 0, @3, @4)",
                 user, "Spool013", New Date(2024, 1, 1), "IT", "Utente")
     End Sub
 
@@ -61,40 +26,27 @@ Friend Module StandIn
     ''' </summary>
     Sub Login()
         If _initialized Then Return
-        Execute("DELETE FROM CfgNomiUtenti_AmbientiDiEsecuzione WHERE AmbienteDiEsecuzione = @0", "Spool013")
-        Execute("DELETE FROM CfgAmbientiDiEsecuzione_MnemoniciDatabases WHERE AmbienteDiEsecuzione = @0", "Spool013")
-        Execute("DELETE FROM CfgMnemoniciDatabases WHERE MnemonicoDatabase IN (@0, @1)", "Spool013SelveLia", "Spool013Commerce")
-        Execute("DELETE FROM CfgAmbientiDiEsecuzione WHERE AmbienteDiEsecuzione = @0", "Spool013")
-        Execute("INSERT INTO CfgAmbientiDiEsecuzione (AmbienteDiEsecuzione, Descrizione, MostraInStatusBar) VALUES (@0, @0, 1)", "Spool013")
+        Execute("SelveLia", "DELETE FROM CfgNomiUtenti_AmbientiDiEsecuzione WHERE AmbienteDiEsecuzione = @0", "Spool013")
+        Execute("SelveLia", "DELETE FROM CfgAmbientiDiEsecuzione_MnemoniciDatabases WHERE AmbienteDiEsecuzione = @0", "Spool013")
+        Execute("SelveLia", "DELETE FROM CfgMnemoniciDatabases WHERE MnemonicoDatabase IN (@0, @1)", "Spool013SelveLia", "Spool013Commerce")
+        Execute("SelveLia", "DELETE FROM CfgAmbientiDiEsecuzione WHERE AmbienteDiEsecuzione = @0", "Spool013")
+        Execute("SelveLia", "INSERT INTO CfgAmbientiDiEsecuzione (AmbienteDiEsecuzione, Descrizione, MostraInStatusBar) VALUES (@0, @0, 1)", "Spool013")
         For Each m In {({"Spool013SelveLia", "SelveLia", "SelveLia"}), ({"Spool013Commerce", "VellelioCommerce", "VellelioCommerce"})}
-            Execute("INSERT INTO CfgMnemoniciDatabases (MnemonicoDatabase, Descrizione, TipoConnessione, StringaDiConnessione, UtilizzoDatabase, Attivo, Aggiornabile, Owner) VALUES (@0, @0, 0, @1, @2, 1, 1, @3)",
+            Execute("SelveLia", "INSERT INTO CfgMnemoniciDatabases (MnemonicoDatabase, Descrizione, TipoConnessione, StringaDiConnessione, UtilizzoDatabase, Attivo, Aggiornabile, Owner) VALUES (@0, @0, 0, @1, @2, 1, 1, @3)",
                     m(0), "Provider=SQLOLEDB.1;Integrated Security=SSPI;Persist Security Info=False;Initial Catalog=" & m(2) & ";Data Source=" & Setting("VELLELIO_SQL_DATASOURCE"), m(1), "Vellelio")
-            Execute("INSERT INTO CfgAmbientiDiEsecuzione_MnemoniciDatabases (AmbienteDiEsecuzione, MnemonicoDatabase) VALUES (@0, @1)", "Spool013", m(0))
+            Execute("SelveLia", "INSERT INTO CfgAmbientiDiEsecuzione_MnemoniciDatabases (AmbienteDiEsecuzione, MnemonicoDatabase) VALUES (@0, @1)", "Spool013", m(0))
         Next
         AddUser(Utente)
-
-        Dim file = Path.Combine(NewFolder("settings"), "Vellelio310System.xml")
-        Vellelio.Configuration.SettingsClass.Save(New Vellelio.Configuration.SettingsClass With {
-            .ServerName = Setting("VELLELIO_SQL_DATASOURCE"),
-            .ConfigurationDatabaseName = "SelveLia",
-            .AuthenticationType = Vellelio.Configuration.Enums.AuthenticationTypeEnum.SQLServerAuthentication,
-            .SQLUser = Setting("VELLELIO_SQL_USER"),
-            .SQLPassword = Setting("VELLELIO_SQL_PASSWORD"),
-            .AliasUser = Utente,
-            .MenuSelectionOnly = False}, file)
-        Vellelio.Configuration.Env.Reset()
         ' The programs with report forms are the commerce ones.
         Vellelio.Configuration.Env.ApplicationDatabaseUse = "VellelioCommerce"
-        Vellelio.Configuration.DatabaseClass.databasesForExecutionEnvironmentInUse_Loaded = False
-        Vellelio.Configuration.Env.User.LoadUserSettings(file)
-        Vellelio.Configuration.Env.User.Name = Vellelio.Configuration.Env.User.Settings.AliasUser
+        LoadUser(Utente)
         _initialized = True
     End Sub
 
     ''' <summary>SelveLia through the program's typed data layer, with the user's SQL login.</summary>
     Function SelveLiaDB() As SelveLia.DB.AdDBSelveLia
         Dim db As New SelveLia.DB.AdDBSelveLia
-        db.InitializeWithConnectionString("Provider=SQLOLEDB.1;" & ConnectionString("SelveLia"))
+        db.InitializeWithConnectionString(ConnectionString("SelveLia"))
         Return db
     End Function
 
@@ -103,7 +55,7 @@ Friend Module StandIn
     ''' popUpGestore every pulse of one second).
     ''' </summary>
     Sub AddSpoolServer(ByVal server As String, ByVal popUpGestore As String)
-        Execute("DELETE FROM SpoolServer WHERE Server = @0", server)
+        Execute("SelveLia", "DELETE FROM SpoolServer WHERE Server = @0", server)
         Dim columns As New Dictionary(Of String, Object) From {
             {"Server", server}, {"Sequenza", 0}, {"OperativitaTipo", "PopUp"}, {"PulsazioniIntervalloMillisecondi", 1000},
             {"AdobeReaderPath", ""}, {"PopUpPulsazioni", 1}, {"PopUpGestoreNome", popUpGestore}, {"PopUpMovimentoMillisecondi", 15}, {"PopUpPausaMillisecondi", 3000},
@@ -117,15 +69,9 @@ Friend Module StandIn
             {"FaxMessaggioOggetto", ""}, {"FaxInvioPulsazioni", 1}, {"FaxInviatiCheckPulsazioni", 1}, {"FaxProcessiDaChiudere", ""},
             {"FaxInattivitaProcessKillPulsazioni", 1}, {"StampaServerTipo", ""}, {"StampaServerNome", ""}, {"StampaInvioPulsazioni", 1}, {"Attivo", True}}
         Dim names = columns.Keys.ToArray()
-        Execute("INSERT INTO SpoolServer (" & String.Join(", ", names) & ") VALUES (" & String.Join(", ", names.Select(Function(n, i) "@" & i)) & ")",
+        Execute("SelveLia", "INSERT INTO SpoolServer (" & String.Join(", ", names) & ") VALUES (" & String.Join(", ", names.Select(Function(n, i) "@" & i)) & ")",
                 names.Select(Function(n) columns(n)).ToArray())
     End Sub
-
-    Function NewFolder(ByVal prefix As String) As String
-        Dim folder = Path.Combine(Path.GetTempPath, prefix & "-" & Guid.NewGuid.ToString("N"))
-        Directory.CreateDirectory(folder)
-        Return folder
-    End Function
 
     ''' <summary>
     ''' Answers, as a user would, the forms that open on this thread while a job runs: each form once, by

@@ -13,7 +13,7 @@ Public Class PackageDeployTests
 
     <Fact>
     Public Sub ThePackageFilesAreStoredAfterItsUpdateProgramAndKeptWhenTheProgramFails()
-        Dim user = StandIn.UseNewUser("ut8")
+        Dim user = Logins.UseNewUser("ut8")
         Dim folder = Path.Combine(Path.GetTempPath, user)
         Directory.CreateDirectory(folder)
         Try
@@ -61,7 +61,7 @@ Public Class PackageDeployTests
             For Each table In {"VellelioPackagesBinaryDettaglio", "VellelioPackagesBinary"}
                 StandIn.Execute("SelveLia", "DELETE FROM " & table & " WHERE Utilizzo = @0", user)
             Next
-            StandIn.ForgetUser(user)
+            Logins.ForgetUser(user)
             Directory.Delete(folder, True)
         End Try
     End Sub

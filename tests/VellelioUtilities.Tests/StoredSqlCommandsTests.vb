@@ -14,7 +14,7 @@ Public Class StoredSqlCommandsTests
 
     Private ReadOnly _categoria As String = StandIn.NewName("UT10_")
     ' The search controls read and save their layouts for the user of Env.
-    Private ReadOnly _user As String = StandIn.UseNewUser("ut10")
+    Private ReadOnly _user As String = Logins.UseNewUser("ut10")
     ' The new user has no saved layout: each search control offers those of other contexts, and the
     ' user goes on without one (Annulla).
     Private ReadOnly _layouts As New Timer With {.Interval = 100}
@@ -37,7 +37,7 @@ Public Class StoredSqlCommandsTests
     Public Sub Dispose() Implements IDisposable.Dispose
         _layouts.Dispose()
         StandIn.Execute("SelveLia", "DELETE FROM VellelioComandiSQL WHERE Categoria = @0", _categoria)
-        StandIn.ForgetUser(_user)
+        Logins.ForgetUser(_user)
     End Sub
 
     ''' <summary>SelveLia with the SQL login kept in the string, as the programs' strings are (the stored commands' search opens its own connection from it).</summary>
