@@ -31,6 +31,7 @@ CREATE OR REPLACE FUNCTION sys.charindex(f text, s text, start int) RETURNS int 
   SELECT CASE WHEN strpos(substr(s, greatest(start, 1)), f) = 0 THEN 0 ELSE strpos(substr(s, greatest(start, 1)), f) + greatest(start, 1) - 1 END $$;
 CREATE OR REPLACE FUNCTION sys.db_name() RETURNS varchar(128) LANGUAGE sql STABLE AS $$ SELECT current_database()::varchar(128) $$;
 CREATE OR REPLACE FUNCTION sys.suser_sname() RETURNS varchar(128) LANGUAGE sql STABLE AS $$ SELECT session_user::varchar(128) $$;
+CREATE OR REPLACE FUNCTION sys.newid() RETURNS uuid LANGUAGE sql VOLATILE AS $$ SELECT gen_random_uuid() $$;
 
 
 
@@ -134,6 +135,19 @@ BEGIN
   END IF;
 END $$;
 
+-- The types table columns were declared with, where PostgreSQL keeps one type for several (varchar and nvarchar,
+-- char and nchar, text, ntext and image and the (max) types, numeric and decimal), and ROWGUIDCOL.
+CREATE TABLE IF NOT EXISTS sys.tsql_column_types (relid oid NOT NULL, attnum int NOT NULL, name varchar(128) NOT NULL,
+  is_rowguidcol boolean NOT NULL, PRIMARY KEY (relid, attnum));
+GRANT ALL ON sys.tsql_column_types TO PUBLIC;
+CREATE OR REPLACE FUNCTION sys.save_column_types(p_table text, p_columns text[], p_types text[], p_rowguidcol boolean[]) RETURNS void LANGUAGE sql AS $$
+  INSERT INTO sys.tsql_column_types
+  SELECT a.attrelid, a.attnum, u.type, u.rowguidcol FROM unnest(p_columns, p_types, p_rowguidcol) AS u(col, type, rowguidcol)
+  JOIN pg_attribute a ON lower(a.attname) = lower(u.col) AND a.attnum > 0 AND NOT a.attisdropped
+  JOIN pg_class c ON c.oid = a.attrelid JOIN pg_namespace n ON n.oid = c.relnamespace
+  WHERE n.nspname = 'dbo' AND c.relkind IN ('r', 'p') AND lower(c.relname) = lower(p_table)
+  ON CONFLICT (relid, attnum) DO UPDATE SET name = EXCLUDED.name, is_rowguidcol = EXCLUDED.is_rowguidcol $$;
+
 -- The T-SQL type of a PostgreSQL column type (the domains sys.bit, sys.tinyint, sys.money stand for SQL Server's).
 CREATE OR REPLACE FUNCTION sys.tsql_type_name(t oid, typmod int) RETURNS varchar(128) LANGUAGE sql STABLE AS $$
   SELECT (CASE
@@ -150,7 +164,8 @@ CREATE OR REPLACE FUNCTION sys.tsql_type_name(t oid, typmod int) RETURNS varchar
 DROP VIEW IF EXISTS sys.sql_modules, sys.sysobjects, sys.tables, sys.views, sys.procedures, sys.triggers, sys.foreign_keys,
   sys.foreign_key_columns, sys.key_constraints, sys.check_constraints, sys.default_constraints, sys.identity_columns,
   sys.computed_columns, sys.sql_expression_dependencies, sys.index_columns, sys.indexes, sys.columns, sys.types,
-  sys.databases, sys.database_files, sys.sysprocesses, sys.schemas, sys.objects CASCADE;
+  sys.databases, sys.database_files, sys.sysprocesses, sys.schemas, sys.objects, sys.syscolumns, sys.systypes, sys.sysindexes,
+  sys.sysindexkeys CASCADE;
 
 CREATE VIEW sys.default_constraints AS
   SELECT COALESCE(dn.name, 'DF_' || c.relname || '_' || a.attname)::varchar(128) AS name, d.oid::int AS object_id,
@@ -220,20 +235,23 @@ CREATE VIEW sys.columns AS
   SELECT a.attrelid::int AS object_id, a.attname::varchar(128) AS name, a.attnum::int AS column_id,
          ty.system_type_id, ty.user_type_id,
          (CASE WHEN ty.name IN ('nvarchar', 'nchar') THEN (CASE WHEN a.atttypmod > 4 THEN (a.atttypmod - 4) * 2 ELSE -1 END)
+               WHEN ty.name IN ('varchar', 'char') THEN (CASE WHEN a.atttypmod > 4 THEN a.atttypmod - 4 ELSE -1 END)
                WHEN ty.name = 'varbinary' THEN -1
-               WHEN ty.name = 'decimal' THEN (CASE WHEN a.atttypmod < 4 THEN 17 WHEN ((a.atttypmod - 4) >> 16) <= 9 THEN 5
+               WHEN ty.name IN ('decimal', 'numeric') THEN (CASE WHEN a.atttypmod < 4 THEN 17 WHEN ((a.atttypmod - 4) >> 16) <= 9 THEN 5
                                                    WHEN ((a.atttypmod - 4) >> 16) <= 19 THEN 9 WHEN ((a.atttypmod - 4) >> 16) <= 28 THEN 13 ELSE 17 END)
                ELSE ty.max_length END)::smallint AS max_length,
-         (CASE WHEN ty.name = 'decimal' THEN (CASE WHEN a.atttypmod < 4 THEN 38 ELSE ((a.atttypmod - 4) >> 16) & 65535 END)
+         (CASE WHEN ty.name IN ('decimal', 'numeric') THEN (CASE WHEN a.atttypmod < 4 THEN 38 ELSE ((a.atttypmod - 4) >> 16) & 65535 END)
                ELSE ty.precision END)::sys.tinyint AS precision,
-         (CASE WHEN ty.name = 'decimal' THEN (CASE WHEN a.atttypmod < 4 THEN 0 ELSE (a.atttypmod - 4) & 65535 END)
+         (CASE WHEN ty.name IN ('decimal', 'numeric') THEN (CASE WHEN a.atttypmod < 4 THEN 0 ELSE (a.atttypmod - 4) & 65535 END)
                ELSE ty.scale END)::sys.tinyint AS scale,
-         (CASE WHEN ty.name IN ('nvarchar', 'nchar') THEN 'SQL_Latin1_General_CP1_CI_AS' END)::varchar(128) AS collation_name,
+         (CASE WHEN ty.name IN ('nvarchar', 'nchar', 'varchar', 'char', 'text', 'ntext') THEN 'SQL_Latin1_General_CP1_CI_AS' END)::varchar(128) AS collation_name,
          (NOT a.attnotnull)::int::sys.bit AS is_nullable, (a.attidentity <> '')::int::sys.bit AS is_identity,
-         (a.attgenerated <> '')::int::sys.bit AS is_computed, 0::sys.bit AS is_rowguidcol,
+         (a.attgenerated <> '')::int::sys.bit AS is_computed, COALESCE(ct.is_rowguidcol, false)::int::sys.bit AS is_rowguidcol,
          COALESCE(d.oid::int, 0) AS default_object_id
   FROM pg_attribute a JOIN pg_class c ON c.oid = a.attrelid JOIN pg_namespace n ON n.oid = c.relnamespace
-  JOIN sys.types ty ON ty.name = sys.tsql_type_name(a.atttypid, a.atttypmod) AND ty.user_type_id = ty.system_type_id
+  LEFT JOIN sys.tsql_column_types ct ON ct.relid = a.attrelid AND ct.attnum = a.attnum
+  JOIN sys.types ty ON ty.name = (CASE WHEN ct.name IN ('varchar', 'char', 'text', 'ntext', 'image', 'numeric') THEN ct.name
+                                       ELSE sys.tsql_type_name(a.atttypid, a.atttypmod) END) AND ty.user_type_id = ty.system_type_id
   LEFT JOIN pg_attrdef d ON d.adrelid = a.attrelid AND d.adnum = a.attnum AND a.attgenerated = ''
   WHERE n.nspname = 'dbo' AND c.relkind IN ('r', 'p', 'v') AND a.attnum > 0 AND NOT a.attisdropped;
 
@@ -252,7 +270,7 @@ CREATE VIEW sys.computed_columns AS
 
 CREATE VIEW sys.indexes AS
   SELECT i.indrelid::int AS object_id, ic.relname::varchar(128) AS name,
-         (row_number() OVER (PARTITION BY i.indrelid ORDER BY i.indisprimary DESC, i.indexrelid))::int AS index_id,
+         (CASE WHEN i.indisprimary THEN 1 ELSE 1 + row_number() OVER (PARTITION BY i.indrelid, i.indisprimary ORDER BY i.indexrelid) END)::int AS index_id,
          (CASE WHEN i.indisprimary THEN 1 ELSE 2 END)::sys.tinyint AS type,
          (CASE WHEN i.indisprimary THEN 'CLUSTERED' ELSE 'NONCLUSTERED' END)::varchar(60) AS type_desc,
          i.indisunique::int::sys.bit AS is_unique, i.indisprimary::int::sys.bit AS is_primary_key,
@@ -267,6 +285,17 @@ CREATE VIEW sys.index_columns AS
          ((i.indoption[k.ordinality - 1] & 1) <> 0)::int::sys.bit AS is_descending_key, (k.ordinality > i.indnkeyatts)::int::sys.bit AS is_included_column
   FROM sys.indexes x JOIN pg_index i ON i.indexrelid = x.pg_index_oid
   CROSS JOIN LATERAL unnest(i.indkey::int2[]) WITH ORDINALITY AS k(attnum, ordinality);
+-- SQL Server 2000's catalog as 014's maintenance jobs read it: syscolumns joined with systypes on xtype,
+-- sysindexes (indid 1 = the clustered index, here the primary key's) with sysindexkeys; ids as in the views above.
+CREATE VIEW sys.syscolumns AS
+  SELECT name COLLATE sys.tsql_ci AS name, object_id AS id, system_type_id AS xtype, max_length AS length, precision AS xprec,
+         scale AS xscale, column_id::smallint AS colid, column_id::smallint AS colorder, is_nullable::int AS isnullable
+  FROM sys.columns;
+CREATE VIEW sys.systypes AS SELECT name, system_type_id AS xtype, user_type_id::smallint AS xusertype FROM sys.types;
+CREATE VIEW sys.sysindexes AS SELECT object_id AS id, index_id::smallint AS indid, name FROM sys.indexes;
+CREATE VIEW sys.sysindexkeys AS
+  SELECT object_id AS id, index_id::smallint AS indid, column_id::smallint AS colid, key_ordinal::smallint AS keyno
+  FROM sys.index_columns WHERE key_ordinal > 0;
 CREATE VIEW sys.key_constraints AS
   SELECT k.conname::varchar(128) AS name, k.oid::int AS object_id, k.conrelid::int AS parent_object_id,
          (CASE k.contype WHEN 'p' THEN 'PK' ELSE 'UQ' END)::char(2) AS type, x.index_id AS unique_index_id, 0::sys.bit AS is_system_named
@@ -377,6 +406,17 @@ BEGIN
     RAISE EXCEPTION USING ERRCODE = '42704', MESSAGE = format('Cannot drop the trigger ''%s'', because it does not exist or you do not have permission.', p_name);
   END IF;
   EXECUTE format('DROP TRIGGER %I ON %s', r.tgname, r.tgrelid::regclass);
+END $$;
+-- ENABLE|DISABLE TRIGGER name ON table.
+CREATE OR REPLACE FUNCTION sys.enable_trigger(p_name text, p_table text, p_enable boolean) RETURNS void LANGUAGE plpgsql AS $$
+DECLARE r record;
+BEGIN
+  SELECT t.tgname, t.tgrelid INTO r FROM pg_trigger t JOIN pg_class c ON c.oid = t.tgrelid JOIN pg_namespace n ON n.oid = c.relnamespace
+  WHERE n.nspname = 'dbo' AND NOT t.tgisinternal AND lower(t.tgname) = lower(p_name) AND lower(c.relname) = lower(p_table);
+  IF NOT FOUND THEN
+    RAISE EXCEPTION USING ERRCODE = '42704', MESSAGE = format('Cannot find the object "%s" because it does not exist or you do not have permissions.', p_name);
+  END IF;
+  EXECUTE format('ALTER TABLE %s %s TRIGGER %I', r.tgrelid::regclass, CASE WHEN p_enable THEN 'ENABLE' ELSE 'DISABLE' END, r.tgname);
 END $$;
 -- ALTER TABLE t DROP CONSTRAINT name: a constraint, or a default named as SQL Server names it.
 CREATE OR REPLACE FUNCTION sys.drop_constraint(p_table text, p_name text) RETURNS void LANGUAGE plpgsql AS $$

@@ -225,6 +225,30 @@ Friend Module Ddl
         Return result
     End Function
 
+    ''' <summary>The columns that CREATE TABLE, ALTER TABLE ADD and ALTER COLUMN declare: table, column, T-SQL type
+    ''' name, ROWGUIDCOL.</summary>
+    Public Function ColumnTypes(tokens As List(Of Tok)) As List(Of (Table As String, Column As String, Type As String, RowGuidCol As Boolean))
+        Dim result As New List(Of (Table As String, Column As String, Type As String, RowGuidCol As Boolean))
+        Dim nameEnd = Ddl.NameEnd(tokens, 2)
+        Dim items As List(Of List(Of Tok))
+        If tokens(0).IsWord("CREATE") Then
+            Dim open = tokens.FindIndex(Function(x) x.IsOp("("))
+            If open < 0 Then Return result
+            items = SplitItems(tokens, open + 1, MatchParen(tokens, open))
+        ElseIf nameEnd < tokens.Count AndAlso tokens(nameEnd).IsWord("ADD") Then
+            items = SplitItems(tokens, nameEnd + 1, tokens.Count)
+        ElseIf nameEnd + 2 < tokens.Count AndAlso tokens(nameEnd).IsWord("ALTER") AndAlso tokens(nameEnd + 1).IsWord("COLUMN") Then
+            items = New List(Of List(Of Tok)) From {tokens.GetRange(nameEnd + 2, tokens.Count - nameEnd - 2)}
+        Else
+            Return result
+        End If
+        For Each item In items
+            If item.Count < 2 OrElse IsConstraintStart(item) OrElse item(1).IsWord("AS") Then Continue For
+            result.Add((tokens(nameEnd - 1).Value, item(0).Value, TSqlType.Read(item, 1, False).BaseName, item.Exists(Function(x) x.IsWord("ROWGUIDCOL"))))
+        Next
+        Return result
+    End Function
+
     ''' <summary>DROP INDEX ix ON t and DROP INDEX t.ix become DROP INDEX ix.</summary>
     Public Function Drop(tokens As List(Of Tok)) As List(Of Tok)
         Dim t As New List(Of Tok)(tokens)

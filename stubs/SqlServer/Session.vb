@@ -519,6 +519,7 @@ Friend Class Session
                     Case "TABLE"
                         RunDdl(Ddl.CreateTable(s.Tokens), ctx)
                         SaveDefaultNames(s)
+                        SaveColumnTypes(s)
                     Case "VIEW"
                         RunDdl(Ddl.Clean(s.Tokens), ctx)
                         SaveModule(s, "V", ctx)
@@ -534,6 +535,7 @@ Friend Class Session
                             RunDdl(part, ctx)
                         Next
                         SaveDefaultNames(s)
+                        SaveColumnTypes(s)
                     Case "VIEW"
                         Dim t = Ddl.Clean(s.Tokens)
                         t(0) = New Tok(TokKind.Op, "CREATE OR REPLACE")
@@ -558,6 +560,7 @@ Friend Class Session
                 Else
                     RunDdl(Ddl.Drop(s.Tokens), ctx)
                 End If
+            Case "ENABLE", "DISABLE" : EnableTriggers(s)
             Case "SELECT", "INSERT", "UPDATE", "DELETE", "TRUNCATE", "WITH"
                 RunQuery(s.Tokens, ctx)
             Case "KILL"
@@ -999,6 +1002,18 @@ Friend Class Session
         Next
     End Sub
 
+    ''' <summary>The types the columns were declared with and ROWGUIDCOL, which sys.columns gives.</summary>
+    Private Sub SaveColumnTypes(s As TSqlStatement)
+        Dim types = Ddl.ColumnTypes(s.Tokens)
+        If types.Count = 0 Then Return
+        Dim tr As New Translation With {.Sql = "SELECT sys.save_column_types($1, $2, $3, $4)"}
+        tr.Params.Add(New PgParam With {.Value = types(0).Table, .Type = NpgsqlDbType.Text})
+        tr.Params.Add(New PgParam With {.Value = types.Select(Function(c) c.Column).ToArray(), .Type = NpgsqlDbType.Array Or NpgsqlDbType.Text})
+        tr.Params.Add(New PgParam With {.Value = types.Select(Function(c) c.Type).ToArray(), .Type = NpgsqlDbType.Array Or NpgsqlDbType.Text})
+        tr.Params.Add(New PgParam With {.Value = types.Select(Function(c) c.RowGuidCol).ToArray(), .Type = NpgsqlDbType.Array Or NpgsqlDbType.Boolean})
+        RunPg(tr, False)
+    End Sub
+
     Private Sub SaveModule(s As TSqlStatement, type As String, ctx As BatchContext)
         Dim name = s.Tokens(NameEnd(s.Tokens, 2) - 1).Value
         Dim text = StatementText(s, ctx)
@@ -1051,6 +1066,19 @@ Friend Class Session
             RunPg(tr, False)
         Next
         Catalog.Changed()
+    End Sub
+
+    ''' <summary>ENABLE|DISABLE TRIGGER [schema.]name, ... ON [schema.]table (sys.enable_trigger).</summary>
+    Private Sub EnableTriggers(s As TSqlStatement)
+        Dim onAt = s.Tokens.FindIndex(Function(x) x.IsWord("ON"))
+        If s.Word(1) <> "TRIGGER" OrElse onAt < 3 OrElse onAt + 1 >= s.Tokens.Count Then Throw New TSqlException(102, "Incorrect syntax near '" & s.Tokens(0).Value & "'.", 15)
+        For Each item In SplitTopLevel(s.Tokens.GetRange(2, onAt - 2))
+            Dim tr As New Translation With {.Sql = "SELECT sys.enable_trigger($1, $2, $3)"}
+            tr.Params.Add(New PgParam With {.Value = item(item.Count - 1).Value, .Type = NpgsqlDbType.Text})
+            tr.Params.Add(New PgParam With {.Value = s.Tokens(s.Tokens.Count - 1).Value, .Type = NpgsqlDbType.Text})
+            tr.Params.Add(New PgParam With {.Value = s.Keyword = "ENABLE", .Type = NpgsqlDbType.Boolean})
+            RunPg(tr, False)
+        Next
     End Sub
 
     Private Function LoadProcedure(name As String) As ProcedureDefinition
