@@ -728,8 +728,8 @@ dopo2:              'devono coincidere anche il tipo di dato (sintetico)
                     ' have a single key column equal to column 1, and to be ascending.
                     queryCtrlRowguide.CommandText &= " FROM sys.indexes"
                     queryCtrlRowguide.CommandText &= " WHERE "
-                    queryCtrlRowguide.CommandText &= " SUBSTRING(name, 1, 13) IN ( 'VellelioRowguid_' )"
-                    queryCtrlRowguide.CommandText &= " AND SUBSTRING(name, 13, 999) = '_" & t.Name & "'"
+                    queryCtrlRowguide.CommandText &= " SUBSTRING(name, 1, 16) IN ( 'VellelioRowguid_' )"
+                    queryCtrlRowguide.CommandText &= " AND SUBSTRING(name, 16, 999) = '_" & t.Name & "'"
                     queryCtrlRowguide.Execute()
                     If queryCtrlRowguide.Count = 0 Then
                         '-- non è possibile che non ci sia
@@ -940,8 +940,8 @@ dopo2:              'devono coincidere anche il tipo di dato (sintetico)
                 queryCtrlRowguide.CommandText = "SELECT name "
                 queryCtrlRowguide.CommandText &= " FROM sys.indexes"
                 queryCtrlRowguide.CommandText &= " WHERE "
-                queryCtrlRowguide.CommandText &= " SUBSTRING(name, 1, 13) IN ( 'VellelioRowguid_' )"
-                queryCtrlRowguide.CommandText &= " AND SUBSTRING(name, 13, 999) = '_" & queryTabelle.Row("name").ToString & "'"
+                queryCtrlRowguide.CommandText &= " SUBSTRING(name, 1, 16) IN ( 'VellelioRowguid_' )"
+                queryCtrlRowguide.CommandText &= " AND SUBSTRING(name, 16, 999) = '_" & queryTabelle.Row("name").ToString & "'"
                 queryCtrlRowguide.Execute()
                 If queryCtrlRowguide.Count < 1 Then
                     '-- non c'è la chiave unica NonClustered sul rowguid e l'aggiungo

@@ -4,39 +4,64 @@ Imports Vellelio.Utilities
 Imports Xunit
 
 ''' <summary>
-''' UT4: the maintenance console's check that the database holds the tables of the program's data
-''' set, on SelveLia in the SQL Server stand-in.
+''' UT4: the maintenance console's check of the program's data set against the database (SYSOBJECTS,
+''' SYSCOLUMNS joined with SYSTYPES) and its creation of the missing rowguid columns, on a database of the
+''' SQL Server stand-in.
 ''' </summary>
 Public Class CoherenceCheckTests
 
     <Fact>
-    Public Sub TheCoherenceCheckReportsADataSetTableTheDatabaseLacks()
+    Public Sub TheCheckReportsWhatDiffersFromTheDataSetAndTheMissingRowguidsAreCreated()
+        Dim name = StandIn.NewName("ut4")
+        StandIn.Execute("master", "CREATE DATABASE " & name)
+        StandIn.Execute(name, "CREATE TABLE Ordini (Ordine int NOT NULL PRIMARY KEY, Cliente varchar(10) NOT NULL, Nota varchar(30) NULL, Data datetime NULL)")
+        StandIn.Execute(name, "INSERT INTO Ordini (Ordine, Cliente) VALUES (1, 'C1'), (2, 'C2')")
         Dim dst As New DataSet
-        dst.Tables.Add("vwVellelioFilesBinary")
-        dst.Tables.Add("TabellaMancante014")
+        With dst.Tables.Add("Ordini").Columns
+            .Add("Ordine", GetType(Integer)).AllowDBNull = False
+            With .Add("Cliente", GetType(String))
+                .MaxLength = 10
+                .AllowDBNull = False
+            End With
+            .Add("Nota", GetType(String)).MaxLength = 20
+            .Add("Data", GetType(Date))
+        End With
+        dst.Tables.Add("TabellaMancante")
+        Dim database As New FdDatabase(StandIn.ConnectionString(name))
 
-        ' Each mismatch asks whether to stop the program: the test reads the question and answers No.
+        ' Each difference asks whether to stop the program (No goes on), the end whether to go on (Sì).
         Dim questions As New List(Of String)
-        Dim timer As New Timer With {.Interval = 100}
-        AddHandler timer.Tick,
-            Sub()
-                For Each form As Form In Application.OpenForms
-                    If form.GetType.Name = "FdMessageBoxForm" AndAlso form.Visible Then
-                        questions.Add(form.Controls.Find("lblMessage", True)(0).Text)
-                        form.Controls.Find("pnlButtons", True)(0).Controls.OfType(Of Button).First(Function(b) b.Text = "No").PerformClick()
-                        Exit For
-                    End If
-                Next
-            End Sub
-        timer.Start()
-        Try
-            DatabaseControlloCaratteristicheClass.FdCheckCoerenzaDatabaseDataset(New FdDatabase(StandIn.ConnectionString("SelveLia")), dst)
-        Finally
-            timer.Dispose()
-        End Try
+        Using timer As New Timer With {.Interval = 100}
+            AddHandler timer.Tick,
+                Sub()
+                    For Each form As Form In Application.OpenForms
+                        If form.GetType.Name = "FdMessageBoxForm" AndAlso form.Visible Then
+                            Dim text = form.Controls.Find("lblMessage", True)(0).Text
+                            questions.Add(text)
+                            Dim answer = If(text.StartsWith("Il database ed il dataset non sono coerenti"), "Sì", "No")
+                            form.Controls.Find("pnlButtons", True)(0).Controls.OfType(Of Button).First(Function(b) b.Text = answer).PerformClick()
+                            Exit For
+                        End If
+                    Next
+                End Sub
+            timer.Start()
+            DatabaseControlloCaratteristicheClass.FdCheckCoerenzaDatabaseDataset(database, dst)
+        End Using
 
-        Assert.Single(questions)
-        Assert.StartsWith("Sul database manca la tabella: TabellaMancante014", questions(0))
+        Assert.Equal(3, questions.Count)
+        Assert.StartsWith("Sulla tabella: Ordini la lunghezza ammessa di una colonna non coincide:", questions(0))
+        Assert.Contains("Nota", questions(0))
+        Assert.Contains("Sul database: 30", questions(0))
+        Assert.StartsWith("Sul database manca la tabella: TabellaMancante", questions(1))
+        Assert.StartsWith("Il database ed il dataset non sono coerenti", questions(2))
+
+        Using boxes As New MessageBoxes
+            DatabaseControlloCaratteristicheClass.FdRowguideCrea(database)
+        End Using
+        ' Each row got its own rowguid; the default and the unique index carry the names the check looks for.
+        Assert.Equal(2, StandIn.Query(name, "SELECT DISTINCT rowguid FROM Ordini WHERE rowguid IS NOT NULL").Rows.Count)
+        Assert.Equal("VellelioDeafultRowguid_Ordini", StandIn.Query(name, "SELECT name FROM sysobjects WHERE xtype = 'D' AND parent_obj = OBJECT_ID('Ordini')").Rows.Cast(Of DataRow).Single()(0))
+        Assert.Equal(True, StandIn.Query(name, "SELECT is_unique FROM sys.indexes WHERE name = 'VellelioRowguid_Ordini'").Rows(0)(0))
     End Sub
 
 End Class
