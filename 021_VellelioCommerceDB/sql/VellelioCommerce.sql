@@ -622,6 +622,32 @@ SELECT
 FROM [Fornitori]
 GO
 
+CREATE VIEW [dbo].[vwClientiEContattiJoinDettaglioJoinDettaglioTipoRecord]
+AS
+SELECT
+    c.[Contatto],
+    c.[RagioneSociale],
+    d.[DettaglioTipoRecord],
+    d.[DatoStringa],
+    t.[Tipo]
+FROM [Clienti] c
+    INNER JOIN [ClientiDettaglio] d ON d.[Cliente] = c.[Cliente] AND d.[Contatto] = c.[Contatto]
+    INNER JOIN [ClientiDettaglioTipoRecord] t ON t.[DettaglioTipoRecord] = d.[DettaglioTipoRecord]
+GO
+
+CREATE VIEW [dbo].[vwFornitoriEContattiJoinDettaglioJoinDettaglioTipoRecord]
+AS
+SELECT
+    f.[Contatto],
+    f.[RagioneSociale],
+    d.[DettaglioTipoRecord],
+    d.[DatoStringa],
+    t.[Tipo]
+FROM [Fornitori] f
+    INNER JOIN [FornitoriDettaglio] d ON d.[Fornitore] = f.[Fornitore] AND d.[Contatto] = f.[Contatto]
+    INNER JOIN [FornitoriDettaglioTipoRecord] t ON t.[DettaglioTipoRecord] = d.[DettaglioTipoRecord]
+GO
+
 CREATE VIEW [dbo].[vwArticoliInsiemiStrutture]
 AS
 SELECT
