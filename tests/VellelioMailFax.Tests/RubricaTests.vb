@@ -1,0 +1,176 @@
+Imports System.Data.SqlClient
+Imports System.IO
+Imports Vellelio.MailFax
+Imports Vellelio.UI
+Imports Xunit
+
+''' <summary>
+''' SP8: from a compose form the user opens the recipients' picker (Rubrica), takes a customer's and a
+''' supplier's address or fax number from VellelioCommerce (a contact's address is not listed), goes back
+''' to the compose form, which can be used again, and sends.
+''' </summary>
+Public Class RubricaTests
+    Implements IDisposable
+
+    Private ReadOnly _conto As Integer = CInt(DateTime.UtcNow.Ticks Mod 900000000L) + 100000000
+    Private ReadOnly _commerce As String = SelveLiaConnectionString().Replace("Initial Catalog=SelveLia", "Initial Catalog=VellelioCommerce")
+
+    Public Sub New()
+        Login()
+        AddSpoolServer(Utente, "")
+        For Each anagrafica In {"Clienti", "Fornitori"}
+            Dim conto = If(anagrafica = "Clienti", "Cliente", "Fornitore")
+            Commerce("INSERT INTO " & anagrafica & "DettaglioTipoRecord (DettaglioTipoRecord, Tipo, Sequenza) VALUES (@0, 'Indirizzo email', 1), (@1, 'Numero fax', 2)", "Email" & _conto, "Fax" & _conto)
+            Commerce("INSERT INTO " & anagrafica & " (" & conto & ", Contatto, RagioneSociale) VALUES (@0, 0, @1), (@0, 1, 'Un contatto')", _conto, anagrafica & " Spa")
+            Commerce("INSERT INTO " & anagrafica & "Dettaglio (" & conto & ", Contatto, Progressivo, DettaglioTipoRecord, DatoStringa, Attivo) VALUES " &
+                     "(@0, 0, 1, @1, @3, 1), (@0, 0, 2, @2, @4, 1), (@0, 1, 1, @1, 'contatto@example.org', 1)",
+                     _conto, "Email" & _conto, "Fax" & _conto, anagrafica.ToLower & _conto & "@example.org", "+39 02 " & anagrafica.Length & _conto)
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each anagrafica In {"Clienti", "Fornitori"}
+            Dim conto = If(anagrafica = "Clienti", "Cliente", "Fornitore")
+            Commerce("DELETE FROM " & anagrafica & "Dettaglio WHERE " & conto & " = @0", _conto)
+            Commerce("DELETE FROM " & anagrafica & " WHERE " & conto & " = @0", _conto)
+            Commerce("DELETE FROM " & anagrafica & "DettaglioTipoRecord WHERE DettaglioTipoRecord IN (@0, @1)", "Email" & _conto, "Fax" & _conto)
+        Next
+    End Sub
+
+    Private Sub Commerce(ByVal statement As String, ParamArray values() As Object)
+        Using connection As New SqlConnection(_commerce), command As New SqlCommand(statement, connection)
+            connection.Open()
+            For i As Integer = 0 To values.Length - 1
+                command.Parameters.AddWithValue("@" & i, values(i))
+            Next
+            command.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    ''' <summary>In the picker: the customers' or suppliers' button, Cerca, a double click on the row of dato.</summary>
+    Private Shared Sub Scegli(ByVal picker As Form, ByVal anagrafica As String, ByVal dato As String)
+        CType(picker.Controls.Find("btn" & anagrafica, True)(0), Button).PerformClick()
+        Dim search = picker.Controls.Find("pnlMain", True)(0).Controls.OfType(Of FdSearchControl).Single
+        Raise(search.tlbMain, "OnButtonClick", New ToolBarButtonClickEventArgs(search.tbbSearch))
+        Dim righe = Enumerable.Range(0, search.FdRowsCount).Select(Function(i) search.FdRowAt(i)("DatoStringa").ToString).ToList
+        Assert.DoesNotContain("contatto@example.org", righe)
+        search.FdSelectItems({righe.IndexOf(dato)})
+        Raise(search.lsvSearchResults, "OnDoubleClick", EventArgs.Empty)
+    End Sub
+
+    Private Shared Sub Raise(ByVal control As Control, ByVal method As String, ByVal e As EventArgs)
+        control.GetType.GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic, Nothing, {e.GetType}, Nothing).Invoke(control, {e})
+    End Sub
+
+    Private Shared Function Passo(ByVal form As String, ByVal azione As Action(Of Form)) As Tuple(Of String, Action(Of Form))
+        Return Tuple.Create(form, azione)
+    End Function
+
+    Private Shared Sub Premi(ByVal form As Form, ByVal button As String)
+        CType(form.Controls.Find(button, True)(0), Button).PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub FaxNumbersOfACustomerAndASupplierArePickedAndTheFaxIsSentFromTheComposeForm()
+        Dim documento = Path.Combine(NewFolder("rubrica"), "ordine.txt")
+        File.WriteAllText(documento, "ordine")
+        Dim ds As New InterfacciaMailFaxDataset
+        ds.Allegati.AddAllegatiRow(documento, False)
+        Dim cliente = "39027" & _conto, fornitore = "39029" & _conto
+
+        Using utente As New Passi(
+            Passo("CompilazioneFaxForm", Sub(f) Premi(f, "btnCambiaForm")),
+            Passo("SelezioneDestinatariFaxForm", Sub(f)
+                                                Scegli(f, "Clienti", "+39 02 7" & _conto)
+                                                ' Taken twice by mistake: the picker says it is listed already.
+                                                Scegli(f, "Clienti", "+39 02 7" & _conto)
+                                                Scegli(f, "Fornitori", "+39 02 9" & _conto)
+                                                Premi(f, "btnCambiaForm")
+                                            End Sub),
+            Passo("CompilazioneFaxForm", Sub(f) Premi(f, "btnInvia")))
+            Assert.True(InterfacciaMailFaxClass.Attiva(Nothing, ds, InterfacciaMailFaxClass.FormDaVisualizzareEnum.CompilazioneFax, "Provider=SQLOLEDB.1;" & _commerce))
+            Assert.Equal(2, utente.Messaggi.Count)
+            Assert.Contains("è già in elenco", utente.Messaggi(0))
+            Assert.Contains("Fax accodati correttamente", utente.Messaggi(1))
+        End Using
+
+        Dim fax = Query("SELECT FaxDestinatarioNumeroFax, FaxDestinatarioNome FROM SpoolFax WHERE FaxDestinatarioNumeroFax IN (@0, @1) ORDER BY FaxDestinatarioNumeroFax", cliente, fornitore)
+        Assert.Equal({cliente & " Clienti Spa", fornitore & " Fornitori Spa"}, fax.Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString & " " & r(1).ToString))
+    End Sub
+
+    <Fact>
+    Public Sub AddressesOfACustomerAndASupplierArePickedAndTheMailIsQueuedFromTheComposeForm()
+        Dim oggetto = "Listino " & Guid.NewGuid.ToString("N")
+        Dim ds As New InterfacciaMailFaxDataset
+        Dim suggerimenti = CType(ds.SuggerimentiMail.NewRow, InterfacciaMailFaxDataset.SuggerimentiMailRow)
+        suggerimenti.Oggetto = oggetto
+        suggerimenti.Testo = "In allegato il listino."
+        suggerimenti.NomeServerSpoolServer = Utente
+        suggerimenti.MessaggioInvio = False
+        suggerimenti.AssociaChiudiAdInvio = True
+        ds.SuggerimentiMail.Rows.Add(suggerimenti)
+
+        Using utente As New Passi(
+            Passo("CompilazioneMailForm", Sub(f) Premi(f, "btnCambiaForm")),
+            Passo("SelezioneDestinatariMailForm", Sub(f)
+                                                 Scegli(f, "Clienti", "clienti" & _conto & "@example.org")
+                                                 ' Taken twice by mistake: it stays listed once.
+                                                 Scegli(f, "Clienti", "clienti" & _conto & "@example.org")
+                                                 Scegli(f, "Fornitori", "fornitori" & _conto & "@example.org")
+                                                 Premi(f, "btnCambiaForm")
+                                             End Sub),
+            Passo("CompilazioneMailForm", Sub(f) Premi(f, "btnInviaInDifferita")))
+            Assert.True(InterfacciaMailFaxClass.Attiva(Nothing, ds, InterfacciaMailFaxClass.FormDaVisualizzareEnum.CompilazioneMail, "Provider=SQLOLEDB.1;" & _commerce))
+            Assert.Empty(utente.Messaggi)
+        End Using
+
+        Dim mail = Query("SELECT MailDestinatario FROM SpoolMail WHERE MailOggetto = @0 ORDER BY MailDestinatario", oggetto)
+        Assert.Equal({"clienti" & _conto & "@example.org", "fornitori" & _conto & "@example.org"}, mail.Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString))
+    End Sub
+
+    ''' <summary>
+    ''' The user: each step acts on the form named, once it is shown and can be used (enabled), in turn;
+    ''' message boxes are read and closed, the offer of another context's list settings is declined. After
+    ''' 30 s without the next step's form, every form is closed and the test fails.
+    ''' </summary>
+    Private Class Passi
+        Implements IDisposable
+
+        Private WithEvents _timer As New Timer With {.Interval = 200}
+        Private ReadOnly _passi As New Queue(Of Tuple(Of String, Action(Of Form)))
+        Private _attesa As Integer
+        Public ReadOnly Messaggi As New List(Of String)
+
+        Public Sub New(ParamArray elenco() As Tuple(Of String, Action(Of Form)))
+            For Each p In elenco
+                _passi.Enqueue(p)
+            Next
+            _timer.Start()
+        End Sub
+
+        Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs) Handles _timer.Tick
+            Dim forms = Application.OpenForms.Cast(Of Form).Where(Function(f) f.Visible).ToList
+            For Each form In forms
+                If form.GetType.Name = "FdLeggiSalvaImpostazioniForm" Then form.DialogResult = DialogResult.Cancel
+                If form.GetType.Name.Contains("MessageBox") Then
+                    Messaggi.Add(form.Controls.Find("lblMessage", True)(0).Text)
+                    form.Close()
+                End If
+            Next
+            If _passi.Count = 0 Then Return
+            Dim pronto = forms.FirstOrDefault(Function(f) f.Name = _passi.Peek().Item1 AndAlso f.Enabled)
+            If pronto IsNot Nothing Then
+                _attesa = 0
+                pronto.BeginInvoke(_passi.Dequeue().Item2, pronto)
+            Else
+                _attesa += 1
+                If _attesa > 150 Then Application.OpenForms.Cast(Of Form).ToList.ForEach(Sub(f) f.DialogResult = DialogResult.Abort)
+            End If
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            _timer.Dispose()
+        End Sub
+    End Class
+
+End Class
