@@ -384,7 +384,9 @@ Partial Public Class SearchProduttoreArticoloControl
         If _catalogActivate Then
             Using frm As New SearchProduttoreArticoloCatalogoSearchForm
                 frm.AdDatabase = _database
-                frm.AdSqlFilter = filtro
+                ' The catalogue joins Articoli to its groups' table, which also has Produttore and
+                ' Articolo: the filter names those of Articoli.
+                frm.AdSqlFilter = System.Text.RegularExpressions.Regex.Replace(filtro, "(?<![\w.'])(" & ProduttoreColumnName & "|" & ArticoloColumnName & ")\b", FdArticoliSchema.GetTableName & ".$1")
                 frm.AdContext = contesto
                 frm.FdFirstNodeID = _catalogFirstNodeID
                 If Not AdShowDialog(sender, frm) OrElse frm.AdReturnArticle = "" Then Return Nothing
