@@ -48,6 +48,34 @@ Public Class PropertyEditorTests
         End Using
     End Sub
 
+    ''' <summary>The "..." of a button's ImageEdit: the image typed in the editor's file dialog (of images) becomes its name.</summary>
+    <Fact>
+    Public Sub ImageNameEditorSetsTheImageChosenInItsFileDialog()
+        Dim image = Path.Combine(Path.GetTempPath, "VD5-" & NewKey() & ".png")
+        File.WriteAllBytes(image, {})
+        Dim filter As String = Nothing
+        Dim timer As New Timer With {.Interval = 200}
+        AddHandler timer.Tick,
+            Sub()
+                Dim dialog = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Visible AndAlso f.Text = "Open")
+                If dialog Is Nothing Then Return
+                timer.Stop()
+                Dim boxes = dialog.Controls.OfType(Of ComboBox).ToList
+                filter = boxes(0).Text
+                boxes(1).Text = image
+                dialog.Controls.OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()
+            End Sub
+        timer.Start()
+        Using panel As New ContainerBase With {.Name = "VD5"}, button As New DesignerControl
+            panel.Controls.Add(button)
+            Dim host As New PropertyGridHost(button, "ImageEdit")
+            host.PropertyDescriptor.SetValue(button, New ImageNameEditor().EditValue(host, host, button.ImageEdit))
+            Assert.Equal(image, button.ImageEdit)
+        End Using
+        timer.Dispose()
+        Assert.StartsWith("Immagini", filter)
+    End Sub
+
     ''' <summary>
     ''' What a PropertyGrid hands a UITypeEditor: the context of the edited property and the service
     ''' that shows the editor's dialog (here modal, with DialogShown raised once it is on screen).
