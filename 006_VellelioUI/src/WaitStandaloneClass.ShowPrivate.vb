@@ -22,6 +22,13 @@ Partial Public Class WaitStandaloneClass
         Me._closed = False
         Me._ownerThread = Threading.Thread.CurrentThread
 
+        ' Shown again after a Close: the thread of the closed dialog may still be ending, and its end
+        ' (ClosingEvent_OfOtherThread, AbortThread) clears the manager and the thread of this instance. It is
+        ' waited for, and the manager that the Show overload has just set up is kept.
+        Dim manager As WaitStandaloneOtherThread_Manager = Me._managerOtherThread
+        Dim previousThread As Threading.Thread = Me._waitStandaloneThread
+        If previousThread IsNot Nothing Then previousThread.Join(10000)
+        If Me._managerOtherThread Is Nothing Then Me._managerOtherThread = manager
         If Me._managerOtherThread Is Nothing Then Me._managerOtherThread = New WaitStandaloneOtherThread_Manager()
         With Me._managerOtherThread
             .Title = title
@@ -59,17 +66,18 @@ Partial Public Class WaitStandaloneClass
 
         Me.OwnerSetHide()
 
-        Me._waitStandaloneThread = New Threading.Thread(AddressOf Me._managerOtherThread.RunDelegate_Show)
-        Me._waitStandaloneThread.IsBackground = True
-        Me._waitStandaloneThread.SetApartmentState(Threading.ApartmentState.STA)
-        Me._waitStandaloneThread.Start()
+        Dim thread As New Threading.Thread(AddressOf Me._managerOtherThread.RunDelegate_Show)
+        Me._waitStandaloneThread = thread
+        thread.IsBackground = True
+        thread.SetApartmentState(Threading.ApartmentState.STA)
+        thread.Start()
 
         ' The caller goes on only once the dialog exists on its thread, with its window owned by that thread:
         ' until then InvokeRequired is False and a Close from here would hide the window from this thread
         ' (under Mono that deadlocks with the dialog's thread, or leaves the dialog open).
         Dim attesa As Integer = 0
         Dim dialog As FdWaitDialog = Me.WaitDialog
-        While Not (Me.IsAlive AndAlso dialog IsNot Nothing AndAlso dialog.FdForm.InvokeRequired) AndAlso Me._waitStandaloneThread.IsAlive AndAlso attesa < 10000
+        While Not (Me.IsAlive AndAlso dialog IsNot Nothing AndAlso dialog.FdForm.InvokeRequired) AndAlso thread.IsAlive AndAlso attesa < 10000
             Threading.Thread.Sleep(20)
             attesa += 20
             dialog = Me.WaitDialog

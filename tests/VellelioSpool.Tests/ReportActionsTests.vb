@@ -53,6 +53,87 @@ Public Class ReportActionsTests
     End Sub
 
     ''' <summary>
+    ''' A host program's report form of orders: 013's action bar (standard style), the orders to print set as its keys
+    ''' before each run, and its classe specifica reading each order's lines.
+    ''' </summary>
+    Public Class OrdiniForm
+        Inherits Form
+        Public ReadOnly Barra As New StampeParametrizzateTestataDettaglioControl With {.Dock = DockStyle.Fill}
+        Public ReadOnly Righe As New DataTable("Righe")
+
+        Public Sub New()
+            Righe.Columns.Add("Ordine")
+            Righe.Columns.Add("Riga")
+            Controls.Add(Barra)
+            AddHandler Barra.FdBeforePrint, Sub() Barra.FdElencoChiavi = Righe.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("Ordine"))).Distinct().Select(Function(o) New StampeParametrizzateTestataDettaglioControl.ChiaviSQL With {.chiave1 = o}).ToArray()
+        End Sub
+
+        Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+            MyBase.OnLoad(e)
+            Barra.FdFormPadre = Me
+            Barra.FdInitializationStandard(New OrdiniStampa)
+        End Sub
+    End Class
+
+    ''' <summary>The classe specifica of OrdiniForm, which STNDClass.Esegui calls late-bound.</summary>
+    Public Class OrdiniStampa
+        Public frm As Object
+        Public ControlloStampe As StampeParametrizzateTestataDettaglioControl
+        Private ReadOnly _dataset As New StampaPorzioneDiSchermoDataset
+
+        Public Sub RiempiArrayChiavi()
+        End Sub
+
+        Public Sub InizializzaOggetti(ByRef report As Object, ByRef ds As Object)
+            report = New StampaPorzioneDiSchermoVerticaleReport
+            ds = _dataset
+        End Sub
+
+        Public Sub PreparaSelectSQL()
+            Dim chiavi = ControlloStampe.FdElencoChiavi
+            ControlloStampe.FdComandiSelect = chiavi.Select(Function(c, i) ControlloStampe.GetComandoChiaveSingola(i, "Ordine")).ToArray()
+            ControlloStampe.FdPezzoDiNomeSelect = chiavi.Select(Function(c) c.chiave1).ToArray()
+        End Sub
+
+        Public Function FillDataset(ByVal indice As Integer) As Boolean
+            _dataset.Testata.AddTestataRow(0, "Ordine " & ControlloStampe.FdElencoChiavi(indice).chiave1)
+            For Each riga As DataRow In CType(frm.Righe, DataTable).Select(ControlloStampe.FdComandiSelect(indice))
+                _dataset.Dettaglio.AddDettaglioRow(0, CStr(riga("Riga")), Nothing)
+            Next
+            Return True
+        End Function
+    End Class
+
+    <Fact>
+    Public Sub ActionBarOfAnOrdersFormSavesOneReportPerOrder()
+        Login()
+        Dim cartella = NewFolder("ordini")
+        Using form As New OrdiniForm, operatore As New Operatore()
+            For Each riga In {"1:Viti", "2:Dadi", "2:Bulloni", "3:Rondelle", "3:Chiodi", "3:Tasselli"}
+                form.Righe.Rows.Add(riga.Split(":"c))
+            Next
+            form.Show()
+            Application.DoEvents()
+            ' The user asks for one report per order, named by a prefix, and saves them into the folder set.
+            Operatore.Trova(Of CheckBox)(form.Barra, "chkUnReportPerOgniTestata").Checked = True
+            form.Barra.FdPrefisso = "ordine_"
+            form.Barra.FdSalvaSuFileDirectory = cartella
+            form.Barra.FdSalvaSuFileRichiestaDialog = False
+            form.Barra.cntSpoolImmediatoControl.FdPerformSaveFile(GestioneSpoolImmediato.TipoSalvaSuFileEnum.SalvaSuFile)
+
+            Assert.Equal({"ordine_1.pdf", "ordine_2.pdf", "ordine_3.pdf"}, Directory.GetFiles(cartella).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(f) f))
+            For Each ordine In {"1", "2", "3"}
+                Dim testo = File.ReadAllText(Path.Combine(cartella, "ordine_" & ordine & ".pdf"))
+                Assert.Contains("Ordine " & ordine & ") Tj", testo)
+                For Each riga As DataRow In form.Righe.Rows
+                    Assert.Equal(CStr(riga("Ordine")) = ordine, testo.Contains(" " & CStr(riga("Riga")) & ") Tj"))
+                Next
+            Next
+            Assert.Empty(operatore.Messaggi)
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' The text of the PDF that cups-pdf wrote for this user since inizio with testo in it (by Ghostscript,
     ''' which cups-pdf stands on), or Nothing after a minute.
     ''' </summary>
