@@ -221,9 +221,11 @@ Friend Class Site
         Return sb.Append("</rs:data>" & vbLf & "</listitems>").ToString()
     End Function
 
+    ''' <summary>An item as a z:row: an ows_ attribute a field that has a value (one with none is left out).</summary>
     Private Shared Function Row(item As XmlElement) As String
         Dim sb As New StringBuilder("<z:row")
         For Each f In Elements(item, "Field")
+            If f.InnerText = "" Then Continue For
             sb.Append(" ows_" & f.GetAttribute("Name") & "=""" & Server.Esc(f.InnerText) & """")
         Next
         Return sb.Append(" />").ToString()

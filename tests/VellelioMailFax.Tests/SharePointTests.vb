@@ -1,5 +1,6 @@
 Imports System.IO
 Imports System.Xml
+Imports System.Windows.Forms
 Imports Vellelio.MailFax
 Imports Xunit
 
@@ -108,7 +109,8 @@ Public Class SharePointTests
     <Fact>
     Public Sub DocumentArchivedFromTheAddDocumentFormReachesTheLibrary()
         ' SP10 as 013 ImmediataSharePoint reaches it: the form of a new document, its fields filled from the
-        ' library's definition and the file; OK archives it (and says so).
+        ' library's definition and the file; OK archives it (and says so). The folder's viewer then lists it.
+        Login()
         Dim library = "Report" & Guid.NewGuid.ToString("N").Substring(0, 8)
         Execute("DELETE FROM SharePointTabelleDettaglio WHERE Tabella = @0", library)
         AddField(library, 1, "PathOrigineFile", True)
@@ -128,6 +130,36 @@ Public Class SharePointTests
         End Using
         Assert.Equal("%PDF venduto", File.ReadAllText(Path.Combine(Setting("VELLELIO_SHAREPOINT_ROOT"), library, "Vendite", "venduto.pdf")))
         Assert.NotEqual("", SharepointWebServiceClass.FolderGetItemID(SharepointWebServiceClass.listService, library, "Vendite", "venduto.pdf"))
+
+        ' Among the parent documents: those with no NomeFilePadre.
+        Dim elencati As New List(Of String)
+        Dim inCima As Form = Nothing
+        Using guarda As New Timer With {.Interval = 100}
+            AddHandler guarda.Tick,
+                Sub()
+                    ' The form on top is answered once it has stayed there for two ticks (its Load and the dialogs that it
+                    ' opens are over): the saved layouts of other lists are declined, a message is kept and closed, the
+                    ' viewer is read and closed.
+                    Dim cima = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible)
+                    If cima Is Nothing OrElse cima IsNot inCima Then inCima = cima : Return
+                    inCima = Nothing
+                    If cima.GetType.Name = "FdLeggiSalvaImpostazioniForm" Then
+                        cima.CancelButton.PerformClick()
+                    ElseIf cima.GetType.Name.Contains("MessageBox") Then
+                        elencati.Add(cima.Text)
+                        cima.Close()
+                    ElseIf cima.Name = "SharepointViewDocumentsForm" Then
+                        ' The user searches (Cerca), reads the parent documents and closes the window.
+                        Dim elenco = CType(cima.Controls.Find("cntTestataDettaglio", True)(0), Vellelio.UI.SearchHeaderDetailControl)
+                        elenco.cntTestataSearch.FdPerformSearch()
+                        elencati.AddRange(elenco.AdHeaderRows.Select(Function(r) CStr(r("NomeFileSuSharePoint"))))
+                        cima.Close()
+                    End If
+                End Sub
+            guarda.Start()
+            SharepointWebServiceClass.ShowViewDocumentsForm(connection, Setting("VELLELIO_SHAREPOINT_SITE"), False, "mailfax008", library, "Vendite", "mailfax008")
+        End Using
+        Assert.Equal({"venduto.pdf"}, elencati)
     End Sub
 
 End Class
