@@ -107,6 +107,12 @@ Public Class FdDropDownButtonExt
         MyBase.OnMouseDown(mevent)
     End Sub
 
+    ''' <summary>Mono's button clicks on the release of the arrow's press too: that release opens no action.</summary>
+    Protected Overrides Sub OnMouseUp(ByVal mevent As MouseEventArgs)
+        If mevent.Button = MouseButtons.Left AndAlso mevent.X >= Me.Width - ArrowAreaWidth Then Exit Sub
+        MyBase.OnMouseUp(mevent)
+    End Sub
+
     Protected Overrides Sub OnClick(ByVal e As System.EventArgs)
         If _dropDown IsNot Nothing Then CancelDropDown()
         MyBase.OnClick(e)

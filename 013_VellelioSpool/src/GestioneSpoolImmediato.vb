@@ -887,7 +887,8 @@ Public Module GestioneSpoolImmediato
         End If
 
         '--> Chiamata alla finestra di archiviazione su SharePoint
-        Dim connectionString As String = F.DatabaseClass.GetConnectionString(F.DatabaseClass.GetDBName(F.Env.ApplicationDatabaseUse, True))
+        ' The system database, where the archives (SpoolSharePoint) are: the program's own database use holds none.
+        Dim connectionString As String = F.DatabaseClass.GetConnectionString(F.DatabaseClass.GetDBName("SelveLia", True))
         If Not wait Is Nothing Then wait.Close(True)
         Dim key As New MailFax.SharepointWebServiceClass.SpoolSharepointKeysStructure
         Vellelio.MailFax.SharepointWebServiceClass.ShowSelectSpoolForm(connectionString, True, key, pathCompletoFileSalvatoSuDisco)
