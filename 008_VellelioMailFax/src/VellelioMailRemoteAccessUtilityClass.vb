@@ -150,10 +150,11 @@ Public Class VellelioMailRemoteAccessUtilityClass
             If p <> 0 Then
                 campo = ritorno.Substring(0, p)
                 If Char.IsLetter(campo.ToCharArray(0, 1)(0)) Then
-                    p = campo.IndexOf(IdentificatoreHeader)
-                    If p <> -1 Then
+                    ' The header's own position: p still marks the line's end (a value holding ": " made a header of its own).
+                    Dim c As Integer = campo.IndexOf(IdentificatoreHeader)
+                    If c <> -1 Then
                         ReDim Preserve _structCampiEmail(_structCampiEmail.Length)
-                        _structCampiEmail(_structCampiEmail.Length - 1).header = campo.Substring(0, p)
+                        _structCampiEmail(_structCampiEmail.Length - 1).header = campo.Substring(0, c)
                         _structCampiEmail(_structCampiEmail.Length - 1).posizione = posizioneAttuale
                     End If
                 End If
