@@ -1,0 +1,46 @@
+Imports Vellelio.Configuration
+
+''' <summary>
+''' Example host of 014 (a library): a program of the system database (the database use SelveLia, then
+''' Vellelio.Configuration.Env.Initialize) whose buttons open 014's consoles and dialogs, one a job:
+''' maintenance (UT4), backup and restore with 005's comparer (UT2), stored SQL commands and the tables
+''' (UT10), packages and search configurations exported and imported (UT9), the clipboard as a table (UT11),
+''' the password kept as an encrypted parameter (UT1, UT12), the processes started between two snapshots (UT18).
+''' </summary>
+Module Program
+
+    <STAThread>
+    Function Main(ByVal args As String()) As Integer
+        Vellelio.Configuration.Env.ApplicationDatabaseUse = "SelveLia"
+        ' A console of the system database, whatever dataset version it keeps.
+        Vellelio.Configuration.Env.CheckApplicationDatasetVersion = False
+        Vellelio.Configuration.Env.Initialize(args)
+        Dim selveLia As New SelveLia.DB.AdDBSelveLia
+        selveLia.InitializeWithConnectionString(DatabaseClass.GetConnectionString("SelveLia"))
+        Dim form As New Form With {.Text = "Vellelio.Utilities", .ClientSize = New Size(640, 110)}
+        Dim pulsanti As New FlowLayoutPanel With {.Dock = DockStyle.Fill}
+        form.Controls.Add(pulsanti)
+        Dim apri = Sub(testo As String, azione As Action)
+                       Dim button As New Button With {.Text = testo, .AutoSize = True}
+                       AddHandler button.Click, Sub() azione()
+                       pulsanti.Controls.Add(button)
+                   End Sub
+        apri("Manutenzione", Sub() Call New DatabaseControlloCaratteristicheForm().ShowDialog(form))
+        apri("Backup e ripristino", Sub() Call New DatabaseBackupERestoreDBForm().ShowDialog(form))
+        apri("Comandi SQL", Sub() Call New EsecuzioneComandiSQLForm With {.AdDatabase = selveLia.Database, .AdDataset = selveLia.DataSet}.ShowDialog(form))
+        apri("Tabelle", Sub() FdVisualizzaDBInSearchControlForm.FdVisualizza(Nothing, selveLia.Database, selveLia.DataSet, False, True))
+        apri("Esporta pacchetti", Sub() Call New EsportaPackageForm With {.AdDBSystem = selveLia}.ShowDialog(form))
+        apri("Esporta configurazioni", Sub() Call New EsportaConfigurazioneComponenteSearchForm With {.AdDBSystem = selveLia}.ShowDialog(form))
+        apri("Importa configurazioni", Sub() Call New ImportaConfigurazioneComponenteSearchForm With {.FdDatabaseSystem = selveLia, .FdUtenteDestinazione = Env.User.Name}.ShowDialog(form))
+        apri("Appunti come tabella", Sub() Call New ClipboardAsTableInSearchControlForm().ShowDialog(form))
+        apri("Password", Sub()
+                             ' The station's password kept in VellelioParametri (Sicurezza/Password), encrypted.
+                             Dim vecchia = Parameters.GetOptionalObject(selveLia.Database, selveLia.VellelioParametri.Table, "Sicurezza", "Password", -1, Env.User.Name, Parameters.ParameterTypes.String, True)
+                             Call New SicurezzaPasswordCambiaForm().ShowDialog(form, If(vecchia, "").ToString, selveLia.Database, selveLia.VellelioParametri.Table, "Sicurezza", "Password", -1, Env.User.Name)
+                         End Sub)
+        apri("Processi", Sub() Call New FdProcessiEnumerazioneForm().ShowDialog(form))
+        Application.Run(form)
+        Return 0
+    End Function
+
+End Module
