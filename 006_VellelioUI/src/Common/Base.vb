@@ -1143,6 +1143,26 @@ Public Module Base
     '----------------------------------------------------------------------------------------------------------------
     Private Function GetDBColumns(ByVal database As FdDatabase, ByVal tableName As String) As DataTable
         Dim schemaTable As DataTable
+        If database.ConnectionType = FdDatabase.ConnectionTypes.SqlClient Then
+            ' SQL Server, opened through SqlClient (Mono has no OLE DB): the same columns from the schema of a
+            ' SELECT on the database's own connection, the type (by SqlDbType) as the OleDbType OLE DB reports.
+            Dim oleDbTypes() As OleDbType = {OleDbType.BigInt, OleDbType.Binary, OleDbType.Boolean, OleDbType.Char, OleDbType.DBTimeStamp, OleDbType.Numeric, OleDbType.Double, OleDbType.Binary, OleDbType.Integer, OleDbType.Currency, OleDbType.WChar, OleDbType.WChar, OleDbType.WChar, OleDbType.Single, OleDbType.Guid, OleDbType.DBTimeStamp, OleDbType.SmallInt, OleDbType.Currency, OleDbType.Char, OleDbType.Binary, OleDbType.UnsignedTinyInt, OleDbType.Binary, OleDbType.Char, OleDbType.Variant}
+            schemaTable = New DataTable("COLUMNS")
+            schemaTable.Columns.AddRange({New DataColumn("COLUMN_NAME"), New DataColumn("DATA_TYPE", GetType(Integer)), New DataColumn("CHARACTER_MAXIMUM_LENGTH", GetType(Integer)), New DataColumn("IS_NULLABLE", GetType(Boolean)), New DataColumn("NUMERIC_PRECISION", GetType(Integer)), New DataColumn("NUMERIC_SCALE", GetType(Integer))})
+            Dim wasClosed As Boolean = database.ConnectionState = ConnectionState.Closed
+            database.ConnectionOpen()
+            Try
+                Using reader As IDataReader = database.ExecuteReader("SELECT * FROM " & tableName, CommandBehavior.SchemaOnly)
+                    For Each column As DataRow In reader.GetSchemaTable().Rows
+                        Dim sqlType As Integer = CInt(column("ProviderType"))
+                        schemaTable.Rows.Add(column("ColumnName"), If(sqlType < oleDbTypes.Length, oleDbTypes(sqlType), OleDbType.Variant), column("ColumnSize"), column("AllowDBNull"), column("NumericPrecision"), column("NumericScale"))
+                    Next
+                End Using
+            Finally
+                If wasClosed Then database.ConnectionClose()
+            End Try
+            Return schemaTable
+        End If
         ' Opens its own OLE DB connection from the database's connection string. The restriction
         ' array is catalog, schema, table, column, so only the table name filters, and same-named
         ' tables in other schemas are returned together.
