@@ -420,7 +420,7 @@ CREATE TABLE [dbo].[LingueFrasiItalianoDaPackage] (
     [Package] nvarchar(60) NOT NULL,
     [Solution] nvarchar(60) NOT NULL,
     [Progressivo] int NOT NULL,
-    [Frase] nvarchar(max) NULL,
+    [Frase] nvarchar(max) NOT NULL,
     [UtenteCreazione] nvarchar(30) NULL,
     [DataCreazione] datetime NULL,
     [UtenteModifica] nvarchar(30) NULL,

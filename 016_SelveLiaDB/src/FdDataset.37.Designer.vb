@@ -1165,6 +1165,7 @@ Partial Public Class FdDataset
             Me.columnSolution.AllowDBNull = false
             Me.columnSolution.MaxLength = 60
             Me.columnProgressivo.AllowDBNull = false
+            Me.columnFrase.AllowDBNull = false
             Me.columnFrase.MaxLength = 2147483647
             Me.columnUtenteCreazione.MaxLength = 30
             Me.columnUtenteModifica.MaxLength = 30

@@ -66,10 +66,16 @@ Partial Public Class FdDataset
             MyBase.Columns.Add(Me.columnUtenteModifica)
             Me.columnDataModifica = New Global.System.Data.DataColumn("DataModifica", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDataModifica)
+            Me.columnCategoria.AllowDBNull = false
             Me.columnCategoria.MaxLength = 60
+            Me.columnNome.AllowDBNull = false
             Me.columnNome.MaxLength = 60
+            Me.columnDeposito.AllowDBNull = false
+            Me.columnPostazione.AllowDBNull = false
             Me.columnPostazione.MaxLength = 60
+            Me.columnPathENomeFile.AllowDBNull = false
             Me.columnPathENomeFile.MaxLength = 300
+            Me.columnDati.AllowDBNull = false
             Me.columnUtenteCreazione.MaxLength = 30
             Me.columnUtenteModifica.MaxLength = 30
         End Sub
@@ -436,6 +442,7 @@ Partial Public Class FdDataset
             MyBase.Columns.Add(Me.columnUtenteModifica)
             Me.columnDataModifica = New Global.System.Data.DataColumn("DataModifica", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDataModifica)
+            Me.columnLingua.AllowDBNull = false
             Me.columnLingua.MaxLength = 30
             Me.columnDescrizione.MaxLength = 60
             Me.columnDescrizioneBase.MaxLength = 60
@@ -781,6 +788,7 @@ Partial Public Class FdDataset
             MyBase.Columns.Add(Me.columnUtenteModifica)
             Me.columnDataModifica = New Global.System.Data.DataColumn("DataModifica", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDataModifica)
+            Me.columnProgressivo.AllowDBNull = false
             Me.columnFrase.MaxLength = 2147483647
             Me.columnUtenteCreazione.MaxLength = 30
             Me.columnUtenteModifica.MaxLength = 30

@@ -717,6 +717,7 @@ Partial Public Class FdDataset
             MyBase.Columns.Add(Me.columnUtenteModifica)
             Me.columnDataModifica = New Global.System.Data.DataColumn("DataModifica", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDataModifica)
+            Me.columnClasse.AllowDBNull = false
             Me.columnClasse.MaxLength = 60
             Me.columnTipoBase.MaxLength = 60
             Me.columnProprieta.MaxLength = 2147483647
@@ -1073,7 +1074,9 @@ Partial Public Class FdDataset
             MyBase.Columns.Add(Me.columnUtenteModifica)
             Me.columnDataModifica = New Global.System.Data.DataColumn("DataModifica", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDataModifica)
+            Me.columnPannello.AllowDBNull = false
             Me.columnPannello.MaxLength = 60
+            Me.columnProgressivo.AllowDBNull = false
             Me.columnClasse.MaxLength = 60
             Me.columnProprieta.MaxLength = 2147483647
             Me.columnUtenteCreazione.MaxLength = 30
@@ -1403,7 +1406,9 @@ Partial Public Class FdDataset
             MyBase.Columns.Add(Me.columnUtenteModifica)
             Me.columnDataModifica = New Global.System.Data.DataColumn("DataModifica", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDataModifica)
+            Me.columnUtente.AllowDBNull = false
             Me.columnUtente.MaxLength = 60
+            Me.columnStatus.AllowDBNull = false
             Me.columnStatus.MaxLength = 30
             Me.columnUtenteCreazione.MaxLength = 30
             Me.columnUtenteModifica.MaxLength = 30

@@ -1105,9 +1105,13 @@ Partial Public Class FdDataset
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnIndividuo}, true))
             Me.columnIndividuo.AllowDBNull = false
             Me.columnIndividuo.Unique = true
+            Me.columnNome.AllowDBNull = false
             Me.columnNome.MaxLength = 60
+            Me.columnCognome.AllowDBNull = false
             Me.columnCognome.MaxLength = 60
+            Me.columnCartellino.AllowDBNull = false
             Me.columnCartellino.MaxLength = 30
+            Me.columnNegozioAbituale.AllowDBNull = false
             Me.columnUtenteCreazione.MaxLength = 30
             Me.columnUtenteModifica.MaxLength = 30
         End Sub

@@ -533,6 +533,9 @@ Partial Public Class FdDataset
             MyBase.Columns.Add(Me.columnUtenteModifica)
             Me.columnDataModifica = New Global.System.Data.DataColumn("DataModifica", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDataModifica)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnGruppoDiNegozi}, true))
+            Me.columnGruppoDiNegozi.AllowDBNull = false
+            Me.columnGruppoDiNegozi.Unique = true
             Me.columnGruppoDiNegozi.MaxLength = 30
             Me.columnDescrizione.MaxLength = 60
             Me.columnUtenteCreazione.MaxLength = 30
@@ -862,6 +865,9 @@ Partial Public Class FdDataset
             MyBase.Columns.Add(Me.columnUtenteModifica)
             Me.columnDataModifica = New Global.System.Data.DataColumn("DataModifica", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDataModifica)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodiceIButton}, true))
+            Me.columnCodiceIButton.AllowDBNull = false
+            Me.columnCodiceIButton.Unique = true
             Me.columnCodiceIButton.MaxLength = 60
             Me.columnUtenteCreazione.MaxLength = 30
             Me.columnUtenteModifica.MaxLength = 30

@@ -85,7 +85,9 @@ Partial Public Class FdDataset
             MyBase.Columns.Add(Me.columnUtenteModifica)
             Me.columnDataModifica = New Global.System.Data.DataColumn("DataModifica", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDataModifica)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnIndividuo}, true))
             Me.columnIndividuo.AllowDBNull = false
+            Me.columnIndividuo.Unique = true
             Me.columnNome.AllowDBNull = false
             Me.columnNome.MaxLength = 60
             Me.columnCognome.AllowDBNull = false
@@ -914,6 +916,7 @@ Partial Public Class FdDataset
             MyBase.Columns.Add(Me.columnUtenteModifica)
             Me.columnDataModifica = New Global.System.Data.DataColumn("DataModifica", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDataModifica)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnIndividuo, Me.columnTick}, true))
             Me.columnIndividuo.AllowDBNull = false
             Me.columnTick.AllowDBNull = false
             Me.columnDataOra.AllowDBNull = false

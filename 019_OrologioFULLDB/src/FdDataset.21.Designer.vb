@@ -277,6 +277,9 @@ Partial Public Class FdDataset
             MyBase.Columns.Add(Me.columnUtenteModifica)
             Me.columnDataModifica = New Global.System.Data.DataColumn("DataModifica", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDataModifica)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodiceLettore}, true))
+            Me.columnCodiceLettore.AllowDBNull = false
+            Me.columnCodiceLettore.Unique = true
             Me.columnCodiceLettore.MaxLength = 60
             Me.columnUtenteCreazione.MaxLength = 30
             Me.columnUtenteModifica.MaxLength = 30
@@ -618,6 +621,7 @@ Partial Public Class FdDataset
             MyBase.Columns.Add(Me.columnDataModifica)
             Me.columnNegozioDescrizione = New Global.System.Data.DataColumn("NegozioDescrizione", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNegozioDescrizione)
+            Me.columnCodiceLettore.AllowDBNull = false
             Me.columnCodiceLettore.MaxLength = 60
             Me.columnUtenteCreazione.MaxLength = 30
             Me.columnUtenteModifica.MaxLength = 30
@@ -1025,13 +1029,21 @@ Partial Public Class FdDataset
             MyBase.Columns.Add(Me.columnUtenteModifica)
             Me.columnDataModifica = New Global.System.Data.DataColumn("DataModifica", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDataModifica)
+            Me.columnIntestatario.AllowDBNull = false
             Me.columnIntestatario.MaxLength = 60
+            Me.columnMnemonico.AllowDBNull = false
             Me.columnMnemonico.MaxLength = 60
+            Me.columnIndirizzoMail.AllowDBNull = false
             Me.columnIndirizzoMail.MaxLength = 60
+            Me.columnUtente.AllowDBNull = false
             Me.columnUtente.MaxLength = 60
+            Me.columnUtentePassword.AllowDBNull = false
             Me.columnUtentePassword.MaxLength = 200
+            Me.columnUtenteNegozio.AllowDBNull = false
             Me.columnUtenteNegozio.MaxLength = 60
+            Me.columnUtenteNegozioPassword.AllowDBNull = false
             Me.columnUtenteNegozioPassword.MaxLength = 200
+            Me.columnSQLUser.AllowDBNull = false
             Me.columnSQLUser.MaxLength = 60
             Me.columnUtenteCreazione.MaxLength = 30
             Me.columnUtenteModifica.MaxLength = 30
@@ -1373,7 +1385,12 @@ Partial Public Class FdDataset
             MyBase.Columns.Add(Me.columnUtenteModifica)
             Me.columnDataModifica = New Global.System.Data.DataColumn("DataModifica", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDataModifica)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnNegozio}, true))
+            Me.columnNegozio.AllowDBNull = false
+            Me.columnNegozio.Unique = true
+            Me.columnGruppoDiNegozi.AllowDBNull = false
             Me.columnGruppoDiNegozi.MaxLength = 30
+            Me.columnDescrizione.AllowDBNull = false
             Me.columnDescrizione.MaxLength = 60
             Me.columnUtenteCreazione.MaxLength = 30
             Me.columnUtenteModifica.MaxLength = 30

@@ -11867,8 +11867,12 @@ Partial Public Class FdDataset
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnID}, true))
             Me.columnID.AllowDBNull = false
             Me.columnID.Unique = true
+            Me.columnIDPadre.AllowDBNull = false
             Me.columnIDRadice.AllowDBNull = false
+            Me.columnProgressivo.AllowDBNull = false
+            Me.columnDescrizione.AllowDBNull = false
             Me.columnDescrizione.MaxLength = 100
+            Me.columnLivello.AllowDBNull = false
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
