@@ -391,9 +391,10 @@ Public Class FdEditorBaseForm
     ''' </summary>
     Private Sub FdLoadWorkingRow()
         Dim table As DataTable = _dataset.Tables(_tableName)
+        ' In every mode: the editors also fill their lists there (010's punch editor its E/U list).
+        FdSetDefaults()
         Select Case _mode
             Case Mode.CreateNewRecord
-                FdSetDefaults()
                 _workingRow = table.NewRow()
                 FdEnableKeyControls()
             Case Mode.DuplicateRecord
@@ -401,7 +402,6 @@ Public Class FdEditorBaseForm
                     FdHasErrors = True
                     Exit Sub
                 End If
-                FdSetDefaults()
                 _workingRow = table.NewRow()
                 For Each col As DataColumn In table.Columns
                     If Not col.AutoIncrement AndAlso Not col.ReadOnly AndAlso _rows(0).Table.Columns.Contains(col.ColumnName) Then
