@@ -214,15 +214,15 @@ Partial Public Class FdSearchControl
 
     Me.FdTranslate(Me, EventArgs.Empty)
 
-    If Not FdAllowDelete Then cmnRecords.MenuItems.Remove(mniRecordDelete)
-    If Not FdAllowDuplicate Then cmnRecords.MenuItems.Remove(mniRecordDuplicate)
-    If Not FdAllowModify Then cmnRecords.MenuItems.Remove(mniRecordModify)
+    If Not FdAllowDelete Then FdRemoveRecordMenuItem(mniRecordDelete)
+    If Not FdAllowDuplicate Then FdRemoveRecordMenuItem(mniRecordDuplicate)
+    If Not FdAllowModify Then FdRemoveRecordMenuItem(mniRecordModify)
     ' Not binds tighter than Or, so the item is removed when visualising is not allowed or when it
     ' is allowed without the tool button.
-    If Not FdAllowVisualize Or FdAllowVisualizeWithoutToolButton Then cmnRecords.MenuItems.Remove(mniRecordVisualize)
+    If Not FdAllowVisualize Or FdAllowVisualizeWithoutToolButton Then FdRemoveRecordMenuItem(mniRecordVisualize)
     If Not FdAllowHistoryVisualization Then
-      cmnRecords.MenuItems.Remove(mniShowHistory)
-      cmnRecords.MenuItems.Remove(mniRecordSeparatorBeforeStorico)
+      FdRemoveRecordMenuItem(mniShowHistory)
+      FdRemoveRecordMenuItem(mniRecordSeparatorBeforeStorico)
     End If
     mniRecordSelectAll.Enabled = FdAllowMultiSelect AndAlso FdAllowSelectAll
 
@@ -288,14 +288,14 @@ Partial Public Class FdSearchControl
         And Not FdAllowDuplicate _
         And Not FdAllowDelete _
         And Not FdAllowVisualize) Then
-      ' Index is -1 once the separator has left the menu, so it is removed only if still present.
-      If mniRecordSeparator1.Index <> -1 Then
+      ' Removed only if still present (Mono keeps the old Index of a removed item, .NET gives -1).
+      If cmnRecords.MenuItems.Contains(mniRecordSeparator1) Then
         cmnRecords.MenuItems.RemoveAt(mniRecordSeparator1.Index)
       End If
     End If
 
     Try
-      If mniRecordSeparatorBeforeStorico.Index <> -1 Then
+      If cmnRecords.MenuItems.Contains(mniRecordSeparatorBeforeStorico) Then
         ' A history separator left as the last menu item is removed. Errors here are ignored.
         If mniRecordSeparatorBeforeStorico.Index = cmnRecords.MenuItems.Count - 1 Then
           cmnRecords.MenuItems.RemoveAt(mniRecordSeparatorBeforeStorico.Index)
