@@ -116,6 +116,9 @@ Partial Public Class FdSearchControl
 		End Get
 		Set(ByVal value As FdSearchConfiguration)
 			_config = value
+			' A saved layout is no first visualization, even when the getter (a resize in the designer's
+			' code) made a default configuration before it and so asked to show all columns.
+			If value IsNot Nothing AndAlso value.ColumnConfigs.Count > 0 Then _showAllColumnsAtStart = False
 			FdRefresh(False)
 		End Set
 	End Property
