@@ -3,7 +3,7 @@ Imports Vellelio.Orologio.GestionePresenze
 Imports Xunit
 
 ''' <summary>
-''' OR6: raw punches of 009 (EsportaTimbratureGrezzeForm): a filter is required; the chosen punches
+''' OR6: raw punches of 009 (EsportaTimbratureGrezzeForm, from its button): a filter is required; the chosen punches
 ''' are marked exported with the date asked (InserimentoDataMarcaturaForm), the others stay not
 ''' exported (Estratta 01/01/2000).
 ''' </summary>
@@ -31,27 +31,33 @@ Public Class EsportaTests
                                    data.dtpData.FdValue = New Date(2024, 4, 30)
                                    data.btnConferma.PerformClick()
                                End Sub
-                           Dim form As New EsportaTimbratureGrezzeForm
-                           form.Show()
-                           Pump()
-                           ' Without a filter nothing is searched.
-                           form.cntSearch.FdPerformSearch(False, False)
-                           Assert.Equal(0, form.cntSearch.FdRowsCount)
-
-                           form.cntSearch.FdSQLFilter = "Individuo = " & individuo
-                           form.cntSearch.FdPerformSearch(False, False)
-                           Assert.Equal(3, form.cntSearch.FdRowsCount)
-                           form.cntSearch.lsvSearchResults.Items(0).Selected = True
-                           form.cntSearch.lsvSearchResults.Items(2).Selected = True
-                           Dim scelti = {form.cntSearch.FdSelectedRowAt(0)("Tick"), form.cntSearch.FdSelectedRowAt(1)("Tick")}.Select(Function(t) CDec(t)).ToArray()
-                           Dim marca = CType(GetType(EsportaTimbratureGrezzeForm).GetField("_mniMarcaComeEsportateLeTimbratureSelezionate", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(form), MenuItem)
-                           marca.PerformClick()
-
+                           Dim elencate As New List(Of Integer)
+                           Dim scelti As Decimal() = Nothing
+                           ' From 009's button, as the user: search without a filter (nothing listed), with
+                           ' the person's filter, two rows chosen and marked from the rows' menu.
+                           risposte.Altri("EsportaTimbratureGrezzeForm") =
+                               Sub(f)
+                                   Dim form = CType(f, EsportaTimbratureGrezzeForm)
+                                   If f.Tag IsNot Nothing OrElse Not form.cntSearch.Enabled Then Return
+                                   f.Tag = "usato"
+                                   Premi(form.cntSearch.tbbSearch)
+                                   elencate.Add(form.cntSearch.FdRowsCount)
+                                   form.cntSearch.FdSQLFilter = "Individuo = " & individuo
+                                   Premi(form.cntSearch.tbbSearch)
+                                   elencate.Add(form.cntSearch.FdRowsCount)
+                                   form.cntSearch.lsvSearchResults.Items(0).Selected = True
+                                   form.cntSearch.lsvSearchResults.Items(2).Selected = True
+                                   scelti = {form.cntSearch.FdSelectedRowAt(0)("Tick"), form.cntSearch.FdSelectedRowAt(1)("Tick")}.Select(Function(t) CDec(t)).ToArray()
+                                   Dim marca = CType(GetType(EsportaTimbratureGrezzeForm).GetField("_mniMarcaComeEsportateLeTimbratureSelezionate", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(form), MenuItem)
+                                   marca.PerformClick()
+                                   form.Close()
+                               End Sub
+                           Da009(risposte, "btnEsportaTimbratureGrezze")
+                           Assert.Equal({0, 3}, elencate)
                            For Each r In Rows("OrologioFULL", "SELECT Tick, Estratta FROM IndividuiTimbrature WHERE Individuo = @0", individuo)
                                Assert.Equal(If(scelti.Contains(CDec(r("Tick"))), New Date(2024, 4, 30), New Date(2000, 1, 1)), CDate(r("Estratta")))
                            Next
                            Assert.Empty(risposte.Seen)
-                           form.Close()
                        End Using
                    End Sub)
     End Sub

@@ -35,20 +35,27 @@ Public Class PresentiTests
 
     <Fact>
     Public Sub TheOfficeViewListsWhoIsInByShopGroup()
+        Dim elencati As String() = Nothing
         OnUiThread(Sub()
                        Using risposte As New Risposte
-                           Dim form As New PresentiForm With {.Chiamante = PresentiForm.ChiamanteEnum.Ufficio}
-                           form.Show()
-                           Pump()
-                           form.dtpDal.FdValue = Today
-                           form.dtpAl.FdValue = Today
-                           Dim gruppo = form.cntGruppi.lsvElenco.Items.Cast(Of ListViewItem).First(Function(i) i.Tag.ToString = "G" & negozio)
-                           gruppo.Checked = True
-                           form.cntSearchPresenti.FdPerformSearch(False, False)
-                           Assert.Equal({"Assente", "Dentro 08:00 Verde", "Uscito 08:05 12:00 Rosso"}, Elenco(form).OrderBy(Function(s) s).ToArray())
-                           form.Close()
+                           ' From 009's button: the shop group checked, today only, "Cerca".
+                           risposte.Altri("PresentiForm") =
+                               Sub(f)
+                                   Dim form = CType(f, PresentiForm)
+                                   If f.Tag IsNot Nothing OrElse Not form.cntSearchPresenti.Enabled Then Return
+                                   f.Tag = "usato"
+                                   form.dtpDal.FdValue = Today
+                                   form.dtpAl.FdValue = Today
+                                   form.cntGruppi.lsvElenco.Items.Cast(Of ListViewItem).First(Function(i) i.Tag.ToString = "G" & negozio).Checked = True
+                                   Premi(form.cntSearchPresenti.tbbSearch)
+                                   elencati = Elenco(form)
+                                   form.Close()
+                               End Sub
+                           Da009(risposte, "btnSituazioneTimbrature")
+                           Assert.Empty(risposte.Seen)
                        End Using
                    End Sub)
+        Assert.Equal({"Assente", "Dentro 08:00 Verde", "Uscito 08:05 12:00 Rosso"}, elencati.OrderBy(Function(s) s).ToArray())
     End Sub
 
     <Fact>

@@ -50,6 +50,32 @@ Friend Module Ufficio
         _avviato = True
     End Sub
 
+    ''' <summary>
+    ''' 009's window as its Main opens it (here with ShowDialog, so that risposte reaches it), its button
+    ''' clicked once, then closed: risposte acts in the forms the button opens.
+    ''' </summary>
+    Sub Da009(ByVal risposte As Risposte, ByVal bottone As String)
+        risposte.Altri("GestioneTimbratureForm") = Sub(f) Clicca(f, bottone, True)
+        Dim form As New Vellelio.Orologio.GestionePresenze.GestioneTimbratureForm
+        form.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' Clicks the form's button once it can be clicked (not under another dialog), once (the form's Tag
+    ''' remembers it), then closes the form if asked.
+    ''' </summary>
+    Sub Clicca(ByVal f As Form, ByVal bottone As String, Optional ByVal chiudi As Boolean = False)
+        If f.Tag IsNot Nothing OrElse Not f.Controls.Find(bottone, True)(0).Enabled Then Return
+        f.Tag = bottone
+        CType(f.Controls.Find(bottone, True)(0), Button).PerformClick()
+        If chiudi Then f.Close()
+    End Sub
+
+    ''' <summary>Raises a toolbar button's click, as the user's click does.</summary>
+    Sub Premi(ByVal button As ToolBarButton)
+        GetType(ToolBar).GetMethod("OnButtonClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(button.Parent, {New ToolBarButtonClickEventArgs(button)})
+    End Sub
+
 End Module
 
 ''' <summary>

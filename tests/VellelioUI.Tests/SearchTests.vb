@@ -84,6 +84,20 @@ Public Class SearchTests
         Assert.Contains("Negozio 2 modificato", Enumerable.Range(0, _search.FdRowsCount).Select(Function(i) _search.FdRowAt(i)("Descrizione").ToString))
     End Sub
 
+    ''' <summary>
+    ''' UI3: a loaded search named again (as 014's clipboard form does at each paste) refreshes and
+    ''' searches, its rows' menu as it was (the items the first refresh removed are not removed again).
+    ''' </summary>
+    <Fact>
+    Public Sub SearchNamedAgainAfterItsLoadStillSearches()
+        Dim menu = Function() String.Join(",", _search.cmnRecords.MenuItems.Cast(Of MenuItem).Select(Function(m) m.Text))
+        Dim items = menu()
+        _search.FdTableName_Visualization = "Negozi"
+        Assert.Equal(items, menu())
+        _search.FdPerformSearch()
+        Assert.Equal(3, _search.FdRowsCount)
+    End Sub
+
     <Fact>
     Public Sub ListIsExportedToCsv()
         _search.FdPerformSearch()
