@@ -420,7 +420,7 @@ CREATE TABLE [dbo].[LingueFrasiItalianoDaPackage] (
     [Package] varchar(60) NOT NULL,
     [Solution] varchar(60) NOT NULL,
     [Progressivo] int NOT NULL,
-    [Frase] varchar(max) NULL,
+    [Frase] varchar(max) NOT NULL,
     [UtenteCreazione] varchar(30) NULL,
     [DataCreazione] datetime NULL,
     [UtenteModifica] varchar(30) NULL,
