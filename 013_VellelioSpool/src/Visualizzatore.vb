@@ -28,6 +28,9 @@ Public Class Visualizzatore
 
     Public Sub New(ByVal NomeReport As CrystalDecisions.CrystalReports.Engine.ReportClass, Optional ByVal hideExportButton As Boolean = False, Optional ByVal hideContinuaButton As Boolean = False, Optional hideNavigation As Boolean = True, Optional interrompiButtonText As String = "Interrompi")
         InitializeComponent()
+        ' Mono scales (AutoScaleBaseSize) the controls of a minimized form but not its size, which leaves the
+        ' right-anchored buttons outside it once maximized: the form starts Normal, OnLoad sets its state.
+        WindowState = FormWindowState.Normal
 
         ' Saved before forcing TopMost, so OnLoad can restore it when the view is not
         ' personalizzata.
@@ -67,6 +70,8 @@ Public Class Visualizzatore
             Me.Height = FdVisualizzazionePersonalizzata.height
             Me.Width = FdVisualizzazionePersonalizzata.width
         Else
+            ' Mono's maximize is a request to the window manager, which one without it (twm, none) ignores.
+            Bounds = Screen.GetWorkingArea(Me)
             WindowState = FormWindowState.Maximized
         End If
 

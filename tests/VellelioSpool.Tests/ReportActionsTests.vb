@@ -159,6 +159,7 @@ Public Class ReportActionsTests
     <Fact>
     Public Sub PreviewShowsTheReportAndTellsContinueFromInterrupt()
         Dim visti As New List(Of String)
+        Dim sulloSchermo As New List(Of Boolean)
         ' The user reads the rows in the viewer, then continues; the second time interrupts.
         Dim guarda = Function(pulsante As String) New Dictionary(Of String, Action(Of Form)) From {
             {"Visualizzatore",
@@ -168,7 +169,10 @@ Public Class ReportActionsTests
                  tabelle.SelectedItem = "Dettaglio"
                  Dim griglia = Operatore.Trova(Of DataGridView)(f, "grid")
                  visti.AddRange(griglia.Rows.Cast(Of DataGridViewRow)().SelectMany(Function(r) r.Cells.Cast(Of DataGridViewCell)()).Select(Function(c) CStr(If(c.Value, "").ToString)))
-                 Operatore.Trova(Of Button)(f, pulsante).PerformClick()
+                 ' The button lies on the screen, inside the maximized viewer, where the user clicks it.
+                 Dim premuto = Operatore.Trova(Of Button)(f, pulsante)
+                 sulloSchermo.Add(Screen.GetWorkingArea(f).Contains(premuto.RectangleToScreen(premuto.ClientRectangle)))
+                 premuto.PerformClick()
              End Sub}}
 
         Using operatore As New Operatore(guarda("btnContinua"))
@@ -181,6 +185,7 @@ Public Class ReportActionsTests
             Assert.False(GestioneSpoolImmediato.ImmediataVisualizza(New StampaPorzioneDiSchermoVerticaleReport, "", Dati("Riga interrotta")))
         End Using
         Assert.Contains("Riga interrotta", visti)
+        Assert.Equal({True, True}, sulloSchermo)
     End Sub
 
     <Fact>
