@@ -462,14 +462,23 @@ CREATE TABLE [dbo].[VellelioTabelleStorico] (
 GO
 
 CREATE TABLE [dbo].[VellelioDataset] (
+    [rowguid] uniqueidentifier NULL,
     [DataSet] nvarchar(60) NOT NULL,
+    [ProgettoNome] nvarchar(60) NULL,
+    [ProgettoPath] nvarchar(300) NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
     CONSTRAINT [PK_VellelioDataset] PRIMARY KEY ([DataSet])
 )
 GO
 
 CREATE TABLE [dbo].[VellelioDatasetDettaglio] (
+    [rowguid] uniqueidentifier NULL,
     [DataSet] nvarchar(60) NOT NULL,
     [OggettoNome] nvarchar(60) NOT NULL,
+    [OggettoTipo] nvarchar(60) NOT NULL,
+    [UtenteCreazione] nvarchar(30) NULL,
+    [DataCreazione] datetime NULL,
     CONSTRAINT [PK_VellelioDatasetDettaglio] PRIMARY KEY ([DataSet], [OggettoNome]),
     CONSTRAINT [FK_VellelioDatasetDettaglio_VellelioDataset] FOREIGN KEY ([DataSet]) REFERENCES [VellelioDataset] ([DataSet])
 )
