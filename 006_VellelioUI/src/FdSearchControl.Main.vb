@@ -214,15 +214,17 @@ Partial Public Class FdSearchControl
 
     Me.FdTranslate(Me, EventArgs.Empty)
 
-    If Not FdAllowDelete Then cmnRecords.MenuItems.Remove(mniRecordDelete)
-    If Not FdAllowDuplicate Then cmnRecords.MenuItems.Remove(mniRecordDuplicate)
-    If Not FdAllowModify Then cmnRecords.MenuItems.Remove(mniRecordModify)
+    ' An item is removed only while it is in the menu: a later refresh (the enquiry's switch to suppliers)
+    ' finds it gone, and Mono's Remove takes the gone item's last Index, another item's or none (.NET's does nothing).
+    If Not FdAllowDelete AndAlso cmnRecords.MenuItems.Contains(mniRecordDelete) Then cmnRecords.MenuItems.Remove(mniRecordDelete)
+    If Not FdAllowDuplicate AndAlso cmnRecords.MenuItems.Contains(mniRecordDuplicate) Then cmnRecords.MenuItems.Remove(mniRecordDuplicate)
+    If Not FdAllowModify AndAlso cmnRecords.MenuItems.Contains(mniRecordModify) Then cmnRecords.MenuItems.Remove(mniRecordModify)
     ' Not binds tighter than Or, so the item is removed when visualising is not allowed or when it
     ' is allowed without the tool button.
-    If Not FdAllowVisualize Or FdAllowVisualizeWithoutToolButton Then cmnRecords.MenuItems.Remove(mniRecordVisualize)
+    If (Not FdAllowVisualize Or FdAllowVisualizeWithoutToolButton) AndAlso cmnRecords.MenuItems.Contains(mniRecordVisualize) Then cmnRecords.MenuItems.Remove(mniRecordVisualize)
     If Not FdAllowHistoryVisualization Then
-      cmnRecords.MenuItems.Remove(mniShowHistory)
-      cmnRecords.MenuItems.Remove(mniRecordSeparatorBeforeStorico)
+      If cmnRecords.MenuItems.Contains(mniShowHistory) Then cmnRecords.MenuItems.Remove(mniShowHistory)
+      If cmnRecords.MenuItems.Contains(mniRecordSeparatorBeforeStorico) Then cmnRecords.MenuItems.Remove(mniRecordSeparatorBeforeStorico)
     End If
     mniRecordSelectAll.Enabled = FdAllowMultiSelect AndAlso FdAllowSelectAll
 
@@ -288,9 +290,9 @@ Partial Public Class FdSearchControl
         And Not FdAllowDuplicate _
         And Not FdAllowDelete _
         And Not FdAllowVisualize) Then
-      ' Index is -1 once the separator has left the menu, so it is removed only if still present.
-      If mniRecordSeparator1.Index <> -1 Then
-        cmnRecords.MenuItems.RemoveAt(mniRecordSeparator1.Index)
+      ' Removed only if still in the menu (Mono's MenuItem keeps its last Index once removed, .NET's gives -1).
+      If cmnRecords.MenuItems.Contains(mniRecordSeparator1) Then
+        cmnRecords.MenuItems.Remove(mniRecordSeparator1)
       End If
     End If
 

@@ -1514,3 +1514,37 @@ INSERT INTO [SearchXML] ([Utente], [UtilizzoDatabase], [NomeTabella], [Contesto]
 <ColumnConfig><ColumnName>LI_DataAPrezzo</ColumnName><Index>6</Index><Text>Al</Text><Width>80</Width><Format>DATE</Format></ColumnConfig>
 </ColumnConfigs></FdSearchConfiguration>')
 GO
+
+-- The developer's layouts of 003 IndagineInformazioniSearchWithGroupForm (the enquiry, CU6), which reads the
+-- list of customers or suppliers (FdSearchAndEditWithGroupsControl, context Indagine_Informazioni_Xxx) and that
+-- of their info records (context Indagine_Informazioni_Dettaglio_Xxx) down to that level: the account and its
+-- name; the kind of record and its value in whichever column its kind fills.
+INSERT INTO [SearchXML] ([Utente], [UtilizzoDatabase], [NomeTabella], [Contesto], [Dati]) VALUES (N'Sviluppatore', N'VellelioCommerce', N'vwClientiEContatti', N'Indagine_Informazioni_Clienti', N'<FdSearchConfiguration><ColumnConfigs>
+<ColumnConfig><ColumnName>Conto</ColumnName><Index>0</Index><Text>Cliente</Text><Width>70</Width><TextAlign>Right</TextAlign></ColumnConfig>
+<ColumnConfig><ColumnName>Contatto</ColumnName><Index>1</Index><Text>Contatto</Text><Width>70</Width><TextAlign>Right</TextAlign></ColumnConfig>
+<ColumnConfig><ColumnName>RagioneSociale</ColumnName><Index>2</Index><Text>Ragione sociale</Text><Width>300</Width></ColumnConfig>
+</ColumnConfigs></FdSearchConfiguration>')
+INSERT INTO [SearchXML] ([Utente], [UtilizzoDatabase], [NomeTabella], [Contesto], [Dati]) VALUES (N'Sviluppatore', N'VellelioCommerce', N'vwFornitoriEContatti', N'Indagine_Informazioni_Fornitori', N'<FdSearchConfiguration><ColumnConfigs>
+<ColumnConfig><ColumnName>Conto</ColumnName><Index>0</Index><Text>Fornitore</Text><Width>70</Width><TextAlign>Right</TextAlign></ColumnConfig>
+<ColumnConfig><ColumnName>Contatto</ColumnName><Index>1</Index><Text>Contatto</Text><Width>70</Width><TextAlign>Right</TextAlign></ColumnConfig>
+<ColumnConfig><ColumnName>RagioneSociale</ColumnName><Index>2</Index><Text>Ragione sociale</Text><Width>300</Width></ColumnConfig>
+</ColumnConfigs></FdSearchConfiguration>')
+INSERT INTO [SearchXML] ([Utente], [UtilizzoDatabase], [NomeTabella], [Contesto], [Dati]) VALUES (N'Sviluppatore', N'VellelioCommerce', N'vwClientiDettaglio', N'Indagine_Informazioni_Dettaglio_Clienti', N'<FdSearchConfiguration><ColumnConfigs>
+<ColumnConfig><ColumnName>DettaglioTipoRecord</ColumnName><Index>0</Index><Text>Informazione</Text><Width>150</Width></ColumnConfig>
+<ColumnConfig><ColumnName>DatoStringa</ColumnName><Index>1</Index><Text>Testo</Text><Width>250</Width></ColumnConfig>
+<ColumnConfig><ColumnName>DatoIntero</ColumnName><Index>2</Index><Text>Intero</Text><Width>70</Width><TextAlign>Right</TextAlign></ColumnConfig>
+<ColumnConfig><ColumnName>DatoDecimale</ColumnName><Index>3</Index><Text>Decimale</Text><Width>90</Width><TextAlign>Right</TextAlign></ColumnConfig>
+<ColumnConfig><ColumnName>DatoData</ColumnName><Index>4</Index><Text>Data</Text><Width>80</Width><Format>DATE</Format></ColumnConfig>
+<ColumnConfig><ColumnName>DatoBooleano</ColumnName><Index>5</Index><Text>Si/No</Text><Width>50</Width></ColumnConfig>
+<ColumnConfig><ColumnName>Note</ColumnName><Index>6</Index><Text>Note</Text><Width>200</Width></ColumnConfig>
+</ColumnConfigs></FdSearchConfiguration>')
+INSERT INTO [SearchXML] ([Utente], [UtilizzoDatabase], [NomeTabella], [Contesto], [Dati]) VALUES (N'Sviluppatore', N'VellelioCommerce', N'vwFornitoriDettaglio', N'Indagine_Informazioni_Dettaglio_Fornitori', N'<FdSearchConfiguration><ColumnConfigs>
+<ColumnConfig><ColumnName>DettaglioTipoRecord</ColumnName><Index>0</Index><Text>Informazione</Text><Width>150</Width></ColumnConfig>
+<ColumnConfig><ColumnName>DatoStringa</ColumnName><Index>1</Index><Text>Testo</Text><Width>250</Width></ColumnConfig>
+<ColumnConfig><ColumnName>DatoIntero</ColumnName><Index>2</Index><Text>Intero</Text><Width>70</Width><TextAlign>Right</TextAlign></ColumnConfig>
+<ColumnConfig><ColumnName>DatoDecimale</ColumnName><Index>3</Index><Text>Decimale</Text><Width>90</Width><TextAlign>Right</TextAlign></ColumnConfig>
+<ColumnConfig><ColumnName>DatoData</ColumnName><Index>4</Index><Text>Data</Text><Width>80</Width><Format>DATE</Format></ColumnConfig>
+<ColumnConfig><ColumnName>DatoBooleano</ColumnName><Index>5</Index><Text>Si/No</Text><Width>50</Width></ColumnConfig>
+<ColumnConfig><ColumnName>Note</ColumnName><Index>6</Index><Text>Note</Text><Width>200</Width></ColumnConfig>
+</ColumnConfigs></FdSearchConfiguration>')
+GO

@@ -3,7 +3,8 @@ Imports Xunit
 
 ''' <summary>
 ''' CU6: the enquiry (IndagineInformazioniManager.Lancio) over the customers of a group: in the group view the
-''' group picked in the tree lists its customers only, and the first one's info records below, the first time and the next.
+''' group picked in the tree lists its customers only, and the first one's info records below, the first time and the next;
+''' the lists show their columns (the developer's layouts of SelveLia the first time, the user's then), for suppliers too.
 ''' </summary>
 Public Class IndagineTests
     Implements IDisposable
@@ -31,7 +32,8 @@ Public Class IndagineTests
     Public Sub TheGroupPickedListsItsCustomersAndTheFirstOnesInfoRecordsEachTimeTheEnquiryIsOpened()
         ' The second time the user's layouts saved by the first are read back.
         For use = 1 To 2
-            Dim customers As String() = Nothing, info As String() = Nothing
+            Dim customers As String() = Nothing, info As String() = Nothing, customerColumns As String() = Nothing, supplierColumns As String() = Nothing
+            Dim shown = Function(list As Vellelio.UI.FdSearchControl) String.Join("|", list.lsvSearchResults.Columns.Cast(Of ColumnHeader).Select(Function(c) c.Text))
             ' The form is ready when its Load has set its saving mode (its last step).
             Using Answer(Of IndagineInformazioniSearchWithGroupForm)(
                 Sub(f)
@@ -42,6 +44,9 @@ Public Class IndagineTests
                     customers = Enumerable.Range(0, header.FdRowsCount).Select(Function(i) header.FdRowAt(i)("RagioneSociale").ToString).ToArray
                     Dim detail = Find(Of Vellelio.UI.FdSearchControl)(f, "cntDettaglioSearch")
                     info = Enumerable.Range(0, detail.FdRowsCount).Select(Function(i) detail.FdRowAt(i)("DatoStringa").ToString).ToArray
+                    customerColumns = {shown(header), shown(detail)}
+                    ' The last time the user turns to suppliers (the form keeps the choice for its next use).
+                    If use = 2 Then Find(Of RadioButton)(f, "rdbFornitori").PerformClick() : supplierColumns = {shown(header), shown(detail)}
                     f.Close()
                 End Sub, Function(f) f.FdDataSavingMode = Vellelio.UI.FdExtensionBaseForm.DataSavingMode.AutomaticWithoutPopup)
                 ' The root of all groups is not among the test's rows: the user lets the tree create it.
@@ -51,6 +56,8 @@ Public Class IndagineTests
             End Using
             Assert.Equal({"Nel gruppo"}, customers)
             Assert.Equal({"Paga puntuale"}, info)
+            Assert.Equal({"Cliente|Contatto|Ragione sociale", "Informazione|Testo|Intero|Decimale|Data|Si/No|Note"}, customerColumns)
+            If use = 2 Then Assert.Equal({"Fornitore|Contatto|Ragione sociale", "Informazione|Testo|Intero|Decimale|Data|Si/No|Note"}, supplierColumns)
         Next
     End Sub
 
