@@ -712,15 +712,19 @@ Partial Public Class SearchProduttoreArticoloControl
     ''' </summary>
     Private Function AdReadRow(ByVal table As DataTable, ByVal colonneChiave() As String, ByVal ParamArray chiave() As Object) As DataRow
         If table.PrimaryKey.Length = 0 Then
-            If table.Columns.Count = 0 Then
-                For Each column As DataColumn In _database.FillSchema(table.TableName).Columns
-                    table.Columns.Add(column.ColumnName, column.DataType)
-                Next
-            End If
+            AdTakeSchema(table)
             table.PrimaryKey = Array.ConvertAll(colonneChiave, Function(nome) table.Columns(nome))
         End If
         Return _database.Read(table, chiave)
     End Function
+
+    ''' <summary>A table the control added with no column yet takes the database's columns.</summary>
+    Private Sub AdTakeSchema(ByVal table As DataTable)
+        If table.Columns.Count > 0 Then Exit Sub
+        For Each column As DataColumn In _database.FillSchema(table.TableName).Columns
+            table.Columns.Add(column.ColumnName, column.DataType)
+        Next
+    End Sub
 
     Private Shared Function AdJoinFilter(ByVal filtro As String, ByVal altro As String) As String
         If altro = String.Empty Then Return filtro
@@ -749,6 +753,8 @@ Partial Public Class SearchProduttoreArticoloControl
 
     ''' <summary>The search form on a table of the control; the row confirmed or Nothing.</summary>
     Private Function AdSearchRow(ByVal sender As Object, ByVal tableName As String, ByVal filtro As String, ByVal contesto As String) As DataRow
+        ' The search lists the table's columns (the form found none in a table added empty and ended the program).
+        AdTakeSchema(_dataset.Tables(tableName))
         Using frm As New FdSearchForm
             frm.FdDatabase = _database
             frm.FdDataset = _dataset
