@@ -1586,3 +1586,61 @@ INSERT INTO [SearchXML] ([Utente], [UtilizzoDatabase], [NomeTabella], [Contesto]
 <ColumnConfig><ColumnName>Note</ColumnName><Index>6</Index><Text>Note</Text><Width>200</Width></ColumnConfig>
 </ColumnConfigs></FdSearchConfiguration>')
 GO
+
+-- The developer's layouts of the head office's lists (009 and 010, database use VellelioOrologio), which the
+-- forms read down to that level: 009 GestioneTimbratureForm's shops and people (context Gestione timbrature),
+-- its raw punches (EsportaTimbratureGrezzeForm, context TimbratureGrezze.XML, which searches only with a filter:
+-- its fields date, shop, person), who is present (010 PresentiForm
+-- from the office, context TimbratureServizio_Presenze.XML: the day's entries and exits, E1-U6) and the users
+-- (010 UtentiSearchForm, context Utenti).
+INSERT INTO [SearchXML] ([Utente], [UtilizzoDatabase], [NomeTabella], [Contesto], [Dati]) VALUES (N'Sviluppatore', N'VellelioOrologio', N'Negozi', N'Gestione timbrature', N'<FdSearchConfiguration><ColumnConfigs>
+<ColumnConfig><ColumnName>Negozio</ColumnName><Index>0</Index><Text>Negozio</Text><Width>70</Width><TextAlign>Right</TextAlign></ColumnConfig>
+<ColumnConfig><ColumnName>Descrizione</ColumnName><Index>1</Index><Text>Descrizione</Text><Width>200</Width></ColumnConfig>
+<ColumnConfig><ColumnName>GruppoDiNegozi</ColumnName><Index>2</Index><Text>Gruppo</Text><Width>100</Width></ColumnConfig>
+</ColumnConfigs></FdSearchConfiguration>')
+INSERT INTO [SearchXML] ([Utente], [UtilizzoDatabase], [NomeTabella], [Contesto], [Dati]) VALUES (N'Sviluppatore', N'VellelioOrologio', N'Individui', N'Gestione timbrature', N'<FdSearchConfiguration><ColumnConfigs>
+<ColumnConfig><ColumnName>Individuo</ColumnName><Index>0</Index><Text>Individuo</Text><Width>70</Width><TextAlign>Right</TextAlign></ColumnConfig>
+<ColumnConfig><ColumnName>Cognome</ColumnName><Index>1</Index><Text>Cognome</Text><Width>150</Width></ColumnConfig>
+<ColumnConfig><ColumnName>Nome</ColumnName><Index>2</Index><Text>Nome</Text><Width>120</Width></ColumnConfig>
+<ColumnConfig><ColumnName>Cartellino</ColumnName><Index>3</Index><Text>Cartellino</Text><Width>90</Width></ColumnConfig>
+<ColumnConfig><ColumnName>NegozioAbituale</ColumnName><Index>4</Index><Text>Negozio</Text><Width>70</Width><TextAlign>Right</TextAlign></ColumnConfig>
+</ColumnConfigs></FdSearchConfiguration>')
+INSERT INTO [SearchXML] ([Utente], [UtilizzoDatabase], [NomeTabella], [Contesto], [Dati]) VALUES (N'Sviluppatore', N'VellelioOrologio', N'vwIndividuiTimbratureJoinIndividuiENegozi', N'TimbratureGrezze.XML', N'<FdSearchConfiguration><ColumnConfigs>
+<ColumnConfig><ColumnName>DataOra</ColumnName><Index>0</Index><Text>Data e ora</Text><Width>120</Width><Format>dd-MM-yyyy HH:mm</Format></ColumnConfig>
+<ColumnConfig><ColumnName>EntrataUscita</ColumnName><Index>1</Index><Text>E/U</Text><Width>40</Width></ColumnConfig>
+<ColumnConfig><ColumnName>Cognome</ColumnName><Index>2</Index><Text>Cognome</Text><Width>150</Width></ColumnConfig>
+<ColumnConfig><ColumnName>Nome</ColumnName><Index>3</Index><Text>Nome</Text><Width>120</Width></ColumnConfig>
+<ColumnConfig><ColumnName>Cartellino</ColumnName><Index>4</Index><Text>Cartellino</Text><Width>90</Width></ColumnConfig>
+<ColumnConfig><ColumnName>NegozioDescrizione</ColumnName><Index>5</Index><Text>Negozio</Text><Width>150</Width></ColumnConfig>
+<ColumnConfig><ColumnName>Estratta</ColumnName><Index>6</Index><Text>Esportata</Text><Width>80</Width><Format>DATE</Format></ColumnConfig>
+</ColumnConfigs><FieldConfigs>
+<FieldConfig><ColumnName>DataOra</ColumnName><Index>0</Index><Text>Data</Text></FieldConfig>
+<FieldConfig><ColumnName>Negozio</ColumnName><Index>1</Index><Text>Negozio</Text></FieldConfig>
+<FieldConfig><ColumnName>Individuo</ColumnName><Index>2</Index><Text>Individuo</Text></FieldConfig>
+</FieldConfigs></FdSearchConfiguration>')
+INSERT INTO [SearchXML] ([Utente], [UtilizzoDatabase], [NomeTabella], [Contesto], [Dati]) VALUES (N'Sviluppatore', N'VellelioOrologio', N'Presenti', N'TimbratureServizio_Presenze.XML', N'<FdSearchConfiguration><ColumnConfigs>
+<ColumnConfig><ColumnName>Data</ColumnName><Index>0</Index><Text>Data</Text><Width>80</Width></ColumnConfig>
+<ColumnConfig><ColumnName>NegozioAbitualeDescrizione</ColumnName><Index>1</Index><Text>Negozio</Text><Width>150</Width></ColumnConfig>
+<ColumnConfig><ColumnName>Cognome</ColumnName><Index>2</Index><Text>Cognome</Text><Width>150</Width></ColumnConfig>
+<ColumnConfig><ColumnName>Nome</ColumnName><Index>3</Index><Text>Nome</Text><Width>120</Width></ColumnConfig>
+<ColumnConfig><ColumnName>E1</ColumnName><Index>4</Index><Text>Entrata</Text><Width>60</Width></ColumnConfig>
+<ColumnConfig><ColumnName>U1</ColumnName><Index>5</Index><Text>Uscita</Text><Width>60</Width></ColumnConfig>
+<ColumnConfig><ColumnName>E2</ColumnName><Index>6</Index><Text>Entrata</Text><Width>60</Width></ColumnConfig>
+<ColumnConfig><ColumnName>U2</ColumnName><Index>7</Index><Text>Uscita</Text><Width>60</Width></ColumnConfig>
+<ColumnConfig><ColumnName>E3</ColumnName><Index>8</Index><Text>Entrata</Text><Width>60</Width></ColumnConfig>
+<ColumnConfig><ColumnName>U3</ColumnName><Index>9</Index><Text>Uscita</Text><Width>60</Width></ColumnConfig>
+<ColumnConfig><ColumnName>E4</ColumnName><Index>10</Index><Text>Entrata</Text><Width>60</Width></ColumnConfig>
+<ColumnConfig><ColumnName>U4</ColumnName><Index>11</Index><Text>Uscita</Text><Width>60</Width></ColumnConfig>
+<ColumnConfig><ColumnName>E5</ColumnName><Index>12</Index><Text>Entrata</Text><Width>60</Width></ColumnConfig>
+<ColumnConfig><ColumnName>U5</ColumnName><Index>13</Index><Text>Uscita</Text><Width>60</Width></ColumnConfig>
+<ColumnConfig><ColumnName>E6</ColumnName><Index>14</Index><Text>Entrata</Text><Width>60</Width></ColumnConfig>
+<ColumnConfig><ColumnName>U6</ColumnName><Index>15</Index><Text>Uscita</Text><Width>60</Width></ColumnConfig>
+</ColumnConfigs></FdSearchConfiguration>')
+INSERT INTO [SearchXML] ([Utente], [UtilizzoDatabase], [NomeTabella], [Contesto], [Dati]) VALUES (N'Sviluppatore', N'VellelioOrologio', N'CfgNomiUtenti_AmbientiDiEsecuzione', N'Utenti', N'<FdSearchConfiguration><ColumnConfigs>
+<ColumnConfig><ColumnName>NomeUtente</ColumnName><Index>0</Index><Text>Utente</Text><Width>150</Width></ColumnConfig>
+<ColumnConfig><ColumnName>AmbienteDiEsecuzione</ColumnName><Index>1</Index><Text>Ambiente</Text><Width>150</Width></ColumnConfig>
+<ColumnConfig><ColumnName>Attivo</ColumnName><Index>2</Index><Text>Attivo</Text><Width>60</Width></ColumnConfig>
+<ColumnConfig><ColumnName>Personalita</ColumnName><Index>3</Index><Text>Personalita</Text><Width>120</Width></ColumnConfig>
+<ColumnConfig><ColumnName>Lingua</ColumnName><Index>4</Index><Text>Lingua</Text><Width>60</Width></ColumnConfig>
+</ColumnConfigs></FdSearchConfiguration>')
+GO
