@@ -338,7 +338,9 @@ Partial Public Class FdSearchControl
                    _historyManagedTablesNames = New String() {}
 
 
-            ' The refresh runs before _loaded is set.
+            ' The refresh runs before _loaded is set. It waits for the window, which Mono may not have
+            ' made yet when the control is loaded (made visible): it is made here.
+            If Not IsHandleCreated Then CreateHandle()
             FdRefresh(False)
 
             If FdConfiguration.EnableColumnHeaderLocalization Then
@@ -441,6 +443,8 @@ Partial Public Class FdSearchControl
     ''' Any exception from Remove is treated as "not removed" and returns False.
     ''' </summary>
     Public Function FdRemoveRecordMenuItem(ByVal item As MenuItem) As Boolean
+        ' An item already removed is left alone, as .NET does: Mono would remove the item at its old index.
+        If Not cmnRecords.MenuItems.Contains(item) Then Return False
         Try
             cmnRecords.MenuItems.Remove(item)
             Return True

@@ -214,17 +214,15 @@ Partial Public Class FdSearchControl
 
     Me.FdTranslate(Me, EventArgs.Empty)
 
-    ' An item is removed only while it is in the menu: a later refresh (the enquiry's switch to suppliers)
-    ' finds it gone, and Mono's Remove takes the gone item's last Index, another item's or none (.NET's does nothing).
-    If Not FdAllowDelete AndAlso cmnRecords.MenuItems.Contains(mniRecordDelete) Then cmnRecords.MenuItems.Remove(mniRecordDelete)
-    If Not FdAllowDuplicate AndAlso cmnRecords.MenuItems.Contains(mniRecordDuplicate) Then cmnRecords.MenuItems.Remove(mniRecordDuplicate)
-    If Not FdAllowModify AndAlso cmnRecords.MenuItems.Contains(mniRecordModify) Then cmnRecords.MenuItems.Remove(mniRecordModify)
+    If Not FdAllowDelete Then FdRemoveRecordMenuItem(mniRecordDelete)
+    If Not FdAllowDuplicate Then FdRemoveRecordMenuItem(mniRecordDuplicate)
+    If Not FdAllowModify Then FdRemoveRecordMenuItem(mniRecordModify)
     ' Not binds tighter than Or, so the item is removed when visualising is not allowed or when it
     ' is allowed without the tool button.
-    If (Not FdAllowVisualize Or FdAllowVisualizeWithoutToolButton) AndAlso cmnRecords.MenuItems.Contains(mniRecordVisualize) Then cmnRecords.MenuItems.Remove(mniRecordVisualize)
+    If Not FdAllowVisualize Or FdAllowVisualizeWithoutToolButton Then FdRemoveRecordMenuItem(mniRecordVisualize)
     If Not FdAllowHistoryVisualization Then
-      If cmnRecords.MenuItems.Contains(mniShowHistory) Then cmnRecords.MenuItems.Remove(mniShowHistory)
-      If cmnRecords.MenuItems.Contains(mniRecordSeparatorBeforeStorico) Then cmnRecords.MenuItems.Remove(mniRecordSeparatorBeforeStorico)
+      FdRemoveRecordMenuItem(mniShowHistory)
+      FdRemoveRecordMenuItem(mniRecordSeparatorBeforeStorico)
     End If
     mniRecordSelectAll.Enabled = FdAllowMultiSelect AndAlso FdAllowSelectAll
 
@@ -290,14 +288,14 @@ Partial Public Class FdSearchControl
         And Not FdAllowDuplicate _
         And Not FdAllowDelete _
         And Not FdAllowVisualize) Then
-      ' Removed only if still in the menu (Mono's MenuItem keeps its last Index once removed, .NET's gives -1).
+      ' Removed only if still present (Mono keeps the old Index of a removed item, .NET gives -1).
       If cmnRecords.MenuItems.Contains(mniRecordSeparator1) Then
-        cmnRecords.MenuItems.Remove(mniRecordSeparator1)
+        cmnRecords.MenuItems.RemoveAt(mniRecordSeparator1.Index)
       End If
     End If
 
     Try
-      If mniRecordSeparatorBeforeStorico.Index <> -1 Then
+      If cmnRecords.MenuItems.Contains(mniRecordSeparatorBeforeStorico) Then
         ' A history separator left as the last menu item is removed. Errors here are ignored.
         If mniRecordSeparatorBeforeStorico.Index = cmnRecords.MenuItems.Count - 1 Then
           cmnRecords.MenuItems.RemoveAt(mniRecordSeparatorBeforeStorico.Index)
