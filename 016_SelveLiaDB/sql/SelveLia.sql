@@ -1514,3 +1514,133 @@ INSERT INTO [SearchXML] ([Utente], [UtilizzoDatabase], [NomeTabella], [Contesto]
 <ColumnConfig><ColumnName>LI_DataAPrezzo</ColumnName><Index>6</Index><Text>Al</Text><Width>80</Width><Format>DATE</Format></ColumnConfig>
 </ColumnConfigs></FdSearchConfiguration>')
 GO
+
+-- The developer's layouts of 003 IndagineInformazioniSearchWithGroupForm (the enquiry, CU6), which reads the
+-- list of customers or suppliers (FdSearchAndEditWithGroupsControl, context Indagine_Informazioni_Xxx) and that
+-- of their info records (context Indagine_Informazioni_Dettaglio_Xxx) down to that level: the account and its
+-- name; the kind of record and its value in whichever column its kind fills.
+INSERT INTO [SearchXML] ([Utente], [UtilizzoDatabase], [NomeTabella], [Contesto], [Dati]) VALUES (N'Sviluppatore', N'VellelioCommerce', N'vwClientiEContatti', N'Indagine_Informazioni_Clienti', N'<FdSearchConfiguration><ColumnConfigs>
+<ColumnConfig><ColumnName>Conto</ColumnName><Index>0</Index><Text>Cliente</Text><Width>70</Width><TextAlign>Right</TextAlign></ColumnConfig>
+<ColumnConfig><ColumnName>Contatto</ColumnName><Index>1</Index><Text>Contatto</Text><Width>70</Width><TextAlign>Right</TextAlign></ColumnConfig>
+<ColumnConfig><ColumnName>RagioneSociale</ColumnName><Index>2</Index><Text>Ragione sociale</Text><Width>300</Width></ColumnConfig>
+</ColumnConfigs></FdSearchConfiguration>')
+INSERT INTO [SearchXML] ([Utente], [UtilizzoDatabase], [NomeTabella], [Contesto], [Dati]) VALUES (N'Sviluppatore', N'VellelioCommerce', N'vwFornitoriEContatti', N'Indagine_Informazioni_Fornitori', N'<FdSearchConfiguration><ColumnConfigs>
+<ColumnConfig><ColumnName>Conto</ColumnName><Index>0</Index><Text>Fornitore</Text><Width>70</Width><TextAlign>Right</TextAlign></ColumnConfig>
+<ColumnConfig><ColumnName>Contatto</ColumnName><Index>1</Index><Text>Contatto</Text><Width>70</Width><TextAlign>Right</TextAlign></ColumnConfig>
+<ColumnConfig><ColumnName>RagioneSociale</ColumnName><Index>2</Index><Text>Ragione sociale</Text><Width>300</Width></ColumnConfig>
+</ColumnConfigs></FdSearchConfiguration>')
+INSERT INTO [SearchXML] ([Utente], [UtilizzoDatabase], [NomeTabella], [Contesto], [Dati]) VALUES (N'Sviluppatore', N'VellelioCommerce', N'vwClientiDettaglio', N'Indagine_Informazioni_Dettaglio_Clienti', N'<FdSearchConfiguration><ColumnConfigs>
+<ColumnConfig><ColumnName>DettaglioTipoRecord</ColumnName><Index>0</Index><Text>Informazione</Text><Width>150</Width></ColumnConfig>
+<ColumnConfig><ColumnName>DatoStringa</ColumnName><Index>1</Index><Text>Testo</Text><Width>250</Width></ColumnConfig>
+<ColumnConfig><ColumnName>DatoIntero</ColumnName><Index>2</Index><Text>Intero</Text><Width>70</Width><TextAlign>Right</TextAlign></ColumnConfig>
+<ColumnConfig><ColumnName>DatoDecimale</ColumnName><Index>3</Index><Text>Decimale</Text><Width>90</Width><TextAlign>Right</TextAlign></ColumnConfig>
+<ColumnConfig><ColumnName>DatoData</ColumnName><Index>4</Index><Text>Data</Text><Width>80</Width><Format>DATE</Format></ColumnConfig>
+<ColumnConfig><ColumnName>DatoBooleano</ColumnName><Index>5</Index><Text>Si/No</Text><Width>50</Width></ColumnConfig>
+<ColumnConfig><ColumnName>Note</ColumnName><Index>6</Index><Text>Note</Text><Width>200</Width></ColumnConfig>
+</ColumnConfigs></FdSearchConfiguration>')
+INSERT INTO [SearchXML] ([Utente], [UtilizzoDatabase], [NomeTabella], [Contesto], [Dati]) VALUES (N'Sviluppatore', N'VellelioCommerce', N'vwFornitoriDettaglio', N'Indagine_Informazioni_Dettaglio_Fornitori', N'<FdSearchConfiguration><ColumnConfigs>
+<ColumnConfig><ColumnName>DettaglioTipoRecord</ColumnName><Index>0</Index><Text>Informazione</Text><Width>150</Width></ColumnConfig>
+<ColumnConfig><ColumnName>DatoStringa</ColumnName><Index>1</Index><Text>Testo</Text><Width>250</Width></ColumnConfig>
+<ColumnConfig><ColumnName>DatoIntero</ColumnName><Index>2</Index><Text>Intero</Text><Width>70</Width><TextAlign>Right</TextAlign></ColumnConfig>
+<ColumnConfig><ColumnName>DatoDecimale</ColumnName><Index>3</Index><Text>Decimale</Text><Width>90</Width><TextAlign>Right</TextAlign></ColumnConfig>
+<ColumnConfig><ColumnName>DatoData</ColumnName><Index>4</Index><Text>Data</Text><Width>80</Width><Format>DATE</Format></ColumnConfig>
+<ColumnConfig><ColumnName>DatoBooleano</ColumnName><Index>5</Index><Text>Si/No</Text><Width>50</Width></ColumnConfig>
+<ColumnConfig><ColumnName>Note</ColumnName><Index>6</Index><Text>Note</Text><Width>200</Width></ColumnConfig>
+</ColumnConfigs></FdSearchConfiguration>')
+GO
+
+-- The developer's layouts of the lists that 003's article entry control (SearchProduttoreArticoloControl, its
+-- search context 'Ricerca codice articolo', with 'OnValidate' after it when a typed code opens the search) and
+-- the article search (SearchProduttoreArticoloConListiniSearchForm, its own context 'Ricerca') open and read down
+-- to that level: the producers to pick from, the articles of a group (SearchArticleByGroupsForm), an article's
+-- info records (Info.ArticoliInformazioniManager).
+INSERT INTO [SearchXML] ([Utente], [UtilizzoDatabase], [NomeTabella], [Contesto], [Dati]) VALUES (N'Sviluppatore', N'VellelioCommerce', N'vwProduttori', N'Ricerca codice articolo', N'<FdSearchConfiguration><ColumnConfigs>
+<ColumnConfig><ColumnName>Produttore</ColumnName><Index>0</Index><Text>Produttore</Text><Width>100</Width></ColumnConfig>
+<ColumnConfig><ColumnName>Descrizione</ColumnName><Index>1</Index><Text>Descrizione</Text><Width>300</Width></ColumnConfig>
+</ColumnConfigs></FdSearchConfiguration>')
+INSERT INTO [SearchXML] ([Utente], [UtilizzoDatabase], [NomeTabella], [Contesto], [Dati]) VALUES (N'Sviluppatore', N'VellelioCommerce', N'vwProduttori', N'Ricerca codice articoloOnValidate', N'<FdSearchConfiguration><ColumnConfigs>
+<ColumnConfig><ColumnName>Produttore</ColumnName><Index>0</Index><Text>Produttore</Text><Width>100</Width></ColumnConfig>
+<ColumnConfig><ColumnName>Descrizione</ColumnName><Index>1</Index><Text>Descrizione</Text><Width>300</Width></ColumnConfig>
+</ColumnConfigs></FdSearchConfiguration>')
+INSERT INTO [SearchXML] ([Utente], [UtilizzoDatabase], [NomeTabella], [Contesto], [Dati]) VALUES (N'Sviluppatore', N'VellelioCommerce', N'vwArticoli_ArticoliInsiemiStruttureJoinArticoli', N'Ricerca codice articolo', N'<FdSearchConfiguration><ColumnConfigs>
+<ColumnConfig><ColumnName>Produttore</ColumnName><Index>0</Index><Text>Produttore</Text><Width>100</Width></ColumnConfig>
+<ColumnConfig><ColumnName>Articolo</ColumnName><Index>1</Index><Text>Articolo</Text><Width>120</Width></ColumnConfig>
+<ColumnConfig><ColumnName>Descrizione</ColumnName><Index>2</Index><Text>Descrizione</Text><Width>300</Width></ColumnConfig>
+</ColumnConfigs></FdSearchConfiguration>')
+INSERT INTO [SearchXML] ([Utente], [UtilizzoDatabase], [NomeTabella], [Contesto], [Dati]) VALUES (N'Sviluppatore', N'VellelioCommerce', N'vwArticoliDettaglio', N'Ricerca codice articolo', N'<FdSearchConfiguration><ColumnConfigs>
+<ColumnConfig><ColumnName>DettaglioTipoRecord</ColumnName><Index>0</Index><Text>Informazione</Text><Width>150</Width></ColumnConfig>
+<ColumnConfig><ColumnName>DatoStringa</ColumnName><Index>1</Index><Text>Testo</Text><Width>250</Width></ColumnConfig>
+<ColumnConfig><ColumnName>DatoIntero</ColumnName><Index>2</Index><Text>Intero</Text><Width>70</Width><TextAlign>Right</TextAlign></ColumnConfig>
+<ColumnConfig><ColumnName>DatoDecimale</ColumnName><Index>3</Index><Text>Decimale</Text><Width>90</Width><TextAlign>Right</TextAlign></ColumnConfig>
+<ColumnConfig><ColumnName>DatoData</ColumnName><Index>4</Index><Text>Data</Text><Width>80</Width><Format>DATE</Format></ColumnConfig>
+<ColumnConfig><ColumnName>DatoBooleano</ColumnName><Index>5</Index><Text>Si/No</Text><Width>50</Width></ColumnConfig>
+<ColumnConfig><ColumnName>Note</ColumnName><Index>6</Index><Text>Note</Text><Width>200</Width></ColumnConfig>
+</ColumnConfigs></FdSearchConfiguration>')
+INSERT INTO [SearchXML] ([Utente], [UtilizzoDatabase], [NomeTabella], [Contesto], [Dati]) VALUES (N'Sviluppatore', N'VellelioCommerce', N'vwArticoliDettaglio', N'Ricerca', N'<FdSearchConfiguration><ColumnConfigs>
+<ColumnConfig><ColumnName>DettaglioTipoRecord</ColumnName><Index>0</Index><Text>Informazione</Text><Width>150</Width></ColumnConfig>
+<ColumnConfig><ColumnName>DatoStringa</ColumnName><Index>1</Index><Text>Testo</Text><Width>250</Width></ColumnConfig>
+<ColumnConfig><ColumnName>DatoIntero</ColumnName><Index>2</Index><Text>Intero</Text><Width>70</Width><TextAlign>Right</TextAlign></ColumnConfig>
+<ColumnConfig><ColumnName>DatoDecimale</ColumnName><Index>3</Index><Text>Decimale</Text><Width>90</Width><TextAlign>Right</TextAlign></ColumnConfig>
+<ColumnConfig><ColumnName>DatoData</ColumnName><Index>4</Index><Text>Data</Text><Width>80</Width><Format>DATE</Format></ColumnConfig>
+<ColumnConfig><ColumnName>DatoBooleano</ColumnName><Index>5</Index><Text>Si/No</Text><Width>50</Width></ColumnConfig>
+<ColumnConfig><ColumnName>Note</ColumnName><Index>6</Index><Text>Note</Text><Width>200</Width></ColumnConfig>
+</ColumnConfigs></FdSearchConfiguration>')
+GO
+
+-- The developer's layouts of the head office's lists (009 and 010, database use VellelioOrologio), which the
+-- forms read down to that level: 009 GestioneTimbratureForm's shops and people (context Gestione timbrature),
+-- its raw punches (EsportaTimbratureGrezzeForm, context TimbratureGrezze.XML, which searches only with a filter:
+-- its fields date, shop, person), who is present (010 PresentiForm
+-- from the office, context TimbratureServizio_Presenze.XML: the day's entries and exits, E1-U6) and the users
+-- (010 UtentiSearchForm, context Utenti).
+INSERT INTO [SearchXML] ([Utente], [UtilizzoDatabase], [NomeTabella], [Contesto], [Dati]) VALUES (N'Sviluppatore', N'VellelioOrologio', N'Negozi', N'Gestione timbrature', N'<FdSearchConfiguration><ColumnConfigs>
+<ColumnConfig><ColumnName>Negozio</ColumnName><Index>0</Index><Text>Negozio</Text><Width>70</Width><TextAlign>Right</TextAlign></ColumnConfig>
+<ColumnConfig><ColumnName>Descrizione</ColumnName><Index>1</Index><Text>Descrizione</Text><Width>200</Width></ColumnConfig>
+<ColumnConfig><ColumnName>GruppoDiNegozi</ColumnName><Index>2</Index><Text>Gruppo</Text><Width>100</Width></ColumnConfig>
+</ColumnConfigs></FdSearchConfiguration>')
+INSERT INTO [SearchXML] ([Utente], [UtilizzoDatabase], [NomeTabella], [Contesto], [Dati]) VALUES (N'Sviluppatore', N'VellelioOrologio', N'Individui', N'Gestione timbrature', N'<FdSearchConfiguration><ColumnConfigs>
+<ColumnConfig><ColumnName>Individuo</ColumnName><Index>0</Index><Text>Individuo</Text><Width>70</Width><TextAlign>Right</TextAlign></ColumnConfig>
+<ColumnConfig><ColumnName>Cognome</ColumnName><Index>1</Index><Text>Cognome</Text><Width>150</Width></ColumnConfig>
+<ColumnConfig><ColumnName>Nome</ColumnName><Index>2</Index><Text>Nome</Text><Width>120</Width></ColumnConfig>
+<ColumnConfig><ColumnName>Cartellino</ColumnName><Index>3</Index><Text>Cartellino</Text><Width>90</Width></ColumnConfig>
+<ColumnConfig><ColumnName>NegozioAbituale</ColumnName><Index>4</Index><Text>Negozio</Text><Width>70</Width><TextAlign>Right</TextAlign></ColumnConfig>
+</ColumnConfigs></FdSearchConfiguration>')
+INSERT INTO [SearchXML] ([Utente], [UtilizzoDatabase], [NomeTabella], [Contesto], [Dati]) VALUES (N'Sviluppatore', N'VellelioOrologio', N'vwIndividuiTimbratureJoinIndividuiENegozi', N'TimbratureGrezze.XML', N'<FdSearchConfiguration><ColumnConfigs>
+<ColumnConfig><ColumnName>DataOra</ColumnName><Index>0</Index><Text>Data e ora</Text><Width>120</Width><Format>dd-MM-yyyy HH:mm</Format></ColumnConfig>
+<ColumnConfig><ColumnName>EntrataUscita</ColumnName><Index>1</Index><Text>E/U</Text><Width>40</Width></ColumnConfig>
+<ColumnConfig><ColumnName>Cognome</ColumnName><Index>2</Index><Text>Cognome</Text><Width>150</Width></ColumnConfig>
+<ColumnConfig><ColumnName>Nome</ColumnName><Index>3</Index><Text>Nome</Text><Width>120</Width></ColumnConfig>
+<ColumnConfig><ColumnName>Cartellino</ColumnName><Index>4</Index><Text>Cartellino</Text><Width>90</Width></ColumnConfig>
+<ColumnConfig><ColumnName>NegozioDescrizione</ColumnName><Index>5</Index><Text>Negozio</Text><Width>150</Width></ColumnConfig>
+<ColumnConfig><ColumnName>Estratta</ColumnName><Index>6</Index><Text>Esportata</Text><Width>80</Width><Format>DATE</Format></ColumnConfig>
+</ColumnConfigs><FieldConfigs>
+<FieldConfig><ColumnName>DataOra</ColumnName><Index>0</Index><Text>Data</Text></FieldConfig>
+<FieldConfig><ColumnName>Negozio</ColumnName><Index>1</Index><Text>Negozio</Text></FieldConfig>
+<FieldConfig><ColumnName>Individuo</ColumnName><Index>2</Index><Text>Individuo</Text></FieldConfig>
+</FieldConfigs></FdSearchConfiguration>')
+INSERT INTO [SearchXML] ([Utente], [UtilizzoDatabase], [NomeTabella], [Contesto], [Dati]) VALUES (N'Sviluppatore', N'VellelioOrologio', N'Presenti', N'TimbratureServizio_Presenze.XML', N'<FdSearchConfiguration><ColumnConfigs>
+<ColumnConfig><ColumnName>Data</ColumnName><Index>0</Index><Text>Data</Text><Width>80</Width></ColumnConfig>
+<ColumnConfig><ColumnName>NegozioAbitualeDescrizione</ColumnName><Index>1</Index><Text>Negozio</Text><Width>150</Width></ColumnConfig>
+<ColumnConfig><ColumnName>Cognome</ColumnName><Index>2</Index><Text>Cognome</Text><Width>150</Width></ColumnConfig>
+<ColumnConfig><ColumnName>Nome</ColumnName><Index>3</Index><Text>Nome</Text><Width>120</Width></ColumnConfig>
+<ColumnConfig><ColumnName>E1</ColumnName><Index>4</Index><Text>Entrata</Text><Width>60</Width></ColumnConfig>
+<ColumnConfig><ColumnName>U1</ColumnName><Index>5</Index><Text>Uscita</Text><Width>60</Width></ColumnConfig>
+<ColumnConfig><ColumnName>E2</ColumnName><Index>6</Index><Text>Entrata</Text><Width>60</Width></ColumnConfig>
+<ColumnConfig><ColumnName>U2</ColumnName><Index>7</Index><Text>Uscita</Text><Width>60</Width></ColumnConfig>
+<ColumnConfig><ColumnName>E3</ColumnName><Index>8</Index><Text>Entrata</Text><Width>60</Width></ColumnConfig>
+<ColumnConfig><ColumnName>U3</ColumnName><Index>9</Index><Text>Uscita</Text><Width>60</Width></ColumnConfig>
+<ColumnConfig><ColumnName>E4</ColumnName><Index>10</Index><Text>Entrata</Text><Width>60</Width></ColumnConfig>
+<ColumnConfig><ColumnName>U4</ColumnName><Index>11</Index><Text>Uscita</Text><Width>60</Width></ColumnConfig>
+<ColumnConfig><ColumnName>E5</ColumnName><Index>12</Index><Text>Entrata</Text><Width>60</Width></ColumnConfig>
+<ColumnConfig><ColumnName>U5</ColumnName><Index>13</Index><Text>Uscita</Text><Width>60</Width></ColumnConfig>
+<ColumnConfig><ColumnName>E6</ColumnName><Index>14</Index><Text>Entrata</Text><Width>60</Width></ColumnConfig>
+<ColumnConfig><ColumnName>U6</ColumnName><Index>15</Index><Text>Uscita</Text><Width>60</Width></ColumnConfig>
+</ColumnConfigs></FdSearchConfiguration>')
+INSERT INTO [SearchXML] ([Utente], [UtilizzoDatabase], [NomeTabella], [Contesto], [Dati]) VALUES (N'Sviluppatore', N'VellelioOrologio', N'CfgNomiUtenti_AmbientiDiEsecuzione', N'Utenti', N'<FdSearchConfiguration><ColumnConfigs>
+<ColumnConfig><ColumnName>NomeUtente</ColumnName><Index>0</Index><Text>Utente</Text><Width>150</Width></ColumnConfig>
+<ColumnConfig><ColumnName>AmbienteDiEsecuzione</ColumnName><Index>1</Index><Text>Ambiente</Text><Width>150</Width></ColumnConfig>
+<ColumnConfig><ColumnName>Attivo</ColumnName><Index>2</Index><Text>Attivo</Text><Width>60</Width></ColumnConfig>
+<ColumnConfig><ColumnName>Personalita</ColumnName><Index>3</Index><Text>Personalita</Text><Width>120</Width></ColumnConfig>
+<ColumnConfig><ColumnName>Lingua</ColumnName><Index>4</Index><Text>Lingua</Text><Width>60</Width></ColumnConfig>
+</ColumnConfigs></FdSearchConfiguration>')
+GO
