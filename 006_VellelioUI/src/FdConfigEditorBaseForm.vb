@@ -132,6 +132,28 @@ Public Class FdConfigEditorBaseForm
         End If
     End Sub
 
+    ''' <summary>
+    ''' Mono's grid hands a click on to a check box only in the cell already current (.NET's in any):
+    ''' the clicked cell becomes current first, so one click ticks it.
+    ''' </summary>
+    Private Sub dgrMain_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgrMain.MouseDown
+        Dim myHitTest As DataGrid.HitTestInfo = dgrMain.HitTest(e.X, e.Y)
+        If myHitTest.Type = DataGrid.HitTestType.Cell Then dgrMain.CurrentCell = New DataGridCell(myHitTest.Row, myHitTest.Column)
+    End Sub
+
+    ''' <summary>
+    ''' Mono's grid hands no key on to its columns (.NET's hands the space to a check box): the space,
+    ''' seen first by the form, goes to the current check box column's own key handler, which Mono's has.
+    ''' </summary>
+    Private Sub FdConfigEditorBaseForm_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+        Dim onKeyDown As Reflection.MethodInfo = GetType(DataGridColumnStyle).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        If e.KeyCode <> Keys.Space OrElse onKeyDown Is Nothing OrElse Not dgrMain.ContainsFocus OrElse dgrMain.TableStyles.Count = 0 Then Exit Sub
+        Dim column As DataGridColumnStyle = dgrMain.TableStyles(0).GridColumnStyles(dgrMain.CurrentCell.ColumnNumber)
+        If Not TypeOf column Is DataGridBoolColumn Then Exit Sub
+        onKeyDown.Invoke(column, New Object() {e, dgrMain.CurrentCell.RowNumber, dgrMain.CurrentCell.ColumnNumber})
+        e.SuppressKeyPress = True
+    End Sub
+
 #End Region
 
 #Region " "

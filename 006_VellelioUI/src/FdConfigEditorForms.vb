@@ -31,13 +31,22 @@ Friend Class FdConfigEditorTable
 
     ''' <summary>Binds the table to the editor's grid, in list order.</summary>
     Public Sub Bind(ByVal form As FdConfigEditorBaseForm, ByVal showColumnName As Boolean)
+        ' The grid lets go of the view while it changes table: Mono's bound grid moves to the new rows
+        ' before it has them, its CurrentCell setter fails halfway (the error is swallowed) and it then
+        ' ignores every change of cell, so no click or key reached a check box.
+        form.dgrMain.DataSource = Nothing
         form.dvwMain.Table = _table
         form.dvwMain.Sort = "Index"
         form.dvwMain.AllowNew = False
         form.dvwMain.AllowDelete = False
         _table.Columns("Index").ReadOnly = False
-        form.dgrMain.DataSource = form.dvwMain
         If Not showColumnName Then _table.Columns("ColumnName").ColumnMapping = MappingType.Hidden
+        form.dgrMain.DataSource = form.dvwMain
+        ' Checked is shown or not: a check box of two states (the grid's default has a third, null).
+        form.dgrMain.TableStyles.Add(New DataGridTableStyle With {.MappingName = _table.TableName, .AllowSorting = False, .RowHeadersVisible = False})
+        DirectCast(form.dgrMain.TableStyles(0).GridColumnStyles("Checked"), DataGridBoolColumn).AllowNull = False
+        ' Mono's check box column paints the first row from its edit state until a cell of it is edited.
+        If _table.Rows.Count > 0 Then form.dgrMain.CurrentCell = New DataGridCell(0, 1)
     End Sub
 
     ''' <summary>Swaps the current row with the one above (-1) or below (+1).</summary>

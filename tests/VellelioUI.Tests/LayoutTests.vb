@@ -2,9 +2,9 @@ Imports Vellelio.Data
 Imports Xunit
 
 ''' <summary>
-''' UI5: the search layout a user sets (columns shown) is kept in SearchXML for the user, table and
-''' context, and the next use of the search form shows it (on Mono the layout's columns are read from
-''' the list view through the Win32 stand-in's LVM_GETCOLUMN).
+''' UI5: the search layout a user sets (columns shown, clicked in the columns editor) is kept in
+''' SearchXML for the user, table and context, and the next use of the search form shows it (on Mono
+''' the layout's columns are read from the list view through the Win32 stand-in's LVM_GETCOLUMN).
 ''' </summary>
 Public Class LayoutTests
     Implements IDisposable
@@ -40,7 +40,13 @@ Public Class LayoutTests
         Assert.Contains("GruppoDiNegozi", all)
         Using Answer(Of FdColumnConfigEditorForm)(
             Sub(f)
-                f.dvwMain.Table.Select("ColumnName = 'GruppoDiNegozi'")(0)("Checked") = False
+                ' The user's click on the column's check box (the grid takes the focus and its mouse down at the
+                ' cell), then on OK (the focus leaves the grid).
+                Dim row = Enumerable.Range(0, f.dvwMain.Count).First(Function(i) CStr(f.dvwMain(i)("ColumnName")) = "GruppoDiNegozi")
+                Dim box = f.dgrMain.GetCellBounds(row, f.dvwMain.Table.Columns.IndexOf("Checked"))
+                f.dgrMain.Focus()
+                Raise(f.dgrMain, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, box.X + box.Width \ 2, box.Y + box.Height \ 2, 0))
+                f.btnOK.Focus()
                 f.btnOK.PerformClick()
             End Sub)
             first.cntSearch.mniSettingsColumns.PerformClick()
