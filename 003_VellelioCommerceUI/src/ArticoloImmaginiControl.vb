@@ -152,7 +152,7 @@ Friend Class ArticoloImmaginiControl
         ' full-screen image viewer, through rundll32 and shimgvw.dll's ImageView_Fullscreen
         ' entry with the path appended.
         If Not (".xls .doc .txt .pdf").IndexOf(IO.Path.GetExtension(txtPath)) = -1 Then
-            Process.Start(Me.txtPath)
+            Vellelio.UI.Common.Base.FdShellOpen(Me.txtPath)
             Exit Sub
         End If
         Dim p As New Process()

@@ -74,7 +74,7 @@ Public Class FdMailExt
     If soggetto <> "" Then message &= "subject=" & soggetto & "&"
     If corpo <> "" Then message &= "body=" & corpo & "&"
     ' Starting a mailto URI opens the default mail client through the shell.
-    System.Diagnostics.Process.Start(message)
+    Common.Base.FdShellOpen(message)
   End Sub
 
 End Class

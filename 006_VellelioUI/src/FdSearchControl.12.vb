@@ -360,7 +360,7 @@ Partial Public Class FdSearchControl
 			' An empty path or "-1" means no file was produced, so nothing is opened.
 			If percorsoCompletoFilleDestinazione <> "" And percorsoCompletoFilleDestinazione <> "-1" Then
 				If frm.chkLancioApplicazioneAssociata.Checked Then
-					System.Diagnostics.Process.Start(percorsoCompletoFilleDestinazione)
+					Common.Base.FdShellOpen(percorsoCompletoFilleDestinazione)
 				End If
 			End If
 

@@ -10,7 +10,7 @@ Public Class FdWWWExt
       pagAvvio = "http://" & pagina
     End If
     Try
-      Process.Start(pagAvvio)
+      Common.Base.FdShellOpen(pagAvvio)
       Return True
     Catch ex As Exception
       If showErrors Then MsgBox_Fatto.Warning(Nothing, Shortcut.Traduci("Non è possibile avviare l'applicazione associata all'esplorazione di internet"), False)

@@ -292,7 +292,7 @@ Partial Public Class CompilazioneMailForm
         Try
             ' The file opens with the program the shell associates with its type. Failures are
             ' reported, not thrown.
-            Process.Start(lsvAllegati.SelectedItems(0).SubItems(1).Text)
+            Vellelio.UI.Common.Base.FdShellOpen(lsvAllegati.SelectedItems(0).SubItems(1).Text)
         Catch ex As Exception
             MsgBox.Error(Me, "Non è possibile aprire il documento" & CrLfDoppio() & lsvAllegati.SelectedItems(0).SubItems(1).Text & CrLfDoppio() & ex.Message, False)
         End Try
@@ -409,7 +409,7 @@ Partial Public Class CompilazioneMailForm
     Private Sub lsvAllegatiEDestinatariDaExcel_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lsvAllegatiEDestinatariDaExcel.DoubleClick
 
         Try
-            Process.Start(lsvAllegatiEDestinatariDaExcel.SelectedItems(0).SubItems(1).Text)
+            Vellelio.UI.Common.Base.FdShellOpen(lsvAllegatiEDestinatariDaExcel.SelectedItems(0).SubItems(1).Text)
         Catch ex As Exception
             MsgBox.Error(Me, "Non è possibile aprire il documento" & CrLfDoppio() & lsvAllegatiEDestinatariDaExcel.SelectedItems(0).SubItems(1).Text & CrLfDoppio() & ex.Message, False)
         End Try

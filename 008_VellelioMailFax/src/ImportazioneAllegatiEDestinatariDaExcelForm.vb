@@ -141,7 +141,7 @@ Public Class ImportazioneAllegatiEDestinatariDaExcelForm
         Try
 
             ' Opens the workbook in whatever application is associated with the file type.
-            If txtFile.Text <> "" Then System.Diagnostics.Process.Start(txtFile.Text)
+            If txtFile.Text <> "" Then Vellelio.UI.Common.Base.FdShellOpen(txtFile.Text)
 
 
         Catch ex

@@ -214,7 +214,7 @@ Public Class SelezioneDestinatariDaExcelForm
   Private Sub btnVisualizzaFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVisualizzaFile.Click
     Try
       If txtFile.Text <> "" Then
-        Process.Start(txtFile.Text)
+        Vellelio.UI.Common.Base.FdShellOpen(txtFile.Text)
       End If
 
     Catch ex As Exception

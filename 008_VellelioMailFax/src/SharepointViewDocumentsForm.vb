@@ -750,7 +750,7 @@ Public Class SharepointViewDocumentsForm
         Try
             ' This opens the path with the program associated with it, and any failure is reported
             ' only as a generic message.
-            System.Diagnostics.Process.Start(filePath)
+            Vellelio.UI.Common.Base.FdShellOpen(filePath)
 
         Catch ex As Exception
             MsgBox.Error(Me, "Impossibile aprire il documento", False)
@@ -764,7 +764,7 @@ Public Class SharepointViewDocumentsForm
         filePath = GetSharePointFilePath(_listService, _listName, _folderPath, cntTestataDettaglio.AdSelectedRowDetail("NomeFileSuSharePoint").ToString)
 
         Try
-            System.Diagnostics.Process.Start(filePath)
+            Vellelio.UI.Common.Base.FdShellOpen(filePath)
 
         Catch ex As Exception
             MsgBox.Error(Me, "Impossibile aprire il documento", False)

@@ -2517,7 +2517,7 @@ Public Class SharepointWebServiceClass
         Else
             Try
                 ' Process.Start opens the document with its associated program.
-                System.Diagnostics.Process.Start(pathDocument)
+                Vellelio.UI.Common.Base.FdShellOpen(pathDocument)
                 Return True
             Catch ex As Exception
                 ' This message is shown also in silentMode, which only hides the missing-file

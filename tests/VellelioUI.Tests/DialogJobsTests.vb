@@ -309,20 +309,29 @@ Public Class DialogJobsTests
     End Sub
 
     ''' <summary>
-    ''' UI38: a new mail is handed on as its mailto: address, a web page as its http:// address; a page
-    ''' that can't be opened gives a warning and False.
+    ''' UI38: a new mail is handed to the desktop's opener as its mailto: address, a web page as its http://
+    ''' address; a page that can't be opened gives a warning and False.
     ''' </summary>
     <Fact>
     Public Sub MailAndPagesAreHandedOnAsAddresses()
+        Dim searchPath = Environment.GetEnvironmentVariable("PATH")
         Using opener As New Opener
-            opener.Expect("mailto:mario@example.com?subject=Ordine 12&body=Da spedire&")
-            opener.Expect("http://www.example.com")
-            FdMailExt.NewMail("mario@example.com", "<SOGGETTO>Ordine 12<CORPO>Da spedire")
-            Assert.Equal(1, opener.Runs(1))
-            Assert.True(FdWWWExt.OpenPage("www.example.com"))
-            Assert.Equal(2, opener.Runs(2))
-            Assert.False(FdWWWExt.OpenPage("www.example.org"))
-            Assert.StartsWith("Non è possibile avviare", _messages.Texts.Single)
+            Try
+                ' The desktop's opener, a recorder alone on PATH.
+                opener.Expect("bin/xdg-open")
+                Environment.SetEnvironmentVariable("PATH", Path.Combine(opener.Folder, "bin"))
+                FdMailExt.NewMail("mario@example.com", "<SOGGETTO>Ordine 12<CORPO>Da spedire")
+                Assert.Equal(1, opener.Runs(1))
+                Assert.True(FdWWWExt.OpenPage("www.example.com"))
+                Assert.Equal(2, opener.Runs(2))
+                Assert.Equal({"mailto:mario@example.com?subject=Ordine 12&body=Da spedire&", "http://www.example.com"}, File.ReadAllLines(Path.Combine(opener.Folder, "log")))
+                ' Without an opener the page can't be opened.
+                File.Delete(Path.Combine(opener.Folder, "bin", "xdg-open"))
+                Assert.False(FdWWWExt.OpenPage("www.example.org"))
+                Assert.StartsWith("Non è possibile avviare", _messages.Texts.Single)
+            Finally
+                Environment.SetEnvironmentVariable("PATH", searchPath)
+            End Try
         End Using
     End Sub
 
@@ -348,9 +357,9 @@ Public Class DialogJobsTests
 
     ''' <summary>
     ''' Mono's Process.Start runs what it is given as a program (found as a path, in the working folder
-    ''' or on PATH) and hands nothing to a desktop opener. Recorders named as what the program is expected
-    ''' to hand on, in a working folder of their own, write down that they were run; dispose to put the
-    ''' working folder back.
+    ''' or on PATH): the program hands documents and addresses to xdg-open (FdShellOpen). Recorders named as the
+    ''' program expected to be run, in a working folder of their own, write down what they were handed;
+    ''' dispose to put the working folder back.
     ''' </summary>
     Private Class Opener
         Implements IDisposable

@@ -629,7 +629,7 @@ Namespace Info
                         ' The path opens with the application Windows associates with it. A
                         ' Win32Exception, such as no association or a missing file, is only shown
                         ' as a warning.
-                        Process.Start(txtDatoString.Text)
+                        Vellelio.UI.Common.Base.FdShellOpen(txtDatoString.Text)
                     Catch ex As System.ComponentModel.Win32Exception
                         MsgBox.Warning(Me, ex.Message, False)
                     End Try

@@ -136,7 +136,7 @@ Namespace Info
                     ' check gives its own message, and other start failures are caught below.
                     Try
                         If (IO.File.Exists(rowDettagliArticolo(FdvwArticoliDettaglioSchema.GetDatoStringaColumnName()).ToString()) = True) Then
-                            Process.Start(rowDettagliArticolo(FdvwArticoliDettaglioSchema.GetDatoStringaColumnName()).ToString())
+                            Vellelio.UI.Common.Base.FdShellOpen(rowDettagliArticolo(FdvwArticoliDettaglioSchema.GetDatoStringaColumnName()).ToString())
                         Else
                             MsgBox_Fatto.Warning(DirectCast(searchControl, Control).FindForm(), "File inesistente al percorso specificato".Traduci(), False)
                         End If

@@ -709,7 +709,7 @@ Namespace Info
                 Try
                     ' The path is opened with the program associated with it. Any failure is
                     ' ignored silently.
-                    Process.Start(txtDatoString.Text)
+                    Vellelio.UI.Common.Base.FdShellOpen(txtDatoString.Text)
                 Catch ex As Exception
                 End Try
             End If

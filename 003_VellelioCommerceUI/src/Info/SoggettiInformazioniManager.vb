@@ -189,7 +189,7 @@ Public Class SoggettiInformazioniManager
                     If System.IO.File.Exists(fileToLoad) Then
 
                         'Apertura del programma associato al tipo di file 
-                        Process.Start(fileToLoad)
+                        Vellelio.UI.Common.Base.FdShellOpen(fileToLoad)
 
                     Else
                         MsgBox_Fatto.Warning(cntSearch.FindForm, Traduci("File inesistente al percorso specificato"), False)

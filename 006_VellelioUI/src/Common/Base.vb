@@ -2699,13 +2699,22 @@ ReplaceAll:
             End If
         Else
             ' Any other file opens with the program Windows associates with its type.
-            Try
-                Process.Start(fileToShow)
-            Catch ex As System.ComponentModel.Win32Exception When Environment.OSVersion.Platform = PlatformID.Unix
-                ' Mono runs no desktop opener for a document: it is handed to the desktop's xdg-open.
-                Process.Start("xdg-open", """" & fileToShow & """")
-            End Try
+            FdShellOpen(fileToShow)
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Opens a document or an address (mailto:, http://) with the program the desktop associates with it,
+    ''' as Process.Start does on Windows. Mono runs no desktop opener for them (Win32Exception): under Unix an
+    ''' existing file or an address (scheme:...) is handed to the desktop's xdg-open; a path to no file fails
+    ''' as a missing file does on Windows.
+    ''' </summary>
+    Public Sub FdShellOpen(ByVal fileOrAddress As String)
+        Try
+            Process.Start(fileOrAddress)
+        Catch ex As System.ComponentModel.Win32Exception When Environment.OSVersion.Platform = PlatformID.Unix AndAlso (System.IO.File.Exists(fileOrAddress) OrElse fileOrAddress Like "[A-Za-z]*:*")
+            Process.Start("xdg-open", """" & fileOrAddress & """")
+        End Try
     End Sub
 End Module
 End Namespace
