@@ -609,6 +609,12 @@ Partial Public Class FdSearchControl
     End Sub
 
     Private Sub lsvSearchResults_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lsvSearchResults.VisibleChanged
+        ' Mono's ListView lays out its header and rows again at EndUpdate; laid out while the list is hidden (FdFillListView),
+        ' the rows' area stays over the header, blank until a resize: it is laid out again once shown.
+        If Me.lsvSearchResults.Visible Then
+            Me.lsvSearchResults.BeginUpdate()
+            Me.lsvSearchResults.EndUpdate()
+        End If
         If Me.lsvSearchResults.Items.Count > 0 Then
             ' The horizontal position is restored first. EnsureVisible then sets the vertical
             ' position to the last or first row.

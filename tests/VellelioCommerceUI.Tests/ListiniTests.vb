@@ -31,7 +31,7 @@ Public Class ListiniTests
     Public Sub TheArticlesPriceOnEachListIsShownWithTheListsDescriptionTheFirstTime()
         ' The entry control's price-list button opens the form (ShowDialog) for the article typed in; the user has
         ' no layout of the list of their own yet: the developer's one of SelveLia gives the columns.
-        Dim columns As String() = Nothing, rows As String() = Nothing
+        Dim columns As String() = Nothing, rows As String() = Nothing, header As Integer() = Nothing
         Using host As New Form, control As New SearchProduttoreArticoloControl With {.AdShowListinoButton = True}
             control.AdDatabase = CommerceDatabase()
             control.AdDataset = New DataSet
@@ -46,12 +46,23 @@ Public Class ListiniTests
                     columns = list.Columns.Cast(Of ColumnHeader).Select(Function(c) c.Text).ToArray
                     rows = list.Items.Cast(Of ListViewItem).Select(Function(i) String.Join("|", i.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(c) c.Text))).
                         Where(Function(r) r.StartsWith(_listino & "|") OrElse r.StartsWith(_listino + 1 & "|")).OrderBy(Function(r) r).ToArray
+                    ' What the screen shows across the columns' header (under Mono the list, filled while hidden, left it blank).
+                    For i As Integer = 1 To 5
+                        Application.DoEvents()
+                        Threading.Thread.Sleep(50)
+                    Next
+                    Dim strip = list.RectangleToScreen(New Rectangle(0, 6, 200, 1))
+                    Using shot As New Bitmap(strip.Width, 1), screen = Graphics.FromImage(shot)
+                        screen.CopyFromScreen(strip.Location, Point.Empty, strip.Size)
+                        header = Enumerable.Range(0, strip.Width).Select(Function(x) shot.GetPixel(x, 0).ToArgb).ToArray
+                    End Using
                     f.Close()
                 End Sub)
                 control.FdButtonListinoPerformClick()
             End Using
         End Using
         Assert.Equal({"Listino", "Descrizione", "Prezzo", "Sconto 1", "Sconto 2", "Dal", "Al"}, columns)
+        Assert.Contains(SystemColors.Control.ToArgb, header)
         Assert.Equal({_listino & "|Pubblico|120|0|0|01-01-2000|31-12-2099", _listino + 1 & "|Rivenditori|80|10|0|01-01-2000|31-12-2099"}, rows)
     End Sub
 
