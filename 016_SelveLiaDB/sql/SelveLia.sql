@@ -1644,3 +1644,48 @@ INSERT INTO [SearchXML] ([Utente], [UtilizzoDatabase], [NomeTabella], [Contesto]
 <ColumnConfig><ColumnName>Lingua</ColumnName><Index>4</Index><Text>Lingua</Text><Width>60</Width></ColumnConfig>
 </ColumnConfigs></FdSearchConfiguration>')
 GO
+
+-- The developer's layouts of 008's lists that the forms read down to that level (use VellelioCommerce, the
+-- commerce programs that host them): the archives of SpoolSharePoint (SharepointSelectSpoolForm, context
+-- Archiviazione SharePoint: where a report is archived, SP10) and the main list of the recipients' pickers
+-- (SelezioneDestinatariMailForm, context MailInvio; SelezioneDestinatariFaxForm, FaxInvio): the customers' and
+-- suppliers' addresses or fax numbers (Clienti, Fornitori: the name, the kind of record and its value) and
+-- Outlook's contacts (Outlook).
+INSERT INTO [SearchXML] ([Utente], [UtilizzoDatabase], [NomeTabella], [Contesto], [Dati]) VALUES (N'Sviluppatore', N'VellelioCommerce', N'SpoolSharePoint', N'Archiviazione SharePoint', N'<FdSearchConfiguration><ColumnConfigs>
+<ColumnConfig><ColumnName>AmbienteDiEsecuzione</ColumnName><Index>0</Index><Text>Ambiente</Text><Width>100</Width></ColumnConfig>
+<ColumnConfig><ColumnName>Tabella</ColumnName><Index>1</Index><Text>Tabella</Text><Width>150</Width></ColumnConfig>
+<ColumnConfig><ColumnName>Cartella</ColumnName><Index>2</Index><Text>Cartella</Text><Width>150</Width></ColumnConfig>
+<ColumnConfig><ColumnName>Descrizione</ColumnName><Index>3</Index><Text>Descrizione</Text><Width>200</Width></ColumnConfig>
+<ColumnConfig><ColumnName>Sito</ColumnName><Index>4</Index><Text>Sito</Text><Width>150</Width></ColumnConfig>
+</ColumnConfigs></FdSearchConfiguration>')
+INSERT INTO [SearchXML] ([Utente], [UtilizzoDatabase], [NomeTabella], [Contesto], [Dati]) VALUES (N'Sviluppatore', N'VellelioCommerce', N'Clienti', N'MailInvio', N'<FdSearchConfiguration><ColumnConfigs>
+<ColumnConfig><ColumnName>RagioneSociale</ColumnName><Index>0</Index><Text>Cliente</Text><Width>250</Width></ColumnConfig>
+<ColumnConfig><ColumnName>DettaglioTipoRecord</ColumnName><Index>1</Index><Text>Tipologia</Text><Width>150</Width></ColumnConfig>
+<ColumnConfig><ColumnName>DatoStringa</ColumnName><Index>2</Index><Text>Indirizzo mail</Text><Width>250</Width></ColumnConfig>
+</ColumnConfigs></FdSearchConfiguration>')
+INSERT INTO [SearchXML] ([Utente], [UtilizzoDatabase], [NomeTabella], [Contesto], [Dati]) VALUES (N'Sviluppatore', N'VellelioCommerce', N'Fornitori', N'MailInvio', N'<FdSearchConfiguration><ColumnConfigs>
+<ColumnConfig><ColumnName>RagioneSociale</ColumnName><Index>0</Index><Text>Fornitore</Text><Width>250</Width></ColumnConfig>
+<ColumnConfig><ColumnName>DettaglioTipoRecord</ColumnName><Index>1</Index><Text>Tipologia</Text><Width>150</Width></ColumnConfig>
+<ColumnConfig><ColumnName>DatoStringa</ColumnName><Index>2</Index><Text>Indirizzo mail</Text><Width>250</Width></ColumnConfig>
+</ColumnConfigs></FdSearchConfiguration>')
+INSERT INTO [SearchXML] ([Utente], [UtilizzoDatabase], [NomeTabella], [Contesto], [Dati]) VALUES (N'Sviluppatore', N'VellelioCommerce', N'Outlook', N'MailInvio', N'<FdSearchConfiguration><ColumnConfigs>
+<ColumnConfig><ColumnName>Nome</ColumnName><Index>0</Index><Text>Nome</Text><Width>200</Width></ColumnConfig>
+<ColumnConfig><ColumnName>Societ&#224;</ColumnName><Index>1</Index><Text>Societ&#224;</Text><Width>200</Width></ColumnConfig>
+<ColumnConfig><ColumnName>EMail</ColumnName><Index>2</Index><Text>Indirizzo mail</Text><Width>250</Width></ColumnConfig>
+</ColumnConfigs></FdSearchConfiguration>')
+INSERT INTO [SearchXML] ([Utente], [UtilizzoDatabase], [NomeTabella], [Contesto], [Dati]) VALUES (N'Sviluppatore', N'VellelioCommerce', N'Clienti', N'FaxInvio', N'<FdSearchConfiguration><ColumnConfigs>
+<ColumnConfig><ColumnName>RagioneSociale</ColumnName><Index>0</Index><Text>Cliente</Text><Width>250</Width></ColumnConfig>
+<ColumnConfig><ColumnName>DettaglioTipoRecord</ColumnName><Index>1</Index><Text>Tipologia</Text><Width>150</Width></ColumnConfig>
+<ColumnConfig><ColumnName>DatoStringa</ColumnName><Index>2</Index><Text>Numero fax</Text><Width>150</Width></ColumnConfig>
+</ColumnConfigs></FdSearchConfiguration>')
+INSERT INTO [SearchXML] ([Utente], [UtilizzoDatabase], [NomeTabella], [Contesto], [Dati]) VALUES (N'Sviluppatore', N'VellelioCommerce', N'Fornitori', N'FaxInvio', N'<FdSearchConfiguration><ColumnConfigs>
+<ColumnConfig><ColumnName>RagioneSociale</ColumnName><Index>0</Index><Text>Fornitore</Text><Width>250</Width></ColumnConfig>
+<ColumnConfig><ColumnName>DettaglioTipoRecord</ColumnName><Index>1</Index><Text>Tipologia</Text><Width>150</Width></ColumnConfig>
+<ColumnConfig><ColumnName>DatoStringa</ColumnName><Index>2</Index><Text>Numero fax</Text><Width>150</Width></ColumnConfig>
+</ColumnConfigs></FdSearchConfiguration>')
+INSERT INTO [SearchXML] ([Utente], [UtilizzoDatabase], [NomeTabella], [Contesto], [Dati]) VALUES (N'Sviluppatore', N'VellelioCommerce', N'Outlook', N'FaxInvio', N'<FdSearchConfiguration><ColumnConfigs>
+<ColumnConfig><ColumnName>Nome</ColumnName><Index>0</Index><Text>Nome</Text><Width>200</Width></ColumnConfig>
+<ColumnConfig><ColumnName>Societ&#224;</ColumnName><Index>1</Index><Text>Societ&#224;</Text><Width>200</Width></ColumnConfig>
+<ColumnConfig><ColumnName>NumeroFaxUfficio</ColumnName><Index>2</Index><Text>Numero fax</Text><Width>150</Width></ColumnConfig>
+</ColumnConfigs></FdSearchConfiguration>')
+GO

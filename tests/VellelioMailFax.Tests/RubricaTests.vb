@@ -5,17 +5,22 @@ Imports Xunit
 
 ''' <summary>
 ''' SP8: from a compose form the user opens the recipients' picker (Rubrica), takes a customer's and a
-''' supplier's address or fax number from VellelioCommerce (a contact's address is not listed), goes back
-''' to the compose form, which can be used again, and sends.
+''' supplier's address or fax number from VellelioCommerce (a contact's address is not listed; the list shows
+''' its columns, the developer's layouts of SelveLia the first time), goes back to the compose form, which can
+''' be used again, and sends.
 ''' </summary>
 Public Class RubricaTests
     Implements IDisposable
 
     Private ReadOnly _conto As Integer = NewKey()
+    ''' <summary>The columns of the picker's list, each time Scegli searched.</summary>
+    Private ReadOnly _colonne As New List(Of String)
     Private ReadOnly _commerce As String = ConnectionString("VellelioCommerce").Replace("Provider=SQLOLEDB.1;", "")
 
     Public Sub New()
         Login()
+        ' The pickers are the commerce programs': their lists' layouts are kept for that database use.
+        Vellelio.Configuration.Env.ApplicationDatabaseUse = "VellelioCommerce"
         AddSpoolServer(Utente, "")
         For Each anagrafica In {"Clienti", "Fornitori"}
             Dim conto = If(anagrafica = "Clienti", "Cliente", "Fornitore")
@@ -36,11 +41,12 @@ Public Class RubricaTests
         Next
     End Sub
 
-    ''' <summary>In the picker: the customers' or suppliers' button, Cerca, a double click on the row of dato.</summary>
-    Private Shared Sub Scegli(ByVal picker As Form, ByVal anagrafica As String, ByVal dato As String)
+    ''' <summary>In the picker: the customers' or suppliers' button, Cerca (the list's columns), a double click on the row of dato.</summary>
+    Private Sub Scegli(ByVal picker As Form, ByVal anagrafica As String, ByVal dato As String)
         CType(picker.Controls.Find("btn" & anagrafica, True)(0), Button).PerformClick()
         Dim search = picker.Controls.Find("pnlMain", True)(0).Controls.OfType(Of FdSearchControl).Single
         Raise(search.tlbMain, "OnButtonClick", New ToolBarButtonClickEventArgs(search.tbbSearch))
+        _colonne.Add(String.Join("|", search.lsvSearchResults.Columns.Cast(Of ColumnHeader).Select(Function(c) c.Text)))
         Dim righe = Enumerable.Range(0, search.FdRowsCount).Select(Function(i) search.FdRowAt(i)("DatoStringa").ToString).ToList
         Assert.DoesNotContain("contatto@example.org", righe)
         search.FdSelectItems({righe.IndexOf(dato)})
@@ -82,6 +88,7 @@ Public Class RubricaTests
             Assert.Contains("è già in elenco", utente.Messaggi(0))
             Assert.Contains("Fax accodati correttamente", utente.Messaggi(1))
         End Using
+        Assert.Equal({"Cliente|Tipologia|Numero fax", "Cliente|Tipologia|Numero fax", "Fornitore|Tipologia|Numero fax"}, _colonne)
 
         Dim fax = Query("SelveLia", "SELECT FaxDestinatarioNumeroFax, FaxDestinatarioNome FROM SpoolFax WHERE FaxDestinatarioNumeroFax IN (@0, @1) ORDER BY FaxDestinatarioNumeroFax", cliente, fornitore)
         Assert.Equal({cliente & " Clienti Spa", fornitore & " Fornitori Spa"}, fax.Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString & " " & r(1).ToString))
@@ -112,6 +119,7 @@ Public Class RubricaTests
             Assert.True(InterfacciaMailFaxClass.Attiva(Nothing, ds, InterfacciaMailFaxClass.FormDaVisualizzareEnum.CompilazioneMail, "Provider=SQLOLEDB.1;" & _commerce))
             Assert.Empty(utente.Messaggi)
         End Using
+        Assert.Equal({"Cliente|Tipologia|Indirizzo mail", "Cliente|Tipologia|Indirizzo mail", "Fornitore|Tipologia|Indirizzo mail"}, _colonne)
 
         Dim mail = Query("SelveLia", "SELECT MailDestinatario FROM SpoolMail WHERE MailOggetto = @0 ORDER BY MailDestinatario", oggetto)
         Assert.Equal({"clienti" & _conto & "@example.org", "fornitori" & _conto & "@example.org"}, mail.Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString))

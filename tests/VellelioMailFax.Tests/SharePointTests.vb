@@ -108,8 +108,9 @@ Public Class SharePointTests
 
     <Fact>
     Public Sub DocumentArchivedFromTheAddDocumentFormReachesTheLibrary()
-        ' SP10 as 013 ImmediataSharePoint reaches it: the form of a new document, its fields filled from the
-        ' library's definition and the file; OK archives it (and says so). The folder's viewer then lists it.
+        ' SP10 as 013 ImmediataSharePoint reaches it: the archives of SpoolSharePoint listed with their columns (the
+        ' developer's layout the first time), the folder's double-clicked, the form of a new document, its fields filled
+        ' from the library's definition and the file; OK archives it (and says so). The folder's viewer then lists it.
         Login()
         Dim library = "Report" & Guid.NewGuid.ToString("N").Substring(0, 8)
         Execute("SelveLia", "DELETE FROM SharePointTabelleDettaglio WHERE Tabella = @0", library)
@@ -123,42 +124,63 @@ Public Class SharePointTests
         Assert.True(SharepointWebServiceClass.FolderCreate(SharepointWebServiceClass.dwsService, library, "Vendite", True))
         Dim source = Path.Combine(NewFolder("sharepoint"), "venduto.pdf")
         File.WriteAllText(source, "%PDF venduto")
+        ' The folder is an archive of the environment, reached as this user, whom SharePointUtenti knows; the report
+        ' forms are the commerce programs' (the lists' layouts are kept for that database use).
+        Execute("SelveLia", "INSERT INTO SpoolSharePoint (AmbienteDiEsecuzione, Tabella, Cartella, Descrizione, Sito, NomeUtente) VALUES (@0, @1, 'Vendite', 'Report di vendita', @2, @3)",
+                Vellelio.Configuration.Env.User.CurrentExecutionEnvironment.Name, library, Setting("VELLELIO_SHAREPOINT_SITE"), Utente)
+        Execute("SelveLia", "DELETE FROM SharePointUtenti WHERE NomeUtente = @0", Utente)
+        Execute("SelveLia", "INSERT INTO SharePointUtenti (NomeUtente) VALUES (@0)", Utente)
+        Vellelio.Configuration.Env.ApplicationDatabaseUse = "VellelioCommerce"
 
-        Using operatore As New Operatore("SharepointAddDocumentForm", "btnOK")
-            SharepointWebServiceClass.ShowAddDocumentForm(connection, Setting("VELLELIO_SHAREPOINT_SITE"), False, "mailfax008", library, "Vendite", source)
-            Assert.Contains("Archiviazione del documento eseguita correttamente", Assert.Single(operatore.Messaggi))
-        End Using
-        Assert.Equal("%PDF venduto", File.ReadAllText(Path.Combine(Setting("VELLELIO_SHAREPOINT_ROOT"), library, "Vendite", "venduto.pdf")))
-        Assert.NotEqual("", SharepointWebServiceClass.FolderGetItemID(SharepointWebServiceClass.listService, library, "Vendite", "venduto.pdf"))
-
-        ' Among the parent documents: those with no NomeFilePadre.
-        Dim elencati As New List(Of String)
+        ' The user, on each form in turn: reads the archives, double-clicks the folder's and archives there (the new
+        ' document's OK), views the folder (Cerca, the parent documents: those with no NomeFilePadre) and closes.
+        Dim archivi As String() = Nothing, elencati As New List(Of String), messaggi As New List(Of String)
+        Dim premi = Sub(f As Form, nome As String) f.BeginInvoke(New MethodInvoker(AddressOf CType(f.Controls.Find(nome, True)(0), Button).PerformClick))
+        Dim passi As New Queue(Of Tuple(Of String, Action(Of Form)))
+        passi.Enqueue(Tuple.Create(Of String, Action(Of Form))("SharepointSelectSpoolForm",
+            Sub(f)
+                Dim elenco = CType(f.Controls.Find("cntSearch", True)(0), Vellelio.UI.FdSearchControl)
+                archivi = elenco.lsvSearchResults.Columns.Cast(Of ColumnHeader).Select(Function(c) c.Text).ToArray
+                elenco.FdSelectItems({Enumerable.Range(0, elenco.FdRowsCount).First(Function(i) elenco.FdRowAt(i)("Tabella").Equals(library))})
+                elenco.lsvSearchResults.GetType.GetMethod("OnDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(elenco.lsvSearchResults, {EventArgs.Empty})
+                premi(f, "btnArchiviazione")
+            End Sub))
+        passi.Enqueue(Tuple.Create(Of String, Action(Of Form))("SharepointAddDocumentForm", Sub(f) premi(f, "btnOK")))
+        passi.Enqueue(Tuple.Create(Of String, Action(Of Form))("SharepointSelectSpoolForm", Sub(f) premi(f, "btnVisualizza")))
+        passi.Enqueue(Tuple.Create(Of String, Action(Of Form))("SharepointViewDocumentsForm",
+            Sub(f)
+                Dim elenco = CType(f.Controls.Find("cntTestataDettaglio", True)(0), Vellelio.UI.SearchHeaderDetailControl)
+                elenco.cntTestataSearch.FdPerformSearch()
+                elencati.AddRange(elenco.AdHeaderRows.Select(Function(r) CStr(r("NomeFileSuSharePoint"))))
+                f.Close()
+            End Sub))
+        passi.Enqueue(Tuple.Create(Of String, Action(Of Form))("SharepointSelectSpoolForm", Sub(f) premi(f, "btnChiudi")))
         Dim inCima As Form = Nothing
         Using guarda As New Timer With {.Interval = 100}
             AddHandler guarda.Tick,
                 Sub()
                     ' The form on top is answered once it has stayed there for two ticks (its Load and the dialogs that it
                     ' opens are over): the saved layouts of other lists are declined, a message is kept and closed, the
-                    ' viewer is read and closed.
+                    ' next step acts on its form.
                     Dim cima = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible)
                     If cima Is Nothing OrElse cima IsNot inCima Then inCima = cima : Return
                     inCima = Nothing
                     If cima.GetType.Name = "FdLeggiSalvaImpostazioniForm" Then
                         cima.CancelButton.PerformClick()
                     ElseIf cima.GetType.Name.Contains("MessageBox") Then
-                        elencati.Add(cima.Text)
+                        messaggi.Add(cima.Controls.Find("lblMessage", True)(0).Text)
                         cima.Close()
-                    ElseIf cima.Name = "SharepointViewDocumentsForm" Then
-                        ' The user searches (Cerca), reads the parent documents and closes the window.
-                        Dim elenco = CType(cima.Controls.Find("cntTestataDettaglio", True)(0), Vellelio.UI.SearchHeaderDetailControl)
-                        elenco.cntTestataSearch.FdPerformSearch()
-                        elencati.AddRange(elenco.AdHeaderRows.Select(Function(r) CStr(r("NomeFileSuSharePoint"))))
-                        cima.Close()
+                    ElseIf passi.Count > 0 AndAlso cima.Name = passi.Peek().Item1 Then
+                        passi.Dequeue().Item2.Invoke(cima)
                     End If
                 End Sub
             guarda.Start()
-            SharepointWebServiceClass.ShowViewDocumentsForm(connection, Setting("VELLELIO_SHAREPOINT_SITE"), False, "mailfax008", library, "Vendite", "mailfax008")
+            SharepointWebServiceClass.ShowSelectSpoolForm(connection, True, New SharepointWebServiceClass.SpoolSharepointKeysStructure, source)
         End Using
+        Assert.Equal({"Ambiente", "Tabella", "Cartella", "Descrizione", "Sito"}, archivi)
+        Assert.Contains("Archiviazione del documento eseguita correttamente", Assert.Single(messaggi))
+        Assert.Equal("%PDF venduto", File.ReadAllText(Path.Combine(Setting("VELLELIO_SHAREPOINT_ROOT"), library, "Vendite", "venduto.pdf")))
+        Assert.NotEqual("", SharepointWebServiceClass.FolderGetItemID(SharepointWebServiceClass.listService, library, "Vendite", "venduto.pdf"))
         Assert.Equal({"venduto.pdf"}, elencati)
     End Sub
 
