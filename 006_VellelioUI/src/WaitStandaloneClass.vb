@@ -251,6 +251,8 @@ Partial Public Class WaitStandaloneClass
                             Me.WaitDialog.FdForm.Owner.Enabled = True
                             Me.WaitDialog.FdForm.Owner.BringToFront()
                         End If
+                        ' A result ends the dialog as closed: Mono enables again the forms its ShowDialog disabled only then, not on Hide.
+                        Me.WaitDialog.FdForm.DialogResult = System.Windows.Forms.DialogResult.Cancel
                         Me.WaitDialog.FdForm.Hide()
                     End If
                 End If

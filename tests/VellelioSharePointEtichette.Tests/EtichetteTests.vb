@@ -115,7 +115,12 @@ Public Class EtichetteTests
         Dim tick = EtichettaClass.FdGeneraRecordFattureSuDB(SelveLiaDB(), Ambiente, Tabella, Fattura(numero, cartella), vecchio, True, message)
         Assert.True(tick > 0, message)
         Dim scansione = NuovoFile("scan.pdf", "%PDF fattura " & numero)
-        Assert.True(ArchiviazioneClass.ArchiviaSuSharepointDocumentoGenerico(ConnectionString("SelveLia"), tick, scansione, True, False, True, True, message, ""), message)
+        ' The program's window stays usable after the archive's wait window (Mono's modal loop disabled it).
+        Using programma As New Form
+            programma.Show()
+            Assert.True(ArchiviazioneClass.ArchiviaSuSharepointDocumentoGenerico(ConnectionString("SelveLia"), tick, scansione, True, False, True, True, message, ""), message)
+            Assert.True(programma.Enabled)
+        End Using
 
         Dim nome = "FA_" & numero & ".pdf"
         Assert.Equal("%PDF fattura " & numero, File.ReadAllText(Path.Combine(Setting("VELLELIO_SHAREPOINT_ROOT"), Tabella, cartella, nome)))
