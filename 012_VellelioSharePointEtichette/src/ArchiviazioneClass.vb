@@ -141,6 +141,7 @@ Public Class ArchiviazioneClass
         End If
 
         If Not SharePointInitializeFromSpoolServer(dbSystemConnectionString, SpoolSharepointKeys, True, silentMode, message) Then
+            wait.Close(True)
             Return False
         End If
 
