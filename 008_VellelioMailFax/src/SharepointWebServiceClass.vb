@@ -171,6 +171,8 @@ Public Class SharepointWebServiceClass
         SharepointSelectSpool.SearchSpoolSharePointAbilitato = searchSpoolSharePointAbilitato
         SharepointSelectSpool.SpoolSharepointKeys = SpoolSharepointKeys
         SharepointSelectSpool.PathSourceFile = pathSourceFile
+        ' Designed Minimized, maximized by its Load: Mono maps it iconified (twm keeps it so, leaving only its icon).
+        SharepointSelectSpool.WindowState = FormWindowState.Normal
 
         ' A form shown with ShowDialog is not disposed when it closes, so it is disposed here.
         SharepointSelectSpool.ShowDialog()
