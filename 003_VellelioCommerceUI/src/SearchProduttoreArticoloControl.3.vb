@@ -398,10 +398,9 @@ Partial Public Class SearchProduttoreArticoloControl
         End If
 
         Using frm As New SearchProduttoreArticoloConListiniSearchForm
-            If _dstSearch Is Nothing Then
-                _dstSearch = New DataSet
-                _dstSearch.Tables.Add(FdParametriSchema.GetTableName)
-            End If
+            ' The search reads from it the parameters, the price lists (vwListini) and, for its info
+            ' menu, the article's info records (vwArticoliDettaglio): the commerce data set's tables.
+            If _dstSearch Is Nothing Then _dstSearch = New FdDataset
             frm.AdDatabase = _database
             frm.AdDataset = _dstSearch
             frm.AdTableName = _articleTableName

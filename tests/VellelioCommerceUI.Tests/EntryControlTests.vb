@@ -22,6 +22,7 @@ Public Class EntryControlTests
         Commerce("INSERT INTO Produttori (Produttore, Descrizione, Status) VALUES (@0, 'Produttore di prova', 'Attivo')", _produttore)
         Commerce("INSERT INTO Articoli (Produttore, Articolo, Descrizione, Status, RighelloTGC) VALUES (@0, 'MAGLIA1', 'Maglia a righe', 'Attivo', @1)", _produttore, _righello)
         Commerce("INSERT INTO Articoli (Produttore, Articolo, Descrizione, Status) VALUES (@0, 'MAGLIA2', 'Maglia tinta unita', 'Attivo')", _produttore)
+        Commerce("INSERT INTO ArticoliDettaglio (Produttore, Articolo, Progressivo, DettaglioTipoRecord, DatoStringa, Sequenza, Attivo) VALUES (@0, 'MAGLIA2', 1, 'Note', 'Cotone', 1, 1), (@0, 'MAGLIA2', 2, 'Note', 'Blu', 2, 1)", _produttore)
         Commerce("INSERT INTO RighelliTGCDettaglio (RighelloTGC, Progressivo, Sequenza, Descrizione) VALUES (@0, 1, 2, 'S'), (@0, 2, 1, 'M')", _righello)
         Commerce("INSERT INTO ArticoliBarCode (BarCode, Produttore, Articolo, ProgressivoRighelloTGC) VALUES (@0, @1, 'MAGLIA1', 2)", _produttore & "01", _produttore)
         Commerce("INSERT INTO ArticoliBarCodeConfezioni (BarCode, Produttore, Articolo, ProduttorePadre, ArticoloPadre, Pezzi, DescrizioneConfezione) VALUES (@0, @1, 'SCATOLA6', @1, 'MAGLIA2', 6, 'Scatola da 6')", _produttore & "06", _produttore)
@@ -49,6 +50,7 @@ Public Class EntryControlTests
         Commerce("DELETE FROM ArticoliBarCodeConfezioni WHERE Produttore = @0", _produttore)
         Commerce("DELETE FROM ArticoliBarCode WHERE Produttore = @0", _produttore)
         Commerce("DELETE FROM RighelliTGCDettaglio WHERE RighelloTGC = @0", _righello)
+        Commerce("DELETE FROM ArticoliDettaglio WHERE Produttore = @0", _produttore)
         Commerce("DELETE FROM Articoli WHERE Produttore = @0", _produttore)
         Commerce("DELETE FROM Produttori WHERE Produttore = @0", _produttore)
     End Sub
@@ -122,10 +124,14 @@ Public Class EntryControlTests
         Assert.Equal(0, _control.AdRighelloTGC)
     End Sub
 
-    ''' <summary>CU2: an article typed in part opens the article search with prices on the codes starting with it.</summary>
+    ''' <summary>
+    ''' CU2: an article typed in part opens the article search with prices on the codes starting with it;
+    ''' its list's menu shows a row's info records (CU5, on the data set the control gives the search).
+    ''' </summary>
     <Fact>
     Public Sub PartOfACodeOpensTheArticleSearchAndTheRowDoubleClickedIsTaken()
         Dim listed As Integer = -1
+        Dim info As String() = Nothing
         _control.AdTextBoxProducer.Text = _produttore
         _control.AdTextBoxArticle.Text = "MAGLIA"
         Using Answer(Of SearchProduttoreArticoloConListiniSearchForm)(
@@ -133,11 +139,22 @@ Public Class EntryControlTests
                 Dim search = Find(Of Vellelio.UI.FdSearchControl)(f, "cntSearch")
                 search.FdPerformSearch(False, False)
                 listed = search.FdRowsCount
+                search.FdSelectItem(RowIndex(search, "Articolo", "MAGLIA2"))
+                Dim until = Now.AddSeconds(20)
+                Using Answer(Of Vellelio.UI.FdSearchForm)(
+                    Sub(i)
+                        Dim records = Find(Of Vellelio.UI.FdSearchControl)(i, "cntSearch")
+                        info = Enumerable.Range(0, records.FdRowsCount).Select(Function(r) records.FdRowAt(r)("DatoStringa").ToString).OrderBy(Function(t) t).ToArray
+                        i.Close()
+                    End Sub, Function(i) SearchShown(i) AndAlso (Find(Of Vellelio.UI.FdSearchControl)(i, "cntSearch").FdRowsCount > 0 OrElse Now > until))
+                    search.FdAddRecordMenuItem("Visualizza Informazioni", Nothing).PerformClick()
+                End Using
                 DoubleClickRow(search, RowIndex(search, "Articolo", "MAGLIA2"))
             End Sub, AddressOf SearchShown)
             Assert.True(Leave(_control.AdTextBoxArticle))
         End Using
         Assert.Equal(2, listed)
+        Assert.Equal({"Blu", "Cotone"}, info)
         Assert.Equal("MAGLIA2", _control.AdTextBoxArticle.Text)
         Assert.Equal({"articolo MAGLIA2", "confermato MAGLIA2"}, _events)
     End Sub
