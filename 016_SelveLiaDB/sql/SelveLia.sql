@@ -1644,3 +1644,18 @@ INSERT INTO [SearchXML] ([Utente], [UtilizzoDatabase], [NomeTabella], [Contesto]
 <ColumnConfig><ColumnName>Lingua</ColumnName><Index>4</Index><Text>Lingua</Text><Width>60</Width></ColumnConfig>
 </ColumnConfigs></FdSearchConfiguration>')
 GO
+
+-- The developer's layout of the descriptions that 006's multiline text editor ("Importa descrizione", context
+-- IndagineDescrizioni) lists from the program's own database, read down to that level: the commerce programs
+-- (VellelioCommerce) and the head office (VellelioOrologio).
+INSERT INTO [SearchXML] ([Utente], [UtilizzoDatabase], [NomeTabella], [Contesto], [Dati]) VALUES (N'Sviluppatore', N'VellelioCommerce', N'VellelioDescrizioni', N'IndagineDescrizioni', N'<FdSearchConfiguration><ColumnConfigs>
+<ColumnConfig><ColumnName>Categoria</ColumnName><Index>0</Index><Text>Categoria</Text><Width>120</Width></ColumnConfig>
+<ColumnConfig><ColumnName>Nome</ColumnName><Index>1</Index><Text>Nome</Text><Width>120</Width></ColumnConfig>
+<ColumnConfig><ColumnName>Descrizione</ColumnName><Index>2</Index><Text>Descrizione</Text><Width>300</Width></ColumnConfig>
+</ColumnConfigs></FdSearchConfiguration>')
+INSERT INTO [SearchXML] ([Utente], [UtilizzoDatabase], [NomeTabella], [Contesto], [Dati]) VALUES (N'Sviluppatore', N'VellelioOrologio', N'VellelioDescrizioni', N'IndagineDescrizioni', N'<FdSearchConfiguration><ColumnConfigs>
+<ColumnConfig><ColumnName>Categoria</ColumnName><Index>0</Index><Text>Categoria</Text><Width>120</Width></ColumnConfig>
+<ColumnConfig><ColumnName>Nome</ColumnName><Index>1</Index><Text>Nome</Text><Width>120</Width></ColumnConfig>
+<ColumnConfig><ColumnName>Descrizione</ColumnName><Index>2</Index><Text>Descrizione</Text><Width>300</Width></ColumnConfig>
+</ColumnConfigs></FdSearchConfiguration>')
+GO

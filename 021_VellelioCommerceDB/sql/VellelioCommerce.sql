@@ -43,6 +43,17 @@ CREATE TABLE [dbo].[VellelioFilesBinary] (
 )
 GO
 
+CREATE TABLE [dbo].[VellelioDescrizioni] (
+    [Categoria] nvarchar(60) NOT NULL,
+    [Nome] nvarchar(60) NOT NULL,
+    [Deposito] int NOT NULL,
+    [Postazione] nvarchar(60) NOT NULL,
+    [Sequenza] int NULL,
+    [Descrizione] nvarchar(60) NOT NULL,
+    CONSTRAINT [PK_VellelioDescrizioni] PRIMARY KEY ([Categoria], [Nome], [Deposito], [Postazione])
+)
+GO
+
 CREATE TABLE [dbo].[VellelioDescrizioniRichtext] (
     [Categoria] nvarchar(60) NOT NULL,
     [Nome] nvarchar(60) NOT NULL,
