@@ -127,7 +127,7 @@ Partial Class FdEditorBaseForm
         'chkAggiorna
         '
         Me.chkAggiorna.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.chkAggiorna.Location = New System.Drawing.Point(680, 5)
+        Me.chkAggiorna.Location = New System.Drawing.Point(630, 5)
         Me.chkAggiorna.Name = "chkAggiorna"
         Me.chkAggiorna.Size = New System.Drawing.Size(90, 18)
         Me.chkAggiorna.TabIndex = 1

@@ -375,6 +375,12 @@ Public Class FdEditorBaseForm
         MyBase.OnLoad(e)
         If Me.DesignMode Then Exit Sub
         Me.CancelButton = btnCancel
+        ' The base keeps OK, Annulla and Ricorsivo at the panel's right end (858, 938, 784 of 1016, as
+        ' 002/003/014's designers have them), whatever place an editor's designer left them at (010's
+        ' drifted far outside the panel: NegoziEditorForm's OK at 7258).
+        btnCancel.Left = pnlButtons.ClientSize.Width - btnCancel.Width - 3
+        btnOK.Left = btnCancel.Left - btnOK.Width - 5
+        chkCaricamentoRicorsivo.Left = btnOK.Left - chkCaricamentoRicorsivo.Width - 4
         FdInitialize()
         If _dataset Is Nothing OrElse _tableName Is Nothing OrElse _dataset.Tables(_tableName) Is Nothing Then
             FdHasErrors = True

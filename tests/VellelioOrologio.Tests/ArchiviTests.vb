@@ -36,6 +36,11 @@ Public Class ArchiviTests
                            risposte.Altri(nome & "EditorForm") =
                                Sub(f)
                                    Dim bottoneEditor = "btnOK"
+                                   ' The user clicks OK and Annulla: they lie within the editor's client area.
+                                   For Each b In {"btnOK", "btnCancel"}
+                                       Dim pulsante = f.Controls.Find(b, True)(0)
+                                       If Not f.ClientRectangle.Contains(f.RectangleToClient(pulsante.RectangleToScreen(pulsante.ClientRectangle))) Then visti.Add(b & " fuori")
+                                   Next
                                    If f.Tag IsNot Nothing Then
                                        visti.Add("annullato")
                                        bottoneEditor = "btnCancel"
