@@ -97,8 +97,6 @@ Partial Public Class CompilazioneFaxForm
             frmSelezioneDestinatariFax.ShowInTaskbar = False
             frmSelezioneDestinatariFax.ShowDialog(Me)
         End If
-        ' The picker ends its dialog by hiding itself: Mono then leaves this form disabled.
-        Me.Enabled = True
         frmSelezioneDestinatariFax.FdBringWindowToTop()
 
     End Sub

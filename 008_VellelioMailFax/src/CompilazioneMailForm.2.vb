@@ -478,8 +478,6 @@ Partial Public Class CompilazioneMailForm
             frmSelezioneDestinatariMail.ShowInTaskbar = False
             frmSelezioneDestinatariMail.ShowDialog(Me)
         End If
-        ' The picker ends its dialog by hiding itself: Mono then leaves this form disabled.
-        frmCompilazioneMail.Enabled = True
 
         frmSelezioneDestinatariMail.FdBringWindowToTop()
         frmCompilazioneMail.txtOggetto.Focus()

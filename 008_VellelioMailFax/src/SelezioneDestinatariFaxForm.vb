@@ -622,6 +622,8 @@ Public Class SelezioneDestinatariFaxForm
             Base.WriteToDocumentsAndSettings(Me.cntSearchMain, Me.cntSearchMain.FdTableName, contestoSearchFax, "", False, False)
         End If
 
+        ' A result ends the dialog as closed: Mono enables again the forms its ShowDialog disabled only then, not on Hide.
+        Me.DialogResult = DialogResult.OK
         frmSelezioneDestinatariFax.Hide()
         frmCompilazioneFax.Show()
         Extension.FdBringWindowToTop(frmCompilazioneFax)

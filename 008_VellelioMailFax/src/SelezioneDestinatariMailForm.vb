@@ -754,6 +754,8 @@ Public Class SelezioneDestinatariMailForm
 
         ' The form is hidden, not closed, so the recipient list and the grids are still there when
         ' it is shown again.
+        ' A result ends the dialog as closed: Mono enables again the forms its ShowDialog disabled only then, not on Hide.
+        Me.DialogResult = DialogResult.OK
         Globale.frmSelezioneDestinatariMail.Hide()
         Globale.frmCompilazioneMail.Show()
     End Sub

@@ -4,10 +4,10 @@ Imports Vellelio.UI
 Imports Xunit
 
 ''' <summary>
-''' SP8: from a compose form the user opens the recipients' picker (Rubrica), takes a customer's and a
-''' supplier's address or fax number from VellelioCommerce (a contact's address is not listed; the list shows
-''' its columns, the developer's layouts of SelveLia the first time), goes back to the compose form, which can
-''' be used again, and sends.
+''' SP8: from a compose form (mail) or from the program (fax, as 008's example) the user opens the recipients'
+''' picker, takes a customer's and a supplier's address or fax number from VellelioCommerce (a contact's address
+''' is not listed; the list shows its columns, the developer's layouts of SelveLia the first time), goes to the
+''' compose form, which can be used again, and sends; the program's window is usable again after it.
 ''' </summary>
 Public Class RubricaTests
     Implements IDisposable
@@ -73,8 +73,7 @@ Public Class RubricaTests
         ds.Allegati.AddAllegatiRow(documento, False)
         Dim cliente = "39027" & _conto, fornitore = "39029" & _conto
 
-        Using utente As New Passi(
-            Passo("CompilazioneFaxForm", Sub(f) Premi(f, "btnCambiaForm")),
+        Using programma As New Form, utente As New Passi(
             Passo("SelezioneDestinatariFaxForm", Sub(f)
                                                 Scegli(f, "Clienti", "+39 02 7" & _conto)
                                                 ' Taken twice by mistake: the picker says it is listed already.
@@ -83,10 +82,19 @@ Public Class RubricaTests
                                                 Premi(f, "btnCambiaForm")
                                             End Sub),
             Passo("CompilazioneFaxForm", Sub(f) Premi(f, "btnInvia")))
-            Assert.True(InterfacciaMailFaxClass.Attiva(Nothing, ds, InterfacciaMailFaxClass.FormDaVisualizzareEnum.CompilazioneFax, "Provider=SQLOLEDB.1;" & _commerce))
+            ' As the example's Fax button: the picker over the program's window; the compose form stays after it.
+            programma.Show()
+            Assert.True(InterfacciaMailFaxClass.Attiva(programma, ds, InterfacciaMailFaxClass.FormDaVisualizzareEnum.SelezioneDestinatariFax, "Provider=SQLOLEDB.1;" & _commerce))
+            Dim fine = Now.AddSeconds(30)
+            Do While Application.OpenForms.Cast(Of Form).Any(Function(f) f.Name = "CompilazioneFaxForm" AndAlso f.Visible) AndAlso Now < fine
+                Application.DoEvents()
+                Threading.Thread.Sleep(10)
+            Loop
             Assert.Equal(2, utente.Messaggi.Count)
             Assert.Contains("è già in elenco", utente.Messaggi(0))
             Assert.Contains("Fax accodati correttamente", utente.Messaggi(1))
+            ' Mono's ShowDialog disabled it for the picker, which ended its dialog by hiding itself.
+            Assert.True(programma.Enabled)
         End Using
         Assert.Equal({"Cliente|Tipologia|Numero fax", "Cliente|Tipologia|Numero fax", "Fornitore|Tipologia|Numero fax"}, _colonne)
 
