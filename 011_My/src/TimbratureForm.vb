@@ -37,6 +37,21 @@ Public Class TimbratureForm
     Sub New()
         MyBase.New()
         InitializeComponent()
+        ' Under Mono a Label draws no line taller than its box, as the time, the direction and the outcome are in their
+        ' fonts (Windows draws them clipped): the kiosk showed them blank. They are drawn over the label there.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then
+            For Each etichetta As Label In {txtOra, txtEntrataUscita, txtAcquisita, txtErrore}
+                AddHandler etichetta.Paint, AddressOf DisegnaTestoEtichetta
+            Next
+        End If
+    End Sub
+
+    Private Sub DisegnaTestoEtichetta(ByVal sender As Object, ByVal e As PaintEventArgs)
+        Dim etichetta As Label = CType(sender, Label)
+        If etichetta.Font.GetHeight(e.Graphics) <= etichetta.ClientSize.Height Then Return
+        Using formato As New StringFormat(StringFormatFlags.NoWrap) With {.Alignment = StringAlignment.Center, .LineAlignment = StringAlignment.Center}, pennello As New SolidBrush(etichetta.ForeColor)
+            e.Graphics.DrawString(etichetta.Text, etichetta.Font, pennello, etichetta.ClientRectangle, formato)
+        End Using
     End Sub
 
 #Region " Metodi "

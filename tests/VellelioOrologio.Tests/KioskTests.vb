@@ -94,6 +94,28 @@ Public Class KioskTests
         Assert.Empty(Timbrature())
     End Sub
 
+    ''' <summary>The direction the kiosk writes is on the screen (under Mono its box, lower than its font, stayed blank).</summary>
+    <Fact>
+    Public Sub TheDirectionIsShownOnTheScreen()
+        Dim inchiostro As Boolean
+        OnUiThread(Sub()
+                       Using kiosk As New TimbratureForm, finestra As New Form With {.ClientSize = New Size(1020, 72)}
+                           Dim etichetta = kiosk.txtEntrataUscita
+                           finestra.Controls.Add(etichetta)
+                           etichetta.Location = New Point(8, 8)
+                           etichetta.Text = "Entrata ore  08:00:00"
+                           finestra.Show()
+                           Pump()
+                           Dim area = etichetta.RectangleToScreen(etichetta.ClientRectangle)
+                           Using shot As New Bitmap(area.Width, area.Height), screen = Graphics.FromImage(shot)
+                               screen.CopyFromScreen(area.Location, Point.Empty, area.Size)
+                               inchiostro = Enumerable.Range(0, area.Width * area.Height).Any(Function(i) shot.GetPixel(i Mod area.Width, i \ area.Width).ToArgb = etichetta.ForeColor.ToArgb)
+                           End Using
+                       End Using
+                   End Sub)
+        Assert.True(inchiostro)
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         If kiosk IsNot Nothing Then kiosk.Dispose()
         Reader.TakeOff()
