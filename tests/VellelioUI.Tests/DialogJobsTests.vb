@@ -361,7 +361,7 @@ Public Class DialogJobsTests
     ''' program expected to be run, in a working folder of their own, write down what they were handed;
     ''' dispose to put the working folder back.
     ''' </summary>
-    Private Class Opener
+    Friend Class Opener
         Implements IDisposable
 
         Public ReadOnly Folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath, "opener" & Guid.NewGuid.ToString("N"))).FullName

@@ -103,15 +103,22 @@ Public Class SearchTests
         _search.FdPerformSearch()
         Dim folder = Path.Combine(Path.GetTempPath, "ui4-" & Guid.NewGuid.ToString("N"))
         Directory.CreateDirectory(folder)
+        Dim searchPath = Environment.GetEnvironmentVariable("PATH")
+        Dim opener As New DialogJobsTests.Opener
         Try
             Dim export As New FdExportForm
             export.rdbCsv.Checked = True
             export.rdbTutteLeRighe.Checked = True
             export.rdbCampiTutti.Checked = True
-            export.chkLancioApplicazioneAssociata.Checked = False
+            ' The file written is opened with the desktop's program (a recorder first on PATH).
+            opener.Expect("bin/xdg-open")
+            Environment.SetEnvironmentVariable("PATH", Path.Combine(opener.Folder, "bin") & ":" & searchPath)
+            export.chkLancioApplicazioneAssociata.Checked = True
             export.txtPath.Text = folder
             export.txtFileName.Text = "negozi.csv"
             Assert.Equal("OK", _search.FdExport(export))
+            Assert.Equal(1, opener.Runs(1))
+            Assert.Equal(Path.Combine(folder, "negozi.csv"), File.ReadAllText(Path.Combine(opener.Folder, "log")).Trim)
 
             Dim lines = File.ReadAllLines(Path.Combine(folder, "negozi.csv"))
             Assert.Equal(4, lines.Length)
@@ -120,6 +127,8 @@ Public Class SearchTests
             Assert.True(descrizione >= 0)
             Assert.Equal({"Negozio 1", "Negozio 2", "Negozio 3"}, lines.Skip(1).Select(Function(l) l.Split(","c)(descrizione)).OrderBy(Function(d) d))
         Finally
+            Environment.SetEnvironmentVariable("PATH", searchPath)
+            opener.Dispose()
             Directory.Delete(folder, True)
         End Try
     End Sub

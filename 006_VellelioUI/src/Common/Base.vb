@@ -2733,7 +2733,8 @@ ReplaceAll:
         Try
             Process.Start(fileOrAddress)
         Catch ex As System.ComponentModel.Win32Exception When Environment.OSVersion.Platform = PlatformID.Unix AndAlso (System.IO.File.Exists(fileOrAddress) OrElse fileOrAddress Like "[A-Za-z]*:*")
-            Process.Start("xdg-open", """" & fileOrAddress & """")
+            ' A file found through MONO_IOMAP may be named with Windows separators: xdg-open is given "/".
+            Process.Start("xdg-open", """" & If(System.IO.File.Exists(fileOrAddress), fileOrAddress.Replace("\"c, "/"c), fileOrAddress) & """")
         End Try
     End Sub
 End Module
