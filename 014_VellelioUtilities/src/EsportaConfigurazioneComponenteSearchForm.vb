@@ -20,7 +20,7 @@ Public Class EsportaConfigurazioneComponenteSearchForm
 
     Public Sub New()
         Me.Text = "Esportazione configurazioni componente search"
-        Me.ClientSize = New Size(420, 360)
+        Me.ClientSize = New Size(420, 382)
         Me.StartPosition = FormStartPosition.CenterScreen
         grdUtenti.SetBounds(8, 8, 404, 308)
         grdUtenti.Anchor = AnchorStyles.Top Or AnchorStyles.Bottom Or AnchorStyles.Left Or AnchorStyles.Right

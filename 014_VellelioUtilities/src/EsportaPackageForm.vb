@@ -19,7 +19,7 @@ Public Class EsportaPackageForm
 
     Public Sub New()
         Me.Text = "Esportazione packages"
-        Me.ClientSize = New Size(520, 400)
+        Me.ClientSize = New Size(520, 422)
         Me.StartPosition = FormStartPosition.CenterScreen
         grdPackages.SetBounds(8, 8, 504, 348)
         grdPackages.Anchor = AnchorStyles.Top Or AnchorStyles.Bottom Or AnchorStyles.Left Or AnchorStyles.Right

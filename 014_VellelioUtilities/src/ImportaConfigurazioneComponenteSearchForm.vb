@@ -24,14 +24,14 @@ Public Class ImportaConfigurazioneComponenteSearchForm
 
     Public Sub New()
         Me.Text = "Importazione configurazioni componente search"
-        Me.ClientSize = New Size(560, 360)
+        Me.ClientSize = New Size(560, 382)
         Me.StartPosition = FormStartPosition.CenterScreen
         grdElementi.SetBounds(8, 8, 544, 308)
         grdElementi.Anchor = AnchorStyles.Top Or AnchorStyles.Bottom Or AnchorStyles.Left Or AnchorStyles.Right
         grdElementi.AllowUserToAddRows = False
         grdElementi.AllowUserToDeleteRows = False
         grdElementi.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
-        btnSeleziona.SetBounds(8, 324, 160, 28)
+        btnSeleziona.SetBounds(208, 324, 160, 28)
         btnSeleziona.Text = "Seleziona configurazioni"
         btnSeleziona.Anchor = AnchorStyles.Bottom Or AnchorStyles.Left
         btnImporta.SetBounds(396, 324, 75, 28)

@@ -5,7 +5,7 @@ Imports Xunit
 
 ''' <summary>
 ''' UT6 and UT9: a system database reached by instance, name and SQL login; its saved search-control
-''' configurations exported to an XML file and read back.
+''' configurations exported to an XML file and read back; the export and import forms' buttons within reach.
 ''' </summary>
 Public Class ConfigurationExportTests
 
@@ -26,6 +26,20 @@ Public Class ConfigurationExportTests
         Dim rows = read.SearchXML.Rows.Cast(Of FdDataset.SearchXMLRow)().ToList()
         Assert.Equal({"Indagine", "Overview"}, rows.Select(Function(r) r.Contesto).OrderBy(Function(c) c).ToArray())
         Assert.All(rows, Sub(r) Assert.Equal(utente, r.Utente))
+    End Sub
+
+    ''' <summary>The export and import forms' buttons stand above the status bar of 006's base form and beside its logo, where a click reaches them.</summary>
+    <Fact>
+    Public Sub TheExportAndImportFormsKeepTheirButtonsAboveTheStatusBar()
+        For Each form As Windows.Forms.Form In {New EsportaPackageForm, New EsportaConfigurazioneComponenteSearchForm, New ImportaConfigurazioneComponenteSearchForm}
+            Using form
+                Dim handle = form.Handle
+                Dim bar = form.Controls.Find("stbMain", True)(0)
+                Dim logo = form.Controls.Find("pcbLogo", True)(0)
+                Assert.Equal(form.ClientSize.Height, bar.Bottom)
+                Assert.All(form.Controls.OfType(Of Windows.Forms.Button), Sub(b) Assert.True(b.Bottom <= bar.Top AndAlso Not b.Bounds.IntersectsWith(logo.Bounds), form.Text & ": " & b.Text))
+            End Using
+        Next
     End Sub
 
 End Class
