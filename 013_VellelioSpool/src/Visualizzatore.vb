@@ -188,11 +188,8 @@ Public Class Visualizzatore
 
         VisualizzatoreReport.ExportToDisk(ExportFormatType.PortableDocFormat, _pathEFile)
 
-        _processoPdf = New Process()
-
-        ' A PDF path as FileName opens in whatever program Windows associates with .pdf.
-        _processoPdf.StartInfo.FileName = _pathEFile
-        _processoPdf.Start()
+        ' A PDF path opens in whatever program the desktop associates with .pdf (xdg-open under Mono).
+        _processoPdf = UI.Common.Base.FdShellOpen(_pathEFile)
 
     End Sub
 

@@ -5,7 +5,7 @@ Imports Vellelio.Spool
 Imports Xunit
 
 ''' <summary>
-''' The report actions of 013 from their starts: the action bar of a report form (SP1), the preview (SP3), the raw data export (SP11), the
+''' The report actions of 013 from their starts: the action bar of a report form (SP1), the preview and its PDF (SP3), the raw data export (SP11), the
 ''' deferred print and its queue (SP12), the reply written back to its source record (SP21).
 ''' </summary>
 Public Class ReportActionsTests
@@ -160,6 +160,10 @@ Public Class ReportActionsTests
     Public Sub PreviewShowsTheReportAndTellsContinueFromInterrupt()
         Dim visti As New List(Of String)
         Dim sulloSchermo As New List(Of Boolean)
+        Dim percorso = Environment.GetEnvironmentVariable("PATH")
+        Dim apritore = NewFolder("apritore")
+        File.WriteAllText(Path.Combine(apritore, "xdg-open"), "#!/bin/sh" & vbLf & "cp ""$1"" """ & Path.Combine(apritore, "aperto.pdf") & """" & vbLf)
+        Process.Start("chmod", "+x """ & Path.Combine(apritore, "xdg-open") & """").WaitForExit()
         ' The user reads the rows in the viewer, then continues; the second time interrupts.
         Dim guarda = Function(pulsante As String) New Dictionary(Of String, Action(Of Form)) From {
             {"Visualizzatore",
@@ -169,17 +173,31 @@ Public Class ReportActionsTests
                  tabelle.SelectedItem = "Dettaglio"
                  Dim griglia = Operatore.Trova(Of DataGridView)(f, "grid")
                  visti.AddRange(griglia.Rows.Cast(Of DataGridViewRow)().SelectMany(Function(r) r.Cells.Cast(Of DataGridViewCell)()).Select(Function(c) CStr(If(c.Value, "").ToString)))
+                 ' "Visualizza in .Pdf": the report's PDF handed to the desktop's opener (a recorder keeping a copy).
+                 If pulsante = "btnContinua" Then
+                     Operatore.Trova(Of Button)(f, "btnVisualizza").PerformClick()
+                     Dim fine = Date.Now.AddSeconds(10)
+                     Do Until File.Exists(Path.Combine(apritore, "aperto.pdf")) OrElse Date.Now > fine
+                         Threading.Thread.Sleep(100)
+                     Loop
+                 End If
                  ' The button lies on the screen, inside the maximized viewer, where the user clicks it.
                  Dim premuto = Operatore.Trova(Of Button)(f, pulsante)
                  sulloSchermo.Add(Screen.GetWorkingArea(f).Contains(premuto.RectangleToScreen(premuto.ClientRectangle)))
                  premuto.PerformClick()
              End Sub}}
 
-        Using operatore As New Operatore(guarda("btnContinua"))
-            Assert.True(GestioneSpoolImmediato.ImmediataVisualizza(New StampaPorzioneDiSchermoVerticaleReport, "", Dati("Riga in anteprima")))
-            Assert.Empty(operatore.Messaggi)
-        End Using
+        Environment.SetEnvironmentVariable("PATH", apritore & ":" & percorso)
+        Try
+            Using operatore As New Operatore(guarda("btnContinua"))
+                Assert.True(GestioneSpoolImmediato.ImmediataVisualizza(New StampaPorzioneDiSchermoVerticaleReport, "", Dati("Riga in anteprima")))
+                Assert.Empty(operatore.Messaggi)
+            End Using
+        Finally
+            Environment.SetEnvironmentVariable("PATH", percorso)
+        End Try
         Assert.Contains("Riga in anteprima", visti)
+        Assert.Contains("Riga in anteprima) Tj", File.ReadAllText(Path.Combine(apritore, "aperto.pdf")))
 
         Using operatore As New Operatore(guarda("btnInterrompi"))
             Assert.False(GestioneSpoolImmediato.ImmediataVisualizza(New StampaPorzioneDiSchermoVerticaleReport, "", Dati("Riga interrotta")))

@@ -2729,12 +2729,13 @@ ReplaceAll:
     ''' existing file or an address (scheme:...) is handed to the desktop's xdg-open; a path to no file fails
     ''' as a missing file does on Windows.
     ''' </summary>
-    Public Sub FdShellOpen(ByVal fileOrAddress As String)
+    Public Function FdShellOpen(ByVal fileOrAddress As String) As Process
         Try
-            Process.Start(fileOrAddress)
+            Return Process.Start(fileOrAddress)
         Catch ex As System.ComponentModel.Win32Exception When Environment.OSVersion.Platform = PlatformID.Unix AndAlso (System.IO.File.Exists(fileOrAddress) OrElse fileOrAddress Like "[A-Za-z]*:*")
-            Process.Start("xdg-open", """" & fileOrAddress & """")
+            ' A file's Windows path (MONO_IOMAP) reaches the desktop with its backslashes as slashes.
+            Return Process.Start("xdg-open", """" & If(System.IO.File.Exists(fileOrAddress), fileOrAddress.Replace("\"c, "/"c), fileOrAddress) & """")
         End Try
-    End Sub
+    End Function
 End Module
 End Namespace
