@@ -489,6 +489,11 @@ Public Class STNDClass
 
                 End If
 
+                ' Stampa in differita: left to the program (see ImmediataStampaInDifferita).
+                If controlloStampe.FdTipoSalvaSuFile = GestioneSpoolImmediato.TipoSalvaSuFileEnum.StampaDifferita Then
+                    Return GestioneSpoolImmediato.ImmediataStampaInDifferita(controlloStampe.FdReport, nomeStampante, controlloStampe.FdDataset)
+                End If
+
                 ' Salvataggio su file tramite 'FdPersonalizzato'
                 If controlloStampe.FdTipoSalvaSuFile = GestioneSpoolImmediato.TipoSalvaSuFileEnum.Personalizzato Then
                     ' The custom type produces nothing here and counts as success.

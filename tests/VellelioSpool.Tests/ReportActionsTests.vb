@@ -231,10 +231,15 @@ Public Class ReportActionsTests
     <Fact>
     Public Sub DeferredPrintIsLeftToTheProgramAndAFileIsQueuedOnTheDefaultPrintServer()
         Login()
-        ' The action bar's deferred print is not handled by the spool: the user is told so.
-        Using operatore As New Operatore()
-            Assert.False(GestioneSpoolImmediato.ImmediataStampaInDifferita(New StampaPorzioneDiSchermoVerticaleReport, "PDF", Dati("Riga")))
+        ' The action bar's deferred print, chosen on its save button, is not handled by the spool: the user is
+        ' told so, and the program goes on.
+        Using form As New OrdiniForm, operatore As New Operatore()
+            form.Righe.Rows.Add("1", "Viti")
+            form.Show()
+            Application.DoEvents()
+            form.Barra.cntSpoolImmediatoControl.FdPerformSaveFile(GestioneSpoolImmediato.TipoSalvaSuFileEnum.StampaDifferita)
             Assert.Contains("NON GESTITO", operatore.Messaggi.Single())
+            Assert.True(form.Visible)
         End Using
 
         ' The program queues the file itself, on the first active print server (no server named).
