@@ -69,7 +69,11 @@ Friend Class ClientiForm
             .FdPrinterToSetDefaultParametro = "Clienti"
             .FdSetDefaultPrinterName(Vellelio.Utilities.Parameters.GetString(Commerce, New DataTable("vwParametri"), "Stampanti", "Clienti", -1, Vellelio.Configuration.Env.User.Name), SpoolPrintControl.TipoNomeStampanteEnum.UgualeA)
         End With
-        VisualizzaPopUpClass.Inizializza("Vellelio.Spool.Example", _selveLia, Vellelio.Configuration.Env.User.Name)
+        ' The receiver reads the station's SpoolServer row from its thread on every pulse, through a connection of its
+        ' own: the form's Pop-up clears SpoolServer of the one it is given (looking up the recipients' stations).
+        Dim ricevitore As New SelveLia.DB.AdDBSelveLia
+        ricevitore.InitializeWithConnectionString(Vellelio.Configuration.DatabaseClass.GetConnectionString("SelveLia"))
+        VisualizzaPopUpClass.Inizializza("Vellelio.Spool.Example", ricevitore, Vellelio.Configuration.Env.User.Name)
     End Sub
 
     ''' <summary>The keys of the customers selected in the first grid, in their order, for the action bar.</summary>
