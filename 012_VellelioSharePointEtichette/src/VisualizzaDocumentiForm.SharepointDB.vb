@@ -28,6 +28,10 @@ Partial Public Class VisualizzaDocumentiForm
   End Sub
 
   Private Sub SharepointViewDocumentsSimpleForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    ' Mono widens the designed 1208 pixels by its font's width (AutoScaleBaseSize), past a 1280 screen: the form is
+    ' kept within the screen's working area, with its right-anchored Visualizza and Chiudi.
+    Dim area As Rectangle = Screen.GetWorkingArea(Me)
+    If Width > area.Width Then Bounds = New Rectangle(area.Left, Top, area.Width, Height)
     If Tabella = StruttureClass.DocumentoStrutturaEnum.GenericoConPadreFittizio.ToString() Then
       pnlTop.Visible = False
     End If

@@ -196,9 +196,12 @@ Public Class EtichetteTests
 
         Dim documento As String = Nothing
         Dim allegati As New List(Of String)
+        Dim sulloSchermo As Boolean
         MentreAperta("VisualizzaDocumentiForm",
             Sub(form)
                 documento = form.Controls.Find("txtDocumento", True).Single().Text
+                ' The buttons that open the document and close the viewer lie on the screen, where the user clicks them.
+                sulloSchermo = {"btnVisualizza", "btnChiudi"}.Select(Function(n) form.Controls.Find(n, True).Single()).All(Function(b) Screen.GetWorkingArea(form).Contains(b.RectangleToScreen(b.ClientRectangle)))
                 Dim elenco = CType(form.Controls.Find("cntSearchDocumenti", True).Single(), Vellelio.UI.FdSearchControl)
                 For i = 0 To elenco.FdRowsCount - 1
                     allegati.Add(elenco.FdRowAt(i)(VisualizzazioneClass.ColumnNameFileName) & " " & elenco.FdRowAt(i)(VisualizzazioneClass.ColumnNameDescription) & " " & elenco.FdRowAt(i)(VisualizzazioneClass.ColumnNameArchiviationPath))
@@ -209,6 +212,7 @@ Public Class EtichetteTests
 
         Dim cartella = Path.GetDirectoryName(destinazione)
         Assert.Equal("FA_" & numero & ".pdf", documento)
+        Assert.True(sulloSchermo)
         Assert.Equal({"bolla.pdf Bolla " & Path.Combine(cartella, "bolla.pdf"), "ordine.pdf Ordine " & Path.Combine(cartella, "ordine.pdf")}, allegati.OrderBy(Function(a) a))
     End Sub
 
