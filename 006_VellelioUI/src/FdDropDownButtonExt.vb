@@ -34,6 +34,8 @@ Public Class FdDropDownButtonExt
         End Get
         Set(ByVal value As String)
             _currentActionName = value
+            ' The button shows the action a click runs (013 SetTipoSalvaSuFileVisualized: the last one chosen).
+            If value <> "" Then Me.Text = Shortcut.Traduci(value)
         End Set
     End Property
 
@@ -63,7 +65,7 @@ Public Class FdDropDownButtonExt
     Public Sub FdInitialize()
         CancelDropDown()
         If _currentActionName = "" AndAlso _actionItems IsNot Nothing AndAlso _defaultActionIndex >= 0 AndAlso _defaultActionIndex < _actionItems.Length Then
-            _currentActionName = _actionItems(_defaultActionIndex)
+            FdCurrentActionName = _actionItems(_defaultActionIndex)
         End If
         Me.Invalidate()
     End Sub

@@ -122,6 +122,8 @@ Public Class ReportActionsTests
             form.Barra.cntSpoolImmediatoControl.FdPerformSaveFile(GestioneSpoolImmediato.TipoSalvaSuFileEnum.SalvaSuFile)
 
             Assert.Equal({"ordine_1.pdf", "ordine_2.pdf", "ordine_3.pdf"}, Directory.GetFiles(cartella).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(f) f))
+            ' The save button now shows the action its next click runs.
+            Assert.Equal(GestioneSpoolImmediato.FdDescrizioneSalvaSuFile, Operatore.Trova(Of Button)(form.Barra, "btnSaveFile").Text)
             For Each ordine In {"1", "2", "3"}
                 Dim testo = File.ReadAllText(Path.Combine(cartella, "ordine_" & ordine & ".pdf"))
                 Assert.Contains("Ordine " & ordine & ") Tj", testo)
