@@ -8,7 +8,8 @@ Imports Xunit
 
 ''' <summary>
 ''' VD4: the card viewer (Manager.OpenForm) built from the panel rows of a utilizzo on the stand-in: the
-''' startup panel, a button leading to another panel, and there the article button the user picks.
+''' startup panel, a button leading to another panel, and there the article button the user picks; keys
+''' pressed in it are its own also where the program has a designer.
 ''' </summary>
 Public Class CardViewerTests
 
@@ -29,11 +30,15 @@ Public Class CardViewerTests
             Detail(others, 2, info, "Dado", New Point(150, 10), Sub(button) button.Article = New LinkableArticle("PRD" & key, "DADO"))
         End Using
 
-        Using manager As New Manager(CommerceDatabase(), New VellelioCommerce.DB.FdDataset, utilizzo)
+        ' The program designs panels too (as the example's "Apri scheda"): the designer's message filter is on.
+        Using designer As New DesignerEditor, manager As New Manager(CommerceDatabase(), New VellelioCommerce.DB.FdDataset, utilizzo)
             Dim shown As New List(Of String)
             AddHandler manager.WorkSpaceFilled, Sub(workSpace) shown.Add(workSpace.Name)
             AddHandler manager._frmVisualization.Shown,
                 Sub(sender, e)
+                    ' A key on a viewer's button is the button's, not the designer's (it threw there, the program ended).
+                    Dim escape As Message = Message.Create(Find(manager._frmVisualization, "Altri").Handle, &H100, New IntPtr(Keys.Escape), IntPtr.Zero)
+                    Assert.False(Application.FilterMessage(escape))
                     Click(Find(manager._frmVisualization, "Altri"))
                     Click(Find(manager._frmVisualization, "Dado"))
                 End Sub

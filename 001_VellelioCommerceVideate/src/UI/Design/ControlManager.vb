@@ -2330,6 +2330,8 @@ Namespace UI.Design
                 If contTemp Is Nothing Then Return False
 
                 If contTemp.GetType.GetInterface(GetType(IObjectInternal).FullName, True) Is Nothing Then Return False
+                ' A card viewer's button (not designed: no ControlManager) keeps its input.
+                If Not CType(contTemp, IObjectInternal).AdIsDesigneMode Then Return False
                 Select Case m.Msg
                     Case &H200 ' MouseMove
                         ' The cursor from the last client-area move is remembered, so a move over
