@@ -637,7 +637,7 @@ Public Class SearchProduttoreArticolo_ArticoliPreferitiForm
                 If lista.Trim = "" Then
                     Me._nonQueryPreferiti.CommandText = "DELETE FROM " & tabella & Shortcut.CrLf()
                     Me._nonQueryPreferiti.CommandText &= " WHERE " & Shortcut.CrLf()
-                    Me._nonQueryPreferiti.CommandText &= chiaveStringa & " = " & Me._querySoggettiDettaglio.Row(chiaveStringa).ToString & Shortcut.CrLf()
+                    Me._nonQueryPreferiti.CommandText &= chiaveStringa & " = " & Me._querySoggettiDettaglio.Row("Conto").ToString & Shortcut.CrLf()
                     Me._nonQueryPreferiti.CommandText &= " AND Contatto = " & Me._querySoggettiDettaglio.Row("Contatto").ToString & Shortcut.CrLf()
                     Me._nonQueryPreferiti.CommandText &= " AND Progressivo = " & Me._querySoggettiDettaglio.Row("Progressivo").ToString & Shortcut.CrLf()
                     Me._nonQueryPreferiti.Execute()
@@ -647,7 +647,7 @@ Public Class SearchProduttoreArticolo_ArticoliPreferitiForm
                     ' its original casing.
                     Me._nonQueryPreferiti.CommandText &= " SET DatoStringa = " & Shortcut.TraApici(lista.Replace("'", "''"), "'", "'", True) & Shortcut.CrLf()
                     Me._nonQueryPreferiti.CommandText &= " WHERE " & Shortcut.CrLf()
-                    Me._nonQueryPreferiti.CommandText &= chiaveStringa & " = " & Me._querySoggettiDettaglio.Row(chiaveStringa).ToString & Shortcut.CrLf()
+                    Me._nonQueryPreferiti.CommandText &= chiaveStringa & " = " & Me._querySoggettiDettaglio.Row("Conto").ToString & Shortcut.CrLf()
                     Me._nonQueryPreferiti.CommandText &= " AND Contatto = " & Me._querySoggettiDettaglio.Row("Contatto").ToString & Shortcut.CrLf()
                     Me._nonQueryPreferiti.CommandText &= " AND Progressivo = " & Me._querySoggettiDettaglio.Row("Progressivo").ToString & Shortcut.CrLf()
                     Me._nonQueryPreferiti.Execute()

@@ -8,6 +8,8 @@ Friend Class MessageBoxes
     Implements IDisposable
 
     Public ReadOnly Texts As New List(Of String)
+    ''' <summary>The text of the button to click instead of the first, where the box has it.</summary>
+    Public Reply As String
     Private ReadOnly _timer As New Timer With {.Interval = 100}
 
     Public Sub New()
@@ -24,7 +26,9 @@ Friend Class MessageBoxes
             End If
             If form.GetType.Name <> "FdMessageBoxForm_Fatto" AndAlso form.GetType.Name <> "FdMessageBoxForm" Then Continue For
             Texts.Add(form.Controls.Find("lblMessage", True)(0).Text)
-            form.Controls.Find("pnlButtons", True)(0).Controls.OfType(Of Button).First.PerformClick()
+            Dim buttons = form.Controls.Find("pnlButtons", True)(0).Controls.OfType(Of Button)
+            Dim clicked As Button = If(buttons.FirstOrDefault(Function(b) b.Text = Reply), buttons.First)
+            clicked.PerformClick()
         Next
     End Sub
 

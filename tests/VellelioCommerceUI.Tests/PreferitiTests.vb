@@ -3,7 +3,8 @@ Imports Xunit
 
 ''' <summary>
 ''' CU3: the favourite articles of a customer (the list of codes in its ClientiDettaglio record of the
-''' favourites' type) in SearchProduttoreArticolo_ArticoliPreferitiForm; a double click returns the article.
+''' favourites' type) in SearchProduttoreArticolo_ArticoliPreferitiForm; one is removed from the list, a double
+''' click returns another.
 ''' </summary>
 Public Class PreferitiTests
     Implements IDisposable
@@ -30,7 +31,7 @@ Public Class PreferitiTests
 
     <Fact>
     Public Sub TheCustomersFavouritesAreListedAndTheOneDoubleClickedReturned()
-        Dim listed As String() = Nothing
+        Dim listed As String() = Nothing, left As String() = Nothing
         Dim until = Now.AddSeconds(20)
         Using form As New SearchProduttoreArticolo_ArticoliPreferitiForm With {
                 .DatabaseSoloPerConnessione = CommerceDatabase(), .ArticoliPreferitiConto = _cliente, .ArticoliPreferitiContatto = 0,
@@ -41,11 +42,17 @@ Public Class PreferitiTests
                     Dim search = Find(Of Vellelio.UI.FdSearchControl)(f, "cntSearchPreferiti")
                     search.FdPerformSearch(False, False)
                     listed = Enumerable.Range(0, search.FdRowsCount).Select(Function(i) search.FdRowAt(i)("Articolo").ToString).OrderBy(Function(a) a).ToArray
+                    ' Cancella on the scarf (the question answered Sì): the list keeps the gloves alone.
+                    search.FdSelectItem(RowIndex(search, "Articolo", _produttore & "S"))
+                    _messages.Reply = "Sì"
+                    search.FdDelete()
+                    left = Enumerable.Range(0, search.FdRowsCount).Select(Function(i) search.FdRowAt(i)("Articolo").ToString).ToArray
                     DoubleClickRow(search, RowIndex(search, "Articolo", _produttore & "G"))
                 End Sub, Function(f) Find(Of Vellelio.UI.FdSearchControl)(f, "cntSearchPreferiti").Visible)
                 form.ShowDialog()
             End Using
             Assert.Equal({_produttore & "G", _produttore & "S"}, listed)
+            Assert.Equal({_produttore & "G"}, left)
             Assert.Equal(_produttore, form.Produttore)
             Assert.Equal(_produttore & "G", form.Articolo)
         End Using
