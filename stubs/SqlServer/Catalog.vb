@@ -63,9 +63,10 @@ Friend Module Catalog
         Dim known = cached.Item2
         Dim missing = oids.Select(Function(o) CLng(o)).Where(Function(o) Not known.ContainsKey(o)).Distinct().ToArray()
         If missing.Length > 0 Then
-            ' A column of a view over one table is described as the column of that table with the same
-            ' name, as SQL Server's browse mode gives the base table of a view (a vw* view is committed
-            ' through it); other view columns stay the view's own.
+            ' A column of a view over one table is described as the column of that table it selects (its
+            ' origin in the view's rule, else the one with the same name), as SQL Server's browse mode gives
+            ' the base table of a view (a vw* view is committed through it, also a column renamed there);
+            ' other view columns stay the view's own.
             Using cmd As New NpgsqlCommand(
                 "SELECT a0.attrelid::int8, a0.attnum::int4, c.relname, a.attname, a.attnotnull, a.attidentity <> '', " &
                 "CASE WHEN tn.nspname = 'sys' THEN t.typname ELSE '' END, " &
@@ -76,7 +77,11 @@ Friend Module Catalog
                 "ON d.classid = 'pg_rewrite'::regclass AND d.objid = rw.oid AND d.refclassid = 'pg_class'::regclass " &
                 "AND d.refobjid <> c0.oid AND d.refobjsubid > 0 WHERE rw.ev_class = c0.oid AND c0.relkind = 'v' " &
                 "HAVING COUNT(DISTINCT d.refobjid) = 1) v ON TRUE " &
-                "LEFT JOIN pg_attribute ba ON ba.attrelid = v.base AND ba.attname = a0.attname AND NOT ba.attisdropped " &
+                "LEFT JOIN LATERAL (SELECT MIN(m[3]::int4) AS attnum FROM pg_rewrite rw, regexp_matches(rw.ev_action::text, " &
+                "':resno (\d+) [^{}]*:resorigtbl (\d+) :resorigcol (\d+)', 'g') m WHERE rw.ev_class = c0.oid " &
+                "AND m[1]::int4 = a0.attnum AND m[2]::oid = v.base) o ON TRUE " &
+                "LEFT JOIN pg_attribute ba ON ba.attrelid = v.base AND NOT ba.attisdropped " &
+                "AND (ba.attnum = o.attnum OR o.attnum IS NULL AND ba.attname = a0.attname) " &
                 "JOIN pg_attribute a ON a.attrelid = COALESCE(ba.attrelid, a0.attrelid) AND a.attnum = COALESCE(ba.attnum, a0.attnum) " &
                 "JOIN pg_class c ON c.oid = a.attrelid JOIN pg_type t ON t.oid = a.atttypid " &
                 "JOIN pg_namespace tn ON tn.oid = t.typnamespace " &
