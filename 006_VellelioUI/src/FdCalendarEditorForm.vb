@@ -39,6 +39,13 @@ Public Class FdCalendarEditorForm
             End Try
 
             _isLoading = False
+
+            ' Mono's MonthCalendar makes a day's cell one Font.Height tall and draws days and day names with
+            ' its format's LineLimit, under which libgdiplus draws no line taller than its box: the default
+            ' font's line is a pixel taller, so the month grids showed empty. Without it they are drawn clipped
+            ' to their cells, as on Windows (.NET has no such field).
+            Dim format = TryCast(GetType(MonthCalendar).GetField("centered_format", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)?.GetValue(cntCalendar), StringFormat)
+            If format IsNot Nothing Then format.FormatFlags = format.FormatFlags And Not StringFormatFlags.LineLimit
         End If
     End Sub
 

@@ -159,8 +159,9 @@ Public Class DialogJobsTests
     End Sub
 
     ''' <summary>
-    ''' UI22: the middle button of a date box opens the calendar on the box's date; the day picked
-    ''' comes back into the box, which is marked modified.
+    ''' UI22: a double click on a date box opens the calendar on the box's date, its month grids showing
+    ''' their days (dark ink in the lower half of the first month); the day picked comes back into the
+    ''' box, which is marked modified.
     ''' </summary>
     <Fact>
     Public Sub CalendarPicksTheDateOfADateBox()
@@ -171,14 +172,25 @@ Public Class DialogJobsTests
         Try
             box.Text = "5/3/2024"
             Dim shown As Date
+            Dim ink As Integer
             Using Answer(Of FdCalendarEditorForm)(
                 Sub(f)
                     shown = f.cntCalendar.SelectionStart
+                    Dim month = f.cntCalendar.SingleMonthSize
+                    Using image As New Bitmap(f.cntCalendar.Width, f.cntCalendar.Height)
+                        f.cntCalendar.DrawToBitmap(image, New Rectangle(Point.Empty, image.Size))
+                        For x = 0 To month.Width - 1
+                            For y = month.Height \ 2 To month.Height - 1
+                                If image.GetPixel(x, y).GetBrightness < 0.3 Then ink += 1
+                            Next
+                        Next
+                    End Using
                     Raise(f.cntCalendar, "OnDateSelected", New DateRangeEventArgs(New Date(2024, 3, 20), New Date(2024, 3, 20)))
                 End Sub)
-                Raise(box, "OnMouseDown", New MouseEventArgs(MouseButtons.Middle, 1, 2, 2, 0))
+                Raise(box, "OnDoubleClick", EventArgs.Empty)
             End Using
             Assert.Equal(New Date(2024, 3, 5), shown)
+            Assert.NotEqual(0, ink)
             Assert.Equal(New Date(2024, 3, 20), box.FdValue)
             Assert.True(box.FdModified)
         Finally
