@@ -154,6 +154,14 @@ Public Class FdExtensionBaseForm
 
     End Sub
 
+    Protected Overrides Sub OnTextChanged(ByVal e As System.EventArgs)
+        MyBase.OnTextChanged(e)
+        ' The designer sets FormBorderStyle before Text: Mono then sizes a form without control box as
+        ' one without title (no text yet), and takes the title bar the text brings from its client area
+        ' when the window is made. The designed client size is set again, now with the title bar.
+        If Not IsHandleCreated AndAlso Not ControlBox Then ClientSize = ClientSize
+    End Sub
+
     Private Sub FdExtensionBaseForm_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
 
         ' _owner is assigned only in OnClosed. A form disposed without being closed does not

@@ -19,12 +19,15 @@ Public Class UtentiTests
     Public Sub NewUserIsAddedToTheTimeClockEnvironmentAndRefusedTwice()
         Dim nome = "u" & NewKey()
         Dim visti As List(Of String) = Nothing
+        Dim sporgenza As Integer
         OnUiThread(Sub()
                        Using risposte As New Risposte
                            risposte.Altri("NuovoUtenteForm") =
                                Sub(f)
                                    Dim nuovo = CType(f, NuovoUtenteForm)
                                    If nuovo.Tag Is Nothing Then
+                                       ' How far Conferma and Annulla reach below the window's client area.
+                                       sporgenza = Math.Max(nuovo.btnConferma.Bottom, nuovo.btnAnnulla.Bottom) - nuovo.ClientSize.Height
                                        nuovo.Tag = "compilato"
                                        nuovo.txtNomeUtente.Text = nome
                                        nuovo.btnConferma.PerformClick()
@@ -43,6 +46,7 @@ Public Class UtentiTests
                    End Sub)
         Assert.Equal("Amministratore", Sql("SelveLia", "SELECT Personalita FROM CfgNomiUtenti_AmbientiDiEsecuzione WHERE NomeUtente = @0 AND AmbienteDiEsecuzione = 'Orologio'", nome))
         Assert.Equal({"L'utente inserito è già presente"}, visti)
+        Assert.True(sporgenza <= 0, "buttons cut by " & sporgenza & " pixels")
         Sql("SelveLia", "DELETE FROM CfgNomiUtenti_AmbientiDiEsecuzione WHERE NomeUtente = @0", nome)
     End Sub
 

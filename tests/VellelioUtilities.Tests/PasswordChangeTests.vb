@@ -16,6 +16,7 @@ Public Class PasswordChangeTests
 
         Dim warnings As New List(Of String)
         Dim typed As Boolean = False
+        Dim overhang As Integer
         Dim timer As New Timer With {.Interval = 100}
         AddHandler timer.Tick,
             Sub()
@@ -36,6 +37,8 @@ Public Class PasswordChangeTests
                 typed = True
                 ' Clicked after this tick ends, so the timer keeps ticking under the refusal's message box.
                 Dim conferma = CType(dialog.Controls.Find("btnConferma", True)(0), Button)
+                ' How far the buttons reach below the window's client area.
+                overhang = Math.Max(conferma.Bottom, dialog.Controls.Find("btnAnnulla", True)(0).Bottom) - dialog.ClientSize.Height
                 dialog.BeginInvoke(New MethodInvoker(AddressOf conferma.PerformClick))
             End Sub
         timer.Start()
@@ -47,6 +50,7 @@ Public Class PasswordChangeTests
             Assert.Equal("nuova0123", dialog.PasswordNew)
         End Using
 
+        Assert.True(overhang <= 0, "buttons cut by " & overhang & " pixels")
         Assert.Single(warnings)
         Assert.Contains("non coincidono", warnings(0))
         Dim other As New AdDBVellelioCommerce
