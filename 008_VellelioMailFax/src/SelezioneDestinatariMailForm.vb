@@ -41,6 +41,9 @@ Public Class SelezioneDestinatariMailForm
         cmbGruppi.Items.Add("To")
         cmbGruppi.Items.Add("Cc")
         cmbGruppi.Items.Add("Bcc")
+        ' An item is one line of the combo's font (the designer's 13 pixels are that line on Windows; Mono's
+        ' line is taller and it drew To, Cc, Bcc of the open list as blank items).
+        cmbGruppi.ItemHeight = TextRenderer.MeasureText("Bcc", cmbGruppi.Font).Height
 
         ' Passaggio 1: Inizializzazione cntSearchElencoIndirizzi
         InizializzaSearchElencoIndirizzi()

@@ -113,6 +113,7 @@ Public Class RubricaTests
         suggerimenti.MessaggioInvio = False
         suggerimenti.AssociaChiudiAdInvio = True
         ds.SuggerimentiMail.Rows.Add(suggerimenti)
+        Dim scritte As Integer
 
         Using utente As New Passi(
             Passo("CompilazioneMailForm", Sub(f) Premi(f, "btnCambiaForm")),
@@ -121,6 +122,14 @@ Public Class RubricaTests
                                                  ' Taken twice by mistake: it stays listed once.
                                                  Scegli(f, "Clienti", "clienti" & _conto & "@example.org")
                                                  Scegli(f, "Fornitori", "fornitori" & _conto & "@example.org")
+                                                 ' An address typed in goes as Cc, chosen in the group's open list.
+                                                 Dim gruppi = CType(f.Controls.Find("cmbGruppi", True)(0), ComboBox)
+                                                 gruppi.DroppedDown = True
+                                                 scritte = Inchiostro(gruppi)
+                                                 gruppi.DroppedDown = False
+                                                 gruppi.SelectedItem = "Cc"
+                                                 f.Controls.Find("txtDatoManuale", True)(0).Text = "agente" & _conto & "@example.org"
+                                                 Premi(f, "btnAddManuale")
                                                  Premi(f, "btnCambiaForm")
                                              End Sub),
             Passo("CompilazioneMailForm", Sub(f) Premi(f, "btnInviaInDifferita")))
@@ -129,9 +138,32 @@ Public Class RubricaTests
         End Using
         Assert.Equal({"Cliente|Tipologia|Indirizzo mail", "Cliente|Tipologia|Indirizzo mail", "Fornitore|Tipologia|Indirizzo mail"}, _colonne)
 
-        Dim mail = Query("SelveLia", "SELECT MailDestinatario FROM SpoolMail WHERE MailOggetto = @0 ORDER BY MailDestinatario", oggetto)
+        ' The open list showed its items (To, Cc, Bcc), not blank lines.
+        Assert.NotEqual(0, scritte)
+
+        Dim mail = Query("SelveLia", "SELECT MailDestinatario, MailCC FROM SpoolMail WHERE MailOggetto = @0 ORDER BY MailDestinatario", oggetto)
         Assert.Equal({"clienti" & _conto & "@example.org", "fornitori" & _conto & "@example.org"}, mail.Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString))
+        Assert.All(mail.Rows.Cast(Of DataRow), Sub(r) Assert.Equal("agente" & _conto & "@example.org", r(1).ToString.TrimEnd(";"c)))
     End Sub
+
+    ''' <summary>The dark pixels on the screen inside the open list of combo, below it, as many items tall as it holds.</summary>
+    Private Shared Function Inchiostro(ByVal combo As ComboBox) As Integer
+        For i = 1 To 10
+            Application.DoEvents()
+            Threading.Thread.Sleep(50)
+        Next
+        Dim lista As New Rectangle(combo.PointToScreen(New Point(2, combo.Height + 2)), New Size(combo.Width - 4, combo.ItemHeight * combo.Items.Count - 4))
+        Dim punti As Integer
+        Using image As New Bitmap(lista.Width, lista.Height), g = Graphics.FromImage(image)
+            g.CopyFromScreen(lista.Location, Point.Empty, lista.Size)
+            For x = 0 To lista.Width - 1
+                For y = 0 To lista.Height - 1
+                    If image.GetPixel(x, y).GetBrightness < 0.3 Then punti += 1
+                Next
+            Next
+        End Using
+        Return punti
+    End Function
 
     ''' <summary>
     ''' The user: each step acts on the form named, once it is shown and can be used (enabled), in turn;
