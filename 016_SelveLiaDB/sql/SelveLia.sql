@@ -146,7 +146,8 @@ CREATE TABLE [dbo].[VellelioDatasetDettaglio] (
     [UtenteModifica] varchar(30) NULL,
     [DataModifica] datetime NULL,
     [__AutoNodo] int NULL,
-    CONSTRAINT [PK_VellelioDatasetDettaglio] PRIMARY KEY ([DataSet], [OggettoNome])
+    CONSTRAINT [PK_VellelioDatasetDettaglio] PRIMARY KEY ([DataSet], [OggettoNome]),
+    CONSTRAINT [FK_VellelioDatasetDettaglio_VellelioDataset] FOREIGN KEY ([DataSet]) REFERENCES [VellelioDataset] ([DataSet]) ON DELETE CASCADE
 )
 GO
 

@@ -71,7 +71,8 @@ CREATE TABLE [dbo].[VellelioDatasetDettaglio] (
     [UtenteModifica] nvarchar(30) NULL,
     [DataModifica] datetime NULL,
     [__AutoNodo] int NULL,
-    CONSTRAINT [PK_VellelioDatasetDettaglio] PRIMARY KEY ([DataSet], [OggettoNome])
+    CONSTRAINT [PK_VellelioDatasetDettaglio] PRIMARY KEY ([DataSet], [OggettoNome]),
+    CONSTRAINT [FK_VellelioDatasetDettaglio_VellelioDataset] FOREIGN KEY ([DataSet]) REFERENCES [VellelioDataset] ([DataSet]) ON DELETE CASCADE
 )
 GO
 

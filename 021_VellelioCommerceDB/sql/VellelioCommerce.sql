@@ -491,7 +491,7 @@ CREATE TABLE [dbo].[VellelioDatasetDettaglio] (
     [UtenteCreazione] nvarchar(30) NULL,
     [DataCreazione] datetime NULL,
     CONSTRAINT [PK_VellelioDatasetDettaglio] PRIMARY KEY ([DataSet], [OggettoNome]),
-    CONSTRAINT [FK_VellelioDatasetDettaglio_VellelioDataset] FOREIGN KEY ([DataSet]) REFERENCES [VellelioDataset] ([DataSet])
+    CONSTRAINT [FK_VellelioDatasetDettaglio_VellelioDataset] FOREIGN KEY ([DataSet]) REFERENCES [VellelioDataset] ([DataSet]) ON DELETE CASCADE
 )
 GO
 

@@ -164,6 +164,24 @@ Public Class ComparerTests
     End Sub
 
     <Fact>
+    Public Sub DatasetCopiedAgainIntoTheCommerceDatabaseReplacesItsDefinition()
+        ' 021's schema, as the README's example compares it: the details hang on their header.
+        Dim name = "DC5" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        _dbs.Execute(_dbs.Source,
+            "INSERT INTO VellelioDataset (DataSet, ProgettoNome, ProgettoPath) VALUES ('" & name & "', 'Clienti', 'C:\Progetti')" & vbCrLf &
+            "INSERT INTO VellelioDatasetDettaglio (DataSet, OggettoNome, OggettoTipo) VALUES ('" & name & "', 'Clienti', 'Tables')")
+        Dim commerce = _dbs.Info("VellelioCommerce")
+        Try
+            Common.AlignSourceDestinationDataset(name, _dbs.Info(_dbs.Source), commerce)
+            Common.AlignSourceDestinationDataset(name, _dbs.Info(_dbs.Source), commerce)
+            Assert.Equal({"Dataset alignement correctly execute.", "Dataset alignement correctly execute."}, _boxes.Texts)
+            Assert.Equal(1, CInt(_dbs.Scalar("VellelioCommerce", "SELECT COUNT(*) FROM VellelioDatasetDettaglio WHERE DataSet = '" & name & "'")))
+        Finally
+            _dbs.Execute("VellelioCommerce", "DELETE FROM VellelioDatasetDettaglio WHERE DataSet = '" & name & "'" & vbCrLf & "DELETE FROM VellelioDataset WHERE DataSet = '" & name & "'")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ObjectsOutsideDatasetsAndDatasetEntriesWithoutObjectsAreListed()
         AddDataset()
         Dim source = _dbs.Info(_dbs.Source)
