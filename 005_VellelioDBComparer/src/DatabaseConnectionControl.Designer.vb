@@ -87,7 +87,6 @@ Partial Class DatabaseConnectionControl
         Me.cmbServerSource.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbServerSource.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.cmbServerSource.ItemHeight = 13
         Me.cmbServerSource.Location = New System.Drawing.Point(61, 112)
         Me.cmbServerSource.MaxDropDownItems = 40
         Me.cmbServerSource.Name = "cmbServerSource"
@@ -131,7 +130,6 @@ Partial Class DatabaseConnectionControl
         Me.cmbDatabaseSource.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmbDatabaseSource.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.cmbDatabaseSource.ItemHeight = 13
         Me.cmbDatabaseSource.Location = New System.Drawing.Point(61, 140)
         Me.cmbDatabaseSource.MaxDropDownItems = 40
         Me.cmbDatabaseSource.Name = "cmbDatabaseSource"

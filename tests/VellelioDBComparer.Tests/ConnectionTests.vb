@@ -43,6 +43,33 @@ Public Class ConnectionTests
     End Sub
 
     <Fact>
+    Public Sub ComparerServerListShowsTheServersNames()
+        ' Mono's combo draws an item in a box of the given ItemHeight, and libgdiplus draws no line taller
+        ' than its box: with the designer's 13 (Tahoma's height on Windows, which ignores it) the list was empty.
+        Environment.SetEnvironmentVariable("SQLDMO_SERVERS", _dbs.Server)
+        Using form As New Form With {.ClientSize = New Size(820, 560)}
+            Dim control As New DatabaseComparerControl With {.Dock = DockStyle.Fill}
+            form.Controls.Add(control)
+            form.Show()
+            Application.DoEvents()
+            control.cmbServerSource.DroppedDown = True
+            Application.DoEvents()
+            Dim list = CType(GetType(ComboBox).GetField("listbox_ctrl", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(control.cmbServerSource), Control)
+            Using picture As New Bitmap(list.Width, list.Height)
+                list.DrawToBitmap(picture, New Rectangle(0, 0, list.Width, list.Height))
+                control.cmbServerSource.DroppedDown = False
+                Dim dark = 0
+                For x = 3 To picture.Width - 4
+                    For y = 2 To picture.Height - 3
+                        If picture.GetPixel(x, y).GetBrightness() < 0.4 Then dark += 1
+                    Next
+                Next
+                Assert.True(dark > 20, "no text drawn in the server list")
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub DatabaseListShowsTheServersDatabasesButTheSystemOnes()
         Environment.SetEnvironmentVariable("SQLDMO_SERVERS", _dbs.Server)
         Using form As New Form()
