@@ -37,21 +37,13 @@ Public Class TimbratureForm
     Sub New()
         MyBase.New()
         InitializeComponent()
-        ' Under Mono a Label draws no line taller than its box, as the time, the direction and the outcome are in their
-        ' fonts (Windows draws them clipped): the kiosk showed them blank. They are drawn over the label there.
-        If Type.GetType("Mono.Runtime") IsNot Nothing Then
-            For Each etichetta As Label In {txtOra, txtEntrataUscita, txtAcquisita, txtErrore}
-                AddHandler etichetta.Paint, AddressOf DisegnaTestoEtichetta
-            Next
-        End If
-    End Sub
-
-    Private Sub DisegnaTestoEtichetta(ByVal sender As Object, ByVal e As PaintEventArgs)
-        Dim etichetta As Label = CType(sender, Label)
-        If etichetta.Font.GetHeight(e.Graphics) <= etichetta.ClientSize.Height Then Return
-        Using formato As New StringFormat(StringFormatFlags.NoWrap) With {.Alignment = StringAlignment.Center, .LineAlignment = StringAlignment.Center}, pennello As New SolidBrush(etichetta.ForeColor)
-            e.Graphics.DrawString(etichetta.Text, etichetta.Font, pennello, etichetta.ClientRectangle, formato)
-        End Using
+        ' Under Mono a Label draws with its format's LineLimit, under which libgdiplus draws no line taller than its
+        ' box, as the time, the direction and the outcome are in their fonts: the kiosk showed them blank. Without it
+        ' they are drawn clipped, as on Windows (.NET has no such field).
+        For Each etichetta As Label In {txtOra, txtEntrataUscita, txtAcquisita, txtErrore}
+            Dim formato = TryCast(GetType(Label).GetField("string_format", BindingFlags.Instance Or BindingFlags.NonPublic)?.GetValue(etichetta), StringFormat)
+            If formato IsNot Nothing Then formato.FormatFlags = formato.FormatFlags And Not StringFormatFlags.LineLimit
+        Next
     End Sub
 
 #Region " Metodi "
