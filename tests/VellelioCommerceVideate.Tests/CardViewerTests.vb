@@ -62,7 +62,9 @@ Public Class CardViewerTests
         Dim info As DataDragDropBaseInfo = DesignerTests.ButtonClass()
         info.ClassName = "VD6-" & key
         Dim picture As String = IO.Path.Combine(IO.Path.GetTempPath, "vd6-" & key & ".png")
-        Using image As New Bitmap(320, 200)
+        ' 24 bpp, as a photo's JPEG or an RGB PNG.
+        Using image As New Bitmap(320, 200, Imaging.PixelFormat.Format24bppRgb), g = Graphics.FromImage(image)
+            g.Clear(Color.Red)
             image.Save(picture, Imaging.ImageFormat.Png)
         End Using
         Execute("VellelioCommerce", "INSERT INTO UISceltaArticoliClassi (Classe, Proprieta) VALUES (@0, @1)", info.ClassName, info.ClassSerializedValues)
@@ -72,7 +74,7 @@ Public Class CardViewerTests
         Detail(panel, 1, info, "Foto", New Point(10, 10), Sub(button) button.ImageEdit = picture)
         Detail(panel, 2, info, "Chiudi", New Point(10, 100), Sub(button) button.IsCloseButton = True)
 
-        Dim shownSize As Size = Size.Empty
+        Dim shown As Color
         Using manager As New Manager(CommerceDatabase(), New VellelioCommerce.DB.FdDataset, utilizzo), watch As New Timer With {.Interval = 100}
             AddHandler watch.Tick,
                 Sub()
@@ -85,7 +87,15 @@ Public Class CardViewerTests
                     If viewer Is Nothing Then Return
                     watch.Stop()
                     Dim foto = CType(viewer.Controls.Find("pcbFoto", True)(0), PictureBox)
-                    shownSize = foto.Image.Size
+                    For i As Integer = 1 To 5
+                        Application.DoEvents()
+                        Threading.Thread.Sleep(50)
+                    Next
+                    ' What the screen shows at the picture's far corner (under Mono the box, sized, painted nothing).
+                    Using shot As New Bitmap(1, 1), screen = Graphics.FromImage(shot)
+                        screen.CopyFromScreen(foto.PointToScreen(New Point(310, 190)), Point.Empty, shot.Size)
+                        shown = shot.GetPixel(0, 0)
+                    End Using
                     Click(foto)
                 End Sub
             AddHandler manager._frmVisualization.Shown,
@@ -97,7 +107,7 @@ Public Class CardViewerTests
 
             Assert.Equal(DialogResult.Cancel, manager.OpenForm(Nothing))
         End Using
-        Assert.Equal(New Size(320, 200), shownSize)
+        Assert.Equal(Color.Red.ToArgb, shown.ToArgb)
         IO.File.Delete(picture)
     End Sub
 

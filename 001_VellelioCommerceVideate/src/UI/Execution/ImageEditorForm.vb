@@ -42,9 +42,11 @@ Friend Class ImageEditorForm
         ' the warning.
         If System.IO.File.Exists(_imageFullName) Then
             pcbFoto.SizeMode = PictureBoxSizeMode.AutoSize
-            ' Image.FromFile keeps the file locked until the image is disposed, which the Closed
-            ' handler does.
-            pcbFoto.Image = Image.FromFile(_imageFullName)
+            ' A copy of the file's image: under Mono the box paints nothing of a 24 bpp image (a JPEG,
+            ' an RGB PNG) as Image.FromFile gives it, and the file is not kept locked.
+            Using foto As Image = Image.FromFile(_imageFullName)
+                pcbFoto.Image = New Bitmap(foto)
+            End Using
             pnlFoto.Visible = True
             Me.Text = Me.Text & " - " & _imageFullName
         Else
