@@ -145,9 +145,9 @@ Public Class ClipboardAsTableInSearchControlForm
             cntSearch.Visible = False
             cntSearch.FdResetToNothing()
             cntSearch.FdDatabase = Nothing
+            cntSearch.FdShowAllColumnsAtFirstVisualizationAdaptedInWidth = True
             cntSearch.FdDataset = ds
             cntSearch.FdTableName = re.TableName
-            cntSearch.FdShowAllColumnsAtFirstVisualizationAdaptedInWidth = True
             cntSearch.Visible = True
             cntSearch.FdPerformSearch(False, False)
         Catch ex As Exception
