@@ -1,11 +1,13 @@
 Imports System.IO
+Imports System.Windows.Forms
 Imports SelveLia.DB
 Imports Vellelio.Utilities
 Imports Xunit
 
 ''' <summary>
 ''' UT6 and UT9: a system database reached by instance, name and SQL login; its saved search-control
-''' configurations exported to an XML file and read back; the export and import forms' buttons within reach.
+''' configurations exported to an XML file and imported for another user from the forms the example opens,
+''' whose buttons are within reach.
 ''' </summary>
 Public Class ConfigurationExportTests
 
@@ -18,28 +20,56 @@ Public Class ConfigurationExportTests
         Dim db As AdDBSelveLia = DatabaseFunctions.ConnectSQLDBSystem(StandIn.Setting("VELLELIO_SQL_DATASOURCE"), "SelveLia", Vellelio.Configuration.Enums.AuthenticationTypeEnum.SQLServerAuthentication,
                                                                        StandIn.Setting("VELLELIO_SQL_USER"), StandIn.Setting("VELLELIO_SQL_PASSWORD"))
         Dim file = Path.Combine(Path.GetTempPath(), utente & ".xml")
+        Dim destinatario = StandIn.NewName("u014")
 
-        Assert.True(ImportExportXMLConfiguration.WriteFileXML(db, "Utente = '" & utente & "'", file, True))
+        Using messages As New MessageBoxes
+            Dim esporta As New EsportaConfigurazioneComponenteSearchForm With {.AdDBSystem = db}
+            Assert.Equal(DialogResult.OK, Mostra(esporta, "Esporta", file, Sub(elenco) elenco.Select("[Nome Utente] = '" & utente & "'")(0)("Esporta") = True))
+            Assert.Contains("eseguita con successo", messages.Texts.Single)
+            Dim importa As New ImportaConfigurazioneComponenteSearchForm With {.FdDatabaseSystem = db, .FdUtenteDestinazione = destinatario}
+            Assert.Equal(DialogResult.OK, Mostra(importa, "Importa", file))
+            Assert.Equal(DialogResult.Cancel, Mostra(New EsportaPackageForm With {.AdDBSystem = db}, "Annulla", file))
+        End Using
 
-        Dim read As New FdDataset
-        read.ReadXml(file)
-        Dim rows = read.SearchXML.Rows.Cast(Of FdDataset.SearchXMLRow)().ToList()
-        Assert.Equal({"Indagine", "Overview"}, rows.Select(Function(r) r.Contesto).OrderBy(Function(c) c).ToArray())
-        Assert.All(rows, Sub(r) Assert.Equal(utente, r.Utente))
+        Dim rows = StandIn.Query("SelveLia", "SELECT Contesto FROM SearchXML WHERE Utente = @0 ORDER BY Contesto", destinatario).Rows.Cast(Of DataRow)
+        Assert.Equal({"Indagine", "Overview"}, rows.Select(Function(r) CStr(r(0))).ToArray())
     End Sub
 
-    ''' <summary>The export and import forms' buttons stand above the status bar of 006's base form and beside its logo, where a click reaches them.</summary>
-    <Fact>
-    Public Sub TheExportAndImportFormsKeepTheirButtonsAboveTheStatusBar()
-        For Each form As Windows.Forms.Form In {New EsportaPackageForm, New EsportaConfigurazioneComponenteSearchForm, New ImportaConfigurazioneComponenteSearchForm}
+    ''' <summary>
+    ''' Shows form as the example does; once shown, checks that its buttons stand above the status bar of 006's base
+    ''' form and beside its logo, where a click reaches them, then (after scelta on its list) clicks the button named.
+    ''' A file dialog is answered with file, as a user types it.
+    ''' </summary>
+    Private Shared Function Mostra(ByVal form As Form, ByVal pulsante As String, ByVal file As String, Optional ByVal scelta As Action(Of DataTable) = Nothing) As DialogResult
+        Dim flags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+        Dim mostrato = False, fatto = False
+        Dim fuori As New List(Of String)
+        AddHandler form.Shown, Sub() mostrato = True
+        Using timer As New Timer With {.Interval = 100}
+            AddHandler timer.Tick,
+                Sub()
+                    Dim dialogo = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Visible AndAlso f.GetType.Name = "DialogForm")
+                    If dialogo IsNot Nothing Then
+                        Dim fileDialog = dialogo.GetType.GetField("owner", flags).GetValue(dialogo)
+                        CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(fileDialog), ComboBox).Text = file
+                        CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(fileDialog), Button).PerformClick()
+                    ElseIf mostrato AndAlso Not fatto Then
+                        fatto = True
+                        Dim bar = form.Controls.Find("stbMain", True)(0)
+                        Dim logo = form.Controls.Find("pcbLogo", True)(0)
+                        If bar.Bottom <> form.ClientSize.Height Then fuori.Add(form.Text & ": stbMain")
+                        fuori.AddRange(From b In form.Controls.OfType(Of Button) Where b.Bottom > bar.Top OrElse b.Bounds.IntersectsWith(logo.Bounds) Select form.Text & ": " & b.Text)
+                        If scelta IsNot Nothing Then scelta(CType(form.Controls.OfType(Of DataGridView).Single.DataSource, DataTable))
+                        Dim button = form.Controls.OfType(Of Button).Single(Function(b) b.Text = pulsante)
+                        form.BeginInvoke(New MethodInvoker(AddressOf button.PerformClick))
+                    End If
+                End Sub
+            timer.Start()
             Using form
-                Dim handle = form.Handle
-                Dim bar = form.Controls.Find("stbMain", True)(0)
-                Dim logo = form.Controls.Find("pcbLogo", True)(0)
-                Assert.Equal(form.ClientSize.Height, bar.Bottom)
-                Assert.All(form.Controls.OfType(Of Windows.Forms.Button), Sub(b) Assert.True(b.Bottom <= bar.Top AndAlso Not b.Bounds.IntersectsWith(logo.Bounds), form.Text & ": " & b.Text))
+                Mostra = form.ShowDialog()
             End Using
-        Next
-    End Sub
+        End Using
+        Assert.Empty(fuori)
+    End Function
 
 End Class
