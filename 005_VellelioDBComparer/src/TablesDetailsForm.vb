@@ -182,6 +182,9 @@ Friend Class TablesDetailsForm
         ' Rewrites the difference rows in dstChanges for this table before anything is filled. The
         ' colors, the ignore lists and the enabled state below all read those rows.
         IsTableEqual(_tblSource, Me._tblDestination, Me.dstChanges, True, True)
+        ' dstChanges holds the rows of every compared table (a table only in one database has a row
+        ' for each of its columns): only this table's column rows hold back its other tabs.
+        Dim columnsAligned As Boolean = dstChanges.TableColumns.Select("TableName = '" & _tableName & "'").Length = 0
         ' Only the visible tab is filled. Switching tabs calls this method again, so the other
         ' tabs are rebuilt when they are shown.
         If tbcAlignTable.SelectedTab Is tbpColumns Then
@@ -198,24 +201,24 @@ Friend Class TablesDetailsForm
             AdFillIndexes(cntIndexesSource, Me._tblSource, ignoreKeysDestination)
             AdFillIndexes(cntIndexesDestination, Me._tblDestination, ignoreKeysSource)
             ' Copying or deleting keys, checks and triggers stays disabled while any column
-            ' difference row exists, so the columns have to be aligned first.
-            cntIndexesSource.AdIsActionEnabled = dstChanges.TableColumns.Count = 0
-            cntIndexesDestination.AdIsActionEnabled = dstChanges.TableColumns.Count = 0
+            ' difference row of this table exists, so its columns have to be aligned first.
+            cntIndexesSource.AdIsActionEnabled = columnsAligned
+            cntIndexesDestination.AdIsActionEnabled = columnsAligned
         ElseIf tbcAlignTable.SelectedTab Is tbpCheck Then
             Dim ignoreCheckSource() As Comparer.ChangeType = New Comparer.ChangeType() {Comparer.ChangeType.Removed}
             Dim ignoreCheckDestination() As Comparer.ChangeType = New Comparer.ChangeType() {Comparer.ChangeType.Added}
             AdFillChecks(cntCheckSource, Me._tblSource, ignoreCheckSource)
             AdFillChecks(cntCheckDestination, Me._tblDestination, ignoreCheckDestination)
-            cntCheckSource.AdIsActionEnabled = dstChanges.TableColumns.Count = 0
-            cntCheckDestination.AdIsActionEnabled = dstChanges.TableColumns.Count = 0
+            cntCheckSource.AdIsActionEnabled = columnsAligned
+            cntCheckDestination.AdIsActionEnabled = columnsAligned
         ElseIf tbcAlignTable.SelectedTab Is tbpTriggers Then
 
             Dim ignoreTrgSource() As Comparer.ChangeType = New Comparer.ChangeType() {Comparer.ChangeType.Removed}
             Dim ignoreTrgDestination() As Comparer.ChangeType = New Comparer.ChangeType() {Comparer.ChangeType.Added}
             AdFillTriggers(cntTriggersSource, Me._tblSource, ignoreTrgSource)
             AdFillTriggers(cntTriggersDestination, Me._tblDestination, ignoreTrgDestination)
-            cntTriggersSource.AdIsActionEnabled = dstChanges.TableColumns.Count = 0
-            cntTriggersDestination.AdIsActionEnabled = dstChanges.TableColumns.Count = 0
+            cntTriggersSource.AdIsActionEnabled = columnsAligned
+            cntTriggersDestination.AdIsActionEnabled = columnsAligned
         End If
         Me.Cursor = Cursors.Default
     End Sub

@@ -97,7 +97,7 @@ Public Class ComparerTests
 
     <Fact>
     Public Sub TableDetailsCopyTheMissingColumnAndIndex()
-        _dbs.Execute(_dbs.Destination, TwoDatabases.Ordini)
+        ' The whole compare's changes, as ChangesForm's Detail hands them: Ordini's columns too.
         Dim changes As New AdChangesList()
         Compare(changes)
         Using form As New TablesDetailsForm()
@@ -117,7 +117,8 @@ Public Class ComparerTests
         End Using
         Assert.Empty(_boxes.Texts)
         Dim again As New AdChangesList()
-        Assert.Equal(0, Compare(again))
+        Compare(again)
+        Assert.Equal({"ordini:0"}, Rows(again._Tables, ""))
     End Sub
 
     <Fact>
