@@ -169,16 +169,16 @@ Public Class ComparerTests
         ' 021's schema, as the README's example compares it: the details hang on their header.
         Dim name = "DC5" & Guid.NewGuid().ToString("N").Substring(0, 8)
         _dbs.Execute(_dbs.Source,
-            "INSERT INTO VellelioDataset (DataSet, ProgettoNome, ProgettoPath) VALUES ('" & name & "', 'Clienti', 'C:\Progetti')" & vbCrLf &
-            "INSERT INTO VellelioDatasetDettaglio (DataSet, OggettoNome, OggettoTipo) VALUES ('" & name & "', 'Clienti', 'Tables')")
+            "INSERT INTO VellelioDataset (DataSet, ProgettoNome, ProgettoPath) VALUES (@p0, 'Clienti', 'C:\Progetti')" & vbCrLf &
+            "INSERT INTO VellelioDatasetDettaglio (DataSet, OggettoNome, OggettoTipo) VALUES (@p0, 'Clienti', 'Tables')", name)
         Dim commerce = _dbs.Info("VellelioCommerce")
         Try
             Common.AlignSourceDestinationDataset(name, _dbs.Info(_dbs.Source), commerce)
             Common.AlignSourceDestinationDataset(name, _dbs.Info(_dbs.Source), commerce)
             Assert.Equal({"Dataset alignement correctly execute.", "Dataset alignement correctly execute."}, _boxes.Texts)
-            Assert.Equal(1, CInt(_dbs.Scalar("VellelioCommerce", "SELECT COUNT(*) FROM VellelioDatasetDettaglio WHERE DataSet = '" & name & "'")))
+            Assert.Equal(1, CInt(_dbs.Scalar("VellelioCommerce", "SELECT COUNT(*) FROM VellelioDatasetDettaglio WHERE DataSet = @p0", name)))
         Finally
-            _dbs.Execute("VellelioCommerce", "DELETE FROM VellelioDatasetDettaglio WHERE DataSet = '" & name & "'" & vbCrLf & "DELETE FROM VellelioDataset WHERE DataSet = '" & name & "'")
+            _dbs.Execute("VellelioCommerce", "DELETE FROM VellelioDatasetDettaglio WHERE DataSet = @p0" & vbCrLf & "DELETE FROM VellelioDataset WHERE DataSet = @p0", name)
         End Try
     End Sub
 

@@ -45,15 +45,21 @@ Public Class TwoDatabases
         Return "Data Source=" & Server & ";Initial Catalog=" & database & ";User ID=" & User & ";Password=" & Password
     End Function
 
-    Public Sub Execute(ByVal database As String, ByVal sql As String)
+    Public Sub Execute(ByVal database As String, ByVal sql As String, ParamArray values() As Object)
         Using cn As New SqlConnection(ConnectionString(database)), cmd As New SqlCommand(sql, cn)
+            For i = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
             cn.Open()
             cmd.ExecuteNonQuery()
         End Using
     End Sub
 
-    Public Function Scalar(ByVal database As String, ByVal sql As String) As Object
+    Public Function Scalar(ByVal database As String, ByVal sql As String, ParamArray values() As Object) As Object
         Using cn As New SqlConnection(ConnectionString(database)), cmd As New SqlCommand(sql, cn)
+            For i = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
             cn.Open()
             Return cmd.ExecuteScalar()
         End Using
