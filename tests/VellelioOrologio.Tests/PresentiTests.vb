@@ -2,8 +2,9 @@ Imports Vellelio.Orologio.Library
 Imports Xunit
 
 ''' <summary>
-''' OR2, OR3: who is present (010 PresentiForm), from the shop kiosk (today, its own shop) and from
-''' the office (shop groups and a date range); green = in, orange ("Rosso") = left.
+''' OR2, OR3: who is present (010 PresentiForm), from the shop kiosk (today, its own shop, in the layout that
+''' 011 ships beside its exe, copied beside the tests) and from the office (shop groups and a date range);
+''' green = in, orange ("Rosso") = left.
 ''' </summary>
 <Collection("Forms")>
 Public Class PresentiTests
@@ -67,6 +68,11 @@ Public Class PresentiTests
                            form.Show()
                            Pump()
                            Assert.Equal({"Assente", "Dentro 08:00 Verde", "Uscito 08:05 12:00 Rosso"}, Elenco(form).OrderBy(Function(s) s).ToArray())
+                           ' Shown with the columns of the layout beside the kiosk's exe (the office's layout of Presenti).
+                           Dim lista = form.cntSearchPresenti.lsvSearchResults
+                           Assert.Equal({"Data", "Negozio", "Cognome", "Nome", "Entrata", "Uscita"}, lista.Columns.Cast(Of ColumnHeader).Take(6).Select(Function(c) c.Text))
+                           Assert.Contains(Today.ToString("dd-MM-yyyy") & " Negozio " & negozio & " Uscito Mario 08:05 12:00",
+                                           lista.Items.Cast(Of ListViewItem).Select(Function(i) String.Join(" ", i.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(c) c.Text)).Trim()))
                            Assert.False(form.cntGruppi.Visible)
                            form.Close()
                        End Using
