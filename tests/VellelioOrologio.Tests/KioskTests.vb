@@ -25,7 +25,7 @@ Public Class KioskTests
 
     ''' <summary>Starts the kiosk and waits for its first tick (a key read before it stops the program).</summary>
     Private Sub Apri(ParamArray startDate() As String)
-        kiosk = New Child(Reader.Port, {"kiosk", ConnectionString("OrologioFULL")}.Concat(startDate).ToArray())
+        kiosk = New Child(AppDomain.CurrentDomain.BaseDirectory, {"kiosk", ConnectionString("OrologioFULL")}.Concat(startDate).ToArray())
         Assert.Equal("Negozio " & negozio, kiosk.WaitFor("txtNegozio ", 60))
         Assert.NotNull(kiosk.WaitFor("txtData ", 10))
     End Sub
@@ -49,10 +49,28 @@ Public Class KioskTests
             Select(Function(r) String.Join(" ", r.ItemArray)).ToArray()
     End Function
 
+    ''' <summary>Whether the screen shows, within 5 seconds, a pixel of the colour in the area the kiosk said (x y width height argb).</summary>
+    Private Function Disegnata() As Boolean
+        Dim detto = kiosk.WaitFor("area ", 5).Split(" "c).Select(AddressOf Integer.Parse).ToArray()
+        ' The part on the screen: the kiosk's window is wider than the screen of the tests.
+        Dim area = Rectangle.Intersect(New Rectangle(detto(0), detto(1), detto(2), detto(3)), Screen.PrimaryScreen.Bounds)
+        Dim limite = Now.AddSeconds(5)
+        Using shot As New Bitmap(area.Width, area.Height), schermo = Graphics.FromImage(shot)
+            Do
+                schermo.CopyFromScreen(area.Location, Point.Empty, area.Size)
+                If Enumerable.Range(0, area.Width * area.Height).Any(Function(i) shot.GetPixel(i Mod area.Width, i \ area.Width).ToArgb = detto(4)) Then Return True
+                Threading.Thread.Sleep(200)
+            Loop While Now < limite
+        End Using
+        Return False
+    End Function
+
     <Fact>
     Public Sub AKeyWritesAnEntryAndTheNextOneAnExitForItsPersonAndShop()
         Apri()
         Assert.StartsWith("Entrata ore", Appoggia())
+        ' The direction is drawn on the kiosk's screen (under Mono its box, lower than its font, stayed blank).
+        Assert.True(Disegnata())
         Assert.Equal("Timbratura acquisita", Togli())
         Assert.Equal({"E " & negozio & " " & chiave & " " & lettore}, Timbrature())
 
@@ -92,28 +110,6 @@ Public Class KioskTests
         Sql("OrologioFULL", "DELETE FROM IButton WHERE CodiceIButton = @0", chiave)
         Assert.Equal("TIMBRATURA NON ACQUISITA (Incoerenza)", Togli())
         Assert.Empty(Timbrature())
-    End Sub
-
-    ''' <summary>The direction the kiosk writes is on the screen (under Mono its box, lower than its font, stayed blank).</summary>
-    <Fact>
-    Public Sub TheDirectionIsShownOnTheScreen()
-        Dim inchiostro As Boolean
-        OnUiThread(Sub()
-                       Using kiosk As New TimbratureForm, finestra As New Form With {.ClientSize = New Size(1020, 72)}
-                           Dim etichetta = kiosk.txtEntrataUscita
-                           finestra.Controls.Add(etichetta)
-                           etichetta.Location = New Point(8, 8)
-                           etichetta.Text = "Entrata ore  08:00:00"
-                           finestra.Show()
-                           Pump()
-                           Dim area = etichetta.RectangleToScreen(etichetta.ClientRectangle)
-                           Using shot As New Bitmap(area.Width, area.Height), screen = Graphics.FromImage(shot)
-                               screen.CopyFromScreen(area.Location, Point.Empty, area.Size)
-                               inchiostro = Enumerable.Range(0, area.Width * area.Height).Any(Function(i) shot.GetPixel(i Mod area.Width, i \ area.Width).ToArgb = etichetta.ForeColor.ToArgb)
-                           End Using
-                       End Using
-                   End Sub)
-        Assert.True(inchiostro)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

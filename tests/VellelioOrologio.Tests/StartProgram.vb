@@ -8,7 +8,7 @@ Imports Vellelio.Data
 ''' "kiosk CONNECTION [STARTDATE]" goes on as 011's Main does once its connection file is
 ''' read (databases, server time; STARTDATE: the server time read at a start days ago) and runs the
 ''' kiosk window (its tray icon is this program's resource, as it is the kiosk's). It writes on its
-''' output each dialog it met and each text the kiosk shows.
+''' output each dialog it met and each text the kiosk shows, and where on the screen it draws the direction.
 ''' </summary>
 Public Module StartProgram
 
@@ -55,6 +55,12 @@ Public Module StartProgram
                 For Each label As Control In {kiosk.txtData, kiosk.txtNegozio, kiosk.txtSoggetto, kiosk.txtEntrataUscita, kiosk.txtAcquisita, kiosk.txtErrore}
                     AddHandler label.TextChanged, Sub(sender, e) Say(CType(sender, Control).Name & " " & CType(sender, Control).Text)
                 Next
+                ' Where on the screen the direction is drawn, and in which colour (x y width height argb).
+                AddHandler kiosk.txtEntrataUscita.TextChanged,
+                    Sub(sender, e)
+                        Dim area = kiosk.txtEntrataUscita.RectangleToScreen(kiosk.txtEntrataUscita.ClientRectangle)
+                        Say(String.Join(" ", "area", area.X, area.Y, area.Width, area.Height, kiosk.txtEntrataUscita.ForeColor.ToArgb))
+                    End Sub
                 Application.Run(kiosk)
                 Return 0
         End Select
