@@ -790,6 +790,8 @@ Partial Public Class InterfacciaMailFaxDataset
         
         Private columnNumeroFaxUfficio As Global.System.Data.DataColumn
         
+        Private columnTipoDestinatario As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -834,6 +836,14 @@ Partial Public Class InterfacciaMailFaxDataset
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TipoDestinatarioColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTipoDestinatario
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Default ReadOnly Property Item(ByVal index As Integer) As OutlookRow
             Get
                 Return CType(Me.Rows(index),OutlookRow)
@@ -861,6 +871,7 @@ Partial Public Class InterfacciaMailFaxDataset
             Me.columnSocietà = MyBase.Columns("Società")
             Me.columnEMail = MyBase.Columns("EMail")
             Me.columnNumeroFaxUfficio = MyBase.Columns("NumeroFaxUfficio")
+            Me.columnTipoDestinatario = MyBase.Columns("TipoDestinatario")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -874,6 +885,8 @@ Partial Public Class InterfacciaMailFaxDataset
             MyBase.Columns.Add(Me.columnEMail)
             Me.columnNumeroFaxUfficio = New Global.System.Data.DataColumn("NumeroFaxUfficio", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNumeroFaxUfficio)
+            Me.columnTipoDestinatario = New Global.System.Data.DataColumn("TipoDestinatario", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTipoDestinatario)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -5,7 +5,8 @@ Imports Xunit
 
 ''' <summary>
 ''' SP5 (006's UI37): a report mailed with its PDF through the user's own mail program, the Outlook stand-in,
-''' whose message window the user sends from and whose outbox is a folder of .eml files.
+''' whose message window the user sends from and whose outbox is a folder of .eml files; the mail's dialog adds an
+''' Outlook contact (the stand-in's vCards) as To.
 ''' </summary>
 Public Class MailAllegatoTests
 
@@ -14,18 +15,35 @@ Public Class MailAllegatoTests
         Dim cartella = NewFolder("mailallegato")
         Dim outbox = Path.Combine(cartella, "outbox")
         Environment.SetEnvironmentVariable("VELLELIO_OUTLOOK_OUTBOX", outbox)
+        Dim contatti = Directory.CreateDirectory(Path.Combine(cartella, "contatti")).FullName
+        For Each c In {"Anna Bianchi:anna@bianchi.example", "Luca Verdi:luca@verdi.example"}
+            File.WriteAllText(Path.Combine(contatti, c.Split(":"c)(0) & ".vcf"), "BEGIN:VCARD" & vbCrLf & "FN:" & c.Split(":"c)(0) & vbCrLf & "EMAIL:" & c.Split(":"c)(1) & vbCrLf & "END:VCARD" & vbCrLf)
+        Next
+        Environment.SetEnvironmentVariable("VELLELIO_OUTLOOK_CONTACTS", contatti)
+        Login()
         Dim ds As New StampaPorzioneDiSchermoDataset
         ds.Testata.AddTestataRow(0, "Ordine")
         ds.Dettaglio.AddDettaglioRow(0, "Riga allegata", Nothing)
         Dim mostrato As String = Nothing
         Try
             Using operatore As New Operatore(New Dictionary(Of String, Action(Of Form)) From {
+                {"InvioMailAllegatoForm", Sub(f)
+                                              Operatore.Trova(Of Button)(f, "btnOutlook").PerformClick()
+                                              Operatore.Trova(Of Button)(f, "btnConferma").PerformClick()
+                                          End Sub},
+                {"FdLeggiSalvaImpostazioniForm", Sub(f) f.CancelButton.PerformClick()},
+                {"FdSearchForm", Sub(f)
+                                     Dim elenco = Operatore.Trova(Of Vellelio.UI.FdSearchControl)(f, "cntSearch")
+                                     elenco.FdSelectItem(Enumerable.Range(0, elenco.FdRowsCount).Single(Function(r) elenco.FdRowAt(r)("Nome").ToString = "Luca Verdi"))
+                                     elenco.FdAddRecordMenuItem("Imposta come TO", Nothing).PerformClick()
+                                     elenco.FdPerformConfirmClick()
+                                 End Sub},
                 {"MailWindow", Sub(f)
                                    mostrato = Operatore.Trova(Of TextBox)(f, "txtMessaggio").Text
                                    Operatore.Trova(Of Button)(f, "btnInvia").PerformClick()
                                End Sub}})
                 Assert.True(GestioneSpoolImmediato.ImmediataInvioMailAllegato(Nothing, New StampaPorzioneDiSchermoVerticaleReport, FunzioniSharedClass.GetPrinterDefault(True),
-                    ds, "cliente@example.org, ufficio@example.org", cartella, "ordine.pdf", False, "Ordine 42", "Gentile @indirizzoMail, in allegato l'ordine.", True, "agente@example.org"))
+                    ds, "cliente@example.org, ufficio@example.org", cartella, "ordine.pdf", True, "Ordine 42", "Gentile @indirizzoMail, in allegato l'ordine.", True, "agente@example.org", "", CommerceDatabase()))
                 Assert.Empty(operatore.Messaggi)
             End Using
             ' Deleted after the send, as asked (cancellaFileDopoInvio): the mail keeps its copy.
@@ -33,13 +51,15 @@ Public Class MailAllegatoTests
             Assert.Contains("Allegati: ordine.pdf", mostrato)
 
             Dim eml = File.ReadAllText(Directory.GetFiles(outbox, "*.eml").Single)
-            Assert.Matches("(?m)^To: .*cliente@example\.org.*ufficio@example\.org", eml)
+            Assert.Matches("(?m)^To: .*cliente@example\.org.*ufficio@example\.org.*luca@verdi\.example", eml)
+            Assert.DoesNotContain("anna@bianchi.example", eml)
             Assert.Matches("(?m)^Cc: .*agente@example\.org", eml)
             Assert.Contains("Subject: Ordine 42", eml)
-            Assert.Contains("Gentile cliente@example.org; ufficio@example.org, in allegato l'ordine.", eml)
+            Assert.Contains("Gentile cliente@example.org; ufficio@example.org; luca@verdi.example, in allegato l'ordine.", eml)
             Assert.Contains("ordine.pdf", eml)
         Finally
             Environment.SetEnvironmentVariable("VELLELIO_OUTLOOK_OUTBOX", Nothing)
+            Environment.SetEnvironmentVariable("VELLELIO_OUTLOOK_CONTACTS", Nothing)
             Directory.Delete(cartella, True)
         End Try
     End Sub
