@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Example host of 013 (a library): a commerce program's report form. It starts as 002's example does (the
-''' database use VellelioCommerce, then Vellelio.Configuration.Env.Initialize) and shows DocumentiForm.
+''' database use VellelioCommerce, then Vellelio.Configuration.Env.Initialize) and shows ClientiForm.
 ''' </summary>
 Module Program
 
@@ -22,7 +22,7 @@ End Module
 ''' <summary>
 ''' The customers (Clienti) of VellelioCommerce and their info records (ClientiDettaglio) in two grids, where the
 ''' user types them (Salva writes them), and the report action bar over the customers selected in the first grid,
-''' with its host-specific class (DocumentiStampaClass). The station's printer is kept in the commerce
+''' with its host-specific class (ClientiStampaClass). The station's printer is kept in the commerce
 ''' parameter Stampanti/Clienti. Pop-up sends a message to a user, Conversazioni lists the user's; the
 ''' station's pop-ups are received while the form is open when SpoolServer names this program as the station's
 ''' pop-up manager.
