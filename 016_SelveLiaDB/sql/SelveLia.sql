@@ -1554,7 +1554,8 @@ GO
 -- search context 'Ricerca codice articolo', with 'OnValidate' after it when a typed code opens the search) and
 -- the article search (SearchProduttoreArticoloConListiniSearchForm, its own context 'Ricerca') open and read down
 -- to that level: the producers to pick from, the articles of a group (SearchArticleByGroupsForm), an article's
--- info records (Info.ArticoliInformazioniManager).
+-- info records (Info.ArticoliInformazioniManager; the article search lists them in the context it is opened with,
+-- 'Ricerca codice articoloOnValidate' when a typed code opened it).
 INSERT INTO [SearchXML] ([Utente], [UtilizzoDatabase], [NomeTabella], [Contesto], [Dati]) VALUES (N'Sviluppatore', N'VellelioCommerce', N'vwProduttori', N'Ricerca codice articolo', N'<FdSearchConfiguration><ColumnConfigs>
 <ColumnConfig><ColumnName>Produttore</ColumnName><Index>0</Index><Text>Produttore</Text><Width>100</Width></ColumnConfig>
 <ColumnConfig><ColumnName>Descrizione</ColumnName><Index>1</Index><Text>Descrizione</Text><Width>300</Width></ColumnConfig>
@@ -1578,6 +1579,15 @@ INSERT INTO [SearchXML] ([Utente], [UtilizzoDatabase], [NomeTabella], [Contesto]
 <ColumnConfig><ColumnName>Note</ColumnName><Index>6</Index><Text>Note</Text><Width>200</Width></ColumnConfig>
 </ColumnConfigs></FdSearchConfiguration>')
 INSERT INTO [SearchXML] ([Utente], [UtilizzoDatabase], [NomeTabella], [Contesto], [Dati]) VALUES (N'Sviluppatore', N'VellelioCommerce', N'vwArticoliDettaglio', N'Ricerca', N'<FdSearchConfiguration><ColumnConfigs>
+<ColumnConfig><ColumnName>DettaglioTipoRecord</ColumnName><Index>0</Index><Text>Informazione</Text><Width>150</Width></ColumnConfig>
+<ColumnConfig><ColumnName>DatoStringa</ColumnName><Index>1</Index><Text>Testo</Text><Width>250</Width></ColumnConfig>
+<ColumnConfig><ColumnName>DatoIntero</ColumnName><Index>2</Index><Text>Intero</Text><Width>70</Width><TextAlign>Right</TextAlign></ColumnConfig>
+<ColumnConfig><ColumnName>DatoDecimale</ColumnName><Index>3</Index><Text>Decimale</Text><Width>90</Width><TextAlign>Right</TextAlign></ColumnConfig>
+<ColumnConfig><ColumnName>DatoData</ColumnName><Index>4</Index><Text>Data</Text><Width>80</Width><Format>DATE</Format></ColumnConfig>
+<ColumnConfig><ColumnName>DatoBooleano</ColumnName><Index>5</Index><Text>Si/No</Text><Width>50</Width></ColumnConfig>
+<ColumnConfig><ColumnName>Note</ColumnName><Index>6</Index><Text>Note</Text><Width>200</Width></ColumnConfig>
+</ColumnConfigs></FdSearchConfiguration>')
+INSERT INTO [SearchXML] ([Utente], [UtilizzoDatabase], [NomeTabella], [Contesto], [Dati]) VALUES (N'Sviluppatore', N'VellelioCommerce', N'vwArticoliDettaglio', N'Ricerca codice articoloOnValidate', N'<FdSearchConfiguration><ColumnConfigs>
 <ColumnConfig><ColumnName>DettaglioTipoRecord</ColumnName><Index>0</Index><Text>Informazione</Text><Width>150</Width></ColumnConfig>
 <ColumnConfig><ColumnName>DatoStringa</ColumnName><Index>1</Index><Text>Testo</Text><Width>250</Width></ColumnConfig>
 <ColumnConfig><ColumnName>DatoIntero</ColumnName><Index>2</Index><Text>Intero</Text><Width>70</Width><TextAlign>Right</TextAlign></ColumnConfig>

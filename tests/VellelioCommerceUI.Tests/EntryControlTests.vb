@@ -126,12 +126,14 @@ Public Class EntryControlTests
 
     ''' <summary>
     ''' CU2: an article typed in part opens the article search with prices on the codes starting with it;
-    ''' its list's menu shows a row's info records (CU5, on the data set the control gives the search).
+    ''' its list's menu shows a row's info records (CU5, on the data set the control gives the search) in the
+    ''' columns of the developer's layout of the search's context.
     ''' </summary>
     <Fact>
     Public Sub PartOfACodeOpensTheArticleSearchAndTheRowDoubleClickedIsTaken()
         Dim listed As Integer = -1
         Dim info As String() = Nothing
+        Dim columns As String() = Nothing
         _control.AdTextBoxProducer.Text = _produttore
         _control.AdTextBoxArticle.Text = "MAGLIA"
         Using Answer(Of SearchProduttoreArticoloConListiniSearchForm)(
@@ -145,6 +147,7 @@ Public Class EntryControlTests
                     Sub(i)
                         Dim records = Find(Of Vellelio.UI.FdSearchControl)(i, "cntSearch")
                         info = Enumerable.Range(0, records.FdRowsCount).Select(Function(r) records.FdRowAt(r)("DatoStringa").ToString).OrderBy(Function(t) t).ToArray
+                        columns = records.lsvSearchResults.Columns.Cast(Of ColumnHeader).Select(Function(c) c.Text).ToArray
                         i.Close()
                     End Sub, Function(i) SearchShown(i) AndAlso (Find(Of Vellelio.UI.FdSearchControl)(i, "cntSearch").FdRowsCount > 0 OrElse Now > until))
                     search.FdAddRecordMenuItem("Visualizza Informazioni", Nothing).PerformClick()
@@ -155,6 +158,7 @@ Public Class EntryControlTests
         End Using
         Assert.Equal(2, listed)
         Assert.Equal({"Blu", "Cotone"}, info)
+        Assert.Equal({"Informazione", "Testo", "Intero", "Decimale", "Data", "Si/No", "Note"}, columns)
         Assert.Equal("MAGLIA2", _control.AdTextBoxArticle.Text)
         Assert.Equal({"articolo MAGLIA2", "confermato MAGLIA2"}, _events)
     End Sub
