@@ -1328,4 +1328,10 @@ INSERT INTO [Postazioni] ([Postazione], [Deposito], [Reparto], [Sequenza]) VALUE
 -- The company code (002 Ditta.LoadFromDataBase, for every depot and workstation): codes starting with
 -- 1002 are accepted whatever the enterprise of the database's owner (SelveLia's owner 'Vellelio').
 INSERT INTO [Parametri] ([Categoria], [Parametro], [Deposito], [Postazione], [ValoreStringa]) VALUES (N'Ditta', N'Codice Ditta', -1, N'Sistema', N'1002')
+-- The record types of the customers' and suppliers' info records that 008's recipients' pickers list (Tipo as
+-- 008 Globale.dettaglioTipoRecordIndirizzoMail/...NumeroFax) and 003's info editors take, each named as its Tipo.
+INSERT INTO [ClientiDettaglioTipoRecord] ([DettaglioTipoRecord], [Tipo], [Sequenza]) VALUES (N'Indirizzo email', N'Indirizzo email', 1)
+INSERT INTO [ClientiDettaglioTipoRecord] ([DettaglioTipoRecord], [Tipo], [Sequenza]) VALUES (N'Numero fax', N'Numero fax', 2)
+INSERT INTO [FornitoriDettaglioTipoRecord] ([DettaglioTipoRecord], [Tipo], [Sequenza]) VALUES (N'Indirizzo email', N'Indirizzo email', 1)
+INSERT INTO [FornitoriDettaglioTipoRecord] ([DettaglioTipoRecord], [Tipo], [Sequenza]) VALUES (N'Numero fax', N'Numero fax', 2)
 GO

@@ -9,6 +9,7 @@ Public Class InfoTests
     Implements IDisposable
 
     Private ReadOnly _produttore As String = NewCode("I")
+    Private ReadOnly _cliente As Integer = NewKey()
     Private ReadOnly _commerce As New VellelioCommerce.DB.AdDBVellelioCommerce
     Private ReadOnly _messages As New MessageBoxes
 
@@ -21,6 +22,8 @@ Public Class InfoTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         _messages.Dispose()
+        Commerce("DELETE FROM ClientiDettaglio WHERE Cliente = @0", _cliente)
+        Commerce("DELETE FROM Clienti WHERE Cliente = @0", _cliente)
         Commerce("DELETE FROM ArticoliDettaglio WHERE Produttore = @0", _produttore)
         Commerce("DELETE FROM Articoli WHERE Produttore = @0", _produttore)
     End Sub
@@ -48,6 +51,38 @@ Public Class InfoTests
         _commerce.Database.Load(_commerce.Articoli.Table, "Produttore = '" & _produttore & "'")
         Dim articolo As DataRow = _commerce.Articoli.Table.Rows(0)
         Assert.Equal({"Nera", "Pelle"}, Listed(Sub() Info.ArticoliInformazioniManager.VisualizeInfoArticolo(_commerce.Database, _commerce.DataSet, articolo, "InfoArticolo", True), "DatoStringa"))
+    End Sub
+
+    ''' <summary>
+    ''' As the example's "Info cliente": in a customer's info records Nuovo opens the editor, whose types are
+    ''' those a new commerce database has (021's script); an address typed there is saved (through the view
+    ''' vwClientiDettaglio) and listed.
+    ''' </summary>
+    <Fact>
+    Public Sub ACustomersAddressTypedInTheEditorIsSavedAndListed()
+        Commerce("INSERT INTO Clienti (Cliente, Contatto, RagioneSociale) VALUES (@0, 0, 'Rossi Spa')", _cliente)
+        Dim row = _commerce.Database.Read(_commerce.DataSet.vwClienti, _cliente, 0)
+        Dim rows As String() = Nothing
+        Using editor = Answer(Of Info.SoggettiInformazioniEditorBaseForm)(
+                  Sub(e)
+                      Find(Of ComboBox)(e, "cmbDettaglioTipoRecord").SelectedValue = "Indirizzo email"
+                      Find(Of TextBox)(e, "txtDatoString").Text = "rossi@example.com"
+                      _messages.Reply = "Sì"
+                      Find(Of Button)(e, "btnOK").PerformClick()
+                      ' Refused (no such type): the user leaves the editor.
+                      If e.DialogResult <> DialogResult.OK Then Find(Of Button)(e, "btnCancel").PerformClick()
+                  End Sub, Function(e) e.FdWorkingRow IsNot Nothing),
+              list = Answer(Of Vellelio.UI.FdSearchForm)(
+                  Sub(f)
+                      Dim search = Find(Of Vellelio.UI.FdSearchControl)(f, "cntSearch")
+                      Raise(search.tlbMain, "OnButtonClick", New ToolBarButtonClickEventArgs(search.tbbNew))
+                      rows = Enumerable.Range(0, search.FdRowsCount).Select(Function(i) search.FdRowAt(i)("DettaglioTipoRecord").ToString & " " & search.FdRowAt(i)("DatoStringa").ToString).ToArray
+                      f.Close()
+                  End Sub, AddressOf SearchShown)
+            Info.SoggettiInformazioniManager.VisualizeInfoCliente(_commerce.Database, _commerce.DataSet, row, "InfoCliente", False)
+        End Using
+        Assert.Equal({"Indirizzo email rossi@example.com"}, rows)
+        Assert.Equal("rossi@example.com", Scalar("VellelioCommerce", "SELECT DatoStringa FROM ClientiDettaglio WHERE Cliente = @0", _cliente))
     End Sub
 
 End Class

@@ -6,7 +6,8 @@ Imports Xunit
 ''' <summary>
 ''' SP8: from a compose form (mail) or from the program (fax, as 008's example) the user opens the recipients'
 ''' picker, takes a customer's and a supplier's address or fax number from VellelioCommerce (a contact's address
-''' is not listed; the list shows its columns, the developer's layouts of SelveLia the first time), goes to the
+''' is not listed; the list shows its columns, the developer's layouts of SelveLia the first time; the records'
+''' types are those 021's script ships), goes to the
 ''' compose form, which can be used again, and sends; the program's window is usable again after it.
 ''' </summary>
 Public Class RubricaTests
@@ -24,11 +25,10 @@ Public Class RubricaTests
         AddSpoolServer(Utente, "")
         For Each anagrafica In {"Clienti", "Fornitori"}
             Dim conto = If(anagrafica = "Clienti", "Cliente", "Fornitore")
-            Execute("VellelioCommerce", "INSERT INTO " & anagrafica & "DettaglioTipoRecord (DettaglioTipoRecord, Tipo, Sequenza) VALUES (@0, 'Indirizzo email', 1), (@1, 'Numero fax', 2)", "Email" & _conto, "Fax" & _conto)
             Execute("VellelioCommerce", "INSERT INTO " & anagrafica & " (" & conto & ", Contatto, RagioneSociale) VALUES (@0, 0, @1), (@0, 1, 'Un contatto')", _conto, anagrafica & " Spa")
             Execute("VellelioCommerce", "INSERT INTO " & anagrafica & "Dettaglio (" & conto & ", Contatto, Progressivo, DettaglioTipoRecord, DatoStringa, Attivo) VALUES " &
                      "(@0, 0, 1, @1, @3, 1), (@0, 0, 2, @2, @4, 1), (@0, 1, 1, @1, 'contatto@example.org', 1)",
-                     _conto, "Email" & _conto, "Fax" & _conto, anagrafica.ToLower & _conto & "@example.org", "+39 02 " & anagrafica.Length & _conto)
+                     _conto, "Indirizzo email", "Numero fax", anagrafica.ToLower & _conto & "@example.org", "+39 02 " & anagrafica.Length & _conto)
         Next
     End Sub
 
@@ -37,7 +37,6 @@ Public Class RubricaTests
             Dim conto = If(anagrafica = "Clienti", "Cliente", "Fornitore")
             Execute("VellelioCommerce", "DELETE FROM " & anagrafica & "Dettaglio WHERE " & conto & " = @0", _conto)
             Execute("VellelioCommerce", "DELETE FROM " & anagrafica & " WHERE " & conto & " = @0", _conto)
-            Execute("VellelioCommerce", "DELETE FROM " & anagrafica & "DettaglioTipoRecord WHERE DettaglioTipoRecord IN (@0, @1)", "Email" & _conto, "Fax" & _conto)
         Next
     End Sub
 
