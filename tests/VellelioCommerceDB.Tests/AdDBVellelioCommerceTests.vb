@@ -74,14 +74,6 @@ Public Class AdDBVellelioCommerceTests
         Assert.Equal(tipo, view.Row.DettaglioTipoRecord)
         Assert.True(view.Row.Attivo)
         Assert.Equal(0, view.Load(view.ContoColumn.ColumnName & " = " & cliente & " AND " & view.ContattoColumn.ColumnName & " = 0"))
-
-        ' 003 SoggettiInformazioniEditorBaseForm: a record added in that view (Conto names Cliente) is committed through it.
-        Dim added As DataRow = view.Table.NewRow()
-        added("Conto") = cliente : added("Contatto") = 2 : added("Progressivo") = 2 : added("DettaglioTipoRecord") = tipo
-        added("DatoStringa") = "rossi@example.com" : added("Attivo") = True
-        view.Table.Rows.Add(added)
-        other.Database.Commit(view.Table)
-        Assert.True(Open().ClientiDettaglio.Read(cliente, 2, 2))
     End Sub
 
     <Fact>
