@@ -634,10 +634,10 @@ Public Class DatabaseBackupERestoreDBForm
         pathServer = lsbFilesIni.Text
 
         'imposto il tipo di autentificazione per il connessione
-        If AllineamentoConfigurazioniClass.datiServer_SQLConnectionType.ToUpper = AuthenticationTypeEnum.SQLServerAuthentication.ToString.ToUpper Then
-            _serverSourceAuthenticationType = AuthenticationTypeEnum.SQLServerAuthentication
-        ElseIf AllineamentoConfigurazioniClass.datiServer_SQLConnectionType.ToUpper = AuthenticationTypeEnum.WindowsAuthentication.ToString.ToUpper Then
+        If AllineamentoConfigurazioniClass.datiServer_SQLConnectionType.ToUpper = AuthenticationTypeEnum.WindowsAuthentication.ToString.ToUpper Then
             _serverSourceAuthenticationType = AuthenticationTypeEnum.WindowsAuthentication
+        ElseIf AllineamentoConfigurazioniClass.datiServer_SQLConnectionType.ToUpper = AuthenticationTypeEnum.SQLServerAuthentication.ToString.ToUpper Then
+            _serverSourceAuthenticationType = AuthenticationTypeEnum.SQLServerAuthentication
             _serverSourceSQLUser = AllineamentoConfigurazioniClass.datiServer_SQLUser
             _serverSourceSQLPassword = AllineamentoConfigurazioniClass.datiServer_SQLPassword
         Else
@@ -648,10 +648,10 @@ Public Class DatabaseBackupERestoreDBForm
             Return False
         End If
 
-        If AllineamentoConfigurazioniClass.datiAgente_SQLConnectionType.ToUpper = AuthenticationTypeEnum.SQLServerAuthentication.ToString.ToUpper Then
-            _serverDestinationAuthenticationType = AuthenticationTypeEnum.SQLServerAuthentication
-        ElseIf AllineamentoConfigurazioniClass.datiAgente_SQLConnectionType.ToUpper = AuthenticationTypeEnum.WindowsAuthentication.ToString.ToUpper Then
+        If AllineamentoConfigurazioniClass.datiAgente_SQLConnectionType.ToUpper = AuthenticationTypeEnum.WindowsAuthentication.ToString.ToUpper Then
             _serverDestinationAuthenticationType = AuthenticationTypeEnum.WindowsAuthentication
+        ElseIf AllineamentoConfigurazioniClass.datiAgente_SQLConnectionType.ToUpper = AuthenticationTypeEnum.SQLServerAuthentication.ToString.ToUpper Then
+            _serverDestinationAuthenticationType = AuthenticationTypeEnum.SQLServerAuthentication
             _serverDestinationSQLUser = AllineamentoConfigurazioniClass.datiAgente_SQLUser
             _serverDestinationSQLPassword = AllineamentoConfigurazioniClass.datiAgente_SQLPassword
         Else
@@ -665,7 +665,7 @@ Public Class DatabaseBackupERestoreDBForm
         'Tentativo di connessione al server
         dbServer = New SQLDMO.SQLServer2Class
         dbServer.Name = AllineamentoConfigurazioniClass.datiServer_SQLIstanza
-        If _serverSourceAuthenticationType = AuthenticationTypeEnum.WindowsAuthentication Then
+        If _serverSourceAuthenticationType = AuthenticationTypeEnum.SQLServerAuthentication Then
             dbServer.LoginSecure = False
         Else
             dbServer.LoginSecure = True
@@ -685,7 +685,7 @@ Public Class DatabaseBackupERestoreDBForm
 
         dbAgente = New SQLDMO.SQLServer2Class
         dbAgente.Name = AllineamentoConfigurazioniClass.datiAgente_SQLIstanza
-        If _serverDestinationAuthenticationType = AuthenticationTypeEnum.WindowsAuthentication Then
+        If _serverDestinationAuthenticationType = AuthenticationTypeEnum.SQLServerAuthentication Then
             dbAgente.LoginSecure = False
             dbAgente.Login = _serverSourceSQLUser
             dbAgente.Password = _serverSourceSQLPassword
@@ -782,17 +782,17 @@ Public Class DatabaseBackupERestoreDBForm
             cntMain.Focus()
 
             'imposto il tipo di autentificazione per il connessione
-            If AllineamentoConfigurazioniClass.datiServer_SQLConnectionType.ToUpper = AuthenticationTypeEnum.SQLServerAuthentication.ToString.ToUpper Then
+            If AllineamentoConfigurazioniClass.datiServer_SQLConnectionType.ToUpper = AuthenticationTypeEnum.WindowsAuthentication.ToString.ToUpper Then
                 cntMain.rdbSQLAutSource.Checked = False
                 cntMain.txtUserSource.Text = ""
                 cntMain.txtPasswordSource.Text = ""
-                _serverSourceAuthenticationType = AuthenticationTypeEnum.SQLServerAuthentication
+                _serverSourceAuthenticationType = AuthenticationTypeEnum.WindowsAuthentication
             Else
-                If AllineamentoConfigurazioniClass.datiServer_SQLConnectionType.ToUpper = AuthenticationTypeEnum.WindowsAuthentication.ToString.ToUpper Then
+                If AllineamentoConfigurazioniClass.datiServer_SQLConnectionType.ToUpper = AuthenticationTypeEnum.SQLServerAuthentication.ToString.ToUpper Then
                     cntMain.rdbSQLAutSource.Checked = True
                     cntMain.txtUserSource.Text = AllineamentoConfigurazioniClass.datiServer_SQLUser
                     cntMain.txtPasswordSource.Text = AllineamentoConfigurazioniClass.datiServer_SQLPassword
-                    _serverSourceAuthenticationType = AuthenticationTypeEnum.WindowsAuthentication
+                    _serverSourceAuthenticationType = AuthenticationTypeEnum.SQLServerAuthentication
                     _serverSourceSQLUser = cntMain.txtUserSource.Text
                     _serverSourceSQLPassword = cntMain.txtPasswordSource.Text
                 Else
@@ -806,17 +806,17 @@ Public Class DatabaseBackupERestoreDBForm
             End If
 
             'imposto il tipo di autentificazione per il connessione
-            If AllineamentoConfigurazioniClass.datiAgente_SQLConnectionType.ToUpper = AuthenticationTypeEnum.SQLServerAuthentication.ToString.ToUpper Then
+            If AllineamentoConfigurazioniClass.datiAgente_SQLConnectionType.ToUpper = AuthenticationTypeEnum.WindowsAuthentication.ToString.ToUpper Then
                 cntMain.rdbSQLAutDestination.Checked = False
                 cntMain.txtUserDestination.Text = ""
                 cntMain.txtPasswordDestination.Text = ""
-                _serverDestinationAuthenticationType = AuthenticationTypeEnum.SQLServerAuthentication
+                _serverDestinationAuthenticationType = AuthenticationTypeEnum.WindowsAuthentication
             Else
-                If AllineamentoConfigurazioniClass.datiAgente_SQLConnectionType.ToUpper = AuthenticationTypeEnum.WindowsAuthentication.ToString.ToUpper Then
+                If AllineamentoConfigurazioniClass.datiAgente_SQLConnectionType.ToUpper = AuthenticationTypeEnum.SQLServerAuthentication.ToString.ToUpper Then
                     cntMain.rdbSQLAutDestination.Checked = True
                     cntMain.txtUserDestination.Text = AllineamentoConfigurazioniClass.datiAgente_SQLUser
                     cntMain.txtPasswordDestination.Text = AllineamentoConfigurazioniClass.datiAgente_SQLPassword
-                    _serverDestinationAuthenticationType = AuthenticationTypeEnum.WindowsAuthentication
+                    _serverDestinationAuthenticationType = AuthenticationTypeEnum.SQLServerAuthentication
                     _serverDestinationSQLUser = cntMain.txtUserDestination.Text
                     _serverDestinationSQLPassword = cntMain.txtPasswordDestination.Text
                 Else
@@ -972,9 +972,9 @@ Public Class DatabaseBackupERestoreDBForm
             sSQLConnection = sSQLConnection.Replace("Server", AllineamentoConfigurazioniClass.datiAgente_SQLIstanza)
         End If
         sSQLConnection = sSQLConnection.Replace("DataBase", _database_Destination)
-        ' With WIN, the SSPI part is replaced by the stored user and password, and Persist
+        ' With a SQL login, the SSPI part is replaced by the stored user and password, and Persist
         ' Security Info is switched to True.
-        If _serverDestinationAuthenticationType = AuthenticationTypeEnum.WindowsAuthentication Then
+        If _serverDestinationAuthenticationType = AuthenticationTypeEnum.SQLServerAuthentication Then
             sSQLConnection = sSQLConnection.Replace("Integrated Security=SSPI;", String.Concat("Password=", _serverDestinationSQLPassword, ";User ID=", _serverDestinationSQLUser, ";"))
             sSQLConnection = sSQLConnection.Replace("Persist Security Info=False;", "Persist Security Info=True;")
         End If
@@ -988,7 +988,7 @@ Public Class DatabaseBackupERestoreDBForm
         sSQLConnection = "Provider=SQLOLEDB.1;Integrated Security=SSPI;Persist Security Info=False;Initial Catalog=DataBase;Data Source=Server"
         sSQLConnection = sSQLConnection.Replace("Server", AllineamentoConfigurazioniClass.datiServer_SQLIstanza)
         sSQLConnection = sSQLConnection.Replace("DataBase", _database_Source)
-        If _serverSourceAuthenticationType = AuthenticationTypeEnum.WindowsAuthentication Then
+        If _serverSourceAuthenticationType = AuthenticationTypeEnum.SQLServerAuthentication Then
             sSQLConnection = sSQLConnection.Replace("Integrated Security=SSPI;", String.Concat("Password=", _serverSourceSQLPassword, ";User ID=", _serverSourceSQLUser, ";"))
             sSQLConnection = sSQLConnection.Replace("Persist Security Info=False;", "Persist Security Info=True;")
         End If
@@ -1005,7 +1005,7 @@ Public Class DatabaseBackupERestoreDBForm
             sSQLConnection = "Provider=SQLOLEDB.1;Integrated Security=SSPI;Persist Security Info=False;Initial Catalog=DataBase;Data Source=Server"
             sSQLConnection = sSQLConnection.Replace("Server", AllineamentoConfigurazioniClass.datiServer_SQLIstanza)
             sSQLConnection = sSQLConnection.Replace("DataBase", AllineamentoConfigurazioniClass.datiServer_SQLDatabaseCommerceNameTemp)
-            If _serverSourceAuthenticationType = AuthenticationTypeEnum.WindowsAuthentication Then
+            If _serverSourceAuthenticationType = AuthenticationTypeEnum.SQLServerAuthentication Then
                 sSQLConnection = sSQLConnection.Replace("Integrated Security=SSPI;", String.Concat("Password=", _serverSourceSQLPassword, ";User ID=", _serverSourceSQLUser, ";"))
                 sSQLConnection = sSQLConnection.Replace("Persist Security Info=False;", "Persist Security Info=True;")
             End If

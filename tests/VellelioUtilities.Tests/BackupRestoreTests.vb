@@ -1,4 +1,6 @@
 Imports System.IO
+Imports System.Windows.Forms
+Imports Vellelio.IOFile
 Imports Vellelio.Utilities
 Imports Xunit
 
@@ -8,9 +10,68 @@ Imports Xunit
 ''' ProgramFiles, a relative path with backslashes that Mono does not map). What runs: the restore's
 ''' first step (the backup copied from the server's folder into the agent's) and the adaptation of the
 ''' restored database (ConfiguraDatabase: connection strings moved to the agent, relations dropped,
-''' tables emptied).
+''' tables emptied). The form's Aggiorna as the example opens it: its connections to the server and the agent.
 ''' </summary>
 Public Class BackupRestoreTests
+
+    <Fact>
+    Public Sub AggiornaConnectsToTheServerAndTheAgentWithTheIniSqlLogin()
+        Dim home = StandIn.NewFolder("ut2"), installazione = Path.Combine(home, "Vellelio", "Installazione")
+        Dim server = StandIn.Setting("VELLELIO_SQL_DATASOURCE"), user = StandIn.Setting("VELLELIO_SQL_USER"), password = StandIn.Setting("VELLELIO_SQL_PASSWORD")
+        ' The agent's settings and a restore procedure, signed as the installation signs them; a SQL login on both sides.
+        Dim files = {
+            {AllineamentoConfigurazioniClass.NomeFileINI, "[DATIAGENTE]|AGENTE_CODICE=A01|AGENTE_FORNITORECODICE=F01|AGENTE_ORDININUMERAZIONE=1|AGENTE_PATHDESINENZA=A01|" &
+                "AGENTE_SQLISTANZA=" & server & "|AGENTE_SQLCOMMERCEDATABASENAME=SelveLia|AGENTE_SQLSYSTEMDATABASENAME=SelveLia|AGENTE_SQLCONNECTIONTYPE=SQLServerAuthentication|" &
+                "AGENTE_SQLUSER=" & user & "|AGENTE_SQLPASSWORD=" & password & "|AGENTE_VPNNOME=NOT USED|[DATISERVER]|SERVER_IP=127.0.0.1|SERVER_ACCESSENCRYPTED=N|SERVER_USER=|SERVER_PASSWORD=|" &
+                "SERVER_SQLCONNECTIONTYPE=SQLServerAuthentication|SERVER_SQLUSER=" & user & "|SERVER_SQLPASSWORD=" & password & "|SERVER_SQLISTANZA=" & server & "|" &
+                "SERVER_SQLCOMMERCEDATABASENAME=VellelioCommerce|SERVER_SQLSYSTEMDATABASENAME=SelveLia|[ORDINITRASFERITI]|STATUS_SERVER=S|STATUS_AGENTE=A|[SCORTAMINIMA]|IMPORTAZIONE_SERIEMAGAZZINO=MAG|" &
+                "[PATH]|SERVERMASTER=m|SERVERORDINI=o|SERVERAGGIORNAMENTO=a|SERVERCOMUNICAZIONI=c|LOCALEMASTER=m|LOCALEORDINI=o|LOCALECOMUNICAZIONI=c"},
+            {"VellelioRestoreDatabaseCommerce_Sede.ini", "[DATABASE]|SOURCE=@SERVER_SQLCOMMERCEDATABASENAME|DESTINATION=@AGENTE_SQLCOMMERCEDATABASENAME|[BACKUP]|EXECUTION=N|" &
+                "DIRECTORYSOURCE=" & home & "|DIRECTORYDESTINATION=" & home & "|DATABASENAME=Commerce.bak|DATABASESHRINK=N|REMOVELOCAL=N|[DATABASE_CHANGES]|KEYTABLENAME=ChiaviAgente"}}
+        Directory.CreateDirectory(installazione)
+        For i = 0 To 1
+            File.WriteAllText(Path.Combine(home, "chiaro.ini"), files(i, 1).Replace("|", vbCrLf) & vbCrLf)
+            Call New IOFileClass().ScriviFile(Path.Combine(home, "chiaro.ini"), Path.Combine(installazione, files(i, 0)), IOFileClass.TipoFileEnum.Triplo, "chiave pubblica di prova 0123456789", "chiave privata di prova 9876543210")
+        Next
+        Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", home)
+        Environment.SetEnvironmentVariable("SQLDMO_SERVERS", server)
+        AllineamentoConfigurazioniClass.directoryFileINI = installazione
+
+        Dim texts As New List(Of String), pathBackup As String = Nothing
+        Using timer As New Timer With {.Interval = 100}, dialog As New DatabaseBackupERestoreDBForm
+            ' The message boxes answered with their first button, their texts kept.
+            AddHandler timer.Tick,
+                Sub()
+                    For Each box In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Visible AndAlso f.GetType.Name.Contains("MessageBox")).ToList
+                        Dim label = box.Controls.Find("lblMessage", True)
+                        texts.Add(If(label.Length > 0, label(0).Text, box.Text))
+                        If label.Length > 0 Then box.Controls.Find("pnlButtons", True)(0).Controls.OfType(Of Button).First.PerformClick() Else box.Close()
+                    Next
+                End Sub
+            ' Once the form is shown, the procedure chosen and Aggiorna pressed.
+            AddHandler dialog.Shown,
+                Sub() dialog.BeginInvoke(New MethodInvoker(
+                    Sub()
+                        CType(dialog.Controls.Find("lsbFilesIni", True)(0), ListBox).SelectedIndex = 0
+                        CType(dialog.Controls.Find("btnAggiorna", True)(0), Button).PerformClick()
+                        pathBackup = dialog.Controls.Find("txtPathBackup", True)(0).Text
+                        dialog.Close()
+                    End Sub))
+            timer.Start()
+            Try
+                dialog.ShowDialog()
+            Finally
+                Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", Nothing)
+                Environment.SetEnvironmentVariable("SQLDMO_SERVERS", Nothing)
+                Directory.Delete(home, True)
+            End Try
+        End Using
+
+        ' Both connections verified, the backup's folder is shown; Aggiorna stops at the backup not made yet.
+        Assert.Equal(home, pathBackup)
+        Assert.Single(texts)
+        Assert.Contains("eseguire il backup del database", texts(0))
+    End Sub
 
     <Fact>
     Public Sub TheBackupIsCopiedForTheAgentAndTheRestoredDatabaseIsAdapted()
