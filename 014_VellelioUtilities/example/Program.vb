@@ -38,7 +38,18 @@ Module Program
                              Dim vecchia = Parameters.GetOptionalObject(selveLia.Database, selveLia.VellelioParametri.Table, "Sicurezza", "Password", -1, Env.User.Name, Parameters.ParameterTypes.String, True)
                              Call New SicurezzaPasswordCambiaForm().ShowDialog(form, If(vecchia, "").ToString, selveLia.Database, selveLia.VellelioParametri.Table, "Sicurezza", "Password", -1, Env.User.Name)
                          End Sub)
-        apri("Processi", Sub() Call New FdProcessiEnumerazioneForm().ShowDialog(form))
+        apri("Processi", Sub()
+                             ' The host's part of UT18: the processes of a name before and after one is started, the list shown, the new
+                             ' one ended. A copy of sleep with a name of its own: other programs start and end sleeps at any time.
+                             Dim programma = IO.Path.Combine(IO.Path.GetTempPath, "VellelioAttesa")
+                             If Not IO.File.Exists(programma) Then IO.File.Copy("/bin/sleep", programma)
+                             Dim processi As New FdProcessiEnumerazioneForm
+                             processi.ProcessiEnumeratore(FdProcessiEnumerazioneForm.SequenzaChiamataEnum.Prima, {"VellelioAttesa"})
+                             Process.Start(programma, "600")
+                             processi.ProcessiEnumeratore(FdProcessiEnumerazioneForm.SequenzaChiamataEnum.Seconda, {"VellelioAttesa"})
+                             processi.ShowDialog(form)
+                             processi.ProcessiEccedentiDelete()
+                         End Sub)
         Application.Run(form)
         Return 0
     End Function
