@@ -42,6 +42,14 @@ Public Class SchermoTests
                  controllo.FdSalvaSuFileNomeFile = "schermata.pdf"
                  controllo.FdSalvaSuFileRichiestaDialog = False
                  controllo.cntSpoolImmediatoControl.FdPerformSaveFile(GestioneSpoolImmediato.TipoSalvaSuFileEnum.SalvaSuFile)
+                 ' Chiudi a moment later, as the user does: the save's wait window (006 WaitStandaloneClass) ends on a thread
+                 ' of its own, where Mono's end of its modal loop enables this thread's forms again; the form closed meanwhile
+                 ' raced it (NullReferenceException in ApplicationContext.OnMainFormClosed, then Application.Exit: every form disposed).
+                 Dim attesa = Now.AddSeconds(1)
+                 Do While Now < attesa
+                     Application.DoEvents()
+                     Threading.Thread.Sleep(20)
+                 Loop
                  Operatore.Trova(Of Button)(f, "btnChiudi").PerformClick()
              End Sub}}
 
