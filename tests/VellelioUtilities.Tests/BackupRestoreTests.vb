@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Windows.Forms
 Imports Vellelio.IOFile
 Imports Vellelio.Utilities
 Imports Xunit
