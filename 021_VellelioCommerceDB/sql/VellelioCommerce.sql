@@ -1334,4 +1334,9 @@ INSERT INTO [ClientiDettaglioTipoRecord] ([DettaglioTipoRecord], [Tipo], [Sequen
 INSERT INTO [ClientiDettaglioTipoRecord] ([DettaglioTipoRecord], [Tipo], [Sequenza]) VALUES (N'Numero fax', N'Numero fax', 2)
 INSERT INTO [FornitoriDettaglioTipoRecord] ([DettaglioTipoRecord], [Tipo], [Sequenza]) VALUES (N'Indirizzo email', N'Indirizzo email', 1)
 INSERT INTO [FornitoriDettaglioTipoRecord] ([DettaglioTipoRecord], [Tipo], [Sequenza]) VALUES (N'Numero fax', N'Numero fax', 2)
+-- The record types of the articles' info records that 002's Costanti.ArticoliDettaglioTipoRecord* name (flags for
+-- the statistics), each a yes/no value (Tipo as 003's ArticoliInformazioniEditorBaseForm reads it).
+INSERT INTO [ArticoliDettaglioTipoRecord] ([DettaglioTipoRecord], [Tipo], [Sequenza]) VALUES (N'Escludi da statistiche', N'Si/no', 1)
+INSERT INTO [ArticoliDettaglioTipoRecord] ([DettaglioTipoRecord], [Tipo], [Sequenza]) VALUES (N'Non sommare a Tot valore (ST.)', N'Si/no', 2)
+INSERT INTO [ArticoliDettaglioTipoRecord] ([DettaglioTipoRecord], [Tipo], [Sequenza]) VALUES (N'Non sommare a Tot quant (ST.)', N'Si/no', 3)
 GO

@@ -54,6 +54,36 @@ Public Class InfoTests
     End Sub
 
     ''' <summary>
+    ''' As the example's "Info articolo" opens them (the entry control's info button: modifiable, AdAllowModifyInfo's
+    ''' default): in an article's info records Nuovo opens the editor on the record types a new commerce database has (021's script); a yes/no
+    ''' record of one of them is saved and listed.
+    ''' </summary>
+    <Fact>
+    Public Sub AnArticlesYesNoRecordChosenInTheEditorIsSavedAndListed()
+        _commerce.Database.Load(_commerce.Articoli.Table, "Produttore = '" & _produttore & "'")
+        Dim articolo As DataRow = _commerce.Articoli.Table.Rows(0)
+        Dim rows As String() = Nothing
+        Using editor = Answer(Of Info.ArticoliInformazioniEditorBaseForm)(
+                  Sub(e)
+                      Find(Of ComboBox)(e, "cmbDettaglioTipoRecord").SelectedValue = "Non sommare a Tot valore (ST.)"
+                      Find(Of CheckBox)(e, "chkDatoBool").Checked = True
+                      _messages.Reply = "Sì"
+                      Find(Of Button)(e, "btnOK").PerformClick()
+                  End Sub, Function(e) e.FdWorkingRow IsNot Nothing),
+              list = Answer(Of Vellelio.UI.FdSearchForm)(
+                  Sub(f)
+                      Dim search = Find(Of Vellelio.UI.FdSearchControl)(f, "cntSearch")
+                      Raise(search.tlbMain, "OnButtonClick", New ToolBarButtonClickEventArgs(search.tbbNew))
+                      rows = Enumerable.Range(0, search.FdRowsCount).Select(Function(i) search.FdRowAt(i)("DettaglioTipoRecord").ToString & " " & search.FdRowAt(i)("DatoBooleano").ToString).ToArray
+                      f.Close()
+                  End Sub, AddressOf SearchShown)
+            Info.ArticoliInformazioniManager.VisualizeInfoArticolo(_commerce.Database, _commerce.DataSet, articolo, "InfoArticolo", False)
+        End Using
+        Assert.Contains("Non sommare a Tot valore (ST.) True", rows)
+        Assert.Equal(True, Scalar("VellelioCommerce", "SELECT DatoBooleano FROM ArticoliDettaglio WHERE Produttore = @0 AND DettaglioTipoRecord = @1", _produttore, "Non sommare a Tot valore (ST.)"))
+    End Sub
+
+    ''' <summary>
     ''' As the example's "Info cliente": in a customer's info records Nuovo opens the editor, whose types are
     ''' those a new commerce database has (021's script); an address typed there is saved (through the view
     ''' vwClientiDettaglio) and listed.
