@@ -258,6 +258,13 @@ CREATE TABLE [dbo].[Clienti] (
     [Cliente] int NOT NULL,
     [Contatto] int NOT NULL,
     [RagioneSociale] nvarchar(100) NULL,
+    [Indirizzo] nvarchar(100) NULL,
+    [Cap] nvarchar(10) NULL,
+    [Citta] nvarchar(60) NULL,
+    [Provincia] nvarchar(10) NULL,
+    [Paese] nvarchar(60) NULL,
+    [PartitaIva] nvarchar(20) NULL,
+    [CodiceFiscale] nvarchar(20) NULL,
     CONSTRAINT [PK_Clienti] PRIMARY KEY ([Cliente], [Contatto])
 )
 GO
@@ -266,6 +273,13 @@ CREATE TABLE [dbo].[Fornitori] (
     [Fornitore] int NOT NULL,
     [Contatto] int NOT NULL,
     [RagioneSociale] nvarchar(100) NULL,
+    [Indirizzo] nvarchar(100) NULL,
+    [Cap] nvarchar(10) NULL,
+    [Citta] nvarchar(60) NULL,
+    [Provincia] nvarchar(10) NULL,
+    [Paese] nvarchar(60) NULL,
+    [PartitaIva] nvarchar(20) NULL,
+    [CodiceFiscale] nvarchar(20) NULL,
     CONSTRAINT [PK_Fornitori] PRIMARY KEY ([Fornitore], [Contatto])
 )
 GO

@@ -64,4 +64,51 @@ Public Class MailAllegatoTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The Clienti button of the mail's dialog lists the customers' "Indirizzo email" records with their addresses
+    ''' (021's Clienti.Indirizzo...CodiceFiscale): the one picked and marked To goes to the mail.
+    ''' </summary>
+    <Fact>
+    Public Sub CustomersAddressPickedFromTheClientiListIsMailedTo()
+        Dim cartella = NewFolder("mailclienti")
+        Dim outbox = Path.Combine(cartella, "outbox")
+        Environment.SetEnvironmentVariable("VELLELIO_OUTLOOK_OUTBOX", outbox)
+        Dim cliente = NewKey()
+        Execute("VellelioCommerce", "INSERT INTO Clienti (Cliente, Contatto, RagioneSociale) VALUES (@0, 0, 'Rossi Spa'), (@1, 0, 'Verdi Srl')", cliente, cliente + 1)
+        Execute("VellelioCommerce", "INSERT INTO ClientiDettaglio (Cliente, Contatto, Progressivo, DettaglioTipoRecord, DatoStringa, Attivo) VALUES (@0, 0, 1, 'Indirizzo email', @2, 1), (@1, 0, 1, 'Indirizzo email', @3, 1)",
+                cliente, cliente + 1, cliente & "@rossi.example", cliente & "@verdi.example")
+        Login()
+        Dim ds As New StampaPorzioneDiSchermoDataset
+        ds.Testata.AddTestataRow(0, "Ordine")
+        Try
+            Using operatore As New Operatore(New Dictionary(Of String, Action(Of Form)) From {
+                {"InvioMailAllegatoForm", Sub(f)
+                                              Operatore.Trova(Of Button)(f, "btnClienti").PerformClick()
+                                              Operatore.Trova(Of Button)(f, "btnConferma").PerformClick()
+                                          End Sub},
+                {"FdLeggiSalvaImpostazioniForm", Sub(f) f.CancelButton.PerformClick()},
+                {"FdSearchForm", Sub(f)
+                                     Dim elenco = Operatore.Trova(Of Vellelio.UI.FdSearchControl)(f, "cntSearch")
+                                     For Each r In Enumerable.Range(0, elenco.FdRowsCount).Where(Function(x) elenco.FdRowAt(x)("IndirizzoEMail").ToString = cliente & "@verdi.example")
+                                         elenco.FdSelectItem(r)
+                                         elenco.FdAddRecordMenuItem("Imposta come TO", Nothing).PerformClick()
+                                     Next
+                                     elenco.FdPerformConfirmClick()
+                                 End Sub},
+                {"MailWindow", Sub(f) Operatore.Trova(Of Button)(f, "btnInvia").PerformClick()}})
+                Assert.True(GestioneSpoolImmediato.ImmediataInvioMailAllegato(Nothing, New StampaPorzioneDiSchermoVerticaleReport, FunzioniSharedClass.GetPrinterDefault(True),
+                    ds, "", cartella, "ordine.pdf", True, "Ordine 43", "In allegato l'ordine.", True, "", "", CommerceDatabase()))
+                Assert.Empty(operatore.Messaggi)
+            End Using
+            Dim eml = File.ReadAllText(Directory.GetFiles(outbox, "*.eml").Single)
+            Assert.Matches("(?m)^To: .*" & cliente & "@verdi\.example", eml)
+            Assert.DoesNotContain(cliente & "@rossi.example", eml)
+        Finally
+            Environment.SetEnvironmentVariable("VELLELIO_OUTLOOK_OUTBOX", Nothing)
+            Execute("VellelioCommerce", "DELETE FROM ClientiDettaglio WHERE Cliente IN (@0, @1)", cliente, cliente + 1)
+            Execute("VellelioCommerce", "DELETE FROM Clienti WHERE Cliente IN (@0, @1)", cliente, cliente + 1)
+            Directory.Delete(cartella, True)
+        End Try
+    End Sub
+
 End Class
