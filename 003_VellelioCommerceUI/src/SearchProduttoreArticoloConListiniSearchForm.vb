@@ -362,8 +362,8 @@ Public Class SearchProduttoreArticoloConListiniSearchForm
 #Region "cntSearch"
 
   Private Sub cntSearch_FdCancelRequested(ByVal sender As Object, ByVal e As System.EventArgs) Handles cntSearch.FdCancelRequested
+    ' On the modal form this closes it.
     Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
-    Me.Close()
   End Sub
 
   Private Sub cntSearch_FdSearchBegin(ByVal sender As Object, ByVal e As System.EventArgs) Handles cntSearch.FdSearchBegin
@@ -432,8 +432,8 @@ Public Class SearchProduttoreArticoloConListiniSearchForm
     Else
       Me._selRow = Nothing
     End If
+    ' On the modal form this closes it.
     Me.DialogResult = System.Windows.Forms.DialogResult.OK
-    Me.Close()
 
   End Sub
 

@@ -163,4 +163,29 @@ Public Class EntryControlTests
         Assert.Equal({"articolo MAGLIA2", "confermato MAGLIA2"}, _events)
     End Sub
 
+    ''' <summary>
+    ''' CU2 with a price list ticked on the rows listed: Chiudi goes back to the entry control (nothing
+    ''' taken), and so does the row double-clicked, which is taken (the program ended on both).
+    ''' </summary>
+    <Fact>
+    Public Sub WithAPriceListTickedChiudiGoesBackAndTheRowDoubleClickedIsTaken()
+        _control.AdTextBoxProducer.Text = _produttore
+        _control.AdTextBoxArticle.Text = "MAGLIA"
+        For Each pick In {False, True}
+            Using Answer(Of SearchProduttoreArticoloConListiniSearchForm)(
+                Sub(f)
+                    Dim search = Find(Of Vellelio.UI.FdSearchControl)(f, "cntSearch")
+                    search.FdPerformSearch(False, False)
+                    Find(Of CheckBox)(f, "chkListino1").Checked = True
+                    If pick Then DoubleClickRow(search, RowIndex(search, "Articolo", "MAGLIA2")) Else search.FdPerformCancelClick()
+                End Sub, AddressOf SearchShown)
+                Assert.Equal(pick, Leave(_control.AdTextBoxArticle))
+            End Using
+            ' The program goes on (an exception in the search ended it, its window closed).
+            Assert.False(_form.IsDisposed)
+        Next
+        Assert.Equal("MAGLIA2", _control.AdTextBoxArticle.Text)
+        Assert.Equal({"articolo MAGLIA2", "confermato MAGLIA2"}, _events)
+    End Sub
+
 End Class
