@@ -40,13 +40,19 @@ Public Class ConfigurationExportTests
     ''' A file dialog is answered with file, as a user types it.
     ''' </summary>
     Private Shared Function Mostra(ByVal form As Form, ByVal pulsante As String, ByVal file As String, Optional ByVal scelta As Action(Of DataTable) = Nothing) As DialogResult
+        Dim flags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
         Dim mostrato = False, fatto = False
         Dim fuori As New List(Of String)
         AddHandler form.Shown, Sub() mostrato = True
-        Using timer As New Timer With {.Interval = 100}, risposta = AnswerSaveDialog(file)
+        Using timer As New Timer With {.Interval = 100}
             AddHandler timer.Tick,
                 Sub()
-                    If mostrato AndAlso Not fatto Then
+                    Dim dialogo = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Visible AndAlso f.GetType.Name = "DialogForm")
+                    If dialogo IsNot Nothing Then
+                        Dim fileDialog = dialogo.GetType.GetField("owner", flags).GetValue(dialogo)
+                        CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(fileDialog), ComboBox).Text = file
+                        CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(fileDialog), Button).PerformClick()
+                    ElseIf mostrato AndAlso Not fatto Then
                         fatto = True
                         Dim bar = form.Controls.Find("stbMain", True)(0)
                         Dim logo = form.Controls.Find("pcbLogo", True)(0)
