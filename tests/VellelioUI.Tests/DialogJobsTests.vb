@@ -348,6 +348,26 @@ Public Class DialogJobsTests
     End Sub
 
     ''' <summary>
+    ''' Answers the next save dialog that opens (Mono's file dialog) with a file name and Save, as
+    ''' a user types it; dispose to stop.
+    ''' </summary>
+    Private Shared Function AnswerSaveDialog(ByVal fileName As String) As IDisposable
+        Dim flags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+        Dim timer As New Windows.Forms.Timer With {.Interval = 100}
+        AddHandler timer.Tick,
+            Sub()
+                Dim form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Visible AndAlso f.GetType.Name = "DialogForm")
+                If form Is Nothing Then Return
+                timer.Stop()
+                Dim dialog = form.GetType.GetField("owner", flags).GetValue(form)
+                CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(dialog), ComboBox).Text = fileName
+                CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(dialog), Button).PerformClick()
+            End Sub
+        timer.Start()
+        Return timer
+    End Function
+
+    ''' <summary>
     ''' Mono's Process.Start runs what it is given as a program (found as a path, in the working folder
     ''' or on PATH): the program hands documents and addresses to xdg-open (FdShellOpen). Recorders named as the
     ''' program expected to be run, in a working folder of their own, write down what they were handed;
