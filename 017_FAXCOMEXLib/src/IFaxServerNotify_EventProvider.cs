@@ -100,7 +100,7 @@ namespace FAXCOMEXLib
 				// The count is read before anything is removed and covers helpers of every event
 				// kind. An itemCount of 1 below therefore means the matched helper is the last
 				// subscription of any kind.
-				int itemCount = m_aEventSinkHelpers.Count;
+				int itemCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for(item = 0; item < itemCount; item++)
 				{
@@ -170,7 +170,7 @@ namespace FAXCOMEXLib
 			lock(this)
 			{
 				int item;
-				int itemCount = m_aEventSinkHelpers.Count;
+				int itemCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for(item = 0; item < itemCount; item++)
 				{
@@ -224,7 +224,7 @@ namespace FAXCOMEXLib
 			lock(this)
 			{
 				int item;
-				int itemCount = m_aEventSinkHelpers.Count;
+				int itemCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for(item = 0; item < itemCount; item++)
 				{
@@ -278,7 +278,7 @@ namespace FAXCOMEXLib
 			lock(this)
 			{
 				int item;
-				int itemCount = m_aEventSinkHelpers.Count;
+				int itemCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for(item = 0; item < itemCount; item++)
 				{
@@ -329,7 +329,7 @@ namespace FAXCOMEXLib
 			lock(this)
 			{
 				int item;
-				int itemCount = m_aEventSinkHelpers.Count;
+				int itemCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				// The loop bound is the count taken before removal. This works because at most one
 				// item is removed, and the loop exits immediately after.
@@ -382,7 +382,7 @@ namespace FAXCOMEXLib
 			lock(this)
 			{
 				int item;
-				int itemCount = m_aEventSinkHelpers.Count;
+				int itemCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for(item = 0; item < itemCount; item++)
 				{
@@ -433,7 +433,7 @@ namespace FAXCOMEXLib
 			lock(this)
 			{
 				int item;
-				int itemCount = m_aEventSinkHelpers.Count;
+				int itemCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for(item = 0; item < itemCount; item++)
 				{
@@ -487,7 +487,7 @@ namespace FAXCOMEXLib
 			lock(this)
 			{
 				int item;
-				int itemCount = m_aEventSinkHelpers.Count;
+				int itemCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for(item = 0; item < itemCount; item++)
 				{
@@ -539,7 +539,7 @@ namespace FAXCOMEXLib
 			lock(this)
 			{
 				int item;
-				int itemCount = m_aEventSinkHelpers.Count;
+				int itemCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for(item = 0; item < itemCount; item++)
 				{
@@ -590,7 +590,7 @@ namespace FAXCOMEXLib
 			lock(this)
 			{
 				int item;
-				int itemCount = m_aEventSinkHelpers.Count;
+				int itemCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for(item = 0; item < itemCount; item++)
 				{
@@ -641,7 +641,7 @@ namespace FAXCOMEXLib
 			lock(this)
 			{
 				int item;
-				int itemCount = m_aEventSinkHelpers.Count;
+				int itemCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for(item = 0; item < itemCount; item++)
 				{
@@ -692,7 +692,7 @@ namespace FAXCOMEXLib
 			lock(this)
 			{
 				int item;
-				int itemCount = m_aEventSinkHelpers.Count;
+				int itemCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for(item = 0; item < itemCount; item++)
 				{
@@ -742,7 +742,7 @@ namespace FAXCOMEXLib
 			lock(this)
 			{
 				int item;
-				int itemCount = m_aEventSinkHelpers.Count;
+				int itemCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for(item = 0; item < itemCount; item++)
 				{
@@ -793,7 +793,7 @@ namespace FAXCOMEXLib
 			lock(this)
 			{
 				int item;
-				int itemCount = m_aEventSinkHelpers.Count;
+				int itemCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for(item = 0; item < itemCount; item++)
 				{
@@ -843,7 +843,7 @@ namespace FAXCOMEXLib
 			lock(this)
 			{
 				int item;
-				int itemCount = m_aEventSinkHelpers.Count;
+				int itemCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for(item = 0; item < itemCount; item++)
 				{
@@ -894,7 +894,7 @@ namespace FAXCOMEXLib
 			lock(this)
 			{
 				int item;
-				int itemCount = m_aEventSinkHelpers.Count;
+				int itemCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for(item = 0; item < itemCount; item++)
 				{
@@ -945,7 +945,7 @@ namespace FAXCOMEXLib
 			lock(this)
 			{
 				int item;
-				int itemCount = m_aEventSinkHelpers.Count;
+				int itemCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for(item = 0; item < itemCount; item++)
 				{
@@ -995,7 +995,7 @@ namespace FAXCOMEXLib
 			lock(this)
 			{
 				int item;
-				int itemCount = m_aEventSinkHelpers.Count;
+				int itemCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for(item = 0; item < itemCount; item++)
 				{
@@ -1046,7 +1046,7 @@ namespace FAXCOMEXLib
 			lock(this)
 			{
 				int item;
-				int itemCount = m_aEventSinkHelpers.Count;
+				int itemCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for(item = 0; item < itemCount; item++)
 				{
@@ -1097,7 +1097,7 @@ namespace FAXCOMEXLib
 			lock(this)
 			{
 				int item;
-				int itemCount = m_aEventSinkHelpers.Count;
+				int itemCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for(item = 0; item < itemCount; item++)
 				{
@@ -1148,7 +1148,7 @@ namespace FAXCOMEXLib
 			lock(this)
 			{
 				int item;
-				int itemCount = m_aEventSinkHelpers.Count;
+				int itemCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for(item = 0; item < itemCount; item++)
 				{
@@ -1198,7 +1198,7 @@ namespace FAXCOMEXLib
 			lock(this)
 			{
 				int item;
-				int itemCount = m_aEventSinkHelpers.Count;
+				int itemCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for(item = 0; item < itemCount; item++)
 				{
@@ -1248,7 +1248,7 @@ namespace FAXCOMEXLib
 			lock(this)
 			{
 				int item;
-				int itemCount = m_aEventSinkHelpers.Count;
+				int itemCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for(item = 0; item < itemCount; item++)
 				{
@@ -1297,7 +1297,7 @@ namespace FAXCOMEXLib
 			lock(this)
 			{
 				int item;
-				int itemCount = m_aEventSinkHelpers.Count;
+				int itemCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for(item = 0; item < itemCount; item++)
 				{
@@ -1348,7 +1348,7 @@ namespace FAXCOMEXLib
 			lock(this)
 			{
 				int item;
-				int itemCount = m_aEventSinkHelpers.Count;
+				int itemCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for(item = 0; item < itemCount; item++)
 				{
