@@ -76,9 +76,9 @@ Namespace ComponentModel
                 culture = CultureInfo.CurrentCulture
             End If
 
-            ' Only the first character of the culture's list separator splits the text, and the
-            ' parts are not trimmed.
-            Dim sep As Char = culture.TextInfo.ListSeparator(0)
+            ' The invariant list separator used by ConvertTo splits the text, and the parts are
+            ' trimmed.
+            Dim sep As Char = CultureInfo.InvariantCulture.TextInfo.ListSeparator(0)
             Dim seps(0) As Char
             seps(0) = sep
             Dim values As String() = str.Split(seps)
@@ -88,7 +88,7 @@ Namespace ComponentModel
 
 
             For i = 0 To intValues.Length - 1
-                intValues(i) = CType(converter.ConvertFromString(context, culture, values(i)), String)
+                intValues(i) = CType(converter.ConvertFromString(context, culture, values(i).Trim()), String)
             Next i
 
             ' The text must split into exactly two parts. Any other count, including a vendor or
