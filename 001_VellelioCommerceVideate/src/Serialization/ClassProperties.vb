@@ -92,8 +92,8 @@ Namespace Serialization
         End Property
 
         ''' <summary>
-        ''' Not written to XML; the image persists through ImageArray. The setter stores only the
-        ''' encoded bytes, and the getter decodes them on first read and caches the result.
+        ''' Not written to XML; the image persists through ImageArray. The setter stores the
+        ''' encoded bytes and drops the cached image, and the getter decodes them on first read and caches the result.
         ''' </summary>
         <XmlIgnore()> _
         Public Property Image() As Image
@@ -109,6 +109,7 @@ Namespace Serialization
             End Get
             Set(ByVal Value As Image)
                 _imageArray = FdImage.ToByteArray(Value)
+                _image = Nothing
             End Set
         End Property
 
