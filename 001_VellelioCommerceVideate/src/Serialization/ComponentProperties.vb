@@ -240,9 +240,9 @@ Namespace Serialization
                     Dim destEl As XmlElement = docElementDest(sourceEl.Name)
                     If Not destEl Is Nothing Then
                         destEl.SetAttributeNode(XmlBaseAttribute, String.Empty)
-                        ' The comparison ignores case: class Text "OK" against component "ok" is
-                        ' marked "True" and is restored as "OK".
-                        If String.Compare(sourceEl.InnerXml, destEl.InnerXml, True) = 0 Then
+                        ' The comparison is case-sensitive: class Text "OK" against component "ok" is
+                        ' marked "False" and keeps "ok".
+                        If String.CompareOrdinal(sourceEl.InnerXml, destEl.InnerXml) = 0 Then
                             destEl.SetAttribute(XmlBaseAttribute, Boolean.TrueString)
                             destEl.InnerXml = String.Empty
                         Else
