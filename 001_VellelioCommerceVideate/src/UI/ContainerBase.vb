@@ -81,7 +81,7 @@ Namespace UI
 		 ICustomTypeDescriptor.GetComponentName
 
 			If Not Me.DesignMode Then
-				Return TypeDescriptor.GetComponentName(Me)
+				Return TypeDescriptor.GetComponentName(Me, True)
 			Else
 				Return TypeDescriptor.GetComponentName(Me, True)
 			End If
@@ -124,11 +124,11 @@ Namespace UI
 		Function GetEditor(ByVal editorBaseType As Type) As Object Implements _
 		 ICustomTypeDescriptor.GetEditor
 
-			' editorBaseType is ignored, and only a UITypeEditor is looked up.
+			' The editor is looked up for the requested editorBaseType.
 			If Not Me.DesignMode Then
-				Return TypeDescriptor.GetEditor(Me.GetType, GetType(UITypeEditor))
+				Return TypeDescriptor.GetEditor(Me.GetType, editorBaseType)
 			Else
-				Return TypeDescriptor.GetEditor(Me, GetType(UITypeEditor), True)
+				Return TypeDescriptor.GetEditor(Me, editorBaseType, True)
 			End If
 
 		End Function
