@@ -43,6 +43,8 @@ Namespace UI.Design
 
         Private _isDisposed As Boolean
 
+        Private _messageFilter As DesignerMessageFilter
+
 
 #Region "Shared fields"
 
@@ -144,7 +146,8 @@ Namespace UI.Design
 
             ' Each instance adds its own filter for the whole UI thread. The filter routes
             ' messages to the manager of the target control, which need not be this instance.
-            Application.AddMessageFilter(New DesignerMessageFilter)
+            _messageFilter = New DesignerMessageFilter
+            Application.AddMessageFilter(_messageFilter)
 
 
         End Sub
@@ -263,6 +266,7 @@ Namespace UI.Design
                     _listGrabHandle = Nothing
                     _selectedObjectCollection = Nothing
                     _tabIndexInfo = Nothing
+                    Application.RemoveMessageFilter(_messageFilter)
 
                     _isDisposed = True
                 End If
@@ -551,6 +555,8 @@ Namespace UI.Design
                     ResetControlLayout(control)
                 Next
                 _isResizeCancelled = True
+                _historyLocationInfo = Nothing
+                _historySizeInfo = Nothing
 
             End If
         End Sub
@@ -1008,7 +1014,7 @@ Namespace UI.Design
                             End If
                             _isDrawingSelectionShape = False
                             If _lastSelectionShapeRect.IsEmpty = False Then
-                                If ctnBase Is Me = False Then
+                                If ctnBase Is c = False Then
                                     ControlPaint.DrawReversibleFrame(_lastSelectionShapeRect, c.BackColor, FrameStyle.Dashed)
                                 End If
                                 ' Every designed child touched by the rubber-band rectangle is
@@ -1212,6 +1218,7 @@ Namespace UI.Design
                 dataObj = New DataObject(controlFormat.Name, data)
                 Try
                     Clipboard.SetDataObject(dataObj, True)
+                    CopyControl = True
                 Catch ex As System.Exception
                     FdMsgBox.Exclamation("Si è verificato non previsto in fase di copia dell'oggetto. Ripetere l'operazione." & vbCrLf & _
                         "Nel caso si verificasse nuovamente, riavviare l'applicazione." & vbCrLf & "Tipo errore:" & vbCrLf & ex.Message)
@@ -1618,8 +1625,8 @@ Namespace UI.Design
 
                         pasteInfo.Dispose()
                         pasteInfo = Nothing
-                        CType(c, IContainer).AdSetMustVeriFyControlsNameFlag(True)
                     End If
+                    CType(c, IContainer).AdSetMustVeriFyControlsNameFlag(True)
 
                 End If
                 _isdragging = False
@@ -1944,13 +1951,13 @@ Namespace UI.Design
                             ctlTemp.Top += 1
 
                         ElseIf keyData = System.Windows.Forms.Keys.Up AndAlso objectHost.AdAllowVDrag Then
-                            If ctlTemp.Top >= 0 Then ctlTemp.Top -= 1
+                            If ctlTemp.Top > 0 Then ctlTemp.Top -= 1
 
                         ElseIf keyData = System.Windows.Forms.Keys.Right AndAlso objectHost.AdAllowHDrag Then
                             ctlTemp.Left += 1
 
                         ElseIf keyData = System.Windows.Forms.Keys.Left AndAlso objectHost.AdAllowHDrag Then
-                            If ctlTemp.Left >= 0 Then ctlTemp.Left -= 1
+                            If ctlTemp.Left > 0 Then ctlTemp.Left -= 1
 
                         End If
                         isObjectMoved = True
@@ -2115,10 +2122,10 @@ Namespace UI.Design
             For Each controlTemp As Control In objContainer.Controls
                 If controlTemp.GetType.GetInterface(GetType(IObjectInternal).ToString) Is Nothing = False Then
                     ' If the control is a group this moment. Exclude user controls
+                    controlTemp.ContextMenu = objContainer.ContextMenu
                     If controlTemp.GetType.GetInterface(GetType(IContainer).ToString) Is Nothing = False Then
                         DestroyTabOrderManagement(controlTemp)
                     End If
-                    controlTemp.ContextMenu = objContainer.ContextMenu
                     For Each labelTabOrder As Control In controlTemp.Controls
                         If TypeOf labelTabOrder.Tag Is String AndAlso CType(labelTabOrder.Tag, String) = _ManagementTag Then
                             ' Exit For follows at once, so the collection is not enumerated after
