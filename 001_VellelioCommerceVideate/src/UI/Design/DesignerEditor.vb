@@ -147,7 +147,7 @@ Public Class DesignerEditor
             If (Me.pnlWorkSpace.Width + vsWidth + _originalWorkSpaceLocation.X) - Me.pnlGraphicUnit.ClientSize.Width >= 0 Then
                 Me.cntHScrollBar.Height = 18
             Else
-                If Me.cntHScrollBar.Width <> 0 Then
+                If Me.cntHScrollBar.Height <> 0 Then
                     Me.AdSetHorizontalScrollValue(Me.cntHScrollBar.HScrollBar.Minimum)
                 End If
                 Me.cntHScrollBar.Height = 0
@@ -327,7 +327,7 @@ Public Class DesignerEditor
     End Sub
 
     Public Overloads Sub AdResumeLayout()
-        Me.ResumeLayout(False)
+        Me.AdResumeLayout(False)
     End Sub
     Private Sub pnlWorkSpace_LocationChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles pnlWorkSpace.LocationChanged
         If Not Me.DesignMode Then
