@@ -344,9 +344,9 @@ Public Class HistoryManager : Implements IDisposable
                     _propertyName = Nothing
                     _containerName = Nothing
 
-                    ' Values such as images are disposed here, which is why images are stored and
+                    ' Only images are disposed here, which is why images are stored and
                     ' assigned as clones.
-                    If Not _propertyValue Is Nothing AndAlso Not _propertyValue.GetType.GetInterface(GetType(IDisposable).FullName, True) Is Nothing Then
+                    If TypeOf _propertyValue Is Image Then
                         CType(_propertyValue, IDisposable).Dispose()
                     End If
                     _propertyValue = Nothing
@@ -507,9 +507,22 @@ Public Class HistoryManager : Implements IDisposable
 
     End Sub
 
+    Private Shared Sub DisposeStackEntries(ByVal stack As Stack)
+        For Each arr As ArrayList In stack
+            For Each entry As StoredInfo In arr
+                If Not entry.ObjectsInfo Is Nothing Then
+                    For Each objInfo As ObjectInfo In entry.ObjectsInfo
+                        If Not objInfo Is Nothing Then objInfo.Dispose()
+                    Next
+                End If
+            Next
+        Next
+    End Sub
+
     'Add an element to the undo stack, by default it will leave the macro open
     Public Sub AddUndoInfo(ByVal info As HistoryManager.StoredInfo, ByVal storeMode As HistoryManager.StoreType)
         'Disable the redo state
+        DisposeStackEntries(_redoStack)
         _redoStack.Clear()
 
         'add info and advance
@@ -731,6 +744,7 @@ Public Class HistoryManager : Implements IDisposable
                     'Create new controls and put them into the right container
                     tempContainer = Nothing
                     currentControl = Nothing
+                    selectedControlCount = 0
                     containerName = String.Empty
 
                     For newControlCounter = 0 To currentInfo.ObjectsInfo.Length - 1
@@ -824,7 +838,6 @@ Public Class HistoryManager : Implements IDisposable
                             _workingArea.GetType.GetProperty(component.PropertyName).SetValue(_workingArea, component.PropertyValue, Nothing)
 
                             'Clear all selection of the base container
-                            currentControl = Nothing
                             _workingArea.AdControlManager.ClearSelectionFlags(_workingArea, _workingArea, True)
 
                             'call the OnPropertyObjectsChanged event of the parent window
@@ -855,6 +868,7 @@ Public Class HistoryManager : Implements IDisposable
                         component.Dispose()
                         component = Nothing
                     Next
+                    If Array.IndexOf(currentControl, Nothing) >= 0 Then currentControl = Nothing
 
                     newActionType = ActionType.SetProperty
             End Select
