@@ -180,7 +180,7 @@ Public Class Ruler
             modValue = 1
         ElseIf modValue > 1.5 And modValue <= 2.5 Then
             modValue = 2
-        ElseIf modValue > 2.5 And modValue < 4.5 Then
+        ElseIf modValue > 2.5 And modValue <= 4.5 Then
             modValue = 4
         ElseIf modValue > 4.5 And modValue < 7.5 Then
             modValue = 5
@@ -227,6 +227,7 @@ Public Class Ruler
 
         offset = _startMargin
         currentPosValue = 0
+        Using tickBrush As New System.Drawing.SolidBrush(Me.ForeColor)
         ' The body runs at least once, so the mark at the margin is drawn even when the margin
         ' lies outside the control.
         Do
@@ -241,26 +242,26 @@ Public Class Ruler
                     ' ruler.
                     SizeLabel = gr.MeasureString(currentPosValue.ToString, Me.Font)
                     If drawFormat Is Nothing Then
-                        gr.DrawString(currentPosValue.ToString, Me.Font, New System.Drawing.SolidBrush(Me.ForeColor), Convert.ToSingle(offset - (SizeLabel.Width / 2)), 0)
-                        gr.FillRectangle(New System.Drawing.SolidBrush(Me.ForeColor), offset, height - Convert.ToSingle(height / 3), 0.5!, Convert.ToSingle(height / 3))
+                        gr.DrawString(currentPosValue.ToString, Me.Font, tickBrush, Convert.ToSingle(offset - (SizeLabel.Width / 2)), 0)
+                        gr.FillRectangle(tickBrush, offset, height - Convert.ToSingle(height / 3), 0.5!, Convert.ToSingle(height / 3))
                     Else
-                        gr.DrawString(currentPosValue.ToString, Me.Font, New System.Drawing.SolidBrush(Me.ForeColor), 0, Convert.ToSingle(offset - (SizeLabel.Width / 2)), drawFormat)
-                        gr.FillRectangle(New System.Drawing.SolidBrush(Me.ForeColor), height - Convert.ToSingle(height / 3), offset, Convert.ToSingle(height / 3), 0.5!)
+                        gr.DrawString(currentPosValue.ToString, Me.Font, tickBrush, 0, Convert.ToSingle(offset - (SizeLabel.Width / 2)), drawFormat)
+                        gr.FillRectangle(tickBrush, height - Convert.ToSingle(height / 3), offset, Convert.ToSingle(height / 3), 0.5!)
                     End If
                 End If
             Else
                 If currentPosValue Mod (modValue / 2) = 0 Then
                     If drawFormat Is Nothing Then
-                        gr.FillRectangle(New System.Drawing.SolidBrush(Me.ForeColor), offset, Convert.ToSingle(height / 3) - 1, 1, Convert.ToSingle(height / 3))
+                        gr.FillRectangle(tickBrush, offset, Convert.ToSingle(height / 3) - 1, 1, Convert.ToSingle(height / 3))
                     Else
-                        gr.FillRectangle(New System.Drawing.SolidBrush(Me.ForeColor), Convert.ToSingle(height / 3) - 1, offset, Convert.ToSingle(height / 3), 1)
+                        gr.FillRectangle(tickBrush, Convert.ToSingle(height / 3) - 1, offset, Convert.ToSingle(height / 3), 1)
                     End If
                 Else
                     If currentPosValue Mod (modValue / 4) = 0 Then
                         If drawFormat Is Nothing Then
-                            gr.FillRectangle(New System.Drawing.SolidBrush(Me.ForeColor), offset, Convert.ToSingle(height / 3) - 1, 1, Convert.ToSingle(height / 6))
+                            gr.FillRectangle(tickBrush, offset, Convert.ToSingle(height / 3) - 1, 1, Convert.ToSingle(height / 6))
                         Else
-                            gr.FillRectangle(New System.Drawing.SolidBrush(Me.ForeColor), Convert.ToSingle(height / 3) - 1, offset, Convert.ToSingle(height / 6), 1)
+                            gr.FillRectangle(tickBrush, Convert.ToSingle(height / 3) - 1, offset, Convert.ToSingle(height / 6), 1)
                         End If
                     End If
                 End If
@@ -271,6 +272,7 @@ Public Class Ruler
             ' mark exactly on the end or on 0 is still drawn.
             offset = _startMargin + CInt(currentPosValue / scFactorLengthF)
         Loop While ((positiveStep = True) AndAlso (offset <= length)) OrElse ((positiveStep = False) AndAlso (offset >= 0))
+        End Using
 
     End Sub
 #End Region
