@@ -112,7 +112,7 @@ Public Class ToolBoxItem
     Protected Overrides Sub OnPaint(ByVal e As System.Windows.Forms.PaintEventArgs)
         MyBase.OnPaint(e)
 
-        System.Windows.Forms.ControlPaint.DrawBorder3D(e.Graphics, e.ClipRectangle, _borderType, Border3DSide.All)
+        System.Windows.Forms.ControlPaint.DrawBorder3D(e.Graphics, Me.ClientRectangle, _borderType, Border3DSide.All)
 
     End Sub
 
@@ -183,9 +183,12 @@ Public Class ToolBoxItem
         Else
             ' Drops the last fitting character and appends an ellipsis; with 20 characters
             ' fitting, 19 are drawn followed by "...".
-            e.Graphics.DrawString(_text.Substring(0, charactersFitted - 1) & "...", myFont, Brushes.Black, rect)
+            e.Graphics.DrawString(_text.Substring(0, Math.Max(charactersFitted - 1, 0)) & "...", myFont, Brushes.Black, rect)
             tltDescription.Active = True
         End If
+
+        myFont.Dispose()
+        str.Dispose()
 
     End Sub
 
