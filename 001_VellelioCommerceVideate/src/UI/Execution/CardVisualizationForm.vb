@@ -155,7 +155,7 @@ Namespace UI.Execution
 
         Private Sub SchedeArticoliEditorForm_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
             If _panelToLockCardVisualizationForm IsNot Nothing Then
-                ControlRemoveHandler(_panelToLockCardVisualizationForm.Controls)
+                ControlRemoveHandler(_panelToLockCardVisualizationFormOwner.Controls)
                 ControlRemoveHandler(Me.Controls)
             End If
             Util.Components.ClearPanel(Me.cntDocumentEditor.AdWorkSpace, False)
@@ -368,6 +368,7 @@ Namespace UI.Execution
                     If Not AdFillGUIPanel(_dataRead, panelName) Then
                         Exit Sub
                     End If
+                    r = _dataRead.Tables(FdvwUISceltaArticoliPannelliSchema.GetTableName).Rows.Find(panelName)
                 End If
                 objectInfos = Util.Components.CreateObjects(_dataRead, panelName)
                 _createdPanels.Add(panelName, objectInfos)
