@@ -242,7 +242,6 @@ int GetWindow(int hWnd, int uCmd)
     return 0;
 }
 
-typedef struct { int64_t left, top, right, bottom; } rect64_t;
 typedef int (*x_clear_area_t)(void *, unsigned long, int, int, unsigned int, unsigned int, int);
 /* Xlib's XWindowAttributes, for the window class and map state. */
 typedef struct {
@@ -275,11 +274,11 @@ static void expose_tree(x_query_tree_t query_tree, x_clear_area_t clear_area, x_
     if (children) xfree(children);
 }
 
-/* InvalidateRect as 001 declares it (RECT and the other values as 64-bit Longs, the RECT by value):
+/* InvalidateRect as 001 declares it (the handle, a RECT pointer, a BOOL, as Win32 has it):
    hWnd 0 repaints every window of the screen, which is how 001 wipes its reversible (XOR) frames.
    Each X window is cleared with exposures, so its client (Mono's WinForms here) paints it again;
    the rectangle and bErase change nothing, the whole window is repainted. */
-int64_t InvalidateRect(int64_t hWnd, rect64_t lpRect, int64_t bErase)
+int InvalidateRect(intptr_t hWnd, const void *lpRect, int bErase)
 {
     (void)lpRect; (void)bErase;
     x_query_tree_t query_tree = (x_query_tree_t)x_symbol("XQueryTree");

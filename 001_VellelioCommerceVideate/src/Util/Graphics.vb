@@ -18,7 +18,7 @@ Namespace Util
         Private Const GW_OWNER As Integer = 4
 
         Private Declare Ansi Function GetWindow Lib "user32.dll" (ByVal hwnd As Integer, ByVal wCmd As Integer) As Integer
-        Private Declare Ansi Function InvalidateRect Lib "user32" (ByVal hWnd As Long, ByVal lpRect As RECT, ByVal bErase As Long) As Long
+        Private Declare Ansi Function InvalidateRect Lib "user32" (ByVal hWnd As IntPtr, ByVal lpRect As IntPtr, ByVal bErase As Integer) As Integer
 
         ''' <summary>
         ''' Returns target units per logical pixel, and physical DPI cancels out. Millimetres give
@@ -145,7 +145,7 @@ Namespace Util
 
         Public Shared Sub RefreshScreen()
             Dim hWnd As Integer = GetWindow(0, GW_OWNER)
-            InvalidateRect(hWnd, New RECT(), 1L)
+            InvalidateRect(New IntPtr(hWnd), IntPtr.Zero, 1)
         End Sub
 
         ''' <summary>
