@@ -11,11 +11,12 @@ Public Class Globals
     Public Shared ReadOnly Property DB() As VellelioCommerce.DB.AdDBVellelioCommerce
         Get
             If _DB Is Nothing Then
-                _DB = New VellelioCommerce.DB.AdDBVellelioCommerce
+                Dim newDB As New VellelioCommerce.DB.AdDBVellelioCommerce
                 ' Reads ApplicationDatabase first. When no application database name is found,
                 ' that property returns Nothing and this line raises a NullReferenceException
                 ' before _DB is assigned, so the next call tries again.
-                _DB.InitializeWithConnectionString(Globals.ApplicationDatabase.ConnectionString)
+                newDB.InitializeWithConnectionString(Globals.ApplicationDatabase.ConnectionString)
+                _DB = newDB
             End If
             Return _DB
         End Get
