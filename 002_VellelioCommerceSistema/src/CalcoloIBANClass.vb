@@ -115,7 +115,7 @@ Public Class CalcoloIBANClass
         Abi = Abi.PadLeft(5, "0"c).Substring(0, 5).Replace(".", "?").Replace(",", "?")
         ' Each field is left-padded with zeros and cut to its fixed length of 5, 5 or 12:
         ' "123" becomes "00123", and a longer value keeps only its first characters. Dots and
-        ' commas become "?" so that IsNumeric rejects values such as "1.234" and the account
+        ' commas become "?" so that the digit check rejects values such as "1.234" and the account
         ' check flags them.
         Cab = Cab.PadLeft(5, "0"c).Substring(0, 5).Replace(".", "?").Replace(",", "?")
         CC = CC.PadLeft(12, "0"c).Substring(0, 12).Replace(".", "?").Replace(",", "?")
@@ -137,7 +137,7 @@ Public Class CalcoloIBANClass
         msgContent = ""
 
         ' Prima controllo l'Abi.
-        If Not IsNumeric(Abi) Then
+        If Not SoloCifre(Abi) Then
             ' Each failed check replaces msgContent rather than adding to it. With several
             ' invalid fields, only the last one found (account, then Cab, then Abi) is
             ' reported.
@@ -145,7 +145,7 @@ Public Class CalcoloIBANClass
         End If
 
         ' Poi controllo il Cab.
-        If Not IsNumeric(Cab) Then
+        If Not SoloCifre(Cab) Then
             msgContent = "Il valore del campo 'Cab' è invalido. (contiene caratteri diversi da 0-9)" & msgInfo
         End If
 
@@ -174,7 +174,7 @@ Public Class CalcoloIBANClass
 
         ' Se il controllo fallisce
         ' torna un errore bloccante.
-        If Not IsNumeric(Abi) Or Not IsNumeric(Cab) Or errore Then
+        If Not SoloCifre(Abi) Or Not SoloCifre(Cab) Or errore Then
             If stopOnError Then
                 MsgBox.Stop(Nothing, msgContent, msgTitle, True)
             Else
@@ -216,6 +216,13 @@ Public Class CalcoloIBANClass
     End Function
 
 #Region " Funzioni di calcolo "
+
+    Private Shared Function SoloCifre(ByVal valore As String) As Boolean
+        For Each c As Char In valore
+            If c < "0"c Or c > "9"c Then Return False
+        Next
+        Return True
+    End Function
 
     ''' <summary>
     ''' Computes the CIN letter over the 22 characters of Abi+Cab+CC. Characters at even indices
