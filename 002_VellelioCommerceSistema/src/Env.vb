@@ -165,6 +165,14 @@ Public Class Env
     ' Carica dati cassa 
     Dim DepositoRecord As InternalConfiguration.vwDepositiRow = db.Read(idb.vwDepositi, PostazioneRecord.Deposito)
 
+    If DepositoRecord Is Nothing Then
+      idb.Dispose()
+      idb = Nothing
+      db.Dispose()
+      db = Nothing
+      MsgBox.Error(Nothing, Traduci("Deposito ('{0}') dell'utente '{1}' non trovato nella tabella 'Depositi' nel database '{2}'.", PostazioneRecord.Deposito, Vellelio.Configuration.Env.User.Name, dbName), True)
+    End If
+
     _postazione = PostazioneRecord.Postazione
     _deposito = PostazioneRecord.Deposito
     _reparto = PostazioneRecord.Reparto
