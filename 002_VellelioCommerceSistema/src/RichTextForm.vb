@@ -93,6 +93,7 @@ Public Class RichTextForm
 
         Dim waitClass As New WaitClass
         waitClass.Show(Me, "Avvio in corso", "Avvio editor di testo in corso...", False, False)
+        Try
 
         If _process Is Nothing Then
             _process = New System.Diagnostics.Process()
@@ -108,7 +109,9 @@ Public Class RichTextForm
         _process.WaitForInputIdle()
         SetWordpadMaximazed()
         Thread.Sleep(500)
-        waitClass.Close()
+        Finally
+            waitClass.Close()
+        End Try
 
         SpostaDaRichTextBoxInWordPad()
 
@@ -245,6 +248,8 @@ Public Class RichTextForm
         ElseIf (clipboardObject.GetDataPresent(DataFormats.Text)) Then
             _clipboardDataFormat = DataFormats.Text
             _clipboardData = clipboardObject.GetData(DataFormats.Text).ToString.TrimEnd
+        Else
+            _clipboardDataFormat = Nothing
         End If
 
     End Sub
