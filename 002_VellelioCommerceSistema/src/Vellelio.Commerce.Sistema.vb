@@ -57,7 +57,7 @@ Public Class Utilities
                 MsgBox_Fatto.Warning(Nothing, _
                                     Shortcut.Traduci("Nessuna serie attiva con utilizzo") + Shortcut.TraApici(utilizzo) + Shortcut.Traduci("è stata trovata per l'utente") + Shortcut.TraApici(Vellelio.Configuration.Env.User.Name) + Shortcut.Traduci("sulla postazione corrente") + Shortcut.TraApici(Env.Postazione), _
                                     terminaProgrammaSeNonTrovaSerieValida)
-                Return "-1"
+                serieTrovata = "-1"
 
             ElseIf rs.Count = 1 Then
 
@@ -69,7 +69,7 @@ Public Class Utilities
                     MsgBox.Warning(Nothing, _
                                    Shortcut.Traduci("L'unica serie attiva trovata ({0}) non è utilizzabile nell'applicazione corrente perchè ammette numero manuale.", rs.Row("Serie").ToString), _
                                    terminaProgrammaSeNonTrovaSerieValida)
-                    Return "-1"
+                    serieTrovata = "-1"
                 Else
                     serieTrovata = rs.Row("Serie").ToString
                 End If
@@ -869,6 +869,7 @@ Public Class Utilities
 
         If Not db.EserciziContabili.Read(esercizio) Then
             MsgBox.Error(Nothing, "L'esercizio " + esercizio.ToString + " non esiste nell'archivio 'EserciziContabili'", False)
+            Return False
         End If
 
         Return db.EserciziContabili.Row.Chiuso
@@ -915,6 +916,7 @@ Public Class Utilities
 
         If Not db.EserciziContabili.Read(esercizio) Then
             MsgBox.Error(Nothing, "L'esercizio " + esercizio.ToString + " non esiste nell'archivio 'EserciziContabili'", False)
+            Return Date.MinValue
         End If
 
         Return db.EserciziContabili.Row.Dal
@@ -961,6 +963,7 @@ Public Class Utilities
 
         If Not db.EserciziContabili.Read(esercizio) Then
             MsgBox.Error(Nothing, "L'esercizio " + esercizio.ToString + " non esiste nell'archivio 'EserciziContabili'", False)
+            Return Date.MinValue
         End If
 
         Return db.EserciziContabili.Row.Al
@@ -996,18 +999,21 @@ Public Class Utilities
             If stopApplicationOnerror Then
                 System.Environment.Exit(1)
             End If
+            qui.Dispose()
             Return False
         ElseIf qui.Count > 1 Then
             MsgBox_Fatto.Warning(Nothing, "Nella tabella 'EserciziContabili' c'è più di un esercizio contabile che comprende la data " & dataDiRiferimento.ToShortDateString, False)
             If stopApplicationOnerror Then
                 System.Environment.Exit(1)
             End If
+            qui.Dispose()
             Return False
         End If
 
         qui.MoveAt(0)
         dataIniziale = qui.Row("Dal")
         dataFinale = qui.Row("Al")
+        qui.Dispose()
 
         Return True
 
