@@ -225,13 +225,14 @@ Public Class VellelioDescrizioniRichTextEditorForm
             query.Execute()
 
             If query.Count <> 0 Then
-                ' The array is sized to the row count, but its elements stay Nothing; the
-                ' names go only into the combo. With zero rows, _categorieSuggerite stays
+                ' The array is sized to the row count and filled with the names, which also
+                ' go into the combo. With zero rows, _categorieSuggerite stays
                 ' Nothing.
                 ReDim Preserve Me._categorieSuggerite(query.Count - 1)
                 For i As Integer = 0 To query.Count - 1
                     query.MoveAt(i)
-                    cmbCategoria.Items.Add(query.Row(0).ToString)
+                    Me._categorieSuggerite(i) = query.Row(0).ToString
+                    cmbCategoria.Items.Add(Me._categorieSuggerite(i))
                 Next
             End If
 
@@ -447,6 +448,9 @@ Public Class VellelioDescrizioniRichTextEditorForm
     ''' <remarks></remarks>
     Protected Overrides Sub FdFromVideoToRow()
         Dim dataRow As DataRow = FdWorkingRow
+        If Not _process Is Nothing AndAlso Not _process.HasExited Then
+            Me.SpostaDaWordPadInRichTextBox()
+        End If
         FdSetFields(UI.Common.Base.DirectionEnum.ToRow)
     End Sub
 
@@ -459,6 +463,10 @@ Public Class VellelioDescrizioniRichTextEditorForm
             DatabaseFunctions.CommitDatabase(Me.FdDatabase, Me.FdDataset)
             Me._refreshOwnerOnRecordChangedIndex = True
         Catch ex As Exception
+            If Me._nomeSuggerito <> "" Then
+                Me.Owner.Visible = True
+            End If
+            Me.Visible = True
             MsgBox.Warning(Me, ex.Message, False)
             Me.DialogResult = Windows.Forms.DialogResult.None
             Return False
@@ -540,7 +548,7 @@ Public Class VellelioDescrizioniRichTextEditorForm
     ''' workstation is missing, and otherwise positions on the row read.
     ''' </summary>
     Private Function AdValidatePostazione() As Boolean
-        If Me.cmbPostazione.SelectedValue.ToString <> String.Empty Then
+        If Not Me.cmbPostazione.SelectedValue Is Nothing AndAlso Me.cmbPostazione.SelectedValue.ToString <> String.Empty Then
             Me._dbCommerce.vwPostazioni.Table.Clear()
             If Me.FdDatabase.Read(Me._dbCommerce.vwPostazioni.Table, Me.cmbPostazione.SelectedValue, 0) Is Nothing Then
                 MsgBox.Warning(Me, Shortcut.Traduci("Postazione '" & Me.cmbPostazione.SelectedValue.ToString & "' non esiste"), False)
@@ -628,7 +636,12 @@ Public Class VellelioDescrizioniRichTextEditorForm
         report.PrintOptions.PrinterName = Me.cntSpoolPrint.FdPrinterName
         report.Refresh()
         FunzioniSharedClass.SetPrinterDefault(defaultPrinterName, True)
+        Dim previousReport As ReportDocument = TryCast(Me.crvAnteprima.ReportSource, ReportDocument)
         Me.crvAnteprima.ReportSource = report
+        If Not previousReport Is Nothing Then
+            previousReport.Close()
+            previousReport.Dispose()
+        End If
     End Sub
 
     Private Sub cntSpoolPrint_FdPrinterNameChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cntSpoolPrint.FdPrinterNameChanged
@@ -656,9 +669,16 @@ Public Class VellelioDescrizioniRichTextEditorForm
     Private Sub ApriWordPad()
         Dim ww As New UI.WaitClass
         ww.Show(Me, "Avvio in corso", "Avvio editor di testo in corso...", False, False)
-        If _process Is Nothing Then
-            _process = New Process()
+        If Not _process Is Nothing Then
+            Try
+                If Not _process.HasExited Then
+                    _process.Kill()
+                End If
+            Catch ex As Exception
+            End Try
+            _process.Dispose()
         End If
+        _process = New Process()
         _process.StartInfo.FileName = "wordpad.exe"
         _process.StartInfo.CreateNoWindow = True
         _process.StartInfo.WindowStyle = ProcessWindowStyle.Minimized
