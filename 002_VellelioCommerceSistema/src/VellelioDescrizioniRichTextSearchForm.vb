@@ -224,13 +224,14 @@ Public Class VellelioDescrizioniRichTextSearchForm
             ' A non-empty description is parsed as RTF. If parsing throws, the raw text is used as
             ' plain text. The listed text is rewritten with a marker prefix.
             If textPresenteFormattato Then
-                Dim rtb As New System.Windows.Forms.RichTextBox
-                Try
-                    rtb.Rtf = Me.cntSearch.lsvSearchResults.Items(i).SubItems(idxColumnDescrizione).Text
-                Catch ex As Exception
-                    rtb.Text = Me.cntSearch.lsvSearchResults.Items(i).SubItems(idxColumnDescrizione).Text
-                End Try
-                Me.cntSearch.lsvSearchResults.Items(i).SubItems(idxColumnDescrizione).Text = "(Testo formattato) " & rtb.Text
+                Using rtb As New System.Windows.Forms.RichTextBox
+                    Try
+                        rtb.Rtf = Me.cntSearch.lsvSearchResults.Items(i).SubItems(idxColumnDescrizione).Text
+                    Catch ex As Exception
+                        rtb.Text = Me.cntSearch.lsvSearchResults.Items(i).SubItems(idxColumnDescrizione).Text
+                    End Try
+                    Me.cntSearch.lsvSearchResults.Items(i).SubItems(idxColumnDescrizione).Text = "(Testo formattato) " & rtb.Text
+                End Using
             End If
         Next i
     End Sub
