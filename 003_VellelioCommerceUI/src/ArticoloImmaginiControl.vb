@@ -51,6 +51,7 @@ Friend Class ArticoloImmaginiControl
             cntForwardAndBackControl.Enabled = False
             btnImmagine.Enabled = False
         Else
+            cntForwardAndBackControl.Enabled = True
             'Force the display of the first image
             cntForwardAndBackControl.FdRecord = 1
             cntForwardAndBackControl.FdNumeroDiRecord = _queryImmagini.Count
@@ -106,6 +107,7 @@ Friend Class ArticoloImmaginiControl
         If Not return_imageValue Then
             MsgBox_Fatto.Information(Nothing, "Immagine non trovata".Traduci() & " " & TraApici(objectPath))
             btnImmagine.Enabled = False
+            pcbImmagine.Visible = False
         Else
             btnImmagine.Enabled = True
             pcbImmagine.Visible = True
@@ -113,7 +115,8 @@ Friend Class ArticoloImmaginiControl
             ' Document types get no preview; only txtPath is kept for the button. The match is
             ' on substrings, so an empty extension (IndexOf of "" is 0) also skips the
             ' preview.
-            If Not (".xls .doc .txt .pdf").IndexOf(IO.Path.GetExtension(objectPath)) = -1 Then
+            If Not (".xls .doc .txt .pdf .xlsx .docx").IndexOf(IO.Path.GetExtension(objectPath).ToLowerInvariant()) = -1 Then
+                pcbImmagine.Visible = False
                 Exit Sub
             End If
             VisualizzaImmagineRidimensionata(objectPath)
@@ -138,8 +141,12 @@ Friend Class ArticoloImmaginiControl
             variabile = ImmaginiDiFondo.Height / pcbImmagine.Height
             variabile = ImmaginiDiFondo.Width / variabile
             pcbImmagine.Width = System.Convert.ToInt32(variabile)
+            ImmaginiDiFondo.Image.Dispose()
+            ImmaginiDiFondo.Dispose()
 
+            Dim vecchiaImmagine As Image = pcbImmagine.Image
             pcbImmagine.Image = System.Drawing.Image.FromFile(nomeImmagine)
+            If vecchiaImmagine IsNot Nothing Then vecchiaImmagine.Dispose()
         End If
     End Sub
 
@@ -151,7 +158,7 @@ Friend Class ArticoloImmaginiControl
         ' Documents open through their shell association. Anything else goes to the Windows
         ' full-screen image viewer, through rundll32 and shimgvw.dll's ImageView_Fullscreen
         ' entry with the path appended.
-        If Not (".xls .doc .txt .pdf").IndexOf(IO.Path.GetExtension(txtPath)) = -1 Then
+        If Not (".xls .doc .txt .pdf .xlsx .docx").IndexOf(IO.Path.GetExtension(txtPath).ToLowerInvariant()) = -1 Then
             Vellelio.UI.Common.Base.FdShellOpen(Me.txtPath)
             Exit Sub
         End If
