@@ -77,6 +77,12 @@ Public Class DescrizioniRichTextForm
 
     Protected Overrides Sub OnClosed(ByVal e As System.EventArgs)
         MyBase.OnClosed(e)
+        Dim lastReport As ReportDocument = TryCast(crvAnteprima.ReportSource, ReportDocument)
+        If Not (lastReport Is Nothing) Then
+            crvAnteprima.ReportSource = Nothing
+            lastReport.Close()
+            lastReport.Dispose()
+        End If
     End Sub
 
 #End Region 'Form Event
@@ -123,12 +129,20 @@ Public Class DescrizioniRichTextForm
         ' preview is laid out for that printer, and the previous default is then put back.
         Dim old As String = Vellelio.Spool.FunzioniSharedClass.GetPrinterDefault(True)
         Vellelio.Spool.FunzioniSharedClass.SetPrinterDefault(cntSpoolPrint.FdPrinterName, True)
-        rptReport.PrintOptions.PrinterName = cntSpoolPrint.FdPrinterName
-        rptReport.SetDataSource(objDataset)
-        rptReport.Refresh()
-        Vellelio.Spool.FunzioniSharedClass.SetPrinterDefault(old, True)
+        Try
+            rptReport.PrintOptions.PrinterName = cntSpoolPrint.FdPrinterName
+            rptReport.SetDataSource(objDataset)
+            rptReport.Refresh()
+        Finally
+            Vellelio.Spool.FunzioniSharedClass.SetPrinterDefault(old, True)
+        End Try
 
+        Dim oldReport As ReportDocument = TryCast(crvAnteprima.ReportSource, ReportDocument)
         crvAnteprima.ReportSource = rptReport
+        If Not (oldReport Is Nothing) Then
+            oldReport.Close()
+            oldReport.Dispose()
+        End If
     End Sub
 
     Private Sub cntSpoolPrint_FdPrinterNameChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cntSpoolPrint.FdPrinterNameChanged
