@@ -135,15 +135,14 @@ Partial Public Class FdElencoOrdinabileControl
                 ' 15 is the label height set in the designer.
                 lblTitolo.Height = 15
             End If
-            MyBase.SetBoundsCore(Me.Location.X, Me.Location.Y, Me.Width, Me.Height, BoundsSpecified.All)
+            Me.SetBoundsCore(Me.Location.X, Me.Location.Y, Me.Width, Me.Height, BoundsSpecified.All)
         End Set
     End Property
 
     ''' <summary>
-    ''' The field starts at NessunBottone (0) until it is set, although the designer default is
-    ''' EntrambiBottoni.
+    ''' The field starts at EntrambiBottoni, the same value as the designer default.
     ''' </summary>
-    Private bottoni As BottoniAVideo
+    Private bottoni As BottoniAVideo = BottoniAVideo.EntrambiBottoni
     <System.ComponentModel.Browsable(True)> _
     <System.ComponentModel.Category("Vellelio")> _
     <System.ComponentModel.DefaultValue(BottoniAVideo.EntrambiBottoni)> _
@@ -154,9 +153,8 @@ Partial Public Class FdElencoOrdinabileControl
         End Get
         Set(ByVal value As BottoniAVideo)
             bottoni = value
-            ' This calls the base implementation directly, with the current bounds, not the
-            ' override in this class.
-            MyBase.SetBoundsCore(Me.Location.X, Me.Location.Y, Me.Width, Me.Height, BoundsSpecified.All)
+            ' This calls the override in this class with the current bounds.
+            Me.SetBoundsCore(Me.Location.X, Me.Location.Y, Me.Width, Me.Height, BoundsSpecified.All)
         End Set
     End Property
 
@@ -264,8 +262,10 @@ Partial Public Class FdElencoOrdinabileControl
         If lsvElenco.SelectedItems.Count = 0 Then
             btnGiu.Enabled = False : btnSu.Enabled = False
         Else
-            ' With a single item this branch wins, because the first item is also the last.
-            If lsvElenco.Items(0).Selected Then
+            ' With a single item, or first and last both selected, no move is possible.
+            If lsvElenco.Items(0).Selected AndAlso lsvElenco.Items(lsvElenco.Items.Count - 1).Selected Then
+                btnGiu.Enabled = False : btnSu.Enabled = False
+            ElseIf lsvElenco.Items(0).Selected Then
                 btnGiu.Enabled = True : btnSu.Enabled = False : btnGiu.Focus()
             ElseIf lsvElenco.Items(lsvElenco.Items.Count - 1).Selected Then
                 btnGiu.Enabled = False : btnSu.Enabled = True : btnSu.Focus()
