@@ -161,7 +161,7 @@ Public Class FdFiltriControl
         width = Math.Max(100, width)
         MyBase.SetBoundsCore(x, y, width, height, specified)
 
-        If Me.FdShowButtons = BottoniAVideo.NessunBottone Then
+        If Me.FdShowButtons = BottoniAVideo.NessunBottone AndAlso btnCancella.Visible = False Then
             ' The list starts below the label, whose height is 0 when hidden, and fills down to
             ' the button row.
             Me.lsvElenco.SetBounds(0, Me.lblTitolo.Size.Height, width, height - Me.lblTitolo.Size.Height)
