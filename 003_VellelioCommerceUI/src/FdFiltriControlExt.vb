@@ -224,7 +224,7 @@ Partial Public Class FdFiltriControlExt
         MyBase.SetBoundsCore(x, y, width, height, specified)
         Dim larghezzaBottoni As Integer
 
-        If FdShowButtons = BottoniAVideoEnum.NessunBottone Then
+        If FdShowButtons = BottoniAVideoEnum.NessunBottone AndAlso Not btnCancella.Visible Then
             lsvElenco.SetBounds(0, lblTitolo.Size.Height, width, height - lblTitolo.Size.Height)
         Else
             ' Worked layout at the designer size: width 320 and height 164, with a 20 px title and
