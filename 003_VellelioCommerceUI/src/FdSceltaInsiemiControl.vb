@@ -419,7 +419,9 @@ Public Class FdSceltaInsiemiControl
                                Optional ByVal gruppoPredefinito As String = "", _
                                Optional ByVal aggiornaElenco As Boolean = True)
         
-        ' Runs on each call, in addition to the Handles clause on cntGroups_FdElementSelected.
+        ' Detached and reattached on each call, so repeated calls never stack further handlers
+        ' besides the Handles clause on cntGroups_FdElementSelected.
+        RemoveHandler cntGroups.FdElementSelected, AddressOf cntGroups_FdElementSelected
         AddHandler cntGroups.FdElementSelected, AddressOf cntGroups_FdElementSelected
         If titolo <> "" Then cntGroups.FdTreeviewLabel = titolo
         ' Risetto per sicurezza la tabella e lo treeView
@@ -690,12 +692,10 @@ Public Class FdSceltaInsiemiControl
         ' Evento (out) che descrive di quale item (per indice) è variato il checkState (anche con valore da sapere)
         RaiseEvent FdListOfCheckedItemsHasChanged(e.Index, e.NewValue)
 
-        ' With more than two rows selected, the row is deselected and the method returns before
-        ' modificato and the count events, although FdListOfCheckedItemsHasChanged has already
-        ' been raised.
+        ' With more than two rows selected, the row is deselected; modificato and the count
+        ' events still follow.
         If Me.lsvElenco.SelectedItems.Count > 2 Then
             Me.lsvElenco.Items(e.Index).Selected = False
-            Exit Sub
         End If
 
         ' finally it "changes" content (trough changing check) and a copy of this is done
@@ -943,11 +943,11 @@ Public Class FdSceltaInsiemiControl
             ' #############################################################
             RaiseEvent FdListOfCheckedItemsHasChanged(-1, False)
 
-            ' These counts are of all rows, not of checked rows.
-            If Me.lsvElenco.Items.Count = 0 Then
+            ' These counts are of checked rows.
+            If Me.lsvElenco.CheckedItems.Count = 0 Then
                 RaiseEvent FdListViewIsEmpty()
             Else
-                RaiseEvent FdListViewIsNotEmpty(Me.lsvElenco.Items.Count)
+                RaiseEvent FdListViewIsNotEmpty(Me.lsvElenco.CheckedItems.Count)
             End If
         End If
     End Sub
