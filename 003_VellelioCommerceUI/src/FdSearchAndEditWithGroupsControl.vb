@@ -182,6 +182,7 @@ Public Class FdSearchAndEditWithGroupsControl
 
   Public ReadOnly Property FdGetCurrentNodeText() As String
     Get
+      If cntGroups.tvwSets.SelectedNode Is Nothing Then Return ""
       Return cntGroups.tvwSets.SelectedNode.Text
     End Get
   End Property
@@ -345,6 +346,7 @@ Public Class FdSearchAndEditWithGroupsControl
   Private Function InizializzazioneTreeView() As Boolean
     If _treeViewTableName = "" Then
       MsgBox_Fatto.Error(Me, Shortcut.Traduci("Non è stato impostato il nome della tabella utilizzata per disegnare la struttura ad albero dei gruppi"), False)
+      Return False
     End If
 
     ' The table is loaded from the database only when empty. Zero loaded rows means there is no
