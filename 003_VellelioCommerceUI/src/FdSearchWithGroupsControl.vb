@@ -395,7 +395,7 @@ Partial Public Class FdSearchWithGroupsControl
 
 
     Public Sub FdInizializzazioneSearch()
-        If _nomeTabellaRicercaAnagrafica Is Nothing Then
+        If String.IsNullOrEmpty(_nomeTabellaRicercaAnagrafica) Then
 
             MsgBox_Fatto.Error(Me, Shortcut.Traduci("Non è stata indicata al componente") & Shortcut.TraApici("FdSearchWithGroupsControl", "'", "'", True) & Shortcut.Traduci("alcuna tabella per la ricerca anagrafica"), "Errore di programmazione", True)
 
@@ -454,8 +454,8 @@ Partial Public Class FdSearchWithGroupsControl
             splVerticale.Visible = True
 
             cntSearch.FdCustomActionText = "Visualizza anagrafica"
-            ' Group mode expects a selected node here.
-            cntGroups.FdTreeView.SelectedNode.Expand()
+            ' Group mode expands the selected node, if there is one.
+            If cntGroups.FdTreeView.SelectedNode IsNot Nothing Then cntGroups.FdTreeView.SelectedNode.Expand()
 
         End If
     End Sub
