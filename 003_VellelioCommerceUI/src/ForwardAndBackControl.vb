@@ -83,7 +83,7 @@ Public Class ForwardAndBackControl
     ElseIf txtRecord.FdValue >= _numeroDiRecord + 1 Then
       _record = _numeroDiRecord
     Else
-      _record = CInt(txtRecord.FdValue - 1)
+      _record = CInt(txtRecord.FdValue)
     End If
     Visualizza()
   End Sub
