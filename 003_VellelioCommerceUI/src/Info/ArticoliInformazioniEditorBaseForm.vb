@@ -268,14 +268,14 @@ Namespace Info
 			'Progressivo
 			Vellelio.UI.Common.Base.TextBoxMoveValue(direction, FdvwArticoliDettaglioSchema.GetProgressivoColumnName, FdWorkingRow, txtProgressivo)
 
-            ' Note
-            Vellelio.UI.Common.Base.TextBoxMoveValue(direction, FdvwArticoliDettaglioSchema.GetNoteColumnName, FdWorkingRow, txtNote)
-
             'Sequenza
             Vellelio.UI.Common.Base.TextBoxMoveValue(direction, FdvwArticoliDettaglioSchema.GetSequenzaColumnName, FdWorkingRow, txtSequenza)
 
             ' campo DettaglioTipoRecord
             Vellelio.UI.Common.Base.ComboBoxMoveValue(direction, FdvwArticoliDettaglioSchema.GetDettaglioTipoRecordColumnName, FdWorkingRow, cmbDettaglioTipoRecord)
+
+            ' Note
+            Vellelio.UI.Common.Base.TextBoxMoveValue(direction, FdvwArticoliDettaglioSchema.GetNoteColumnName, FdWorkingRow, txtNote)
 
             ' campo Attivo
             Vellelio.UI.Common.Base.CheckBoxMoveValue(direction, FdvwArticoliDettaglioSchema.GetAttivoColumnName, FdWorkingRow, chkAttivo)
@@ -468,11 +468,11 @@ Namespace Info
 			' its type.
 			If Me.FdMode <> FdEditorBaseForm.Mode.Modify Then
 				If _dettaglioTipoRecordFilter <> "" Then
-					_dettaglioTipoRecordFilter += " AND "
+					_dettaglioTipoRecordFilter = "(" & _dettaglioTipoRecordFilter & ") AND "
 				End If
 
-				_dettaglioTipoRecordFilter &= FdvwArticoliDettaglioTipoRecordSchema.GetSequenzaColumnName & ">=0 OR "
-				_dettaglioTipoRecordFilter &= FdvwArticoliDettaglioTipoRecordSchema.GetSequenzaColumnName & " IS NULL "
+				_dettaglioTipoRecordFilter &= "(" & FdvwArticoliDettaglioTipoRecordSchema.GetSequenzaColumnName & ">=0 OR "
+				_dettaglioTipoRecordFilter &= FdvwArticoliDettaglioTipoRecordSchema.GetSequenzaColumnName & " IS NULL) "
 			End If
 
 			' The type table must be filled before the combo is bound and before FdSetDefaults
@@ -851,6 +851,7 @@ Namespace Info
             If clearData Then
                 txtDatoString.ResetText()
                 txtNote.ResetText()
+                If pcbFoto.Image IsNot Nothing Then pcbFoto.Image.Dispose()
                 pcbFoto.Image = Nothing
                 txtDatoNumeric.ResetText()
                 dtpDatoData.ResetText()
@@ -878,7 +879,9 @@ Namespace Info
                 pcbFoto.SizeMode = PictureBoxSizeMode.AutoSize
                 ' AutoSize makes the picture box grow to the image, and the scrolling panel lets
                 ' large images be scrolled.
+                Dim oldImage As Drawing.Image = pcbFoto.Image
                 pcbFoto.Image = Drawing.Image.FromFile(nomeImmagine)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 btnVisualizza.Visible = True
                 chkAttivo.Left = btnVisualizza.Right + 4
             End If
