@@ -123,7 +123,8 @@ Namespace Info
             End If
 
             ' Takes the first type row whose code equals this detail's DettaglioTipoRecord.
-            rowTipoRecord = dataset.Tables(FdvwArticoliDettaglioTipoRecordSchema.GetTableName()).Select(FdvwArticoliDettaglioTipoRecordSchema.GetDettaglioTipoRecordColumnName() & "=" & rowDettagliArticolo(FdvwArticoliDettaglioSchema.GetDettaglioTipoRecordColumnName()).ToString.TraApici)(0)
+            Dim righeTipoRecord As DataRow() = dataset.Tables(FdvwArticoliDettaglioTipoRecordSchema.GetTableName()).Select(FdvwArticoliDettaglioTipoRecordSchema.GetDettaglioTipoRecordColumnName() & "=" & rowDettagliArticolo(FdvwArticoliDettaglioSchema.GetDettaglioTipoRecordColumnName()).ToString.TraApici)
+            rowTipoRecord = If(righeTipoRecord.Length > 0, righeTipoRecord(0), Nothing)
             If (Not rowTipoRecord Is Nothing) Then
                 Dim tipoRecord As String = rowTipoRecord(FdvwArticoliDettaglioTipoRecordSchema.GetTipoColumnName()).ToString()
                 If (tipoRecord = "Indirizzo email") Then
