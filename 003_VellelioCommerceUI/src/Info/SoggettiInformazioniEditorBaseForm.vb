@@ -488,10 +488,10 @@ Namespace Info
             'Fill the dettaglioTipoRecord combo
             If FdMode <> Vellelio.UI.FdEditorBaseForm.Mode.Update Then
                 If _dettaglioTipoRecordFilter <> "" Then
-                    _dettaglioTipoRecordFilter += " AND "
+                    _dettaglioTipoRecordFilter = "(" & _dettaglioTipoRecordFilter & ") AND "
                 End If
 
-                ' Example: a filter X='a' becomes X='a' AND (Sequenza>=0 OR Sequenza IS NULL).
+                ' Example: a filter X='a' becomes (X='a') AND (Sequenza>=0 OR Sequenza IS NULL).
                 _dettaglioTipoRecordFilter = _dettaglioTipoRecordFilter & "(" & FdvwClientiDettaglioTipoRecordSchema.GetSequenzaColumnName & ">=0 OR "
                 _dettaglioTipoRecordFilter = _dettaglioTipoRecordFilter & FdvwClientiDettaglioTipoRecordSchema.GetSequenzaColumnName & " IS NULL) "
 
@@ -1018,14 +1018,18 @@ Namespace Info
 
             End If
 
-            ' The value controls and the note are emptied, and the preview image is dropped
-            ' without being disposed here.
+            ' The value controls and the note are emptied, and the preview image is disposed
+            ' and dropped.
             If clearData Then
 
                 txtDatoString.ResetText()
                 txtNote.ResetText()
+                If Not pcbFoto.Image Is Nothing Then
+                    pcbFoto.Image.Dispose()
+                End If
                 pcbFoto.Image = Nothing
                 txtDatoNumeric.ResetText()
+                txtDatoInteger.ResetText()
                 dtpDatoData.ResetText()
                 dtpDatoDataOra.ResetText()
                 chkDatoBool.Checked = False
@@ -1060,7 +1064,12 @@ Namespace Info
 
             If System.IO.File.Exists(nomeImmagine) Then
                 pcbFoto.SizeMode = PictureBoxSizeMode.AutoSize
-                pcbFoto.Image = System.Drawing.Image.FromFile(nomeImmagine)
+                Try
+                    pcbFoto.Image = System.Drawing.Image.FromFile(nomeImmagine)
+                Catch ex As OutOfMemoryException
+                    MsgBox_Fatto.Warning(Me, ex.Message, False)
+                    Return
+                End Try
                 btnVisualizza.Visible = True
             End If
 
