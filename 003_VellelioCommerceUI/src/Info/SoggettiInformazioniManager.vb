@@ -164,9 +164,11 @@ Public Class SoggettiInformazioniManager
             infoSelezionato = infoSelezionato.Substring(0, idx)
         End If
 
-        Dim tipoRecordRow As DataRow = _
+        Dim tipoRecordRows As DataRow() = _
                ds.Tables(_soggettiDettaglioTipoRecordTableName).Select(FdvwClientiDettaglioTipoRecordSchema.GetDettaglioTipoRecordColumnName() & "=" & _
-                            TraApici(row(FdvwClientiDettaglioSchema.GetDettaglioTipoRecordColumnName()).ToString, "'", "'", True))(0)
+                            TraApici(row(FdvwClientiDettaglioSchema.GetDettaglioTipoRecordColumnName()).ToString, "'", "'", True))
+        Dim tipoRecordRow As DataRow = Nothing
+        If tipoRecordRows.Length > 0 Then tipoRecordRow = tipoRecordRows(0)
 
         If Not tipoRecordRow Is Nothing Then
             Dim tipoInfoSelezionato As String = tipoRecordRow(FdvwClientiDettaglioTipoRecordSchema.GetTipoColumnName()).ToString
