@@ -271,6 +271,10 @@ Public Class SearchArticleByGroupsForm
 
         ' The list is filtered by the first selected group in the tree. With ID column "GrpID",
         ' group 7 and AdFilter "X = 1", the filter becomes "GrpID = 7 AND X = 1".
+        If Me.cntGroups.FdTreeView.SelectedNode Is Nothing Then
+            cntArticles.FdSQLFilter = "1 = 0"
+            Exit Sub
+        End If
         Dim grpID As Integer = Me.cntGroups.FdSelectedRows(0).ID
         Dim sb As New System.Text.StringBuilder
         sb.Append(_IDColumnName)
