@@ -238,6 +238,8 @@ Public Class SearchContoSpedizioneControl
              OrElse (_utilizzo = "Fatture vendita") OrElse (_utilizzo = "Ordini vendita") OrElse (_utilizzo = "Cassa") _
              OrElse (_utilizzo = "Prima nota magazzino") OrElse (_utilizzo = "Prima nota contabilita")) Then
                 strSQLFilter &= String.Format("{0}='{1}'", _soggettiTipoRecordColumnName, "Spedizione")
+            Else
+                strSQLFilter = String.Format("{0}={1}", _contoColumnName, contoId)
             End If
         Else
             'add a WHERE clause to avoid to get all records in the query
