@@ -233,6 +233,8 @@ Public Class SearchProduttoreArticoloCatalogoSearchForm
 
         Catch ex As ApplicationException
             MsgBox.Warning(Me, ex.Message, False)
+            ClearFieldsListino(listino, rows)
+            Exit Sub
         End Try
 
         'carica le informazioni sul prezzo e sconto riguardanti l'articolo
@@ -290,7 +292,7 @@ Public Class SearchProduttoreArticoloCatalogoSearchForm
         End If
         If lblListinoPersonalizzato.Visible Then
             If txtListinoPersonalizzato.Text <> String.Empty Then
-                Call ComputeListino(CInt(txtListinoPersonalizzato.Text), rows)
+                Call ComputeListino(CInt(Val(txtListinoPersonalizzato.Text)), rows)
             Else
                 ' -1 is passed only so the call falls through to the Listino_PE columns. This
                 ' works as long as no configured list ID is -1.
@@ -985,7 +987,7 @@ Public Class SearchProduttoreArticoloCatalogoSearchForm
             wc = New WaitClass
             wc.Show(Me, "Aggiornamento Listino personalizzato", "Operazione in corso...", False, False)
             If txtListinoPersonalizzato.Text <> String.Empty Then
-                ComputeListino(CInt(txtListinoPersonalizzato.Text), cntArticles.FdRows)
+                ComputeListino(CInt(Val(txtListinoPersonalizzato.Text)), cntArticles.FdRows)
             Else
                 ClearFieldsListino(-1, cntArticles.FdRows)
             End If
@@ -1011,6 +1013,7 @@ Public Class SearchProduttoreArticoloCatalogoSearchForm
             immagini.database = _dbCommerce.Database
         End If
         immagini.ShowDialog(Me)
+        immagini.Dispose()
 
     End Sub
 
@@ -1020,7 +1023,7 @@ Public Class SearchProduttoreArticoloCatalogoSearchForm
         row = cntArticles.FdSelectedRowAt(0)
         ' Relies on the image item being the last menu entry. It is enabled only when the article
         ' has at least one image.
-        If CInt(row(NumeroImmaginiFieldName)) = 0 Then
+        If row.IsNull(NumeroImmaginiFieldName) OrElse CInt(row(NumeroImmaginiFieldName)) = 0 Then
             e.ContextMenu.MenuItems(e.ContextMenu.MenuItems.Count - 1).Enabled = False
         Else
             e.ContextMenu.MenuItems(e.ContextMenu.MenuItems.Count - 1).Enabled = True
