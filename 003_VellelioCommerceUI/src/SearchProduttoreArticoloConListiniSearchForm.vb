@@ -723,12 +723,14 @@ Public Class SearchProduttoreArticoloConListiniSearchForm
 
       Try
 
-        ' Only ApplicationException is caught and shown; the output is then read as it stands,
+        ' Only ApplicationException is caught and shown; the list's columns are then cleared,
         ' and any other exception leaves this method.
         Me._procBuilder.Execute()
 
       Catch ex As System.ApplicationException
         MsgBox.Warning(Me, ex.Message, False)
+        Me.ClearFieldsListino(listino, rows)
+        Exit Sub
       End Try
 
       ' Aggiorna i risultati
