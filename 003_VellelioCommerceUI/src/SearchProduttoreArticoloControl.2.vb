@@ -572,7 +572,7 @@ Partial Public Class SearchProduttoreArticoloControl
                     foui = Me
                     Do
                         foui = (CType(Me.ParentForm.GetNextControl(foui, True), Control))
-                    Loop While (Not foui.TabStop AndAlso Not foui Is Me)
+                    Loop While ((Not foui.TabStop OrElse Not foui.CanFocus) AndAlso Not foui Is Me)
                     foui.Focus()
                     Me.ParentForm.ActiveControl = foui
                 End If
