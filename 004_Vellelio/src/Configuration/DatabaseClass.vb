@@ -297,6 +297,8 @@ Public Class DatabaseClass
 
         Dim dr As DatabaseSchema.DatabasesRow
 
+        LoadData()
+
         dr = _dstDatabase.Databases.FindByExecutionEnvironmentDatabaseName(executionEnvironment, dbName)
         If dr Is Nothing Then
             Return False
@@ -462,9 +464,10 @@ Public Class DatabaseClass
 
 
             Next
-            ' The row under the SelveLia environment is dropped only when both exist, so the
-            ' row bound to the current environment is kept.
-            If indexRowSelveLia <> -1 And indexRowSelveLiaHavingSelveLia <> -1 Then
+            ' The row under the SelveLia environment is dropped only when both exist as separate
+            ' rows, so the row bound to the current environment is kept.
+            If indexRowSelveLia <> -1 And indexRowSelveLiaHavingSelveLia <> -1 And _
+               indexRowSelveLia <> indexRowSelveLiaHavingSelveLia Then
                 dt.Rows(indexRowSelveLiaHavingSelveLia).Delete()
             End If
 
