@@ -441,7 +441,7 @@ Namespace Configuration
                         Dim configurationDB As String = "Provider=SQLOLEDB.1;Integrated Security=SSPI;Persist Security Info=False;Initial Catalog=" & User.Settings.ConfigurationDatabaseName & ";Data Source=SERVER_NAME"
                         If User.Settings.AuthenticationType = Enums.AuthenticationTypeEnum.SQLServerAuthentication Then
                             Dim SQLUtente As String = User.Name
-                            If User.Settings.SQLUser IsNot String.Empty Then
+                            If User.Settings.SQLUser <> "" Then
                                 SQLUtente = User.Settings.SQLUser
                             End If
                             configurationDB = configurationDB.Replace("Integrated Security=SSPI;", "Password=" & User.Settings.SQLPassword & ";User ID=" & SQLUtente & ";")
@@ -597,7 +597,7 @@ Namespace Configuration
 
         Public Shared Function Initialize(ByVal arrivoDaMenuVellelio As Boolean, ByVal chiediAmbienteDiEsecuzione As Boolean) As String()
 
-            _arrivoDaMenuVellelio = True
+            _arrivoDaMenuVellelio = arrivoDaMenuVellelio
 
             _chiediAmbienteDiEsecuzione = chiediAmbienteDiEsecuzione
 
@@ -656,6 +656,11 @@ Namespace Configuration
                 '
                 User.LoadUserSettings(_settingsPath)
 
+                If User.Settings Is Nothing Then
+                    MessageBox.Show("Ci sono stati dei problemi durante il reperimento delle informazioni dal file di impostazioni '" & User.SettingsFileName & "'.", "Errore ( VellelioConfiguration - Initialize )", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Environment.Exit(-1)
+                End If
+
                 If _utenteForzatoAProgramma <> "" Then
                     If _utenteForzatoAProgramma.EndsWith("&") Then
                         If User.Settings.AliasUser <> "" Then
@@ -673,10 +678,6 @@ Namespace Configuration
 
                 If User.Settings.VideoFormsStyle = Enums.VideoFormsStyleEnum.XP Then
 
-                End If
-                If User.Settings Is Nothing Then
-                    MessageBox.Show("Ci sono stati dei problemi durante il reperimento delle informazioni dal file di impostazioni '" & User.SettingsFileName & "'.", "Errore ( VellelioConfiguration - Initialize )", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                    Environment.Exit(-1)
                 End If
                 User.RichiestiUserPasswordSQLManualmente = False
                 If User.Settings.AuthenticationType = Enums.AuthenticationTypeEnum.SQLServerAuthentication AndAlso
@@ -869,6 +870,7 @@ Namespace Configuration
                                         SettingsClass.Edit()
                                         Env.Reset()
                                     End If
+                                    selectExecutionEnvironmentForm.Dispose()
                                     Continue Do
                                 ElseIf risSelezione = DialogResult.OK Then
                                     DatabaseClass.databasesForExecutionEnvironmentInUse_Loaded = False
@@ -876,6 +878,7 @@ Namespace Configuration
                                     ' devo riselezionare il file di configurazione
                                     SettingsClass.Edit()
                                     Env.Reset()
+                                    selectExecutionEnvironmentForm.Dispose()
                                     Continue Do
                                 End If
 
@@ -902,10 +905,12 @@ Namespace Configuration
                                     ' In questo modo evito che venga settata la maschera dei parametri di configurazione 
                                     ' principali cmq, almeno fino ad ora, mi sembra che sia giusto 29.12.2014
                                     User.Name = selectExecutionEnvironmentForm.FdSelectedIdentity
+                                    selectExecutionEnvironmentForm.Dispose()
                                     Continue Do
 
                                 Else
                                     User.SetCurrentExecutionEnvironment(selectExecutionEnvironmentForm.FdSelectedExecutionEnvironment)
+                                    selectExecutionEnvironmentForm.Dispose()
                                 End If
 
                             Else
@@ -949,14 +954,15 @@ Namespace Configuration
 
                             If detailCfgUser.GetNomeUtenteInUsoInString() <> "" Then
 
+                                Dim ambienteDiEsecuzioneCorrente As String = User.CurrentExecutionEnvironment.Name
                                 User.Name = detailCfgUser.Row.NomeUtenteInUso
 
-                                If Not detailCfgUser.Read(User.Name, User.ActiveExecutionEnvironments(0).Name) Then
-                                    MsgBox_Fatto.Stop(Nothing, Traduci("L'utente shadow") & TraApici(User.Name, "'", "'", True) & CrLf() & Traduci("Per l'ambiente di esecuzione") & TraApici(User.ActiveExecutionEnvironments(0).Name, "'", "'", True) & CrLfDoppio() & Traduci("Non esiste nell'archivio 'CfgNomiUtenti_AmbientiDiEsecuzione' sul database 'SelveLia'"), Traduci("Errore") & "  ( VellelioConfiguration - Initialize )", True)
+                                If Not detailCfgUser.Read(User.Name, ambienteDiEsecuzioneCorrente) Then
+                                    MsgBox_Fatto.Stop(Nothing, Traduci("L'utente shadow") & TraApici(User.Name, "'", "'", True) & CrLf() & Traduci("Per l'ambiente di esecuzione") & TraApici(ambienteDiEsecuzioneCorrente, "'", "'", True) & CrLfDoppio() & Traduci("Non esiste nell'archivio 'CfgNomiUtenti_AmbientiDiEsecuzione' sul database 'SelveLia'"), Traduci("Errore") & "  ( VellelioConfiguration - Initialize )", True)
                                 End If
 
                                 If Not detailCfgUser.Row.AmbienteDiEsecuzioneInUso Then
-                                    MsgBox_Fatto.Stop(Nothing, Traduci("L'utente shadow") & TraApici(User.Name, "'", "'", True) & CrLf() & Traduci("Per l'ambiente di esecuzione") & TraApici(User.ActiveExecutionEnvironments(0).Name, "'", "'", True) & CrLfDoppio() & Traduci("Non è attualmente attivo"), Traduci("Errore") & "  ( VellelioConfiguration - Initialize )", True)
+                                    MsgBox_Fatto.Stop(Nothing, Traduci("L'utente shadow") & TraApici(User.Name, "'", "'", True) & CrLf() & Traduci("Per l'ambiente di esecuzione") & TraApici(ambienteDiEsecuzioneCorrente, "'", "'", True) & CrLfDoppio() & Traduci("Non è attualmente attivo"), Traduci("Errore") & "  ( VellelioConfiguration - Initialize )", True)
                                 End If
 
                                 User.ShadowUser = True
@@ -1740,9 +1746,9 @@ Namespace Configuration
                             _tutteLeProprieta(_tutteLeProprieta.Length - 1) = p.GetText(TextFormat.Mof)
                         End If
                         If Not escludiParametriProcessoCorrente AndAlso idDelTrovato <> idProcessoCorrente Then
-                            ReDim Preserve _parametri(_parametri.Length)
                             pathEseguibile = p.GetPropertyValue("ExecutablePath").ToString()
                             linea = p.GetPropertyValue("CommandLine").ToString()
+                            ReDim Preserve _parametri(_parametri.Length)
                             _parametri(_parametri.Length - 1) = linea.Replace(pathEseguibile, "").Replace("""""" & " ", "")
                         End If
                     End If
