@@ -17,8 +17,7 @@ Public Class Excel
         Try
 
             Dim strVersion As String = "\Excel.Application\CurVer"
-            Dim Reg As RegistryKey = Nothing
-            Reg = Registry.ClassesRoot.OpenSubKey(strVersion, False)
+            Using Reg As RegistryKey = Registry.ClassesRoot.OpenSubKey(strVersion, False)
 
             If Reg IsNot Nothing Then
 
@@ -58,6 +57,7 @@ Public Class Excel
                 Return -1
 
             End If
+            End Using
 
         Catch ex As Exception
 
