@@ -51,7 +51,7 @@ Public Class RegistroDiSistema
     End Property
 
     Public Function WriteValue(ParentKey As RegistryKey, SubKey As String, ValueName As String, Value As Object, Optional ByRef errorMessage As String = "") As Boolean
-        Dim _SubKey As RegistryKey
+        Dim _SubKey As RegistryKey = Nothing
         Try
             ' The key is opened writable and created only if it is missing, so an existing key
             ' keeps its other values. SetValue picks the registry type from the runtime type of
@@ -65,13 +65,15 @@ Public Class RegistroDiSistema
         Catch ex As Exception
             errorMessage = ex.Message
             WriteValue = False
+        Finally
+            If _SubKey IsNot Nothing Then _SubKey.Close()
         End Try
     End Function
 
     Public Function ReadValue(ParentKey As RegistryKey, SubKey As String, ValueName As String, ByRef Value As Object) As Boolean
-        Dim _SubKey As RegistryKey
+        Dim _SubKey As RegistryKey = Nothing
         Try
-            _SubKey = ParentKey.OpenSubKey(SubKey, True)
+            _SubKey = ParentKey.OpenSubKey(SubKey)
 
             If _SubKey Is Nothing Then
                 Throw New Exception("La Key del registro non esiste")
@@ -84,6 +86,8 @@ Public Class RegistroDiSistema
             ReadValue = True
         Catch ex As Exception
             ReadValue = False
+        Finally
+            If _SubKey IsNot Nothing Then _SubKey.Close()
         End Try
     End Function
 
@@ -117,7 +121,8 @@ Public Class RegistroDiSistema
 
     Public Function CreateSubKey(ParentKey As RegistryKey, SubKey As String, Optional ByRef errorMessage As String = "") As Boolean
         Try
-            ParentKey.CreateSubKey(SubKey)
+            Using _NewKey As RegistryKey = ParentKey.CreateSubKey(SubKey)
+            End Using
             Return True
         Catch ex As Exception
             errorMessage = ex.Message
@@ -132,6 +137,7 @@ Public Class RegistroDiSistema
             If _SubKey IsNot Nothing Then
                 ' strSubKeys is assigned only when True is returned.
                 strSubKeys = _SubKey.GetSubKeyNames()
+                _SubKey.Close()
                 Return True
             Else
                 Return False
@@ -149,6 +155,7 @@ Public Class RegistroDiSistema
             _SubKey = ParentKey.OpenSubKey(SubKey)
             If _SubKey IsNot Nothing Then
                 strSubValues = _SubKey.GetValueNames()
+                _SubKey.Close()
                 Return True
             Else
                 Return False
@@ -168,7 +175,7 @@ Public Class RegistroDiSistema
                 ReadValue(ParentKey, SubKey, strSubValues(i), value)
                 ' The stored value is upper-cased but the comparison is case-sensitive, so
                 ' valueForComparison only matches when given in upper case.
-                If value.ToString.ToUpper() = valueForComparison Then
+                If value IsNot Nothing AndAlso value.ToString.ToUpper() = valueForComparison Then
                     Return True
                 End If
             End If
@@ -308,7 +315,8 @@ Public Class RegistroDiSistema
                 ' Because a missing key counts as success, this also passes on a first install.
                 ' silentMode only hides the success box, so a failure here still shows its own
                 ' error.
-                If ExplorerExtensionSingleFileTypeUninstall(fileTypeSubKey, description, True) Then
+                ris = ExplorerExtensionSingleFileTypeUninstall(fileTypeSubKey, description, True)
+                If ris Then
 
                     Dim subKey As String = fileTypeSubKey & "\shell\"
                     ' Must match the path built in ExplorerExtensionSingleFileTypeUninstall, or
