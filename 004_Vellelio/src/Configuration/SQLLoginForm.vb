@@ -20,10 +20,10 @@ Public Class SQLLoginForm
             If arrPassword.Length = 2 Then
                 txtUtente.Text = arrPassword(0)
                 txtPassword.Text = arrPassword(1)
+                DialogResult = Windows.Forms.DialogResult.OK
+                Env.User.RichiestiUserPasswordSQLManualmente = True
+                Me.Close()
             End If
-            DialogResult = Windows.Forms.DialogResult.OK
-            Env.User.RichiestiUserPasswordSQLManualmente = True
-            Me.Close()
         End If
 
         If (txtUtente.Text = "") Then
