@@ -174,10 +174,10 @@ Public Class SelectExecutionEnvironmentForm
                     pnlIdentity.Visible = True
                     If (Not availableEnvironment.IsLastIdentityNull()) Then
                         cmbIdentity.SelectedValue = availableEnvironment.LastIdentity
-                        _selectedIdentity = cmbIdentity.SelectedValue.ToString()
+                        _selectedIdentity = If(cmbIdentity.SelectedValue Is Nothing, Env.User.Name, cmbIdentity.SelectedValue.ToString())
                     Else
                         cmbIdentity.SelectedValue = Env.User.Name
-                        _selectedIdentity = cmbIdentity.SelectedValue.ToString()
+                        _selectedIdentity = If(cmbIdentity.SelectedValue Is Nothing, Env.User.Name, cmbIdentity.SelectedValue.ToString())
                     End If
                     ' The bottom panel grows to make room for the identity panel above the
                     ' buttons; 112 is the height of the button strip alone.
