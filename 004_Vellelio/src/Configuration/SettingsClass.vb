@@ -267,6 +267,7 @@ Public Class SettingsClass
         If frm.ShowDialog = DialogResult.OK Then
             Save(frm.FdSettings, Env.User.SettingsFileName)
         End If
+        frm.Dispose()
     End Sub
 
     Public Shared Function ChangeServer(ByVal configurationFiles() As String, ByVal showEditConfigurationButton As Boolean) As DialogResult
@@ -282,6 +283,7 @@ Public Class SettingsClass
             ' "Vellelio310System.xml" is skipped.
             If Path.GetFileName(fileConfigurazione).IndexOf("Vellelio310System.xml#") = -1 Then Continue For
             frmConfig.FdSettings = Read(fileConfigurazione)
+            If frmConfig.FdSettings Is Nothing Then Continue For
             frmConfig.Name = System.IO.Path.GetFileName(fileConfigurazione)
             Dim lsvi As New ListViewItem(System.IO.Path.GetFileName(fileConfigurazione))
             ' The Tag keeps the full path that a double click reads. The Text keeps only the name,
@@ -293,6 +295,7 @@ Public Class SettingsClass
             frm.lsvScelta.Items.Add(lsvi)
         Next
         frm.lsvScelta.EndUpdate()
+        frmConfig.Dispose()
 
         Dim risultato As DialogResult = frm.ShowDialog()
         If risultato = DialogResult.OK Then
