@@ -134,6 +134,9 @@ Public Class SettingsForm
 
     Private Sub ReadVellelioUsers()
         Try
+            cmbUtentiVellelio.Items.Clear()
+            _owner = ""
+            grbSelezioneUtenti.Enabled = False
             ' With no server or database nothing is loaded and the user group stays disabled.
             If _settings.ServerName = "" OrElse _settings.ConfigurationDatabaseName = "" Then
                 Exit Sub
