@@ -67,7 +67,7 @@ Public Class UserClass
 
         _loadUserDataError = False
 
-        If reload = False AndAlso _userDataLoaded Then
+        If reload = False AndAlso _userDataLoaded AndAlso Name = _previousName Then
             Exit Sub
         End If
 
@@ -151,7 +151,7 @@ Public Class UserClass
         End If
         Dim row As New FdCfgNomiUtenti_AmbientiDiEsecuzione(Env.ConfigurationDatabase, Me._dstMain.CfgNomiUtenti_AmbientiDiEsecuzione)
         row.LoadByPrimaryKeys(Name, Nothing)
-        If row.Find(Name, CurrentExecutionEnvironment.Name) Then
+        If CurrentExecutionEnvironment IsNot Nothing AndAlso row.Find(Name, CurrentExecutionEnvironment.Name) Then
             row.Row.AmbienteDiEsecuzioneInUso = False
         End If
         If row.Find(Name, executionEnvironment) Then
@@ -173,12 +173,13 @@ Public Class UserClass
     ''' </summary>
     Public Function CurrentExecutionEnvironmentChange(ByVal executionEnvironment As String) As Boolean
 
-        SetCurrentExecutionEnvironment(executionEnvironment)
+        If Not SetCurrentExecutionEnvironment(executionEnvironment) Then Return False
         Env._isInitialized = False
         Env.User._userDataLoaded = False
         Env.User._previousName = ""
         DatabaseClass.databasesForExecutionEnvironmentInUse_Loaded = False
         Env.Initialize(executionEnvironment, False)
+        Return True
     End Function
     Public Function FindEnvironment(ByVal executionEnvironment As String) As UserSchema.UserExecutionEnvironmentsRow
         LoadUserData()
