@@ -23,7 +23,7 @@ Public Class FdDatabaseExtraClass
 
         Dim databaseDaConnettereEffettivamente As String
         databaseDaConnettereEffettivamente = databaseEffettivo & suffissoExtra
-        connectionStringOriginal = connectionStringOriginal.Replace("=" & databaseEffettivo & ";", "=" & databaseDaConnettereEffettivamente & ";")
+        connectionStringOriginal = connectionStringOriginal.Remove(connectionStringOriginal.ToUpper.IndexOf("INITIAL CATALOG=") + 16, databaseEffettivo.Length).Insert(connectionStringOriginal.ToUpper.IndexOf("INITIAL CATALOG=") + 16, databaseDaConnettereEffettivamente)
 
         If (FdDatabaseIsAvailableClass.Check(connectionStringOriginal, False) = False) Then
             Environment.Exit(1)
