@@ -276,6 +276,7 @@ Friend Class FdMessageBoxForm
         ' Double-clicking cancels the auto-push for the rest of this dialog's life.
         _autoPushButtonWaitMilliseconds = 0
         _autoPushButtonShowMessage = False
+        Me.SetMessage(0)
 
         txtMessage.Text = lblMessage.Text
         lblMessage.Visible = False
