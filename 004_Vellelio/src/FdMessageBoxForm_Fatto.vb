@@ -174,8 +174,6 @@ Friend Class FdMessageBoxForm_Fatto
 		Next
 		If MsgBox_Fatto.AutoSize Then
 			FdConfiguration.DialogSize = MsgBox_Fatto.SetAutosize(Me, lblMessage, lblMessage.Text)
-		Else
-			FdConfiguration.DialogSize = MsgBox_Fatto.DefaultDialogSize
 		End If
 		Size = FdConfiguration.DialogSize
 	End Sub
@@ -273,8 +271,6 @@ Friend Class FdMessageBoxForm_Fatto
 		txtMessage.Visible = True
 		If MsgBox_Fatto.AutoSize Then
 			FdConfiguration.DialogSize = MsgBox_Fatto.SetAutosize(Me, txtMessage, txtMessage.Text)
-		Else
-			FdConfiguration.DialogSize = MsgBox_Fatto.DefaultDialogSize
 		End If
 		Me.Width = FdConfiguration.DialogSize.Width
 		Me.Height = FdConfiguration.DialogSize.Height
@@ -293,8 +289,6 @@ Friend Class FdMessageBoxForm_Fatto
 		txtMessage.Visible = False
 		If MsgBox_Fatto.AutoSize Then
 			FdConfiguration.DialogSize = MsgBox_Fatto.SetAutosize(Me, lblMessage, lblMessage.Text)
-		Else
-			FdConfiguration.DialogSize = MsgBox_Fatto.DefaultDialogSize
 		End If
 		Me.Width = FdConfiguration.DialogSize.Width
 		Me.Height = FdConfiguration.DialogSize.Height

@@ -660,7 +660,7 @@ Partial Public Class MsgBox_Fatto
     ''' Buttons was never assigned passes Nothing.
     ''' </summary>
     Public Shared Function MessageBox(ByVal owner As IWin32Window, ByVal config As Configuration) As DialogResult
-        Return PrivateMessageBox(owner, config.Message, config.Title, config.Buttons, config.Image, config.MessageFont, config.ButtonFont, config.ButtonSize, DefaultDialogSize)
+        Return PrivateMessageBox(owner, config.Message, config.Title, config.Buttons, config.Image, config.MessageFont, config.ButtonFont, config.ButtonSize, If(config.DialogSize.IsEmpty, DefaultDialogSize, config.DialogSize))
     End Function
 
     ''' <summary>
