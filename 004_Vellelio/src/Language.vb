@@ -6,10 +6,12 @@ Public Class Language
 
 	Shared lingueFrasiTradotte As New SelveLia.DB.FdLingueFrasiTradotte(Configuration.Env.ConfigurationDatabase, Configuration.Env.ConfigurationDataset.LingueFrasiTradotte)
 	''' <summary>
-	''' Translate loads the cache once, for the language of the first call that needs it; Change
-	''' reloads it.
+	''' Translate loads the cache for the language of the call that needs it, and reloads it when
+	''' that language differs; Change reloads it.
 	''' </summary>
 	Shared lingueFrasiTradotteLoaded As Boolean = False
+	Shared lingueFrasiTradotteLanguage As String = ""
+	Shared inTranslateErrorMessage As Boolean = False
 	Public Shared lingue As New SelveLia.DB.FdLingue(Configuration.Env.ConfigurationDatabase, Configuration.Env.ConfigurationDataset.Lingue)
 
     Shared righe As DataRow()
@@ -23,9 +25,11 @@ Public Class Language
         Try
             If language = "" Then language = Configuration.Env.LanguageUsed
             If language = "IT" Then Return phrase
-            If Not lingueFrasiTradotteLoaded Then
+            If Not lingueFrasiTradotteLoaded OrElse language <> lingueFrasiTradotteLanguage Then
+                lingueFrasiTradotte.Table.Clear()
                 lingueFrasiTradotte.LoadByPrimaryKeys(language, Nothing)
                 lingueFrasiTradotteLoaded = True
+                lingueFrasiTradotteLanguage = language
             End If
 
             Try
@@ -132,6 +136,9 @@ Public Class Language
 	''' Non-blocking warning; its own text also goes through Translate.
 	''' </summary>
 	Friend Shared Sub TranslateErrorMessage(phrase As String, ex As Exception)
+		If inTranslateErrorMessage Then Return
+		inTranslateErrorMessage = True
+		Try
 		Dim msg As String
 		msg = Translate("Il numero di parametri, per l'attualizzazione del messaggio:") & Shortcut.CrLf & "('" & phrase & "')"
 		msg = msg & Shortcut.CrLf() & Translate("non sono sufficenti (errore di programmazione non bloccante)")
@@ -139,6 +146,9 @@ Public Class Language
 		msg = msg & Shortcut.CrLf & ex.Message
 
 		MsgBox_Fatto.Warning(Nothing, msg, False)
+		Finally
+			inTranslateErrorMessage = False
+		End Try
     End Sub
 
 #Region "Mantis 1718: Mem. acquisita per uso pagine web e desktop"
@@ -158,10 +168,12 @@ Public Class Language
 
         'Provvede subito a svuotare le traduzioni in cache, che verranno caricate con la prossima richiesta
         lingueFrasiTradotte.Table.Clear()
+        lingueFrasiTradotteLoaded = False
 		' "IT" needs no table, so the cache stays empty.
 		If language <> "IT" Then
 			lingueFrasiTradotte.LoadByPrimaryKeys(language, Nothing)
 			lingueFrasiTradotteLoaded = True
+			lingueFrasiTradotteLanguage = language
 		End If
 
         If persistent Then
@@ -176,6 +188,7 @@ Public Class Language
             usersConfig.Commit()
 
         End If
+        Return True
     End Function
 #End Region
 
