@@ -36,8 +36,9 @@ Public Class FdResetSpoolAllPrinterClass
         For Each oFiles In FilesToDelete
             ' This runs after the stop loop, so the spooler is not holding the queued files while
             ' they are deleted.
-            oFiles.Delete()
-            nFiles = nFiles + 1
+            If oFiles.Delete() = 0 Then
+                nFiles = nFiles + 1
+            End If
         Next
 
         ' Avvio di nuovo lo spooler
@@ -50,7 +51,7 @@ Public Class FdResetSpoolAllPrinterClass
 
         ' Each queued job leaves two files in the spool folder, so 6 deleted files are reported as
         ' 3 reports.
-        nFiles = nFiles / 2
+        nFiles = (nFiles + 1) \ 2
 
         If nFiles = 0 Then
             MsgBox_Fatto.Information(frm, Traduci("Funzione") & TraApici("FdResetSpoolAllPrinterClass.ResetSpool") & CrLf() & _
