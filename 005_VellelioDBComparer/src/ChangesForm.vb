@@ -151,7 +151,7 @@ Public Class ChangesForm
             actionCount = Me.AdAlignViews()
         End If
 
-        If actionCount >= 0 Then
+        If actionCount > 0 Then
             Me.AdRefreshCurrentTab()
         End If
     End Sub
@@ -177,10 +177,10 @@ Public Class ChangesForm
             ElseIf Me.tbcAlign.SelectedTab Is Me.tbpViews Then
                 Me.AdFillGenericListView(Me.lsvViews, Me.dstChanges.Views)
             End If
-            Me.btnAction.Enabled = (Me.tbcAlign.SelectedIndex = 0)
-            Me.btnAlignDestination.Enabled = (Me.tbcAlign.SelectedIndex = 0)
-            Me.btnCopy.Enabled = (Me.tbcAlign.SelectedIndex = 0)
-            Me.btnDetail.Enabled = (Me.tbcAlign.SelectedIndex = 0)
+            Me.btnAction.Enabled = (Me.tbcAlign.SelectedIndex >= 0)
+            Me.btnAlignDestination.Enabled = (Me.tbcAlign.SelectedIndex >= 0)
+            Me.btnCopy.Enabled = (Me.tbcAlign.SelectedIndex >= 0)
+            Me.btnDetail.Enabled = (Me.tbcAlign.SelectedIndex >= 0)
 
             ' This is hidden on every tab change and reappears only when a modified table is
             ' selected in the destination list.
@@ -611,6 +611,7 @@ Public Class ChangesForm
                 ' Length -1 is not valid in a CREATE TABLE statement, so it is turned back into
                 ' max, e.g. "[varchar] (-1)" becomes "[varchar] (max)".
                 Dim strSp As String = sbScriptTable.ToString.Replace("[varchar] (-1)", "[varchar] (max)")
+                strSp = strSp.Replace("[nvarchar] (-1)", "[nvarchar] (max)")
                 strSp = strSp.Replace("[varbinary] (-1)", "[varbinary] (max)")
                 destDb.ExecuteImmediate(strSp, SQLDMO.SQLDMO_EXEC_TYPE.SQLDMOExec_Default, System.Reflection.Missing.Value)
                 sb.Append(" - Action: CREATED")
