@@ -233,7 +233,7 @@ Public Class Common
 
         For i As Int32 = 0 To databaseObjectList.Count - 1
             Dim rowFilter As String = datasetDettList.OggettoNomeColumn.ColumnName & "='"
-            rowFilter &= databaseObjectList(i).OggettoNome & "' AND "
+            rowFilter &= Replace(databaseObjectList(i).OggettoNome, "'", "''") & "' AND "
             rowFilter &= datasetDettList.OggettoTipoColumn.ColumnName & "='"
             rowFilter &= databaseObjectList(i).OggettoTipo & "'"
 
