@@ -258,6 +258,7 @@ Public Class DatabaseComparerControl
                     ' The alignment step runs only if the dialog reports the databases as
                     ' identical after review.
                     If CType(changesForm, ChangesForm).IsDatabaseIdentical Then AdOnCompareCorrectlyTerminate()
+                    changesForm.Dispose()
                 End If
             End If
         End If
