@@ -192,16 +192,22 @@ Public Class DatabaseConnectionControl
     End Function
 
     Private Sub txtUserSource_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtUserSource.TextChanged
+        _existDatabase = False
+        _connectionString = ""
         RaiseEvent AdConnectionInvalid(Me)
     End Sub
 
     Private Sub txtPasswordSource_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPasswordSource.TextChanged
+        _existDatabase = False
+        _connectionString = ""
         RaiseEvent AdConnectionInvalid(Me)
     End Sub
 
     Private Sub btnDisconnectSource_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDisconnectSource.Click
         _DAInfo.Server.DisConnect()
         cmbServerSource.Text = String.Empty
+        btnDisconnectSource.Enabled = False
+        _existDatabase = False
 
     End Sub
 
@@ -216,6 +222,7 @@ Public Class DatabaseConnectionControl
     End Sub
     Public Function AdConnection() As Boolean
         btnConnectionVerifySource.PerformClick()
+        Return _existDatabase
     End Function
     Public Sub AdInitializeControl()
         Dim servers As Object()
