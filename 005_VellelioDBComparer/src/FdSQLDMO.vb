@@ -72,9 +72,9 @@ Partial Public Class FdSQLDMO
         End If
 
         Try
-            ' As in CreateDatabase, processes are ended both after removal and after a failure.
-            server.Databases.Item(databaseName).Remove()
+            ' Processes are ended before removal and also after a failure.
             ProcessKill(databaseName, server)
+            server.Databases.Item(databaseName).Remove()
         Catch ex As Exception
             ProcessKill(databaseName, server)
             errorMessage = ex.Message
@@ -289,7 +289,15 @@ Partial Public Class FdSQLDMO
             Return False
         End Try
 
-        If Not IsDBUser(dmoServer, dataBaseName) Then
+        Dim isUser As Boolean
+        Try
+            isUser = IsDBUser(dmoServer, dataBaseName)
+        Catch
+            dmoServer.DisConnect()
+            Throw
+        End Try
+
+        If Not isUser Then
             Dim userName As String = dmoServer.Login
             ' On denial the connection is always closed, whatever closeConnection says.
             dmoServer.DisConnect()
@@ -328,10 +336,11 @@ Partial Public Class FdSQLDMO
                 Case "Password"
                     server.Password = nameValuePairs(intCounter + 1)
 
-                Case "Persist Security Info"
-                    ' The setting is inverted: "False" selects Windows authentication and "True"
-                    ' selects SQL authentication. A value that is not a boolean makes CBool throw.
-                    server.LoginSecure = Not CBool(nameValuePairs(intCounter + 1))
+                Case "Integrated Security"
+                    ' "True", "Yes" or "SSPI" selects Windows authentication; otherwise SQL
+                    ' authentication is used.
+                    Dim secureValue As String = nameValuePairs(intCounter + 1).Trim()
+                    server.LoginSecure = String.Compare(secureValue, "SSPI", True) = 0 OrElse String.Compare(secureValue, "True", True) = 0 OrElse String.Compare(secureValue, "Yes", True) = 0
             End Select
         Next
 
@@ -373,7 +382,11 @@ Partial Public Class FdSQLDMO
     Public Shared Sub ProcessKill(connectionstring As String)
         Dim databaseName As String = GetDatabaseName(connectionstring)
         Dim server As SQLServer2 = GetSQLDMOServerObject(connectionstring)
-        ProcessKill(databaseName, server)
+        Try
+            ProcessKill(databaseName, server)
+        Finally
+            server.DisConnect()
+        End Try
     End Sub
 
     ''' <summary>
@@ -398,11 +411,12 @@ Partial Public Class FdSQLDMO
             End If
         Next
 
-        For intCounterR As Integer = 1 To serverSQL.EnumProcesses.Rows
+        Dim processes As SQLDMO.QueryResults = serverSQL.EnumProcesses()
+        For intCounterR As Integer = 1 To processes.Rows
             ' A failure on one row is swallowed so the remaining processes are still handled.
             Try
-                If serverSQL.EnumProcesses.GetColumnString(intCounterR, dbid) = databaseName Then
-                    serverSQL.KillProcess(serverSQL.EnumProcesses.GetColumnLong(intCounterR, spid))
+                If processes.GetColumnString(intCounterR, dbid) = databaseName Then
+                    serverSQL.KillProcess(processes.GetColumnLong(intCounterR, spid))
                 End If
             Catch ex As Exception
                 'Quando non riesce ad uccidere un processo
