@@ -252,7 +252,10 @@ Public Class ScriptClass
         ' 1\r\n############FunzioniFisseClass.EsecuzioneComando(StringaComando)" ends up as the
         ' header line, a blank line, StringaComando = "CREATE VIEW V AS" & Vellelio.CrLf,
         ' StringaComando &= "SELECT 1" & Vellelio.CrLf, then the EsecuzioneComando call. The later
-        ' replacements match text this step produces, so it must run first.
+        ' replacements match text this step produces, so it must run before them. Quotes in the
+        ' scripted text are doubled first, except the one that opens each first assignment.
+        script.Replace("""", """""")
+        script.Replace(_firstRow.Replace("""", """"""), _firstRow)
         script.Replace(vbCrLf, lastRow & firstSow)
         ' A marker at the very start of a generated line is the one placed before the command
         ' call. That line's empty StringaComando &= " prefix is swapped for plain indentation.
@@ -320,7 +323,7 @@ Public Class ScriptClass
                     If String.Compare(foreignKey.ReferencedTable, "[dbo].[" & table.Name & "]", True) = 0 Then
                         script.Append("IF  EXISTS (SELECT * FROM sys.foreign_keys WHERE object_id = OBJECT_ID(N'[dbo].[" & _
                                       foreignKey.Name & "]') AND parent_object_id = OBJECT_ID(N'[dbo].[" & _
-                                      table.Name & "]'))" & vbCrLf)
+                                      otherTable.Name & "]'))" & vbCrLf)
                         script.Append(CType(otherTable.Keys.Item(foreignKey.Name), Key).Script(SQLDMO_SCRIPT_TYPE.SQLDMOScript_Drops))
                     End If
                 Next
