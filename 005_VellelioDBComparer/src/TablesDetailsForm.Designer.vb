@@ -580,8 +580,8 @@ Partial Class TablesDetailsForm
         '
         'tbpTriggers
         '
-        Me.tbpTriggers.Controls.Add(Me.Splitter1)
         Me.tbpTriggers.Controls.Add(Me.cntTriggersDestination)
+        Me.tbpTriggers.Controls.Add(Me.Splitter1)
         Me.tbpTriggers.Controls.Add(Me.cntTriggersSource)
         Me.tbpTriggers.Controls.Add(Me.grbLegendaTriggers)
         Me.tbpTriggers.Location = New System.Drawing.Point(4, 22)
