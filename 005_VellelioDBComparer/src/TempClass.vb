@@ -34,22 +34,30 @@ Public Class TempClass
 
         dwRet = SQLAllocEnv(henv)
         dwRet = SQLAllocHandle(SQL_HANDLE_DBC, henv, hdbc)
+        Try
         dwRet = SQLBrowseConnect(hdbc, szConnStrIn, Len(szConnStrIn), _
-                sSQLServers, Len(sSQLServers) + 2, dwStrLen)
+                sSQLServers, Len(sSQLServers), dwStrLen)
 
         ' dwStrLen is the length the driver wrote, so the space padding is dropped before parsing.
         sSQLServers = Left(sSQLServers, dwStrLen)
         ' The offset 8 is the length of "Server={", so the text starts just after the brace.
-        sSQLServers = Mid(sSQLServers, InStr(1, sSQLServers, "Server={") + 8, _
-                InStr(1, sSQLServers, "}") - (InStr(1, sSQLServers, "Server={") + 8))
+        Dim iStart As Integer = InStr(1, sSQLServers, "Server={") + 8
+        Dim iLen As Integer = InStr(1, sSQLServers, "}") - iStart
+        If iStart > 8 AndAlso iLen >= 0 Then
+            sSQLServers = Mid(sSQLServers, iStart, iLen)
+        Else
+            sSQLServers = ""
+        End If
 
         GetSQLServers = sSQLServers
+        Finally
 
         ' The handles are released in reverse order of allocation: the connection first, then the
         ' environment.
         dwRet = SQLDisconnect(hdbc)
         dwRet = SQLFreeConnect(hdbc)
         dwRet = SQLFreeEnv(henv)
+        End Try
 
     End Function
 
