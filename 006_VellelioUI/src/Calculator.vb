@@ -287,7 +287,6 @@ Partial Public Class Calculator
             Else
                 operation = "T"
                 lblInputFormattato.Text = doubleToStringFormatted(valHolder1)
-                valHolder1 = 0
                 valHolder2 = 0
                 AddPreviousValue(lblInputFormattato.Text, "T")
             End If
@@ -362,8 +361,8 @@ Partial Public Class Calculator
         If lblInputFormattato.Text = "" Then
             lblInputFormattato.Text &= "0" & cmdDecimal.Text : hasDecimal = True : changes = True
         End If
-        ' A second comma is never appended.
-        If lblInputFormattato.Text.IndexOf(",") = -1 Then
+        ' A second separator is never appended.
+        If lblInputFormattato.Text.IndexOf(cmdDecimal.Text) = -1 Then
             lblInputFormattato.Text &= cmdDecimal.Text
             hasDecimal = True
             changes = True
@@ -537,11 +536,12 @@ Partial Public Class Calculator
         ' bare separator. With a comma decimal separator, 1234.5 gives "1.234,500000000" and then
         ' "1.234,5", and 7 gives "7". Values are rounded to nine decimals.
         strInput = input.ToString("#,##0.000000000")
-        If strInput.IndexOf(",") <> -1 Then
+        Dim decSep As String = NumberFormatInfo.CurrentInfo.NumberDecimalSeparator
+        If strInput.IndexOf(decSep) <> -1 Then
             Do While strInput.EndsWith("0")
                 strInput = strInput.Substring(0, strInput.Length - 1)
             Loop
-            If strInput.EndsWith(",") Then
+            If strInput.EndsWith(decSep) Then
                 strInput = strInput.Substring(0, strInput.Length - 1)
             End If
         End If
