@@ -77,6 +77,11 @@ Public Class CatturaPorzioneDiSchermoFullImageForm
         ' Stop tracking before the modal dialogs below, so mouse moves no longer draw frames.
         _canDrawSelectionShape = False
 
+        ' Erase the last frame so it is not copied into the capture.
+        If Not _lastSelectionShapeRect.IsEmpty Then
+            ControlPaint.DrawReversibleFrame(_lastSelectionShapeRect, DirectCast(sender, System.Windows.Forms.Control).BackColor, FrameStyle.Dashed)
+        End If
+
         m_bmDesktop = RectangleImage()
 
         If m_bmDesktop Is Nothing Then
@@ -91,6 +96,8 @@ Public Class CatturaPorzioneDiSchermoFullImageForm
                     ' zero-length array instead of Nothing.
                     ReDim Preserve m_bmDesktop_vettore(m_bmDesktop_vettore.Length)
                     m_bmDesktop_vettore(m_bmDesktop_vettore.Length - 1) = RectangleImage()
+                    ' The frame is already erased, so the next drag must not erase it again.
+                    _lastSelectionShapeRect = Rectangle.Empty
 
                     ' Answering yes keeps the overlay open for another drag, and the captures so
                     ' far stay in the array.
@@ -110,7 +117,9 @@ Public Class CatturaPorzioneDiSchermoFullImageForm
                                     m_bmDesktop = CombineImage(m_bmDesktop_vettore(0), m_bmDesktop_vettore(1))
                                 Else
                                     'otherwise combine the previous one with the next image
+                                    Dim bmPrecedente As Bitmap = m_bmDesktop
                                     m_bmDesktop = CombineImage(m_bmDesktop, m_bmDesktop_vettore(p))
+                                    bmPrecedente.Dispose()
                                 End If
                             Next
                             System.Windows.Forms.Clipboard.SetDataObject(m_bmDesktop.Clone)
@@ -147,6 +156,7 @@ Public Class CatturaPorzioneDiSchermoFullImageForm
                             ' The helper receives the enum member name as its only argument.
                             prg.StartInfo.Arguments = Common.Base.CatchScreenOperativityEnum.Print.ToString
                             prg.Start()
+                            prg.Dispose()
                         End If
                     End If
 
@@ -251,6 +261,7 @@ Public Class CatturaPorzioneDiSchermoFullImageForm
 
         ' The HDC must be released before the Graphics or the bitmap is used again.
         cGraph.ReleaseHdc(cHDC)
+        cGraph.Dispose()
 
         'now release the DC handle
         ReleaseDC(deskWndw, deskHDC)
