@@ -526,9 +526,8 @@ Public Module Base
             End If
         End If
         If setDateOnly Then
-            ' Drops the time by formatting as dd/MM/yyyy and parsing back with CDate. This relies
-            ' on the current culture reading day before month.
-            dtp.Value = CDate(dtp.Value.ToString("dd/MM/yyyy"))
+            ' Drops the time and keeps the date part.
+            dtp.Value = dtp.Value.Date
         End If
 
     End Sub
@@ -553,8 +552,8 @@ Public Module Base
             row(columnName) = Convert.ChangeType(dtp.Value, dataType)
 
         End If
-        If setDateOnly Then
-            row(columnName) = CDate(CDate(row(columnName)).ToString("dd/MM/yyyy"))
+        If setDateOnly AndAlso Not IsDBNull(row(columnName)) Then
+            row(columnName) = CDate(row(columnName)).Date
         End If
 
     End Sub
@@ -718,6 +717,7 @@ Public Module Base
             ' LoadDataRow with True accepts changes, so the loaded rows are Unchanged.
             newTable.LoadDataRow(di.ItemArray, True)
         Next
+        objcommand.Dispose()
 
         combo.DataSource = newTable
         combo.ValueMember = valueMember
@@ -1635,7 +1635,7 @@ Fine:
             ElseIf result = System.Windows.Forms.DialogResult.Abort Then
                 returnedValue = Nothing
             End If
-            If dialog IsNot Nothing AndAlso dialog.IsDisposed Then
+            If dialog IsNot Nothing AndAlso Not dialog.IsDisposed Then
                 dialog.Dispose()
                 dialog = Nothing
             End If
@@ -2324,6 +2324,7 @@ Fine:
         Dim SizeOfText As System.Drawing.SizeF = g.MeasureString(testo, fnt)
         g.Dispose()
         bmp.Dispose()
+        fnt.Dispose()
 
         ' Takes the ceiling of the measured width, then adds percentualeDiAumento percent. 100.2
         ' gives 101, and with the default 5% gives 106.05, rounded to 106.
@@ -2644,13 +2645,15 @@ ReplaceAll:
         Dim lbl As FdLabelExt
         Dim gdi As Graphics
         Dim sz As SizeF
+        Dim fmt As New StringFormat(StringFormat.GenericDefault)
+        fmt.FormatFlags = fmt.FormatFlags Or StringFormatFlags.MeasureTrailingSpaces
 
         lbl = New FdLabelExt()
         lbl.Text = "".PadRight(labelLength, "$"c)
 
         gdi = lbl.CreateGraphics
 
-        sz = gdi.MeasureString(phrase, MsgBox_Fatto.DefaultMessageFont)
+        sz = gdi.MeasureString(phrase, MsgBox_Fatto.DefaultMessageFont, New PointF(0, 0), fmt)
 
         ' Appends tabs until the phrase is at least as wide as labelLength "$" characters in the
         ' message font. A labelLength of 0 returns the phrase unchanged.
@@ -2658,8 +2661,12 @@ ReplaceAll:
 
             phrase &= vbTab 'aggiungo un TAB
 
-            sz = gdi.MeasureString(phrase, MsgBox_Fatto.DefaultMessageFont)
+            sz = gdi.MeasureString(phrase, MsgBox_Fatto.DefaultMessageFont, New PointF(0, 0), fmt)
         End While
+
+        fmt.Dispose()
+        gdi.Dispose()
+        lbl.Dispose()
 
         Return phrase
     End Function
@@ -2689,7 +2696,7 @@ ReplaceAll:
                                                                             .Product = CType(System.Attribute.GetCustomAttribute(files, GetType(System.Reflection.AssemblyProductAttribute)), System.Reflection.AssemblyProductAttribute).Product, _
                                                                             .Copyright = CType(System.Attribute.GetCustomAttribute(files, GetType(System.Reflection.AssemblyCopyrightAttribute)), System.Reflection.AssemblyCopyrightAttribute).Copyright, _
                                                                             .Trademark = CType(System.Attribute.GetCustomAttribute(files, GetType(System.Reflection.AssemblyTrademarkAttribute)), System.Reflection.AssemblyTrademarkAttribute).Trademark, _
-                                                                            .Version = CType(System.Attribute.GetCustomAttribute(files, GetType(System.Reflection.AssemblyVersionAttribute)), System.Reflection.AssemblyVersionAttribute).Version}
+                                                                            .Version = files.GetName().Version.ToString()}
             Catch ex As Exception
                 ' If any attribute is missing, its CType gives Nothing and reading the property
                 ' throws, so the whole call lands here. Return Nothing from a structure function
