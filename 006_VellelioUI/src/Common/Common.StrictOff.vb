@@ -66,6 +66,9 @@ Public Module CommonStrictOff
 
         Catch ex As Exception
             MsgBox_Fatto.Stop(Nothing, Traduci("Funzione 'FdViewTempVellelioCreation'") & CrLfDoppio() & Traduci("Errore in ricreazione vista temporanea") & TraApici(viewName, "'", "'", True) & CrLfDoppio() & ex.Message, True)
+        Finally
+            If cmdNonQuery IsNot Nothing Then cmdNonQuery.Dispose()
+            If cmdQuery IsNot Nothing Then cmdQuery.Dispose()
         End Try
 
         Return viewName
