@@ -49,10 +49,12 @@ Namespace Common
             For i As Integer = 0 To testo.Length - 1
                 bitmapVettore(i) = New Bitmap(larghezzaImmagine, altezzaImmagine)
                 ' The shared graphic now targets this bitmap, and later measurements reuse it.
+                If graphic IsNot Nothing Then graphic.Dispose()
                 graphic = Graphics.FromImage(bitmapVettore(i))
                 height = CInt(graphic.MeasureString(testo(i), fontCorretto).Height)
                 y = CInt((altezzaImmagine - height) / 2)
                 graphic.Clear(colorBackground)
+                If brush IsNot Nothing Then brush.Dispose()
                 brush = New SolidBrush(colorFore)
                 graphic.DrawString(testo(i), fontCorretto, brush, 0, y)
             Next
@@ -94,6 +96,7 @@ Namespace Common
         ''' Stops at the first line that exceeds either limit.
         ''' </summary>
         Private Shared Function MisuraStringheInPixelSeCiStanno(ByRef testo() As String, ByVal font As Font, ByVal Punti As Integer, ByVal maxPixelWidth As Integer, ByVal maxPixelHeight As Integer, ByVal togliUltimoCarattere As Boolean) As Boolean
+            If fontCorretto IsNot Nothing Then fontCorretto.Dispose()
             fontCorretto = New Font(font.FontFamily, Punti, font.Style)
             For i As Integer = 0 To testo.Length - 1
                 ' misuro la dimensione con un uso un minimo di ridimensionamento della colonna
@@ -142,8 +145,9 @@ Namespace Common
         Public Shared Sub SetNotifyIconFromImage(ByVal imageSource As System.Drawing.Image, ByRef notifyIcon As System.Windows.Forms.NotifyIcon)
             Dim bm As New System.Drawing.Bitmap(imageSource)
             Dim handleIconImage As IntPtr = bm.GetHicon()
+            bm.Dispose()
             Dim iconImage As System.Drawing.Icon = System.Drawing.Icon.FromHandle(handleIconImage)
-            notifyIcon.Icon = iconImage
+            notifyIcon.Icon = CType(iconImage.Clone(), System.Drawing.Icon)
             Call ImagesClass.DestroyIcon(iconImage.Handle)
         End Sub
 
