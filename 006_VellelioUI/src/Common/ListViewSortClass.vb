@@ -28,8 +28,8 @@ Public Class ListViewSortClass
     Private Function Confronto(ByVal x As String, ByVal y As String) As Integer
         ' verifico se si tratta di numeri oppure date; in caso contrario è lecito effettuare un confronto su stringa
         If IsNumeric(x) And IsNumeric(y) Then
-            Dim xVal As Double = Val(x)
-            Return xVal.CompareTo(Val(y))
+            Dim xVal As Double = CDbl(x)
+            Return xVal.CompareTo(CDbl(y))
         ElseIf IsDate(x) And IsDate(y) Then
             Dim xTime As DateTime = DateTime.Parse(x)
             Return xTime.CompareTo(DateTime.Parse(y))
