@@ -20,7 +20,7 @@ Public Class MathClass
 		decInStringa = inValue.ToString("000000000000000000.000000000000000000")
 
 		'estraggo la posizione del carattere relativo al separatore delle decimali (se non c'è allora non ci sono decimali)
-		posizionePuntoDecimale = decInStringa.IndexOf(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.CurrencyDecimalSeparator)
+		posizionePuntoDecimale = decInStringa.IndexOf(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator)
 
 		'PUNTO CRUCIALE:la sostituzione viene eseguita proprio in questo passaggio.
 		'tramite substring prendo dal carattere iniziale (0) fino al carattere in posizionePuntoDecimale (escluso)
