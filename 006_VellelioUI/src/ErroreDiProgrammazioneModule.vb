@@ -8,6 +8,7 @@ Public Module ErroreDiProgrammazioneModule
     frmErrore.stack = ex.StackTrace
     ' Modal, so the caller waits until the dialog is closed.
     frmErrore.ShowDialog()
+    frmErrore.Dispose()
   End Sub
 
 End Module
