@@ -70,8 +70,9 @@ Public Class EventsManager
     End Function
 
     ''' <summary>
-    ''' The match is a case-insensitive substring test, so "Click" also matches a field such as
-    ''' "EventDoubleClick" and several keys may come back. Base types are searched only when the
+    ''' The match compares the whole field name, ignoring case and underscores, with "event" put
+    ''' before or after the event name, so "Click" does not match a field such as
+    ''' "EventDoubleClick". Base types are searched only when the
     ''' current type has no match at all.
     ''' </summary>
     Private Function GetEventsIDField(ByVal objType As Type, ByVal eventName As String) As Reflection.FieldInfo()
@@ -80,7 +81,9 @@ Public Class EventsManager
         Dim objCurField As Reflection.FieldInfo
 
         For Each objCurField In aFields
-            If objCurField.Name.ToLower().IndexOf("event") <> -1 AndAlso objCurField.Name.ToLower().IndexOf(eventName.ToLower()) <> -1 Then
+            Dim curName As String = objCurField.Name.ToLower().Replace("_", "")
+            Dim evName As String = eventName.ToLower()
+            If curName = "event" & evName OrElse curName = evName & "event" OrElse curName = "s" & evName & "event" Then
                 ReDim Preserve aRetFields(aRetFields.Length)
                 aRetFields(aRetFields.Length - 1) = objCurField
             End If
