@@ -116,6 +116,10 @@ Public Class FdButtonExt
                 iterationTimer.Dispose()
                 iterationTimer = Nothing
             End If
+            If Not tooltip Is Nothing Then
+                tooltip.Dispose()
+                tooltip = Nothing
+            End If
         End If
         MyBase.Dispose(disposing)
     End Sub
@@ -194,6 +198,8 @@ Public Class FdButtonExt
             iterationTimer.Stop()
         End If
         MyBase.OnMouseUp(mevent)
+        ' Any click raised by this release has already run; clear a suppression it did not consume.
+        _isValidButtonClick = True
     End Sub
 
     Private Sub itarationTimer_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles iterationTimer.Tick
