@@ -77,7 +77,7 @@ Public Class FdComboBoxExt
         Set(ByVal Value As System.Drawing.Color)
             If Not _enabledBackcolor.Equals(Value) Then
                 _enabledBackcolor = Value
-                MyBase.BackColor = _enabledBackcolor
+                If _Enabled Then MyBase.BackColor = _enabledBackcolor
             End If
         End Set
     End Property
