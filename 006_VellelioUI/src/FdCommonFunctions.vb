@@ -35,6 +35,7 @@ Public Class FdCommonFunctions
             cnt.Text = Shortcut.Traduci(originalText)
             toolTipExt.SetToolTip(cnt, cnt.Text)
             AddHandler FdLanguageForm.LanguageChanged, AddressOf ReTranslate
+            AddHandler cnt.Disposed, AddressOf OwnerDisposed
             owner = cnt
             traduced = True
         End If
@@ -47,6 +48,13 @@ Public Class FdCommonFunctions
 
         owner.Text = Vellelio.Shortcut.Traduci(originalText)
         toolTipExt.SetToolTip(owner, owner.Text)
+
+    End Sub
+
+    Private Sub OwnerDisposed(ByVal sender As Object, ByVal e As EventArgs)
+
+        RemoveHandler FdLanguageForm.LanguageChanged, AddressOf ReTranslate
+        toolTipExt.Dispose()
 
     End Sub
 #End Region
