@@ -167,6 +167,7 @@ Public Class FdConfigEditorBaseForm
     ''' </summary>
     Private Sub tlbMain_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles tlbMain.MouseDown
         Dim iterStarted As Boolean = False
+        _invalidateButtonClick = False
         If e.Button = Windows.Forms.MouseButtons.Left Then
             If tbbMoveUp.Rectangle.Left <= e.X AndAlso e.X <= tbbMoveUp.Rectangle.Right Then
                 If tbbMoveUp.Rectangle.Top <= e.Y AndAlso e.Y <= tbbMoveUp.Rectangle.Bottom Then
