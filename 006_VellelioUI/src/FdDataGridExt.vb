@@ -44,9 +44,9 @@ Public Class FdDataGridExt
 
         'Controllo se un TableStyle con mapping name condiviso o con identico nome esiste già
         For Each ts In TableStyles
-            ' A match on either the site name or the grid's DataMember is enough to abort, so no
+            ' A match on either the site name or the current mapping name is enough to abort, so no
             ' second style with that mapping is ever added.
-            If ts.Site.Name = nomeDGTS Or ts.MappingName = DataMember Then
+            If ts.Site.Name = nomeDGTS Or ts.MappingName = mappingName Then
                 MsgBox_Fatto.Warning(Nothing, Shortcut.Traduci("Nel DataGrid esiste già un TableStyle col nome") + " " + ts.Site.Name + " " + _
                            Shortcut.Traduci("avente MappingName") + " = " + ts.MappingName, False)
                 Exit Sub
