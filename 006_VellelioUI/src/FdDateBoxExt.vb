@@ -22,6 +22,7 @@ Public Class FdDateBoxExt : Inherits FdTextBoxBase
     Private _maxLengthManualSet As Boolean = False
     Private _disableMouseRightExtension As Boolean = False
     Private _disableDoubleClickExtension As Boolean = False
+    Private _separatorTyped As Boolean = False
 
 #End Region
 #Region "Properties"
@@ -334,7 +335,7 @@ Public Class FdDateBoxExt : Inherits FdTextBoxBase
         ' path.
         If Not Me.ReadOnly AndAlso e.Button = MouseButtons.Middle Then
             If Not _disableMouseRightExtension Then
-                Dim CalendarEditor As New FdCalendarEditorForm
+                Using CalendarEditor As New FdCalendarEditorForm
                 Try
                     ' The editor copies TopMost so it is not hidden behind a topmost owner
                     ' form. If the top-level control is not a Form, the cast fails and the
@@ -367,6 +368,7 @@ Public Class FdDateBoxExt : Inherits FdTextBoxBase
                         Me.GetType.BaseType.GetField("_FdModified", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic).SetValue(Me, True)
                     End If
                 End If
+                End Using
             End If
         End If
     End Sub
@@ -397,12 +399,18 @@ Public Class FdDateBoxExt : Inherits FdTextBoxBase
         'Raise dell'evento derivato
         RaiseEvent FdKeyDown(Me, e)
     End Sub
+    Protected Overrides Sub OnKeyPress(ByVal e As System.Windows.Forms.KeyPressEventArgs)
+        _separatorTyped = (e.KeyChar = "/"c OrElse e.KeyChar = "-"c)
+        MyBase.OnKeyPress(e)
+    End Sub
     Protected Overrides Sub OnKeyUp(ByVal e As System.Windows.Forms.KeyEventArgs)
         MyBase.OnKeyUp(e)
+        Dim separatorTyped As Boolean = _separatorTyped
+        _separatorTyped = False
         Try
-            ' This runs on every key release until the flag is set. It asks once for each of
+            ' This runs on key releases after typing '/' or '-' until the flag is set. It asks once for each of
             ' '/' and '-' found in the text, so text holding both can prompt twice.
-            If Not configuration.Env.User.MessageDateShowed Then
+            If separatorTyped AndAlso Not configuration.Env.User.MessageDateShowed Then
                 For Each ch As Char In "/-".ToCharArray
                     If Not Me.Text.IndexOf(ch) = -1 Then
                         Dim txtMsg As String = Shortcut.Traduci("ATTENZIONE! non è necessario scrivere la data per esteso utilizzando i caratteri ") & "/-" & Shortcut.CrLfDoppio & _
@@ -474,13 +482,12 @@ Public Class FdDateBoxExt : Inherits FdTextBoxBase
                 Dim bnd As Binding = DataBindings(0)
                 If Not bnd.BindingManagerBase Is Nothing Then
                     Dim dt As DataTable
-                    ' IsSubclassOf is false for a plain DataSet or DataTable instance, so only
-                    ' derived types get here. The DataSet branch uses BindingPath as the table
-                    ' name.
-                    If bnd.DataSource.GetType.IsSubclassOf(GetType(DataSet)) Then
+                    ' Plain and derived DataSet or DataTable instances both get here. The
+                    ' DataSet branch uses BindingPath as the table name.
+                    If TypeOf bnd.DataSource Is DataSet Then
                         'Confermo il bind con il Dataset e recupero la tabella
                         dt = CType(bnd.DataSource, DataSet).Tables(bnd.BindingMemberInfo.BindingPath)
-                    ElseIf bnd.DataSource.GetType.IsSubclassOf(GetType(DataTable)) Then
+                    ElseIf TypeOf bnd.DataSource Is DataTable Then
                         'Confermo il bind con la Tableview
                         dt = CType(DataBindings(0).DataSource, DataTable)
                     Else
