@@ -195,10 +195,17 @@ Public Class FdDecimalBoxExt
 		ElseIf Me.SelectedText.Length = Me.Text.Length Then
 			''tutto il testo e' selezionato
 			''sostituisce alla selezione corrente il carattere pigiato.
+			Dim oldText As String = Me.Text
+			Dim wasModified As Boolean = Me.Modified
 			Me.Text = ""
-			' The text was cleared above, so the key is judged against empty text. It stays
-			' cleared even when the key is refused.
+			' The text was cleared above, so the key is judged against empty text. It is
+			' put back when the key is refused.
 			FdOnKeyPress(Me, _FdScale, _FdPrecision, e)
+			If e.Handled Then
+				MyBase.Text = oldText
+				Me.SelectAll()
+				Me.Modified = wasModified
+			End If
 
 		Else
 			''un intervalo di testo e' selezionato
@@ -559,7 +566,7 @@ Public Class FdDecimalBoxExt
 			End If
 
 			''Formatta il testo come u-dato numerico.
-			Dim n As Decimal = Convert.ToDecimal(value)
+			Dim n As Decimal = CDec(value)
 			Return n.ToString(formatString)
 
 		Catch ex As Exception
@@ -621,12 +628,13 @@ Public Class FdDecimalBoxExt
 	End Sub
 
 	Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
+		MyBase.OnMouseDown(e)
 		If e.Button = MouseButtons.Middle Then
 			''rilevato pulsante destro. -- Modificato in MIDDLE conflitto. 2007-09-06
 
 			If Not _disableMouseRightExtension And Not _disableCalculator Then
 				''Gestione della calcolatrice.
-				Dim f As New FdCalculatorForm
+				Using f As New FdCalculatorForm
 
 				' TopLevelControl may not be a Form. Any failure leaves the calculator with its
 				' own TopMost.
@@ -651,9 +659,12 @@ Public Class FdDecimalBoxExt
 						''Imposta il valore restituito.
 						Dim str As String = f.FdValue.ToString
 						Dim SignIndex As Integer = -1
-						' The length counts the sign and the separator too, so fewer than
-						' FdPrecision digits may fit.
-						If str.Length > _FdPrecision Then
+						Dim cutLength As Integer = str.Length
+						SignIndex = str.IndexOf(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator)
+						If SignIndex <> -1 Then cutLength = Math.Min(str.Length, SignIndex + 1 + _FdScale)
+						' The length, after cutting to FdScale decimals, counts the sign and the
+						' separator too, so fewer than FdPrecision digits may fit.
+						If cutLength > _FdPrecision Then
 							''Non è possibile visualizzare il valore.
 							MsgBox_Fatto.Warning(Nothing, Shortcut.Traduci("Il valore calcolato non può essere contenuto nel campo, perchè troppo grande"), False)
 							Exit Sub
@@ -686,6 +697,7 @@ Public Class FdDecimalBoxExt
 						Me.GetType().BaseType.GetField("_FdModified", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public).SetValue(Me, True)
 					End If
 				End If
+				End Using
 			End If
 		End If
 	End Sub
