@@ -280,8 +280,7 @@ Public Class FdDecimalSearchControl
         lblScattered.Left = txtTo.Right
 
         ' The filter follows the range text, compared as strings, so "1" and "1.0" give CF_BETWEEN
-        ' rather than CF_EQUAL. When both boxes are empty, the filter is reset only if the change
-        ' came from a range box. Other senders leave the previous filter in place.
+        ' rather than CF_EQUAL. When both boxes are empty, the filter is reset.
         If txtFrom.Text <> String.Empty AndAlso txtTo.Text <> String.Empty Then
             If txtFrom.Text = txtTo.Text Then
                 _filter = ControlFilter.CF_EQUAL
@@ -292,7 +291,7 @@ Public Class FdDecimalSearchControl
             _filter = ControlFilter.CF_FROM
         ElseIf txtFrom.Text = String.Empty AndAlso txtTo.Text <> String.Empty Then
             _filter = ControlFilter.CF_TO
-        ElseIf sender Is txtFrom Or sender Is txtTo Then
+        Else
             _filter = ControlFilter.CF_NONE
         End If
     End Sub
@@ -318,11 +317,19 @@ Public Class FdDecimalSearchControl
 
         select_from = ""
         select_to = ""
-        If txtFrom.Text <> String.Empty Then
+        If txtFrom.Text.ToUpper = "NULL" Then
+            _filter = ControlFilter.CF_IS_NULL
+        ElseIf txtFrom.Text.ToUpper = "!NULL" Then
+            _filter = ControlFilter.CF_IS_NOT_NULL
+        ElseIf txtFrom.Text <> String.Empty Then
             Dim val As Decimal = CDec(txtFrom.Text)
             select_from = val.ToString(CultureInfo.InvariantCulture)
         End If
-        If txtTo.Text <> String.Empty Then
+        If txtTo.Text.ToUpper = "NULL" Then
+            _filter = ControlFilter.CF_IS_NULL
+        ElseIf txtTo.Text.ToUpper = "!NULL" Then
+            _filter = ControlFilter.CF_IS_NOT_NULL
+        ElseIf txtTo.Text <> String.Empty Then
             Dim val As Decimal = CDec(txtTo.Text)
             select_to = val.ToString(CultureInfo.InvariantCulture)
         End If
@@ -361,7 +368,9 @@ Public Class FdDecimalSearchControl
                         strNumbers = strNumbers & valore.ToString(CultureInfo.InvariantCulture)
                     End If
                 Next
-                Return " " & FdColumnName & " " & negazione & " IN ( " & strNumbers & " ) "
+                If strNumbers <> "" Then
+                    Return " " & FdColumnName & " " & negazione & " IN ( " & strNumbers & " ) "
+                End If
             End If
         End If
 
