@@ -123,6 +123,7 @@ Public Class FdDropDownButtonForm
             Dim path As GraphicsPath = Me.GetRoundedRectanglePath(rect)
             Dim gradientBrush As Brush = SystemBrushes.ActiveCaption
             g.FillPath(gradientBrush, path)
+            path.Dispose()
 
             'disegno il testo
             Dim textBrush As Brush = SystemBrushes.ActiveCaptionText
@@ -138,6 +139,7 @@ Public Class FdDropDownButtonForm
             Dim path As GraphicsPath = Me.GetRoundedRectanglePath(rect)
             Dim gradientBrush As Brush = SystemBrushes.ControlLight
             g.FillPath(gradientBrush, path)
+            path.Dispose()
 
             ' drawStandardText
             Dim textBrush As Brush = SystemBrushes.WindowText
