@@ -153,16 +153,20 @@ Partial Public Class FdDropDownTextBoxForm
 
     Private Sub FdFillItemValori(ByVal item As ListViewItem, ByVal values() As Object)
         Dim indiceColonna As Int32
+        Dim indiceDato As Int32
+        Dim fdColonna As FdColumnHeaderEx
         For indiceColonna = 0 To item.SubItems.Count - 1
-            ' Cells are filled by position, so list column i shows ItemArray(i). List columns
-            ' beyond the row's values stay empty.
-            If values.Length - 1 < indiceColonna Then
-                Exit Sub
+            ' Cells are filled by column name, so each list column shows the value of its own
+            ' table column. List columns without a matching value stay empty.
+            fdColonna = CType(lsvMain.Columns(indiceColonna), FdColumnHeaderEx)
+            indiceDato = _tableSource.Columns.IndexOf(fdColonna.FdColumnName)
+            If indiceDato < 0 OrElse values.Length - 1 < indiceDato Then
+                Continue For
             End If
-            If values(indiceColonna) Is DBNull.Value Then
+            If values(indiceDato) Is DBNull.Value Then
                 item.SubItems(indiceColonna).Text = String.Empty
             Else
-                item.SubItems(indiceColonna).Text = CStr(values(indiceColonna))
+                item.SubItems(indiceColonna).Text = CStr(values(indiceDato))
 
             End If
         Next
@@ -265,6 +269,9 @@ Partial Public Class FdDropDownTextBoxForm
             If SendMessage(lsvMain.Handle, LVM_GETCOLUMN, gridColumn.Index, lvc) = True Then
 
                 columnConfig = _config.ColumnConfigs.FindByColumnName(gridColumn.FdColumnName)
+                If columnConfig Is Nothing Then
+                    Continue For
+                End If
                 ' iOrder is the display position after any header drag by the user, not the
                 ' creation index.
                 columnConfig.Index = lvc.iOrder
@@ -346,7 +353,7 @@ Partial Public Class FdDropDownTextBoxForm
         ElseIf e.KeyCode = Keys.Up Then
             ' KeyUp runs after the list has already moved the selection, so the index seen
             ' here is the new one.
-            If lsvMain.SelectedIndices(0) = 0 Then
+            If lsvMain.SelectedIndices.Count > 0 AndAlso lsvMain.SelectedIndices(0) = 0 Then
                 '# La listview è posizionata nella prima riga e quindi 
                 '# l'utente che preme la freccia in alto si sta spostando  
                 '# nel testbox pertanto metto il focus su di esso
