@@ -17,7 +17,7 @@ Public Class FdExcelExt
     ' Zero-based: "A" gives 0 and "AB" gives 1 + 26 = 27; an empty label also gives 0.
     For i As Integer = 0 To etichettaColonna.Length - 1
       Lettera = etichettaColonna.ToUpper.Substring(etichettaColonna.Length - 1 - i, 1)
-      Numero += Codice.IndexOf(Lettera) + Codice.Length * i
+      Numero += (Codice.IndexOf(Lettera) + If(i = 0, 0, 1)) * CInt(Codice.Length ^ i)
     Next
     Return Numero
   End Function
@@ -87,10 +87,10 @@ Public Class FdExcelExt
       If Not silenzioso Then
         If MsgBox_Fatto.Question(Nothing, Shortcut.Traduci("Per proseguire tutti i processi 'Excel' verranno chiusi (senza salvare).") & Shortcut.CrLfDoppio & Shortcut.Traduci("Sei certo di voler proseguire?"), MsgBox_Fatto.QuestionBoxDefaultButton.No) = DialogResult.No Then Return False
       End If
-      ' Unsaved work in every excel process is lost; False comes only when the user declines.
+      ' Unsaved work in every excel process of this session is lost; False comes only when the user declines.
       Dim processi As Process() = Process.GetProcessesByName("excel")
       For Each proc As Process In processi
-        proc.Kill()
+        If proc.SessionId = Process.GetCurrentProcess().SessionId Then proc.Kill()
       Next
     End If
     Return True
