@@ -270,12 +270,12 @@ Public Class FdExtensionBaseForm
             If result = DialogResult.OK Then
                 ' The automatic choice always resolves to today's date.
                 If FormWorkdate.chkWorkdateAutomatica.Checked Then FormWorkdate.dtpWorkdateIn.FdValue = Today
-                stpMainWorkdate.Text = FormWorkdate.dtpWorkdateIn.FdValue.ToShortDateString
                 Try
-                    ' The panel text is already updated, even if WorkdateChange fails and the
-                    ' error is swallowed.
+                    ' The panel text is updated only after WorkdateChange succeeds.
                     Env.WorkdateChange(FormWorkdate.dtpWorkdateIn.FdValue, FormWorkdate.chkWorkdateAutomatica.Checked, Me)
+                    stpMainWorkdate.Text = FormWorkdate.dtpWorkdateIn.FdValue.ToShortDateString
                 Catch ex As Exception
+                    MsgBox_Fatto.Information(Me, ex.Message)
                 End Try
             ElseIf result = DialogResult.Yes Then
                 Threading.Thread.Sleep(200) 'Rallenta la cattura dello schermo per ottenere più tempo per poter ridisegnare il form (Non so perchè non ho il bitmap del form che mi copre lo schermo)
@@ -285,6 +285,8 @@ Public Class FdExtensionBaseForm
                 FormCatturaSchermo.pcbImmagine.Image = CType(screenImage.Clone, Image)
                 FormCatturaSchermo.Multiselect = FormWorkdate.chkMultiSelect.Checked
                 FormCatturaSchermo.ShowDialog()
+                FormCatturaSchermo.Dispose()
+                screenImage.Dispose()
             End If
             FormWorkdate.Dispose()
             FormWorkdate = Nothing
@@ -322,6 +324,7 @@ Public Class FdExtensionBaseForm
                 Case FdSaveVideoSettingsForm.RispostaEnum.Copia
                     SetFormFieldsCopyXMLFromUser(FormSaveSettings.cmbUtenti.Text)
             End Select
+            FormSaveSettings.Dispose()
         ElseIf e.StatusBarPanel Is stpMainCustom Then
             RaiseEvent FdStatusBarCustomPanelClik()
         End If
@@ -756,8 +759,8 @@ Public Class FdExtensionBaseForm
                     PopupManagementClass.FdVisualizzaPopupBase(Me, "Framework Vellelio", "Applicazione Vellelio (Avviso all'utente)", "Impostazione campi a video", "I campi a video sono stati impostati con quelli precedentemente salvati", 15, 3000, False, False, False, PopupManagementClass.FdColoriPopUpEnum.Verde)
                 End If
                 ' The icon is read from the manifest resource "savedataRed.ico". It is kept in a
-                ' Shared field, so every instance points at the most recently loaded icon.
-                _iconSaveDataRed = New Icon(Reflection.Assembly.GetExecutingAssembly.GetManifestResourceStream("savedataRed.ico"))
+                ' Shared field, so every instance shares one icon loaded once.
+                If _iconSaveDataRed Is Nothing Then _iconSaveDataRed = New Icon(Reflection.Assembly.GetExecutingAssembly.GetManifestResourceStream("savedataRed.ico"))
                 If Not _iconSaveDataRed Is Nothing Then
                     stpMainSaveData.Icon = _iconSaveDataRed
                     stpMainSaveData.ToolTipText = "Impostazioni a video lette da salvataggio, premere qui per salvare di nuovo"
@@ -906,6 +909,7 @@ Public Class FdExtensionBaseForm
         If _formDataStructure Is Nothing Then Exit Sub
         Dim controlStructure As FdSaveFormDataControlStructure = Nothing
         For Each ctrl As Control In ctrls
+            controlStructure = Nothing
             ' Saving skips only FdSearchControl. Labels, buttons and the status bar are written
             ' too, but restore ignores them.
             If Not ctrl.GetType Is GetType(FdSearchControl) Then
@@ -976,7 +980,7 @@ Public Class FdExtensionBaseForm
                         controlStructure = New FdSaveFormDataControlStructure(ctrl.Name, ctrl.GetType.Name, ctrl.Parent.Name, ctrl.Text)
                     End If
                 End If
-                _formDataStructure.Controls.Add(controlStructure)
+                If Not controlStructure Is Nothing Then _formDataStructure.Controls.Add(controlStructure)
             End If
         Next
     End Sub
@@ -1086,6 +1090,7 @@ Public Class FdExtensionBaseForm
         ' The bitmap DC is released before the bitmap is used, and every GetDC is paired with
         ' ReleaseDC. The caller owns the returned bitmap.
         captureGraphics.ReleaseHdc(captureHdc)
+        captureGraphics.Dispose()
         ReleaseDC(hWndDesktop, hDDC)
 
         Return outputBitmap
