@@ -57,8 +57,8 @@ Public Class FdFullTextSearchControl
         If (Me.chkAllWords.Checked AndAlso Me.txtAllWords.Text <> String.Empty) Then
             'Elabora All Words
 
-            parole = Me.txtAllWords.Text.Trim.Replace("  ", " ").Split( _
-                New Char() {" "c})
+            parole = Me.txtAllWords.Text.Trim.Replace("""", """""").Replace("  ", " ").Split( _
+                New Char() {" "c}, System.StringSplitOptions.RemoveEmptyEntries)
 
             sql.Append("CONTAINS(" + Me.FdColumnName + ", ' ")
 
@@ -73,8 +73,8 @@ Public Class FdFullTextSearchControl
 
         If (Me.chkNotWord.Checked AndAlso Me.txtNotWord.Text <> String.Empty) Then
             'Elabora Not One Word
-            parole = Me.txtNotWord.Text.Trim.Replace("  ", " ").Split( _
-                New Char() {" "c})
+            parole = Me.txtNotWord.Text.Trim.Replace("""", """""").Replace("  ", " ").Split( _
+                New Char() {" "c}, System.StringSplitOptions.RemoveEmptyEntries)
 
             If sql.Length > 0 Then
                 If Me.cmbNotWord.SelectedIndex = 0 Then
@@ -96,8 +96,8 @@ Public Class FdFullTextSearchControl
 
         If (Me.chkOneWord.Checked AndAlso Me.txtOneWord.Text <> String.Empty) Then
             'Elabora One Word
-            parole = Me.txtOneWord.Text.Trim.Replace("  ", " ").Split( _
-                New Char() {" "c})
+            parole = Me.txtOneWord.Text.Trim.Replace("""", """""").Replace("  ", " ").Split( _
+                New Char() {" "c}, System.StringSplitOptions.RemoveEmptyEntries)
 
             If sql.Length > 0 Then
                 If Me.cmbOneWord.SelectedIndex = 0 Then
@@ -128,7 +128,7 @@ Public Class FdFullTextSearchControl
                 End If
             End If
 
-            Dim frase As String = Me.txtPhrase.Text.Trim.Replace("'", "''")
+            Dim frase As String = Me.txtPhrase.Text.Trim.Replace("'", "''").Replace("""", """""")
 
             sql.Append("CONTAINS(" + Me.FdColumnName + ", ' """ + frase + """ ')")
 
@@ -145,7 +145,7 @@ Public Class FdFullTextSearchControl
                 End If
             End If
 
-            Dim frase As String = Me.txtNotPhrase.Text.Trim.Replace("'", "''")
+            Dim frase As String = Me.txtNotPhrase.Text.Trim.Replace("'", "''").Replace("""", """""")
 
             sql.Append("NOT CONTAINS(" + Me.FdColumnName + ", ' """ + frase + """ ')")
 
@@ -178,6 +178,8 @@ Public Class FdFullTextSearchControl
 
         Me.cmbOneWord.SelectedIndex = 0
         Me.cmbPhrase.SelectedIndex = 0
+
+        MyBase.OnLoad(e)
     End Sub
 
 #End Region
