@@ -106,7 +106,7 @@ Friend Class FdInputControlBase
         End Get
         Set(ByVal Value As String)
             ' Button visibility is not refreshed here. It changes on the next FdUpdateUI,
-            ' which runs on resize or when FdLabelWidth is set.
+            ' which runs on handle creation, on resize or when FdLabelWidth is set.
             _searchTableName = Value
         End Set
     End Property
@@ -153,6 +153,11 @@ Friend Class FdInputControlBase
         ' Resize can fire while the control is still being built, before a handle exists.
         If Not Me.IsHandleCreated Then Exit Sub
         FdUpdateUI(sender)
+    End Sub
+
+    Protected Overrides Sub OnHandleCreated(ByVal e As EventArgs)
+        MyBase.OnHandleCreated(e)
+        FdUpdateUI(Me)
     End Sub
 
     Private Sub btnSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearch.Click
