@@ -33,8 +33,8 @@ Partial Public Class FdLanguageForm
         Try
 
 
-            ' A null SelectedValue throws here and the error is swallowed, so nothing changes, but
-            ' the dialog still closes with OK.
+            ' A null SelectedValue throws here; the error is logged, nothing changes and the
+            ' dialog stays open.
             Env.LanguageUsed = cmbLanguage.SelectedValue.ToString
 
 
@@ -45,7 +45,9 @@ Partial Public Class FdLanguageForm
             RaiseEvent LanguageChanged(Me, EventArgs.Empty)
 
         Catch ex As Exception
-            'qui non facciamo neanche l'log se qualcosa va storto
+            'se qualcosa va storto registriamo l'errore e il dialogo resta aperto
+            System.Diagnostics.Trace.TraceError(ex.ToString())
+            Me.DialogResult = System.Windows.Forms.DialogResult.None
 
         End Try
     End Sub
