@@ -56,8 +56,15 @@ Public Class FdMailExt
         corpo = testoComposto.Substring(posStart + "<CORPO>".Length, posEnd - posStart - "<CORPO>".Length)
       End If
     End If
-    NewMail(destinatario, cc, soggetto, corpo)
+    NewMail(destinatario, cc, CodificaPerMailto(soggetto), CodificaPerMailto(corpo))
   End Sub
+
+  ''' <summary>
+  ''' Codifica i caratteri che troncherebbero o spezzerebbero un valore dell'indirizzo mailto
+  ''' </summary>
+  Private Shared Function CodificaPerMailto(ByVal testo As String) As String
+    Return testo.Replace("%", "%25").Replace("&", "%26").Replace("#", "%23").Replace(vbCr, "%0D").Replace(vbLf, "%0A")
+  End Function
 
   ''' <summary>
   ''' Creazione nuova email
