@@ -280,7 +280,7 @@ Partial Public Class FdMultilineEditorForm
     End Sub
 
 #Region "   Controllo txtNote"
-    Private Sub txtNote_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtNoteRich.KeyPress
+    Private Sub txtNote_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtNote.KeyPress
         ' Verifica se la lunghezza del testo supera il valore massimo 
         ' ammesso (es. di solito 50 caratteri). Se il testo è pieno, 
         ' mando un beep alla pressione dei tasti
@@ -382,6 +382,7 @@ Partial Public Class FdMultilineEditorForm
                     ' For example, an RTF cell whose visible text is "Hello" is shown as "(Testo
                     ' formattato) Hello".
                     cntSearch.lsvSearchResults.Items(i).SubItems(descrizionecolumn).Text = "(Testo formattato) " & rtb.Text
+                    rtb.Dispose()
                 End If
             Next
             Me.txtNoteRich.Focus()
@@ -419,7 +420,7 @@ Partial Public Class FdMultilineEditorForm
         ElseIf (menuText = MenuAggiungiTestoText) Then
             ' Existing text gets the new description after a line break. Empty text is simply
             ' replaced.
-            If txtNote.Text <> "" Or txtNoteRich.Rtf <> "" Then
+            If txtNote.Text <> "" Or txtNoteRich.Text <> "" Then
                 ' Controllo se l'editor è di tipo richtext
                 If (Me._textIsRichtext = True) Then
                 Else
@@ -502,6 +503,7 @@ Partial Public Class FdMultilineEditorForm
         Me._textIsRichtext = True
 
         Try
+            Dim primaImportazione As Boolean = Me._firstImport
             ' The two "Inserisci testo" and "Aggiungi testo" menu items are added only here. That
             ' keeps them from being duplicated on later imports.
             If Me._firstImport = True Then
@@ -534,6 +536,7 @@ Partial Public Class FdMultilineEditorForm
                 Me.cntSearch.FdDatabase = Me._importaDescrizioneDBRichtext
                 Me.cntSearch.FdDataset = Me._importaDescrizioneDSTRichtext
                 Me.cntSearch.FdTableName = Me._importaDescrizioneNomeTabellaRichtext
+                Me._firstImport = False
             End If
             ' The configuration is read again on every import. This brings back the settings that
             ' FdHideSearchComponent saved the last time the panel was hidden.
@@ -548,13 +551,13 @@ Partial Public Class FdMultilineEditorForm
             Me._mustHideSearchComponent = True
             ' On the first import no search is started here. From then on, a search runs only when
             ' the saved configuration asks for FindOnStart.
-            If Me._firstImport = False Then
+            If primaImportazione = False Then
                 If Me.cntSearch.FdConfiguration.FindOnStart Then
                     Me.cntSearch.FdPerformSearch(False, False)
                 End If
             End If
-            ' This is reached only when the body did not throw. After a failure _firstImport stays
-            ' True and the next press tries the setup again.
+            ' After a failure before the setup completes, _firstImport stays True and the next
+            ' press tries the setup again.
             Me._firstImport = False
         Catch ex As Exception
             MsgBox.Error(Me, " Si è verificato un errore durante la lettura dei dati" + Vellelio.Shortcut.CrLf() + ex.Message, False)
