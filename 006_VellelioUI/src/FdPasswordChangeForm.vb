@@ -38,8 +38,11 @@ Public Class FdPasswordChangeForm
             MsgBox_Fatto.AutoSize = True
             If Result = 0 Then
                 MsgBox_Fatto.Information(frm, Vellelio.Shortcut.Traduci("La password è stata cambiato con successo"))
-            Else
+            ElseIf Result = 86 Then
+                ' ERROR_INVALID_PASSWORD: the old password is wrong.
                 MsgBox_Fatto.Warning(frm, Vellelio.Shortcut.Traduci("Errore!") & Vellelio.Shortcut.CrLfDoppio & Vellelio.Shortcut.Traduci("La vecchia password non è corretta"), False)
+            Else
+                MsgBox_Fatto.Warning(frm, Vellelio.Shortcut.Traduci("Errore!") & Vellelio.Shortcut.CrLfDoppio & New System.ComponentModel.Win32Exception(Result).Message & " (" & Result.ToString() & ")", False)
             End If
         End Sub
     End Class
