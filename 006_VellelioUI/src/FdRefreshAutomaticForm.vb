@@ -37,6 +37,7 @@ Public Class FdRefreshAutomaticForm
             ' Cancelling keeps focus in the field, so the user cannot move on until the value is
             ' corrected.
             e.Cancel = True
+            Exit Sub
         End If
 
         ' Zero means refreshing is disabled, so it is exempt; any other value below 5, such as 3,
