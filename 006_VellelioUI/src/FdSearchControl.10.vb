@@ -281,12 +281,13 @@ EsciCiSiamo:
 		Else
 			' la label si adatta alla grandezza della stringa
 			Dim g As Graphics = lblInterruzioneCerca.CreateGraphics
-			lblInterruzioneCerca.Width = g.MeasureString(frase, lblInterruzioneCerca.Font).Width
+			lblInterruzioneCerca.Width = g.MeasureString(lblInterruzioneCerca.Text, lblInterruzioneCerca.Font).Width
+			g.Dispose()
 		End If
 		' Centres the label horizontally. For example, a control 800 wide with a label 200 wide
 		' gives Left = 300.
 		lblInterruzioneCerca.Left = (Me.Width - lblInterruzioneCerca.Width) / 2
-		lblInterruzioneCerca.Top = Me.Top + ((Me.Bottom - Me.Top) - lblInterruzioneCerca.Height / 2) / 2
+		lblInterruzioneCerca.Top = (Me.Height - lblInterruzioneCerca.Height) / 2
 
 		lblInterruzioneCerca.Visible = True
 		lblInterruzioneCerca.BringToFront()
@@ -521,9 +522,9 @@ EsciCiSiamo:
 					End If
 				End If
 			Catch ex As SystemException
-				' After a SystemException is reported, execution continues to FdModifyBefore and
-				' the editor.
+				' After a SystemException is reported, the sub exits without opening the editor.
 				FdErroreDiProgrammazione(ex)
+				Exit Sub
 			End Try
 		End If
 
