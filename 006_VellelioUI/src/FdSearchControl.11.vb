@@ -165,6 +165,10 @@ Partial Public Class FdSearchControl
             End If
 
         Catch Ex As Data.FdDatabaseCommitException
+            For Each it As ListViewItem In lsvSearchResults.SelectedItems
+                Dim r As DataRow = CType(it.Tag, DataRow)
+                If r.RowState = DataRowState.Deleted Then r.RejectChanges()
+            Next
             Vellelio.MsgBox_Fatto.Warning(Nothing, Ex.Message, False)
             ' True reports a failed commit; other exceptions only show the message and raise no
             ' FdDeleteCommitAfter.
