@@ -82,14 +82,16 @@ Partial Public Class FdSearchControl
             ' A middle click sums the hovered column before FdCellClick is raised.
             Case Windows.Forms.MouseButtons.Middle : Me.ultimoClick = ButtonClickEnum.Middle : Me.SommaValoriColonna()
         End Select
+        Dim row As DataRow = Nothing
         Try
             ' The index comes from the last click that hit a row. An index out of range throws
             ' and FdCellClick is not raised.
-            Dim row As DataRow = FdRows(_ultimaRigaMouseDown)
-            RaiseEvent FdCellClick(Me, New FdRowClickEventArgs(row, _ultimaRigaMouseDown, _ultimaColonnaMouseDown, _ultimoNomeColonnaMouseDown))
+            row = FdRows(_ultimaRigaMouseDown)
         Catch ex As Exception
             ' non serve segnalarlo: la selezione è stata cancellata
+            Exit Sub
         End Try
+        RaiseEvent FdCellClick(Me, New FdRowClickEventArgs(row, _ultimaRigaMouseDown, _ultimaColonnaMouseDown, _ultimoNomeColonnaMouseDown))
     End Sub
 
     ''' <summary>
@@ -499,6 +501,7 @@ Partial Public Class FdSearchControl
         For Each c As DataColumn In tabellaDipendenteOriginale.PrimaryKey
             If Not rigaOriginale.Table.Columns.Contains(c.ColumnName) Then
                 MsgBox_Fatto.Error(Me.ParentForm, Traduci("Errore di programmazione. Impossibile visualizzare lo storico della tabella") & TraApici(tabella, "'", "'", True) & Traduci("poichè la struttura della stessa non è valida"), False)
+                RipristinaNomiColonne(rigaOriginale.Table)
                 Exit Sub
             End If
         Next
@@ -506,11 +509,22 @@ Partial Public Class FdSearchControl
         fhs.FdSourceRow = rigaOriginale
         fhs.FdOriginalTable = tabellaDipendenteOriginale
         'Reperisce il reference corretto (Rimpiazzando il database tra /Initial Catalog= e ;)
-        Dim firstIndex As Integer = setStorico.ToLower.IndexOf("initial catalog=")
+        Dim chiaveCatalogo As String = "initial catalog="
+        Dim firstIndex As Integer = setStorico.ToLower.IndexOf(chiaveCatalogo)
+        If firstIndex = -1 Then
+            chiaveCatalogo = "database="
+            firstIndex = setStorico.ToLower.IndexOf(chiaveCatalogo)
+        End If
+        If firstIndex = -1 Then
+            MsgBox_Fatto.Error(Me.ParentForm, Traduci("Impossibile individuare il database nella stringa di connessione"), False)
+            fhs.Dispose()
+            RipristinaNomiColonne(rigaOriginale.Table)
+            Exit Sub
+        End If
         ' The history database is the source catalog plus "__Storico". For example, "Initial
         ' Catalog=Sales;..." becomes "Initial Catalog=Sales__Storico;...". The keyword is
         ' matched case-insensitively.
-        Dim dbName As String = setStorico.Substring(firstIndex + "initial catalog=".Length)
+        Dim dbName As String = setStorico.Substring(firstIndex + chiaveCatalogo.Length)
         Dim secondIndex As Integer = dbName.ToLower.IndexOf(";")
         ' With no ";" after the catalog, the name runs to the end of the string and the suffix
         ' is simply appended.
@@ -519,8 +533,8 @@ Partial Public Class FdSearchControl
         Else
             ' secondIndex is an offset inside dbName, so here it serves as the length of the
             ' catalog name.
-            dbName = setStorico.Substring(firstIndex + "initial catalog=".Length, secondIndex)
-            setStorico = setStorico.Replace(dbName, dbName & "__Storico")
+            dbName = setStorico.Substring(firstIndex + chiaveCatalogo.Length, secondIndex)
+            setStorico = setStorico.Insert(firstIndex + chiaveCatalogo.Length + secondIndex, "__Storico")
         End If
         Dim db As FdDatabase = New FdDatabase(setStorico)
         ' db is created here and disposed of after the dialog closes.
@@ -532,11 +546,14 @@ Partial Public Class FdSearchControl
         db.Dispose()
         db = Nothing
         'Ripristino eventuali nomi originali delle colonne
-        If _historyChangedNameColumns IsNot Nothing Then
-            For i As Integer = 0 To _historyChangedNameColumns.Length - 1
-                rigaOriginale.Table.Columns(_historyChangedNameColumns(i).ColumnNameModified).ColumnName = _historyChangedNameColumns(i).ColumnNameOriginal
-            Next
-        End If
+        RipristinaNomiColonne(rigaOriginale.Table)
+    End Sub
+
+    Private Sub RipristinaNomiColonne(ByVal tabella As DataTable)
+        If _historyChangedNameColumns Is Nothing Then Exit Sub
+        For i As Integer = 0 To _historyChangedNameColumns.Length - 1
+            tabella.Columns(_historyChangedNameColumns(i).ColumnNameModified).ColumnName = _historyChangedNameColumns(i).ColumnNameOriginal
+        Next
     End Sub
 
 #Region " Sommatoria "
