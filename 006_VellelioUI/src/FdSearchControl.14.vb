@@ -687,6 +687,11 @@ Partial Public Class FdSearchControl
             End If
         End If
 
+        If Not FdSetColorsForm Is Nothing AndAlso Not FdSetColorsForm.IsDisposed Then
+            FdSetColorsForm.Dispose()
+            FdSetColorsForm = Nothing
+        End If
+
         ' The list is rebuilt even when the dialog is cancelled. The colour fields assigned
         ' above are applied by this rebuild.
         FdConstructListview(True)
