@@ -304,7 +304,7 @@ Partial Public Class FdSearchControl
             End If
 
 
-        ElseIf columnType.Name = "Decimal" OrElse columnType.Name = "float" OrElse columnType.Name = "Double" Then
+        ElseIf columnType.Name = "Decimal" OrElse columnType.Name = "Single" OrElse columnType.Name = "Double" Then
             ' Numeric formats are matched exactly as written. With no format, zero is shown as "0"
             ' and other values go through VirgolaMobile.
             If columnFormat = "" Then
@@ -392,10 +392,9 @@ Partial Public Class FdSearchControl
                     listViewCellText = ""
                 Else
                     columnFormat = DirectCast(Me.lsvSearchResults.Columns(columnPosition), FdColumnHeaderEx).FdColumnFormat
-                    ' The type comes from the value now stored in the data row, not from the
-                    ' column's DataType. If that row still holds DBNull, the value is formatted
-                    ' through the fallback branch even when sourceValue is not null.
-                    listViewCellText = FdFormatStringForListViewField(sourceValue, columnName, dataRow.Item(columnName).GetType, columnFormat)
+                    ' The type comes from the column's DataType, not from the value now stored
+                    ' in the data row, so a row that still holds DBNull is formatted by type.
+                    listViewCellText = FdFormatStringForListViewField(sourceValue, columnName, dataRow.Table.Columns(columnName).DataType, columnFormat)
                 End If
 
                 Me.lsvSearchResults.Items(rowNumber).SubItems(columnPosition).Text = listViewCellText
@@ -497,11 +496,11 @@ Partial Public Class FdSearchControl
             Try
                 _MDIClosedEditorForm = False
                 Me.lsvSearchResults.Focus()
-                ' Only indexes from 1 up to the last row are reselected. -1, 0 and out-of-range
+                ' Only indexes from 0 up to the last row are reselected. -1 and out-of-range
                 ' values select nothing.
                 If _MDIEditorUltimarigaSelezionata = -1 Then
                     'nessuna riga selezionata, non viene selezionato niente
-                ElseIf _MDIEditorUltimarigaSelezionata >= 1 AndAlso _
+                ElseIf _MDIEditorUltimarigaSelezionata >= 0 AndAlso _
                         _MDIEditorUltimarigaSelezionata <= Me.lsvSearchResults.Items.Count - 1 Then
                     Me.FdSelectItem(_MDIEditorUltimarigaSelezionata)
                 End If
