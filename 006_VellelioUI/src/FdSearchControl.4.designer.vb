@@ -40,7 +40,7 @@ Partial Public Class FdSearchControl
 			For i As Integer = 0 To lsvSearchResults.Items.Count - 1
 				row = CType(lsvSearchResults.Items(i).Tag, DataRow)
 				For c As Integer = 0 To PkLen - 1
-					pkv(c) = row(c)
+					pkv(c) = row(tb.PrimaryKey(c).ColumnName)
 				Next
 				If Not tb.Rows.Find(pkv) Is Nothing Then
 					lsvSearchResults.Items(i).Selected = True
