@@ -515,7 +515,7 @@ Partial Public Class FdSearchControl
             ElseIf tmpColumnType Is GetType(Decimal) _
                   OrElse tmpColumnType Is GetType(Integer) _
                   OrElse tmpColumnType Is GetType(Short) _
-                  OrElse tmpColumnType Is GetType(Integer) _
+                  OrElse tmpColumnType Is GetType(Single) _
                   OrElse tmpColumnType Is GetType(Long) _
                   OrElse tmpColumnType Is GetType(Double) Then
                 columnConfig.TextAlign = HorizontalAlignment.Right
