@@ -132,7 +132,7 @@ Partial Public Class FdSearchControl
 
         ' Dichiarazione delle variabili locali
         '
-        Dim recordEditorFormTemp As FdEditorBaseForm
+        Dim recordEditorFormTemp As FdEditorBaseForm = Nothing
 
         ' Logica della funzione
         '
@@ -146,6 +146,7 @@ Partial Public Class FdSearchControl
                                          Shortcut.TraApici(_recordEditorFormFullTypeName, "'", "'", True) & "." & Shortcut.CrLfDoppio & _
                                          Shortcut.Traduci("Verificare che i riferimenti all'assembly contenente il tipo siano corretti."), _
                                        Shortcut.Traduci("Errore di programmazione"), True)
+                Exit Sub
             End If
 
             AddHandler _recordEditorForm.FdRecursion, AddressOf FdSetRecursiveBehavior
@@ -164,12 +165,8 @@ Partial Public Class FdSearchControl
             ' reported, and the editor form is kept and used anyway.
             Try
                 recordEditorFormTemp = CType(MDIEnv.Utils.CreateFormInstanceFromFullTypeName(_recordEditorFormFullTypeName), FdEditorBaseForm)
-                recordEditorFormTemp.CreateGraphics()
+                recordEditorFormTemp.CreateGraphics().Dispose()
                 _recordEditorForm.Height = recordEditorFormTemp.Height
-                If Not recordEditorFormTemp Is Nothing Then
-                    recordEditorFormTemp.Dispose()
-                    recordEditorFormTemp = Nothing
-                End If
             Catch excepGen As Exception
                 MsgBox.Stop(Nothing, _
                                 "Errore durante la misurazione verticale della 'FdEditorBaseForm' utilizzando la 'recordEditorFormTemp'" & _
@@ -177,6 +174,11 @@ Partial Public Class FdSearchControl
                                 excepGen.Message & _
                                 Shortcut.CrLfDoppio & _
                                 "Avvertire il programmatore", True)
+            Finally
+                If Not recordEditorFormTemp Is Nothing Then
+                    recordEditorFormTemp.Dispose()
+                    recordEditorFormTemp = Nothing
+                End If
             End Try
 
             ' Lancio l'evento per permettere all'utente di personalizzare la form di dettaglio
