@@ -72,9 +72,11 @@ Partial Public Class FdSearchControl
         ' The name joins namespace and image with a dot, e.g. "App.Icons" and "ok.png" give
         ' "App.Icons.ok.png"; an unknown name yields Nothing and the Bitmap constructor then
         ' fails.
-        Dim InputStream As System.IO.Stream = UsedAssembly.GetManifestResourceStream(embeddedResourceNamespace & "." & embeddedResourceImageName)
-        Dim inputImage As New Bitmap(InputStream)
-        Me.tlbMain.ImageList.Images.Add(inputImage)
+        Using InputStream As System.IO.Stream = UsedAssembly.GetManifestResourceStream(embeddedResourceNamespace & "." & embeddedResourceImageName)
+            Using inputImage As New Bitmap(InputStream)
+                Me.tlbMain.ImageList.Images.Add(New Bitmap(inputImage))
+            End Using
+        End Using
         ' The returned index is the last slot of imlImages, so it matches the new image only when
         ' that is the toolbar's image list.
         Return Me.imlImages.Images.Count - 1
