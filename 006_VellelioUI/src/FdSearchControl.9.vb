@@ -267,8 +267,8 @@ Optional ByVal useTempOrder As Boolean = False)
                         filtro = " " & filtro & " "
                         sort = CType(sort.ToUpper.Replace(" " & _ambiguousDBColumns(i).ColumnNameOriginal.ToUpper.Trim & " ",
                             " " & _ambiguousDBColumns(i).ColumnNameModified.ToUpper.Trim & " "), String)
-                        filtro = CType(filtro.ToUpper.Replace(" " & _ambiguousDBColumns(i).ColumnNameOriginal.ToUpper.Trim & " ",
-                            " " & _ambiguousDBColumns(i).ColumnNameModified.ToUpper.Trim & " "), String)
+                        filtro = CType(Microsoft.VisualBasic.Strings.Replace(filtro, " " & _ambiguousDBColumns(i).ColumnNameOriginal.ToUpper.Trim & " ",
+                            " " & _ambiguousDBColumns(i).ColumnNameModified.ToUpper.Trim & " ", 1, -1, Microsoft.VisualBasic.CompareMethod.Text), String)
                     Next
                     sort = sort.Trim
                     filtro = filtro.Trim
@@ -318,8 +318,8 @@ Optional ByVal useTempOrder As Boolean = False)
                         filtro = " " & filtro & " "
                         sort = CType(sort.ToUpper.Replace(" " & _ambiguousDBColumns(i).ColumnNameOriginal.ToUpper.Trim & " ",
                             " " & _ambiguousDBColumns(i).ColumnNameModified.ToUpper.Trim & " "), String)
-                        filtro = CType(filtro.ToUpper.Replace(" " & _ambiguousDBColumns(i).ColumnNameOriginal.ToUpper.Trim & " ",
-                            " " & _ambiguousDBColumns(i).ColumnNameModified.ToUpper.Trim & " "), String)
+                        filtro = CType(Microsoft.VisualBasic.Strings.Replace(filtro, " " & _ambiguousDBColumns(i).ColumnNameOriginal.ToUpper.Trim & " ",
+                            " " & _ambiguousDBColumns(i).ColumnNameModified.ToUpper.Trim & " ", 1, -1, Microsoft.VisualBasic.CompareMethod.Text), String)
 
                     Next
                     sort = sort.Trim
@@ -409,6 +409,8 @@ Optional ByVal useTempOrder As Boolean = False)
 
                 If _showWaitOnSearch Then
                     If _waitdialog.FdIsAborted Then
+                        _searchResults.Clear()
+                        _searchResults.EndLoadData()
                         FdVisualizzaLabelInterruzioneSearch("Azione 'Cerca' interrotta")
                         tbbSearch.Enabled = True
                         _searchInEsecuzione = False
@@ -431,6 +433,7 @@ Optional ByVal useTempOrder As Boolean = False)
         RaiseEvent FdSearchEndBeforeFillListView(Me, EventArgs.Empty)
 
         If FdSearchAbort Then
+            If _showWaitOnSearch Then _waitdialog.FdClose()
             lsvSearchResults.Items.Clear()
             tbbSearch.Enabled = True
             _searchInEsecuzione = False
@@ -490,6 +493,7 @@ Optional ByVal useTempOrder As Boolean = False)
             numeroDiRecInSearch = FdConfiguration.MaxRecords
         End If
         If Not FdFillListView(numeroDiRecInSearch, useTempOrder) Then
+            If _showWaitOnSearch Then _waitdialog.FdClose()
             tbbSearch.Enabled = True
             _searchInEsecuzione = False
             Exit Sub
@@ -519,6 +523,7 @@ Optional ByVal useTempOrder As Boolean = False)
         _posizioneDelMouseAllaFineDiCerca = Cursor.Position
 
         If FdSearchAbort Then
+            If _showWaitOnSearch Then _waitdialog.FdClose()
             lsvSearchResults.Items.Clear()
             tbbSearch.Enabled = True
             _searchInEsecuzione = False
