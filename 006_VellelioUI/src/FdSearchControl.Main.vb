@@ -41,6 +41,15 @@ Partial Public Class FdSearchControl
             _query = Nothing
           End If
 
+          If _tableInfo IsNot Nothing Then
+            _tableInfo.Dispose()
+            _tableInfo = Nothing
+          End If
+          If _tableInfo_Visualization IsNot Nothing Then
+            _tableInfo_Visualization.Dispose()
+            _tableInfo_Visualization = Nothing
+          End If
+
           _query = New Vellelio.Data.FdQuery(FdDatabase, 30)
           If (_queryCommandText = "") Then
             _tableInfo = New FdTableInfo(FdDatabase, FdTableName, _tableInfoAccessCompatibility, _tableInfoSQLBaseCompatibility)
@@ -505,7 +514,7 @@ Partial Public Class FdSearchControl
     ' once for the whole batch.
     lsvSearchResults.BeginUpdate()
     For i As Integer = 0 To values.Length - 1
-      If FdRowsCount >= values(i) Then
+      If values(i) >= 0 AndAlso lsvSearchResults.Items.Count > values(i) Then
         lsvSearchResults.Items.Item(values(i)).Selected = True
       End If
     Next
@@ -515,7 +524,7 @@ Partial Public Class FdSearchControl
 
   Public Sub FdSetFocusOnItem(ByVal value As Integer)
     FdSelectItem(value)
-    If (value > 0) AndAlso (lsvSearchResults.Items.Count > value) Then
+    If (value >= 0) AndAlso (lsvSearchResults.Items.Count > value) Then
       lsvSearchResults.SelectedItems.Item(0).Focused = True
       ' As in FdSelectItem: Mono's ListView may throw where the row can't be scrolled to.
       Try
