@@ -230,6 +230,7 @@ Partial Public Class FdSearchControlBase
 
             ' With no rows, no picker is shown.
             If dr.Count = 0 Then
+                WC.Close()
                 Exit Sub
             End If
 
@@ -291,7 +292,9 @@ Partial Public Class FdSearchControlBase
             Vellelio.MsgBox_Fatto.Warning(Nothing, Traduci("L'origine dei dati non è una fonte diretta da 'Database' questa funzione non è abilitata"), False)
         Finally
 
-            dr.Dispose()
+            If dr IsNot Nothing Then
+                dr.Dispose()
+            End If
             dr = Nothing
 
         End Try
