@@ -436,7 +436,7 @@ Public Class FdSearchQueryForm
             cntSearch.FdAmbiguousDBColumns = FDAmbiguousDBColumns
             commandTextWhere = cntSearch.FdGetSQLFilter("", False, False).Replace("#", ".")
             If commandTextWhere <> "" Then
-                If commandTextBefore.IndexOf("WHERE") <> -1 Then
+                If commandTextBefore.IndexOf("WHERE", System.StringComparison.OrdinalIgnoreCase) <> -1 Then
                     commandTextBefore = commandTextBefore & " AND "
                 Else
                     commandTextBefore = commandTextBefore & " WHERE "
@@ -448,7 +448,11 @@ Public Class FdSearchQueryForm
             cntSearch.FdAmbiguousDBColumns = FDAmbiguousDBColumns
             commandTextWhere = cntSearch.FdGetSQLFilter("", False, False).Replace("#", ".")
             If commandTextWhere <> "" Then
-                commandTextBefore = commandTextBefore & " WHERE "
+                If commandTextBefore.IndexOf("WHERE", System.StringComparison.OrdinalIgnoreCase) <> -1 Then
+                    commandTextBefore = commandTextBefore & " AND "
+                Else
+                    commandTextBefore = commandTextBefore & " WHERE "
+                End If
                 commandTextBefore = commandTextBefore & commandTextWhere
             End If
             commandTextBefore = commandTextBefore & _commandTextAfterWhere
