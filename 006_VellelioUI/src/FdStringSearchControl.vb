@@ -237,7 +237,9 @@ Public Class FdStringSearchControl
 
                 lblContains.Left = lblDescription.Width
 
-                    If txtContains.Text.StartsWith("!!") AndAlso txtContains.Text.Length > 2 Then
+                    If txtContains.Text.ToUpper = "!NULL" Then
+                        _filter = ControlFilter.CF_CONTAINS
+                    ElseIf txtContains.Text.StartsWith("!!") AndAlso txtContains.Text.Length > 2 Then
                         _filter = ControlFilter.CF_NOT_CONTAINS_WithNULL
                 ElseIf txtContains.Text.StartsWith("!") AndAlso txtContains.Text.Length > 1 Then
                     _filter = ControlFilter.CF_NOT_CONTAINS
@@ -355,7 +357,9 @@ Public Class FdStringSearchControl
                 parolaAttuale = valInserito.Substring(0, cont1)
                 valInserito = valInserito.Substring(cont1 + 1)
 
-                If condizione = "" Then
+                If parolaAttuale = "" Then
+                    'Parola vuota, nessuna condizione aggiunta
+                ElseIf condizione = "" Then
                     condizione = FdColumnName & " LIKE '%" & parolaAttuale & "%' "
                 Else
                     condizione &= " OR " & FdColumnName & " LIKE '%" & parolaAttuale & "%' "
@@ -699,7 +703,7 @@ Public Class FdStringSearchControl
     ''' </list></remarks>
     Private Sub txtBegin_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtBegin.Click
         If FdLinkedSearchControl.FdShowTouchKeyboardOnSearchFields Then
-            FdSearchTouchScreenClass.ApriTastiera(Me, txtBegin.Text, _
+            FdSearchTouchScreenClass.ApriTastiera(txtBegin, txtBegin.Text, _
                                                     lblDescription.Text & " - " & lblBegin.Text)
         End If
     End Sub
@@ -711,7 +715,7 @@ Public Class FdStringSearchControl
     ''' </list></remarks>
     Private Sub txtEqual_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtEqual.Click
         If FdLinkedSearchControl.FdShowTouchKeyboardOnSearchFields Then
-            FdSearchTouchScreenClass.ApriTastiera(Me, txtEqual.Text, _
+            FdSearchTouchScreenClass.ApriTastiera(txtEqual, txtEqual.Text, _
                                                     lblDescription.Text & " - " & lblEqual.Text)
         End If
     End Sub
