@@ -54,7 +54,7 @@ Public Class FdTableInfo
              ByVal tableName As String, _
              ByVal accessCompatibility As Boolean, _
              ByVal SQLBaseCompatibility As Boolean)
-        Dim query As FdQuery
+        Dim query As FdQuery = Nothing
 
         Try
             _database = database
@@ -84,6 +84,10 @@ Public Class FdTableInfo
             ' FdIsInitialized, since other members then throw NullReferenceException.
             MsgBox_Fatto.Warning(Nothing, ex.Message, False)
             _table = Nothing
+        Finally
+            If query IsNot Nothing Then
+                query.Dispose()
+            End If
         End Try
     End Sub
 
