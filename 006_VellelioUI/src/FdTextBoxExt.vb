@@ -522,10 +522,11 @@ Public Class FdTextBoxExt
                 ' case-sensitively. Only then are Modified and FdModified set.
                 If note.ShowDialog() = Windows.Forms.DialogResult.OK Then
                     If note.FdTextIsRichtext Then
-                        If String.Compare(MyBase.Text, note.txtNoteRich.Text, False) <> 0 Then
+                        Dim testoRich As String = "(" & Traduci("Testo formattato") & ") " & note.txtNoteRich.Text
+                        If String.Compare(MyBase.Text, testoRich, False) <> 0 Then
                             _textRichText = note.txtNoteRich.Rtf
                             _textIsRichtext = True
-                            MyBase.Text = "(Testo formattato) " & note.txtNoteRich.Text
+                            MyBase.Text = testoRich
                             MyBase.Modified = True
                             FdModified = True
                         End If
@@ -540,6 +541,7 @@ Public Class FdTextBoxExt
                     End If
 
                 End If
+                note.Dispose()
             End If
         End If
     End Sub
@@ -613,6 +615,7 @@ Public Class FdTextBoxExt
                 _timerChiudiDropDownWindow.Dispose()
                 _timerChiudiDropDownWindow = Nothing
             End If
+            _parentFrm = Nothing
 
         End If
         MyBase.Dispose(disposing)
@@ -660,6 +663,7 @@ Public Class FdTextBoxExt
             Exit Sub
         End If
         _fdShowDropDownInCorso = True
+        Try
         If _dropDownListEnabled Then
             Dim mArgs As New FdTexBoxExtDropDownFillEventArgs()
             Dim unaSolaRigaChiudeIlDropDownList As Boolean = False
@@ -689,7 +693,7 @@ Public Class FdTextBoxExt
                 End Try
                 FdCancelDropDown()
                 'forzo la chiusura del drop down
-            ElseIf mArgs.Data IsNot Nothing AndAlso mArgs.Data.Rows.Count <> 0 OrElse mArgs.ShowIfEmpty Then
+            ElseIf mArgs.Data IsNot Nothing AndAlso (mArgs.Data.Rows.Count <> 0 OrElse mArgs.ShowIfEmpty) Then
 
                 If _parentFrm Is Nothing Then
                     'mi salvo il riferimento al form
@@ -763,7 +767,9 @@ Public Class FdTextBoxExt
             mArgs.Dispose()
             mArgs = Nothing
         End If
-        _fdShowDropDownInCorso = False
+        Finally
+            _fdShowDropDownInCorso = False
+        End Try
     End Sub
 
     Friend Sub FdCancelDropDown()
