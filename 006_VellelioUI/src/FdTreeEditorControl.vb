@@ -29,6 +29,9 @@ Public Class FdTreeEditorControl
     ' Ultimo ID usato assegnato ad un nuovo elemento 
     Private _lastUsedID As Integer = -1
 
+    ' Indica se è in corso la modifica del testo di una voce del listview
+    Private _editingLabel As Boolean = False
+
 #End Region
 
 #Region " Properties private "
@@ -154,12 +157,18 @@ Public Class FdTreeEditorControl
             ' incoming table so the rows merge into Nodi instead of arriving as a separate
             ' table. The original name is restored right after the merge, so the typed Nodi
             ' accessors find the table again.
-            Me.dstTree.Nodi.TableName = Value.TableName
-            Me.dstTree.Merge(Value)
-            Me.dstTree.Nodi.TableName = tempName
+            Me.dstTree.Nodi.Clear()
+            Me.lsvDetails.Items.Clear()
+            Try
+                Me.dstTree.Nodi.TableName = Value.TableName
+                Me.dstTree.Merge(Value)
+            Finally
+                Me.dstTree.Nodi.TableName = tempName
+            End Try
 
             ' Memorizziamo!
             Me._userTable = Value
+            Me.HasErrors = False
 
             ' Riempiamo il treeview
             Me.FdFillTreeview()
@@ -181,6 +190,7 @@ Public Class FdTreeEditorControl
             If Me._userTable Is Nothing Then Exit Property
             ' The tree is rebuilt from the new root, collapsing everything except the root.
             Me.FdFillTreeview()
+            Me.lsvDetails.Items.Clear()
 
             ' in lsvDetails potrebbero esserci operazioni non permesse per questo nuovo nodo
             Me.FdUpdateUI()
@@ -440,6 +450,8 @@ Public Class FdTreeEditorControl
             Me._sortByDescription = Value
             If Value Then
                 Me._sort = "Descrizione,Progressivo"
+            Else
+                Me._sort = "Progressivo"
             End If
         End Set
     End Property
@@ -846,8 +858,13 @@ Public Class FdTreeEditorControl
         newNode.Tag = tempRow
 
         ' Settiamo le icone del padre (precedentemente foglia) con quelle da nodo
-        parentNode.ImageIndex = CInt(NodeImageIndex.UnselectedElementGroup)
-        parentNode.SelectedImageIndex = CInt(NodeImageIndex.SelectedElementGroup)
+        If parentRow.Cancellabile Then
+            parentNode.ImageIndex = CInt(NodeImageIndex.UnselectedElementGroup)
+            parentNode.SelectedImageIndex = CInt(NodeImageIndex.SelectedElementGroup)
+        Else
+            parentNode.ImageIndex = CInt(NodeImageIndex.NotErasableUnselectedElementGroup)
+            parentNode.SelectedImageIndex = CInt(NodeImageIndex.NotErasableSelectedElementGroup)
+        End If
 
 
         ' Facciamo scattare l'evento di aggiunta di elemento
@@ -1747,7 +1764,12 @@ Public Class FdTreeEditorControl
 
     End Sub
 
+    Private Sub lsvDetails_BeforeLabelEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.LabelEditEventArgs) Handles lsvDetails.BeforeLabelEdit
+        Me._editingLabel = True
+    End Sub
+
     Private Sub lsvDetails_AfterLabelEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.LabelEditEventArgs) Handles lsvDetails.AfterLabelEdit
+        Me._editingLabel = False
         ' Converte la il TreeNodcorrente in una data row
         Dim listItem As ListViewItem = Me.lsvDetails.Items(e.Item)
 
@@ -1805,9 +1827,12 @@ Public Class FdTreeEditorControl
         Dim fullRect As Rectangle = New Rectangle(0, 0, Me.lblRoot.Width, Me.lblRoot.Height)
         ' Horizontal gradient (angle 0) from SteelBlue to the control's back colour, with the
         ' text drawn at 2,2 on top.
-        Dim lgbr As New LinearGradientBrush(fullRect, Color.SteelBlue, Me.BackColor, 0, True)
-        e.Graphics.FillRectangle(lgbr, 0, 0, Me.lblRoot.Width, Me.lblRoot.Height)
-        e.Graphics.DrawString(Me.lblRoot.Text, Me.lblRoot.Font, New SolidBrush(Me.lblRoot.ForeColor), 2, 2, StringFormat.GenericDefault)
+        Using lgbr As New LinearGradientBrush(fullRect, Color.SteelBlue, Me.BackColor, 0, True)
+            e.Graphics.FillRectangle(lgbr, 0, 0, Me.lblRoot.Width, Me.lblRoot.Height)
+        End Using
+        Using textBrush As New SolidBrush(Me.lblRoot.ForeColor)
+            e.Graphics.DrawString(Me.lblRoot.Text, Me.lblRoot.Font, textBrush, 2, 2, StringFormat.GenericDefault)
+        End Using
 
     End Sub
 
@@ -1974,7 +1999,7 @@ Public Class FdTreeEditorControl
     Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
         ' Returning True consumes the Delete key so it does not also reach the focused child
         ' control.
-        If keyData = Keys.Delete AndAlso Me.lsvDetails.SelectedItems.Count > 0 Then
+        If keyData = Keys.Delete AndAlso Not Me._editingLabel AndAlso Me.lsvDetails.SelectedItems.Count > 0 Then
             Me.FdRemoveNodes()
             Return True
         End If
