@@ -9,11 +9,16 @@ Public Class FdVellelioPropertiesTab
         End Get
     End Property
 
+    Private _bitmap As System.Drawing.Bitmap
+
     ' used to display a image of 16x16 pixels on the tab
     Public Overrides ReadOnly Property Bitmap() As System.Drawing.Bitmap
         Get
-            ' A new 16x16 copy of the base image is built on every read.
-            Return New System.Drawing.Bitmap(MyBase.Bitmap, New System.Drawing.Size(16, 16))
+            ' A 16x16 copy of the base image is built on the first read and then reused.
+            If _bitmap Is Nothing Then
+                _bitmap = New System.Drawing.Bitmap(MyBase.Bitmap, New System.Drawing.Size(16, 16))
+            End If
+            Return _bitmap
         End Get
     End Property
 
