@@ -289,6 +289,7 @@ Public Class WaitClass
             If _enableParentForm Then
                 System.Windows.Forms.Application.DoEvents()
                 _owner.ParentForm.Enabled = True
+                _enableParentForm = False
             End If
             Me.Form.FdClose()
             Me.Form.Dispose()
@@ -419,32 +420,35 @@ Public Class ConvertitoreCsv
             MsgBox_Fatto.Warning(Nothing, ex.Message, False)
             Return "-1"
         End Try
-        Dim sb As StringBuilder = New StringBuilder
-        If columnsHeaderTrueDefault = True Then
-            For Each oDataColumn As DataColumn In oDataTable.Columns
-                sb.Append(oDataColumn.ColumnName & separatorCommaDefault)
-            Next
-            ' Trims one character off the built header line, dropping the separator appended
-            ' after the last column. The header is trimmed this way regardless of the
-            ' end-of-line flag.
-            oStreamWriter.WriteLine(sb.ToString.Substring(0, sb.ToString.Length - 1))
-        End If
-        ' The builder is cleared and reused for every row instead of allocating a new one.
-        sb.Length = 0
-        For Each oDataRow As DataRow In oDataTable.Rows
-            For Each oDataColumn As DataColumn In oDataTable.Columns
-                sb.Append(oDataRow.Item(oDataColumn.ColumnName).ToString & separatorCommaDefault)
-            Next
-            Dim lunghezzaStringa As Integer = sb.ToString.Length
-            ' When the flag is False, the last character is cut. When it is True, each data
-            ' row keeps its trailing separator, for example "1;2;" instead of "1;2".
-            If separatorAtEndLineFalseDefault = False Then
-                lunghezzaStringa = lunghezzaStringa - 1
+        Try
+            Dim sb As StringBuilder = New StringBuilder
+            If columnsHeaderTrueDefault = True Then
+                For Each oDataColumn As DataColumn In oDataTable.Columns
+                    sb.Append(oDataColumn.ColumnName & separatorCommaDefault)
+                Next
+                ' Trims one character off the built header line, dropping the separator appended
+                ' after the last column. The header is trimmed this way regardless of the
+                ' end-of-line flag.
+                oStreamWriter.WriteLine(sb.ToString.Substring(0, sb.ToString.Length - 1))
             End If
-            oStreamWriter.WriteLine(sb.ToString.Substring(0, lunghezzaStringa))
+            ' The builder is cleared and reused for every row instead of allocating a new one.
             sb.Length = 0
-        Next
-        oStreamWriter.Close()
+            For Each oDataRow As DataRow In oDataTable.Rows
+                For Each oDataColumn As DataColumn In oDataTable.Columns
+                    sb.Append(oDataRow.Item(oDataColumn.ColumnName).ToString & separatorCommaDefault)
+                Next
+                Dim lunghezzaStringa As Integer = sb.ToString.Length
+                ' When the flag is False, the last character is cut. When it is True, each data
+                ' row keeps its trailing separator, for example "1;2;" instead of "1;2".
+                If separatorAtEndLineFalseDefault = False Then
+                    lunghezzaStringa = lunghezzaStringa - 1
+                End If
+                oStreamWriter.WriteLine(sb.ToString.Substring(0, lunghezzaStringa))
+                sb.Length = 0
+            Next
+        Finally
+            oStreamWriter.Close()
+        End Try
         Return filePathName
     End Function
 
