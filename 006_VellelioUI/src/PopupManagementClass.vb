@@ -23,7 +23,7 @@ Public Class PopupManagementClass
   ''' FdVettoreInStruttura. The string overload checks incoming strings against it.
   ''' </summary>
   Public Const FdNumeroCampiStrutturaPopUp As Integer = 14
-  Public Declare Sub EventiMouse Lib "user32" Alias "mouse_event" (ByVal dwFlags As Long, ByVal dx As Long, ByVal dy As Long, ByVal cButtons As Long, ByVal dwExtraInfo As Long)
+  Public Declare Sub EventiMouse Lib "user32" Alias "mouse_event" (ByVal dwFlags As Integer, ByVal dx As Integer, ByVal dy As Integer, ByVal cButtons As Integer, ByVal dwExtraInfo As IntPtr)
 
   ''' <summary>
   ''' When True, the helper path comes from the fixed test locations instead of the common
@@ -195,6 +195,7 @@ Public Class PopupManagementClass
     mioNuovoProcesso.StartInfo.Arguments = parametri
 
     mioNuovoProcesso.Start()
+    mioNuovoProcesso.Dispose()
 
     Dim posizionePrecedente As Point
     Dim posizioneNuova As Point
@@ -212,8 +213,8 @@ Public Class PopupManagementClass
       Cursor.Position = posizioneNuova
       ' mouse_event without the move flag clicks wherever the cursor is. That is why the cursor is
       ' moved first and put back right after.
-      EventiMouse(MOUSEEVENTF_LEFTDOWN, 0, 0, 0, 0)
-      EventiMouse(MOUSEEVENTF_LEFTUP, 0, 0, 0, 0)
+      EventiMouse(MOUSEEVENTF_LEFTDOWN, 0, 0, 0, IntPtr.Zero)
+      EventiMouse(MOUSEEVENTF_LEFTUP, 0, 0, 0, IntPtr.Zero)
       Cursor.Position = posizionePrecedente
     End If
 
