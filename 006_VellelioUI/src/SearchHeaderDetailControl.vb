@@ -1113,6 +1113,7 @@ Public Class SearchHeaderDetailControl
 
         ' pulisce anche il datarow selezionato detail
         _selectedRowDetail = Nothing
+        _selectedRowIndexDetail = -1
         ' genera gli eventi
         Try
             RaiseEvent AdSelectionDetailEmpty(cntDettaglioSearch, New EventArgs)
