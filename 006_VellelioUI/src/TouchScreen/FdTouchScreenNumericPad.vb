@@ -16,7 +16,7 @@ Public Class FdTouchScreenNumericPad
             Return _decimalPlaces
         End Get
         Set(ByVal Value As Int32)
-            If Value = 0 Then
+            If Value = 0 OrElse _fdDisabilita Then
                 btnComma.Visible = False
             Else
                 btnComma.Visible = True
