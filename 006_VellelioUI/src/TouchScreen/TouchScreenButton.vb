@@ -217,20 +217,22 @@ Namespace TouchScreen
             Dim deltaY As Integer = (Me.UpImage.Height - CType(sz.Height, Integer)) \ 2
 
             ' Disegna il pulsante
+            Using textBrush As New SolidBrush(Me.ForeColor)
             If Not Me.Enabled Then
                 ' Disabled wins over pushed, so a latched toggle shows the disabled image while
                 ' disabled.
                 e.Graphics.DrawImage(Me.DisabledImage, 0, 0, DisabledImage.Width, DisabledImage.Height)
                 ' Text is lifted by 7% of its height: 22 high gives 1.54, rounded to 2 pixels.
-                e.Graphics.DrawString(Me.Text, Me.Font, New SolidBrush(Me.ForeColor), CType(deltax, Single), CType(deltay - CType(sz.Height * 0.07, Integer), Single))
+                e.Graphics.DrawString(Me.Text, Me.Font, textBrush, CType(deltax, Single), CType(deltay - CType(sz.Height * 0.07, Integer), Single))
             ElseIf Me.Pushed Then
                 e.Graphics.DrawImage(Me.DownImage, 0, 0, DownImage.Width, DownImage.Height)
                 ' In stato premuto applica uno spostamento che rende meglio la pressione del pulsante
-                e.Graphics.DrawString(Me.Text, Me.Font, New SolidBrush(Me.ForeColor), CType(deltax + 1, Single), CType(deltay - CType(sz.Height * 0.07, Integer) + 1, Single))
+                e.Graphics.DrawString(Me.Text, Me.Font, textBrush, CType(deltax + 1, Single), CType(deltay - CType(sz.Height * 0.07, Integer) + 1, Single))
             Else
                 e.Graphics.DrawImage(Me.UpImage, 0, 0, UpImage.Width, UpImage.Height)
-                e.Graphics.DrawString(Me.Text, Me.Font, New SolidBrush(Me.ForeColor), CType(deltax, Single), CType(deltay - CType(sz.Height * 0.07, Integer), Single))
+                e.Graphics.DrawString(Me.Text, Me.Font, textBrush, CType(deltax, Single), CType(deltay - CType(sz.Height * 0.07, Integer), Single))
             End If
+            End Using
         End Sub
 
 
