@@ -419,7 +419,7 @@ Public Class FdMDIContainerForm
             MsgBox_Fatto.Stop(Me, Shortcut.Traduci("Un'altra finestra chiede al container MDI di aprire una FINESTRA che non esiste") & Shortcut.CrLfDoppio & Shortcut.Traduci("Finestra inesistente:") & Shortcut.TraApici(formName, "'", "'", True), True)
         End If
 
-        FdGetButtonFromHashCode(tlbMain.Buttons.Item(wrkButtonNumber).GetHashCode()).PerformClick()
+        FdGetButtonFromHashCode(CType(_dstMDI.Buttons.Rows(wrkButtonNumber), FdMDIContainerSchema.ButtonsRow).HashCode).PerformClick()
 
     End Sub
 
@@ -613,7 +613,7 @@ Public Class FdMDIContainerForm
             Case "ToolbarButtonSizeY"
                 tlbMain.Redraw()
 
-            Case "SeparatorsWidth"
+            Case "SeparatorWidth"
                 tlbMain.Redraw()
 
             Case "MDITitle"
