@@ -540,14 +540,14 @@ Partial Public Class VellelioGridBaseControl
                                     ' A control that throws on Focus is skipped in the same
                                     ' way as a non-tab-stop control.
                                     keyIndex = -1
-                                    If keyTab + 1 = numeroDiControlliNelPannello Then keyTab = -1 Else keyTab += 1
+                                    If keyTab + 2 = numeroDiControlliNelPannello Then keyTab = -1 Else keyTab += 1
                                 End Try
                             Else
                                 ' A target that is not a tab stop is skipped by moving keyTab
                                 ' on and setting keyIndex to -1. After Next increments it, the
                                 ' search restarts from index 0.
                                 keyIndex = -1
-                                If keyTab + 1 = numeroDiControlliNelPannello Then keyTab = -1 Else keyTab += 1
+                                If keyTab + 2 = numeroDiControlliNelPannello Then keyTab = -1 Else keyTab += 1
                             End If
                         End If
                     End If
@@ -569,11 +569,11 @@ Partial Public Class VellelioGridBaseControl
                                 Try : panelRow.Controls(keyIndex).Focus()
                                 Catch ex As Exception
                                     keyIndex = -1
-                                    If keyTab = 0 Then keyTab = numeroDiControlliNelPannello Else keyTab -= 1
+                                    If keyTab = 1 Then keyTab = numeroDiControlliNelPannello Else keyTab -= 1
                                 End Try
                             Else
                                 keyIndex = -1
-                                If keyTab = 0 Then keyTab = numeroDiControlliNelPannello Else keyTab -= 1
+                                If keyTab = 1 Then keyTab = numeroDiControlliNelPannello Else keyTab -= 1
                             End If
                         End If
                     End If
