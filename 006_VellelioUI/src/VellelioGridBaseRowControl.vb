@@ -94,8 +94,9 @@ Partial Public Class VellelioGridBaseRowControl
         If Me.DesignMode Then
             ' In design mode the verb is added to this control's designer so the check can be run
             ' from there.
-            FdDesigner.Verbs.Add(_FdDesignerVerbCheckTabOrder)
+            FdDesigner.Verbs.Add(FdDesignerVerbCheckTabOrder)
         End If
+        MyBase.OnLoad(e)
     End Sub
 
     ''' <summary>
