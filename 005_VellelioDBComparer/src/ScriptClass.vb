@@ -205,6 +205,7 @@ Public Class ScriptClass
                             ' Rewrites the length -1 found in scripted text as (max). This runs
                             ' over the whole builder, not only this table's text.
                             script.Replace("[varchar] (-1)", "[varchar] (max)")
+                            script.Replace("[nvarchar] (-1)", "[nvarchar] (max)")
                             script.Replace("[varbinary] (-1)", "[varbinary] (max)")
                         ElseIf rowDiffType = Comparer.DiffType.Different Then
                             script.Append(dbSource.Tables.Item(rowName).Script( _
@@ -216,6 +217,7 @@ Public Class ScriptClass
                                           SQLDMO_SCRIPT_TYPE.SQLDMOScript_Triggers + _
                                           SQLDMO_SCRIPT_TYPE.SQLDMOScript_PrimaryObject))
                             script.Replace("[varchar] (-1)", "[varchar] (max)")
+                            script.Replace("[nvarchar] (-1)", "[nvarchar] (max)")
                             script.Replace("[varbinary] (-1)", "[varbinary] (max)")
                         End If
                     Case Common.SqlDmoObjects.Relations
