@@ -1871,7 +1871,7 @@ Public Class Comparer
         ' Rows match on the lower-cased object name stored in TableName. AcceptChanges removes the
         ' deleted rows instead of leaving them in Deleted state, and also commits every other
         ' pending change in that table. It is skipped when nothing was deleted.
-        For Each row As DataRow In table.Select("TableName = '" + tblName + "'")
+        For Each row As DataRow In table.Select("TableName = '" + tblName.Replace("'", "''") + "'")
             row.Delete()
             ch = True
         Next row
@@ -1889,7 +1889,7 @@ Public Class Comparer
                                                     ByVal table As DataTable)
         Dim ch As Boolean = False
         ' Same as DeleteTableChangesRelatedObjs, matching on the ViewName column.
-        For Each row As DataRow In table.Select("ViewName = '" + vwName + "'")
+        For Each row As DataRow In table.Select("ViewName = '" + vwName.Replace("'", "''") + "'")
             row.Delete()
             ch = True
         Next row
@@ -1929,7 +1929,7 @@ Public Class Comparer
         ' rows. Foreign-key rows are not looked at, so a table whose only recorded changes are
         ' foreign keys returns True.
         Dim ret As Boolean = False
-        Dim [select] As String = "TableName = '" & row("Name") & "'"
+        Dim [select] As String = "TableName = '" & row("Name").ToString.Replace("'", "''") & "'"
         ret = dstChanges.TableIndexes.Select([select]).Length = 0 And _
               dstChanges.TablePKeys.Select([select]).Length = 0 And _
               dstChanges.TableTriggers.Select([select]).Length = 0 And _
