@@ -184,7 +184,7 @@ Friend Class TablesDetailsForm
         IsTableEqual(_tblSource, Me._tblDestination, Me.dstChanges, True, True)
         ' dstChanges holds the rows of every compared table (a table only in one database has a row
         ' for each of its columns): only this table's column rows hold back its other tabs.
-        Dim columnsAligned As Boolean = dstChanges.TableColumns.Select("TableName = '" & _tableName & "'").Length = 0
+        Dim columnsAligned As Boolean = dstChanges.TableColumns.Select("TableName = '" & _tableName.Replace("'", "''") & "'").Length = 0
         ' Only the visible tab is filled. Switching tabs calls this method again, so the other
         ' tabs are rebuilt when they are shown.
         If tbcAlignTable.SelectedTab Is tbpColumns Then
