@@ -902,6 +902,7 @@ Public Class ChangesForm
         ' works on the same change data and servers.
         Me._listObjsToRefreshOnTab.Add(tableName)
         tblDForm.ShowDialog(Me)
+        tblDForm.Dispose()
 
         Dim _form As New Vellelio.UI.FdWaitDialog
         _form.FdShowButtonAbort = False
