@@ -148,6 +148,36 @@ Public Class ComparerTests
         Assert.Contains("FunzioniFisseClass.EsecuzioneComando(StringaComando)", script)
     End Sub
 
+    ''' <summary>The script file of the whole compare, as AlignmentScriptIsWritten makes it.</summary>
+    Private Function GenerateScript() As String
+        Dim changes As New AdChangesList()
+        Dim source = _dbs.Info(_dbs.Source)
+        Dim destination = _dbs.Info(_dbs.Destination)
+        Comparer.CompareDatabases(source, destination, changes, New AdCompareObjectList(), True, False)
+        Const file As String = "C:\Temp\AllineamentoAutomaticoDatabaseScripts.txt"
+        Dim folder = IO.Path.GetDirectoryName(file)
+        If folder <> "" Then IO.Directory.CreateDirectory(folder)
+        IO.File.WriteAllText(file, "")
+        ScriptClass.Generate(source, destination, changes, New AdCompareObjectList())
+        GenerateScript = IO.File.ReadAllText(file)
+        IO.File.WriteAllText(file, "")
+    End Function
+
+    <Fact>
+    Public Sub AlignmentScriptDoublesTheQuotesOfAViewsText()
+        _dbs.Execute(_dbs.Source, "CREATE VIEW [dbo].[vwClienti] AS SELECT Nome AS ""Nome cliente"" FROM dbo.Clienti")
+        ' Inside the VB string literal the view's quotes are doubled.
+        Assert.Contains("SELECT Nome AS """"Nome cliente"""" FROM dbo.Clienti"" & Vellelio.CrLf", GenerateScript())
+    End Sub
+
+    <Fact>
+    Public Sub AlignmentScriptDropsTheKeysThatReferenceARemadeTable()
+        _dbs.Execute(_dbs.Destination, "CREATE TABLE [dbo].[Righe] ([Riga] [int] NOT NULL, [Cliente] [int] NOT NULL," &
+            " CONSTRAINT [PK_Righe] PRIMARY KEY ([Riga]), CONSTRAINT [FK_Righe_Clienti] FOREIGN KEY ([Cliente]) REFERENCES [dbo].[Clienti] ([Cliente]))")
+        ' Clienti differs, so it is dropped: first the key of Righe, the table that holds it.
+        Assert.Contains("OBJECT_ID(N'[dbo].[FK_Righe_Clienti]') AND parent_object_id = OBJECT_ID(N'[dbo].[Righe]')", GenerateScript())
+    End Sub
+
     Private Sub AddDataset()
         _dbs.Execute(_dbs.Source,
             "INSERT INTO VellelioDataset (DataSet, ProgettoNome, ProgettoPath) VALUES ('Base', 'Clienti e ordini', 'C:\Progetti\Base')" & vbCrLf &
