@@ -222,6 +222,16 @@ Public Class ComparerTests
         Assert.Equal({"Fatture"}, notInDatabase)
     End Sub
 
+    <Fact>
+    Public Sub ATableWithAQuoteInItsNameIsComparedAndListedOutsideDatasets()
+        _dbs.Execute(_dbs.Source, "CREATE TABLE [dbo].[Clienti'Esteri] ([Cliente] [int] NOT NULL)")
+        Dim changes As New AdChangesList()
+        Compare(changes)
+        Assert.Contains("clienti'esteri:0", Rows(changes._Tables, ""))
+        Dim notInDatasets = Common.GetDatabaseObjectsNotInDatasets(_dbs.Info(_dbs.Source)).Select(Function(r) r.OggettoNome & ":" & r.OggettoTipo)
+        Assert.Contains("Clienti'Esteri:Tables", notInDatasets)
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         _boxes.Dispose()
         _dbs.Dispose()
