@@ -468,10 +468,11 @@ Partial Public Class FdSQLDMO
                 End If
             Next
 
-            For intCounterR As Integer = 1 To srv.EnumProcesses.Rows
+            Dim processes As SQLDMO.QueryResults = srv.EnumProcesses()
+            For intCounterR As Integer = 1 To processes.Rows
                 Try
-                    If srv.EnumProcesses.GetColumnString(intCounterR, dbid) = databaseName Then
-                        srv.KillProcess(srv.EnumProcesses.GetColumnLong(intCounterR, spid))
+                    If processes.GetColumnString(intCounterR, dbid) = databaseName Then
+                        srv.KillProcess(processes.GetColumnLong(intCounterR, spid))
                     End If
                 Catch ex As Exception
                     'Quando non riesce a trovare un processo
