@@ -468,11 +468,15 @@ Public Class DatabaseComparerControl
         ' The server text is cleared after disconnecting, so a server has to be chosen again.
         CType(_sourceDAInfo.Server, SQLDMO._SQLServer2).DisConnect()
         Me.cmbServerSource.Text = String.Empty
+        Me.btnDisconnectSource.Enabled = False
+        _existDatabaseSource = False
     End Sub
 
     Private Sub btnDisconnectDestination_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnDisconnectDestination.Click
         CType(_destinationDAInfo.Server, SQLDMO._SQLServer2).DisConnect()
         Me.cmbServerDestination.Text = String.Empty
+        Me.btnDisconnectDestination.Enabled = False
+        _existDatabaseDestination = False
     End Sub
 
     Public Sub AdSourceDisconnection()
