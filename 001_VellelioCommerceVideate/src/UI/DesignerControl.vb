@@ -100,7 +100,7 @@ Namespace UI
 
         Public Function GetComponentName() As String Implements System.ComponentModel.ICustomTypeDescriptor.GetComponentName
             If Not Me.DesignMode Then
-                Return TypeDescriptor.GetComponentName(Me)
+                Return TypeDescriptor.GetComponentName(Me, True)
             Else
                 Return TypeDescriptor.GetComponentName(Me, True)
             End If
@@ -132,9 +132,9 @@ Namespace UI
 
         Public Function GetEditor(ByVal editorBaseType As System.Type) As Object Implements System.ComponentModel.ICustomTypeDescriptor.GetEditor
             If Not Me.DesignMode Then
-                Return TypeDescriptor.GetEditor(Me.GetType, GetType(UITypeEditor))
+                Return TypeDescriptor.GetEditor(Me.GetType, editorBaseType)
             Else
-                Return TypeDescriptor.GetEditor(Me, GetType(UITypeEditor), True)
+                Return TypeDescriptor.GetEditor(Me, editorBaseType, True)
             End If
         End Function
 
