@@ -669,6 +669,7 @@ Public Class VellelioDescrizioniRichTextEditorForm
     Private Sub ApriWordPad()
         Dim ww As New UI.WaitClass
         ww.Show(Me, "Avvio in corso", "Avvio editor di testo in corso...", False, False)
+        Try
         If Not _process Is Nothing Then
             Try
                 If Not _process.HasExited Then
@@ -690,8 +691,9 @@ Public Class VellelioDescrizioniRichTextEditorForm
 
         Me.SetWordpadMaximazed()
         System.Threading.Thread.Sleep(500)
-
-        ww.Close()
+        Finally
+            ww.Close()
+        End Try
         ' Loads the current description into the newly started editor.
         Me.SpostaDaRichTextBoxInWordPad()
     End Sub
@@ -814,8 +816,7 @@ Public Class VellelioDescrizioniRichTextEditorForm
 
     ''' <summary>
     ''' Only RTF or plain text is kept, and trailing whitespace is trimmed. If neither format is
-    ''' present, the fields keep the values of the previous call, and ClipboardRestore writes
-    ''' those back.
+    ''' present, nothing is kept, and ClipboardRestore writes nothing back.
     ''' </summary>
     Private Sub ClipboardSave()
         Dim data As IDataObject = Clipboard.GetDataObject
@@ -826,12 +827,14 @@ Public Class VellelioDescrizioniRichTextEditorForm
         ElseIf data.GetDataPresent(DataFormats.Text) Then
             _clipboardDataFormat = DataFormats.Text
             _clipboardData = data.GetData(DataFormats.Text).ToString.TrimEnd
+        Else
+            _clipboardDataFormat = Nothing
         End If
 
     End Sub
 
     ''' <summary>
-    ''' Nothing is written until ClipboardSave has found RTF or text at least once.
+    ''' Nothing is written when the last ClipboardSave found neither RTF nor text.
     ''' </summary>
     Private Sub ClipboardRestore()
         Dim data As New DataObject
