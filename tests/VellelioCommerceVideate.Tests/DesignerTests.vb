@@ -78,6 +78,52 @@ Public Class DesignerTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AButtonTextDifferingFromItsClassOnlyInCaseIsSavedAndLoadedBack()
+        Using form As New Form With {.Size = New Size(800, 600), .StartPosition = FormStartPosition.Manual, .Location = New Point(0, 0)}
+            Dim editor As New DesignerEditor With {.Dock = DockStyle.Fill}
+            form.Controls.Add(editor)
+            form.Show()
+            editor.AdWorkSpace.Name = "P2"
+            editor.AdWorkSpace.Visible = True
+            Application.DoEvents()
+
+            Dim info As DataDragDropBaseInfo = ButtonClass()
+            Drop(editor.AdWorkSpace, info, New Point(20, 30))
+            ' The class's Text is "Articolo".
+            editor.AdWorkSpace.Controls(0).Text = "ARTICOLO"
+            Dim saved As VellelioCommerce.DB.FdDataset = Save(editor.AdWorkSpace, info)
+
+            Dim reloaded As New DesignerEditor With {.Dock = DockStyle.Fill}
+            form.Controls.Add(reloaded)
+            reloaded.AdWorkSpace.Name = "P2"
+            reloaded.AdWorkSpace.Visible = True
+            Components.FillDesignerEditor(Nothing, saved, reloaded.AdWorkSpace)
+            Application.DoEvents()
+
+            Assert.Equal("ARTICOLO", Components.FindControlByName(reloaded.AdWorkSpace, "Pulsante1").Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ArrowKeysDoNotMoveAButtonPastTheTopOrLeftEdge()
+        Using form As New Form With {.Size = New Size(800, 600), .StartPosition = FormStartPosition.Manual, .Location = New Point(0, 0)}
+            Dim editor As New DesignerEditor With {.Dock = DockStyle.Fill}
+            form.Controls.Add(editor)
+            form.Show()
+            editor.AdWorkSpace.Name = "P3"
+            editor.AdWorkSpace.Visible = True
+            Application.DoEvents()
+
+            Drop(editor.AdWorkSpace, ButtonClass(), New Point(1, 0))
+            Dim button As Control = editor.AdWorkSpace.Controls(0)
+            PressKey(button, Keys.Up)
+            PressKey(button, Keys.Left)
+            PressKey(button, Keys.Left)
+            Assert.Equal(New Point(0, 0), button.Location)
+        End Using
+    End Sub
+
     ''' <summary>A toolbox class: a DesignerControl's class values, as a toolbox item carries them.</summary>
     Friend Shared Function ButtonClass() As DataDragDropBaseInfo
         Using model As New DesignerControl With {.Text = "Articolo", .Size = New Size(120, 60), .BackColor = Color.LightYellow}
