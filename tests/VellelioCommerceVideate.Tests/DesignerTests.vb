@@ -124,6 +124,31 @@ Public Class DesignerTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub UndoingAFontChangeGivesTheButtonBackAUsableFont()
+        Using form As New Form With {.Size = New Size(800, 600), .StartPosition = FormStartPosition.Manual, .Location = New Point(0, 0)}
+            Dim editor As New DesignerEditor With {.Dock = DockStyle.Fill}
+            form.Controls.Add(editor)
+            Dim history As New HistoryManager(editor.AdWorkSpace)
+            form.Show()
+            editor.AdWorkSpace.Name = "P4"
+            editor.AdWorkSpace.Visible = True
+            Application.DoEvents()
+
+            Drop(editor.AdWorkSpace, ButtonClass(), New Point(20, 30))
+            Dim button As Control = editor.AdWorkSpace.Controls(0)
+            ' The grid's edit as the host stores it: the old value in a SetProperty entry.
+            Dim old As Font = button.Font
+            button.Font = New Font(old.FontFamily, 14)
+            history.AddUndoInfo(New HistoryManager.StoredInfo With {.Action = HistoryManager.ActionType.SetProperty,
+                .ObjectsInfo = New HistoryManager.ObjectInfo() {HistoryManager.ObjectInfo.GetInfoForSetPropertyAction(button, "Font", old)}}, HistoryManager.StoreType.None)
+            history.Undo()
+
+            Assert.Equal(old.Size, button.Font.Size)
+            Assert.True(button.Font.GetHeight() > 0)
+        End Using
+    End Sub
+
     ''' <summary>A toolbox class: a DesignerControl's class values, as a toolbox item carries them.</summary>
     Friend Shared Function ButtonClass() As DataDragDropBaseInfo
         Using model As New DesignerControl With {.Text = "Articolo", .Size = New Size(120, 60), .BackColor = Color.LightYellow}
