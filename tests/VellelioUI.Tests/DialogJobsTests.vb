@@ -320,6 +320,30 @@ Public Class DialogJobsTests
         End Try
     End Sub
 
+    ''' <summary>UI31: a power pressed after a pending addition raises the box's value, not zero.</summary>
+    <Fact>
+    Public Sub CalculatorRaisesToAPowerAfterAnAddition()
+        Dim form As New Form
+        Dim box As New FdDecimalBoxExt With {.FdScale = 2, .FdPrecision = 18}
+        form.Controls.Add(box)
+        form.Show()
+        Try
+            box.FdValue = 2D
+            Using Answer(Of FdCalculatorForm)(
+                Sub(f)
+                    For Each key In {"cmdAdd", "cmdPowerOf", "cmd3", "cmdEqual"}
+                        CType(f.Controls.Find(key, True)(0), Button).PerformClick()
+                    Next
+                    f.btnOk.PerformClick()
+                End Sub)
+                Raise(box, "OnMouseDown", New MouseEventArgs(MouseButtons.Middle, 1, 2, 2, 0))
+            End Using
+            Assert.Equal(8D, box.FdValue)
+        Finally
+            form.Close()
+        End Try
+    End Sub
+
     ''' <summary>
     ''' UI38: a new mail is handed to the desktop's opener as its mailto: address, a web page as its http://
     ''' address; a page that can't be opened gives a warning and False.
