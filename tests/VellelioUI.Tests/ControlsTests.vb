@@ -60,6 +60,22 @@ Public Class ControlsTests
         Assert.Equal(1234.57D, box.FdValue)
     End Sub
 
+    ''' <summary>A refused key over the whole selected value leaves the value.</summary>
+    <Fact>
+    Public Sub DecimalBoxKeepsItsValueOnARefusedKey()
+        Using form As New Form
+            Dim box As New FdDecimalBoxExt With {.FdScale = 2}
+            form.Controls.Add(box)
+            form.Show()
+            box.FdValue = 12.5D
+            box.SelectAll()
+            Dim letter As New KeyPressEventArgs("a"c)
+            Raise(box, "OnKeyPress", letter)
+            Assert.True(letter.Handled)
+            Assert.Equal(12.5D, box.FdValue)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub IntegerBoxReadsWholeNumbersOnly()
         Dim box As New FdIntegerBoxExt
