@@ -532,7 +532,7 @@ Public Class FdDecimalBoxExt
 		If value = String.Empty OrElse Not IsNumeric(value) Then
 			Return Decimal.Zero
 		Else
-			Return Convert.ToDecimal(value)
+			Return CDec(value)
 		End If
 	End Function
 
