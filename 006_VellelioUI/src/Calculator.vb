@@ -490,8 +490,8 @@ Partial Public Class Calculator
 
     Protected Overrides Sub OnLoad(ByVal e As System.EventArgs)
         MyBase.OnLoad(e)
-        ' The decimal button shows the current culture's currency decimal separator.
-        cmdDecimal.Text = NumberFormatInfo.CurrentInfo.CurrencyDecimalSeparator
+        ' The decimal button shows the current culture's number decimal separator.
+        cmdDecimal.Text = NumberFormatInfo.CurrentInfo.NumberDecimalSeparator
         Me.ActiveControl = lblInputFormattato
     End Sub
 
