@@ -133,6 +133,17 @@ Public Class SearchTests
         End Try
     End Sub
 
+    ''' <summary>UI3: a lone minus in a number field's scattered values is skipped, and the search still lists.</summary>
+    <Fact>
+    Public Sub NumberFieldWithALoneMinusStillSearches()
+        Dim configuration As New FdSearchConfiguration
+        configuration.FieldConfigs.Add(New FdSearchConfiguration.FieldConfig("Negozio", "Negozio"))
+        _search.FdConfiguration = configuration
+        _search.pnlFields.Controls.OfType(Of FdDecimalSearchControl).Single.txtScattered.Text = "-"
+        _search.FdPerformSearch()
+        Assert.Equal(3, _search.FdRowsCount)
+    End Sub
+
     ''' <summary>UI15: the maximum rows chosen in the settings menu limit the next search.</summary>
     <Fact>
     Public Sub MaximumRowsLimitTheSearch()
