@@ -582,6 +582,7 @@ Partial Public Class FdMultilineEditorForm
         Me._textIsRichtext = False
 
         Try
+            Dim primaImportazione As Boolean = Me._firstImport
             If Me._firstImport = True Then
                 Dim connectionstring As String
                 Dim utilizzoDB As String
@@ -605,13 +606,14 @@ Partial Public Class FdMultilineEditorForm
                 Me.cntSearch.FdDatabase = Me._importaDescrizioneDBText
                 Me.cntSearch.FdDataset = Me._importaDescrizioneDSTText
                 Me.cntSearch.FdTableName = Me._importaDescrizioneNomeTabellaText
+                Me._firstImport = False
             End If
             Me.cntSearch.FdConfiguration = Base.ReadFromDocumentsAndSettings(Me._importaDescrizioneNomeTabellaText, Me._context, "", Base.ProfonditaDiLetturaXMLEnum.Sviluppatore, True, False)
             Me.splOrizzontale.Visible = True
             Me.cntSearch.Visible = True
             Me.splOrizzontale.BringToFront()
             Me._mustHideSearchComponent = True
-            If Me._firstImport = False Then
+            If primaImportazione = False Then
                 If Me.cntSearch.FdConfiguration.FindOnStart Then
                     Me.cntSearch.FdPerformSearch(False, False)
                 End If
