@@ -303,11 +303,11 @@ Partial Public Class FdDropDownTextBoxForm
             ' _tableSource.Columns.
             dataColumnType = _tableSource.Columns(columnName).DataType
             ' Numeric types align right, DateTime aligns center, and all others align left,
-            ' including unlisted numerics such as Single or Byte.
+            ' including unlisted numerics such as Byte.
             If dataColumnType Is GetType(String) Then
                 columnConfig.TextAlign = HorizontalAlignment.Left
             ElseIf (dataColumnType Is GetType(Decimal)) Or (dataColumnType Is GetType(Int32)) _
-                   Or (dataColumnType Is GetType(Int16)) Or (dataColumnType Is GetType(Int32)) _
+                   Or (dataColumnType Is GetType(Int16)) Or (dataColumnType Is GetType(Single)) _
                    Or (dataColumnType Is GetType(Int64)) _
                    Or (dataColumnType Is GetType(Double)) Then
                 columnConfig.TextAlign = HorizontalAlignment.Right
