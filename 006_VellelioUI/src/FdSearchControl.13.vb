@@ -189,7 +189,7 @@ Partial Public Class FdSearchControl
         If aut.Cancel Then Exit Sub
         ' The column type decides whether a sum is allowed. The values summed are the
         ' displayed texts below, not the DataRow values.
-        If FdSelectedRowAt(0).Table.Columns(_ultimoNomeColonnaMouseMove).DataType Is GetType(Decimal) OrElse FdSelectedRowAt(0).Table.Columns(_ultimoNomeColonnaMouseMove).DataType Is GetType(Integer) OrElse FdSelectedRowAt(0).Table.Columns(_ultimoNomeColonnaMouseMove).DataType Is GetType(Short) OrElse FdSelectedRowAt(0).Table.Columns(_ultimoNomeColonnaMouseMove).DataType Is GetType(Integer) OrElse FdSelectedRowAt(0).Table.Columns(_ultimoNomeColonnaMouseMove).DataType Is GetType(Long) OrElse FdSelectedRowAt(0).Table.Columns(_ultimoNomeColonnaMouseMove).DataType Is GetType(Double) Then
+        If FdSelectedRowAt(0).Table.Columns(_ultimoNomeColonnaMouseMove).DataType Is GetType(Decimal) OrElse FdSelectedRowAt(0).Table.Columns(_ultimoNomeColonnaMouseMove).DataType Is GetType(Integer) OrElse FdSelectedRowAt(0).Table.Columns(_ultimoNomeColonnaMouseMove).DataType Is GetType(Short) OrElse FdSelectedRowAt(0).Table.Columns(_ultimoNomeColonnaMouseMove).DataType Is GetType(Single) OrElse FdSelectedRowAt(0).Table.Columns(_ultimoNomeColonnaMouseMove).DataType Is GetType(Long) OrElse FdSelectedRowAt(0).Table.Columns(_ultimoNomeColonnaMouseMove).DataType Is GetType(Double) Then
             Dim totale As Decimal = 0
             Dim contatore As Decimal = 0
             Dim testo As String
