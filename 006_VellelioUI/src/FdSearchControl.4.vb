@@ -424,7 +424,7 @@ Partial Public Class FdSearchControl
         ElseIf type Is GetType(Decimal) OrElse _
                type Is GetType(Integer) OrElse _
                type Is GetType(Short) OrElse _
-               type Is GetType(Integer) OrElse _
+               type Is GetType(Single) OrElse _
                type Is GetType(Long) OrElse _
                type Is GetType(Double) Then
             newControl = New FdDecimalSearchControl
