@@ -85,6 +85,26 @@ Public Class ControlsTests
         Assert.Equal(0D, box.FdValue)
     End Sub
 
+    ''' <summary>
+    ''' The drop-down list of a text box under a saved layout that hides a column: each list column
+    ''' shows its own column's values, and the up arrow on a list with no row selected does nothing.
+    ''' </summary>
+    <Fact>
+    Public Sub DropDownListShowsTheColumnsOfItsLayout()
+        Dim table As New DataTable("Negozi")
+        table.Columns.Add("Negozio", GetType(Integer))
+        table.Columns.Add("Descrizione", GetType(String))
+        table.Rows.Add(7, "Centro")
+        Dim config As New FdSearchConfiguration
+        config.ColumnConfigs.Add(New FdSearchConfiguration.ColumnConfig("Descrizione", "Descrizione", 120, 0))
+        Using list As New FdDropDownTextBoxForm
+            list.FdFill(table, config)
+            Assert.Equal("Centro", list.lsvMain.Items(0).Text)
+            list.FdFillTable(table.Clone)
+            UIStandIn.Raise(list.lsvMain, "OnKeyUp", New KeyEventArgs(Keys.Up))
+        End Using
+    End Sub
+
     ''' <summary>UI32: row fields to controls and back, and the rounding 009's timesheets use.</summary>
     <Fact>
     Public Sub RowFieldsMoveToControlsAndBack()
