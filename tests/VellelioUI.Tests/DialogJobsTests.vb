@@ -371,6 +371,23 @@ Public Class DialogJobsTests
         End Using
     End Sub
 
+    ''' <summary>UI38: an ampersand and a line break of the subject and body reach the mail client inside their values.</summary>
+    <Fact>
+    Public Sub MailValuesKeepTheirAmpersandsAndLines()
+        Dim searchPath = Environment.GetEnvironmentVariable("PATH")
+        Using opener As New Opener
+            Try
+                opener.Expect("bin/xdg-open")
+                Environment.SetEnvironmentVariable("PATH", Path.Combine(opener.Folder, "bin"))
+                FdMailExt.NewMail("mario@example.com", "<SOGGETTO>Ordini 12 & 13<CORPO>Da spedire" & vbCrLf & "oggi")
+                Assert.Equal(1, opener.Runs(1))
+                Assert.Equal({"mailto:mario@example.com?subject=Ordini 12 %26 13&body=Da spedire%0D%0Aoggi&"}, File.ReadAllLines(Path.Combine(opener.Folder, "log")))
+            Finally
+                Environment.SetEnvironmentVariable("PATH", searchPath)
+            End Try
+        End Using
+    End Sub
+
     ''' <summary>
     ''' Answers the next save dialog that opens (Mono's file dialog) with a file name and Save, as
     ''' a user types it; dispose to stop.
