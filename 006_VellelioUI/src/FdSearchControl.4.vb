@@ -202,21 +202,20 @@ Partial Public Class FdSearchControl
                 If nuovoFiltroIndice <> String.Empty Then
                     If _ambiguousDBColumns IsNot Nothing Then
                         For indiceColonnaAmbiguo = 0 To _ambiguousDBColumns.Length - 1
-                            ' This uppercases the whole field filter, typed values included. A
+                            ' The name is matched whatever its case, and typed values keep theirs. A
                             ' name is swapped only when it has a space on both sides. With
                             ' original COD and modified T1.COD, "X = 1 AND COD = 5" becomes "X = 1
                             ' AND T1.COD = 5". A name at the very start of the text, or one
                             ' written as "COD=5", is left as it is.
-                            nuovoFiltroIndice = nuovoFiltroIndice.ToUpper.Replace(" " & _ambiguousDBColumns(indiceColonnaAmbiguo).ColumnNameOriginal.ToUpper.Trim & " ",  _
-                                                           " " & _ambiguousDBColumns(indiceColonnaAmbiguo).ColumnNameModified.ToUpper.Trim & " ")
+                            nuovoFiltroIndice = Microsoft.VisualBasic.Strings.Replace(nuovoFiltroIndice, " " & _ambiguousDBColumns(indiceColonnaAmbiguo).ColumnNameOriginal.ToUpper.Trim & " ",  _
+                                                           " " & _ambiguousDBColumns(indiceColonnaAmbiguo).ColumnNameModified.ToUpper.Trim & " ", 1, -1, Microsoft.VisualBasic.CompareMethod.Text)
                         Next
                         nuovoFiltroIndice = nuovoFiltroIndice.Trim
                     End If
 
                     If prefisso <> "" Then
                         ' This is a plain, case-sensitive text replace of every occurrence. It
-                        ' also hits the column name inside longer names or inside values. After
-                        ' the uppercasing above, a lowercase FdColumnName no longer matches.
+                        ' also hits the column name inside longer names or inside values.
                         nuovoFiltroIndice = nuovoFiltroIndice.Replace(searchControlBase.FdColumnName, prefisso & searchControlBase.FdColumnName)
                     End If
                     retVal.Append(nuovoFiltroIndice & strSeparatore)
