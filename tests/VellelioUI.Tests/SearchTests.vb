@@ -184,6 +184,18 @@ Public Class SearchTests
         Assert.Equal(4, _search.lsvSearchResults.Items.Count)
     End Sub
 
+    ''' <summary>UI3: two words in a field's 'contains' box, typed with two spaces between them, list the rows holding either.</summary>
+    <Fact>
+    Public Sub ContainsTwoWordsListsTheRowsOfEither()
+        Dim config As New FdSearchConfiguration
+        config.FieldConfigs.Add(New FdSearchConfiguration.FieldConfig("Descrizione"))
+        _search.FdConfiguration = config
+        Dim field = _search.pnlFields.Controls.OfType(Of FdStringSearchControl).Single
+        field.txtContains.Text = "1  3"
+        _search.FdPerformSearch()
+        Assert.Equal({"Negozio 1", "Negozio 3"}, Enumerable.Range(0, _search.FdRowsCount).Select(Function(i) _search.FdRowAt(i)("Descrizione").ToString).OrderBy(Function(d) d))
+    End Sub
+
     ''' <summary>UI8: the modal search form returns the row the user selects and confirms.</summary>
     <Fact>
     Public Sub SearchFormReturnsTheSelectedRow()
