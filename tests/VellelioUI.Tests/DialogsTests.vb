@@ -125,6 +125,21 @@ Public Class DialogsTests
         End Try
     End Sub
 
+    ''' <summary>UI11: a form's button placed first, before the exit button, still opens that form by name.</summary>
+    <Fact>
+    Public Sub MdiShellOpensByNameAFormWhoseButtonIsFirst()
+        Dim shell As New Vellelio.MDIEnv.FdMDIContainerForm
+        shell.FdAddElement(GetType(ShopListForm).FullName, 1, 0, 0, 0, "Negozi")
+        shell.Show()
+        Try
+            shell.FdPerformClick("ShopListForm")
+            Application.DoEvents()
+            Assert.IsType(Of ShopListForm)(Assert.Single(shell.MdiChildren))
+        Finally
+            shell.Close()
+        End Try
+    End Sub
+
 End Class
 
 ''' <summary>A program form the MDI shell opens by type name.</summary>
