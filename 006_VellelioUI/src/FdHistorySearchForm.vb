@@ -135,7 +135,7 @@ Public Class FdHistorySearchForm
                 If DataColumn.DataType Is GetType(Decimal) OrElse
                     DataColumn.DataType Is GetType(Integer) OrElse
                     DataColumn.DataType Is GetType(Short) OrElse
-                    DataColumn.DataType Is GetType(Int32) OrElse
+                    DataColumn.DataType Is GetType(Single) OrElse
                     DataColumn.DataType Is GetType(Int64) OrElse
                     DataColumn.DataType Is GetType(Double) Then
                     _filterKeys.Append(_sourceRow.Item(DataColumn.ColumnName).ToString)
