@@ -113,7 +113,15 @@ Namespace DAC
                 Return False
             End Try
 
-            If Not IsDBUser(dmoServer, dataBaseName) Then
+            Dim isUser As Boolean
+            Try
+                isUser = IsDBUser(dmoServer, dataBaseName)
+            Catch
+                dmoServer.DisConnect()
+                Throw
+            End Try
+
+            If Not isUser Then
                 ' Login is read before disconnecting, for the message.
                 Dim login As String = dmoServer.Login
                 ' Disconnects on denial whatever closeConnection says, so an open connection is
