@@ -216,6 +216,7 @@ Public Class DescrizioniRichTextForm
     Private Sub ApriWordPad()
         Dim waiter As New Vellelio.UI.WaitClass
         waiter.Show(Me, "Avvio in corso", "Avvio editor di testo in corso...", False, False)
+        Try
 
         If _process Is Nothing Then
             _process = New Process
@@ -232,8 +233,9 @@ Public Class DescrizioniRichTextForm
         SetWordpadMaximazed()
 
         System.Threading.Thread.Sleep(500)
-
-        waiter.Close()
+        Finally
+            waiter.Close()
+        End Try
 
         ' Descrizione must hold RTF before the form loads, and the box then copies it into
         ' WordPad.
@@ -343,8 +345,8 @@ Public Class DescrizioniRichTextForm
     End Sub
 
     ''' <summary>
-    ''' Only RTF or plain text is saved. When the clipboard holds neither, the values from the
-    ''' previous save are kept.
+    ''' Only RTF or plain text is saved. When the clipboard holds neither, nothing is saved and
+    ''' nothing is restored.
     ''' </summary>
     Private Sub ClipboardSave()
         ' save clipboard
@@ -355,6 +357,8 @@ Public Class DescrizioniRichTextForm
         ElseIf iData.GetDataPresent(DataFormats.Text) Then
             _clipboardDataFormat = DataFormats.Text
             _clipboardData = iData.GetData(DataFormats.Text).ToString.TrimEnd
+        Else
+            _clipboardDataFormat = Nothing
         End If
     End Sub
 
