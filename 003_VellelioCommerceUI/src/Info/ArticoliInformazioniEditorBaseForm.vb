@@ -854,6 +854,7 @@ Namespace Info
                 If pcbFoto.Image IsNot Nothing Then pcbFoto.Image.Dispose()
                 pcbFoto.Image = Nothing
                 txtDatoNumeric.ResetText()
+                txtDatoInteger.ResetText()
                 dtpDatoData.ResetText()
                 dtpDatoDataOra.ResetText()
                 chkDatoBool.Checked = False
@@ -880,7 +881,12 @@ Namespace Info
                 ' AutoSize makes the picture box grow to the image, and the scrolling panel lets
                 ' large images be scrolled.
                 Dim oldImage As Drawing.Image = pcbFoto.Image
-                pcbFoto.Image = Drawing.Image.FromFile(nomeImmagine)
+                Try
+                    pcbFoto.Image = Drawing.Image.FromFile(nomeImmagine)
+                Catch ex As OutOfMemoryException
+                    MsgBox.Warning(Me, ex.Message, False)
+                    Return
+                End Try
                 If oldImage IsNot Nothing Then oldImage.Dispose()
                 btnVisualizza.Visible = True
                 chkAttivo.Left = btnVisualizza.Right + 4
