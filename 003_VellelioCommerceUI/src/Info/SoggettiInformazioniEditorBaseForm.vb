@@ -1064,12 +1064,14 @@ Namespace Info
 
             If System.IO.File.Exists(nomeImmagine) Then
                 pcbFoto.SizeMode = PictureBoxSizeMode.AutoSize
+                Dim oldImage As System.Drawing.Image = pcbFoto.Image
                 Try
                     pcbFoto.Image = System.Drawing.Image.FromFile(nomeImmagine)
                 Catch ex As OutOfMemoryException
                     MsgBox_Fatto.Warning(Me, ex.Message, False)
                     Return
                 End Try
+                If Not oldImage Is Nothing Then oldImage.Dispose()
                 btnVisualizza.Visible = True
             End If
 
