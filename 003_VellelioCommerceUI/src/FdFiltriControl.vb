@@ -27,7 +27,7 @@ Public Class FdFiltriControl
         EntrambiBottoni = 3
     End Enum
 
-    Private bottoni As BottoniAVideo
+    Private bottoni As BottoniAVideo = BottoniAVideo.EntrambiBottoni
 
     Private _toolTipHide As Boolean
     Private _tooltipRigaPrecedente As Integer = -1
