@@ -236,7 +236,8 @@ Partial Public Class FdSearchWithGroupsControl
 
     Public ReadOnly Property FdGetSelectedNodeByText() As String
         Get
-            ' Requires a node to be selected in the tree.
+            ' Empty when no node is selected in the tree.
+            If cntGroups.tvwSets.SelectedNode Is Nothing Then Return ""
             Return cntGroups.tvwSets.SelectedNode.Text
 
         End Get
