@@ -84,6 +84,32 @@ Public Class InfoTests
     End Sub
 
     ''' <summary>
+    ''' In an article's info records an existing record of a type other than the editor's first one, with a note, is opened
+    ''' (Modifica) and confirmed as it is: its note stays.
+    ''' </summary>
+    <Fact>
+    Public Sub AnArticlesRecordOpenedAndConfirmedKeepsItsNote()
+        Commerce("INSERT INTO ArticoliDettaglio (Produttore, Articolo, Progressivo, DettaglioTipoRecord, DatoBooleano, Note, Sequenza, Attivo) VALUES (@0, 'BORSA', 3, 'Non sommare a Tot valore (ST.)', 1, 'Da conservare', 3, 1)", _produttore)
+        _commerce.Database.Load(_commerce.Articoli.Table, "Produttore = '" & _produttore & "'")
+        Dim articolo As DataRow = _commerce.Articoli.Table.Rows(0)
+        Using editor = Answer(Of Info.ArticoliInformazioniEditorBaseForm)(
+                  Sub(e)
+                      _messages.Reply = "Sì"
+                      Find(Of Button)(e, "btnOK").PerformClick()
+                  End Sub, Function(e) e.FdWorkingRow IsNot Nothing),
+              list = Answer(Of Vellelio.UI.FdSearchForm)(
+                  Sub(f)
+                      Dim search = Find(Of Vellelio.UI.FdSearchControl)(f, "cntSearch")
+                      search.FdSelectItem(RowIndex(search, "Progressivo", "3"))
+                      Raise(search.tlbMain, "OnButtonClick", New ToolBarButtonClickEventArgs(search.tbbModify))
+                      f.Close()
+                  End Sub, Function(f) SearchShown(f) AndAlso Find(Of Vellelio.UI.FdSearchControl)(f, "cntSearch").FdRowsCount > 0)
+            Info.ArticoliInformazioniManager.VisualizeInfoArticolo(_commerce.Database, _commerce.DataSet, articolo, "InfoArticolo", False)
+        End Using
+        Assert.Equal("Da conservare", Scalar("VellelioCommerce", "SELECT Note FROM ArticoliDettaglio WHERE Produttore = @0 AND Progressivo = 3", _produttore))
+    End Sub
+
+    ''' <summary>
     ''' As the example's "Info cliente": in a customer's info records Nuovo opens the editor, whose types are
     ''' those a new commerce database has (021's script); an address typed there is saved (through the view
     ''' vwClientiDettaglio) and listed.
