@@ -28,4 +28,23 @@ Public Class ControlsTests
         End Using
     End Sub
 
+    ''' <summary>The article images' navigator: a record number typed in its box and left is the record shown.</summary>
+    <Fact>
+    Public Sub ARecordNumberTypedInTheNavigatorIsTheOneShown()
+        Using form As New Form
+            Dim navigatore As New ForwardAndBackControl
+            form.Controls.Add(navigatore)
+            form.Show()
+            Dim shown As Integer
+            AddHandler navigatore.FdPositionChanged, Sub(s, e) shown = e
+            navigatore.FdRecord = 1
+            navigatore.FdNumeroDiRecord = 5
+            Dim box = Find(Of Vellelio.UI.FdIntegerBoxExt)(navigatore, "txtRecord")
+            box.Text = "3"
+            Raise(box, "OnLeave", EventArgs.Empty)
+            Assert.Equal(3, shown)
+            Assert.Equal(3, navigatore.FdRecord)
+        End Using
+    End Sub
+
 End Class
