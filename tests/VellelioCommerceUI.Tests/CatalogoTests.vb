@@ -28,6 +28,7 @@ Public Class CatalogoTests
         _messages.Dispose()
         Commerce("DELETE FROM Parametri WHERE Categoria = 'Articoli' AND Parametro = 'Attiva ricerca per catalogo'")
         Commerce("DELETE FROM Articoli_ArticoliInsiemiStrutture WHERE ID = @0", _gruppo)
+        Commerce("DELETE FROM ArticoliDettaglio WHERE Produttore = @0", _produttore)
         Commerce("DELETE FROM ArticoliInsiemiStrutture WHERE ID = @0", _gruppo)
         Commerce("DELETE FROM Articoli WHERE Produttore = @0", _produttore)
         Commerce("DELETE FROM Produttori WHERE Produttore = @0", _produttore)
@@ -62,6 +63,42 @@ Public Class CatalogoTests
             Assert.False(taken.Cancel)
             Assert.Equal("GIACCA2", control.AdTextBoxArticle.Text)
         End Using
+    End Sub
+
+    ''' <summary>
+    ''' The images of an article (the catalogue's menu item on a row): from a picture the user goes on to a stored document whose
+    ''' extension is written in capitals, which gets no preview, and back to the picture.
+    ''' </summary>
+    <Fact>
+    Public Sub AnArticlesImagesAreBrowsedOnToADocumentInCapitals()
+        Dim folder = IO.Path.Combine(IO.Path.GetTempPath, _produttore)
+        IO.Directory.CreateDirectory(folder)
+        Using picture As New Bitmap(40, 30)
+            picture.Save(IO.Path.Combine(folder, "giacca.png"), Imaging.ImageFormat.Png)
+        End Using
+        IO.File.WriteAllText(IO.Path.Combine(folder, "SCHEDA.PDF"), "%PDF-1.4")
+        Commerce("INSERT INTO ArticoliDettaglio (Produttore, Articolo, Progressivo, DettaglioTipoRecord, DatoStringa, Sequenza, Attivo) VALUES (@0, 'GIACCA1', 1, 'Immagine', @1, 1, 1), (@0, 'GIACCA1', 2, 'Immagine', @2, 2, 1)",
+                 _produttore, IO.Path.Combine(folder, "giacca.png"), IO.Path.Combine(folder, "SCHEDA.PDF"))
+        Dim sizes As New List(Of Size)
+        Dim failure As Exception = Nothing
+        Using form As New ArticolIImmaginiForm With {.produttore = _produttore, .articolo = "GIACCA1", .database = CommerceDatabase()}
+            Using Answer(Of ArticolIImmaginiForm)(
+                Sub(f)
+                    Try
+                        Dim navigatore = Find(Of ForwardAndBackControl)(f, "cntForwardAndBackControl")
+                        sizes.Add(Find(Of PictureBox)(f, "pcbImmagine").Image.Size)
+                        failure = Record.Exception(Sub() navigatore.FdRecord = 2)
+                        navigatore.FdRecord = 1
+                        sizes.Add(Find(Of PictureBox)(f, "pcbImmagine").Image.Size)
+                    Finally
+                        f.Close()
+                    End Try
+                End Sub)
+                form.ShowDialog()
+            End Using
+        End Using
+        Assert.Null(failure)
+        Assert.Equal({New Size(40, 30), New Size(40, 30)}, sizes)
     End Sub
 
 End Class
