@@ -92,7 +92,7 @@ Public Class RegistroDiSistema
     End Function
 
     Public Function DeleteValue(ParentKey As RegistryKey, SubKey As String, ValueName As String, Optional ByRef errorMessage As String = "") As Boolean
-        Dim _SubKey As RegistryKey
+        Dim _SubKey As RegistryKey = Nothing
         Try
             _SubKey = ParentKey.OpenSubKey(SubKey, True)
             ' A missing key returns False without setting errorMessage. A missing value throws and
@@ -106,6 +106,8 @@ Public Class RegistroDiSistema
         Catch ex As Exception
             errorMessage = ex.Message
             Return False
+        Finally
+            If _SubKey IsNot Nothing Then _SubKey.Close()
         End Try
     End Function
 
