@@ -835,6 +835,7 @@ Namespace Configuration
 
                                             If Not (Path.GetFileName(f).IndexOf("Vellelio310System.xml#") = -1) Then
                                                 impostazione.FdSettings = SettingsClass.Read(f)
+                                                If impostazione.FdSettings Is Nothing Then Continue For
                                                 impostazione.Name = Path.GetFileName(f)
 
                                                 lvi = New ListViewItem(Path.GetFileName(f))
@@ -847,6 +848,7 @@ Namespace Configuration
                                         Next f
 
                                         chooseServerAndConfigurationDB.lsvScelta.EndUpdate()
+                                        impostazione.Dispose()
                                         If chooseServerAndConfigurationDB.ShowDialog = DialogResult.OK Then
 
                                             If Not (chooseServerAndConfigurationDB.newFileConfiguration = Path.GetFileName(User.SettingsFileName)) Then
@@ -864,6 +866,7 @@ Namespace Configuration
                                             End If
 
                                         End If
+                                        chooseServerAndConfigurationDB.Dispose()
                                     Else
 
                                         ' Cambio il file di configurazione (SettingsForm) e lo modifico
