@@ -262,10 +262,11 @@ Friend Class FdMessageBoxForm_Fatto
 		_timerAutoChangeText.Enabled = False
 		_timerAutoPushButton.Enabled = False
 
-		' A double-click cancels the auto-push for this dialog. Any countdown line already in the
-		' label is copied over unchanged.
+		' A double-click cancels the auto-push for this dialog, and its countdown line leaves the
+		' label before the text is copied.
 		_autoPushButtonWaitMilliseconds = 0
 		_autoPushButtonShowMessage = False
+		SetMessage(0)
 		txtMessage.Text = lblMessage.Text
 		lblMessage.Visible = False
 		txtMessage.Visible = True
