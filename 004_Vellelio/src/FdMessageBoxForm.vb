@@ -170,8 +170,6 @@ Friend Class FdMessageBoxForm
 
         If MsgBox.AutoSize Then
             FdConfiguration.DialogSize = MsgBox.SetAutosize(Me, lblMessage, lblMessage.Text)
-        Else
-            FdConfiguration.DialogSize = MsgBox.DefaultDialogSize
         End If
         Me.Size = FdConfiguration.DialogSize
 
@@ -284,8 +282,6 @@ Friend Class FdMessageBoxForm
 
         If MsgBox.AutoSize Then
             FdConfiguration.DialogSize = MsgBox.SetAutosize(Me, txtMessage, txtMessage.Text)
-        Else
-            FdConfiguration.DialogSize = MsgBox.DefaultDialogSize
         End If
 
         Me.Width = FdConfiguration.DialogSize.Width
@@ -305,8 +301,6 @@ Friend Class FdMessageBoxForm
 
         If MsgBox.AutoSize Then
             FdConfiguration.DialogSize = MsgBox.SetAutosize(Me, lblMessage, lblMessage.Text)
-        Else
-            FdConfiguration.DialogSize = MsgBox.DefaultDialogSize
         End If
 
         Me.Width = FdConfiguration.DialogSize.Width

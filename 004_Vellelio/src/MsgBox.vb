@@ -338,8 +338,8 @@ Partial Public Class MsgBox
     End Function
     Public Shared Function MessageBox(ByVal owner As IWin32Window, ByVal config As Configuration) As DialogResult
         ' Font and button size come from the configuration, which fills in its own defaults
-        ' when unset. The dialog size always comes from the Shared DefaultDialogSize.
-        Return MsgBox.PrivateMessageBox(owner, config.Message, config.Title, config.Buttons, config.Image, config.MessageFont, config.ButtonFont, config.ButtonSize, MsgBox.DefaultDialogSize)
+        ' when unset. An unset dialog size takes the Shared DefaultDialogSize.
+        Return MsgBox.PrivateMessageBox(owner, config.Message, config.Title, config.Buttons, config.Image, config.MessageFont, config.ButtonFont, config.ButtonSize, If(config.DialogSize.IsEmpty, MsgBox.DefaultDialogSize, config.DialogSize))
     End Function
     Private Shared _borderWidth As Integer
     Private Shared _titlebarHeight As Integer
