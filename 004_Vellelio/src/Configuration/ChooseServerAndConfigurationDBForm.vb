@@ -51,6 +51,7 @@ Partial Public Class ChooseServerAndConfigurationDBForm
         frm.Name = System.IO.Path.GetFileName(FileConfigurazione)
         ' Only the file name is kept, and ChangeServer joins it to the settings folder.
         newFileConfiguration = frm.Name
+        frm.Dispose()
         Me.DialogResult = DialogResult.OK
     End Sub
 
