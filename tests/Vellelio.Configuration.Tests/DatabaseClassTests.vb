@@ -49,6 +49,21 @@ Public Class DatabaseClassTests
     End Sub
 
     <Fact>
+    Public Sub MnemonicIsConfiguredBeforeAnyOtherLookup()
+        AddUserEnvironment("cf9", "CF9", "CF9Orologio", "VellelioOrologio", "OrologioFULL", True)
+        Dim folder = LoadUser("cf9")
+        Try
+            ' The first lookup of the program asks whether the mnemonic is configured.
+            Assert.True(DatabaseClass.IsConfigured("CF9Orologio"))
+            Assert.False(DatabaseClass.IsConfigured("CF9Altro"))
+        Finally
+            Env.Reset()
+            DatabaseClass.databasesForExecutionEnvironmentInUse_Loaded = False
+            Directory.Delete(folder, True)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub WorkdateChangeIsKeptForTheUsersEnvironment()
         AddUserEnvironment("cf6", "CF6", "CF6Orologio", "VellelioOrologio", "OrologioFULL", True)
         Dim folder = LoadUser("cf6")
