@@ -53,6 +53,33 @@ Public Class SettingsFormTests
     End Sub
 
     <Fact>
+    Public Sub ChangeServerSkipsACopyThatCannotBeRead()
+        Dim folder = SettingsFolder(New SettingsClass With {.ServerName = "principale"})
+        SettingsClass.Save(New SettingsClass With {.ServerName = "uno"}, Path.Combine(folder, "Vellelio310System.xml#uno"))
+        File.WriteAllText(Path.Combine(folder, "Vellelio310System.xml#rotto"), "<Nessuna impostazione")
+        Dim listed As String = Nothing
+        Dim answers As New Dictionary(Of String, Action(Of Form)) From {
+            {"FdMessageBoxForm_Fatto", Sub(form) form.Controls.Find("pnlButtons", True)(0).Controls.OfType(Of Button).First.PerformClick()},
+            {"ChooseServerAndConfigurationDBForm",
+             Sub(form)
+                 listed = String.Join(",", Dialogs.Find(Of ListView)(form, "lsvScelta").Items.Cast(Of ListViewItem).Select(Function(i) i.Text & "=" & i.SubItems(1).Text))
+                 Dialogs.Find(Of Button)(form, "btnAnnulla").PerformClick()
+             End Sub}}
+        Try
+            Using dialogs As New Dialogs(answers)
+                SettingsClass.ChangeServer(Directory.GetFiles(folder), False)
+            End Using
+
+            ' The copy that cannot be read is left out of the list; the readable one is offered.
+            Assert.Equal("Vellelio310System.xml#uno=uno", listed)
+            Assert.Equal("principale", SettingsClass.Read(Path.Combine(folder, "Vellelio310System.xml")).ServerName)
+        Finally
+            Env.Reset()
+            Directory.Delete(folder, True)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ChangeServerCopiesTheChosenSettingsOverTheUsersFile()
         Dim folder = SettingsFolder(New SettingsClass With {.ServerName = "principale"})
         SettingsClass.Save(New SettingsClass With {.ServerName = "uno"}, Path.Combine(folder, "Vellelio310System.xml#uno"))
