@@ -62,6 +62,25 @@ Public Class StartUpTests
         End Try
     End Sub
 
+    ''' <summary>CF14: a remembered login that cannot be read is asked again.</summary>
+    <Fact>
+    Public Sub StartWithAnUnreadableRememberedLoginAsksForTheLogin()
+        Dim home = NewFolder("cf1")
+        Try
+            ' Env.PasswordCriptataPathEFile under the child's application-data folder.
+            Dim remembered = Path.Combine(home, ".config") & "\Vellelio\Cookies\UserPasswordSQL_Criptata.txt"
+            Directory.CreateDirectory(Path.GetDirectoryName(remembered))
+            File.WriteAllText(remembered, "illeggibile")
+
+            Dim run = Start(NewSettings("cf1", False), False, "-", "01-11-2007", Nothing, home)
+
+            Assert.Equal({"SQLLoginForm " & Setting("VELLELIO_SQL_USER"), "Initialized"}, run.Item2)
+            Assert.Equal(0, run.Item1)
+        Finally
+            Directory.Delete(home, True)
+        End Try
+    End Sub
+
     ''' <summary>A program that asks for no licence file (as 002 starts) goes through to the end.</summary>
     <Fact>
     Public Sub StartWithoutLicenceRequirementEndsInitialized()
