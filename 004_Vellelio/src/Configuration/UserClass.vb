@@ -353,6 +353,7 @@ Public Class UserClass
                 Else
                     Environment.Exit(0)
                 End If
+                settingsForm.Dispose()
             End If
         End If
         ' Missing settings end the program, but an empty server name is only reported and
