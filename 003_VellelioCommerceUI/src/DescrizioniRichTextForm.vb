@@ -77,6 +77,12 @@ Public Class DescrizioniRichTextForm
 
     Protected Overrides Sub OnClosed(ByVal e As System.EventArgs)
         MyBase.OnClosed(e)
+        Dim lastReport As ReportDocument = TryCast(crvAnteprima.ReportSource, ReportDocument)
+        If Not (lastReport Is Nothing) Then
+            crvAnteprima.ReportSource = Nothing
+            lastReport.Close()
+            lastReport.Dispose()
+        End If
     End Sub
 
 #End Region 'Form Event
@@ -123,12 +129,20 @@ Public Class DescrizioniRichTextForm
         ' preview is laid out for that printer, and the previous default is then put back.
         Dim old As String = Vellelio.Spool.FunzioniSharedClass.GetPrinterDefault(True)
         Vellelio.Spool.FunzioniSharedClass.SetPrinterDefault(cntSpoolPrint.FdPrinterName, True)
-        rptReport.PrintOptions.PrinterName = cntSpoolPrint.FdPrinterName
-        rptReport.SetDataSource(objDataset)
-        rptReport.Refresh()
-        Vellelio.Spool.FunzioniSharedClass.SetPrinterDefault(old, True)
+        Try
+            rptReport.PrintOptions.PrinterName = cntSpoolPrint.FdPrinterName
+            rptReport.SetDataSource(objDataset)
+            rptReport.Refresh()
+        Finally
+            Vellelio.Spool.FunzioniSharedClass.SetPrinterDefault(old, True)
+        End Try
 
+        Dim oldReport As ReportDocument = TryCast(crvAnteprima.ReportSource, ReportDocument)
         crvAnteprima.ReportSource = rptReport
+        If Not (oldReport Is Nothing) Then
+            oldReport.Close()
+            oldReport.Dispose()
+        End If
     End Sub
 
     Private Sub cntSpoolPrint_FdPrinterNameChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cntSpoolPrint.FdPrinterNameChanged
@@ -202,6 +216,7 @@ Public Class DescrizioniRichTextForm
     Private Sub ApriWordPad()
         Dim waiter As New Vellelio.UI.WaitClass
         waiter.Show(Me, "Avvio in corso", "Avvio editor di testo in corso...", False, False)
+        Try
 
         If _process Is Nothing Then
             _process = New Process
@@ -218,8 +233,9 @@ Public Class DescrizioniRichTextForm
         SetWordpadMaximazed()
 
         System.Threading.Thread.Sleep(500)
-
-        waiter.Close()
+        Finally
+            waiter.Close()
+        End Try
 
         ' Descrizione must hold RTF before the form loads, and the box then copies it into
         ' WordPad.
@@ -329,8 +345,8 @@ Public Class DescrizioniRichTextForm
     End Sub
 
     ''' <summary>
-    ''' Only RTF or plain text is saved. When the clipboard holds neither, the values from the
-    ''' previous save are kept.
+    ''' Only RTF or plain text is saved. When the clipboard holds neither, nothing is saved and
+    ''' nothing is restored.
     ''' </summary>
     Private Sub ClipboardSave()
         ' save clipboard
@@ -341,6 +357,8 @@ Public Class DescrizioniRichTextForm
         ElseIf iData.GetDataPresent(DataFormats.Text) Then
             _clipboardDataFormat = DataFormats.Text
             _clipboardData = iData.GetData(DataFormats.Text).ToString.TrimEnd
+        Else
+            _clipboardDataFormat = Nothing
         End If
     End Sub
 

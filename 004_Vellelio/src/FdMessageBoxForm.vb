@@ -170,8 +170,6 @@ Friend Class FdMessageBoxForm
 
         If MsgBox.AutoSize Then
             FdConfiguration.DialogSize = MsgBox.SetAutosize(Me, lblMessage, lblMessage.Text)
-        Else
-            FdConfiguration.DialogSize = MsgBox.DefaultDialogSize
         End If
         Me.Size = FdConfiguration.DialogSize
 
@@ -276,6 +274,7 @@ Friend Class FdMessageBoxForm
         ' Double-clicking cancels the auto-push for the rest of this dialog's life.
         _autoPushButtonWaitMilliseconds = 0
         _autoPushButtonShowMessage = False
+        Me.SetMessage(0)
 
         txtMessage.Text = lblMessage.Text
         lblMessage.Visible = False
@@ -283,8 +282,6 @@ Friend Class FdMessageBoxForm
 
         If MsgBox.AutoSize Then
             FdConfiguration.DialogSize = MsgBox.SetAutosize(Me, txtMessage, txtMessage.Text)
-        Else
-            FdConfiguration.DialogSize = MsgBox.DefaultDialogSize
         End If
 
         Me.Width = FdConfiguration.DialogSize.Width
@@ -304,8 +301,6 @@ Friend Class FdMessageBoxForm
 
         If MsgBox.AutoSize Then
             FdConfiguration.DialogSize = MsgBox.SetAutosize(Me, lblMessage, lblMessage.Text)
-        Else
-            FdConfiguration.DialogSize = MsgBox.DefaultDialogSize
         End If
 
         Me.Width = FdConfiguration.DialogSize.Width

@@ -174,8 +174,6 @@ Friend Class FdMessageBoxForm_Fatto
 		Next
 		If MsgBox_Fatto.AutoSize Then
 			FdConfiguration.DialogSize = MsgBox_Fatto.SetAutosize(Me, lblMessage, lblMessage.Text)
-		Else
-			FdConfiguration.DialogSize = MsgBox_Fatto.DefaultDialogSize
 		End If
 		Size = FdConfiguration.DialogSize
 	End Sub
@@ -264,17 +262,16 @@ Friend Class FdMessageBoxForm_Fatto
 		_timerAutoChangeText.Enabled = False
 		_timerAutoPushButton.Enabled = False
 
-		' A double-click cancels the auto-push for this dialog. Any countdown line already in the
-		' label is copied over unchanged.
+		' A double-click cancels the auto-push for this dialog, and its countdown line leaves the
+		' label before the text is copied.
 		_autoPushButtonWaitMilliseconds = 0
 		_autoPushButtonShowMessage = False
+		SetMessage(0)
 		txtMessage.Text = lblMessage.Text
 		lblMessage.Visible = False
 		txtMessage.Visible = True
 		If MsgBox_Fatto.AutoSize Then
 			FdConfiguration.DialogSize = MsgBox_Fatto.SetAutosize(Me, txtMessage, txtMessage.Text)
-		Else
-			FdConfiguration.DialogSize = MsgBox_Fatto.DefaultDialogSize
 		End If
 		Me.Width = FdConfiguration.DialogSize.Width
 		Me.Height = FdConfiguration.DialogSize.Height
@@ -293,8 +290,6 @@ Friend Class FdMessageBoxForm_Fatto
 		txtMessage.Visible = False
 		If MsgBox_Fatto.AutoSize Then
 			FdConfiguration.DialogSize = MsgBox_Fatto.SetAutosize(Me, lblMessage, lblMessage.Text)
-		Else
-			FdConfiguration.DialogSize = MsgBox_Fatto.DefaultDialogSize
 		End If
 		Me.Width = FdConfiguration.DialogSize.Width
 		Me.Height = FdConfiguration.DialogSize.Height

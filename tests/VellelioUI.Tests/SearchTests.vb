@@ -133,6 +133,17 @@ Public Class SearchTests
         End Try
     End Sub
 
+    ''' <summary>UI3: a lone minus in a number field's scattered values is skipped, and the search still lists.</summary>
+    <Fact>
+    Public Sub NumberFieldWithALoneMinusStillSearches()
+        Dim configuration As New FdSearchConfiguration
+        configuration.FieldConfigs.Add(New FdSearchConfiguration.FieldConfig("Negozio", "Negozio"))
+        _search.FdConfiguration = configuration
+        _search.pnlFields.Controls.OfType(Of FdDecimalSearchControl).Single.txtScattered.Text = "-"
+        _search.FdPerformSearch()
+        Assert.Equal(3, _search.FdRowsCount)
+    End Sub
+
     ''' <summary>UI15: the maximum rows chosen in the settings menu limit the next search.</summary>
     <Fact>
     Public Sub MaximumRowsLimitTheSearch()
@@ -171,6 +182,18 @@ Public Class SearchTests
             Threading.Thread.Sleep(50)
         Loop
         Assert.Equal(4, _search.lsvSearchResults.Items.Count)
+    End Sub
+
+    ''' <summary>UI3: two words in a field's 'contains' box, typed with two spaces between them, list the rows holding either.</summary>
+    <Fact>
+    Public Sub ContainsTwoWordsListsTheRowsOfEither()
+        Dim config As New FdSearchConfiguration
+        config.FieldConfigs.Add(New FdSearchConfiguration.FieldConfig("Descrizione"))
+        _search.FdConfiguration = config
+        Dim field = _search.pnlFields.Controls.OfType(Of FdStringSearchControl).Single
+        field.txtContains.Text = "1  3"
+        _search.FdPerformSearch()
+        Assert.Equal({"Negozio 1", "Negozio 3"}, Enumerable.Range(0, _search.FdRowsCount).Select(Function(i) _search.FdRowAt(i)("Descrizione").ToString).OrderBy(Function(d) d))
     End Sub
 
     ''' <summary>UI8: the modal search form returns the row the user selects and confirms.</summary>
