@@ -670,15 +670,8 @@ Public Class VellelioDescrizioniRichTextEditorForm
         Dim ww As New UI.WaitClass
         ww.Show(Me, "Avvio in corso", "Avvio editor di testo in corso...", False, False)
         Try
-        If Not _process Is Nothing Then
-            Try
-                If Not _process.HasExited Then
-                    _process.Kill()
-                End If
-            Catch ex As Exception
-            End Try
-            _process.Dispose()
-        End If
+        ' An earlier WordPad is ended and released as the form's closing does it.
+        VellelioDescrizioniRichTextEditorForm_Closing(Me, Nothing)
         _process = New Process()
         _process.StartInfo.FileName = "wordpad.exe"
         _process.StartInfo.CreateNoWindow = True
