@@ -386,7 +386,7 @@ Partial Public Class WaitStandaloneClass
                     Catch exInt As Exception
                     End Try
                 Else
-                    control.Width += 44
+                    control.Width += offsetWidth
                 End If
             End If
         End If
@@ -454,7 +454,7 @@ Partial Public Class WaitStandaloneClass
                     Catch exInt As Exception
                     End Try
                 Else
-                    button.DialogResult = Windows.Forms.DialogResult.Abort
+                    button.DialogResult = dialogResult
                 End If
             End If
         End If
@@ -519,15 +519,16 @@ Partial Public Class WaitStandaloneClass
         Try
             If Not Me.WaitDialog Is Nothing And Not Me._timerCloseAllThread Is Nothing And Not Me._ownerThread Is Nothing Then
                 Me._timerCloseAllThread.Enabled = False
-                ' Closes only when the owner thread's ThreadState equals exactly Background Or
-                ' Stopped Or WaitSleepJoin as one combined value. Every other state leaves the
-                ' dialog open, and the timer is re-armed below for the next one-second check.
-                If Me._ownerThread.ThreadState = (Threading.ThreadState.Background Or Threading.ThreadState.Stopped Or Threading.ThreadState.WaitSleepJoin) Then
+                ' Closes once the owner thread's ThreadState includes Stopped. Every other state
+                ' leaves the dialog open, and the timer is re-armed below for the next one-second
+                ' check.
+                If (Me._ownerThread.ThreadState And Threading.ThreadState.Stopped) = Threading.ThreadState.Stopped Then
 
                     Me.Close_ToRunInOtherThread(False)
 
+                Else
+                    Me._timerCloseAllThread.Enabled = True
                 End If
-                Me._timerCloseAllThread.Enabled = True
             End If
         Catch ex As Exception
             MsgBox_Fatto.Warning(Nothing, Shortcut.Traduci("Errore nella funzione WaitStandaloneClass.TickTimerCloseAllThread") & Shortcut.CrLfDoppio & ex.Message, False)
@@ -838,8 +839,8 @@ Partial Public Class WaitStandaloneClass
         End If
     End Sub
     Public Sub ProgressBarAutomaticStepStart()
-        ' Must only be called after a successful Show. The check is polled every 100 ms with no
-        ' timeout until IsAlive becomes True.
+        ' Must only be called after a successful Show. The check is polled every 100 ms until
+        ' IsAlive becomes True or the wait thread is no longer running.
         Me.WaitUntilIsAlive(100)
         If Me.IsAlive() Then
             Me._managerOtherThread.RunDelegate_ProgressBarAutomaticStepStart()
@@ -928,6 +929,10 @@ Partial Public Class WaitStandaloneClass
 
     Private Sub WaitUntilIsAlive(ByVal milliseconds As Integer)
         While Not Me.IsAlive
+            Dim waitThread As Threading.Thread = Me._waitStandaloneThread
+            If waitThread Is Nothing OrElse Not waitThread.IsAlive Then
+                Exit While
+            End If
             Threading.Thread.Sleep(milliseconds)
         End While
     End Sub
@@ -983,12 +988,15 @@ Partial Public Class WaitStandaloneClass
                 Catch ex As Exception
                 End Try
 
-                ' The list is rebuilt from the owned forms visible right now, leaving out any
-                ' named "fdwaitform" in any letter case. Each collected form gets its own TopMost
+                ' Unless the owner was hidden, the list is rebuilt from the owned forms visible
+                ' right now, leaving out any named "fdwaitform" in any letter case; otherwise the
+                ' list recorded by OwnerSetHide is used. Each collected form gets its own TopMost
                 ' reassigned, then is shown and raised.
-                Me._ownerOfWaitDialog_VisibleOwnedForms = New OwnedForm() {}
+                If Not Me._ownerHide Then
+                    Me._ownerOfWaitDialog_VisibleOwnedForms = New OwnedForm() {}
+                End If
 
-                If Not Me.OwnerOfWaitDialog Is Nothing Then
+                If Not Me.OwnerOfWaitDialog Is Nothing AndAlso Not Me._ownerHide Then
                     For controlCounter As Int32 = 0 To Me.OwnerOfWaitDialog.OwnedForms.Length - 1
                         If Me.OwnerOfWaitDialog.OwnedForms(controlCounter).Visible Then
                             If Me.OwnerOfWaitDialog.OwnedForms(controlCounter).Name.ToLower <> "fdwaitform" Then
@@ -1032,7 +1040,13 @@ Partial Public Class WaitStandaloneClass
             ' never both. OwnerSetVisible undoes whichever was done.
             If Me._ownerHide Then
                 ' Nascondo le forms visibili disponibili dell'owner e poi faccio sparire anche la form owner
+                Me._ownerOfWaitDialog_VisibleOwnedForms = New OwnedForm() {}
                 For controlCounter As Int32 = 0 To Me.OwnerOfWaitDialog.OwnedForms.Length - 1
+                    If Me.OwnerOfWaitDialog.OwnedForms(controlCounter).Visible AndAlso Me.OwnerOfWaitDialog.OwnedForms(controlCounter).Name.ToLower <> "fdwaitform" Then
+                        ReDim Preserve Me._ownerOfWaitDialog_VisibleOwnedForms(Me._ownerOfWaitDialog_VisibleOwnedForms.Length)
+                        Me._ownerOfWaitDialog_VisibleOwnedForms(Me._ownerOfWaitDialog_VisibleOwnedForms.Length - 1).ownedForm = Me.OwnerOfWaitDialog.OwnedForms(controlCounter)
+                        Me._ownerOfWaitDialog_VisibleOwnedForms(Me._ownerOfWaitDialog_VisibleOwnedForms.Length - 1).topMost = Me.OwnerOfWaitDialog.OwnedForms(controlCounter).TopMost
+                    End If
                     Me.OwnerOfWaitDialog.OwnedForms(controlCounter).Hide()
                 Next
                 Me.OwnerOfWaitDialog.Hide()
@@ -1072,6 +1086,8 @@ Partial Public Class WaitStandaloneClass
                                             "L'operazione potrà richiedere alcuni minuti...",
                                             1000,
                                             False, False, Me._ownerHide, Me._showInTaskBar)
+                    ' Its watchdog watches the caller's thread, not this wait thread, which ends now.
+                    Me._waitInterruption._ownerThread = Me._ownerThread
                 End If
             End If
         Else
