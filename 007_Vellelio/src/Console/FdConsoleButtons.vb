@@ -168,7 +168,7 @@ Public Class FdConsoleButtons
     Dim item As Button
     For Each item In _Buttons
       ' Each button is removed from its form before disposal.
-      item.FindForm().Controls.Remove(item)
+      If item.FindForm() IsNot Nothing Then item.FindForm().Controls.Remove(item)
       item.Dispose()
     Next
     _Buttons.Clear()
@@ -274,7 +274,8 @@ Public Class FdConsoleButtons
     If Not dataRow.IsParametersNull Then
       psi.Arguments = dataRow.Parameters
     End If
-    Process.Start(psi)
+    Using started As Process = Process.Start(psi)
+    End Using
   End Sub
 
   '''<summary>Carica in cache l'applicazione specificata.</summary>
