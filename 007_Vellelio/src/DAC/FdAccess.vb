@@ -8,7 +8,8 @@ Namespace DAC
         Public Shared Sub CreateDatabase(ByVal connectionString As String)
 
             Dim catalog As New ADOX.Catalog
-            catalog.Create(connectionString & ";" & EngineTypeParameter)
+            Dim connection As Object = catalog.Create(connectionString & ";" & EngineTypeParameter)
+            CallByName(connection, "Close", CallType.Method)
             catalog = Nothing
 
         End Sub
