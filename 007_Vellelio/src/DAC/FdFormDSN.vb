@@ -19,10 +19,14 @@ Namespace DAC
 
             ' Starts the browse dialog in the machine's default file DSN folder, read from the
             ' ODBC registry key.
-            Dim registry As Microsoft.Win32.RegistryKey = _
+            Using registry As Microsoft.Win32.RegistryKey = _
                       Microsoft.Win32.Registry.LocalMachine.OpenSubKey("Software\ODBC\ODBC.INI\ODBC File DSN")
 
-            ofdFileDSN.InitialDirectory = registry.GetValue("DefaultDSNDir").ToString()
+                If registry IsNot Nothing Then
+                    Dim dsnDir As Object = registry.GetValue("DefaultDSNDir")
+                    If dsnDir IsNot Nothing Then ofdFileDSN.InitialDirectory = dsnDir.ToString()
+                End If
+            End Using
 
         End Sub
 
@@ -38,7 +42,9 @@ Namespace DAC
             Dim process As New System.Diagnostics.ProcessStartInfo("ODBCAD32.EXE")
             ' Blocks until the ODBC administrator closes, so a DSN created there can be browsed
             ' right after.
-            System.Diagnostics.Process.Start(process).WaitForExit()
+            Using odbcAdmin As System.Diagnostics.Process = System.Diagnostics.Process.Start(process)
+                odbcAdmin.WaitForExit()
+            End Using
 
         End Sub
         '' btnAdminODBC_Click
