@@ -164,8 +164,9 @@ Namespace DBInfo
                             Dim dtbSourceRow As DataRow = dstNew.TablesViews.Rows.Find(dtbNewRow(idKey))
                             dtbStructureRow = dstChanges.TablesViews.Rows.Add(dtbSourceRow.ItemArray)
                             dtbStructureRow("Status") = FdStructure.ModifiedStatus
-                        ElseIf dtbOld.TableName = dstChanges.TablesViews.TableName Then
-                            dtbStructureRow("Status") = status
+                        End If
+                        If dtbOld.TableName = dstChanges.TablesViews.TableName Then
+                            dtbStructureRow("Status") = dtbNewRow("Status")
                         End If
                     End If
 
