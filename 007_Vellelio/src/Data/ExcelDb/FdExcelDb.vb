@@ -128,7 +128,10 @@ Namespace Data.ExcelDb
 
                 ' GetChanges returns a copy, and the adapter accepts changes only on that copy.
                 ' This is why the original table needs its own AcceptChanges.
-                adapter.Update(view.Table.GetChanges(DataRowState.Added Or DataRowState.Modified))
+                Dim changes As DataTable = view.Table.GetChanges(DataRowState.Added Or DataRowState.Modified)
+                If changes IsNot Nothing Then
+                    adapter.Update(changes)
+                End If
 
                 transaction.Commit()
                 ' This runs only after Commit. On failure the table keeps its pending changes and
@@ -349,7 +352,7 @@ Namespace Data.ExcelDb
             Dim columnsChiavi() As DataColumn
             ' Without a primary key every column goes in the WHERE, so a row is found by all its
             ' old values. For example, Id and Name give UPDATE [S$] SET [Id]=?, [Name]=? WHERE
-            ' [Id]=? AND [Name]=?.
+            ' ((? = 1 AND [Id] IS NULL) OR [Id]=?) AND ((? = 1 AND [Name] IS NULL) OR [Name]=?).
             If table.PrimaryKey.Length > 0 Then
                 columnsChiavi = table.PrimaryKey
             Else
@@ -358,7 +361,13 @@ Namespace Data.ExcelDb
             End If
 
             For i As Integer = 0 To columnsChiavi.Length - 1
-                where += "[" & columnsChiavi(i).ColumnName & "]=?"
+                where += "((? = 1 AND [" & columnsChiavi(i).ColumnName & "] IS NULL) OR [" & columnsChiavi(i).ColumnName & "]=?)"
+                With command.Parameters.Add(GetParameter(columnsChiavi(i)))
+                    .OleDbType = OleDbType.Integer
+                    .SourceVersion = DataRowVersion.Original
+                    .SourceColumnNullMapping = True
+
+                End With
                 With command.Parameters.Add(GetParameter(columnsChiavi(i)))
                     ' The original values locate the row as it was loaded, even when the key
                     ' itself was changed.
@@ -395,7 +404,10 @@ Namespace Data.ExcelDb
             command.Connection = _Connection
 
             'Tabella su cui leggere i dati
-            command.CommandText = "SELECT * FROM [" & sheetName & "$] AS " & tableName
+            command.CommandText = "SELECT * FROM [" & sheetName & "$]"
+            If tableName <> "" Then
+                command.CommandText += " AS [" & tableName & "]"
+            End If
             Return command
         End Function
 
