@@ -119,9 +119,13 @@ Namespace Data
 				Table.Clear()
 			End If
 
-			' Table must belong to a DataSet. Merge matches by table name, so a source with
-			' another name becomes a separate table.
-			Table.DataSet.Merge(tableSource)
+			' A standalone Table merges the source into itself. Within a DataSet, Merge matches by
+			' table name, so a source with another name becomes a separate table.
+			If Table.DataSet Is Nothing Then
+				Table.Merge(tableSource)
+			Else
+				Table.DataSet.Merge(tableSource)
+			End If
 
 		End Sub
 		'------------------------------------------------------------------------
