@@ -180,6 +180,7 @@ Public Class FdOleDbSchema
     Public Sub New(ByVal connectionString As String)
         _Connection = New OleDbConnection(connectionString)
         _Connection.Open()
+        Try
         _Tables = _Connection.GetOleDbSchemaTable(OleDbSchemaGuid.Tables, Nothing)
         _Columns = _Connection.GetOleDbSchemaTable(OleDbSchemaGuid.Columns, Nothing)
         _PrimaryKeys = _Connection.GetOleDbSchemaTable(OleDbSchemaGuid.Primary_Keys, Nothing)
@@ -218,7 +219,9 @@ Public Class FdOleDbSchema
             da.Dispose()
             da = Nothing
         End If
-        _Connection.Close()
+        Finally
+            _Connection.Close()
+        End Try
     End Sub
 
     Public ReadOnly Property ConnectionString() As String
@@ -319,7 +322,7 @@ Public Class FdOleDbSchema
     ''' </summary>
     Public Function GetTablesColumnValue(ByVal tableName As String, ByVal column As TablesColumns) As Object
         Dim whereClause As String
-        whereClause = TablesColumns.TABLE_NAME.ToString & "='" & tableName & "'"
+        whereClause = TablesColumns.TABLE_NAME.ToString & "='" & EscapeFilterValue(tableName) & "'"
         Dim row As DataRow
         row = _Tables.Select(whereClause)(0)
         Return row.Item(column.ToString)
@@ -339,7 +342,7 @@ Public Class FdOleDbSchema
 
     Public Function CountTableColumns(ByVal tableName As String) As Integer
         Dim whereClause As String
-        whereClause = ColumnsColumns.TABLE_NAME.ToString & "='" & tableName & "'"
+        whereClause = ColumnsColumns.TABLE_NAME.ToString & "='" & EscapeFilterValue(tableName) & "'"
         Return _Columns.Select(whereClause).Length
     End Function
 
@@ -350,10 +353,11 @@ Public Class FdOleDbSchema
         Dim tableType As String
         tableType = GetTablesColumnValue(tableName, TablesColumns.TABLE_TYPE).ToString
         Select Case tableType
-            Case "SYSTEM TABLE" : Return TableTypes.SystemTable
+            Case "SYSTEM TABLE", "ACCESS TABLE" : Return TableTypes.SystemTable
             Case "TABLE" : Return TableTypes.UserTable
             Case "SYSTEM VIEW" : Return TableTypes.SystemView
             Case "VIEW" : Return TableTypes.UserView
+            Case Else : Return TableTypes.UserTable
         End Select
     End Function
 
@@ -371,7 +375,7 @@ Public Class FdOleDbSchema
     ''' </summary>
     Public Function GetTableIndexes(ByVal tableName As String) As String()
         Dim whereClause As String
-        whereClause = IndexesColumns.TABLE_NAME.ToString & "='" & tableName & "'"
+        whereClause = IndexesColumns.TABLE_NAME.ToString & "='" & EscapeFilterValue(tableName) & "'"
         Dim rows() As DataRow
         rows = _Indexes.Select(whereClause)
         Dim collection As New Specialized.StringCollection
@@ -394,7 +398,7 @@ Public Class FdOleDbSchema
     ''' </summary>
     Public Function GetTableForeignKeys(ByVal tableName As String) As String()
         Dim whereClause As String
-        whereClause = ForeignKeysColumns.FK_TABLE_NAME.ToString & "='" & tableName & "'"
+        whereClause = ForeignKeysColumns.FK_TABLE_NAME.ToString & "='" & EscapeFilterValue(tableName) & "'"
         Dim rows() As DataRow
         rows = _ForeignKeys.Select(whereClause)
         Dim collection As New Specialized.StringCollection
@@ -416,7 +420,7 @@ Public Class FdOleDbSchema
     ''' </summary>
     Public Function GetTablePrimaryKeyColumns(ByVal tableName As String) As String()
         Dim whereClause As String
-        whereClause = PrimaryKeysColumns.TABLE_NAME.ToString & "='" & tableName & "'"
+        whereClause = PrimaryKeysColumns.TABLE_NAME.ToString & "='" & EscapeFilterValue(tableName) & "'"
         Dim rows() As DataRow
         rows = _PrimaryKeys.Select(whereClause)
         Dim collection As New Specialized.StringCollection
@@ -430,7 +434,7 @@ Public Class FdOleDbSchema
 
     Public Function GetTableColumns(ByVal tableName As String) As String()
         Dim whereClause As String
-        whereClause = ColumnsColumns.TABLE_NAME.ToString & "='" & tableName & "'"
+        whereClause = ColumnsColumns.TABLE_NAME.ToString & "='" & EscapeFilterValue(tableName) & "'"
         Dim rows() As DataRow
         rows = _Columns.Select(whereClause)
         Dim collection As New Specialized.StringCollection
@@ -468,9 +472,9 @@ Public Class FdOleDbSchema
     Public Function GetColumnsColumnValue(ByVal tableName As String, ByVal columnName As String, _
             ByVal column As ColumnsColumns) As Object
         Dim whereClause As String
-        whereClause = ColumnsColumns.TABLE_NAME.ToString & "='" & tableName & "'"
+        whereClause = ColumnsColumns.TABLE_NAME.ToString & "='" & EscapeFilterValue(tableName) & "'"
         whereClause &= " AND "
-        whereClause &= ColumnsColumns.COLUMN_NAME.ToString & "='" & columnName & "'"
+        whereClause &= ColumnsColumns.COLUMN_NAME.ToString & "='" & EscapeFilterValue(columnName) & "'"
 
         Dim row As DataRow
         row = _Columns.Select(whereClause)(0)
@@ -480,7 +484,7 @@ Public Class FdOleDbSchema
     Public Function GetColumnsColumnValue(ByVal tableName As String, ByVal ordinalPosition As Integer, _
             ByVal column As ColumnsColumns) As Object
         Dim whereClause As String
-        whereClause = ColumnsColumns.TABLE_NAME.ToString() & "='" & tableName & "'"
+        whereClause = ColumnsColumns.TABLE_NAME.ToString() & "='" & EscapeFilterValue(tableName) & "'"
         whereClause &= " AND "
         ' ordinalPosition is zero-based, while ORDINAL_POSITION counts from 1. For example, 0
         ' selects the row whose ORDINAL_POSITION is 1.
@@ -612,9 +616,9 @@ Public Class FdOleDbSchema
     ''' </summary>
     Public Function IsColumnPrimaryKey(ByVal tableName As String, ByVal columnName As String) As Boolean
         Dim whereClause As String
-        whereClause = PrimaryKeysColumns.TABLE_NAME.ToString & "='" & tableName & "'"
+        whereClause = PrimaryKeysColumns.TABLE_NAME.ToString & "='" & EscapeFilterValue(tableName) & "'"
         whereClause &= " AND "
-        whereClause &= PrimaryKeysColumns.COLUMN_NAME.ToString & "='" & columnName & "'"
+        whereClause &= PrimaryKeysColumns.COLUMN_NAME.ToString & "='" & EscapeFilterValue(columnName) & "'"
         Dim rows() As DataRow
         rows = _PrimaryKeys.Select(whereClause)
         Return rows.Length = 1
@@ -623,9 +627,9 @@ Public Class FdOleDbSchema
     Public Function GetPrimaryKeysColumnValue(ByVal tableName As String, ByVal columnName As String, _
             ByVal column As PrimaryKeysColumns) As Object
         Dim whereClause As String
-        whereClause = PrimaryKeysColumns.TABLE_NAME.ToString & "='" & tableName & "'"
+        whereClause = PrimaryKeysColumns.TABLE_NAME.ToString & "='" & EscapeFilterValue(tableName) & "'"
         whereClause &= " AND "
-        whereClause &= PrimaryKeysColumns.COLUMN_NAME.ToString & "='" & columnName & "'"
+        whereClause &= PrimaryKeysColumns.COLUMN_NAME.ToString & "='" & EscapeFilterValue(columnName) & "'"
         Dim row As DataRow
         row = _PrimaryKeys.Select(whereClause)(0)
         Return row.Item(column.ToString)
@@ -637,7 +641,7 @@ Public Class FdOleDbSchema
     ''' </summary>
     Public Function GetIndexesColumnValue(ByVal indexName As String, ByVal column As IndexesColumns) As Object
         Dim whereClause As String
-        whereClause = IndexesColumns.INDEX_NAME.ToString & "='" & indexName & "'"
+        whereClause = IndexesColumns.INDEX_NAME.ToString & "='" & EscapeFilterValue(indexName) & "'"
         Dim row As DataRow
         row = _Indexes.Select(whereClause)(0)
         Return row.Item(column.ToString)
@@ -649,9 +653,9 @@ Public Class FdOleDbSchema
     ''' </summary>
     Public Function GetIndexColumns(ByVal tableName As String, ByVal indexName As String) As String()
         Dim whereClause As String
-        whereClause = IndexesColumns.TABLE_NAME.ToString & "='" & tableName & "'"
+        whereClause = IndexesColumns.TABLE_NAME.ToString & "='" & EscapeFilterValue(tableName) & "'"
         whereClause &= " AND "
-        whereClause &= IndexesColumns.INDEX_NAME.ToString & "='" & indexName & "'"
+        whereClause &= IndexesColumns.INDEX_NAME.ToString & "='" & EscapeFilterValue(indexName) & "'"
         Dim rows() As DataRow
         rows = _Indexes.Select(whereClause)
         Dim indexColumns(0 To rows.Length - 1) As String
@@ -717,7 +721,7 @@ Public Class FdOleDbSchema
     ''' </summary>
     Public Function GetForeignKeyColumnValue(ByVal foreignKeyName As String, ByVal column As ForeignKeysColumns) As Object
         Dim whereClause As String
-        whereClause = ForeignKeysColumns.FK_NAME.ToString & "='" & foreignKeyName & "'"
+        whereClause = ForeignKeysColumns.FK_NAME.ToString & "='" & EscapeFilterValue(foreignKeyName) & "'"
 
         Dim row As DataRow
         row = _ForeignKeys.Select(whereClause)(0)
@@ -730,9 +734,9 @@ Public Class FdOleDbSchema
     Public Function GetForeignKeyColumnValue(ByVal foreignKeyName As String, ByVal foreignKeyColumnName As String, _
             ByVal column As ForeignKeysColumns) As Object
         Dim whereClause As String
-        whereClause = ForeignKeysColumns.FK_NAME.ToString & "='" & foreignKeyName & "'"
+        whereClause = ForeignKeysColumns.FK_NAME.ToString & "='" & EscapeFilterValue(foreignKeyName) & "'"
         whereClause &= " AND "
-        whereClause &= ForeignKeysColumns.FK_COLUMN_NAME.ToString & "='" & foreignKeyColumnName & "'"
+        whereClause &= ForeignKeysColumns.FK_COLUMN_NAME.ToString & "='" & EscapeFilterValue(foreignKeyColumnName) & "'"
 
         Dim row As DataRow
         row = _ForeignKeys.Select(whereClause)(0)
@@ -744,7 +748,7 @@ Public Class FdOleDbSchema
     ''' </summary>
     Public Function GetForeignKeyColumns(ByVal foreignKeyName As String) As String()
         Dim whereClause As String
-        whereClause = ForeignKeysColumns.FK_NAME.ToString & "='" & foreignKeyName & "'"
+        whereClause = ForeignKeysColumns.FK_NAME.ToString & "='" & EscapeFilterValue(foreignKeyName) & "'"
         Dim rows() As DataRow
         rows = _ForeignKeys.Select(whereClause)
         Dim foreignKeyColumns(0 To rows.Length - 1) As String
@@ -794,7 +798,7 @@ Public Class FdOleDbSchema
     ''' </summary>
     Public Function GetStatisticsColumnValue(ByVal tableName As String, ByVal column As StatisticsColumns) As Object
         Dim whereClause As String
-        whereClause = StatisticsColumns.TABLE_NAME.ToString & "='" & tableName & "'"
+        whereClause = StatisticsColumns.TABLE_NAME.ToString & "='" & EscapeFilterValue(tableName) & "'"
         Dim rows() As DataRow
         rows = _Statistics.Select(whereClause)
         If rows.Length = 0 Then
@@ -802,6 +806,14 @@ Public Class FdOleDbSchema
         Else
             Return rows(0).Item(column.ToString)
         End If
+    End Function
+
+    ''' <summary>
+    ''' Doubles single quotes so the value stays inside a DataTable.Select string literal.
+    ''' </summary>
+    Private Shared Function EscapeFilterValue(ByVal value As String) As String
+        If value Is Nothing Then Return value
+        Return value.Replace("'", "''")
     End Function
 
 #Region " SqlServer OleDb "
@@ -828,7 +840,7 @@ Public Class FdOleDbSchema
     Public Function GetSqlServerTablePropertyValue(ByVal tableName As String, _
             ByVal name As SqlServerProperties) As Object
         Dim whereClause As String
-        whereClause = SqlServerTablesPropertiesColumns.objname.ToString & "='" & tableName & "'"
+        whereClause = SqlServerTablesPropertiesColumns.objname.ToString & "='" & EscapeFilterValue(tableName) & "'"
         whereClause &= " AND "
         whereClause &= SqlServerTablesPropertiesColumns.name.ToString & "='" & name.ToString & "'"
         Dim rows() As DataRow
@@ -852,9 +864,9 @@ Public Class FdOleDbSchema
     Public Function GetSqlServerColumnPropertyValue(ByVal tableName As String, ByVal columnName As String, _
             ByVal name As SqlServerProperties) As Object
         Dim whereClause As String
-        whereClause = SqlServerColumnsPropertiesColumns.TableName.ToString & "='" & tableName & "'"
+        whereClause = SqlServerColumnsPropertiesColumns.TableName.ToString & "='" & EscapeFilterValue(tableName) & "'"
         whereClause &= " AND "
-        whereClause &= SqlServerColumnsPropertiesColumns.objname.ToString & "='" & columnName & "'"
+        whereClause &= SqlServerColumnsPropertiesColumns.objname.ToString & "='" & EscapeFilterValue(columnName) & "'"
         whereClause &= " AND "
         whereClause &= SqlServerColumnsPropertiesColumns.name.ToString & "='" & name.ToString & "'"
         Dim rows() As DataRow
