@@ -30,12 +30,13 @@ Public Class FdProcess
         ' Backslashes are doubled before quotes are escaped, so the backslash added for a quote is
         ' not doubled again: a'b becomes a\'b inside the WQL literal.
         If escapedName IsNot Nothing Then escapedName = escapedName.Replace("\", "\\").Replace("'", "\'")
-        Dim objQuery As New SelectQuery("Win32_Process", "SessionId=" & FdSession.Id & " AND Name='" & escapedName & "'", objAttributes)
+        Dim objQuery As New SelectQuery("Win32_Process", "SessionId=" & sessionId & " AND Name='" & escapedName & "'", objAttributes)
         Dim objSearcher As New ManagementObjectSearcher(objQuery)        'Esegue la query WQL
         'Lista degli oggetti che soddisfano la query
         Dim objCollection As ManagementObjectCollection = objSearcher.Get()
 
         Dim processes() As Process = New Process() {}
+        Try
 
         For Each objProcess As ManagementObject In objCollection
             ' The array grows by one per match and ReDim Preserve keeps earlier entries. For
@@ -48,12 +49,14 @@ Public Class FdProcess
 
             processes(processes.Length - 1) = Process.GetProcessById(Convert.ToInt32(objProcess.GetPropertyValue(objAttributes(0))))
         Next
+        Finally
         Erase objAttributes
         objQuery = Nothing
         objSearcher.Dispose()
         objSearcher = Nothing
         objCollection.Dispose()
         objCollection = Nothing
+        End Try
 
         Return processes
     End Function
