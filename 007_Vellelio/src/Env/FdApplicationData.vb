@@ -54,7 +54,7 @@ Namespace Env
                 ' table holds a value, the whole data set is cleared, so blank rows are never
                 ' written.
                 For Each dataTable As DataTable In _DataSet.Tables
-                    For rowIndex As Integer = 0 To dataTable.Rows.Count - 1
+                    For rowIndex As Integer = dataTable.Rows.Count - 1 To 0 Step -1
                         Dim dataRow As DataRow = dataTable.Rows(rowIndex)
                         Dim flagData As Boolean = False
                         For Each value In dataRow.ItemArray
