@@ -142,10 +142,10 @@ Namespace Env
             ' workstation, compared case-insensitively, is accepted as a re-login.
             If FdEnterpriseConfiguration.IsUserLogin(userRow) And Not FdEnterpriseConfiguration.IsUserLogin(userRow, WorkStationName) Then
                 prompt = "L'Utente " & userName & " è attualmente connesso alla Workstation " & userRow.WorkstationName
-                If WorkStation.IsMachineNameNull Then
+                If userRow.WorkStationsRow.IsMachineNameNull Then
                     prompt &= "."
                 Else
-                    prompt &= " sul Computer " & WorkStation.MachineName & "."
+                    prompt &= " sul Computer " & userRow.WorkStationsRow.MachineName & "."
                 End If
                 Throw New FdEnvEnterpriseLoginException(prompt)
             End If
