@@ -103,7 +103,6 @@ Namespace Env
             ' The connection object is recreated only when the enterprise path changes. Repeated
             ' reads of the same path reuse it and only refill the tables.
             If _EnterprisePath <> enterprisePath Then
-                _EnterprisePath = enterprisePath
                 Dim databasePath As String = GetConfigurationDatabaseFilePath(enterprisePath)
                 ' When the file is missing, Read returns False and leaves the tables as they were.
                 If Not File.Exists(databasePath) Then
@@ -116,6 +115,7 @@ Namespace Env
                     End If
                     Dim connectionString As String = GetConfigurationDatabaseConnectionString(enterprisePath)
                     _Database = New FdDatabase(connectionString, FdDatabase.ConnectionTypes.OleDb)
+                    _EnterprisePath = enterprisePath
                 End If
             End If
 
@@ -126,12 +126,15 @@ Namespace Env
             _DataSet.Databases.Clear()
 
             _Database.ConnectionOpen()
-            ' Parent tables are filled before Users, so each user's workstation link finds its
-            ' row. The connection is opened once for all three fills.
-            _Database.Fill(_DataSet.WorkStations, String.Empty, _DataSet.WorkStations.NameColumn.ColumnName)
-            _Database.Fill(_DataSet.Databases, String.Empty, _DataSet.Databases.NameColumn.ColumnName)
-            _Database.Fill(_DataSet.Users, String.Empty, _DataSet.Users.NameColumn.ColumnName)
-            _Database.ConnectionClose()
+            Try
+                ' Parent tables are filled before Users, so each user's workstation link finds its
+                ' row. The connection is opened once for all three fills.
+                _Database.Fill(_DataSet.WorkStations, String.Empty, _DataSet.WorkStations.NameColumn.ColumnName)
+                _Database.Fill(_DataSet.Databases, String.Empty, _DataSet.Databases.NameColumn.ColumnName)
+                _Database.Fill(_DataSet.Users, String.Empty, _DataSet.Users.NameColumn.ColumnName)
+            Finally
+                _Database.ConnectionClose()
+            End Try
 
             Return True
 
