@@ -83,7 +83,7 @@ Namespace Env
                 Dim copyrightText As String = ""
                 If ApplicationAssemby IsNot Nothing Then
                     Dim copyrightAttribute As AssemblyCopyrightAttribute = CType(AssemblyCopyrightAttribute.GetCustomAttribute(ApplicationAssemby, GetType(AssemblyCopyrightAttribute)), AssemblyCopyrightAttribute)
-                    copyrightText = copyrightAttribute.Copyright
+                    If copyrightAttribute IsNot Nothing Then copyrightText = copyrightAttribute.Copyright
                 End If
                 If copyrightText = "" Then
                     Return ApplicationModifiedCopyright.Replace("2010", "2010-" & Now.Year.ToString)
@@ -101,7 +101,7 @@ Namespace Env
                 Dim titleText As String = ""
                 If ApplicationAssemby IsNot Nothing Then
                     Dim title As AssemblyTitleAttribute = CType(AssemblyTitleAttribute.GetCustomAttribute(ApplicationAssemby, GetType(AssemblyTitleAttribute)), AssemblyTitleAttribute)
-                    titleText = title.Title
+                    If title IsNot Nothing Then titleText = title.Title
                 End If
                 If titleText = "" Then
                     Return ApplicationModifiedTitle
@@ -119,7 +119,7 @@ Namespace Env
                 Dim descriptionText As String = ""
                 If ApplicationAssemby IsNot Nothing Then
                     Dim description As AssemblyDescriptionAttribute = CType(AssemblyDescriptionAttribute.GetCustomAttribute(ApplicationAssemby, GetType(AssemblyDescriptionAttribute)), AssemblyDescriptionAttribute)
-                    descriptionText = description.Description
+                    If description IsNot Nothing Then descriptionText = description.Description
                 End If
                 If descriptionText = "" Then
                     Return ApplicationModifiedDescription
@@ -451,7 +451,11 @@ Namespace Env
                 Dim dataAccessKey As Microsoft.Win32.RegistryKey
                 dataAccessKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("Software\Microsoft\DataAccess")
                 ' A missing registry key or value surfaces as NullReferenceException.
-                Return New Version(dataAccessKey.GetValue("FullInstallVer").ToString)
+                Try
+                    Return New Version(dataAccessKey.GetValue("FullInstallVer").ToString)
+                Finally
+                    If dataAccessKey IsNot Nothing Then dataAccessKey.Close()
+                End Try
             End Get
         End Property
 
@@ -462,7 +466,11 @@ Namespace Env
             Get
                 Dim NETFrameworkKey As Microsoft.Win32.RegistryKey
                 NETFrameworkKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("Software\Microsoft\.NETFramework")
-                Return NETFrameworkKey.GetValue("InstallRoot").ToString
+                Try
+                    Return NETFrameworkKey.GetValue("InstallRoot").ToString
+                Finally
+                    If NETFrameworkKey IsNot Nothing Then NETFrameworkKey.Close()
+                End Try
             End Get
         End Property
 
@@ -480,6 +488,8 @@ Namespace Env
                     Return NETFrameworkKey.GetValue("sdkInstallRootv1.1").ToString
                 Catch ex As NullReferenceException
                     Throw New ApplicationException("Il Microsoft .NET Framework SDK 1.1 non è stato installato.")
+                Finally
+                    If NETFrameworkKey IsNot Nothing Then NETFrameworkKey.Close()
                 End Try
             End Get
         End Property
@@ -500,7 +510,11 @@ Namespace Env
             Get
                 Dim IEKey As Microsoft.Win32.RegistryKey
                 IEKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Internet Explorer")
-                Return New Version(IEKey.GetValue("Version").ToString)
+                Try
+                    Return New Version(IEKey.GetValue("Version").ToString)
+                Finally
+                    If IEKey IsNot Nothing Then IEKey.Close()
+                End Try
             End Get
         End Property
 
