@@ -55,7 +55,7 @@ Public MustInherit Class FdFileData
             End If
         Else
             ' Ho dei dati valorizzati, il DataSet va salvato
-            For i As Integer = 1 To dataSet.Tables(0).Rows.Count - 1
+            For i As Integer = dataSet.Tables(0).Rows.Count - 1 To 1 Step -1
                 Dim dataRow As DataRow = dataSet.Tables(0).Rows(i)
                 dataRow.Delete()
             Next
