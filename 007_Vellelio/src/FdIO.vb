@@ -156,6 +156,12 @@ Public MustInherit Class FdIO
     ''' </remarks>
     Public Shared Sub CopyDirectory(ByVal source As DirectoryInfo, ByVal destination As DirectoryInfo, ByVal includeSubdirectories As Boolean, ByVal mode As FileCopyMode)
 
+        CopyDirectory(source, destination, includeSubdirectories, mode, destination.FullName.TrimEnd(Path.DirectorySeparatorChar))
+
+    End Sub
+
+    Private Shared Sub CopyDirectory(ByVal source As DirectoryInfo, ByVal destination As DirectoryInfo, ByVal includeSubdirectories As Boolean, ByVal mode As FileCopyMode, ByVal destinationRoot As String)
+
         'Copia file
         CopyFiles(source, destination, mode)
 
@@ -166,9 +172,12 @@ Public MustInherit Class FdIO
             Dim dir As DirectoryInfo
             For Each dir In source.GetDirectories
 
+                ' The destination root is skipped when it lies inside the source.
+                If String.Equals(dir.FullName.TrimEnd(Path.DirectorySeparatorChar), destinationRoot, StringComparison.OrdinalIgnoreCase) Then Continue For
+
                 ' CreateSubdirectory creates the matching target folder or returns it if
                 ' present; recursion always passes True, so the whole subtree is copied.
-                CopyDirectory(dir, destination.CreateSubdirectory(dir.Name), True, mode)
+                CopyDirectory(dir, destination.CreateSubdirectory(dir.Name), True, mode, destinationRoot)
 
             Next
 
