@@ -148,12 +148,14 @@ Friend Class FdFormSystemInfo
 
         ElseIf e.Node Is tvnBaseBoardNode Then
 
-            ' There is no Is Nothing check here, so a new base board object is built each time
-            ' this node is selected.
-            If chkRemoteComputer.Checked = False Then
-                _FdBaseBoard = New FdBaseBoard
-            Else
-                _FdBaseBoard = New FdBaseBoard(txtServer.Text, txtUsername.Text, txtPassword.Text)
+            ' The base board object is built only on first selection and reused afterwards.
+            If _FdBaseBoard Is Nothing Then
+                If chkRemoteComputer.Checked = False Then
+                    _FdBaseBoard = New FdBaseBoard
+                Else
+                    _FdBaseBoard = New FdBaseBoard(txtServer.Text, txtUsername.Text, txtPassword.Text)
+                End If
+
             End If
 
             FdFillComputerBaseBoardListView()
