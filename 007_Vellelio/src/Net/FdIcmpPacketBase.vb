@@ -81,7 +81,7 @@ Public MustInherit Class FdIcmpPacketBase
         Next
         Dim sum As Integer
         For i As Integer = 0 To shorts.Length - 1
-            sum += Convert.ToInt32(shorts(i))
+            sum += Convert.ToInt32(shorts(i)) And &HFFFF
         Next
         ' Folds carries into the low 16 bits. For example, &H23456 becomes &H2 + &H3456 = &H3458.
         sum = (sum >> 16) + (sum And &HFFFF)
