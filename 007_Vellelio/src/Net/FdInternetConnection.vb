@@ -16,12 +16,12 @@ Public MustInherit Class FdInternetConnection
     Public Shared ReadOnly Property IsConfigured() As Boolean
         Get
             ' When the call returns False, the getter reaches End Get and returns False. This also
-            ' happens in the properties below.
+            ' happens in the properties below, except IsOffLine.
             Dim dwFlags As Integer
 
             If Api.FdInternet.InternetGetConnectedState(dwFlags, 0) Then
-                ' Each property tests one bit of the returned flags. The bit only counts when the
-                ' call itself succeeded.
+                ' Each property tests one bit of the returned flags. Except in IsOffLine, the bit
+                ' only counts when the call itself succeeded.
                 Return (dwFlags And &H40) <> 0
             End If
         End Get
@@ -100,9 +100,8 @@ Public MustInherit Class FdInternetConnection
         Get
             Dim dwFlags As Integer
 
-            If Api.FdInternet.InternetGetConnectedState(dwFlags, 0) Then
-                Return (dwFlags And &H20) <> 0
-            End If
+            Api.FdInternet.InternetGetConnectedState(dwFlags, 0)
+            Return (dwFlags And &H20) <> 0
         End Get
     End Property
 
