@@ -117,11 +117,11 @@ Public Class FdIpPacket
     ''' </summary>
     Public Property Identification() As Integer
         Get
-            Return BitConverter.ToInt32(_Bytes, 4)
+            Return (CInt(_Bytes(4)) << 8) Or CInt(_Bytes(5))
         End Get
         Set(ByVal Value As Integer)
-            _Bytes(4) = BitConverter.GetBytes(Value)(0)
-            _Bytes(5) = BitConverter.GetBytes(Value)(1)
+            _Bytes(4) = CByte((Value >> 8) And &HFF)
+            _Bytes(5) = CByte(Value And &HFF)
         End Set
     End Property
 
@@ -161,7 +161,7 @@ Public Class FdIpPacket
         Get
             ' BitConverter and the IPAddress constructor both use memory order, so bytes C0 A8 00
             ' 01 read back as 192.168.0.1.
-            Dim address As Integer = BitConverter.ToInt32(_Bytes, 12)
+            Dim address As Long = BitConverter.ToUInt32(_Bytes, 12)
             Return New IPAddress(address)
         End Get
         Set(ByVal Value As IPAddress)
@@ -178,7 +178,7 @@ Public Class FdIpPacket
     ''' </summary>
     Public Property DestinationIPAddress() As IPAddress
         Get
-            Dim address As Integer = BitConverter.ToInt32(_Bytes, 16)
+            Dim address As Long = BitConverter.ToUInt32(_Bytes, 16)
             Return New IPAddress(address)
         End Get
         Set(ByVal Value As IPAddress)
