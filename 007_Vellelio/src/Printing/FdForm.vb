@@ -29,7 +29,9 @@ Public MustInherit Class FdForm
         If invisibleVisibility Then
             form.Visible = False
         End If
-        activeFormTmp.Activate()
+        If activeFormTmp IsNot Nothing Then
+            activeFormTmp.Activate()
+        End If
 
     End Sub
 
@@ -79,14 +81,14 @@ Public MustInherit Class FdForm
 
             ' Se è Più larga ritaglio la larghezza
             If rectangleClipped.Width > e.MarginBounds.Width Then
+                rectangleClipped.Height = CType(e.MarginBounds.Width * (rectangleClipped.Height / rectangleClipped.Width), Single)
                 rectangleClipped.Width = e.MarginBounds.Width
-                rectangleClipped.Height = CType(rectangleClipped.Width * (rectangleClipped.Height / rectangleClipped.Width), Single)
             End If
 
             ' Se è Più alta ritaglio la altezza
             If rectangleClipped.Height > e.MarginBounds.Height Then
+                rectangleClipped.Width = CType(e.MarginBounds.Height * (rectangleClipped.Width / rectangleClipped.Height), Single)
                 rectangleClipped.Height = e.MarginBounds.Height
-                rectangleClipped.Width = CType(rectangleClipped.Height * (rectangleClipped.Width / rectangleClipped.Height), Single)
             End If
 
             ' Se vi è dello spazio lo centro in orizzontale
@@ -100,6 +102,7 @@ Public MustInherit Class FdForm
             End If
 
             e.Graphics.DrawImage(imageDocument, rectangleClipped)
+            imageDocument.Dispose()
         Else
             e.Cancel = True
         End If
