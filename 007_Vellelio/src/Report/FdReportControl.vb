@@ -250,6 +250,9 @@ Namespace Report
         End Sub
 
         Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
+            If (Me.cmbPrinters.SelectedValue Is Nothing) Then
+                Return
+            End If
             'rinnova il ReportDocument
             Me._FdReportSource.Refresh()
             Dim rae As FdReportControlReportingEventArgs = New FdReportControlReportingEventArgs(FdReportControlReportActions.Print)
