@@ -99,6 +99,7 @@ Public Class FdWindowsImpersonation
         ' Impersonation must end before the token handle is closed.
         Undo()
         If Not (identity Is Nothing) Then
+            identity.Dispose()
             identity = Nothing
         End If
         If token <> IntPtr.Zero Then
