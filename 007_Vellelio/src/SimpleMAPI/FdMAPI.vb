@@ -53,9 +53,13 @@ Namespace SimpleMAPI
                 .Recipients = FdRecipientDescriptor.FromMAPIRecipients(mapiRecipients)
 
                 .ConversationID = mapiMessage.ConversationID
-                ' A null string gives Date.MinValue. A non-empty string that cannot be parsed
+                ' A null or empty string gives Date.MinValue. A non-empty string that cannot be parsed
                 ' throws.
-                .DateReceived = Convert.ToDateTime(mapiMessage.DateReceived)
+                If String.IsNullOrEmpty(mapiMessage.DateReceived) Then
+                    .DateReceived = Date.MinValue
+                Else
+                    .DateReceived = Convert.ToDateTime(mapiMessage.DateReceived)
+                End If
                 .MessageType = mapiMessage.MessageType
                 .NoteText = mapiMessage.NoteText
                 .Subject = mapiMessage.Subject
@@ -166,7 +170,7 @@ Namespace SimpleMAPI
                 .Name = mapiRecipient.Name
                 ' Zero means no entry ID. EntryID is then left Nothing rather than an empty array.
                 If mapiRecipient.EIDSize <> 0 Then
-                    ReDim .EntryID(mapiRecipient.EIDSize)
+                    ReDim .EntryID(mapiRecipient.EIDSize - 1)
                     ' Copies exactly EIDSize bytes from the unmanaged pointer, which must point at
                     ' that many readable bytes.
                     System.Runtime.InteropServices.Marshal.Copy(mapiRecipient.EntryID, .EntryID, 0, mapiRecipient.EIDSize)
@@ -189,7 +193,7 @@ Namespace SimpleMAPI
 
             recipCount = recipients.Length
 
-            ReDim mapiRecipients(recipCount)
+            ReDim mapiRecipients(recipCount - 1)
             For x = 0 To recipCount - 1
                 mapiRecipients(x) = ToMAPIRecipient(recipients(x))
             Next
@@ -263,7 +267,7 @@ Namespace SimpleMAPI
 
                 ' A null pointer means the attachment has no type information.
                 If Not mapiFiles(i).FileType.Equals(IntPtr.Zero) Then
-                    ReDim files(i).FileType(1)
+                    ReDim files(i).FileType(0)
                     ' Only one tag structure is read from the pointer, into the first element.
                     files(i).FileType(0) = DirectCast(Runtime.InteropServices.Marshal.PtrToStructure(mapiFiles(i).FileType, GetType(FdFileTagExt)), FdFileTagExt)
                 Else
@@ -290,7 +294,7 @@ Namespace SimpleMAPI
 
             numFiles = files.Length
 
-            ReDim mapiFiles(numFiles)
+            ReDim mapiFiles(numFiles - 1)
             For i = 0 To numFiles - 1
 
                 mapiFiles(i).Flags = files(i).Flags
