@@ -358,9 +358,13 @@ Namespace SimpleMAPI
             ' used after this line.
             FreeMAPIMessage(mapiMessage, msgPtr)
 
-            ' messageID is overwritten even when the save fails. When Save passes _MessageID, the
-            ' shared ID therefore changes after every call.
-            messageID = newMessageID.ToString
+            ' messageID is only written on success, so a failed save leaves the caller's
+            ' variable untouched. Save relies on this when it passes _MessageID.
+            If ret = 0 Then
+
+                messageID = newMessageID.ToString
+
+            End If
 
             Return DirectCast(ret, SaveReturnValue)
         End Function
