@@ -98,7 +98,7 @@ Public MustInherit Class FdProject
                     If xmlReference.Attributes(HintPath) Is Nothing = False Then
                         xmlReference.Attributes(HintPath).Value = assemblyFullName
                     End If
-                    xmlReference.Attributes(PrivateAttribute).Value = copyLocal.ToString
+                    CType(xmlReference, XmlElement).SetAttribute(PrivateAttribute, copyLocal.ToString)
                     isReference = True
                     Exit For
                 End If
@@ -144,7 +144,9 @@ Public MustInherit Class FdProject
                 ' copied into it and listed by file name only. An item in a subfolder gets a
                 ' relative path. For example, project folder "Proj" and item "Proj\Sub\A.vb" give
                 ' "Sub\A.vb"; the +1 drops the separator after "Proj".
-                If String.Compare(projectDirectory, 0, itemDirectory, 0, projectDirectory.Length, True) <> 0 Then
+                If String.Compare(projectDirectory, 0, itemDirectory, 0, projectDirectory.Length, True) <> 0 OrElse _
+                   (itemDirectory.Length > projectDirectory.Length AndAlso _
+                    itemDirectory.Chars(projectDirectory.Length) <> Path.DirectorySeparatorChar) Then
                     itemDirectory = Path.GetDirectoryName(projectFullName)
                     File.Copy(itemFullName, itemDirectory & Path.DirectorySeparatorChar & itemFileName, True)
                 ElseIf projectDirectory.Length <> itemDirectory.Length Then
@@ -299,7 +301,7 @@ Public MustInherit Class FdProject
         For Each xmlNode In xmlNodes
             ' Only .vb items are compiled. Other included files, such as schemas, are left out of
             ' the command.
-            If Path.GetExtension(xmlNode.Attributes.GetNamedItem("RelPath").Value) = "." & FdIO.FileExtension.vb.ToString Then
+            If String.Compare(Path.GetExtension(xmlNode.Attributes.GetNamedItem("RelPath").Value), "." & FdIO.FileExtension.vb.ToString, True) = 0 Then
                 files.Append(xmlNode.Attributes.GetNamedItem("RelPath").Value)
                 files.Append(" ")
             End If
@@ -330,8 +332,10 @@ Public MustInherit Class FdProject
         command.Append(" /r:")
         command.Append(references)
 
-        command.Append(" /libpath:")
-        command.Append(libraryPaths)
+        If libraryPaths.Length > 0 Then
+            command.Append(" /libpath:")
+            command.Append(libraryPaths)
+        End If
 
         command.Append(" /imports:")
         command.Append([imports])
@@ -551,6 +555,8 @@ Public MustInherit Class FdProject
 
             Throw New ApplicationException(errorMessage.ToString)
 
+        Finally
+            process.Dispose()
         End Try
 
         ' Success means the tool wrote nothing to standard output. Because /nologo suppresses the
