@@ -47,12 +47,27 @@ Public Class FdData
 
             ' Eseguo il Commit su tutte le modifiche
             Try
+                ' Commit accepts the changes, which drops the deleted rows: they are copied first,
+                ' so that they leave the destination too.
+                Dim deletedRecords(changedRecords.Length - 1) As DataTable
+                For index As Integer = 0 To changedRecords.Length - 1
+                    deletedRecords(index) = changedRecords(index).GetChanges(DataRowState.Deleted)
+                Next
                 databaseDestination.Commit(changedRecords)
 
                 ' Se Ok eseguo l'AcceptChanges
                 For Each table As DataTable In changedRecords
                     table.AcceptChanges()
                     dataSetDestination.Merge(table, False, MissingSchemaAction.Ignore)
+                Next
+                ' Merge marks the matching destination rows Deleted; accepting that removes them.
+                For Each deleted As DataTable In deletedRecords
+                    If deleted IsNot Nothing AndAlso dataSetDestination.Tables.Contains(deleted.TableName) Then
+                        dataSetDestination.Merge(deleted, False, MissingSchemaAction.Ignore)
+                        For Each row As DataRow In dataSetDestination.Tables(deleted.TableName).Select("", "", DataViewRowState.Deleted)
+                            row.AcceptChanges()
+                        Next
+                    End If
                 Next
             Catch ex As FdDatabaseCommitException
 
