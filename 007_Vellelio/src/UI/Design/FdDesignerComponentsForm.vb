@@ -42,7 +42,9 @@ Public Class FdDesignerComponentsForm
         Dim FdimlImage As ImageList = New ImageList()
         FdimlImage.ImageSize = New Size(16, 16)
         ' A new ImageList is built on every fill, so image indexes start again at 0 each time.
+        Dim FdimlOldImage As ImageList = lsvComponent.SmallImageList
         lsvComponent.SmallImageList = FdimlImage
+        If FdimlOldImage IsNot Nothing AndAlso FdimlOldImage IsNot FdimlImage Then FdimlOldImage.Dispose()
 
         'We clear the Items of the ListView
         lsvComponent.Items.Clear()
@@ -133,7 +135,7 @@ Public Class FdDesignerComponentsForm
     Private Sub lsvComponent_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles lsvComponent.DoubleClick
 
         'Popup to rename a component
-        Dim frmFdEditor As New FdEditorComponentForm
+        Using frmFdEditor As New FdEditorComponentForm
 
         ' The row order is the sorted order, so the component is found through the stored index,
         ' not through the row position.
@@ -153,6 +155,7 @@ Public Class FdDesignerComponentsForm
             lsvComponent.Items(iFdOldItem).EnsureVisible()
 
         End If
+        End Using
 
     End Sub
 #End Region
@@ -161,11 +164,12 @@ Public Class FdDesignerComponentsForm
     'Change the current prefix list
     Private Sub btnPrefixList_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnPrefixList.Click
 
-        Dim frmFdPrefix As New FdDesignerPrefixListForm
+        Using frmFdPrefix As New FdDesignerPrefixListForm
 
         ' The list is not refilled afterwards, so red names reflect the earlier prefixes until the
         ' next fill.
         frmFdPrefix.ShowDialog(Me)
+        End Using
 
     End Sub
 #End Region
