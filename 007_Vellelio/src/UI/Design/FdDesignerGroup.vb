@@ -44,10 +44,11 @@ Namespace UI.Design
         ''' modally.
         ''' </summary>
         Protected Overridable Sub FdDesignerVerbPerformControls(ByVal sender As Object, ByVal e As EventArgs)
-            Dim objDesignerGroupControlsForm As New FdDesignerGroupControlsForm()
+            Using objDesignerGroupControlsForm As New FdDesignerGroupControlsForm()
 
-            objDesignerGroupControlsForm.FdControlsGroup = CType(Component, FdGroupProvider)
-            objDesignerGroupControlsForm.ShowDialog()
+                objDesignerGroupControlsForm.FdControlsGroup = CType(Component, FdGroupProvider)
+                objDesignerGroupControlsForm.ShowDialog()
+            End Using
         End Sub
 
 #End Region
