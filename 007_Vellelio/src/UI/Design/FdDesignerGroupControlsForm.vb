@@ -64,15 +64,14 @@ Namespace UI.Design
 
                     If controlsGroup.GetFdGroup(objControl) Then
                         Dim itmControl As ListViewItem = lsvControl.Items.Add(objControl.Name)
-                        ' The full type name serves as both the Class column text and the key for
-                        ' Type.GetType. Without an assembly qualifier, that key resolves only
-                        ' types from the calling assembly or mscorlib.
+                        ' The full type name serves as the Class column text. The control's own
+                        ' type object is passed to the bitmap helper.
                         Dim strClass As String = objControl.GetType().ToString()
 
                         itmControl.SubItems.Add(strClass)
 
                         'Add the Toolbox Bitmap
-                        ilstControls.Images.Add(FdComponent.GetSystemToolboxBitmap(System.Type.GetType(strClass)))
+                        ilstControls.Images.Add(FdComponent.GetSystemToolboxBitmap(objControl.GetType()))
 
                         ' The bitmap was added just above, so it sits at Count - 1. This keeps
                         ' each item paired with its own image.
