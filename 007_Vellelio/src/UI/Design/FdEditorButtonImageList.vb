@@ -70,7 +70,7 @@ Namespace UI.Design
             End If
 
             'dispose automatically to release resource
-            RemoveHandler flb.TextChanged, AddressOf FdListBoxTextChanged
+            RemoveHandler flb.SelectedValueChanged, AddressOf FdListBoxTextChanged
             flb.Dispose()
             flb = Nothing
 
@@ -92,7 +92,9 @@ Namespace UI.Design
 
         Public Overrides Sub PaintValue(ByVal e As System.Drawing.Design.PaintValueEventArgs)
             'draw the Default string if that option is selected from the drop-down
-            If e.Value Is CType(e.Context.Instance, FdButton).FdImageListDefault Then
+            Dim objInstance As Object = e.Context.Instance
+            If TypeOf objInstance Is Object() Then objInstance = CType(objInstance, Object())(0)
+            If e.Value Is CType(objInstance, FdButton).FdImageListDefault Then
                 Dim sbrForText As New SolidBrush(Control.DefaultForeColor)
                 e.Graphics.DrawString(_FdDefaultString, Control.DefaultFont, sbrForText, e.Bounds.X + 25, e.Bounds.Y)
                 sbrForText.Dispose()
