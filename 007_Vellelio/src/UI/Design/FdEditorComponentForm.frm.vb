@@ -31,17 +31,17 @@ Public Class FdEditorComponentForm
         ' Load needs FdComponent set to a sited component before the form is shown.
         Me.Text &= _FdComponent.Site.Name
         txtClass.Text = _FdComponent.GetType.ToString
-        pcbComponent.Image = Vellelio.UI.FdComponent.GetSystemToolboxBitmap(Type.GetType(txtClass.Text))
+        pcbComponent.Image = Vellelio.UI.FdComponent.GetSystemToolboxBitmap(_FdComponent.GetType)
         ' - Name & Prefix
         txtPrefix.Text = FdPrefix.GetPrefix(_FdComponent)
         ' A name set before loading is kept; only an empty box gets a proposed name.
         If txtName.Text = String.Empty Then
-            Dim prefix As String = _FdComponent.Site.Name.Substring(0, 3)
+            Dim prefix As String = _FdComponent.Site.Name.Substring(0, Math.Min(3, _FdComponent.Site.Name.Length))
             If Not _FdComponent.Site.Name.StartsWith(txtPrefix.Text) Then
                 ' An all-lowercase start is taken as another prefix and replaced by the same
                 ' number of characters, so with prefix "btn" the name "cmdSave" becomes "btnSave",
                 ' while "Button1" becomes "btnButton1".
-                If prefix = prefix.ToLower Then
+                If prefix = prefix.ToLower AndAlso _FdComponent.Site.Name.Length >= txtPrefix.Text.Length Then
                     txtName.Text = txtPrefix.Text & _FdComponent.Site.Name.Remove(0, txtPrefix.Text.Length)
                 Else
                     txtName.Text = txtPrefix.Text & _FdComponent.Site.Name
@@ -80,13 +80,16 @@ Public Class FdEditorComponentForm
     ' - Events
     Private Sub btnOk_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnOk.Click
         FdCursor.SetWait(True)
-        If Not _FdComponent.Site.Name = txtName.Text Then
-            _FdComponent.Site.Name = txtName.Text
-        End If
-        If txtText.Enabled Then
-            _FdPropertyDescriptorText.SetValue(_FdComponent, txtText.Text)
-        End If
-        FdCursor.SetWait(False)
+        Try
+            If Not _FdComponent.Site.Name = txtName.Text Then
+                _FdComponent.Site.Name = txtName.Text
+            End If
+            If txtText.Enabled Then
+                _FdPropertyDescriptorText.SetValue(_FdComponent, txtText.Text)
+            End If
+        Finally
+            FdCursor.SetWait(False)
+        End Try
     End Sub
 
 End Class
