@@ -66,6 +66,7 @@ Public Class FdTypePickerForm
       ' Creo un dominio applicativo e carico l'assembly.
       Dim ad As System.AppDomain = AppDomain.CreateDomain("Type Picker")
 
+      Try
       Dim an As AssemblyName = AssemblyName.GetAssemblyName(ofdAssemlyFile.FileName)
       Dim a As Assembly = ad.Load(an)
 
@@ -80,11 +81,15 @@ Public Class FdTypePickerForm
         If t.IsSubclassOf(_FdSubclassOf) Then
           item = lsvTypes.Items.Add(t.Name)
           item.SubItems.Add(t.Namespace)
+          item.Tag = t
         End If
       Next t
-
+      Catch ex As Exception
+        MessageBox.Show(ex.Message)
+      Finally
       ' Elimino il dominio applicativo.
       AppDomain.Unload(ad)
+      End Try
 
       ' Disabilito il b. OK.
       btnOK.Enabled = False
@@ -97,9 +102,8 @@ Public Class FdTypePickerForm
     ' MultiSelect is off, so index 0 is the only selected row.
     btnOK.Enabled = (lsvTypes.SelectedIndices.Count <> 0)
     If lsvTypes.SelectedIndices.Count <> 0 Then
-      ' Joins the Namespace and Name columns into a full name, e.g. "Vellelio.UI" and "Foo" give
-      ' "Vellelio.UI.Foo".
-      _FdType = Type.GetType(lsvTypes.SelectedItems(0).SubItems(clhNamespace.Index).Text & Type.Delimiter & lsvTypes.SelectedItems(0).Text)
+      ' Takes the class stored with the row when the list was built from the chosen file.
+      _FdType = CType(lsvTypes.SelectedItems(0).Tag, Type)
     End If
   End Sub
 
