@@ -98,7 +98,7 @@ Public Class FdDataGridDateTimePickerColumn : Inherits Vellelio.UI.FdDataGridCol
         End Set
     End Property
     Private Function ShouldSerializeFdValue() As Boolean
-        If Me.FdValue = System.DateTime.Now Then
+        If Me.FdValue.Date = System.DateTime.Today Then
             Return False
         Else
             Return True
