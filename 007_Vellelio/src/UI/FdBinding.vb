@@ -13,8 +13,8 @@ Namespace UI
         ''' Get the primary key values from the controls bound to the table
         ''' </summary>
         Public Shared Function GetPrimaryKeyValues(ByVal dataTable As DataTable, ByVal controls As Control.ControlCollection) As Object()
-            ' Values are stored at each key column's Ordinal, so key columns must be the table's
-            ' first columns. For example, a two-column key must sit at ordinals 0 and 1.
+            ' Values are stored in the order of dataTable.PrimaryKey, whatever each key column's
+            ' Ordinal in the table.
             Dim values(dataTable.PrimaryKey.Length - 1) As Object
             Dim info As PropertyInfo
 
@@ -30,13 +30,13 @@ Namespace UI
                                 info = control.GetType().GetProperty(bind.PropertyName)
                                 ' The bound property is read, so the value is what the control
                                 ' currently holds, not the row's value.
-                                values(column.Ordinal) = info.GetValue(control, Nothing)
+                                values(Array.IndexOf(dataTable.PrimaryKey, column)) = info.GetValue(control, Nothing)
                                 Exit For
                             End If
                         Next
                         ' The search stops at the first control that yields a value. A property
                         ' returning Nothing lets it go on to later controls.
-                        If values(column.Ordinal) IsNot Nothing Then Exit For
+                        If values(Array.IndexOf(dataTable.PrimaryKey, column)) IsNot Nothing Then Exit For
                     End If
                 Next
             Next
@@ -56,7 +56,7 @@ Namespace UI
                 ' Auto-increment keys keep their generated values. A Nothing value leaves the old
                 ' default in place.
                 If Not column.AutoIncrement Then
-                    value = values(column.Ordinal)
+                    value = values(Array.IndexOf(dataTable.PrimaryKey, column))
                     If value IsNot Nothing Then column.DefaultValue = value
                 End If
             Next
@@ -123,7 +123,9 @@ Namespace UI
             ' Each source kind needs a field name. A DataSet source also needs a table path,
             ' otherwise Nothing is returned.
             If TypeOf binding.DataSource Is DataSet AndAlso (binding.BindingMemberInfo.BindingPath <> String.Empty AndAlso binding.BindingMemberInfo.BindingField <> String.Empty) Then
-                Return CType(binding.DataSource, DataSet).Tables(binding.BindingMemberInfo.BindingPath).Columns(binding.BindingMemberInfo.BindingField)
+                Dim pathTable As DataTable = GetPathTable(CType(binding.DataSource, DataSet), binding.BindingMemberInfo.BindingPath)
+                If pathTable IsNot Nothing Then Return pathTable.Columns(binding.BindingMemberInfo.BindingField)
+                Return Nothing
             ElseIf TypeOf binding.DataSource Is DataTable AndAlso binding.BindingMemberInfo.BindingField <> String.Empty Then
                 Return CType(binding.DataSource, DataTable).Columns(binding.BindingMemberInfo.BindingField)
             ElseIf TypeOf binding.DataSource Is DataView AndAlso binding.BindingMemberInfo.BindingField <> String.Empty Then
@@ -131,6 +133,18 @@ Namespace UI
             Else
                 Return Nothing
             End If
+        End Function
+
+        Private Shared Function GetPathTable(ByVal dataSet As DataSet, ByVal path As String) As DataTable
+            If dataSet.Tables.IndexOf(path) <> -1 Then Return dataSet.Tables(path)
+            Dim members() As String = path.Split(Type.Delimiter)
+            If dataSet.Tables.IndexOf(members(0)) = -1 Then Return Nothing
+            Dim table As DataTable = dataSet.Tables(members(0))
+            For i As Integer = 1 To members.Length - 1
+                If table.ChildRelations.IndexOf(members(i)) = -1 Then Return Nothing
+                table = table.ChildRelations(members(i)).ChildTable
+            Next
+            Return table
         End Function
 #End Region
 
