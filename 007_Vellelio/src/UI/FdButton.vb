@@ -131,9 +131,10 @@ Public Class FdButton
 #Region " Metodi "
 
     Protected Overridable Sub FdDesignerVerbPerformAutoFormat(ByVal sender As Object, ByVal e As EventArgs)
-        Dim Wizard As New Vellelio.UI.Design.FdButtonVerbAutoFormatForm
-        Wizard.FdButton = Me
-        Wizard.ShowDialog()
+        Using Wizard As New Vellelio.UI.Design.FdButtonVerbAutoFormatForm
+            Wizard.FdButton = Me
+            Wizard.ShowDialog()
+        End Using
     End Sub
     'metodi statici per il recupero di un testo associato a un valore dell'enum
     Public Shared Function FdGetText(ByVal text As FdTexts) As String
@@ -187,9 +188,12 @@ Public Class FdButton
     Protected Overrides Sub OnClick(ByVal e As System.EventArgs)
         'imposto il cursore a wait
         Dim OldWait As Boolean = FdCursor.SetWait(True)
-        MyBase.OnClick(e)
-        'ripristino il cursore allo stato precedente
-        FdCursor.SetWait(OldWait)
+        Try
+            MyBase.OnClick(e)
+        Finally
+            'ripristino il cursore allo stato precedente
+            FdCursor.SetWait(OldWait)
+        End Try
     End Sub
 
 #End Region
