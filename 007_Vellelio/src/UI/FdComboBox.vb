@@ -20,12 +20,17 @@ Namespace UI
         Public Overloads Shared Sub CreateDataSource(ByVal comboBox As ComboBox, ByVal dataTable As DataTable, _
             ByVal columnNameValue As String, ByVal columnNameDisplay As String, Optional ByVal allowNullValue As Boolean = True)
 
-            ' Copies the rows so that every source goes through the row-array overload. An empty
-            ' table gives a zero-length array.
+            ' Copies the undeleted rows so that every source goes through the row-array overload.
+            ' An empty table gives a zero-length array.
             Dim rows(dataTable.Rows.Count - 1) As DataRow
+            Dim count As Integer = 0
             For index As Integer = 0 To dataTable.Rows.Count - 1
-                rows(index) = dataTable.Rows(index)
+                If Not dataTable.Rows(index).RowState = DataRowState.Deleted Then
+                    rows(count) = dataTable.Rows(index)
+                    count += 1
+                End If
             Next
+            ReDim Preserve rows(count - 1)
 
             CreateDataSource(comboBox, rows, columnNameValue, columnNameDisplay, allowNullValue)
 
@@ -140,11 +145,14 @@ Namespace UI
         ByVal database As FdDatabase, ByVal commandText As String, Optional ByVal allowNullValue As Boolean = True)
 
             Dim query As New FdQuery(database, 30)
-            query.CommandText = commandText
-            query.Execute()
-            ' Only the first result column supplies item values. Any other columns are ignored.
-            FillItems(comboBox, query.Table, query.Table.Columns(0).ColumnName, allowNullValue)
-            query.Dispose()
+            Try
+                query.CommandText = commandText
+                query.Execute()
+                ' Only the first result column supplies item values. Any other columns are ignored.
+                FillItems(comboBox, query.Table, query.Table.Columns(0).ColumnName, allowNullValue)
+            Finally
+                query.Dispose()
+            End Try
             query = Nothing
         End Sub
 
@@ -229,12 +237,15 @@ Namespace UI
         ByVal database As FdDatabase, ByVal commandText As String, ByVal valueColumnName As String, ByVal displayColumnName As String, ByVal allowNullValue As Boolean)
 
             Dim query As New FdQuery(database, 30)
-            query.CommandText = commandText
-            query.Execute()
-            ' The two columns are copied into a new table, so the query's own table is never bound
-            ' and can be disposed right after.
-            CreateDataSource(comboBox, query.Table, valueColumnName, displayColumnName, allowNullValue)
-            query.Dispose()
+            Try
+                query.CommandText = commandText
+                query.Execute()
+                ' The two columns are copied into a new table, so the query's own table is never bound
+                ' and can be disposed right after.
+                CreateDataSource(comboBox, query.Table, valueColumnName, displayColumnName, allowNullValue)
+            Finally
+                query.Dispose()
+            End Try
             query = Nothing
 
             ' With a column, SelectedValue is bound to it through its DataSet. Without one, only
