@@ -206,9 +206,9 @@ Public Class FdDataGrid
 		End If
 
 		For Each items As DataGridTableStyle In TableStyles
-			' A style clashes if it has the same site name or already maps DataMember. The verb
+			' A style clashes if it has the same site name or already maps mappingName. The verb
 			' then stops.
-			If items.Site.Name = styleMappingName Or items.MappingName = DataMember Then
+			If items.Site.Name = styleMappingName Or items.MappingName = mappingName Then
 				FdMsgBox.ErrorWarning("Nel DataGrid esiste già un TableStyle col nome " + items.Site.Name + " avente MappingName = " + items.MappingName, False)
 				Return
 			End If
@@ -282,7 +282,7 @@ Public Class FdDataGrid
 					For index As Integer = 0 To Container.Components.Count - 1
 						If Container.Components(index).Site.Name = styleColumnMappingName Then
 							styleColumnMappingName += "1"
-							index = 0
+							index = -1
 						End If
 					Next index
 
@@ -334,7 +334,7 @@ Public Class FdDataGrid
 
 	Protected Overrides Sub OnHandleCreated(ByVal e As EventArgs)
 		MyBase.OnHandleCreated(e)
-		If DesignMode Then
+		If DesignMode AndAlso Not FdDesigner.Verbs.Contains(_FdDesignerVerbConnectDataSet) Then
 			' The verbs are added only at design time, at positions 0 to 4, so these five appear
 			' before any the designer already lists.
 			FdDesigner.Verbs.Insert(0, _FdDesignerVerbConnectDataSet)
@@ -657,7 +657,10 @@ Public Class FdDataGrid
 		Dim list As IList = currencyManager.List
 		' For a DataView list the name is its table name, which is what a table style's
 		' MappingName is compared with.
-		Dim typedList As ITypedList = CType(list, ITypedList)
+		Dim typedList As ITypedList = TryCast(list, ITypedList)
+		If typedList Is Nothing Then
+			Return list.GetType.Name
+		End If
 		Return typedList.GetListName(Nothing)
 	End Function
 
@@ -1026,12 +1029,15 @@ Public Class FdDataGrid
 
 		' Duplicate needs exactly one selected row and a view that allows both new rows and edits.
 		' Delete needs at least one selected row and a view that allows deletion.
+		Dim dataView As DataView = FdGetDataViewBind()
 		mniClone.Enabled = (FdCountRowsSelected = 1) AndAlso _
-		 FdGetDataViewBind().AllowNew AndAlso _
-		 FdGetDataViewBind().AllowEdit
+		 dataView IsNot Nothing AndAlso _
+		 dataView.AllowNew AndAlso _
+		 dataView.AllowEdit
 
 		mniDelete.Enabled = (FdCountRowsSelected > 0) AndAlso _
-		 FdGetDataViewBind().AllowDelete
+		 dataView IsNot Nothing AndAlso _
+		 dataView.AllowDelete
 
 		If Not _FdMultiSelect Then
 			mniSelectAll.Enabled = False
