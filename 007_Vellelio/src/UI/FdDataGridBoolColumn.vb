@@ -235,7 +235,9 @@ Public Class FdDataGridBoolColumn
 	End Sub
 
 	Protected Overrides Sub Paint(ByVal g As System.Drawing.Graphics, ByVal bounds As System.Drawing.Rectangle, ByVal source As System.Windows.Forms.CurrencyManager, ByVal rowNum As Integer, ByVal alignToRight As Boolean)
-		Paint(g, bounds, source, rowNum, New SolidBrush(Me.DataGridTableStyle.BackColor), New SolidBrush(Me.DataGridTableStyle.ForeColor), alignToRight)
+		Using backBrush As New SolidBrush(Me.DataGridTableStyle.BackColor), foreBrush As New SolidBrush(Me.DataGridTableStyle.ForeColor)
+			Paint(g, bounds, source, rowNum, backBrush, foreBrush, alignToRight)
+		End Using
 	End Sub
 
 	Protected Overrides Sub Paint(ByVal g As System.Drawing.Graphics, ByVal bounds As System.Drawing.Rectangle, ByVal source As System.Windows.Forms.CurrencyManager, ByVal rowNum As Integer, ByVal backBrush As System.Drawing.Brush, ByVal foreBrush As System.Drawing.Brush, ByVal alignToRight As Boolean)
