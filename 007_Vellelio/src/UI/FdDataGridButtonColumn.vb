@@ -179,6 +179,7 @@ Namespace UI
 #Region "Metodos Personalizados"
 
         Private Sub FdMouseDownHandler(ByVal sender As Object, ByVal e As MouseEventArgs)
+            If DataGridTableStyle Is Nothing OrElse DataGridTableStyle.DataGrid Is Nothing Then Return
             Dim FdCurrentGrid As DataGrid = DataGridTableStyle.DataGrid
             Dim FdHitTestInfo As DataGrid.HitTestInfo = FdCurrentGrid.HitTest(New Point(e.X, e.Y))
             'Obtenemos el numero de columna del grid
@@ -203,6 +204,7 @@ Namespace UI
         End Sub
 
         Private Sub FdMouseUpHandler(ByVal sender As Object, ByVal e As MouseEventArgs)
+            If DataGridTableStyle Is Nothing OrElse DataGridTableStyle.DataGrid Is Nothing Then Return
             Dim FdCurrentGrid As DataGrid = DataGridTableStyle.DataGrid
             Dim FdHitTestInfo As DataGrid.HitTestInfo = FdCurrentGrid.HitTest(New Point(e.X, e.Y))
             'Obtenemos el numero de columna del grid
@@ -235,6 +237,7 @@ Namespace UI
         End Sub
 
         Private Sub FdMouseMoveHandler(ByVal sender As Object, ByVal e As MouseEventArgs)
+            If DataGridTableStyle Is Nothing OrElse DataGridTableStyle.DataGrid Is Nothing Then Return
             Dim FdCurrentGrid As DataGrid = DataGridTableStyle.DataGrid
             Dim FdHitTestInfo As DataGrid.HitTestInfo = FdCurrentGrid.HitTest(New Point(e.X, e.Y))
             'Obtenemos el numero de columna del grid
@@ -259,10 +262,12 @@ Namespace UI
         Protected Overrides Sub Paint(ByVal g As Graphics, _
           ByVal bounds As Rectangle, ByVal source As CurrencyManager, _
           ByVal rowNum As Integer, ByVal alignToRight As Boolean)
-            Paint(g, bounds, source, rowNum, _
-            New SolidBrush(DataGridTableStyle.BackColor), _
-            New SolidBrush(DataGridTableStyle.ForeColor), _
-            alignToRight)
+            Using FdBackBrush As New SolidBrush(DataGridTableStyle.BackColor), FdForeBrush As New SolidBrush(DataGridTableStyle.ForeColor)
+                Paint(g, bounds, source, rowNum, _
+                FdBackBrush, _
+                FdForeBrush, _
+                alignToRight)
+            End Using
         End Sub
 
         Protected Overrides Sub Paint(ByVal g As Graphics, ByVal bounds As Rectangle, ByVal source As CurrencyManager, ByVal rowNum As Integer, ByVal backBrush As Brush, ByVal foreBrush As Brush, ByVal alignToRight As Boolean)
@@ -282,7 +287,7 @@ Namespace UI
         ''' </summary>
         Protected Sub FdPaint(ByVal g As Graphics, ByVal bounds As Rectangle, ByVal rowNum As Integer, ByVal text As String)
             'Fila con foco
-            If _FdRowFocused = rowNum Then
+            If _FdRowFocused = rowNum AndAlso Not Me.ReadOnly Then
                 'Presionado?
                 If _FdButtonPressed Then
                     FdDrawButtonFacePressed(g, bounds)
