@@ -54,7 +54,7 @@ Namespace UI
         End Sub
 
         Protected Overridable Sub FdSetControlValue(ByVal value As Object)
-            If value Is Convert.DBNull Then
+            If value Is Nothing OrElse value Is Convert.DBNull Then
                 _FdControl.Text = NullText
             Else
                 _FdControl.Text = value.ToString
@@ -205,7 +205,7 @@ Namespace UI
                 FdSetControlValue(objValue)
                 _FdControl.Visible = False
             End If
-            FdSetControlReadOnly(Me.ReadOnly OrElse MyBase.DataGridTableStyle.ReadOnly)
+            FdSetControlReadOnly([readOnly] OrElse Me.ReadOnly OrElse MyBase.DataGridTableStyle.ReadOnly)
             'Solo le damos foco si esta visible el control
             If _FdControl.Visible Then
                 ' Selecting all text lets typing replace the old value.
@@ -246,7 +246,9 @@ Namespace UI
         End Sub
 
         Protected Overrides Sub Paint(ByVal g As Graphics, ByVal bounds As Rectangle, ByVal source As CurrencyManager, ByVal rowNum As Integer, ByVal alignToRight As Boolean)
-            Paint(g, bounds, source, rowNum, New SolidBrush(MyBase.DataGridTableStyle.BackColor), New SolidBrush(MyBase.DataGridTableStyle.ForeColor), alignToRight)
+            Using backBrush As New SolidBrush(MyBase.DataGridTableStyle.BackColor), foreBrush As New SolidBrush(MyBase.DataGridTableStyle.ForeColor)
+                Paint(g, bounds, source, rowNum, backBrush, foreBrush, alignToRight)
+            End Using
         End Sub
 
         Protected Overrides Sub Paint(ByVal g As Graphics, ByVal bounds As Rectangle, ByVal source As CurrencyManager, ByVal rowNum As Integer, ByVal backBrush As Brush, ByVal foreBrush As Brush, ByVal alignToRight As Boolean)
@@ -296,7 +298,7 @@ Namespace UI
         ''' Overridable so derived columns can format the painted text; DBNull paints as NullText.
         ''' </summary>
         Protected Overridable Function FdGetPaintString(ByVal value As Object) As String
-            If value Is Convert.DBNull Then
+            If value Is Nothing OrElse value Is Convert.DBNull Then
                 Return NullText
             Else
                 Return value.ToString
