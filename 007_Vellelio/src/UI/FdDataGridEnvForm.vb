@@ -223,7 +223,7 @@ Namespace UI
             ' Assegna il messaggio di notifica.
             Me.stpMainMessage.Text = "Scrittura dati."
             ' Chiama l'evento base (problema vedi pulsante abbandona).
-            MyBase.FdDataCommit(sender)
+            FdDataCommit = MyBase.FdDataCommit(sender)
             ' Assegna il messaggio di notifica.
             Me.stpMainMessage.Text = String.Empty
         End Function
