@@ -384,7 +384,9 @@ Namespace UI
       End If
 
       If fLogo <> 0 Then
+        Dim oldLogo As System.Drawing.Image = pcbLogo.Image
         pcbLogo.Image = FdImage.FromByteArray(FdEnterpriseSettings.DataRow.Logo)
+        If Not oldLogo Is Nothing Then oldLogo.Dispose()
         ' Resizes the picture box to fit the loaded image.
         FdPictureBox.SetToBestFit(pcbLogo)
       Else
@@ -507,11 +509,11 @@ Namespace UI
         'delta percentuale tra gli estremi del caso
         pc = ((_FdProgressBarValue - prbMain.Value) * 100) / (prbMain.Maximum - prbMain.Minimum)
         pc = Math.Abs(pc)
-        ' Updates prbMain.Value only when the change is at least 1% of the range, so small steps
-        ' skip a repaint. Example: range 0..500, shown value 0: a stored value of 4 is 0.8% and is
+        ' Updates prbMain.Value when the change is at least 1% of the range or the value reaches
+        ' Maximum, so small steps skip a repaint. Example: range 0..500, shown value 0: a stored value of 4 is 0.8% and is
         ' skipped, 5 is 1% and is drawn. The / operator yields Double, so an empty range gives
         ' Infinity or NaN instead of an exception.
-        If pc >= 1 Then
+        If pc >= 1 OrElse value = prbMain.Maximum Then
           prbMain.Value = value
         End If
       End Set
