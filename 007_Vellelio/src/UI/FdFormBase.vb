@@ -79,6 +79,7 @@ Namespace UI
             Dim componentsForm As New UI.Design.FdDesignerComponentsForm
             componentsForm.FdForm = Me
             componentsForm.ShowDialog()
+            componentsForm.Dispose()
 
         End Sub
 
@@ -384,7 +385,7 @@ Namespace UI
         '''<remarks>Default: false</remarks>
         Private _FdExecutePendingPaintOnLoad As Boolean = False
         <Description("Esecuzione paint in sospeso durante il load della form.")> _
-        <DefaultValue(True)> _
+        <DefaultValue(False)> _
         <Vellelio.ComponentModel.FdCategory()> _
         Public Property FdForcePaintOnLoad() As Boolean
             Get
@@ -623,6 +624,9 @@ Namespace UI
             Else
                 open.Close()
             End If
+
+            'Imposto il cursore allo stato precedente
+            FdCursor.SetWait(cursorFlag)
 
         End Sub
 
@@ -875,7 +879,7 @@ Namespace UI
                     End If
                 Else
                     ' For every other control, an empty string is stored as DBNull.
-                    If e.Value.Equals(String.Empty) Then
+                    If Not e.Value Is Nothing AndAlso e.Value.Equals(String.Empty) Then
                         e.Value = Convert.DBNull
                     End If
                 End If
