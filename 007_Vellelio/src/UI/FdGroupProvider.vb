@@ -105,10 +105,10 @@ Namespace UI
             Set(ByVal value As Boolean)
                 Dim eKey As Object
                 For Each eKey In _FdHashtable.Keys
-                    CType(eKey, Control).Enabled = value
+                    If CBool(_FdHashtable(eKey)) Then CType(eKey, Control).Enabled = value
                     ' A DataGrid gets an explicit layout pass only when the group is being
                     ' enabled.
-                    If value And TypeOf eKey Is DataGrid Then CType(eKey, DataGrid).PerformLayout()
+                    If value And CBool(_FdHashtable(eKey)) And TypeOf eKey Is DataGrid Then CType(eKey, DataGrid).PerformLayout()
                 Next
             End Set
         End Property
@@ -116,7 +116,7 @@ Namespace UI
             Set(ByVal value As Boolean)
                 Dim eKey As Object
                 For Each eKey In _FdHashtable.Keys
-                    CType(eKey, Control).Visible = value
+                    If CBool(_FdHashtable(eKey)) Then CType(eKey, Control).Visible = value
                 Next
             End Set
         End Property
@@ -142,7 +142,7 @@ Namespace UI
 
             For Each eKey In _FdHashtable.Keys
                 oControl = CType(eKey, Control)
-                oControls.Add(oControl)
+                If CBool(_FdHashtable(eKey)) Then oControls.Add(oControl)
             Next
 
             Dim eArray As Control()
