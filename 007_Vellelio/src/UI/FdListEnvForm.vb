@@ -174,6 +174,7 @@ Partial Public Class FdListEnvForm
         ' A new dialog is created for every action, so nothing carries over between edits. The
         ' type must derive from FdRowModalForm and have a public parameterless constructor, or
         ' this throws.
+        If _FdRowModalForm IsNot Nothing Then _FdRowModalForm.Dispose()
         _FdRowModalForm = CType(Activator.CreateInstance(_FdRowModalFormType), FdRowModalForm)
         ' The dialog works on this same DataSet, so its edits land in the table that FdCommit
         ' saves.
