@@ -94,7 +94,7 @@ Public Class FdListView
     Protected Overrides Sub OnHandleCreated(ByVal e As System.EventArgs)
         MyBase.OnHandleCreated(e)
         ' The verb is added only in design mode, once the handle exists.
-        If Me.DesignMode Then Me.FdDesigner.Verbs.Add(Me._FdDesignerVerbTableFormat)
+        If Me.DesignMode AndAlso Not Me.FdDesigner.Verbs.Contains(Me._FdDesignerVerbTableFormat) Then Me.FdDesigner.Verbs.Add(Me._FdDesignerVerbTableFormat)
     End Sub
 
     ''' -----------------------------------------------------------------------------
@@ -348,6 +348,7 @@ Public Class FdListView
                                 ByVal priority As System.Threading.ThreadPriority)
         ' Each call creates a new thread and replaces the reference to the previous one.
         ' FdFillBackgroundAbort reaches only the latest.
+        Me.FdFillBackgroundAbort()
         Me._FdFillThread = New System.Threading.Thread(AddressOf Me.FdFillBackgroundStart)
         Me._FdFillThread.Priority = priority
         ' Example: a control named "lvwOrders" gets a thread named "lvwOrdersFillBackground".
@@ -370,7 +371,11 @@ Public Class FdListView
     Private Sub FdFillBackgroundStart()
         ' Runs on the background thread. FdFill sees InvokeRequired there and marshals each UI
         ' step.
-        Call Me.FdFill(Me._FdFillBackgroundDataTableOrigin)
+        Try
+            Call Me.FdFill(Me._FdFillBackgroundDataTableOrigin)
+        Finally
+            Me._FdIsFillBackground = False
+        End Try
     End Sub
 
     ''' -----------------------------------------------------------------------------
@@ -497,7 +502,7 @@ Public Class FdListView
         ' The Deleted test must come before ItemArray, which throws
         ' DeletedRowInaccessibleException on a deleted row.
         If dataRow.RowState = DataRowState.Deleted Then
-            listViewItem.SubItems.Clear()
+            Call FdClearItem(listViewItem)
             Exit Sub
         Else
             Call FdFillItem(listViewItem, dataRow.ItemArray())
@@ -919,6 +924,7 @@ Public Class FdListView
         Dim textFormat As New StringFormat
         textFormat.Trimming = StringTrimming.None
         textSize = itemGraphics.MeasureString(listViewSubItem.Text, itemFont, layoutArea, textFormat, charactersFitted, linesFilled)
+        textFormat.Dispose()
         Dim requiredWidth As Integer
         requiredWidth = Convert.ToInt32(Math.Ceiling(textSize.Width))
         requiredWidth += 16 'Giri per la visualizzazione del ToolTip.
