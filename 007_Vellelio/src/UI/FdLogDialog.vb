@@ -200,12 +200,22 @@ Namespace UI
             End If
         End Sub
         ''' <summary>
-        ''' Reads FdText and writes it back as two separately marshalled calls, and rewrites the
+        ''' Reads the text and writes it back in one marshalled call, and rewrites the
         ''' whole text each time. Adding "x" to "a" &amp; CrLf gives "a" &amp; CrLf &amp; "x" &amp;
         ''' CrLf.
         ''' </summary>
         Public Sub FdAddLine(ByVal text As String)
-            FdText = FdText & text & ControlChars.CrLf
+            If _FdForm.InvokeRequired Then
+                _FdForm.Invoke(New FdSetTextInvoker(AddressOf FdAppendLine), text)
+            Else
+                FdAppendLine(text)
+            End If
+        End Sub
+        Private ReadOnly _FdAddLineLock As New Object
+        Private Sub FdAppendLine(ByVal text As String)
+            SyncLock _FdAddLineLock
+                _FdForm.txtOutput.Text = _FdForm.txtOutput.Text & text & ControlChars.CrLf
+            End SyncLock
         End Sub
         Public Sub FdAddSeparator()
             ' The default separator is 50 dashes.
@@ -214,7 +224,7 @@ Namespace UI
         Public Sub FdAddSeparator(ByVal separatorChars As Integer)
             ' A count of zero adds only CrLf, and a negative count makes StrDup throw
             ' ArgumentException.
-            FdText = FdText & StrDup(separatorChars, "-"c) & ControlChars.CrLf
+            FdAddLine(StrDup(separatorChars, "-"c))
         End Sub
 
         ''' <summary>
