@@ -17,8 +17,8 @@ Friend Class FdLogForm
         If Not (Me.Visible) Then Exit Sub
         'porto il cursore a fine traccia
         If txtOutput.Text <> String.Empty Then
-            ' The empty-text check keeps SelectionStart from being set to -1.
-            txtOutput.SelectionStart = txtOutput.Text.Length - 1
+            ' The empty-text check skips moving the caret when there is no trace.
+            txtOutput.SelectionStart = txtOutput.Text.Length
             txtOutput.SelectionLength = 0
         End If
         txtOutput.Focus()
@@ -33,9 +33,16 @@ Friend Class FdLogForm
             'salvo il file
             If sfdOutput.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
                 ' An existing file at the chosen path is overwritten.
-                Dim sw As System.IO.StreamWriter = New System.IO.StreamWriter(sfdOutput.FileName)
-                sw.Write(txtOutput.Text)
-                sw.Close()
+                Try
+                    Using sw As System.IO.StreamWriter = New System.IO.StreamWriter(sfdOutput.FileName)
+                        sw.Write(txtOutput.Text)
+                        sw.Close()
+                    End Using
+                Catch ex As System.IO.IOException
+                    FdMsgBox.ErrorWarning("Errore di salvataggio del file " & sfdOutput.FileName & vbCrLf & ex.Message, False)
+                Catch ex As System.UnauthorizedAccessException
+                    FdMsgBox.ErrorWarning("Errore di salvataggio del file " & sfdOutput.FileName & vbCrLf & ex.Message, False)
+                End Try
             End If
         ElseIf e.Button Is tbbCopy Then
             txtOutput.Copy()
@@ -59,8 +66,13 @@ Friend Class FdLogForm
 #End Region
 
 #Region "PRINT"
+    Private lCursorPos As Integer
+
+    Private Sub cmpPrintDocument_BeginPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles cmpPrintDocument.BeginPrint
+        lCursorPos = 0
+    End Sub
+
     Private Sub cmpPrintDocument_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles cmpPrintDocument.PrintPage
-        Static lCursorPos As Integer
         Dim fntPrintFont As Font = txtOutput.Font
         Dim nPageWidth, nPageHeight As Integer
         Dim nLinesPerPage As Integer
