@@ -15,7 +15,7 @@ Namespace UI
             End Get
             Set(ByVal Value As String)
                 If Value = String.Empty Then
-                    Throw New ArgumentNullException
+                    _FdColumnName = String.Empty
                 Else
                     _FdColumnName = Value
                 End If
