@@ -52,10 +52,12 @@ Namespace UI
 
                 ' Detach before disposing the form. After Dispose FdForm is Nothing, so any
                 ' further member call throws.
-                RemoveHandler FdForm.btnAbort.Click, AddressOf FdButtonAbortClick
+                If FdForm IsNot Nothing Then
+                    RemoveHandler FdForm.btnAbort.Click, AddressOf FdButtonAbortClick
 
-                FdForm.Dispose()
-                FdForm = Nothing
+                    FdForm.Dispose()
+                    FdForm = Nothing
+                End If
             End If
             MyBase.Dispose(disposing)
         End Sub
@@ -82,6 +84,7 @@ Namespace UI
 
 #Region " Properties "
         Private _fdShowPercent As Boolean = True
+        Private _fdPercentWidened As Boolean = False
 #End Region
 
 #Region " Title & Message "
@@ -438,8 +441,9 @@ Namespace UI
             End If
 
             ' Elimina lo spazio della percentuale nel caso sia settato a falso
-            If Not FdShowPercent Then
+            If Not FdShowPercent AndAlso Not _fdPercentWidened Then
                 FdForm.prbProgress.Width += 44
+                _fdPercentWidened = True
             End If
 
             ' Show is modeless and returns at once. The owner is disabled to block it and is
@@ -479,7 +483,7 @@ Namespace UI
                 ' would deadlock.
                 Do
                     Application.DoEvents()
-                Loop Until t.ThreadState = System.Threading.ThreadState.Stopped
+                Loop Until (t.ThreadState And System.Threading.ThreadState.Stopped) <> 0
                 t = Nothing
             End If
         End Sub
@@ -569,7 +573,7 @@ Namespace UI
 
             ' For example, with 0..200 and a value of 50 this gives 25 %. CInt rounds to nearest,
             ' with ties to even.
-            percent = FdForm.prbProgress.Value
+            percent = FdForm.prbProgress.Value - FdForm.prbProgress.Minimum
             percent /= Math.Abs(FdForm.prbProgress.Maximum - FdForm.prbProgress.Minimum)
             percent *= 100.0
 
