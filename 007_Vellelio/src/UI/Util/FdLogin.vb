@@ -47,6 +47,7 @@ Public Class FdLogin
       End Try
     End If
 
+    oFrm.Dispose()
     oFrm = Nothing
 
     Return Result
