@@ -26,9 +26,12 @@ Namespace Util
 
             ' Get
             enumArray = System.Enum.GetValues(enumType)
-            ' The value must match a defined constant; otherwise no name is found and the field
-            ' lookup below has nothing to read.
+            ' When the value does not match a defined constant no name is found, and the
+            ' string form of the value is returned instead.
             enumName = System.Enum.GetName(enumType, value)
+            If enumName Is Nothing Then
+                Return System.Enum.ToObject(enumType, value).ToString()
+            End If
             enumField = enumType.GetField(enumName, System.Reflection.BindingFlags.Public Or System.Reflection.BindingFlags.Static)
 
             ' Check
