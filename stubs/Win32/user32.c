@@ -14,7 +14,8 @@
  * - InternetGetConnectedState: connected through the LAN when the kernel has a default route;
  * - GetScrollInfo, FindWindowExA, SendMessageA LVM_GETCOLUMN (006): see their section;
  * - GetWindow, InvalidateRect (001): the screen repainted by exposing every X window;
- * - GetWindowLongA (006 VellelioGridBaseControl): see its section.
+ * - GetWindowLongA (006 VellelioGridBaseControl): see its section;
+ * - DestroyIcon (007 FdImage): Mono's icon handles are its own images, so there is nothing to destroy.
  */
 #define _GNU_SOURCE
 #include <dlfcn.h>
@@ -318,6 +319,12 @@ int BlockInput(int fBlockIt)
     }
     sync(x_display, 0);
     return ok;
+}
+
+int DestroyIcon(void *hIcon)
+{
+    (void)hIcon;
+    return 1;
 }
 
 /* ---------------------------------------------------------------- wininet */

@@ -11,6 +11,8 @@ Namespace Util
 
 #Region " Convert "
 
+        Private Declare Function DestroyIcon Lib "user32" (ByVal hIcon As IntPtr) As Boolean
+
         ''' <summary>
         ''' Converte un'immagine in Icon.
         ''' </summary>
@@ -25,7 +27,9 @@ Namespace Util
             ' GetHicon creates an unmanaged icon handle. Icon.FromHandle does not take ownership,
             ' so disposing the returned Icon does not destroy that handle.
             Dim pointer As IntPtr = sourceBitmap.GetHicon
-            Dim newIcon As Icon = Icon.FromHandle(pointer)
+            Dim newIcon As Icon = CType(Icon.FromHandle(pointer).Clone, Icon)
+            DestroyIcon(pointer)
+            sourceBitmap.Dispose()
 
             Return newIcon
 
@@ -33,7 +37,7 @@ Namespace Util
 
         Public Shared Sub SaveIconToFile(ByVal icon As Icon, ByVal file As String)
             ' Creates the file if it does not exist.
-            Dim fs As System.IO.Stream = System.IO.File.OpenWrite(file)
+            Dim fs As System.IO.Stream = System.IO.File.Create(file)
             icon.Save(fs)
             fs.Close()
         End Sub
@@ -243,14 +247,17 @@ Namespace Util
             If Not registryExtension Is Nothing Then
                 ' The .ext key's default value names the class key whose DefaultIcon holds the
                 ' icon location.
-                Dim registryFile As String = registryExtension.GetValue(String.Empty).ToString
-                Dim registryIcon As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.ClassesRoot.OpenSubKey(registryFile & "\DefaultIcon")
+                Dim registryFile As String = CStr(registryExtension.GetValue(String.Empty))
+                registryExtension.Close()
+                Dim registryIcon As Microsoft.Win32.RegistryKey = Nothing
+                If Not String.IsNullOrEmpty(registryFile) Then registryIcon = Microsoft.Win32.Registry.ClassesRoot.OpenSubKey(registryFile & "\DefaultIcon")
                 If Not registryIcon Is Nothing Then
                     Dim registryValue As String = registryIcon.GetValue(String.Empty).ToString
+                    registryIcon.Close()
                     ' The DefaultIcon value has the form "path,index". Example: "app.exe,1" gives
                     ' file app.exe and index 1.
                     iconFileName = registryValue.Split(CChar(","))(0)
-                    iconIndex = CInt(registryValue.Split(CChar(","))(1))
+                    If registryValue.Contains(",") Then iconIndex = CInt(registryValue.Split(CChar(","))(1))
                 End If
             End If
             ' Used when the extension has no association or no DefaultIcon: shell32.dll in the
@@ -260,7 +267,10 @@ Namespace Util
                 iconIndex = 0
             End If
             ' Icon.FromHandle does not take ownership of the handle that ExtractIcon returns.
-            Return System.Drawing.Icon.FromHandle(Vellelio.Api.FdFile.ExtractIcon(Nothing, iconFileName, iconIndex))
+            Dim iconHandle As IntPtr = Vellelio.Api.FdFile.ExtractIcon(Nothing, iconFileName, iconIndex)
+            Dim extractedIcon As Icon = CType(System.Drawing.Icon.FromHandle(iconHandle).Clone, Icon)
+            DestroyIcon(iconHandle)
+            Return extractedIcon
 
         End Function
 
