@@ -174,6 +174,7 @@ Public Class AccodamentoClass
                 dbSpool.InitializeWithConnectionString(connectionString)
             Catch ex
                 ' Any earlier text in message is replaced.
+                dbSpool = Nothing
                 message = "Errore durante l'inizializzazione dello spool Vellelio" & Shortcut.CrLfDoppio() & ex.Message
                 If Not silentMode Then
                     MsgBox.Stop(Nothing, message, True)
