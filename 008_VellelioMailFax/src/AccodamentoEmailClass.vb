@@ -303,6 +303,7 @@ Public Class AccodamentoEmailClass
                         If Not silentMode Then
                             MsgBox.Warning(Nothing, message, "VellelioSpool - Funzione di accodamento Email", False)
                         End If
+                        Return -1
                     End If
                     ' The 100 ms pause spaces the retries and also moves Now on, so the next
                     ' attempt writes a different ID. Eleven attempts take at least 1.1 seconds.
@@ -326,13 +327,17 @@ Public Class AccodamentoEmailClass
 
                         ' Legge il file da allegare
                         streamReaderFile = New System.IO.FileStream(allegati(iAllegati).PathENomeOriginale, IO.FileMode.Open, IO.FileAccess.Read)
-                        binaryReaderFile = New System.IO.BinaryReader(streamReaderFile)
-                        ' The whole file is read into memory. CInt of a length above 2,147,483,647
-                        ' bytes raises an overflow, which the outer handler turns into -1.
-                        buffer = binaryReaderFile.ReadBytes(CInt(streamReaderFile.Length))
-                        ' Closing the BinaryReader also closes the FileStream underneath it.
-                        binaryReaderFile.Close()
-                        binaryReaderFile = Nothing
+                        Try
+                            binaryReaderFile = New System.IO.BinaryReader(streamReaderFile)
+                            ' The whole file is read into memory. CInt of a length above 2,147,483,647
+                            ' bytes raises an overflow, which the outer handler turns into -1.
+                            buffer = binaryReaderFile.ReadBytes(CInt(streamReaderFile.Length))
+                            ' Closing the BinaryReader also closes the FileStream underneath it.
+                            binaryReaderFile.Close()
+                            binaryReaderFile = Nothing
+                        Finally
+                            streamReaderFile.Close()
+                        End Try
                         dbSpool.SpoolMailDettaglio.Row.Dati = buffer
 
                         ' Determina i dati comuni Utente - Data
