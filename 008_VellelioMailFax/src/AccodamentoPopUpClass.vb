@@ -48,6 +48,7 @@ Public Class AccodamentoPopUpClass
 	) As Decimal
 
 		Dim i As Integer
+		Dim chiave As Long
 
 		' The connection is created on the first call only. Later calls ignore
 		' stringaDiconnessioneSystem.
@@ -61,7 +62,8 @@ Public Class AccodamentoPopUpClass
 
 			dbSpool.SpoolPopUp.NewRow(False, True)
 			' Now.Ticks is taken again on each attempt, so a retry gets a new key.
-			dbSpool.SpoolPopUp.Row.ID = Now.Ticks
+			chiave = Now.Ticks
+			dbSpool.SpoolPopUp.Row.ID = chiave
 			dbSpool.SpoolPopUp.Row.Destinatario = destinatario
 			dbSpool.SpoolPopUp.Row.Mittente = mittente
 			dbSpool.SpoolPopUp.Row.Titolo = titolo
@@ -83,20 +85,21 @@ Public Class AccodamentoPopUpClass
 				dbSpool.SpoolPopUp.Commit()
 				Exit Do
 			Catch ex As Exception
-				' Clearing drops the failed row, so each attempt adds exactly one row. From
-				' the 11th failure on, every retry shows a warning.
+				' Clearing drops the failed row, so each attempt adds exactly one row. On
+				' the 11th failure a warning is shown and the error is raised.
 				dbSpool.SpoolPopUp.Table.Clear()
 				i += 1
 
 				If i > 10 Then
 					MsgBox.Warning(Nothing, "Errore:" & CrLfDoppio() & ex.Message, "VellelioSpool - Funzione di accodamento PopUp", False)
+					Throw
 				End If
 				Threading.Thread.Sleep(100)
 			End Try
 		Loop
 
-		' Returns the caller's ID, not the Ticks value written as the row key.
-		Return ID
+		' Returns the Ticks value written as the row key.
+		Return chiave
 
 	End Function
 
