@@ -106,8 +106,7 @@ Public Class AccodamentoStampaClass
                   "Attualmente non è attiva", "VellelioSpool - Funzione di accodamento Stampa", True)
         End If
 
-        ' The existence check runs only when a path is given.
-        If pathENomeOriginale <> "" Then
+        ' The existence check also rejects an empty path.
             If Not IO.File.Exists(pathENomeOriginale) Then
                 MsgBox.Stop(Nothing, "Il file specificato" + _
                       pathENomeOriginale.TraApici("'", "'", True) + _
@@ -121,12 +120,12 @@ Public Class AccodamentoStampaClass
                       "Non è stato trovato", "VellelioSpool - Funzione di accodamento Stampa", True)
 
             End If
-        End If
 
         tentativo = 0
 
         ' The identifier is the current tick count, in 100-nanosecond units of DateTime. Two calls
         ' ten milliseconds apart differ by about 100000.
+        Do
         id = Now.Ticks
         dbSpool.SpoolStampe.NewRow(False, True)
 
@@ -152,6 +151,7 @@ Public Class AccodamentoStampaClass
 
         Try
             dbSpool.SpoolStampe.Commit()
+            Exit Do
         Catch ex0 As Exception
             ' A failed commit discards the pending job rows and then pauses for 100 ms. The
             ' warning appears only once tentativo goes above 10.
@@ -160,10 +160,12 @@ Public Class AccodamentoStampaClass
 
             If tentativo > 10 Then
                 MsgBox.Warning(Nothing, "Errore:" + CrLfDoppio() + ex0.Message, "VellelioSpool - Funzione di accodamento Stampa", False)
+                Throw
             End If
             Thread.Sleep(100)
 
         End Try
+        Loop
 
         ' The file row reuses the job identifier. Progressivo 1 marks it as the only file of the
         ' job.
