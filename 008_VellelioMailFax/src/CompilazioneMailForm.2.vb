@@ -306,11 +306,12 @@ Partial Public Class CompilazioneMailForm
         dlgOpenFile.Filter = "Tutti i file (*.*)|*.*"
 
         If dlgOpenFile.ShowDialog(Me) = DialogResult.OK Then
+            txtAllegato.Text = ""
             For intCount = 0 To dlgOpenFile.FileNames.Length - 1
                 If intCount > 0 Then
                     txtAllegato.Text += ", "
                 End If
-                txtAllegato.Text = dlgOpenFile.FileNames(intCount).ToString
+                txtAllegato.Text += dlgOpenFile.FileNames(intCount).ToString
             Next
         End If
         dlgOpenFile.Dispose()
