@@ -39,11 +39,7 @@ Partial Public Class CompilazioneMailForm
 					destinatarioMailErrato = True
 				End If
 				' The confirmation appears only when the MessaggioInvio setting is on.
-				' InviaDirettamente has already shown one box for this address.
-				If destinatarioMailErrato = False And Globale.dstInterfacciaMailFax.SuggerimentiMail.Item(0).MessaggioInvio Then
-					MsgBox.Information(Nothing, "Messaggio inviato all'indirizzo" + _
-										 TraApici(txtTo.Text.Trim().TrimEnd(";"c), "'", "'", True))
-				End If
+				' InviaDirettamente shows that box for this address.
 			Else
 				'Vengono inviate tante mail quanti sono gli indirizzi da contattare
 				Dim indirizzi() As String = (txtTo.Text.Trim().TrimEnd(";"c)).Split(";"c)
@@ -138,14 +134,20 @@ Partial Public Class CompilazioneMailForm
 		_vellelioWait.SetMessage("Invio mail all'indirizzo" & TraApici(txtTo, "'", "'", True) & "in corso...", False)
 
 		Dim mailDestinatario As New System.Net.Mail.MailMessage()
-		mailDestinatario.From = New System.Net.Mail.MailAddress(txtMailMittente.Text)
-		mailDestinatario.[To].Add(txtTo)
-		If txtCc <> "" Then
-			mailDestinatario.CC.Add(txtCc)
-		End If
-		If txtBcc <> "" Then
-			mailDestinatario.Bcc.Add(txtBcc)
-		End If
+		Try
+			mailDestinatario.From = New System.Net.Mail.MailAddress(txtMailMittente.Text)
+			mailDestinatario.[To].Add(txtTo)
+			If txtCc <> "" Then
+				mailDestinatario.CC.Add(txtCc)
+			End If
+			If txtBcc <> "" Then
+				mailDestinatario.Bcc.Add(txtBcc)
+			End If
+		Catch ex As Exception
+			MsgBox.Warning(Nothing, "Errore durante invio Mail all'indirizzo" & TraApici(txtTo, "'", "'", True) & CrLfDoppio() & ex.Message, False)
+			mailDestinatario.Dispose()
+			Return False
+		End Try
 		mailDestinatario.Subject = txtOggetto.Text
 		mailDestinatario.Body = txtTesto.Text
 
@@ -200,6 +202,7 @@ Partial Public Class CompilazioneMailForm
 			' handles. The caller deletes those files afterwards, so this runs on both success
 			' and failure.
 			mailDestinatario.Dispose()
+			smtp.Dispose()
 		End Try
 
 		If Globale.dstInterfacciaMailFax.SuggerimentiMail.Item(0).MessaggioInvio Then
