@@ -167,7 +167,7 @@ Public Class ImportazioneAllegatiEDestinatariDaExcelForm
         ' the call.
         _nomeTabellaExcel = Me.lsbFogli.SelectedItem.ToString
 
-        LeggiFoglioExcel(txtFile.Text, _nomeTabellaExcel, _ds)
+        If Not LeggiFoglioExcel(txtFile.Text, _nomeTabellaExcel, _ds) Then Return
 
         Me.cntSearch.FdDataset = _ds
         Me.cntSearch.FdTableName = _nomeTabellaExcel
@@ -213,6 +213,7 @@ Public Class ImportazioneAllegatiEDestinatariDaExcelForm
             txtFile.Text = ofExcel.FileName
         Else
             txtFile.Text = ""
+            lsbFogli.Items.Clear()
         End If
 
         ' These are enabled even when reading the structure failed and txtFile was emptied.
