@@ -23,6 +23,7 @@ Public Class OutlookClass
 
         ' The cache must exist before Aggiungi runs, because Aggiungi writes into it.
         dsLocale = New InterfacciaMailFaxDataset
+        Try
 
         Dim application As New Outlook.Application
         Dim [nameSpace] As Outlook.NameSpace = application.GetNamespace("mapi")
@@ -56,6 +57,10 @@ Public Class OutlookClass
 
         End If
 
+        Catch
+            dsLocale = Nothing
+            Throw
+        End Try
 
         ds.Merge(dsLocale.Outlook)
 
