@@ -241,7 +241,9 @@ Public Class SelezioneDestinatariDaExcelForm
 
     ' Set before LeggiFoglioExcel, which maps its result table to this name.
     _nomeTabellaExcel = lsbFogli.SelectedItem.ToString
-    LeggiFoglioExcel(txtFile.Text, _nomeTabellaExcel, _ds)
+    If Not LeggiFoglioExcel(txtFile.Text, _nomeTabellaExcel, _ds) Then
+      Exit Sub
+    End If
     cntSearch.FdDataset = _ds
     cntSearch.FdTableName = _nomeTabellaExcel
     'Bypassa eventuali rifacimenti della query sul dataset
@@ -284,9 +286,11 @@ Public Class SelezioneDestinatariDaExcelForm
         txtFile.Text = dlgInputFile.FileName
       Else
         txtFile.Text = ""
+        lsbFogli.Items.Clear()
       End If
     Else
       'L'utente vuole annullare l'operazione
+      dlgInputFile.Dispose()
       Exit Sub
     End If
 
