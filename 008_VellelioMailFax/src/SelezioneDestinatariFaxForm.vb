@@ -214,6 +214,7 @@ Public Class SelezioneDestinatariFaxForm
         ' settings of the previous source don't carry over. Assigning the WithEvents field moves
         ' the Handles subscriptions (FdRowDoubleClick, FdSearchBegin) onto the new instance.
         Me.pnlMain.Controls.Remove(Me.cntSearchMain)
+        Me.cntSearchMain.Dispose()
         Me.cntSearchMain = New FdSearchControl
         Me.pnlMain.Controls.Add(Me.cntSearchMain)
         Me.cntSearchMain.Dock = DockStyle.Fill
@@ -581,7 +582,7 @@ Public Class SelezioneDestinatariFaxForm
             ' Both fields are required. The name box gets the focus back in every outcome, ready
             ' for the next entry.
             If Me.txtNomeManuale.Text <> "" And Me.txtNumeroManuale.Text <> "" Then
-                If dstInterfacciaMailFax.DestinatariFax.Select("Numero = " & Shortcut.TraApici(Me.txtNumeroManuale.Text, "'", "'", True)).Length > 0 Then
+                If dstInterfacciaMailFax.DestinatariFax.Select("Numero = " & Shortcut.TraApici(SpurgaNumeroFax(Me.txtNumeroManuale.Text), "'", "'", True)).Length > 0 Then
                     MsgBox.Warning(Me, "Il numero inserito è già in elenco", False)
                     Me.txtNomeManuale.Focus()
                 Else
