@@ -270,6 +270,7 @@ Public Class SelezioneDestinatariMailForm
         ' FdRowDoubleClick) onto it. Its settings are written out before the removal so they are
         ' not lost with the old control.
         Me.pnlMain.Controls.Remove(cntSearchMain)
+        cntSearchMain.Dispose()
         cntSearchMain = New FdSearchControl
         Me.pnlMain.Controls.Add(cntSearchMain)
         cntSearchMain.Dock = DockStyle.Fill
@@ -718,7 +719,7 @@ Public Class SelezioneDestinatariMailForm
         If Not Me.txtDatoManuale.Text = "" Then
             Dim rowSelected() As DataRow
             Dim s As String
-            rowSelected = Globale.dstInterfacciaMailFax.DestinatariMail.Select("Nome = " & Shortcut.TraApici(Me.txtDatoManuale.Text, "'", "'", True))
+            rowSelected = Globale.dstInterfacciaMailFax.DestinatariMail.Select("Nome = " & Shortcut.TraApici(Me.txtDatoManuale.Text.Trim, "'", "'", True))
             If rowSelected.Length = 0 Then
                 ' Filtro sui sapzi all'inizio o alla fine -170919
                 s = Me.txtDatoManuale.Text.TrimStart
