@@ -174,6 +174,10 @@ Public Class VellelioMailRemoteAccessClass
             tcpClient.Close()
             Return ErrMsg
         Catch ex As Exception
+            Try
+                tcpClient.Close()
+            Catch
+            End Try
             Dim ErrMsg As String = [Shortcut].CrLfDoppio & "'VellelioMailCoreClass' Funzione 'Chiudi'" & [Shortcut].CrLf
             ErrMsg &= "".PadRight(ErrMsg.Length, "-"c) & [Shortcut].CrLf
             ErrMsg &= ex.Message
@@ -228,7 +232,7 @@ Public Class VellelioMailRemoteAccessClass
             End If
         Loop
 
-        ' -1 is set only by AsyncWriteInternet when the result is not completed.
+        ' -1 is set only by AsyncWriteInternet when the result is not completed or EndWrite fails.
         If _codiceExitDaAsyncWriteInternet = -1 Then
             ChiudiEImpostaMessaggioErrore("ERRORE: la scrittura su Internet non è stata completata.", "WriteInternet", True)
             Return False
@@ -242,12 +246,16 @@ Public Class VellelioMailRemoteAccessClass
     End Function
 
     Public Shared Sub AsyncWriteInternet(ByVal IAsR As IAsyncResult)
-        _stream.EndWrite(IAsR)
-        If IAsR.IsCompleted Then
-            _codiceExitDaAsyncWriteInternet = 1
-        Else
+        Try
+            _stream.EndWrite(IAsR)
+            If IAsR.IsCompleted Then
+                _codiceExitDaAsyncWriteInternet = 1
+            Else
+                _codiceExitDaAsyncWriteInternet = -1
+            End If
+        Catch
             _codiceExitDaAsyncWriteInternet = -1
-        End If
+        End Try
         _finitaScrittura = True
     End Sub
 
@@ -280,6 +288,8 @@ Public Class VellelioMailRemoteAccessClass
         _readTimer.Enabled = True
 
 
+        Dim decoder As System.Text.Decoder = System.Text.Encoding.UTF8.GetDecoder()
+
         Do
             Try
                 ' Read blocks until data arrives. 0 means the server closed the connection.
@@ -288,7 +298,6 @@ Public Class VellelioMailRemoteAccessClass
                 Return "-1"
             End Try
 
-            Dim decoder As System.Text.Decoder = System.Text.Encoding.UTF8.GetDecoder()
             ' When nRead is 0 this gives an empty array.
             Dim chars(decoder.GetCharCount(readBuffer, 0, nRead) - 1) As Char
 
