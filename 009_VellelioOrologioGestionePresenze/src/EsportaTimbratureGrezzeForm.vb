@@ -79,6 +79,8 @@ Public Class EsportaTimbratureGrezzeForm
 
   Private Sub MarcaTimbrature(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
+    If cntSearch.FdSelectedRowsCount = 0 Then Exit Sub
+
     Dim frm_ As New InserimentoDataMarcaturaForm
     If frm_.ShowDialog(Me) = DialogResult.OK Then
 
