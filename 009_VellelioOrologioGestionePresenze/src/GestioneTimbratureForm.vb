@@ -234,7 +234,7 @@ Public Class GestioneTimbratureForm
         dtpGiorno.ReadOnly = True
         btnGiornoAvanti.Enabled = False
 
-        cmbMese.SelectedIndex = Today.Month - 1
+        cmbMese.SelectedIndex = Today.AddDays(-1).Month - 1
         cmbMese.Enabled = True
         txtAnno.Text = Today.AddDays(-1).Year.ToString
         txtAnno.ReadOnly = False
@@ -317,6 +317,7 @@ Public Class GestioneTimbratureForm
         frmEsportaTimbratureGrezze = New EsportaTimbratureGrezzeForm
 
         frmEsportaTimbratureGrezze.ShowDialog(Me)
+        frmEsportaTimbratureGrezze.Dispose()
         Me.Opacity = 1
     End Sub
 
@@ -328,6 +329,7 @@ Public Class GestioneTimbratureForm
         aForm.dtpDal.FdValue = Today.AddDays(-2)
         aForm.dtpAl.FdValue = Today
         aForm.ShowDialog(Me)
+        aForm.Dispose()
         Me.Opacity = 1
     End Sub
 
@@ -336,6 +338,7 @@ Public Class GestioneTimbratureForm
 
         aForm = New Library.MainForm
         aForm.ShowDialog(Me)
+        aForm.Dispose()
         Me.Opacity = 1
 
         ' The groups are reloaded after the dialog closes, so the list reflects the archives as
@@ -492,19 +495,22 @@ Public Class GestioneTimbratureForm
                     ' reused here to hold the other-store rows.
                     respTimbratureGiornaliereNegoziAbitualiRows = db.IndividuiTimbrature.Table.Select(filtro, "Negozio, DataOra")
                     For j As Integer = 0 To respTimbratureGiornaliereNegoziAbitualiRows.Length - 1
+                        ' When this row's Negozio differs from the previous row's, the pending
+                        ' batch is passed on and emptied before the row is appended. The batch is
+                        ' passed on and emptied again when the last row is reached, so the batch
+                        ' is empty again before the next individual. With no rows the loop never
+                        ' runs and nothing is added.
+                        Dim TimbraturaMessaInStampataQuiOSullaSuccessivaDelCicloFOR As Boolean = False
+                        If j > 0 Then If CInt(respTimbratureGiornaliereNegoziAbitualiRows(j - 1)("Negozio")) <> CInt(respTimbratureGiornaliereNegoziAbitualiRows(j)("Negozio")) Then TimbraturaMessaInStampataQuiOSullaSuccessivaDelCicloFOR = True
+                        If TimbraturaMessaInStampataQuiOSullaSuccessivaDelCicloFOR = True Then
+                            FillTimbratureSuStampaGiornaliera(rigaIndividui, respTimbratureGiornaliereAltriNegoziAbitualiRows, False)
+                            ReDim respTimbratureGiornaliereAltriNegoziAbitualiRows(-1)
+                        End If
                         ReDim Preserve respTimbratureGiornaliereAltriNegoziAbitualiRows(0 To respTimbratureGiornaliereAltriNegoziAbitualiRows.Length)
                         respTimbratureGiornaliereAltriNegoziAbitualiRows(respTimbratureGiornaliereAltriNegoziAbitualiRows.Length - 1) = respTimbratureGiornaliereNegoziAbitualiRows(j)
 
-                        ' Each row is appended to the pending batch first. The batch is passed on
-                        ' and emptied when this row's Negozio differs from the previous row's, or
-                        ' when the last row is reached. Because the last row always flushes, the
-                        ' batch is empty again before the next individual. With no rows the loop
-                        ' never runs and nothing is added.
-                        Dim TimbraturaMessaInStampataQuiOSullaSuccessivaDelCicloFOR As Boolean = False
-                        If j > 0 Then If CInt(respTimbratureGiornaliereNegoziAbitualiRows(j - 1)("Negozio")) <> CInt(respTimbratureGiornaliereNegoziAbitualiRows(j)("Negozio")) Then TimbraturaMessaInStampataQuiOSullaSuccessivaDelCicloFOR = True
-                        ' In a single-line If, the Else binds to the inner If. So when no store
-                        ' change was found, the flag becomes True only on the last row.
-                        If TimbraturaMessaInStampataQuiOSullaSuccessivaDelCicloFOR = False Then If j <> respTimbratureGiornaliereNegoziAbitualiRows.Length - 1 Then TimbraturaMessaInStampataQuiOSullaSuccessivaDelCicloFOR = False Else TimbraturaMessaInStampataQuiOSullaSuccessivaDelCicloFOR = True
+                        ' The flag becomes True here only on the last row.
+                        If j <> respTimbratureGiornaliereNegoziAbitualiRows.Length - 1 Then TimbraturaMessaInStampataQuiOSullaSuccessivaDelCicloFOR = False Else TimbraturaMessaInStampataQuiOSullaSuccessivaDelCicloFOR = True
                         If TimbraturaMessaInStampataQuiOSullaSuccessivaDelCicloFOR = True Then
                             FillTimbratureSuStampaGiornaliera(rigaIndividui, respTimbratureGiornaliereAltriNegoziAbitualiRows, False)
                             ReDim respTimbratureGiornaliereAltriNegoziAbitualiRows(-1)
@@ -702,16 +708,20 @@ Public Class GestioneTimbratureForm
                         ' store.
                         timbratureGiornaliereNegoziAbitualiRows = db.IndividuiTimbrature.Table.Select(filtro, "Negozio, DataOra")
                         For j As Integer = 0 To timbratureGiornaliereNegoziAbitualiRows.Length - 1
+                            ' Same batching as the daily report. On a Negozio change the batch is
+                            ' flushed and emptied before the row is appended, and again on the
+                            ' last row after appending.
+                            Dim TimbraturaMessaInStampataQuiOSullaSuccessivaDelCicloFOR As Boolean = False
+                            If j > 0 Then If CInt(timbratureGiornaliereNegoziAbitualiRows(j - 1)("Negozio")) <> CInt(timbratureGiornaliereNegoziAbitualiRows(j)("Negozio")) Then TimbraturaMessaInStampataQuiOSullaSuccessivaDelCicloFOR = True
+                            If TimbraturaMessaInStampataQuiOSullaSuccessivaDelCicloFOR = True Then
+                                FillTimbratureSuStampaMensile(rigaIndividui, annoFiltro, meseFiltro, giorno, timbratureGiornaliereAltriNegoziAbitualiRows, False)
+                                ReDim timbratureGiornaliereAltriNegoziAbitualiRows(-1)
+                            End If
                             ReDim Preserve timbratureGiornaliereAltriNegoziAbitualiRows(0 To timbratureGiornaliereAltriNegoziAbitualiRows.Length)
                             timbratureGiornaliereAltriNegoziAbitualiRows(timbratureGiornaliereAltriNegoziAbitualiRows.Length - 1) = timbratureGiornaliereNegoziAbitualiRows(j)
 
-                            ' Same batching as the daily report. A row is appended, then the batch
-                            ' is flushed and emptied on a Negozio change or on the last row.
-                            Dim TimbraturaMessaInStampataQuiOSullaSuccessivaDelCicloFOR As Boolean = False
-                            If j > 0 Then If CInt(timbratureGiornaliereNegoziAbitualiRows(j - 1)("Negozio")) <> CInt(timbratureGiornaliereNegoziAbitualiRows(j)("Negozio")) Then TimbraturaMessaInStampataQuiOSullaSuccessivaDelCicloFOR = True
-                            ' The Else belongs to the inner If, so the flag turns True here only
-                            ' on the last row.
-                            If TimbraturaMessaInStampataQuiOSullaSuccessivaDelCicloFOR = False Then If j <> timbratureGiornaliereNegoziAbitualiRows.Length - 1 Then TimbraturaMessaInStampataQuiOSullaSuccessivaDelCicloFOR = False Else TimbraturaMessaInStampataQuiOSullaSuccessivaDelCicloFOR = True
+                            ' The flag turns True here only on the last row.
+                            If j <> timbratureGiornaliereNegoziAbitualiRows.Length - 1 Then TimbraturaMessaInStampataQuiOSullaSuccessivaDelCicloFOR = False Else TimbraturaMessaInStampataQuiOSullaSuccessivaDelCicloFOR = True
                             If TimbraturaMessaInStampataQuiOSullaSuccessivaDelCicloFOR = True Then
                                 FillTimbratureSuStampaMensile(rigaIndividui, annoFiltro, meseFiltro, giorno, timbratureGiornaliereAltriNegoziAbitualiRows, False)
                                 ReDim timbratureGiornaliereAltriNegoziAbitualiRows(-1)
