@@ -19,8 +19,13 @@ Public Class CambioPasswordForm
         End If
         Dim Lunghezza As Integer
         Dim InizioPassword As Integer = Globale.db.Database.ConnectionString.ToUpper().IndexOf("USER ID=")
-        If InizioPassword > -1 Then Lunghezza = Globale.db.Database.ConnectionString.ToUpper().Substring(InizioPassword).IndexOf(";")
-        ' The name starts 8 characters after "USER ID=" and ends at the next semicolon, so "User
+        If InizioPassword = -1 Then
+            Interaction.MsgBox("La stringa di connessione non contiene un utente", MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
+        Lunghezza = Globale.db.Database.ConnectionString.ToUpper().Substring(InizioPassword).IndexOf(";")
+        If Lunghezza = -1 Then Lunghezza = Globale.db.Database.ConnectionString.Length - InizioPassword
+        ' The name starts 8 characters after "USER ID=" and ends at the next semicolon or at the end of the string, so "User
         ' ID=sa;" gives Lunghezza 10 and the name "sa".
         Dim User As String = Globale.db.Database.ConnectionString.Substring(InizioPassword + 8, Lunghezza - 8)
         Dim q As Data.FdNonQuery = New Data.FdNonQuery(Globale.db.Database, 30)
