@@ -44,6 +44,7 @@ Public Class IndividuiTimbrature
     Public Shared Sub SetFocusOnNextControl(currentControl As Control, frm As Form)
 
         Dim nextControl As Control = frm.GetNextControl(currentControl, True)
+        If nextControl Is Nothing Then Exit Sub
         If nextControl.TabStop Then
             nextControl.Focus()
         Else
