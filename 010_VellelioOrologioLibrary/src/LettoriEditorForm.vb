@@ -328,6 +328,7 @@ Public Class LettoriEditorForm
                 Me.txtCodiceLettore.Text = ""
             End If
         End If
+        form.Dispose()
     End Sub
 
 #End Region
