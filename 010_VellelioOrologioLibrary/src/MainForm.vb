@@ -60,11 +60,13 @@ Public Class MainForm
 
         ' Passing Me makes this menu the owner and blocks here until the search form closes.
         TrmForm.ShowDialog(Me)
+        TrmForm.Dispose()
     End Sub
 
     Private Sub btnCambiaPassword_Click(sender As System.Object, e As System.EventArgs) Handles btnCambiaPassword.Click
         Dim CambioPasswordForm As New CambioPasswordForm
         CambioPasswordForm.ShowDialog(Me)
+        CambioPasswordForm.Dispose()
     End Sub
 
 #End Region
