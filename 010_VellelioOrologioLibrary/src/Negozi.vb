@@ -42,6 +42,7 @@ Public Class Negozi
         ' Moves forward in tab order. Controls with TabStop off are skipped by recursing from
         ' them.
         Dim nextControl As Control = frm.GetNextControl(currentControl, True)
+        If nextControl Is Nothing Then Exit Sub
         If nextControl.TabStop Then
             nextControl.Focus()
         Else
