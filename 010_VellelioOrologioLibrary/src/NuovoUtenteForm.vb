@@ -8,8 +8,8 @@ Public Class NuovoUtenteForm
     End Sub
 
     Private Sub btnConferma_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnConferma.Click
-        ' Only an exactly empty name is rejected; a name made only of spaces passes this check and
-        ' gets saved.
+        ' The name is trimmed first, so a name made only of spaces is rejected as empty.
+        txtNomeUtente.Text = txtNomeUtente.Text.Trim()
         If txtNomeUtente.Text = "" Then
             MsgBox_Fatto.AutoSize = True
             MsgBox_Fatto.Warning(Me, Shortcut.Traduci("Non si può confermare senza aver inserito il nuovo utente"), False)
