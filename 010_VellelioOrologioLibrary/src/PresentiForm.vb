@@ -120,7 +120,7 @@ Public Class PresentiForm
         ' This is the starting point for finding each group's latest stamp, reset whenever
         ' individual, shop or day changes. A stamp at or before this moment never updates the
         ' colour.
-        Dim dataTimbi As Date = Today.AddDays(-10)
+        Dim dataTimbi As Date = Date.MinValue
         Dim individuoPrec As Integer = -1
         Dim negozioPrec As Integer = -1
         Dim stringaDataPrec As String = ""
@@ -137,7 +137,7 @@ Public Class PresentiForm
                 individuoPrec = db.vwIndividuiTimbratureJoinIndividuiENegozi.Row.Individuo
                 negozioPrec = db.vwIndividuiTimbratureJoinIndividuiENegozi.Row.Negozio
                 stringaDataPrec = db.vwIndividuiTimbratureJoinIndividuiENegozi.Row.DataOra.ToString("dd-MM-yyyy")
-                dataTimbi = Today.AddDays(-10)
+                dataTimbi = Date.MinValue
             End If
 
             If db.Individui.Find(db.vwIndividuiTimbratureJoinIndividuiENegozi.Row.Individuo) = False Then
@@ -190,6 +190,10 @@ Public Class PresentiForm
 
     Private Sub PresentiForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Vellelio.UI.Common.Base.WriteToDocumentsAndSettings(cntSearchPresenti, ds.Presenti.TableName, contesto, "", False, False)
+    End Sub
+
+    Private Sub PresentiForm_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        timerAggiornamento.Dispose()
     End Sub
 
 
