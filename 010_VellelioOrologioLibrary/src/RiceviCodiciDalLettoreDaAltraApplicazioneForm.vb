@@ -62,7 +62,7 @@ Public Class RiceviCodiciDalLettoreDaAltraApplicazioneForm
         Dim GetCodicePath As String            'variabile che conterrà il path e nome file dell'eseguibile che riceverà il codice iButton/lettore
 
         '----ottengo il path dell'applicazione corrente-----------------------------
-        Dim PathCorrente = System.IO.Directory.GetCurrentDirectory
+        Dim PathCorrente = Application.StartupPath
 
         'ora ho come esempio del path di Applications.GestionePresenze = Y:\Vellelio__2015.Orologio\Applications\Vellelio.Orologio.GestionePresenze\Bin\
         '                 di Bin.Applications                          = Y:\Vellelio__2015.Orologio\Bin.Applications
@@ -70,7 +70,7 @@ Public Class RiceviCodiciDalLettoreDaAltraApplicazioneForm
         'se mi trovo in Y:\Vellelio__2015.Orologio\Applications\Vellelio.Orologio.GestionePresenze\Bin
         'allora PathCorrente deve essere Y:\Vellelio__2015.Orologio\Bin.Applications
 
-        If System.IO.Directory.GetCurrentDirectory = "Y:\Vellelio__2015.Orologio\Applications\Vellelio.Orologio.GestionePresenze\Bin" Then
+        If PathCorrente = "Y:\Vellelio__2015.Orologio\Applications\Vellelio.Orologio.GestionePresenze\Bin" Then
             ' In this build folder the helpers are found under Bin.Applications instead.
             PathCorrente = "Y:\Vellelio__2015.Orologio\Bin.Applications"
         End If
@@ -120,6 +120,7 @@ Public Class RiceviCodiciDalLettoreDaAltraApplicazioneForm
         Else
             RisultatoDialog = DialogResult.Cancel
         End If
+        GetCodice.Dispose()
 
         ' The result is applied after a 500 ms tick rather than here, so messages already queued
         ' from the helper are shown before the window closes.
