@@ -35,10 +35,11 @@ Public Class UtentiSearchForm
         ' Cancelling skips the control's own create path. Users are added through NuovoUtenteForm,
         ' and the list is searched again only when it returns OK.
         e.Cancel = True
-        Dim frmNuovoUtente As New NuovoUtenteForm
-        If frmNuovoUtente.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            cntSearchUtenti.FdPerformSearch(False, False)
-        End If
+        Using frmNuovoUtente As New NuovoUtenteForm
+            If frmNuovoUtente.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+                cntSearchUtenti.FdPerformSearch(False, False)
+            End If
+        End Using
     End Sub
 
     Private Sub cntSearchUtenti_FdItemsContextMenuPopup(ByVal sender As Object, ByVal e As Vellelio.UI.FdRowContextMenuPopupEventArgs) Handles cntSearchUtenti.FdItemsContextMenuPopup
