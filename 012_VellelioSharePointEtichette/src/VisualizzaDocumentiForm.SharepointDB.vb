@@ -155,7 +155,7 @@ Partial Public Class VisualizzaDocumentiForm
         .Multiselect = False
         .Title = "Selezionare il file da allegare"
         .FileName = pathRipristino
-        If .ShowDialog(Me) = Windows.Forms.DialogResult.Cancel Then Exit Sub
+        If .ShowDialog(Me) = Windows.Forms.DialogResult.Cancel Then ofdAllega.Dispose() : Exit Sub
         pathRipristino = ofdAllega.FileName
       End With
 
@@ -189,9 +189,9 @@ Partial Public Class VisualizzaDocumentiForm
             Next
 
             Dim dblrRecord As DataRow = _tabellaAllegati.NewRow
-            ' Stores the full local path; because it is rooted, Path.Combine later returns it
-            ' unchanged instead of prefixing _pathSharepoint.
-            dblrRecord(_tabellaAllegati.Columns(ColumnNameArchiviationPath).ColumnName) = ofdAllega.FileName
+            ' Stores the archived copy's path: AllegaDocumento puts it beside the main document,
+            ' under its own file name.
+            dblrRecord(_tabellaAllegati.Columns(ColumnNameArchiviationPath).ColumnName) = Path.Combine(_pathSharepoint, Path.GetFileName(ofdAllega.FileName))
             dblrRecord(_tabellaAllegati.Columns(ColumnNameFileName).ColumnName) = Path.GetFileName(ofdAllega.FileName)
             dblrRecord(_tabellaAllegati.Columns(ColumnNameDescription).ColumnName) = descrizioneRipristino
             dblrRecord(_tabellaAllegati.Columns(ColumnNameCreationUser).ColumnName) = Env.User.Name
