@@ -50,6 +50,7 @@ Public Class VisualizzazioneClass
             waiter = New UI.WaitStandaloneClass
             waiter.Show(Nothing, "Apertura documento",
                 "Apertura documento in corso...", 500, False, False, False, False)
+            Try
             'ammesso che ci sia selo metto sulla prima riga
             _dbSystem.SharePointEtichette.MoveAt(0)
             'leggo la tabella e la cartella
@@ -59,11 +60,14 @@ Public Class VisualizzazioneClass
             'cerco l'utente condiviso per accedere a sharepoint
             If useSharepoint Then
                 ' The flag now holds the result of this read; when it fails, SharePoint is not
-                ' initialized and the path lookup runs anyway.
+                ' initialized and the document is not opened.
                 DbSystemInizializzato = _dbSystem.SpoolSharePoint.Read(ambienteDiEsecuzione, tabella, cartella)
                 If DbSystemInizializzato Then
                     MailFax.SharepointWebServiceClass.SharePointInitialize(dbSystemConnectionString,
                         _dbSystem.SpoolSharePoint.Row.Sito, True, _dbSystem.SpoolSharePoint.Row.NomeUtente)
+                Else
+                    MsgBox.Error(Nothing, "Utente condiviso per SharePoint non trovato per la tabella" & Shortcut.TraApici(tabella, "'", "'", True) & "e la cartella" & Shortcut.TraApici(cartella, "'", "'", True), False)
+                    Return
                 End If
             End If
             'controllo sul numero di documenti in sharepoint
@@ -81,11 +85,13 @@ Public Class VisualizzazioneClass
                 End If
                 ' The waiter is closed before opening so it does not cover the document.
                 waiter.Close(True)
+                waiter = Nothing
                 MailFax.SharepointWebServiceClass.OpenDocument(pathName, False)
             Else
                 'creo la tabella
                 Dim dt As New DataTable
                 Dim form As New VisualizzaDocumentiForm
+                Try
                 ' Creo tutte le colonne
                 dt.Columns.Add(ColumnNameArchiviationPath, Type.GetType("System.String"))
                 dt.Columns.Add(ColumnNameFileName, Type.GetType("System.String"))
@@ -144,11 +150,17 @@ Public Class VisualizzazioneClass
                 form.UtilizzaSharepoint = useSharepoint
                 form.DbSystemConnectionString = dbSystemConnectionString
                 waiter.Close(True)
+                waiter = Nothing
                 form.ShowDialog()
                 ' ShowDialog does not dispose the form, so it is disposed here.
+                Finally
                 form.Dispose()
                 form = Nothing
+                End Try
             End If
+            Finally
+                If waiter IsNot Nothing Then waiter.Close(True)
+            End Try
         Else
             MsgBox.Warning(Nothing,
                 "Il documento richiesto non è stato trovato." & Shortcut.CrLfDoppio _
