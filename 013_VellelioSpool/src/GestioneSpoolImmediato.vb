@@ -193,6 +193,7 @@ Public Module GestioneSpoolImmediato
             ' shown again only after the user confirms.
             If Not wait Is Nothing Then wait.Close(True)
             If Not printDialog2.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                report.Close()
                 Return False
             End If
             If Not wait Is Nothing Then wait.ShowWithPreviousSettings()
@@ -286,12 +287,19 @@ Public Module GestioneSpoolImmediato
         ' The structure is copied into the form by value. Clearing the module field afterwards
         ' does not change the settings the form received.
         visReportForm.FdVisualizzazionePersonalizzata = FdVisualizzazionePersonalizzata
-        ' Show is modeless and returns at once. The cleanup, report.Close and printer restore
-        ' below run while this form is still open.
+        ' Show is modeless and returns at once. The report is closed and the default printer
+        ' restored only when this form is closed.
         If FdVisualizzazionePersonalizzata.personalizzata Then
             visReportForm.Owner = parentForm
             visReportForm.ShowInTaskbar = True
+            AddHandler visReportForm.FormClosed, Sub(sender As Object, e As FormClosedEventArgs)
+                                                     report.Close()
+                                                     If nomeStampanteDefault <> nomeStampante Then FunzioniSharedClass.SetPrinterDefault(nomeStampanteDefault, True)
+                                                 End Sub
             visReportForm.Show()
+            If Not wait Is Nothing Then wait.ShowWithPreviousSettings()
+            VisualizzazionePersonalizzataPulizia()
+            Return True
         Else
             ' Only Abort, from the Interrompi button, makes the function return False. Any
             ' other way of closing the form counts as success.
@@ -345,11 +353,17 @@ Public Module GestioneSpoolImmediato
 
         '--> Reindirizzamento in base all'ultimo tipo di salvataggio scelto
         If UltimoTipoSalvaSuFile = TipoSalvaSuFileEnum.InvioMail Then
-            Return ImmediataInvioMail(parentForm, report, nomeStampante, ds, , directory, nomeFile)
+            Dim esitoMail As Boolean = ImmediataInvioMail(parentForm, report, nomeStampante, ds, , directory, nomeFile)
+            report.Close()
+            Return esitoMail
         ElseIf UltimoTipoSalvaSuFile = TipoSalvaSuFileEnum.InvioFax Then
-            Return ImmediataInvioFax(parentForm, report, nomeStampante, ds, nomeFile, directory)
+            Dim esitoFax As Boolean = ImmediataInvioFax(parentForm, report, nomeStampante, ds, nomeFile, directory)
+            report.Close()
+            Return esitoFax
         ElseIf UltimoTipoSalvaSuFile = TipoSalvaSuFileEnum.Sharepoint Then
-            Return ImmediataSharePoint(report, nomeStampante, ds, nomeFile, directory)
+            Dim esitoSharePoint As Boolean = ImmediataSharePoint(report, nomeStampante, ds, nomeFile, directory)
+            report.Close()
+            Return esitoSharePoint
         End If
 
         '--> Dichiarazione del formato di esportazione
@@ -502,7 +516,6 @@ Public Module GestioneSpoolImmediato
                         report.ExportOptions.ExportDestinationType = ExportDestinationType.DiskFile
                         report.ExportOptions.DestinationOptions = ddoDestinazione
                         report.Export()
-                        report.Close()
                         ' Crystal writes the HTML into a subfolder named after the report
                         ' file, without its extension, under HTMLBaseFolderName. For example,
                         ' FilePath "C:\Rpt\Fattura.rpt" gives "Fattura" once the last 4
@@ -566,6 +579,7 @@ Public Module GestioneSpoolImmediato
             Return True
         End If
         ' Reached only when the user cancelled the save dialog.
+        report.Close()
         Return False
     End Function
 
@@ -1020,6 +1034,7 @@ Public Module GestioneSpoolImmediato
                 '--> Dialog di richiesta di salvataggio
                 If myInvioMaiAllegatoForm.ShowDialog() = System.Windows.Forms.DialogResult.Cancel Then
                     _invioMailAllegatoAborted = True
+                    report.Close()
                     Try
                         If Not wait Is Nothing Then wait.ShowWithPreviousSettings()
                     Catch ex As Exception
@@ -1034,8 +1049,8 @@ Public Module GestioneSpoolImmediato
                 Catch ex As Exception
 
                 End Try
-                ' The flag is reset only when the dialog was confirmed. In the branch without
-                ' a dialog it keeps its value from the previous call.
+                ' The flag is reset when the dialog was confirmed, and also in the branch
+                ' without a dialog.
                 _invioMailAllegatoAborted = False
                 directory = myInvioMaiAllegatoForm.FdMailDirectory
                 nomeFile = myInvioMaiAllegatoForm.FdMailNomeFile
@@ -1047,6 +1062,7 @@ Public Module GestioneSpoolImmediato
                 cancellaFileDopoInvio = myInvioMaiAllegatoForm.FdMailCancellaFileDopoInvio
             Else
                 ' The default body is used only when no dialog ran and no text was given.
+                _invioMailAllegatoAborted = False
                 If testo = "" Then testo = "Invio mail automatica da programmi Vellelio"
             End If
 
