@@ -134,6 +134,7 @@ Public Class ImpostaStampanteAParametroForm
     Dim adDBSelveLia As New SelveLia.DB.AdDBSelveLia()
     Dim hashKey As String
     Dim printerNameParametro As String
+    Dim parametroTrovato As Boolean = False
     Dim qy As FdQuery
     Dim cm As FdNonQuery
 
@@ -199,6 +200,7 @@ Public Class ImpostaStampanteAParametroForm
                             Traduci("Impossibile connettersi al database di tipo 'VellelioCommerce' su cui impostare il parametro") & CrLf() _
                             & hashKey & CrLf() _
                             & "ValoreStringa = " & TraApici(cmbPrinters.Text, "'", "'", True), False)
+      Exit Sub
     End Try
     ' From here on the property holds the database of adDBSelveLia. A second click therefore
     ' reuses it instead of looking up VellelioCommerce again.
@@ -233,6 +235,7 @@ Public Class ImpostaStampanteAParametroForm
       If qy.Count = 1 Then
         qy.MoveAt(0)
         printerNameParametro = qy.Row(0).ToString
+        parametroTrovato = True
       Else
         printerNameParametro = ""
       End If
@@ -244,6 +247,7 @@ Public Class ImpostaStampanteAParametroForm
                             & hashKey & CrLf() _
                             & Traduci("esiste già.") & CrLfDoppio() _
                             & ex.Message, False)
+      Exit Sub
     End Try
 
     ' -------------------------------------------------------------------------
@@ -262,7 +266,7 @@ Public Class ImpostaStampanteAParametroForm
         ' Inserisco il nome del parametro passato con il valorestringa della 
         ' stampante passata
         ' ---------------------------------------------------------------------
-        If printerNameParametro = "" Then
+        If Not parametroTrovato Then
           ' The INSERT takes Postazione from lblPostazione.Text, while the SELECT and UPDATE use
           ' the field. Both hold the same value because Load copies the field into the label.
           cm.CommandText = CrLf()
@@ -313,8 +317,14 @@ Public Class ImpostaStampanteAParametroForm
         End If
 
       Catch ex As Exception
-        ' An exception during the write ends the click with no message, and fdPrinterSetted stays
-        ' empty.
+        ' An exception during the write shows the error and ends the click, and fdPrinterSetted
+        ' stays empty.
+        MsgBox_Fatto.AutoSize = True
+        MsgBox_Fatto.Error(Me, _
+                              Traduci("Impossibile inserire il parametro") & CrLf() _
+                              & hashKey & CrLf() _
+                              & "ValoreStringa = " & TraApici(cmbPrinters.Text, "'", "'", True) & CrLfDoppio() _
+                              & ex.Message, False)
         Exit Sub
       End Try
 
