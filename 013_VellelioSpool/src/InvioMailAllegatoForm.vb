@@ -176,12 +176,13 @@ Public Class InvioMailAllegatoForm
     Private _colonnaContoNome As String = ""
 
     ''' <summary>
-    ''' OutlookNome identifies Outlook rows; Conto and Contatto identify customer or supplier rows.
+    ''' OutlookNome identifies Outlook rows; Conto, Contatto and IndirizzoEMail identify customer or supplier rows.
     ''' </summary>
     Private Structure SoggettiDestinatariStructure
         Dim OutlookNome As String
         Dim Conto As Integer
         Dim Contatto As Integer
+        Dim IndirizzoEMail As String
         Dim TipoDestinatario As MailFax.InterfacciaMailFaxClass.TipoDestinatarioEnum
     End Structure
 
@@ -261,13 +262,14 @@ Public Class InvioMailAllegatoForm
                         ' entries after that call, because the array starts empty and is cleared
                         ' when the source changes.
                         controllo = _searchForm.cntSearch.FdRowAt(k).Item(_colonnaContoNome).ToString = _soggettiDestinatari(i).Conto.ToString And _
-                                    _searchForm.cntSearch.FdRowAt(k).Item(ColonnaContattoNome).ToString = _soggettiDestinatari(i).Contatto.ToString
+                                    _searchForm.cntSearch.FdRowAt(k).Item(ColonnaContattoNome).ToString = _soggettiDestinatari(i).Contatto.ToString And _
+                                    _searchForm.cntSearch.FdRowAt(k).Item(ColonnaIndirizzoEMailNome).ToString = _soggettiDestinatari(i).IndirizzoEMail
                     End If
 
                     If controllo Then
                         ImpostaTipoDestinatario(_soggettiDestinatari(i).TipoDestinatario, indiceTipoDestinatari, _searchForm.cntSearch.lsvSearchResults.Items(k))
-                        ' Only the first row matching the key is marked. Rows of the same account
-                        ' and contact with different addresses share that key.
+                        ' Only the first row matching the key is marked. The key includes the
+                        ' address, so rows of the same account and contact stay distinct.
                         Exit For
                     End If
 
@@ -653,6 +655,7 @@ Public Class InvioMailAllegatoForm
                     ' The conversion throws if the account or contact cell is not integer text.
                     _soggettiDestinatari(_soggettiDestinatari.Length - 1).Conto = CType(_searchForm.cntSearch.lsvSearchResults.SelectedItems(i).SubItems(colonnaConto).Text, Integer)
                     _soggettiDestinatari(_soggettiDestinatari.Length - 1).Contatto = CType(_searchForm.cntSearch.lsvSearchResults.SelectedItems(i).SubItems(colonnaContatto).Text, Integer)
+                    _soggettiDestinatari(_soggettiDestinatari.Length - 1).IndirizzoEMail = _searchForm.cntSearch.FdRowAt(_searchForm.cntSearch.lsvSearchResults.SelectedItems(i).Index).Item(ColonnaIndirizzoEMailNome).ToString
                 End If
 
                 _soggettiDestinatari(_soggettiDestinatari.Length - 1).TipoDestinatario = tipoDestinatario
