@@ -211,7 +211,7 @@ Public Class STNDClass
                         spoolEseguito = True
 
                         ' Perchè EseguiSpool() viene eseguito prima del controllo su terminaInvioMail??
-                        If Not EseguiSpool(i, clearDatasetMailFax, wait) Then
+                        If EseguireSpool AndAlso Not EseguiSpool(i, clearDatasetMailFax, wait) Then
 
                             ' By default a failed spool ends the whole run. Only for mail with
                             ' attachment, with headers still left, may the user choose to
@@ -287,6 +287,7 @@ Public Class STNDClass
         Catch Err As Exception
             wait.Close(True)
             MsgBox_Fatto.Warning(controlloStampe.FdFormPadre, Shortcut.Traduci("Si è verificato il seguente errore") + ":" & Shortcut.CrLfDoppio & Err.Message, False)
+            Return False
         End Try
 
         wait.Close(True)
@@ -673,9 +674,10 @@ Public Class STNDClass
             ' Nothing instead of throwing.
             If Not System.IO.File.Exists(file) Then Return Nothing
 
-            Dim oLogo As Drawing.Image = Image.FromFile(file)
-            oLogo.Save(oMs, Imaging.ImageFormat.Bmp)
-            Return oMs.GetBuffer
+            Using oLogo As Drawing.Image = Image.FromFile(file)
+                oLogo.Save(oMs, Imaging.ImageFormat.Bmp)
+            End Using
+            Return oMs.ToArray
         Catch ex As Exception
             Return Nothing
         End Try
