@@ -41,16 +41,14 @@ Public Class SpoolDataOraControl
 
 
             'Forza Recalcolo delle dimensioni
-            If (Me.DesignMode) Then
-                ' Re-applies the current bounds so the designer resizes the control at once;
-                ' at run time a mode change only shows after the next bounds change.
-                Me.SetBoundsCore(Me.Left, Me.Top, Me.Width, Me.Height, BoundsSpecified.Size)
-            End If
+            ' Re-applies the current bounds so the control resizes at once, both in the
+            ' designer and at run time.
+            Me.SetBoundsCore(Me.Left, Me.Top, Me.Width, Me.Height, BoundsSpecified.Size)
 
         End Set
     End Property
 
-    <Description("Data obbligatoria."), DefaultValue(True)> _
+    <Description("Data obbligatoria."), DefaultValue(False)> _
     Public Property FdDataObbligatoria() As Boolean
         Get
             Return _dataObbligatoria
@@ -61,7 +59,7 @@ Public Class SpoolDataOraControl
     End Property
 
 
-    <Description("Ora obbligatoria."), DefaultValue(True)> _
+    <Description("Ora obbligatoria."), DefaultValue(False)> _
     Public Property FdOraObbligatoria() As Boolean
         Get
             Return _oraObbligatoria
