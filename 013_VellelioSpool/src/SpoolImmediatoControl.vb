@@ -132,9 +132,9 @@ Public Class SpoolImmediatoControl
             Return btnPrint.Visible
         End Get
         Set(ByVal Value As Boolean)
-            ' The change is applied only while Visualize or Save is visible; otherwise the value
-            ' is ignored.
-            If btnVisualize.Visible OrElse btnSaveFile.Visible Then
+            ' While the buttons are shown, the change is applied only if Visualize or Save is
+            ' visible; otherwise the value is ignored. While the control is hidden it is applied.
+            If btnVisualize.Visible OrElse btnSaveFile.Visible OrElse Not pnlButtons.Visible Then
                 btnPrint.Visible = Value
                 If Me.IsHandleCreated Then
                     Me.SetBoundsCore(Me.Left, Me.Top, Me.Width, Me.Height, BoundsSpecified.Size)
