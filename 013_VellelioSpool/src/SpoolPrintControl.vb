@@ -96,12 +96,15 @@ Public Class SpoolPrintControl
     End Get
     Set(ByVal Value As Boolean)
       _fdFillPrintersSetToDefaultPrinter = Value
-      ' This always refills, even when FdFillPrinters is False. Setting both properties therefore
-      ' initializes the combo twice.
-      Me.cmbPrinters.FdInitialize(_fdFillPrintersSetToDefaultPrinter)
+      ' This refills only when FdFillPrinters is True. Setting both properties may therefore
+      ' initialize the combo twice.
+      If _fdFillPrinters Then
+        Me.cmbPrinters.FdInitialize(_fdFillPrintersSetToDefaultPrinter)
+      End If
     End Set
   End Property
 
+  Dim _fdShowCopies As Boolean = True
   '''<summary>
   ''' Visualizza numero copie.
   ''' </summary>
@@ -109,10 +112,11 @@ Public Class SpoolPrintControl
   Description("Visualizza numero copie.")> _
   Public Property FdShowCopies() As Boolean
     Get
-      ' Visible on a child reads False while this control is hidden, even if True was assigned.
-      Return Me.nupCopies.Visible
+      ' The assigned value is kept, because Visible on a child reads False while this control is hidden.
+      Return _fdShowCopies
     End Get
     Set(ByVal Value As Boolean)
+      _fdShowCopies = Value
       Me.nupCopies.Visible = Value
       Me.lblCopies.Visible = Value
     End Set
