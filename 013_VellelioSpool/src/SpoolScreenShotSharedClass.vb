@@ -30,8 +30,9 @@ Public Class SpoolScreenShotSharedClass
     myCaptureImage.ShowDialog()
     ' Any failure here, including an empty capture array at index 0, is swallowed. The capture
     ' form is still disposed.
+    Dim printDivo As StampaPorzioneDiSchermoForm = Nothing
     Try
-      Dim printDivo As New StampaPorzioneDiSchermoForm()
+      printDivo = New StampaPorzioneDiSchermoForm()
       Dim immFinale As System.Drawing.Bitmap
 
       If multiselect Then
@@ -39,7 +40,11 @@ Public Class SpoolScreenShotSharedClass
 
         ' Captures are stacked top to bottom in capture order.
         For i As System.Int32 = 1 To myCaptureImage.m_bmDesktop_vettore.Length() - 1
-          immFinale = CombinaImmagini(immFinale, CType(myCaptureImage.m_bmDesktop_vettore(i).Clone, System.Drawing.Bitmap))
+          Dim parte As System.Drawing.Bitmap = CType(myCaptureImage.m_bmDesktop_vettore(i).Clone, System.Drawing.Bitmap)
+          Dim precedente As System.Drawing.Bitmap = immFinale
+          immFinale = CombinaImmagini(precedente, parte)
+          precedente.Dispose()
+          parte.Dispose()
         Next
       Else
         ' A single capture is kept in m_bmDesktop: the capture form fills m_bmDesktop_vettore only in
@@ -57,6 +62,8 @@ Public Class SpoolScreenShotSharedClass
       printDivo = Nothing
 
     Catch ex As System.Exception
+    Finally
+      If printDivo IsNot Nothing Then printDivo.Dispose()
     End Try
 
     myCaptureImage.Dispose()
@@ -79,8 +86,10 @@ Public Class SpoolScreenShotSharedClass
                                                         immagine1.Height + SpazioTraImmagini + immagine2.Height)
     Dim g As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(immagineFinale)
     ' The white fill covers the gap and the empty area beside the narrower image.
-    g.FillRectangle(New System.Drawing.SolidBrush(System.Drawing.Color.White), _
-                    0, 0, immagineFinale.Width, immagineFinale.Height)
+    Using pennello As New System.Drawing.SolidBrush(System.Drawing.Color.White)
+      g.FillRectangle(pennello, _
+                      0, 0, immagineFinale.Width, immagineFinale.Height)
+    End Using
     g.DrawImage(immagine1, New System.Drawing.RectangleF(0, 0, immagine1.Width, immagine1.Height))
     g.DrawImage(immagine2, 0, immagine1.Height + SpazioTraImmagini, immagine2.Width, immagine2.Height)
 
