@@ -90,14 +90,19 @@ Partial Public Class StampaPorzioneDiSchermoForm
             g = Graphics.FromImage(nuova)
             g.InterpolationMode = Drawing2D.InterpolationMode.HighQualityBicubic
             g.DrawImage(_currentImage, 0, 0, newWidth, newHeight)
+            g.Dispose()
 
+            Dim vecchia As Image = pcbImmagine.Image
             pcbImmagine.Image = nuova
+            If vecchia IsNot Nothing AndAlso vecchia IsNot _currentImage Then vecchia.Dispose()
             pcbImmagine.Width = nuova.Width
             pcbImmagine.Height = nuova.Height
         Else
             ' Visualizzazione normale
             If Not _currentImage Is Nothing Then
+                Dim vecchia As Image = pcbImmagine.Image
                 pcbImmagine.Image = _currentImage
+                If vecchia IsNot Nothing AndAlso vecchia IsNot _currentImage Then vecchia.Dispose()
                 pcbImmagine.Width = _currentImage.Width
                 pcbImmagine.Height = _currentImage.Height
             End If
