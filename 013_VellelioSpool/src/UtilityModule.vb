@@ -8,6 +8,7 @@ Public Module UtilityModule
     ''' for each of its rows, then the loop goes on.
     ''' </summary>
     Public Function CommonColumnsFillWithZero(ByVal dataSet As DataSet) As Boolean
+        CommonColumnsFillWithZero = True
         For Each dataTable As DataTable In dataSet.Tables
             For Each dataRow As DataRow In dataTable.Rows
                 Try
