@@ -221,7 +221,7 @@ Public Class VisualizzaPopUpClassDaEseguireInThreadSeparatoClass
             VisualizzaPopUpClass.Query.CommandText = "SELECT * FROM SpoolPopUp "
             VisualizzaPopUpClass.Query.CommandText &= " WHERE Destinatario = " & TraApici(NomeServer, "'", "'", True)
             VisualizzaPopUpClass.Query.CommandText &= " AND Ricevuto IS NULL "
-            VisualizzaPopUpClass.Query.CommandText &= " ORDER BY Ricevuto "
+            VisualizzaPopUpClass.Query.CommandText &= " ORDER BY Inviato "
         Else
             VisualizzaPopUpClass.Query.CommandText = "SELECT TOP(1) * FROM SpoolPopUp "
             VisualizzaPopUpClass.Query.CommandText &= " WHERE Destinatario = " & TraApici(NomeServer, "'", "'", True)
