@@ -169,12 +169,14 @@ Public Class Visualizzatore
 
     Private Sub btnVisualizza_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVisualizza.Click
 
+        InterrompiProcessoPdf()
+
         _pathEFile = System.IO.Path.Combine(System.Environment.GetFolderPath(System.Environment.SpecialFolder.ApplicationData), "Vellelio\Temp")
 
         If Not System.IO.Directory.Exists(_pathEFile) Then System.IO.Directory.CreateDirectory(_pathEFile)
 
-        ' Each click exports to a new file named by the current ticks. _pathEFile keeps only the
-        ' latest one, so only that file is deleted later.
+        ' Each click exports to a new file named by the current ticks. The previous export and its
+        ' viewer are removed first, so _pathEFile only needs to keep the latest one.
         _pathEFile = System.IO.Path.Combine(_pathEFile, Now.Ticks.ToString & ".Pdf")
 
         If System.IO.File.Exists(_pathEFile) Then
@@ -205,12 +207,18 @@ Public Class Visualizzatore
             Catch ex As Exception
             End Try
             Thread.Sleep(200)
+            _processoPdf = Nothing
         End If
         Try
             ' When nothing was exported, _pathEFile is Nothing and File.Exists returns False.
             If System.IO.File.Exists(_pathEFile) Then System.IO.File.Delete(_pathEFile)
         Catch ex As Exception
         End Try
+    End Sub
+
+    Protected Overrides Sub OnFormClosed(ByVal e As FormClosedEventArgs)
+        InterrompiProcessoPdf()
+        MyBase.OnFormClosed(e)
     End Sub
 
 End Class
