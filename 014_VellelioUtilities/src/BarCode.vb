@@ -74,11 +74,11 @@ Public Class BarCode
         ControlloCentrale()
 
         If tipoCodice = TipoCodeBar.EAN13 Then
-            ' A wrong length or a wrong check digit shows an error and ends the whole process with
-            ' exit code 0. In that case the method never returns.
+            ' A wrong length or a wrong check digit shows an error and returns Nothing to the
+            ' caller instead of an image.
             If codiceEAN.Length < 12 Or codiceEAN.Length > 13 Then
                 MsgBox.Error(Nothing, "Codice EAN13; la lunghezza è diversa da 12-13", False)
-                Environment.Exit(0)
+                Return Nothing
             End If
             cin = ctrlCIN(codiceEAN)
             ' ctrlCIN gives "10" when the weighted sum is already a multiple of 10, and the check
@@ -90,7 +90,7 @@ Public Class BarCode
                 codiceEAN &= cin
             ElseIf cin <> codiceEAN.Substring(12, 1) Then
                 MsgBox.Error(Nothing, "Codice EAN13; il carattere di controllo deve essere '" & cin & "' anzichè '" & codiceEAN.Substring(12, 1) & "'", False)
-                Environment.Exit(0)
+                Return Nothing
             End If
             ' This holds the full code, check digit included.
             CodiceBarreTesto = codiceEAN
@@ -99,7 +99,7 @@ Public Class BarCode
             ' For EAN-8, 7 digits get the check digit appended and 8 digits are verified.
             If codiceEAN.Length < 7 Or codiceEAN.Length > 8 Then
                 MsgBox.Error(Nothing, "Codice EAN8; la lunghezza è diversa da 7-8", False)
-                Environment.Exit(0)
+                Return Nothing
             End If
             cin = ctrlCIN(codiceEAN)
             If cin = "10" Then cin = "0"
@@ -107,7 +107,7 @@ Public Class BarCode
                 codiceEAN &= cin
             ElseIf cin <> codiceEAN.Substring(7, 1) Then
                 MsgBox.Error(Nothing, "Codice EAN8; il carattere di controllo deve essere '" & cin & "' anzichè '" & codiceEAN.Substring(7, 1) & "'", False)
-                Environment.Exit(0)
+                Return Nothing
             End If
             CodiceBarreTesto = codiceEAN
             CodiceEAN8(codiceEAN)
