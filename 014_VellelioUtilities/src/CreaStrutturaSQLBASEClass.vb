@@ -137,8 +137,8 @@ Public Class CreaStrutturaSQLBASEClass
 
                         ' The constraint text follows the last column definition directly, with no
                         ' separating comma.
-                        qyQuery.CommandText &= "CONSTRAINT [PK_" & qyGuptaTable.Row("NAME").ToString & "]" & CrLf()
-                        qyQuery.CommandText &= "PRIMARY KEY CLUSTERED (" & CrLf()
+                        Dim vincolo As String = "CONSTRAINT [PK_" & qyGuptaTable.Row("NAME").ToString & "]" & CrLf()
+                        vincolo &= "PRIMARY KEY CLUSTERED (" & CrLf()
 
                         Dim chiave As String = ""
                         For k As Integer = 0 To qyGuptaColumns.Count - 1
@@ -157,12 +157,15 @@ Public Class CreaStrutturaSQLBASEClass
                             End If
 
                         Next
-                        qyQuery.CommandText &= chiave
-                        qyQuery.CommandText &= ")" & CrLf()
-                        qyQuery.CommandText &= "WITH (PAD_INDEX  = OFF, STATISTICS_NORECOMPUTE  = OFF, IGNORE_DUP_KEY = OFF," & CrLf()
-                        ' The first ON [PRIMARY] places the clustered index, the closing
-                        ' parenthesis ends the column list, and the second places the table.
-                        qyQuery.CommandText &= "ALLOW_ROW_LOCKS  = ON, ALLOW_PAGE_LOCKS  = ON) ON [" & "PRIMARY" & "] ) ON [" & "PRIMARY" & "]" & CrLf()
+                        If chiave <> "" Then
+                            qyQuery.CommandText &= vincolo & chiave
+                            qyQuery.CommandText &= ")" & CrLf()
+                            qyQuery.CommandText &= "WITH (PAD_INDEX  = OFF, STATISTICS_NORECOMPUTE  = OFF, IGNORE_DUP_KEY = OFF," & CrLf()
+                            ' The first ON [PRIMARY] places the clustered index, the closing
+                            ' parenthesis ends the column list, and the second places the table.
+                            qyQuery.CommandText &= "ALLOW_ROW_LOCKS  = ON, ALLOW_PAGE_LOCKS  = ON) ON [" & "PRIMARY" & "] "
+                        End If
+                        qyQuery.CommandText &= ") ON [" & "PRIMARY" & "]" & CrLf()
 
                         qyQuery.Execute()
 
