@@ -204,7 +204,7 @@ Public Class DatabaseBackupERestoreDBForm
 
         Me.Width = EasyGUIWidthForm
         Me.Height = EasyGUIHeightForm
-        Me.pnlMain.Width = EasyGUIHeightForm - _borderWidth * 2
+        Me.pnlMain.Width = EasyGUIWidthForm - _borderWidth * 2
         Me.AutoScroll = False
 
         ' The full panel size is saved before collapsing it to 0×0, and AdvancedGUI restores from
@@ -687,12 +687,12 @@ Public Class DatabaseBackupERestoreDBForm
         dbAgente.Name = AllineamentoConfigurazioniClass.datiAgente_SQLIstanza
         If _serverDestinationAuthenticationType = AuthenticationTypeEnum.SQLServerAuthentication Then
             dbAgente.LoginSecure = False
-            dbAgente.Login = _serverSourceSQLUser
-            dbAgente.Password = _serverSourceSQLPassword
+            dbAgente.Login = _serverDestinationSQLUser
+            dbAgente.Password = _serverDestinationSQLPassword
         Else
             dbAgente.LoginSecure = True
-            dbAgente.Login = _serverSourceSQLUser
-            dbAgente.Password = _serverSourceSQLPassword
+            dbAgente.Login = _serverDestinationSQLUser
+            dbAgente.Password = _serverDestinationSQLPassword
         End If
 
         Try
@@ -1023,10 +1023,11 @@ Public Class DatabaseBackupERestoreDBForm
     End Sub
 
     Private Function EseguiBackup(ByVal silentMode As Boolean) As Boolean
-        ' Restore is enabled only if the backup call reports success. This function returns True
-        ' whatever that outcome is. The file details below reflect whatever file is on disk
+        ' Restore is enabled only if the backup call reports success. This function returns that
+        ' same outcome. The file details below reflect whatever file is on disk
         ' afterwards.
-        btnRestore.Enabled = DatabaseBackupAndRestoreClass.Backup(AllineamentoConfigurazioniClass.datiServer_SQLIstanza, _database_Source, _serverSourceAuthenticationType, _serverSourceSQLUser, _serverSourceSQLPassword, silentMode, chkCompatta.Checked, _pathFileBackupRemote, False, Nothing)
+        Dim riuscito As Boolean = DatabaseBackupAndRestoreClass.Backup(AllineamentoConfigurazioniClass.datiServer_SQLIstanza, _database_Source, _serverSourceAuthenticationType, _serverSourceSQLUser, _serverSourceSQLPassword, silentMode, chkCompatta.Checked, _pathFileBackupRemote, False, Nothing)
+        btnRestore.Enabled = riuscito
 
         If IO.File.Exists(_pathFileBackupRemote) Then
             Dim fileInfoRemote As New IO.FileInfo(_pathFileBackupRemote)
@@ -1037,7 +1038,7 @@ Public Class DatabaseBackupERestoreDBForm
             txtDataEOra.Text = "Nessun backup presente"
         End If
 
-        Return True
+        Return riuscito
     End Function
 
     Private Sub btnRestore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRestore.Click
@@ -1126,7 +1127,7 @@ Public Class DatabaseBackupERestoreDBForm
             End If
             ' The zip name swaps the extension, for example "C:\Bak\Dati.bak" becomes
             ' "C:\Bak\Dati.zip".
-            pathFileBackupLocaleZip = _pathFileBackupLocale.Replace(IO.Path.GetExtension(_pathFileBackupLocale), ".zip")
+            pathFileBackupLocaleZip = IO.Path.ChangeExtension(_pathFileBackupLocale, ".zip")
             If (_backup_RemoveLocal = "Y" OrElse _backup_RemoveLocal = "S") AndAlso
                 IO.File.Exists(pathFileBackupLocaleZip) Then
                 IO.File.Delete(pathFileBackupLocaleZip)
