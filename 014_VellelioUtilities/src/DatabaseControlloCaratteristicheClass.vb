@@ -71,7 +71,7 @@ Public Class DatabaseControlloCaratteristicheClass
                                 If nodo1 <> String.Empty Then
                                     nonquery.CommandText &= " WHERE __Autonodo = " & nodo1
                                     If nodo2 <> String.Empty Then
-                                        nonquery.CommandText &= " AND __Autonodo = " & nodo2
+                                        nonquery.CommandText &= " OR __Autonodo = " & nodo2
                                     End If
                                 Else
                                     If nodo2 <> String.Empty Then
@@ -266,7 +266,7 @@ Public Class DatabaseControlloCaratteristicheClass
     ''' </summary>
     Public Shared Function FdCheckCoerenzaDatabaseDataset(ByVal DataBase As Data.FdDatabase, ByVal DataSet As System.Data.DataSet) As Boolean
 
-        Dim DBOK As Boolean
+        Dim DBOK As Boolean = True
         Dim tableName As String
         Dim queryTabelle As New Data.FdQuery(DataBase, 30)
         Dim queryColonne As New Data.FdQuery(DataBase, 30)
@@ -324,6 +324,7 @@ Public Class DatabaseControlloCaratteristicheClass
                             ' the caller. Every Yes answer in this function does the same.
                             System.Environment.Exit(0)
                         End If
+                        Exit For
                     End If
 
                     '-- devono avere lo stesso nome sia le colonne delle tabelle, sia il loro ordine
@@ -1368,6 +1369,7 @@ dopo:
     ''' or 32. Both steps carry on when the object is absent.
     ''' </summary>
     Public Shared Sub FdAutonodoCancella(ByVal database As FdDatabase)
+        Dim colonneNonCancellate As Boolean = False
         Dim queryTabelle As New FdQuery(database, 30)
         queryTabelle.CommandText = "SELECT * "
         queryTabelle.CommandText &= " FROM SYSOBJECTS "
@@ -1420,14 +1422,17 @@ dopo:
                 nonQuery.CommandText &= " ALTER TABLE " & queryTabelle.Row("Name").ToString & " DROP COLUMN __AutoNodo"
                 nonQuery.Execute()
             Catch ex As Exception
-                '-- il fatto di andare in errore qui,significa che il default sul campo __autonodo non c'è e va bene
-
+                '-- l'errore qui indica che la colonna __autonodo non è stata cancellata
+                colonneNonCancellate = True
+                MsgBox.Warning(Nothing, "Colonna '__Autonodo' non cancellata sulla tabella" & Shortcut.TraApici(queryTabelle.Row("name").ToString) & Shortcut.CrLfDoppio() & ex.Message, False)
             End Try
 
 dopo:
         Next
 
-        MsgBox.Information(Nothing, "Colonna '__Autonodo' cancellata correttamente")
+        If colonneNonCancellate = False Then
+            MsgBox.Information(Nothing, "Colonna '__Autonodo' cancellata correttamente")
+        End If
 
     End Sub
 
@@ -1712,7 +1717,7 @@ dopo:
                         ' FdDatabaseAggiornaCollation aligns varchar columns to.
                         nonQuery.CommandText &= " ADD UtenteCreazione varchar (30) COLLATE Latin1_General_CI_AS NULL "
                         nonQuery.Execute()
-                        queryColonneEsiste.CommandText = "SELECT Name FROM sysobjects WHERE (xtype = 'D') AND parent_obj = " & queryTabelle.Row("id").ToString.TraApici
+                        queryColonneEsiste.CommandText = "SELECT TOP (0) * FROM " & queryTabelle.Row("name").ToString
                         queryColonneEsiste.Execute()
                     End If
                     If queryColonneEsiste.Table.Columns.Contains("DataCreazione") = False Then
@@ -1720,7 +1725,7 @@ dopo:
                         nonQuery.CommandText = "ALTER TABLE " & queryTabelle.Row("name").ToString
                         nonQuery.CommandText &= " ADD DataCreazione datetime NULL "
                         nonQuery.Execute()
-                        queryColonneEsiste.CommandText = "SELECT Name FROM sysobjects WHERE (xtype = 'D') AND parent_obj = " & queryTabelle.Row("id").ToString.TraApici
+                        queryColonneEsiste.CommandText = "SELECT TOP (0) * FROM " & queryTabelle.Row("name").ToString
                         queryColonneEsiste.Execute()
                     End If
                     If queryColonneEsiste.Table.Columns.Contains("UtenteModifica") = False Then
@@ -1728,7 +1733,7 @@ dopo:
                         nonQuery.CommandText = "ALTER TABLE " & queryTabelle.Row("name").ToString
                         nonQuery.CommandText &= " ADD UtenteModifica varchar (30) COLLATE Latin1_General_CI_AS NULL "
                         nonQuery.Execute()
-                        queryColonneEsiste.CommandText = "SELECT Name FROM sysobjects WHERE (xtype = 'D') AND parent_obj = " & queryTabelle.Row("id").ToString.TraApici
+                        queryColonneEsiste.CommandText = "SELECT TOP (0) * FROM " & queryTabelle.Row("name").ToString
                         queryColonneEsiste.Execute()
                     End If
                     If queryColonneEsiste.Table.Columns.Contains("DataModifica") = False Then
