@@ -98,8 +98,10 @@ Public Class EsecuzioneComandiSQLForm
     End Sub
 
     Private Sub btnConferma_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConferma.Click
+        Dim comandoSQL As String = PreparaComandoSQL()
+        If comandoSQL = "" Then Exit Sub
         Dim frmVisualizzaQueryComandiSQL As New VisualizzaQueryComandiSQLForm
-        frmVisualizzaQueryComandiSQL.AdSQLCommand = PreparaComandoSQL()
+        frmVisualizzaQueryComandiSQL.AdSQLCommand = comandoSQL
         frmVisualizzaQueryComandiSQL.AdTableName = cntSearch.FdGetSelectedRowAt(cntSearch.FdSelectedRowsIndex(0)).Item("Nome").ToString
         frmVisualizzaQueryComandiSQL.AdContext = "ComandiSQL " & cntSearch.FdGetSelectedRowAt(cntSearch.FdSelectedRowsIndex(0)).Item("Categoria").ToString
         Common.Base.WriteToDocumentsAndSettings(Me.cntSearch, "", Me._contesto, "", True, False)
@@ -244,7 +246,7 @@ Public Class EsecuzioneComandiSQLForm
         Next
 
         Dim HasControls As Boolean = False
-        If Not Me.Controls.Count <= 0 Then
+        If Not Me.pnlFiltri.Controls.Count <= 0 Then
             HasControls = True
         End If
 
@@ -309,12 +311,12 @@ Public Class EsecuzioneComandiSQLForm
             x = qry.IndexOf(StringaDelimitatrice)
             If x = -1 Then Exit Do
             x = x + StringaDelimitatrice.Length
-            y = qry.Substring(x + StringaDelimitatrice.Length).IndexOf(StringaIntermedia)
+            y = qry.Substring(x).IndexOf(StringaIntermedia)
             If y = -1 Then
                 MsgBox_Fatto.Warning(Me, Shortcut.Traduci("Il comando selezionato non è strutturato in maniera corretta:") & Shortcut.CrLf() & Shortcut.Traduci("Blocco da sostituire non valido"), False)
                 Return False
             End If
-            y = y + x + StringaDelimitatrice.Length + StringaIntermedia.Length
+            y = y + x + StringaIntermedia.Length
             z = qry.Substring(y + StringaIntermedia.Length).IndexOf(StringaIntermedia)
             If z = -1 Then
                 MsgBox_Fatto.Warning(Me, Shortcut.Traduci("Il comando selezionato non è strutturato in maniera corretta:") & Shortcut.CrLf() & Shortcut.Traduci("Blocco da sostituire non valido"), False)
@@ -362,7 +364,7 @@ Public Class EsecuzioneComandiSQLForm
                 ElseIf TypeOf pnlFiltri.Controls(i) Is FdIntegerBoxExt Then
                     qry = qry.Replace(CType(pnlFiltri.Controls(i).Tag, ParametroStruct).originale, CType(pnlFiltri.Controls(i), FdIntegerBoxExt).FdValue.ToString)
                 ElseIf TypeOf pnlFiltri.Controls(i) Is FdDecimalBoxExt Then
-                    qry = qry.Replace(CType(pnlFiltri.Controls(i).Tag, ParametroStruct).originale, CType(pnlFiltri.Controls(i), FdDecimalBoxExt).FdValue.ToString)
+                    qry = qry.Replace(CType(pnlFiltri.Controls(i).Tag, ParametroStruct).originale, Convert.ToString(CType(pnlFiltri.Controls(i), FdDecimalBoxExt).FdValue, System.Globalization.CultureInfo.InvariantCulture))
                 ElseIf TypeOf pnlFiltri.Controls(i) Is FdDateBoxExt Then
                     If IsDate(pnlFiltri.Controls(i).Text) AndAlso CDate(pnlFiltri.Controls(i).Text) >= New DateTime(1753, 1, 1) AndAlso CDate(pnlFiltri.Controls(i).Text) <= New DateTime(9999, 12, 31) Then
                         qry = qry.Replace(CType(pnlFiltri.Controls(i).Tag, ParametroStruct).originale, pnlFiltri.Controls(i).Text)
