@@ -128,6 +128,9 @@ Partial Public Class FdProcessiEnumerazioneForm
             Catch ex As Exception
             End Try
         Next i
+        For Each pr As Process In processi
+            pr.Dispose()
+        Next
     End Sub
 
 
@@ -255,8 +258,9 @@ Partial Public Class FdProcessiEnumerazioneForm
                 Try
                     ' A process that has already exited makes this throw. The error is swallowed
                     ' and the loop continues.
-                    Dim p As Process = Process.GetProcessById(Me.processiAttiviSeconda(ms))
-                    p.Kill()
+                    Using p As Process = Process.GetProcessById(Me.processiAttiviSeconda(ms))
+                        p.Kill()
+                    End Using
 
                 Catch ex As Exception
 
