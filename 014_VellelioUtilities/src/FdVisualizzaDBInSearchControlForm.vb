@@ -57,6 +57,7 @@ Public Class FdVisualizzaDBInSearchControlForm
         RiempiCombo(db, ds, oggettiDaDatasetVellelio)
 
         frm.ShowDialog(frmParent)
+        frm.Dispose()
 
     End Function
 
