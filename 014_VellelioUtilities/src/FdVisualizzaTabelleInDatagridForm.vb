@@ -34,10 +34,12 @@ Partial Public Class FdVisualizzaTabelleInDatagridForm
                 & "con NOME di tabella inesistente", True)
         End If
         dsInterno = ds
+        avanti = False
         frm = New FdVisualizzaTabelleInDatagridForm
         frm.dgrMain.DataSource = ds.Tables(nomeTabella)
         RiempiCombo(ds, nomeTabella)
         frm.ShowDialog()
+        frm.Dispose()
         Return avanti
     End Function
 
@@ -58,7 +60,7 @@ Partial Public Class FdVisualizzaTabelleInDatagridForm
         Next
         ' This puts the starting table's name in the list's text box, so pressing the switch
         ' button without choosing reloads that table.
-        frm.cmbNomiTabelle.SelectedText = tabellaSelezionata
+        frm.cmbNomiTabelle.Text = tabellaSelezionata
     End Sub
 
     Private Sub btnAltraTabella_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAltraTabella.Click
@@ -70,7 +72,7 @@ Partial Public Class FdVisualizzaTabelleInDatagridForm
 
     ''' <summary>
     ''' Set only by the two buttons and read after ShowDialog returns. Closing the window any other
-    ''' way leaves the value from the previous call.
+    ''' way leaves it False, as it is reset before each showing.
     ''' </summary>
     Shared avanti As Boolean = False
 
