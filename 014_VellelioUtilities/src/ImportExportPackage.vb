@@ -19,6 +19,7 @@ Public Class ImportExportPackage
     Friend Const NomeColonna_UtilizzoDatabase As String = "Utilizzo Database"
     Private Shared _datasetTemp As New FdDataset
     Private Shared _overwrite As Boolean = False
+    Private Shared _fileSkipped As Boolean = False
     Public Structure PackagesStruct
         Public Package As String
         Public UtilizzoDatabase As String
@@ -168,9 +169,11 @@ Public Class ImportExportPackage
             Dim file As String = ""
             For i As Integer = 0 To fileNames.Length - 1
                 ImportXMLOnDatabase(fileNames(i), db)
-                file = file & IO.Path.GetFileName(fileNames(i)) & CrLf()
+                If Not _fileSkipped Then
+                    file = file & IO.Path.GetFileName(fileNames(i)) & CrLf()
+                End If
             Next
-            If Not silentMode Then
+            If Not silentMode AndAlso file <> "" Then
                 ' All names returned by one dialog come from the same folder, so the first file's
                 ' directory stands for all of them.
                 Dim messaggio As String = "Importazione dei packages dai files:" & CrLfDoppio() & file & _
@@ -247,10 +250,12 @@ Public Class ImportExportPackage
     ''' </summary>
     Private Shared Sub ImportXMLOnDatabase(ByVal fileName As String, ByVal database As AdDBSelveLia)
         Dim datasetTemp As New FdDataset
+        _fileSkipped = False
         datasetTemp = ReadFileXML(datasetTemp, fileName, False)
         ' An unreadable file is skipped after its error box, and the caller moves on to the next
         ' file.
         If datasetTemp Is Nothing Then
+            _fileSkipped = True
             Exit Sub
         End If
         ' Detail rows are matched on UtilizzoDatabase, Package and Progressivo. CInt throws on a
