@@ -108,6 +108,7 @@ Partial Public Class ImportExportXMLConfiguration
 
 
 		Dim db As SelveLia.DB.AdDBSelveLia = DatabaseFunctions.ConnectSQLDBSystem(istanza, database, authenticationType, SQLUtente, SQLpassword)
+		If db Is Nothing Then Return
 		Dim frm As New EsportaConfigurazioneComponenteSearchForm
 
 		frm.AdDBSystem = db
