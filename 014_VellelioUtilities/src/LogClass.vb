@@ -488,11 +488,19 @@ Public Class LogClass
                 _nomeFile = _nomeFileSenzaEsito
             End If
             _pathEFile = _directory & "\" & _nomeFile
+            If _nomeFileSenzaEsito.Length > 3 Then
+                If _nomeFileSenzaEsito.Substring(1, 2) = ":\" Then _pathEFile = _nomeFileSenzaEsito
+            End If
             If old <> _pathEFile Then
                 ' The file is renamed on disk whenever the computed path changes. This works
-                ' because every write closes the file again. File.Move throws if a file with the
-                ' new name already exists.
-                System.IO.File.Move(old, _pathEFile)
+                ' because every write closes the file again. If a file with the new name already
+                ' exists, this log is appended to it.
+                If System.IO.File.Exists(_pathEFile) Then
+                    System.IO.File.AppendAllText(_pathEFile, System.IO.File.ReadAllText(old))
+                    System.IO.File.Delete(old)
+                Else
+                    System.IO.File.Move(old, _pathEFile)
+                End If
             End If
         End If
     End Sub
@@ -657,7 +665,7 @@ Public Class LogClass
             Else
                 temp &= " secondi"
             End If
-            temp = temp & "".PadRight(k - temp.Length - 1) & _tabellaCarattereBordoEsternoVerticale.ToString
+            temp = temp & "".PadRight(Math.Max(0, k - temp.Length - 1)) & _tabellaCarattereBordoEsternoVerticale.ToString
             Scrivi(temp, , False)
         End If
 
@@ -673,7 +681,7 @@ Public Class LogClass
             Else
                 temp &= " secondi"
             End If
-            temp = temp & "".PadRight(k - temp.Length - 1) & _tabellaCarattereBordoEsternoVerticale.ToString
+            temp = temp & "".PadRight(Math.Max(0, k - temp.Length - 1)) & _tabellaCarattereBordoEsternoVerticale.ToString
             Scrivi(temp, , False)
         End If
 
