@@ -73,9 +73,9 @@ Partial Public Class PackageDeployClass
                             fileDateModifyNewer = fileDateModifyNewer.AddMinutes(2)
                             ' ToString uses the current culture, and that text is written back to
                             ' the XML.
-                            packageVersion = fileDateModifyNewer.ToString()
                             packageRow.Version = fileDateModifyNewer.ToString()
                             Dataset.WriteXml(FileName)
+                            packageVersion = fileDateModifyNewer.ToString()
 
                         ElseIf result = Windows.Forms.DialogResult.Abort Then
                             ' Abort cancels the deploy. No keeps the old version.
