@@ -50,7 +50,7 @@ Partial Public Class PackageDeployClass
         End If
 
         If Not db.CfgMnemoniciDatabases.Read(mnemonicoDatabase) Then
-            Dim strMessage As String = Shortcut.Traduci("Lo mnemonico database") & Shortcut.TraApici(packageMnemonicoDatabase, , , True) & Shortcut.Traduci("non è stato trovato sul database nella tabella 'CfgMnemoniciDatabases'")
+            Dim strMessage As String = Shortcut.Traduci("Lo mnemonico database") & Shortcut.TraApici(mnemonicoDatabase, , , True) & Shortcut.Traduci("non è stato trovato sul database nella tabella 'CfgMnemoniciDatabases'")
             If exitOnError = True Then
                 MsgBox_Fatto.Error(Nothing, strMessage)
             Else
@@ -225,6 +225,8 @@ Partial Public Class PackageDeployClass
             End If
             result &= Shortcut.CrLf
         Next
+        graphicsObject.Dispose()
+        packageDeployResultLabel.Dispose()
         Return result
     End Function
 
