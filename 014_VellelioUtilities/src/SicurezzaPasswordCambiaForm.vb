@@ -29,6 +29,7 @@ Public Class SicurezzaPasswordCambiaForm
     '''</summary>
     ''' -----------------------------------------------------------------------------
     Protected Overrides Sub OnLoad(ByVal e As System.EventArgs)
+        MyBase.OnLoad(e)
         ' An empty old password means the password is being set for the first time. The
         ' old-password box is hidden and the form shrinks by the gap between the two group tops
         ' (64 - 8 = 56). The new-password group is anchored to the bottom, so it moves up by the
