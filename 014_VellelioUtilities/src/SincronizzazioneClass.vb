@@ -44,12 +44,12 @@ Public Class SincronizzazioneClass
             Exit Sub
         End Try
 
-        If pubblicazioni.Length = -1 Then
+        If pubblicazioni Is Nothing OrElse pubblicazioni.Length = 0 Then
             Dim q As New Data.FdQuery(db.Database, 30)
             q.CommandText = "SELECT * FROM VellelioReplicaSottoscrizioni WHERE " & _
                             " Nodo = " & TraApici(nodoLocale, "'", "'", True)
             q.Execute()
-            ReDim pubblicazioni(q.Count)
+            ReDim pubblicazioni(q.Count - 1)
             For i As Integer = 0 To q.Count - 1
                 q.MoveAt(i)
                 pubblicazioni(i).nome = q.Row("NomePubblicazione").ToString
@@ -89,6 +89,7 @@ Public Class SincronizzazioneClass
         Dim tipoPubblicazione As String
 
         Dim ris As Boolean = True
+        Dim connessioneAperta As Boolean = False
 
         Dim publisher As String
         Dim distributor As String
@@ -109,6 +110,7 @@ Public Class SincronizzazioneClass
                     Return False
                 End If
             End If
+            connessioneAperta = True
 
             'stabilisco la connessione al database in cui si ha la tabella VellelioReplica'.
             'Ottengo i parametri di pubblicazione della sincronizzazione
@@ -188,7 +190,7 @@ Public Class SincronizzazioneClass
                         processoErrore = processoErrore & TraApici(nomeProgramma, "'", "'", True) & CrLfDoppio()
                         processoErrore = processoErrore & "(Controllare l'installazione di SQLServer)"
                         MsgBox.Error(Nothing, processoErrore, False)
-                        System.Environment.Exit(0)
+                        Return False
                     End If
 
                     ' ?? neccessita DbOwner privileges
@@ -204,7 +206,7 @@ Public Class SincronizzazioneClass
                     If Not (argDBPubblicazione.IsConnectionTrust) Then
                         parametri = parametri & " -PublisherLogin " & argDBPubblicazione.User
                         parametri = parametri & " -PublisherPassword " & argDBPubblicazione.Password
-                        parametri = parametri & " -PublisherSecurityMode = 0 "
+                        parametri = parametri & " -PublisherSecurityMode 0 "
                     Else
                         parametri = parametri & " -PublisherSecurityMode 1 "
                     End If
@@ -216,7 +218,7 @@ Public Class SincronizzazioneClass
                     If Not (argDBSottoscrizione.IsConnectionTrust) Then
                         parametri = parametri & " -SubscriberLogin " & argDBSottoscrizione.User
                         parametri = parametri & " -SubscriberPassword " & argDBSottoscrizione.Password
-                        parametri = parametri & " -SubscriberSecurityMode = 0 "
+                        parametri = parametri & " -SubscriberSecurityMode 0 "
                     Else
                         parametri = parametri & " -SubscriberSecurityMode 1 "
                     End If
@@ -228,7 +230,7 @@ Public Class SincronizzazioneClass
                     If Not (argDBPubblicazione.IsConnectionTrust) Then
                         parametri = parametri & " -DistributorLogin " & argDBPubblicazione.User
                         parametri = parametri & " -DistributorPassword " & argDBPubblicazione.Password
-                        parametri = parametri & " -DistributorSecurityMode = 0 "
+                        parametri = parametri & " -DistributorSecurityMode 0 "
 
                     Else
                         parametri = parametri & " -DistributorSecurityMode 1 "
@@ -271,7 +273,7 @@ Public Class SincronizzazioneClass
                         processoErrore = processoErrore & TraApici(nomeProgramma, "'", "'", True) & CrLfDoppio()
                         processoErrore = processoErrore & "(Controllare l'installazione di SQLServer)"
                         MsgBox.Error(Nothing, processoErrore, False)
-                        System.Environment.Exit(0)
+                        Return False
                     End If
 
                     parametri = " -Publication " & PublicationName
@@ -288,7 +290,7 @@ Public Class SincronizzazioneClass
                     If Not (argDBSottoscrizione.IsConnectionTrust) Then
                         parametri = parametri & " -SubscriberLogin " & argDBSottoscrizione.User
                         parametri = parametri & " -SubscriberPassword " & argDBSottoscrizione.Password
-                        parametri = parametri & " -SubscriberSecurityMode = 0 "
+                        parametri = parametri & " -SubscriberSecurityMode 0 "
 
                     Else
                         parametri = parametri & " -SubscriberSecurityMode 1 "
@@ -301,7 +303,7 @@ Public Class SincronizzazioneClass
 
                         parametri = parametri & " -DistributorLogin " & argDBPubblicazione.User
                         parametri = parametri & " -DistributorPassword " & argDBPubblicazione.Password
-                        parametri = parametri & " -DistributorSecurityMode = 0 "
+                        parametri = parametri & " -DistributorSecurityMode 0 "
 
                     Else
                         parametri = parametri & " -DistributorSecurityMode 1 "
@@ -311,14 +313,17 @@ Public Class SincronizzazioneClass
                 Case TipoDiPubblicazioneEnum.Snapshot.ToString
 
                     MsgBox.Warning(Nothing, "Sincronizzazione di tipo 'Snapshot' non ancora implementata", False)
+                    Return False
 
                 Case TipoDiPubblicazioneEnum.TransazionaleAggiornabile.ToString
 
                     MsgBox.Warning(Nothing, "Sincronizzazione di tipo 'Transazionale aggiornabile' non ancora implementata", False)
+                    Return False
 
                 Case Else
 
                     MsgBox.Warning(Nothing, "Tipo di sincronizzazione errato", False)
+                    Return False
 
 
             End Select
@@ -359,9 +364,10 @@ Public Class SincronizzazioneClass
             End If
 
             'sconnette dall'area condivisa e dalla VPN.
+            connessioneAperta = False
             If IPserver <> Nothing Then
                 If Not AccessoReteClass.DisconnettiShare(IPserver, silentMode) Then
-                    Return False
+                    ris = False
                 End If
             End If
             If eseguiConnessioneVPN Then AccessoReteClass.ConnessioneVPN(nomeConnessioneVPN, False, silentMode)
@@ -369,7 +375,12 @@ Public Class SincronizzazioneClass
             Return ris
         Catch ex As Exception
             MsgBox.Error(Nothing, "Errore nella sincronizzazione alla pubblicazione" & TraApici(PublicationName, "'", "'", True) & CrLfDoppio() & ex.Message, False)
-            Return ris
+            Return False
+        Finally
+            If connessioneAperta Then
+                If IPserver <> Nothing Then AccessoReteClass.DisconnettiShare(IPserver, silentMode)
+                If eseguiConnessioneVPN Then AccessoReteClass.ConnessioneVPN(nomeConnessioneVPN, False, silentMode)
+            End If
         End Try
 
     End Function
