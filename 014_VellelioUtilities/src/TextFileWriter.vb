@@ -103,7 +103,7 @@ Public Class TextFileWriter
     Public Function WriteString(ByVal value As String, ByVal length As Integer, ByVal fillChar As Char, ByVal fillDirection As FillTypeEnum, ByVal stopIfGreaterOfLength As Boolean) As Boolean
         Dim newValue As String = value
         ' Example: "42" with length 5, fill '0' and Left gives "00042".
-        If (value.Length < length) Then
+        If (value.Length <= length) Then
             If (fillDirection = FillTypeEnum.Left) Then
                 newValue = newValue.PadLeft(length, fillChar)
             Else
@@ -113,7 +113,7 @@ Public Class TextFileWriter
         ElseIf (stopIfGreaterOfLength) Then
             Return Me.WriteString(newValue, length, True)
         Else
-            ' Without the stop flag, a value that is not shorter than length is not written at
+            ' Without the stop flag, a value that is longer than length is not written at
             ' all.
             Return False
         End If
