@@ -51,8 +51,8 @@ Public Class VellelioComandiSQLEditorForm
             lsvTableName.Items.Add(query.Row("Name").ToString)
         Next
 
-        ' Set after MyBase.OnLoad, so this value replaces whatever the base load left in the box.
-        txtPostazione.Text = PostazioneDefault
+        ' Set after MyBase.OnLoad and only when adding, so an existing record keeps its loaded value.
+        If FdMode = Mode.CreateNewRecord Then txtPostazione.Text = PostazioneDefault
 
         If Not chkCaricamentoRicorsivo.Visible Then
             ' With the checkbox hidden, the preview button moves into the gap beside OK. Example:
