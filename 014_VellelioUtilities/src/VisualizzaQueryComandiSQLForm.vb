@@ -174,6 +174,7 @@ Public Class VisualizzaQueryComandiSQLForm
         xCommandLocale = xCommandLocale.Replace("""", " ")
         xCommandLocale = xCommandLocale.Replace("&", " ")
         xCommandLocale = xCommandLocale.Replace(",", " ")
+        xCommandLocale = xCommandLocale.Replace(";", " ")
         ' Any whole-word occurrence of a listed keyword rejects the command, even inside a literal
         ' or an alias. INTO also rejects SELECT ... INTO.
         If xCommandLocale.ToUpper.IndexOf(" UPDATE ") <> -1 _
@@ -211,6 +212,16 @@ Public Class VisualizzaQueryComandiSQLForm
         Or xCommandLocale.ToUpper.IndexOf(" UPDATETEXT ") <> -1 _
         Or xCommandLocale.ToUpper.IndexOf(" VALUE ") <> -1 _
         Or xCommandLocale.ToUpper.IndexOf(" VALUES ") <> -1 _
+        Or xCommandLocale.ToUpper.IndexOf(" MERGE ") <> -1 _
+        Or xCommandLocale.ToUpper.IndexOf(" TRUNCATE ") <> -1 _
+        Or xCommandLocale.ToUpper.IndexOf(" CREATE ") <> -1 _
+        Or xCommandLocale.ToUpper.IndexOf(" EXEC ") <> -1 _
+        Or xCommandLocale.ToUpper.IndexOf(" EXECUTE ") <> -1 _
+        Or xCommandLocale.ToUpper.IndexOf(" GRANT ") <> -1 _
+        Or xCommandLocale.ToUpper.IndexOf(" REVOKE ") <> -1 _
+        Or xCommandLocale.ToUpper.IndexOf(" DENY ") <> -1 _
+        Or xCommandLocale.ToUpper.IndexOf(" DBCC ") <> -1 _
+        Or xCommandLocale.ToUpper.IndexOf(" BULK ") <> -1 _
         Then
             MsgBox.Warning(Me, "All'interno del comando esiste una clausola non ammessa", False)
             ' An empty result tells the Load handler to close the form without running anything.
