@@ -44,7 +44,7 @@ Public Class IOFileClass
 
         If accessoPubblico.Length < 24 Then
             MsgBox("Chiave pubblica troppo corta")
-            Environment.Exit(0)
+            Return "-1"
         End If
         If accessoPrivato.Length < 24 Then
             MsgBox("Chiave privata troppo corta")
@@ -120,21 +120,25 @@ Public Class IOFileClass
         '*******  decriptaggio complesso    ************   
         '*********************************************
 
-        lunghezza = Math.Floor((stringa.Length() - 48) / 48)
+        Try
+            lunghezza = Math.Floor((stringa.Length() - 48) / 48)
 
-        For counter1 As Integer = 0 To 47
-            encStringa = encStringa +
-            stringa.Substring(counter1 * lunghezza + counter1, lunghezza)
-            terzo = terzo +
-            stringa.Substring(counter1 * lunghezza + counter1 + lunghezza, 1)
-        Next
+            For counter1 As Integer = 0 To 47
+                encStringa = encStringa +
+                stringa.Substring(counter1 * lunghezza + counter1, lunghezza)
+                terzo = terzo +
+                stringa.Substring(counter1 * lunghezza + counter1 + lunghezza, 1)
+            Next
 
-        encStringa = encStringa + stringa.Substring(48 * (lunghezza + 1))
+            encStringa = encStringa + stringa.Substring(48 * (lunghezza + 1))
 
-        For counter1 As Integer = 0 To 23
-            test = test + terzo.Substring(counter1 * 2, 1)
-            key = key + terzo.Substring(counter1 * 2 + 1, 1)
-        Next
+            For counter1 As Integer = 0 To 23
+                test = test + terzo.Substring(counter1 * 2, 1)
+                key = key + terzo.Substring(counter1 * 2 + 1, 1)
+            Next
+        Catch ex As Exception
+            Return "-1"
+        End Try
 
         '*********************************************
         '********    decriptaggio vero      ************  
@@ -201,7 +205,8 @@ Public Class IOFileClass
 
 
         cifratore = New IOFileClass()
-        strCriptato = cifratore.Scrivi(testiNonCriptati, TipoFileEnum.Triplo, accessoPubblico, accessoPrivato)
+        strCriptato = cifratore.Scrivi(testiNonCriptati, tipoFile, accessoPubblico, accessoPrivato)
+        If strCriptato = "-1" Then Return False
         testiNonCriptati = ""
         secondoIdx = 0
         immagineDaCriptare = immagineDaCriptare + strCriptato
@@ -213,11 +218,13 @@ Public Class IOFileClass
         If Not Directory.Exists(cartella) Then Directory.CreateDirectory(cartella)
 
         sw = New StreamWriter(pathOutput)
-        sw.Write(immagineDaCriptare)
+        Try
+            sw.Write(immagineDaCriptare)
+        Finally
+            sw.Close()
+        End Try
 
-        sw.Close()
-
-        Return False
+        Return True
 
     End Function
 
@@ -252,13 +259,16 @@ Public Class IOFileClass
         Dim cifratore As New IOFileClass()
         Dim dirs() As String
         Dim dirOut As String
+        Dim risultato As Boolean = True
 
         dirs = CercaFileNelleSubDirectory(pathInput, filtroFile)
         For counter As Integer = 0 To dirs.Length - 1
             dirOut = pathOutput & dirs(counter).Substring(pathInput.Length)
             Dim success As Boolean
-            success = cifratore.ScriviFile(dirs(counter), dirOut, TipoFileEnum.Triplo, accessoPubblico, accessoPrivato)
+            success = cifratore.ScriviFile(dirs(counter), dirOut, tipoFile, accessoPubblico, accessoPrivato)
+            If Not success Then risultato = False
         Next
+        Return risultato
     End Function
 
 
@@ -282,7 +292,7 @@ Public Class IOFileClass
                 Next
             Catch ex As Exception
                 MsgBox("Errore nell'enumerazione dei files " & ex.Message)
-                Environment.Exit(0)
+                Continue While
             End Try
 
         End While
