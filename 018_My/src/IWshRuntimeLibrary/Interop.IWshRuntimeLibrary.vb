@@ -2,10 +2,10 @@ Imports System.Runtime.InteropServices
 
 Namespace IWshRuntimeLibrary
 	''' <summary>
-	''' The members have to keep these DispIds and this order, since the COM object is reached
+	''' The members have to keep these DispIds, since the COM object is reached
 	''' through them.
 	''' </summary>
-	<ComImport(), Guid("F935DC23-1CF0-11D0-ADB9-00C04FD58A0B"), System.Reflection.DefaultMember("FullName")> _
+	<ComImport(), Guid("F935DC23-1CF0-11D0-ADB9-00C04FD58A0B"), InterfaceType(ComInterfaceType.InterfaceIsIDispatch), System.Reflection.DefaultMember("FullName")> _
 	Public Interface IWshShortcut
 		''' <summary>
 		''' DispId 0 is the default member, which matches DefaultMember("FullName").
