@@ -95,4 +95,23 @@ Public Class DatabaseJobsTests
         End Using
     End Sub
 
+    ''' <summary>FW28: a row deleted in a form's own table and committed leaves the form's data set too.</summary>
+    <Fact>
+    Public Sub CommittedDeletionLeavesTheDestinationDataSet()
+        Using db As New FdDatabase(TestDatabase.ConnectionString(_Name))
+            db.ExecuteNonQuery("INSERT INTO Negozi (Negozio, Descrizione) VALUES ('N09', 'Porto')")
+            Dim destination = OpenSchema(db)
+            db.Load(destination.Tables("Negozi"))
+            Dim source = OpenSchema(db)
+            db.Load(source.Tables("Negozi"))
+            source.Tables("Negozi").Select("Negozio = 'N09'")(0).Delete()
+
+            Assert.True(Vellelio.UI.Common.FdData.FdCommit(source.Tables("Negozi"), destination, db))
+
+            Assert.Equal(0, CInt(db.ExecuteScalar("SELECT COUNT(*) FROM Negozi WHERE Negozio = 'N09'")))
+            Assert.Empty(destination.Tables("Negozi").Select("Negozio = 'N09'", "", DataViewRowState.CurrentRows Or DataViewRowState.OriginalRows))
+            Assert.False(destination.HasChanges())
+        End Using
+    End Sub
+
 End Class
