@@ -234,6 +234,33 @@ Public Class FrameworkJobsTests
         End Using
     End Sub
 
+    ''' <summary>FW25: a combo box is filled from a table with a deleted row, which it leaves out.</summary>
+    <Fact>
+    Public Sub ComboBoxIsFilledFromATableWithoutItsDeletedRows()
+        Dim table As New DataTable("Negozi")
+        table.Columns.Add("Negozio")
+        table.Columns.Add("Descrizione")
+        table.Rows.Add("N01", "Centro")
+        table.Rows.Add("N02", "Stazione")
+        table.AcceptChanges()
+        table.Rows(0).Delete()
+        Using combo As New ComboBox
+            FdComboBox.CreateDataSource(combo, table, "Negozio", "Descrizione", False)
+            Assert.Equal({"N02"}, DirectCast(combo.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Value"))))
+        End Using
+    End Sub
+
+    ''' <summary>FW25: a grid bound to an array gives the array's type name as its mapping name.</summary>
+    <Fact>
+    Public Sub GridBoundToAnArrayHasAMappingName()
+        Using form As New Form, grid As New FdDataGrid
+            form.Controls.Add(grid)
+            grid.DataSource = New String() {"N01", "N02"}
+            form.Show()
+            Assert.Equal("String[]", FdDataGrid.FdGetCurrentMappingName(grid))
+        End Using
+    End Sub
+
     ''' <summary>FW20 (as FW11's console joins it): a single-instance console button starts its program, and while
     ''' it runs finds it by its executable's file name in the console session (SESSIONNAME unset or "Console";
     ''' another name is a terminal session) and starts no second one. Mono gives the process no main window,
