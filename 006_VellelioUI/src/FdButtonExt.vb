@@ -97,10 +97,13 @@ Public Class FdButtonExt
             If _manageWaitCursor Then
                 vsAttivaCursor = FdCursor.SetWait(True)
             End If
-            MyBase.OnClick(e)
-            If _manageWaitCursor Then
-                FdCursor.SetWait(vsAttivaCursor)
-            End If
+            Try
+                MyBase.OnClick(e)
+            Finally
+                If _manageWaitCursor Then
+                    FdCursor.SetWait(vsAttivaCursor)
+                End If
+            End Try
         End If
         ' Always reset, so a suppressed click swallows just one click.
         _isValidButtonClick = True
