@@ -559,13 +559,13 @@ Namespace UI
         End Sub
 
         Private Sub FdSetProgressBarValue()
-            ' Skip updates smaller than 1 % of the range to limit repaints. With 0..1000, going
+            ' Skip updates smaller than 1 % of the range, except one reaching the maximum, to limit repaints. With 0..1000, going
             ' from 500 to 505 is 0.5 % and is skipped, while 510 is applied.
             Dim percent As Double = _FdValue - FdForm.prbProgress.Value
             percent /= FdForm.prbProgress.Maximum - FdForm.prbProgress.Minimum
 
             percent = Math.Abs(100.0 * percent)
-            If percent < 1.0 Then
+            If percent < 1.0 AndAlso _FdValue <> FdForm.prbProgress.Maximum Then
                 Exit Sub
             End If
 
