@@ -78,7 +78,7 @@ Namespace UI
         ''' a cell looks the same in and out of edit.
         ''' </summary>
         Protected Overloads Overrides Function FdGetPaintString(value As Object) As String
-            If value Is System.Convert.DBNull Then
+            If value Is Nothing OrElse value Is System.Convert.DBNull Then
                 Return NullText
             Else
                 Return Vellelio.UI.FdNumberBox.FdFormatText(value.ToString, FdNumberBox.FdDecimalPlaces, FdNumberBox.FdThousandsSeparator, FdNumberBox.FdIncludeDecimalZero)
