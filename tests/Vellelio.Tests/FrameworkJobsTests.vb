@@ -261,6 +261,57 @@ Public Class FrameworkJobsTests
         End Using
     End Sub
 
+    ''' <summary>FW25: a row deleted and not yet saved keeps its item's columns, blank.</summary>
+    <Fact>
+    Public Sub ListViewKeepsTheColumnsOfADeletedRow()
+        Dim table As New DataTable("Negozi")
+        table.Columns.Add("Negozio")
+        table.Columns.Add("Descrizione")
+        table.Rows.Add("N01", "Centro")
+        table.AcceptChanges()
+        table.Rows(0).Delete()
+        Using list As New FdListView
+            list.Columns.Add("Negozio")
+            list.Columns.Add("Descrizione")
+            list.FdFill(table)
+            Assert.Equal(2, list.Items(0).SubItems.Count)
+            Assert.Equal("", list.FdGetColumnValue(list.Columns(1), 0))
+        End Using
+    End Sub
+
+    ''' <summary>FW25: a list filled again in background while its first fill runs ends with the second table's rows.</summary>
+    <Fact>
+    Public Sub ListViewFilledAgainInBackgroundShowsTheNewRowsOnly()
+        Dim first As New DataTable("Negozi")
+        first.Columns.Add("Negozio")
+        For i As Integer = 1 To 300
+            first.Rows.Add("A" & i)
+        Next
+        Dim second As DataTable = first.Clone()
+        second.Rows.Add("B1")
+        second.Rows.Add("B2")
+        Using form As New Form, list As New FdListView
+            list.Columns.Add("Negozio")
+            form.Controls.Add(list)
+            form.Show()
+            list.FdFillBackground(first)
+            Application.DoEvents()
+            list.FdFillBackground(second)
+            For i As Integer = 1 To 250
+                If Not list.FdIsFillBackground Then Exit For
+                Application.DoEvents()
+                Threading.Thread.Sleep(20)
+            Next
+            ' A first fill still running would go on adding its rows.
+            For i As Integer = 1 To 10
+                Application.DoEvents()
+                Threading.Thread.Sleep(20)
+            Next
+            Assert.False(list.FdIsFillBackground)
+            Assert.Equal({"B1", "B2"}, list.Items.Cast(Of ListViewItem).Select(Function(item) item.Text))
+        End Using
+    End Sub
+
     ''' <summary>FW20 (as FW11's console joins it): a single-instance console button starts its program, and while
     ''' it runs finds it by its executable's file name in the console session (SESSIONNAME unset or "Console";
     ''' another name is a terminal session) and starts no second one. Mono gives the process no main window,
