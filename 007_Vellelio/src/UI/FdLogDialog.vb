@@ -48,7 +48,7 @@ Namespace UI
                     ' InitializeComponent always creates components, so Dispose(True) always
                     ' disposes the form. After that _FdForm is Nothing, and every member then
                     ' fails.
-                    _FdForm.Dispose()
+                    If _FdForm IsNot Nothing Then _FdForm.Dispose()
                     _FdForm = Nothing
                 End If
             End If
