@@ -1184,7 +1184,7 @@ Public Module Base
         If columnsTable Is Nothing Then Return Nothing
 
         Dim rows() As DataRow
-        rows = columnsTable.Select("column_name = '" & columnName & "'")
+        rows = columnsTable.Select("column_name = '" & Replace(columnName, "'", "''") & "'")
 
         If rows.Length = 0 Then Return Nothing
 
@@ -1207,7 +1207,7 @@ Public Module Base
         End If
 
         Dim rows() As DataRow
-        rows = columnsTable.Select("column_name = '" & columnName & "'")
+        rows = columnsTable.Select("column_name = '" & Replace(columnName, "'", "''") & "'")
 
         If rows.Length = 0 Then
             Return True
@@ -1223,7 +1223,7 @@ Public Module Base
             Return 0
         End If
         Dim rows() As DataRow
-        rows = columnsTable.Select("column_name = '" & columnName & "'")
+        rows = columnsTable.Select("column_name = '" & Replace(columnName, "'", "''") & "'")
 
         If rows.Length = 0 Then
             Return 0
@@ -1246,7 +1246,7 @@ Public Module Base
             Return 0
         End If
         Dim rows() As DataRow
-        rows = columnsTable.Select("column_name = '" & columnName & "'")
+        rows = columnsTable.Select("column_name = '" & Replace(columnName, "'", "''") & "'")
 
         If rows.Length = 0 Then
             Return 0
@@ -1268,7 +1268,7 @@ Public Module Base
         End If
 
         Dim rows() As DataRow
-        rows = columnsTable.Select("column_name = '" & columnName & "'")
+        rows = columnsTable.Select("column_name = '" & Replace(columnName, "'", "''") & "'")
 
         If rows.Length = 0 Then
             Return Nothing
@@ -1291,7 +1291,7 @@ Public Module Base
         End If
 
         Dim rows() As DataRow
-        rows = columnsTable.Select("column_name = '" & columnName & "'")
+        rows = columnsTable.Select("column_name = '" & Replace(columnName, "'", "''") & "'")
 
         If rows.Length = 0 Then
             Return Nothing
