@@ -539,7 +539,7 @@ Partial Public Class FdSearchControl
 
             ' Exactly one row must match, so a name found in two schemas gives False.
             ' DataTable.Select compares without regard to case by default.
-            If dtbRetVal.Select("TABLE_NAME = '" & tableName & "'").Length = 1 Then
+            If dtbRetVal.Select("TABLE_NAME = '" & Replace(tableName, "'", "''") & "'").Length = 1 Then
                 dtbRetVal.Dispose()
                 dtbRetVal = Nothing
                 Return True
