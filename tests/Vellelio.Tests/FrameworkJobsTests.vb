@@ -162,6 +162,25 @@ Public Class FrameworkJobsTests
         End Using
     End Sub
 
+    ''' <summary>FW11: after the console's form is closed, its buttons are made again on a new form.</summary>
+    <Fact>
+    Public Sub ConsoleButtonsAreMadeAgainAfterTheirFormIsClosed()
+        Dim schema As New Vellelio.Console.FdConsoleSchema
+        Dim row = schema.Buttons.NewButtonsRow()
+        row.Text = "Timbrature"
+        schema.Buttons.AddButtonsRow(row)
+        Dim clicks As Integer = 0
+        Dim first As New Form
+        Vellelio.Console.FdConsoleButtons.Create(schema.Buttons, first, Sub(s, e) clicks += 1)
+        first.Show()
+        first.Close()
+        Using second As New Form
+            Assert.True(Vellelio.Console.FdConsoleButtons.Create(schema.Buttons, second, Sub(s, e) clicks += 1))
+            Assert.Equal("Timbrature", second.Controls(0).Text)
+            Vellelio.Console.FdConsoleButtons.Clear()
+        End Using
+    End Sub
+
     ''' <summary>FW8: the licence check stays in force: a key that is not valid for the enterprise is refused.</summary>
     <Fact>
     Public Sub LicenceKeyNotMadeForTheEnterpriseIsRefused()
@@ -190,6 +209,25 @@ Public Class FrameworkJobsTests
             Assert.True(Vellelio.Env.FdApplicationData.Data.Read(copy))
             Assert.Equal(1, copy.Tables(0).Rows.Count)
             Assert.Equal("Ufficio", Vellelio.Env.FdApplicationData.Data.Row("Stampante"))
+        Finally
+            IO.File.Delete(Vellelio.Env.FdApplicationData.FilePath)
+        End Try
+    End Sub
+
+    ''' <summary>FW9: an empty row ahead of a valued one is dropped and the valued row is still written.</summary>
+    <Fact>
+    Public Sub ApplicationDataDropsAnEmptyRowAheadOfAValuedOne()
+        Dim data As New DataSet("Dati")
+        Dim table = data.Tables.Add("Impostazioni")
+        table.Columns.Add("Stampante")
+        table.Rows.Add(DBNull.Value)
+        table.Rows.Add("Ufficio")
+        Vellelio.Env.FdApplicationData.Data.Load(data)
+        Try
+            Vellelio.Env.FdApplicationData.Data.Write()
+            Dim copy As DataSet = data.Clone()
+            Assert.True(Vellelio.Env.FdApplicationData.Data.Read(copy))
+            Assert.Equal({"Ufficio"}, copy.Tables(0).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
         Finally
             IO.File.Delete(Vellelio.Env.FdApplicationData.FilePath)
         End Try
