@@ -181,6 +181,29 @@ Public Class FrameworkJobsTests
         End Using
     End Sub
 
+    ''' <summary>FW13: the file DSN dialog opens where the registry names no default DSN folder (none here); Annulla gives False.</summary>
+    <Fact>
+    Public Sub FileDsnDialogOpensWithoutTheOdbcRegistryKey()
+        Dim seen As Boolean = False
+        Dim look As EventHandler =
+            Sub(sender, e)
+                For Each form As Form In Application.OpenForms
+                    If form.Visible AndAlso form.GetType.Name = "FdFormDSN" Then
+                        seen = True
+                        form.DialogResult = DialogResult.Cancel
+                        Exit For
+                    End If
+                Next
+            End Sub
+        AddHandler Application.Idle, look
+        Try
+            Assert.False(New Vellelio.DAC.FdDSN().ShowDialog())
+        Finally
+            RemoveHandler Application.Idle, look
+        End Try
+        Assert.True(seen)
+    End Sub
+
     ''' <summary>FW8: the licence check stays in force: a key that is not valid for the enterprise is refused.</summary>
     <Fact>
     Public Sub LicenceKeyNotMadeForTheEnterpriseIsRefused()
