@@ -217,6 +217,43 @@ Public Class FrameworkJobsTests
         Assert.True(Vellelio.Net.FdIcmpEcho.Request("127.0.0.1"), Vellelio.Net.FdIcmpEcho.ErrorMessage)
     End Sub
 
+    ''' <summary>FW18: an echo whose payload holds bytes above 127 carries a right checksum and is answered.</summary>
+    <Fact>
+    Public Sub PingWithAccentedPayloadIsAnswered()
+        Vellelio.Net.FdIcmpEcho.SetPacketData(32, "è"c)
+        Try
+            Assert.True(Vellelio.Net.FdIcmpEcho.Request("127.0.0.1"), Vellelio.Net.FdIcmpEcho.ErrorMessage)
+        Finally
+            Vellelio.Net.FdIcmpEcho.SetPacketData()
+        End Try
+    End Sub
+
+    ''' <summary>FW18: a reply's IP header gives its 16-bit identification and an address ending above 127.</summary>
+    <Fact>
+    Public Sub IpHeaderIsReadInNetworkOrder()
+        Dim header As New Vellelio.Net.FdIpPacket(New Byte() {&H45, 0, 0, 60, &H12, &H34, &H40, 0, 64, 1, 0, 0, 192, 168, 0, 200, 10, 0, 0, 1})
+        Assert.Equal(&H1234, header.Identification)
+        Assert.Equal("192.168.0.200", header.SourceIPAddress.ToString())
+    End Sub
+
+    ''' <summary>FW31: a folder copied into one of its own subfolders is copied once, without the copy itself.</summary>
+    <Fact>
+    Public Sub FolderIsCopiedIntoItsOwnSubfolder()
+        Dim folder = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(Path.Combine(folder, "Dati"))
+        File.WriteAllText(Path.Combine(folder, "app.txt"), "1")
+        File.WriteAllText(Path.Combine(folder, "Dati", "dati.txt"), "2")
+        Dim copy = Directory.CreateDirectory(Path.Combine(folder, "Copia")).FullName
+        Try
+            Vellelio.FdIO.CopyDirectory(folder, copy, True, Vellelio.FdIO.FileCopyMode.Overwrite)
+            Assert.True(File.Exists(Path.Combine(copy, "app.txt")))
+            Assert.True(File.Exists(Path.Combine(copy, "Dati", "dati.txt")))
+            Assert.False(Directory.Exists(Path.Combine(copy, "Copia")))
+        Finally
+            Directory.Delete(folder, True)
+        End Try
+    End Sub
+
     ''' <summary>FW9: the application's data file keeps the rows that hold a value and drops the empty ones.</summary>
     <Fact>
     Public Sub ApplicationDataIsWrittenAndReadBack()
