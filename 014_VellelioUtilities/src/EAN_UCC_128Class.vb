@@ -256,9 +256,7 @@ Public Class EAN_UCC_128Class
 
         myStream = New MemoryStream
         BMP.Save(myStream, ImageFormat.Bmp)
-        ' GetBuffer returns the stream's whole internal buffer, which can be longer than Length.
-        ' The BMP header carries the real file size.
-        Return myStream.GetBuffer
+        Return myStream.ToArray
     End Function
     ' altro modulo per decodificare quello che prende dallo scanner
     Public Shared Function DecodificaStringaLettaDaScanner(ByVal stringaLettaDaScanner As String) As BarcodeStruct()
