@@ -115,6 +115,34 @@ Public Class SpoolTests
     End Sub
 
     <Fact>
+    Public Sub PrinterChosenAgainFillsTheStationsParameterLeftWithoutAValue()
+        Login()
+        Dim parametro = "Stampante" & Guid.NewGuid.ToString("N").Substring(0, 8)
+        Execute("VellelioCommerce", "INSERT INTO Parametri (Categoria, Parametro, Postazione, Deposito) VALUES (@0, @1, @2, -1)", "Spool013", parametro, Utente)
+        Dim scelta = PrinterSettings.InstalledPrinters.Cast(Of String)().OrderBy(Function(p) p, StringComparer.OrdinalIgnoreCase).First()
+
+        Using form As New Form, controllo As New SpoolPrintControl
+            form.Controls.Add(controllo)
+            form.Show()
+            controllo.FdPrinterToSetDefaultCategoria = "Spool013"
+            controllo.FdPrinterToSetDefaultParametro = parametro
+            Dim risposte As New Dictionary(Of String, Action(Of Form)) From {
+                {"ImpostaStampanteAParametroForm",
+                 Sub(f)
+                     Operatore.Trova(Of ComboBox)(f, "cmbPrinters").SelectedIndex = 0
+                     Operatore.Trova(Of Button)(f, "btnConferma").PerformClick()
+                 End Sub}}
+            Using operatore As New Operatore(risposte) With {.RispostaMessaggi = "Sì"}
+                Assert.True(controllo.FdSetDefaultPrinterName("Stampante dismessa", SpoolPrintControl.TipoNomeStampanteEnum.UgualeA))
+            End Using
+        End Using
+
+        Dim riga = Query("VellelioCommerce", "SELECT ValoreStringa FROM Parametri WHERE Categoria = @0 AND Parametro = @1 AND Postazione = @2", "Spool013", parametro, Utente)
+        Assert.Equal(1, riga.Rows.Count)
+        Assert.Equal(scelta, riga.Rows(0)("ValoreStringa"))
+    End Sub
+
+    <Fact>
     Public Sub PopUpSentToAUserIsShownByThatUsersReceiver()
         Login()
         Const destinatario As String = "spool013b"
