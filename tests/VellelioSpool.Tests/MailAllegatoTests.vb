@@ -111,4 +111,52 @@ Public Class MailAllegatoTests
         End Try
     End Sub
 
+    ''' <summary>A customer with two addresses: the second one, marked To, stays the only one when the list is opened again.</summary>
+    <Fact>
+    Public Sub SecondAddressOfACustomerMarkedToIsKeptWhenTheListIsOpenedAgain()
+        Dim cartella = NewFolder("mailindirizzi")
+        Dim outbox = Path.Combine(cartella, "outbox")
+        Environment.SetEnvironmentVariable("VELLELIO_OUTLOOK_OUTBOX", outbox)
+        Dim cliente = NewKey()
+        Execute("VellelioCommerce", "INSERT INTO Clienti (Cliente, Contatto, RagioneSociale) VALUES (@0, 0, 'Neri Snc')", cliente)
+        Execute("VellelioCommerce", "INSERT INTO ClientiDettaglio (Cliente, Contatto, Progressivo, DettaglioTipoRecord, DatoStringa, Attivo) VALUES (@0, 0, 1, 'Indirizzo email', @1, 1), (@0, 0, 2, 'Indirizzo email', @2, 1)",
+                cliente, cliente & "@sede.example", cliente & "@ufficio.example")
+        Login()
+        Dim ds As New StampaPorzioneDiSchermoDataset
+        ds.Testata.AddTestataRow(0, "Ordine")
+        Dim aperture = 0
+        Try
+            Using operatore As New Operatore(New Dictionary(Of String, Action(Of Form)) From {
+                {"InvioMailAllegatoForm", Sub(f)
+                                              Operatore.Trova(Of Button)(f, "btnClienti").PerformClick()
+                                              Operatore.Trova(Of Button)(f, "btnClienti").PerformClick()
+                                              Operatore.Trova(Of Button)(f, "btnConferma").PerformClick()
+                                          End Sub},
+                {"FdLeggiSalvaImpostazioniForm", Sub(f) f.CancelButton.PerformClick()},
+                {"FdSearchForm", Sub(f)
+                                     Dim elenco = Operatore.Trova(Of Vellelio.UI.FdSearchControl)(f, "cntSearch")
+                                     aperture += 1
+                                     If aperture = 1 Then
+                                         elenco.FdSelectItem(Enumerable.Range(0, elenco.FdRowsCount).Single(Function(x) elenco.FdRowAt(x)("IndirizzoEMail").ToString = cliente & "@ufficio.example"))
+                                         elenco.FdAddRecordMenuItem("Imposta come TO", Nothing).PerformClick()
+                                     End If
+                                     elenco.FdPerformConfirmClick()
+                                 End Sub},
+                {"MailWindow", Sub(f) Operatore.Trova(Of Button)(f, "btnInvia").PerformClick()}})
+                Assert.True(GestioneSpoolImmediato.ImmediataInvioMailAllegato(Nothing, New StampaPorzioneDiSchermoVerticaleReport, FunzioniSharedClass.GetPrinterDefault(True),
+                    ds, "", cartella, "ordine.pdf", True, "Ordine 44", "In allegato l'ordine.", True, "", "", CommerceDatabase()))
+                Assert.Empty(operatore.Messaggi)
+            End Using
+            Assert.Equal(2, aperture)
+            Dim eml = File.ReadAllText(Directory.GetFiles(outbox, "*.eml").Single)
+            Assert.Matches("(?m)^To: .*" & cliente & "@ufficio\.example", eml)
+            Assert.DoesNotContain(cliente & "@sede.example", eml)
+        Finally
+            Environment.SetEnvironmentVariable("VELLELIO_OUTLOOK_OUTBOX", Nothing)
+            Execute("VellelioCommerce", "DELETE FROM ClientiDettaglio WHERE Cliente = @0", cliente)
+            Execute("VellelioCommerce", "DELETE FROM Clienti WHERE Cliente = @0", cliente)
+            Directory.Delete(cartella, True)
+        End Try
+    End Sub
+
 End Class
