@@ -35,6 +35,33 @@ Public Class TextToolsTests
     End Sub
 
     <Fact>
+    Public Sub AFieldAsLongAsItsWidthIsWritten()
+        Dim file = Path.GetTempFileName()
+        Using writer As New TextFileWriter
+            writer.Open(file, False, Encoding.UTF8)
+            Assert.True(writer.WriteString("12345", 5, "0"c, TextFileWriter.FillTypeEnum.Left, False))
+            writer.WriteString("AB", 3, TextFileWriter.FillTypeEnum.Right)
+        End Using
+        Assert.Equal("12345AB ", IO.File.ReadAllText(file))
+    End Sub
+
+    <Fact>
+    Public Sub ARepeatedRunWithTheSameOutcomeKeepsItsLog()
+        Dim folder = Path.Combine(Path.GetTempPath(), StandIn.NewName("log014"))
+        Directory.CreateDirectory(folder)
+        For Each articolo In {"A1", "A2"}
+            LogClass.Start(False, "Prova", "Prova.log", folder, False, 70, #1/1/2000#, True)
+            LogClass.ScriviErrore("Articolo non trovato " & articolo)
+            LogClass.Esito = LogClass.EsitoEnum.ERRORE
+        Next
+
+        Assert.Equal({"ERRORE - Prova.log"}, Directory.GetFiles(folder).Select(Function(f) Path.GetFileName(f)).ToArray())
+        Dim text = IO.File.ReadAllText(Path.Combine(folder, "ERRORE - Prova.log"))
+        Assert.Contains("Articolo non trovato A1", text)
+        Assert.Contains("Articolo non trovato A2", text)
+    End Sub
+
+    <Fact>
     Public Sub TheLogFileIsRenamedWithTheWorstOutcome()
         Dim folder = Path.Combine(Path.GetTempPath(), StandIn.NewName("log014"))
         Directory.CreateDirectory(folder)
