@@ -30,6 +30,16 @@ Public Class IOFileClassTests
     End Sub
 
     <Fact>
+    Public Sub FileFirmatoSempliceRisultaIntatto()
+        Dim dir = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString())).FullName
+        Dim chiaro = Path.Combine(dir, "config.ini"), firmato = Path.Combine(dir, "out", "config.ini")
+        File.WriteAllText(chiaro, Testo & vbCrLf)
+        Dim c As New IOFileClass()
+        Assert.True(c.ScriviFile(chiaro, firmato, IOFileClass.TipoFileEnum.Semplice, Pubblica, Privata))
+        Assert.True(c.LeggiFile(firmato, IOFileClass.TipoFileEnum.Semplice))
+    End Sub
+
+    <Fact>
     Public Sub ScriviDirectoryFirmaIFileDelleSottocartelle()
         Dim dir = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString())).FullName
         Directory.CreateDirectory(Path.Combine(dir, "in", "sub"))
