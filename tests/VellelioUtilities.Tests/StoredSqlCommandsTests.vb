@@ -143,6 +143,24 @@ Public Class StoredSqlCommandsTests
         Assert.Equal("SELECT Nome, Descrizione FROM VellelioComandiSQL  WHERE 1=1 AND Categoria = '##Categoria#String#nessuna##' ORDER BY Nome", comando)
     End Sub
 
+    <Fact>
+    Public Sub ABlockWithAOneLetterNameAsksItsValue()
+        StandIn.Execute("SelveLia", "INSERT INTO VellelioComandiSQL (Categoria, Nome, Deposito, Postazione, Descrizione, Comando) VALUES (@0, 'Lettera', -1, 'Sistema', 'Lettera', @1)",
+                        _categoria, "SELECT Nome FROM VellelioComandiSQL WHERE Categoria = '##C#String#nessuna##'")
+        Using messages As New MessageBoxes, form As New EsecuzioneComandiSQLForm
+            form.AdDatabase = New FdDatabase(ConnectionString())
+            form.AdDataset = New SelveLia.DB.FdDataset
+            form.Show()
+            Application.DoEvents()
+            Dim search = CType(form.Controls.Find("cntSearch", True)(0), FdSearchControl)
+            Dim filtri = form.Controls.Find("pnlFiltri", True)(0)
+            ClickRow(search, IndexOf(search, "Lettera"))
+            Assert.Empty(messages.Texts)
+            Assert.Equal("nessuna", filtri.Controls.OfType(Of FdTextBoxExt).Single().Text)
+            Assert.Contains(filtri.Controls.OfType(Of Label), Function(l) l.Text = "C")
+        End Using
+    End Sub
+
     ''' <summary>A left click on a row of the list, as the user's mouse gives it.</summary>
     Private Shared Sub ClickRow(ByVal search As FdSearchControl, ByVal index As Integer)
         search.FdSelectItem(index)
