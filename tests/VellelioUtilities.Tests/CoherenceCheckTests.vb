@@ -64,4 +64,18 @@ Public Class CoherenceCheckTests
         Assert.Equal(True, StandIn.Query(name, "SELECT is_unique FROM sys.indexes WHERE name = 'VellelioRowguid_Ordini'").Rows(0)(0))
     End Sub
 
+    <Fact>
+    Public Sub TheMissingUserAndDateColumnsAreAddedBesideThoseAlreadyThere()
+        Dim name = StandIn.NewName("ut4")
+        StandIn.Execute("master", "CREATE DATABASE " & name)
+        StandIn.Execute(name, "CREATE TABLE Ordini (Ordine int NOT NULL PRIMARY KEY, DataCreazione datetime NULL, UtenteModifica varchar(30) NULL, DataModifica datetime NULL)")
+        Dim aggiunte As String
+        Using boxes As New MessageBoxes
+            aggiunte = DatabaseControlloCaratteristicheClass.FdUtentiEDateCrea(New FdDatabase(StandIn.ConnectionString(name)))
+        End Using
+        Assert.Equal("Ordini", aggiunte.Trim())
+        Assert.Equal({"DataCreazione", "DataModifica", "Ordine", "UtenteCreazione", "UtenteModifica"},
+                     StandIn.Query(name, "SELECT name FROM syscolumns WHERE id = OBJECT_ID('Ordini') ORDER BY name").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString))
+    End Sub
+
 End Class
