@@ -296,6 +296,7 @@ Public Class iButtonEditorForm
                 txtCodiceIButton.Text = ""
             End If
         End If
+        frm.Dispose()
     End Sub
 
 End Class
