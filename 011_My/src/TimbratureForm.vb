@@ -469,6 +469,7 @@ Public Class TimbratureForm
         Dim frm As New Vellelio.Orologio.Library.PresentiForm
         frm.Chiamante = Vellelio.Orologio.Library.PresentiForm.ChiamanteEnum.Negozio
         frm.ShowDialog(Me)
+        frm.Dispose()
         iButton.PoniInAscolto(intervalloTimerIButtonInMillisecondi, tipiDiIButtonDaAscoltare)
         timerInterno.Enabled = True
     End Sub
