@@ -58,6 +58,17 @@ Public Class DialogsTests
         Assert.False(wait.IsAlive)
     End Sub
 
+    ''' <summary>UI13: a call made on the wait dialog once it has been closed returns (it waited for the dialog for ever).</summary>
+    <Fact>
+    Public Sub ACallAfterTheWaitDialogClosedReturns()
+        Dim wait As New WaitStandaloneClass
+        Assert.True(wait.Show(Nothing, "Attendere", "Elaborazione", 0, 10, True, False))
+        wait.Close()
+        Dim chiamata = Threading.Tasks.Task.Run(Sub() wait.ProgressBarAutomaticStepStop())
+        Assert.True(chiamata.Wait(10000))
+        Assert.False(wait.IsAlive)
+    End Sub
+
     ''' <summary>UI12: the touch keyboard writes what was typed on its keys into the control.</summary>
     <Fact>
     Public Sub TouchKeyboardWritesTheTypedText()
