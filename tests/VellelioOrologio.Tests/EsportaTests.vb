@@ -62,4 +62,32 @@ Public Class EsportaTests
                    End Sub)
     End Sub
 
+    <Fact>
+    Public Sub WithNoPunchChosenNoneIsMarkedExported()
+        OnUiThread(Sub()
+                       Using risposte As New Risposte
+                           risposte.Altri("InserimentoDataMarcaturaForm") =
+                               Sub(f)
+                                   CType(f, InserimentoDataMarcaturaForm).dtpData.FdValue = New Date(2024, 4, 30)
+                                   CType(f, InserimentoDataMarcaturaForm).btnConferma.PerformClick()
+                               End Sub
+                           ' The person's punches listed, none chosen, then "mark as exported" from the rows' menu.
+                           risposte.Altri("EsportaTimbratureGrezzeForm") =
+                               Sub(f)
+                                   Dim form = CType(f, EsportaTimbratureGrezzeForm)
+                                   If f.Tag IsNot Nothing OrElse Not form.cntSearch.Enabled Then Return
+                                   f.Tag = "usato"
+                                   form.cntSearch.FdSQLFilter = "Individuo = " & individuo
+                                   Premi(form.cntSearch.tbbSearch)
+                                   Dim marca = CType(GetType(EsportaTimbratureGrezzeForm).GetField("_mniMarcaComeEsportateLeTimbratureSelezionate", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(form), MenuItem)
+                                   marca.PerformClick()
+                                   form.Close()
+                               End Sub
+                           Da009(risposte, "btnEsportaTimbratureGrezze")
+                           Assert.Equal({New Date(2000, 1, 1)}, Rows("OrologioFULL", "SELECT DISTINCT Estratta FROM IndividuiTimbrature WHERE Individuo = @0", individuo).Select(Function(r) CDate(r("Estratta"))))
+                       End Using
+                   End Sub)
+    End Sub
+
+
 End Class
