@@ -66,6 +66,31 @@ Public Class StampeTests
     End Sub
 
     <Fact>
+    Public Sub TheDailyPrintoutShowsThePunchesOfEachOtherShopOnItsOwnRow()
+        Dim altri = {NewKey(), NewKey()}
+        For Each altro In altri
+            AddShopAndPerson(altro, NewKey(), "Bianchi")
+        Next
+        Dim altroGiorno = Giorno.AddDays(2)
+        AddPunch(individuo, altri(0), altroGiorno.AddHours(9), "E")
+        AddPunch(individuo, altri(0), altroGiorno.AddHours(10), "U")
+        AddPunch(individuo, altri(1), altroGiorno.AddHours(11), "E")
+        AddPunch(individuo, altri(1), altroGiorno.AddHours(12), "U")
+        OnUiThread(Sub()
+                       Using risposte As New Risposte
+                           Dim form = Scegli()
+                           form.rdbStampaGiornaliera.Checked = True
+                           form.dtpGiorno.FdValue = altroGiorno
+                           form.btnVisualizza.PerformClick()
+                           Dim righe = Dati(form).Tables("Timbrature").Rows.Cast(Of DataRow).Where(Function(r) r("NegozioTimbratura").ToString().Trim() <> "")
+                           Assert.Equal({altri(0) & " - Negozio " & altri(0) & " 09:00 10:00", altri(1) & " - Negozio " & altri(1) & " 11:00 12:00"},
+                                        righe.Select(Function(r) String.Join(" ", r("NegozioTimbratura").ToString().Trim(), r("Entrata1"), r("Uscita1"))))
+                           form.Close()
+                       End Using
+                   End Sub)
+    End Sub
+
+    <Fact>
     Public Sub TheMonthlyPrintoutHasADayRowEachDayWithThatDaysPunches()
         OnUiThread(Sub()
                        Using risposte As New Risposte
