@@ -271,13 +271,14 @@ Public Class AccodamentoFaxClass
 					Exit Do
 				Catch ex As Exception
 					' Clearing drops the failed row, so the next attempt adds a single fresh
-					' one. From the 11th failure on, the error is appended to message and,
-					' outside silent mode, shown as a warning on every retry.
+					' one. On the 11th failure the error is appended to message and, outside
+					' silent mode, shown as a warning, and -1 is returned.
 					dbSpool.SpoolFax.Table.Clear()
 					i += 1
 					If i > 10 Then
 						message = message & CrLf() & "Errore:" & CrLfDoppio() & ex.Message
 						If silentMode = False Then MsgBox.Warning(Nothing, message, "VellelioSpool - Funzione di accodamento Fax", False)
+						Return -1
 					End If
 					Threading.Thread.Sleep(100)
 				End Try
@@ -296,9 +297,12 @@ Public Class AccodamentoFaxClass
 			fileStream = New IO.FileStream(allegati.PathENomeOriginale, IO.FileMode.Open, IO.FileAccess.Read)
 			binaryReader = New IO.BinaryReader(fileStream)
 			' The whole file is read into memory. CInt overflows for files of 2 GB or more,
-			' which also ends in the outer Catch.
-			dati = binaryReader.ReadBytes(CInt(fileStream.Length))
-			binaryReader.Close()
+			' which also ends in the outer Catch, the file closed first.
+			Try
+				dati = binaryReader.ReadBytes(CInt(fileStream.Length))
+			Finally
+				binaryReader.Close()
+			End Try
 			binaryReader = Nothing
 			dbSpool.SpoolFaxDettaglio.Row.Dati = dati
 			dbSpool.SpoolFaxDettaglio.Row.UtenteCreazione = Utente
@@ -314,8 +318,11 @@ Public Class AccodamentoFaxClass
 				dbSpool.SpoolFaxDettaglio.Row.PathENomeOriginale = FaxCopertina
 				fileStream = New IO.FileStream(FaxCopertina, IO.FileMode.Open, IO.FileAccess.Read)
 				binaryReader = New IO.BinaryReader(fileStream)
-				dati = binaryReader.ReadBytes(CInt(fileStream.Length))
-				binaryReader.Close()
+				Try
+					dati = binaryReader.ReadBytes(CInt(fileStream.Length))
+				Finally
+					binaryReader.Close()
+				End Try
 				binaryReader = Nothing
 				dbSpool.SpoolFaxDettaglio.Row.Dati = dati
 				dbSpool.SpoolFaxDettaglio.Row.UtenteCreazione = Env.User.Name
