@@ -178,9 +178,12 @@ Public Class AccodamentoStampaClass
         fs = New FileStream(pathENomeOriginale, FileMode.Open, FileAccess.Read)
         br = New BinaryReader(fs)
         ' The whole file is loaded into memory. CInt limits the length to Integer.MaxValue bytes,
-        ' and a longer file raises an OverflowException.
-        dati = br.ReadBytes(CInt(fs.Length))
-        br.Close()
+        ' and a longer file raises an OverflowException, the file closed first.
+        Try
+            dati = br.ReadBytes(CInt(fs.Length))
+        Finally
+            br.Close()
+        End Try
         br = Nothing
 
         dbSpool.SpoolStampeDettaglio.Row.Dati = dati
