@@ -50,11 +50,12 @@ Public Class AccodamentoPopUpClass
 		Dim i As Integer
 		Dim chiave As Long
 
-		' The connection is created on the first call only. Later calls ignore
+		' The connection is kept from the first call that initializes it. Later calls ignore
 		' stringaDiconnessioneSystem.
 		If dbSpool Is Nothing Then
-			dbSpool = New DB.AdDBSelveLia()
-			dbSpool.InitializeWithConnectionString(stringaDiconnessioneSystem)
+			Dim nuovoSpool As New DB.AdDBSelveLia()
+			nuovoSpool.InitializeWithConnectionString(stringaDiconnessioneSystem)
+			dbSpool = nuovoSpool
 		End If
 
 		i = 0
