@@ -32,8 +32,9 @@ Public Class VisualizzazioneClass
         Dim DbSystemInizializzato As Boolean = dbSystemConnectionString <> ""
         If DbSystemInizializzato Then
             If _dbSystem Is Nothing Then
-                _dbSystem = New AdDBSelveLia
-                _dbSystem.InitializeWithConnectionString(dbSystemConnectionString)
+                Dim nuovoDbSystem As New AdDBSelveLia
+                nuovoDbSystem.InitializeWithConnectionString(dbSystemConnectionString)
+                _dbSystem = nuovoDbSystem
             End If
         Else
             MsgBox.Error(Nothing, "Errore nell'inizializzazione del database:" & Shortcut.CrLf & "non è stata indicata la stringa di connessione al database di tipo 'SelveLia'.", False)
