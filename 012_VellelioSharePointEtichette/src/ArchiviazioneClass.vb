@@ -761,8 +761,9 @@ Public Class ArchiviazioneClass
             ' Only the first non-empty connection string builds the instance; a different string
             ' passed later reuses the existing one.
             If _dbSystem Is Nothing Then
-                _dbSystem = New AdDBSelveLia
-                _dbSystem.InitializeWithConnectionString(dbSystemConnectionString)
+                Dim nuovoDbSystem As New AdDBSelveLia
+                nuovoDbSystem.InitializeWithConnectionString(dbSystemConnectionString)
+                _dbSystem = nuovoDbSystem
             End If
         Else
             ' wait is closed only on failure. On success the caller keeps its wait window open.
