@@ -1364,12 +1364,13 @@ Public Module Base
         ' Created once per process and reused; connection details come from the configured
         ' SelveLia database.
         If DbLocale Is Nothing Then
-            DbLocale = New AdDBSelveLia
+            Dim nuovoDbLocale As New AdDBSelveLia
             Dim connectionString As String
             Dim dbName As String
             dbName = Configuration.DatabaseClass.GetDBName("SelveLia", True)
             connectionString = Configuration.DatabaseClass.GetConnectionString(dbName)
-            DbLocale.InitializeWithConnectionString(connectionString)
+            nuovoDbLocale.InitializeWithConnectionString(connectionString)
+            DbLocale = nuovoDbLocale
         End If
     End Sub
 
