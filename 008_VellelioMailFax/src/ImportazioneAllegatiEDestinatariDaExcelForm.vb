@@ -203,6 +203,7 @@ Public Class ImportazioneAllegatiEDestinatariDaExcelForm
         ofExcel.Filter = "Foglio di Excel|*.xls"
 
         If ofExcel.ShowDialog(Me) <> System.Windows.Forms.DialogResult.OK Then
+            ofExcel.Dispose()
             Exit Sub
         End If
 
