@@ -59,6 +59,21 @@ Public Class MailFaxTests
     End Sub
 
     <Fact>
+    Public Sub MailSentDirectlyToAMistypedAddressIsReportedAndTheFormCloses()
+        Login()
+        AddSpoolServer(Utente, "")
+        Dim oggetto = "Fattura indirizzo errato " & Guid.NewGuid.ToString("N")
+        Dim ds = Dataset(oggetto, Documento("fattura.txt", "contenuto della fattura"))
+        ds.DestinatariMail(0).Nome = "cliente.example.org"
+
+        Using operatore As New Operatore("CompilazioneMailForm", "btnInviaDirettamente")
+            Assert.True(InterfacciaMailFaxClass.Attiva(Nothing, ds, InterfacciaMailFaxClass.FormDaVisualizzareEnum.CompilazioneMail))
+            Assert.Contains("cliente.example.org", Assert.Single(operatore.Messaggi))
+        End Using
+        Assert.DoesNotContain(Directory.GetFiles(Setting("VELLELIO_MAILDIR"), "*", SearchOption.AllDirectories), Function(f) IO.File.ReadAllText(f).Contains(oggetto))
+    End Sub
+
+    <Fact>
     Public Sub MailSentInDifferitaIsQueuedInSpoolMailWithItsAttachment()
         Login()
         AddSpoolServer(Utente, "")
