@@ -172,6 +172,26 @@ Public Class MailFaxTests
     End Sub
 
     <Fact>
+    Public Sub Pop3ReaderReadsALongMessageWithAccentedLettersWhole()
+        ' A long plain-text reply in UTF-8 (8bit), as a mail program sends it, in the mailbox.
+        Dim oggetto = "Listino " & Guid.NewGuid.ToString("N")
+        Dim testo = String.Concat(Enumerable.Range(1, 3000).Select(Function(n) "Riga " & n & ": prezzo 12,50 € più IVA, consegna a Forlì perché è così" & vbCrLf))
+        IO.File.WriteAllText(Path.Combine(Setting("VELLELIO_MAILDIR"), "new", oggetto & ".eml"),
+                             "From: fornitore@example.org" & vbCrLf & "To: spool@vellelio.example" & vbCrLf & "Subject: " & oggetto & vbCrLf &
+                             "MIME-Version: 1.0" & vbCrLf & "Content-Type: text/plain; charset=utf-8" & vbCrLf & "Content-Transfer-Encoding: 8bit" & vbCrLf & vbCrLf & testo,
+                             New UTF8Encoding(False))
+        Dim host = Setting("VELLELIO_POP3_HOST")
+        Dim port = CInt(Setting("VELLELIO_POP3_PORT"))
+        Dim user = Setting("VELLELIO_POP3_USER")
+        Dim password = Setting("VELLELIO_POP3_PASSWORD")
+
+        Assert.True(VellelioMailRemoteAccessClass.GetIntestazioni(host, port, user, password, False, True), VellelioMailRemoteAccessUtilityClass.MessaggioDiErrore)
+        Dim i = Array.FindIndex(VellelioMailRemoteAccessUtilityClass.MailSoggetti, Function(s) s IsNot Nothing AndAlso s.Contains(oggetto))
+        Assert.True(VellelioMailRemoteAccessClass.LeggiUnaMail(VellelioMailRemoteAccessUtilityClass.MailNumeri(i), host, port, user, password, False, True), VellelioMailRemoteAccessUtilityClass.MessaggioDiErrore)
+        Assert.Contains(testo, VellelioMailRemoteAccessUtilityClass.MailBody)
+    End Sub
+
+    <Fact>
     Public Sub OutlookContactsWithAnAddressFillTheRecipientBook()
         ' SP8: the contacts folder of Outlook (its vCards) and its subfolders, read through New Outlook.Application.
         Dim folder = NewFolder("outlook")
