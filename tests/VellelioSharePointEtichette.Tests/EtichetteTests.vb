@@ -217,6 +217,24 @@ Public Class EtichetteTests
     End Sub
 
     <Fact>
+    Public Sub ViewerOnSharePointOfAFolderWithNoArchiveSaysSoAndClosesItsWaitWindow()
+        ' The year's folder is no archive of the environment on SharePoint (SpoolSharePoint has no row for it).
+        Login()
+        Dim numero = NuovoNumero()
+        ArchiviaInCartella(numero)
+        Dim messaggio As String = Nothing
+        MentreAperta("FdMessageBoxForm", Sub(form) messaggio = String.Join(" ", Testi(form)),
+            Sub() VisualizzazioneClass.VisualizzaDocumenti(ConnectionString("SelveLia"), Ambiente, "FA", numero, True))
+
+        Assert.Contains("non trovato per la tabella 'FattureAcquisto' e la cartella '2024'", messaggio)
+        Assert.DoesNotContain(Application.OpenForms.Cast(Of Form)(), Function(f) f.Visible)
+    End Sub
+
+    Private Shared Function Testi(ByVal c As Control) As IEnumerable(Of String)
+        Return {c.Text}.Concat(c.Controls.Cast(Of Control)().SelectMany(Function(x) Testi(x)))
+    End Function
+
+    <Fact>
     Public Sub ParametersHoldingTheSeparatorsComeBackWhole()
         ' The record's Parametri as the encoder writes them and the label decoder reads them: values that
         ' hold the usual separators and empty values keep their place.
