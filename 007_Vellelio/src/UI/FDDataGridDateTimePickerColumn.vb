@@ -158,7 +158,7 @@ Public Class FdDataGridDateTimePickerColumn : Inherits Vellelio.UI.FdDataGridCol
     ''' cleared and Value keeps its previous date, so FdGetControlValue still returns that date.
     ''' </summary>
     Protected Overrides Sub FdSetControlValue(ByVal value As Object)
-        If value Is System.Convert.DBNull Then
+        If value Is Nothing OrElse value Is System.Convert.DBNull Then
             If Me.FdDateTimePicker.ShowCheckBox Then
                 Me.FdDateTimePicker.Checked = False
             Else
@@ -192,7 +192,7 @@ Public Class FdDataGridDateTimePickerColumn : Inherits Vellelio.UI.FdDataGridCol
     ''' Short uses "M/d/yyyy" and Time uses "h:mm:ss tt".
     ''' </summary>
     Protected Overrides Function FdGetPaintString(ByVal value As Object) As String
-        If value Is System.Convert.DBNull Then
+        If value Is Nothing OrElse value Is System.Convert.DBNull Then
             Return NullText
         Else
             Dim dateString As String = ""
