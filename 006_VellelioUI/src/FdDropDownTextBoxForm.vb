@@ -145,7 +145,7 @@ Partial Public Class FdDropDownTextBoxForm
     Private Sub FdFillItem(ByVal listViewItem As ListViewItem, ByVal dataRow As DataRow)
         ' Reading ItemArray of a deleted row throws, so its cells are cleared instead.
         If dataRow.RowState = DataRowState.Deleted Then
-            listViewItem.SubItems.Clear()
+            FdListView.FdClearItem(listViewItem)
         Else
             FdFillItemValori(listViewItem, dataRow.ItemArray)
         End If
