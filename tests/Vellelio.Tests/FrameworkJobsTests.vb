@@ -162,6 +162,48 @@ Public Class FrameworkJobsTests
         End Using
     End Sub
 
+    ''' <summary>FW11: after the console's form is closed, its buttons are made again on a new form.</summary>
+    <Fact>
+    Public Sub ConsoleButtonsAreMadeAgainAfterTheirFormIsClosed()
+        Dim schema As New Vellelio.Console.FdConsoleSchema
+        Dim row = schema.Buttons.NewButtonsRow()
+        row.Text = "Timbrature"
+        schema.Buttons.AddButtonsRow(row)
+        Dim clicks As Integer = 0
+        Dim first As New Form
+        Vellelio.Console.FdConsoleButtons.Create(schema.Buttons, first, Sub(s, e) clicks += 1)
+        first.Show()
+        first.Close()
+        Using second As New Form
+            Assert.True(Vellelio.Console.FdConsoleButtons.Create(schema.Buttons, second, Sub(s, e) clicks += 1))
+            Assert.Equal("Timbrature", second.Controls(0).Text)
+            Vellelio.Console.FdConsoleButtons.Clear()
+        End Using
+    End Sub
+
+    ''' <summary>FW13: the file DSN dialog opens where the registry names no default DSN folder (none here); Annulla gives False.</summary>
+    <Fact>
+    Public Sub FileDsnDialogOpensWithoutTheOdbcRegistryKey()
+        Dim seen As Boolean = False
+        Dim look As EventHandler =
+            Sub(sender, e)
+                For Each form As Form In Application.OpenForms
+                    If form.Visible AndAlso form.GetType.Name = "FdFormDSN" Then
+                        seen = True
+                        form.DialogResult = DialogResult.Cancel
+                        Exit For
+                    End If
+                Next
+            End Sub
+        AddHandler Application.Idle, look
+        Try
+            Assert.False(New Vellelio.DAC.FdDSN().ShowDialog())
+        Finally
+            RemoveHandler Application.Idle, look
+        End Try
+        Assert.True(seen)
+    End Sub
+
     ''' <summary>FW8: the licence check stays in force: a key that is not valid for the enterprise is refused.</summary>
     <Fact>
     Public Sub LicenceKeyNotMadeForTheEnterpriseIsRefused()
@@ -173,6 +215,43 @@ Public Class FrameworkJobsTests
     <Fact>
     Public Sub PingOfTheLoopbackIsAnswered()
         Assert.True(Vellelio.Net.FdIcmpEcho.Request("127.0.0.1"), Vellelio.Net.FdIcmpEcho.ErrorMessage)
+    End Sub
+
+    ''' <summary>FW18: an echo whose payload holds bytes above 127 carries a right checksum and is answered.</summary>
+    <Fact>
+    Public Sub PingWithAccentedPayloadIsAnswered()
+        Vellelio.Net.FdIcmpEcho.SetPacketData(32, "è"c)
+        Try
+            Assert.True(Vellelio.Net.FdIcmpEcho.Request("127.0.0.1"), Vellelio.Net.FdIcmpEcho.ErrorMessage)
+        Finally
+            Vellelio.Net.FdIcmpEcho.SetPacketData()
+        End Try
+    End Sub
+
+    ''' <summary>FW18: a reply's IP header gives its 16-bit identification and an address ending above 127.</summary>
+    <Fact>
+    Public Sub IpHeaderIsReadInNetworkOrder()
+        Dim header As New Vellelio.Net.FdIpPacket(New Byte() {&H45, 0, 0, 60, &H12, &H34, &H40, 0, 64, 1, 0, 0, 192, 168, 0, 200, 10, 0, 0, 1})
+        Assert.Equal(&H1234, header.Identification)
+        Assert.Equal("192.168.0.200", header.SourceIPAddress.ToString())
+    End Sub
+
+    ''' <summary>FW31: a folder copied into one of its own subfolders is copied once, without the copy itself.</summary>
+    <Fact>
+    Public Sub FolderIsCopiedIntoItsOwnSubfolder()
+        Dim folder = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(Path.Combine(folder, "Dati"))
+        File.WriteAllText(Path.Combine(folder, "app.txt"), "1")
+        File.WriteAllText(Path.Combine(folder, "Dati", "dati.txt"), "2")
+        Dim copy = Directory.CreateDirectory(Path.Combine(folder, "Copia")).FullName
+        Try
+            Vellelio.FdIO.CopyDirectory(folder, copy, True, Vellelio.FdIO.FileCopyMode.Overwrite)
+            Assert.True(File.Exists(Path.Combine(copy, "app.txt")))
+            Assert.True(File.Exists(Path.Combine(copy, "Dati", "dati.txt")))
+            Assert.False(Directory.Exists(Path.Combine(copy, "Copia")))
+        Finally
+            Directory.Delete(folder, True)
+        End Try
     End Sub
 
     ''' <summary>FW9: the application's data file keeps the rows that hold a value and drops the empty ones.</summary>
@@ -190,6 +269,25 @@ Public Class FrameworkJobsTests
             Assert.True(Vellelio.Env.FdApplicationData.Data.Read(copy))
             Assert.Equal(1, copy.Tables(0).Rows.Count)
             Assert.Equal("Ufficio", Vellelio.Env.FdApplicationData.Data.Row("Stampante"))
+        Finally
+            IO.File.Delete(Vellelio.Env.FdApplicationData.FilePath)
+        End Try
+    End Sub
+
+    ''' <summary>FW9: an empty row ahead of a valued one is dropped and the valued row is still written.</summary>
+    <Fact>
+    Public Sub ApplicationDataDropsAnEmptyRowAheadOfAValuedOne()
+        Dim data As New DataSet("Dati")
+        Dim table = data.Tables.Add("Impostazioni")
+        table.Columns.Add("Stampante")
+        table.Rows.Add(DBNull.Value)
+        table.Rows.Add("Ufficio")
+        Vellelio.Env.FdApplicationData.Data.Load(data)
+        Try
+            Vellelio.Env.FdApplicationData.Data.Write()
+            Dim copy As DataSet = data.Clone()
+            Assert.True(Vellelio.Env.FdApplicationData.Data.Read(copy))
+            Assert.Equal({"Ufficio"}, copy.Tables(0).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
         Finally
             IO.File.Delete(Vellelio.Env.FdApplicationData.FilePath)
         End Try
@@ -231,6 +329,84 @@ Public Class FrameworkJobsTests
                 Assert.Equal(1, hit.Column)
                 Assert.Equal(-1, FdListView.FdHitTest(list, 2, list.ClientSize.Height - 2).Row)
             End Using
+        End Using
+    End Sub
+
+    ''' <summary>FW25: a combo box is filled from a table with a deleted row, which it leaves out.</summary>
+    <Fact>
+    Public Sub ComboBoxIsFilledFromATableWithoutItsDeletedRows()
+        Dim table As New DataTable("Negozi")
+        table.Columns.Add("Negozio")
+        table.Columns.Add("Descrizione")
+        table.Rows.Add("N01", "Centro")
+        table.Rows.Add("N02", "Stazione")
+        table.AcceptChanges()
+        table.Rows(0).Delete()
+        Using combo As New ComboBox
+            FdComboBox.CreateDataSource(combo, table, "Negozio", "Descrizione", False)
+            Assert.Equal({"N02"}, DirectCast(combo.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Value"))))
+        End Using
+    End Sub
+
+    ''' <summary>FW25: a grid bound to an array gives the array's type name as its mapping name.</summary>
+    <Fact>
+    Public Sub GridBoundToAnArrayHasAMappingName()
+        Using form As New Form, grid As New FdDataGrid
+            form.Controls.Add(grid)
+            grid.DataSource = New String() {"N01", "N02"}
+            form.Show()
+            Assert.Equal("String[]", FdDataGrid.FdGetCurrentMappingName(grid))
+        End Using
+    End Sub
+
+    ''' <summary>FW25: a row deleted and not yet saved keeps its item's columns, blank.</summary>
+    <Fact>
+    Public Sub ListViewKeepsTheColumnsOfADeletedRow()
+        Dim table As New DataTable("Negozi")
+        table.Columns.Add("Negozio")
+        table.Columns.Add("Descrizione")
+        table.Rows.Add("N01", "Centro")
+        table.AcceptChanges()
+        table.Rows(0).Delete()
+        Using list As New FdListView
+            list.Columns.Add("Negozio")
+            list.Columns.Add("Descrizione")
+            list.FdFill(table)
+            Assert.Equal(2, list.Items(0).SubItems.Count)
+            Assert.Equal("", list.FdGetColumnValue(list.Columns(1), 0))
+        End Using
+    End Sub
+
+    ''' <summary>FW25: a list filled again in background while its first fill runs ends with the second table's rows.</summary>
+    <Fact>
+    Public Sub ListViewFilledAgainInBackgroundShowsTheNewRowsOnly()
+        Dim first As New DataTable("Negozi")
+        first.Columns.Add("Negozio")
+        For i As Integer = 1 To 300
+            first.Rows.Add("A" & i)
+        Next
+        Dim second As DataTable = first.Clone()
+        second.Rows.Add("B1")
+        second.Rows.Add("B2")
+        Using form As New Form, list As New FdListView
+            list.Columns.Add("Negozio")
+            form.Controls.Add(list)
+            form.Show()
+            list.FdFillBackground(first)
+            Application.DoEvents()
+            list.FdFillBackground(second)
+            For i As Integer = 1 To 250
+                If Not list.FdIsFillBackground Then Exit For
+                Application.DoEvents()
+                Threading.Thread.Sleep(20)
+            Next
+            ' A first fill still running would go on adding its rows.
+            For i As Integer = 1 To 10
+                Application.DoEvents()
+                Threading.Thread.Sleep(20)
+            Next
+            Assert.False(list.FdIsFillBackground)
+            Assert.Equal({"B1", "B2"}, list.Items.Cast(Of ListViewItem).Select(Function(item) item.Text))
         End Using
     End Sub
 
