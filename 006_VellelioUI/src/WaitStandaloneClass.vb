@@ -927,6 +927,23 @@ Partial Public Class WaitStandaloneClass
         End If
     End Function
 
+    ''' <summary>
+    ''' Rebuilds the list from the owned forms visible right now, leaving out any named "fdwaitform"
+    ''' in any letter case, each with its own TopMost.
+    ''' </summary>
+    Private Sub OwnedFormsVisibleCollect()
+        Me._ownerOfWaitDialog_VisibleOwnedForms = New OwnedForm() {}
+        If Me.OwnerOfWaitDialog Is Nothing Then Exit Sub
+        For controlCounter As Int32 = 0 To Me.OwnerOfWaitDialog.OwnedForms.Length - 1
+            If Me.OwnerOfWaitDialog.OwnedForms(controlCounter).Visible AndAlso Me.OwnerOfWaitDialog.OwnedForms(controlCounter).Name.ToLower <> "fdwaitform" Then
+                ' The array starts empty and grows by one slot per collected form.
+                ReDim Preserve Me._ownerOfWaitDialog_VisibleOwnedForms(Me._ownerOfWaitDialog_VisibleOwnedForms.Length)
+                Me._ownerOfWaitDialog_VisibleOwnedForms(Me._ownerOfWaitDialog_VisibleOwnedForms.Length - 1).ownedForm = Me.OwnerOfWaitDialog.OwnedForms(controlCounter)
+                Me._ownerOfWaitDialog_VisibleOwnedForms(Me._ownerOfWaitDialog_VisibleOwnedForms.Length - 1).topMost = Me.OwnerOfWaitDialog.OwnedForms(controlCounter).TopMost
+            End If
+        Next
+    End Sub
+
     Private Sub WaitUntilIsAlive(ByVal milliseconds As Integer)
         While Not Me.IsAlive
             Dim waitThread As Threading.Thread = Me._waitStandaloneThread
@@ -993,20 +1010,7 @@ Partial Public Class WaitStandaloneClass
                 ' list recorded by OwnerSetHide is used. Each collected form gets its own TopMost
                 ' reassigned, then is shown and raised.
                 If Not Me._ownerHide Then
-                    Me._ownerOfWaitDialog_VisibleOwnedForms = New OwnedForm() {}
-                End If
-
-                If Not Me.OwnerOfWaitDialog Is Nothing AndAlso Not Me._ownerHide Then
-                    For controlCounter As Int32 = 0 To Me.OwnerOfWaitDialog.OwnedForms.Length - 1
-                        If Me.OwnerOfWaitDialog.OwnedForms(controlCounter).Visible Then
-                            If Me.OwnerOfWaitDialog.OwnedForms(controlCounter).Name.ToLower <> "fdwaitform" Then
-                                ' The array starts empty and grows by one slot per collected form.
-                                ReDim Preserve Me._ownerOfWaitDialog_VisibleOwnedForms(Me._ownerOfWaitDialog_VisibleOwnedForms.Length)
-                                Me._ownerOfWaitDialog_VisibleOwnedForms(Me._ownerOfWaitDialog_VisibleOwnedForms.Length - 1).ownedForm = Me.OwnerOfWaitDialog.OwnedForms(controlCounter)
-                                Me._ownerOfWaitDialog_VisibleOwnedForms(Me._ownerOfWaitDialog_VisibleOwnedForms.Length - 1).topMost = Me.OwnerOfWaitDialog.OwnedForms(controlCounter).TopMost
-                            End If
-                        End If
-                    Next
+                    Me.OwnedFormsVisibleCollect()
                 End If
 
                 For controlCounter As Int32 = 0 To Me._ownerOfWaitDialog_VisibleOwnedForms.Length - 1
@@ -1040,13 +1044,8 @@ Partial Public Class WaitStandaloneClass
             ' never both. OwnerSetVisible undoes whichever was done.
             If Me._ownerHide Then
                 ' Nascondo le forms visibili disponibili dell'owner e poi faccio sparire anche la form owner
-                Me._ownerOfWaitDialog_VisibleOwnedForms = New OwnedForm() {}
+                Me.OwnedFormsVisibleCollect()
                 For controlCounter As Int32 = 0 To Me.OwnerOfWaitDialog.OwnedForms.Length - 1
-                    If Me.OwnerOfWaitDialog.OwnedForms(controlCounter).Visible AndAlso Me.OwnerOfWaitDialog.OwnedForms(controlCounter).Name.ToLower <> "fdwaitform" Then
-                        ReDim Preserve Me._ownerOfWaitDialog_VisibleOwnedForms(Me._ownerOfWaitDialog_VisibleOwnedForms.Length)
-                        Me._ownerOfWaitDialog_VisibleOwnedForms(Me._ownerOfWaitDialog_VisibleOwnedForms.Length - 1).ownedForm = Me.OwnerOfWaitDialog.OwnedForms(controlCounter)
-                        Me._ownerOfWaitDialog_VisibleOwnedForms(Me._ownerOfWaitDialog_VisibleOwnedForms.Length - 1).topMost = Me.OwnerOfWaitDialog.OwnedForms(controlCounter).TopMost
-                    End If
                     Me.OwnerOfWaitDialog.OwnedForms(controlCounter).Hide()
                 Next
                 Me.OwnerOfWaitDialog.Hide()

@@ -36,11 +36,8 @@ Friend Class FdLogForm
                 Try
                     Using sw As System.IO.StreamWriter = New System.IO.StreamWriter(sfdOutput.FileName)
                         sw.Write(txtOutput.Text)
-                        sw.Close()
                     End Using
-                Catch ex As System.IO.IOException
-                    FdMsgBox.ErrorWarning("Errore di salvataggio del file " & sfdOutput.FileName & vbCrLf & ex.Message, False)
-                Catch ex As System.UnauthorizedAccessException
+                Catch ex As Exception When TypeOf ex Is System.IO.IOException OrElse TypeOf ex Is System.UnauthorizedAccessException
                     FdMsgBox.ErrorWarning("Errore di salvataggio del file " & sfdOutput.FileName & vbCrLf & ex.Message, False)
                 End Try
             End If
