@@ -285,7 +285,7 @@ CREATE VIEW sys.index_columns AS
          ((i.indoption[k.ordinality - 1] & 1) <> 0)::int::sys.bit AS is_descending_key, (k.ordinality > i.indnkeyatts)::int::sys.bit AS is_included_column
   FROM sys.indexes x JOIN pg_index i ON i.indexrelid = x.pg_index_oid
   CROSS JOIN LATERAL unnest(i.indkey::int2[]) WITH ORDINALITY AS k(attnum, ordinality);
--- SQL Server 2000's catalog as 014's maintenance jobs read it: syscolumns joined with systypes on xtype,
+-- SQL Server 2000's catalog as 014's maintenance console reads it: syscolumns joined with systypes on xtype,
 -- sysindexes (indid 1 = the clustered index, here the primary key's) with sysindexkeys; ids as in the views above.
 CREATE VIEW sys.syscolumns AS
   SELECT name COLLATE sys.tsql_ci AS name, object_id AS id, system_type_id AS xtype, max_length AS length, precision AS xprec,

@@ -1,6 +1,6 @@
 /*
  * Stand-in for the screen-capture entry points that 006 calls through P/Invoke
- * (FdExtensionBaseForm.DesktopImage, CatturaPorzioneDiSchermoFullImageForm: SP13, UI28), built into
+ * (FdExtensionBaseForm.DesktopImage, CatturaPorzioneDiSchermoFullImageForm), built into
  * libVellelioWin32.so with user32.c and reached through Mono's dllmap (Vellelio.UI.dll.config):
  * - user32 GetDesktopWindow: the X root window; GetDC: a device context for it (the root window's id);
  *   ReleaseDC: nothing to free;
