@@ -339,9 +339,9 @@ Friend Class TdsWriter
             Case TdsType.MoneyN
                 If isNull Then U8(0) : Return
                 U8(8)
-                Dim cents = CLng(Math.Round(CDec(v) * 10000D))
-                I32(CInt(cents >> 32))
-                U32(CUInt(cents And &HFFFFFFFFL))
+                Dim tenThousandths = CLng(Math.Round(CDec(v) * 10000D))
+                I32(CInt(tenThousandths >> 32))
+                U32(CUInt(tenThousandths And &HFFFFFFFFL))
             Case TdsType.DateTimN
                 If isNull Then U8(0) : Return
                 Dim d = CDate(v)
