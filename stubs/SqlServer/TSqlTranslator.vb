@@ -618,8 +618,6 @@ Friend Class TSqlTranslator
         If v Is Nothing Then Throw New TSqlException(137, "Must declare the scalar variable """ & name & """.", 15, 2)
         Dim ref = AddParam(v.Type.ToPg(v.Value), v.Type.DbType)
         _varIndex(name) = _result.Params.Count
-        ' A text value needs a type where nothing around it gives one (SELECT @p).
-        If v.Type.DbType = NpgsqlDbType.Unknown Then Return ref
         Return ref
     End Function
 
