@@ -1516,7 +1516,7 @@ INSERT INTO [SearchXML] ([Utente], [UtilizzoDatabase], [NomeTabella], [Contesto]
 </ColumnConfigs></FdSearchConfiguration>')
 GO
 
--- The developer's layouts of 003 IndagineInformazioniSearchWithGroupForm (the enquiry, CU6), which reads the
+-- The developer's layouts of 003 IndagineInformazioniSearchWithGroupForm (the enquiry), which reads the
 -- list of customers or suppliers (FdSearchAndEditWithGroupsControl, context Indagine_Informazioni_Xxx) and that
 -- of their info records (context Indagine_Informazioni_Dettaglio_Xxx) down to that level: the account and its
 -- name; the kind of record and its value in whichever column its kind fills.
@@ -1658,7 +1658,7 @@ GO
 
 -- The developer's layouts of 008's lists that the forms read down to that level (use VellelioCommerce, the
 -- commerce programs that host them): the archives of SpoolSharePoint (SharepointSelectSpoolForm, context
--- Archiviazione SharePoint: where a report is archived, SP10) and the main list of the recipients' pickers
+-- Archiviazione SharePoint: where a report is archived) and the main list of the recipients' pickers
 -- (SelezioneDestinatariMailForm, context MailInvio; SelezioneDestinatariFaxForm, FaxInvio): the customers' and
 -- suppliers' addresses or fax numbers (Clienti, Fornitori: the name, the kind of record and its value) and
 -- Outlook's contacts (Outlook).
