@@ -1,7 +1,7 @@
 Imports Xunit
 
 ''' <summary>
-''' UI1: the application form base opens with its status bar (licence holder, server, user, work date,
+''' The application form base opens with its status bar (licence holder, server, user, work date,
 ''' language, lock keys) filled from Env.
 ''' </summary>
 Public Class BaseFormTests

@@ -4,7 +4,7 @@ Imports Vellelio.Data
 Imports Xunit
 
 ''' <summary>
-''' UI9: the header/detail search on OrologioFULL of the SQL Server stand-in (.ci/test), set up as 003 and
+''' The header/detail search on OrologioFULL of the SQL Server stand-in (.ci/test), set up as 003 and
 ''' 008 set theirs: shop groups in the header, the shops of the selected group in the detail.
 ''' </summary>
 Public Class HeaderDetailTests
@@ -89,7 +89,7 @@ Public Class HeaderDetailTests
 End Class
 
 ''' <summary>
-''' UI27: the configuration editor base form, as the search list's column editor (FdSearchControl settings
+''' The configuration editor base form, as the search list's column editor (FdSearchControl settings
 ''' menu, "Colonne") opens it: a column moved down with the toolbar arrow and one hidden, confirmed with OK.
 ''' </summary>
 Public Class ConfigEditorTests
@@ -147,7 +147,7 @@ Public Class ConfigEditorTests
 End Class
 
 ''' <summary>
-''' UI29: the tree editor over a table of nodes (as 003 hands it its groups): the children of the selected
+''' The tree editor over a table of nodes (as 003 hands it its groups): the children of the selected
 ''' node listed in order, moved, added, removed with their numbering kept, and the host's save called.
 ''' </summary>
 Public Class TreeEditorTests
@@ -236,7 +236,7 @@ Public Class TreeEditorTests
 End Class
 
 ''' <summary>
-''' UI30: a grid made of row controls, as a program derives it: the header, the rows shown at the start,
+''' A grid made of row controls, as a program derives it: the header, the rows shown at the start,
 ''' then a row inserted from a row's "+" and one removed from its "x", the others renumbered.
 ''' </summary>
 Public Class GridTests
@@ -310,7 +310,7 @@ Public Class GridTests
 
 End Class
 
-''' <summary>UI41: a file is seen as locked while another holder keeps it open without sharing.</summary>
+''' <summary>A file is seen as locked while another holder keeps it open without sharing.</summary>
 Public Class FileLockTests
 
     <Fact>
@@ -333,7 +333,7 @@ Public Class FileLockTests
 End Class
 
 ''' <summary>
-''' UI28: two rectangles of the screen captured from the status bar's work date panel ("Cattura schermo", several
+''' Two rectangles of the screen captured from the status bar's work date panel ("Cattura schermo", several
 ''' rectangles) over a red program form, on the Win32 stand-in's screen reader; they are stacked into one image.
 ''' </summary>
 Public Class ScreenCaptureTests

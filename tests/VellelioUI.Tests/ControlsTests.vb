@@ -4,7 +4,7 @@ Imports Vellelio.UI.Common
 Imports Xunit
 
 ''' <summary>
-''' UI10: what the data-entry controls make of what the user types (date shortcuts, decimals, times),
+''' What the data-entry controls make of what the user types (date shortcuts, decimals, times),
 ''' in the Italian culture the programs run in.
 ''' </summary>
 Public Class ControlsTests
@@ -105,7 +105,7 @@ Public Class ControlsTests
         End Using
     End Sub
 
-    ''' <summary>UI32: row fields to controls and back, and the rounding 009's timesheets use.</summary>
+    ''' <summary>Row fields to controls and back, and the rounding 009's timesheets use.</summary>
     <Fact>
     Public Sub RowFieldsMoveToControlsAndBack()
         Dim table As New DataTable

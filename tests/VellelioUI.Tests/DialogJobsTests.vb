@@ -4,8 +4,8 @@ Imports System.Threading
 Imports Xunit
 
 ''' <summary>
-''' The small dialogs of 006 opened as their callers open them and answered as a user would (UI14,
-''' UI17, UI18, UI19, UI22, UI23, UI25, UI31, UI38), in the Italian culture the programs run in.
+''' The small dialogs of 006 opened as their callers open them and answered as a user would,
+''' in the Italian culture the programs run in.
 ''' </summary>
 Public Class DialogJobsTests
     Implements IDisposable
@@ -22,7 +22,7 @@ Public Class DialogJobsTests
         Thread.CurrentThread.CurrentCulture = _culture
     End Sub
 
-    ''' <summary>UI14: OK closes the question with OK and the check box is read back.</summary>
+    ''' <summary>OK closes the question with OK and the check box is read back.</summary>
     <Fact>
     Public Sub QuestionFormAnswersOkWithItsCheckBox()
         Using question As New FdQuestionForm With {.FdMessage = "Sovrascrivere il file?"}
@@ -38,7 +38,7 @@ Public Class DialogJobsTests
     End Sub
 
     ''' <summary>
-    ''' UI17: a double click with no row selected warns and keeps the dialog open; a double click on a row
+    ''' A double click with no row selected warns and keeps the dialog open; a double click on a row
     ''' copies its format string (the pattern column of the date list) and closes with OK.
     ''' </summary>
     <Fact>
@@ -63,7 +63,7 @@ Public Class DialogJobsTests
     End Sub
 
     ''' <summary>
-    ''' UI18: the help panel of the status bar lists the program's guides of the working folder and
+    ''' The help panel of the status bar lists the program's guides of the working folder and
     ''' the form's own help file; the one double-clicked is handed on to be opened.
     ''' </summary>
     <Fact>
@@ -106,7 +106,7 @@ Public Class DialogJobsTests
     End Sub
 
     ''' <summary>
-    ''' UI19: the language panel opens the language dialog; a choice applies at once (Cancel goes
+    ''' The language panel opens the language dialog; a choice applies at once (Cancel goes
     ''' back to the language of the start), OK with "persistent" also stores it for the user.
     ''' </summary>
     <Fact>
@@ -159,7 +159,7 @@ Public Class DialogJobsTests
     End Sub
 
     ''' <summary>
-    ''' UI22: a double click on a date box opens the calendar on the box's date, its month grids showing
+    ''' A double click on a date box opens the calendar on the box's date, its month grids showing
     ''' their days (dark ink in the lower half of the first month); the day picked comes back into the
     ''' box, which is marked modified.
     ''' </summary>
@@ -198,7 +198,7 @@ Public Class DialogJobsTests
         End Try
     End Sub
 
-    ''' <summary>UI23: OK on an empty date warns and stays open, unless a null date is allowed.</summary>
+    ''' <summary>OK on an empty date warns and stays open, unless a null date is allowed.</summary>
     <Fact>
     Public Sub DateModifyFormRefusesAnEmptyDate()
         Using form As New FdDateModifyForm
@@ -222,7 +222,7 @@ Public Class DialogJobsTests
     End Sub
 
     ''' <summary>
-    ''' UI25: the data set viewer shows the table asked for, exports the data set to an Excel
+    ''' The data set viewer shows the table asked for, exports the data set to an Excel
     ''' workbook and the shown table to an Excel sheet, and Avanti returns True.
     ''' </summary>
     <Fact>
@@ -260,7 +260,7 @@ Public Class DialogJobsTests
     End Sub
 
     ''' <summary>
-    ''' UI25: "Adatta larghezza colonne" gives each column of the shown table the width of its widest
+    ''' "Adatta larghezza colonne" gives each column of the shown table the width of its widest
     ''' cell and a space, and shows the grid again.
     ''' </summary>
     <Fact>
@@ -293,7 +293,7 @@ Public Class DialogJobsTests
     End Sub
 
     ''' <summary>
-    ''' UI31: the middle button of a decimal box opens the calculator on the box's value; the result
+    ''' The middle button of a decimal box opens the calculator on the box's value; the result
     ''' comes back cut to the box's decimals.
     ''' </summary>
     <Fact>
@@ -320,7 +320,7 @@ Public Class DialogJobsTests
         End Try
     End Sub
 
-    ''' <summary>UI31: a power pressed after a pending addition raises the box's value, not zero.</summary>
+    ''' <summary>A power pressed after a pending addition raises the box's value, not zero.</summary>
     <Fact>
     Public Sub CalculatorRaisesToAPowerAfterAnAddition()
         Dim form As New Form
@@ -345,7 +345,7 @@ Public Class DialogJobsTests
     End Sub
 
     ''' <summary>
-    ''' UI38: a new mail is handed to the desktop's opener as its mailto: address, a web page as its http://
+    ''' A new mail is handed to the desktop's opener as its mailto: address, a web page as its http://
     ''' address; a page that can't be opened gives a warning and False.
     ''' </summary>
     <Fact>
@@ -371,7 +371,7 @@ Public Class DialogJobsTests
         End Using
     End Sub
 
-    ''' <summary>UI38: an ampersand and a line break of the subject and body reach the mail client inside their values.</summary>
+    ''' <summary>An ampersand and a line break of the subject and body reach the mail client inside their values.</summary>
     <Fact>
     Public Sub MailValuesKeepTheirAmpersandsAndLines()
         Dim searchPath = Environment.GetEnvironmentVariable("PATH")

@@ -3,7 +3,7 @@ Imports Xunit
 
 ''' <summary>
 ''' The dialogs and helpers of 006 that need no database, each opened as its callers open it and
-''' answered as a user would (UI11, UI12, UI13, UI24, UI26).
+''' answered as a user would.
 ''' </summary>
 Public Class DialogsTests
     Implements IDisposable
@@ -14,7 +14,7 @@ Public Class DialogsTests
         _messages.Dispose()
     End Sub
 
-    ''' <summary>UI26: the programming error dialog shows the message, the function and the stack.</summary>
+    ''' <summary>The programming error dialog shows the message, the function and the stack.</summary>
     <Fact>
     Public Sub ProgrammingErrorIsShown()
         Dim shown As String() = Nothing
@@ -37,7 +37,7 @@ Public Class DialogsTests
         Assert.Contains("ProgrammingErrorIsShown", shown(2))
     End Sub
 
-    ''' <summary>UI13: the wait dialog runs on its own thread, takes steps and messages and closes.</summary>
+    ''' <summary>The wait dialog runs on its own thread, takes steps and messages and closes.</summary>
     <Fact>
     Public Sub WaitDialogRunsOnItsOwnThread()
         Dim wait As New WaitStandaloneClass
@@ -58,7 +58,7 @@ Public Class DialogsTests
         Assert.False(wait.IsAlive)
     End Sub
 
-    ''' <summary>UI13: a call made on the wait dialog once it has been closed returns (it waited for the dialog for ever).</summary>
+    ''' <summary>A call made on the wait dialog once it has been closed returns (it waited for the dialog for ever).</summary>
     <Fact>
     Public Sub ACallAfterTheWaitDialogClosedReturns()
         Dim wait As New WaitStandaloneClass
@@ -69,7 +69,7 @@ Public Class DialogsTests
         Assert.False(wait.IsAlive)
     End Sub
 
-    ''' <summary>UI12: the touch keyboard writes what was typed on its keys into the control.</summary>
+    ''' <summary>The touch keyboard writes what was typed on its keys into the control.</summary>
     <Fact>
     Public Sub TouchKeyboardWritesTheTypedText()
         Dim box As New TextBox
@@ -90,7 +90,7 @@ Public Class DialogsTests
         End Using
     End Function
 
-    ''' <summary>UI24: the middle button of a text box opens the multiline editor, whose text comes back on OK.</summary>
+    ''' <summary>The middle button of a text box opens the multiline editor, whose text comes back on OK.</summary>
     <Fact>
     Public Sub MultilineEditorEditsTheTextOfABox()
         Dim form As New Form
@@ -113,7 +113,7 @@ Public Class DialogsTests
     End Sub
 
     ''' <summary>
-    ''' UI11: the MDI shell opens a form from its toolbar button, and with one instance allowed a
+    ''' The MDI shell opens a form from its toolbar button, and with one instance allowed a
     ''' second click brings back the same one.
     ''' </summary>
     <Fact>
@@ -136,7 +136,7 @@ Public Class DialogsTests
         End Try
     End Sub
 
-    ''' <summary>UI11: a form's button placed first, before the exit button, still opens that form by name.</summary>
+    ''' <summary>A form's button placed first, before the exit button, still opens that form by name.</summary>
     <Fact>
     Public Sub MdiShellOpensByNameAFormWhoseButtonIsFirst()
         Dim shell As New Vellelio.MDIEnv.FdMDIContainerForm

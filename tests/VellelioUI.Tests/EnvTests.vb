@@ -3,8 +3,8 @@ Imports Vellelio.Data
 Imports Xunit
 
 ''' <summary>
-''' The jobs of the application form base and of the shared helpers that work for the user of Env on
-''' the SelveLia and OrologioFULL databases of the SQL Server stand-in (UI2, UI20, UI33).
+''' What the application form base and the shared helpers do for the user of Env on
+''' the SelveLia and OrologioFULL databases of the SQL Server stand-in.
 ''' </summary>
 Public Class EnvTests
     Implements IDisposable
@@ -28,7 +28,7 @@ Public Class EnvTests
         Raise(form.stbMain, "OnPanelClick", New StatusBarPanelClickEventArgs(panel, MouseButtons.Left, 1, 0, 0))
     End Sub
 
-    ''' <summary>UI20: the work date chosen from the status bar becomes Env's and is kept in the user's row.</summary>
+    ''' <summary>The work date chosen from the status bar becomes Env's and is kept in the user's row.</summary>
     <Fact>
     Public Sub WorkdateIsChangedFromTheStatusBar()
         Dim form As New FdExtensionBaseForm
@@ -53,7 +53,7 @@ Public Class EnvTests
         End Try
     End Sub
 
-    ''' <summary>UI2: the fields saved from the status bar come back in the next opening of the form, for this user.</summary>
+    ''' <summary>The fields saved from the status bar come back in the next opening of the form, for this user.</summary>
     <Fact>
     Public Sub SavedFieldsComeBackAtTheNextOpening()
         Dim form As New SavedFieldsForm
@@ -80,7 +80,7 @@ Public Class EnvTests
     End Sub
 
     ''' <summary>
-    ''' UI33: a committed new row gets the user and time of its creation, a changed row those of its
+    ''' A committed new row gets the user and time of its creation, a changed row those of its
     ''' change, and the rows are read back from the database.
     ''' </summary>
     <Fact>

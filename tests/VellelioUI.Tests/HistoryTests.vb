@@ -2,7 +2,7 @@ Imports Vellelio.Data
 Imports Xunit
 
 ''' <summary>
-''' UI6: the record history a search opens (FdHistorySearchForm over the table's history copy in the
+''' The record history a search opens (FdHistorySearchForm over the table's history copy in the
 ''' database "catalog__Storico", for a table listed in VellelioTabelleStorico) and the log of the
 ''' searches' SQL (VellelioComandiSQL); and the commerce dataset holding VellelioTabelleStorico.
 ''' </summary>
@@ -11,7 +11,7 @@ Public Class HistoryTests
 
     Private ReadOnly _messages As New MessageBoxes
     Private ReadOnly _user As String = UseNewUser()
-    Private ReadOnly _gruppo As String = "UI6" & Guid.NewGuid.ToString("N").Substring(0, 10)
+    Private ReadOnly _gruppo As String = "Storico" & Guid.NewGuid.ToString("N").Substring(0, 10)
     Private ReadOnly _key As Integer = 4000000 + New Random().Next(100000)
     Private ReadOnly _form As New Form With {.Width = 900, .Height = 600}
     Private ReadOnly _search As New FdSearchControl With {.Dock = DockStyle.Fill}
@@ -50,7 +50,7 @@ Public Class HistoryTests
         End Try
         Scalar("OrologioFULL__Storico", "IF OBJECT_ID('Negozi__Storico') IS NULL CREATE TABLE Negozi__Storico (Negozio int NOT NULL, GruppoDiNegozi nvarchar(30) NOT NULL, Descrizione nvarchar(60) NOT NULL, __StoricoOperazione int NOT NULL, __StoricoUtente nvarchar(30) NULL, __StoricoData datetime NOT NULL)")
         For Each version In {New With {.Descrizione = "Centro vecchio", .Operazione = 1, .Data = Now.AddDays(-2)}, New With {.Descrizione = "Centro", .Operazione = 2, .Data = Now.AddDays(-1)}}
-            Scalar("OrologioFULL__Storico", "INSERT INTO Negozi__Storico VALUES (@0, @1, @2, @3, 'ui6', @4)", _key, _gruppo, version.Descrizione, version.Operazione, version.Data)
+            Scalar("OrologioFULL__Storico", "INSERT INTO Negozi__Storico VALUES (@0, @1, @2, @3, 'storico', @4)", _key, _gruppo, version.Descrizione, version.Operazione, version.Data)
         Next
         Scalar("OrologioFULL", "DELETE FROM VellelioTabelleStorico WHERE Tabella = 'Negozi'")
         Scalar("OrologioFULL", "INSERT INTO VellelioTabelleStorico (Tabella) VALUES ('Negozi')")
@@ -127,13 +127,13 @@ Public Class HistoryTests
 End Class
 
 ''' <summary>
-''' UI35: FdHistoryCommonClass drops the three history triggers of every user table and no other trigger.
+''' FdHistoryCommonClass drops the three history triggers of every user table and no other trigger.
 ''' </summary>
 Public Class HistoryTriggersTests
 
     <Fact>
     Public Sub TheHistoryTriggersOfEveryTableAreDropped()
-        Dim catalog = "UI35" & Guid.NewGuid.ToString("N").Substring(0, 10)
+        Dim catalog = "Trigger" & Guid.NewGuid.ToString("N").Substring(0, 10)
         Scalar("SelveLia", "CREATE DATABASE " & catalog)
         Try
             Scalar(catalog, "CREATE TABLE Ordini (Ordine int NOT NULL PRIMARY KEY, Descrizione nvarchar(60) NULL)")

@@ -2,7 +2,7 @@ Imports Vellelio.Data
 Imports Xunit
 
 ''' <summary>
-''' UI5: the search layout a user sets (columns shown, clicked in the columns editor) is kept in
+''' The search layout a user sets (columns shown, clicked in the columns editor) is kept in
 ''' SearchXML for the user, table and context, and the next use of the search form shows it (on Mono
 ''' the layout's columns are read from the list view through the Win32 stand-in's LVM_GETCOLUMN).
 ''' </summary>

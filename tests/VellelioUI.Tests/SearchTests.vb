@@ -4,7 +4,8 @@ Imports Vellelio.Data
 Imports Xunit
 
 ''' <summary>
-''' UI3, UI4, UI7 on table Negozi of OrologioFULL on the SQL Server stand-in that .ci/test starts
+''' The search with a filter, the list exported to CSV and the editor of a listed row, on table Negozi
+''' of OrologioFULL on the SQL Server stand-in that .ci/test starts
 ''' (VELLELIO_SQL_DATASOURCE, VELLELIO_SQL_USER, VELLELIO_SQL_PASSWORD): FdSearchControl on a form,
 ''' as the programs' search forms set it up (database, typed dataset, table, editor type).
 ''' </summary>
@@ -85,7 +86,7 @@ Public Class SearchTests
     End Sub
 
     ''' <summary>
-    ''' UI3: a loaded search named again (as 014's clipboard form does at each paste) refreshes and
+    ''' A loaded search named again (as 014's clipboard form does at each paste) refreshes and
     ''' searches, its rows' menu as it was (the items the first refresh removed are not removed again).
     ''' </summary>
     <Fact>
@@ -101,7 +102,7 @@ Public Class SearchTests
     <Fact>
     Public Sub ListIsExportedToCsv()
         _search.FdPerformSearch()
-        Dim folder = Path.Combine(Path.GetTempPath, "ui4-" & Guid.NewGuid.ToString("N"))
+        Dim folder = Path.Combine(Path.GetTempPath, "csv-" & Guid.NewGuid.ToString("N"))
         Directory.CreateDirectory(folder)
         Dim searchPath = Environment.GetEnvironmentVariable("PATH")
         Dim opener As New DialogJobsTests.Opener
@@ -133,7 +134,7 @@ Public Class SearchTests
         End Try
     End Sub
 
-    ''' <summary>UI3: a lone minus in a number field's scattered values is skipped, and the search still lists.</summary>
+    ''' <summary>A lone minus in a number field's scattered values is skipped, and the search still lists.</summary>
     <Fact>
     Public Sub NumberFieldWithALoneMinusStillSearches()
         Dim configuration As New FdSearchConfiguration
@@ -144,7 +145,7 @@ Public Class SearchTests
         Assert.Equal(3, _search.FdRowsCount)
     End Sub
 
-    ''' <summary>UI15: the maximum rows chosen in the settings menu limit the next search.</summary>
+    ''' <summary>The maximum rows chosen in the settings menu limit the next search.</summary>
     <Fact>
     Public Sub MaximumRowsLimitTheSearch()
         Using Answer(Of FdMaxRecordsForm)(
@@ -163,7 +164,7 @@ Public Class SearchTests
         Assert.Equal(2, _search.lsvSearchResults.Items.Count)
     End Sub
 
-    ''' <summary>UI16: with an automatic refresh the list shows, by itself, a row added meanwhile.</summary>
+    ''' <summary>With an automatic refresh the list shows, by itself, a row added meanwhile.</summary>
     <Fact>
     Public Sub AutomaticRefreshListsNewRows()
         _search.FdPerformSearch()
@@ -184,7 +185,7 @@ Public Class SearchTests
         Assert.Equal(4, _search.lsvSearchResults.Items.Count)
     End Sub
 
-    ''' <summary>UI3: two words in a field's 'contains' box, typed with two spaces between them, list the rows holding either.</summary>
+    ''' <summary>Two words in a field's 'contains' box, typed with two spaces between them, list the rows holding either.</summary>
     <Fact>
     Public Sub ContainsTwoWordsListsTheRowsOfEither()
         Dim config As New FdSearchConfiguration
@@ -196,7 +197,7 @@ Public Class SearchTests
         Assert.Equal({"Negozio 1", "Negozio 3"}, Enumerable.Range(0, _search.FdRowsCount).Select(Function(i) _search.FdRowAt(i)("Descrizione").ToString).OrderBy(Function(d) d))
     End Sub
 
-    ''' <summary>UI8: the modal search form returns the row the user selects and confirms.</summary>
+    ''' <summary>The modal search form returns the row the user selects and confirms.</summary>
     <Fact>
     Public Sub SearchFormReturnsTheSelectedRow()
         Using form As New FdSearchForm
