@@ -263,12 +263,12 @@ Optional ByVal useTempOrder As Boolean = False)
                 If Not _ambiguousDBColumns Is Nothing Then
                     For i As Int32 = 0 To _ambiguousDBColumns.Length - 1
                         sort = " " & sort & " "
-                        sort = CType(sort.Replace(",", " , "), String)
+                        sort = sort.Replace(",", " , ")
                         filtro = " " & filtro & " "
-                        sort = CType(sort.ToUpper.Replace(" " & _ambiguousDBColumns(i).ColumnNameOriginal.ToUpper.Trim & " ",
-                            " " & _ambiguousDBColumns(i).ColumnNameModified.ToUpper.Trim & " "), String)
-                        filtro = CType(Microsoft.VisualBasic.Strings.Replace(filtro, " " & _ambiguousDBColumns(i).ColumnNameOriginal.ToUpper.Trim & " ",
-                            " " & _ambiguousDBColumns(i).ColumnNameModified.ToUpper.Trim & " ", 1, -1, Microsoft.VisualBasic.CompareMethod.Text), String)
+                        sort = sort.ToUpper.Replace(" " & _ambiguousDBColumns(i).ColumnNameOriginal.ToUpper.Trim & " ",
+                            " " & _ambiguousDBColumns(i).ColumnNameModified.ToUpper.Trim & " ")
+                        filtro = Microsoft.VisualBasic.Strings.Replace(filtro, " " & _ambiguousDBColumns(i).ColumnNameOriginal.ToUpper.Trim & " ",
+                            " " & _ambiguousDBColumns(i).ColumnNameModified.ToUpper.Trim & " ", 1, -1, Microsoft.VisualBasic.CompareMethod.Text)
                     Next
                     sort = sort.Trim
                     filtro = filtro.Trim
@@ -316,10 +316,10 @@ Optional ByVal useTempOrder As Boolean = False)
                     For i As Int32 = 0 To _ambiguousDBColumns.Length - 1
                         sort = " " & sort & " "
                         filtro = " " & filtro & " "
-                        sort = CType(sort.ToUpper.Replace(" " & _ambiguousDBColumns(i).ColumnNameOriginal.ToUpper.Trim & " ",
-                            " " & _ambiguousDBColumns(i).ColumnNameModified.ToUpper.Trim & " "), String)
-                        filtro = CType(Microsoft.VisualBasic.Strings.Replace(filtro, " " & _ambiguousDBColumns(i).ColumnNameOriginal.ToUpper.Trim & " ",
-                            " " & _ambiguousDBColumns(i).ColumnNameModified.ToUpper.Trim & " ", 1, -1, Microsoft.VisualBasic.CompareMethod.Text), String)
+                        sort = sort.ToUpper.Replace(" " & _ambiguousDBColumns(i).ColumnNameOriginal.ToUpper.Trim & " ",
+                            " " & _ambiguousDBColumns(i).ColumnNameModified.ToUpper.Trim & " ")
+                        filtro = Microsoft.VisualBasic.Strings.Replace(filtro, " " & _ambiguousDBColumns(i).ColumnNameOriginal.ToUpper.Trim & " ",
+                            " " & _ambiguousDBColumns(i).ColumnNameModified.ToUpper.Trim & " ", 1, -1, Microsoft.VisualBasic.CompareMethod.Text)
 
                     Next
                     sort = sort.Trim

@@ -114,19 +114,19 @@ Public Class PopupManagementClass
     Dim applicazionePopup As String = ""
 
     If sonoInTest Then
-      If CType(Env.ProductRelease, vellelio.configuration.env.ProductReleaseEnum) = 310 Then
+      If Env.ProductRelease = vellelio.configuration.env.ProductReleaseEnum.VS2003 Then
         applicazionePopup = "Y:\Vellelio310.System\Applications\Vellelio310.PopUpNotifica\bin\Vellelio310.PopUpNotifica.exe"
-      ElseIf CType(Env.ProductRelease, vellelio.configuration.env.ProductReleaseEnum) = vellelio.configuration.env.ProductReleaseEnum.VS2015 Then
+      ElseIf Env.ProductRelease = vellelio.configuration.env.ProductReleaseEnum.VS2015 Then
         applicazionePopup = "Y:\Vellelio__2015.System\Applications\Vellelio.PopUpNotifica\bin\Vellelio.PopUpNotifica.exe"
       End If
     Else
       ' Outside test the helper is expected at CommonApplicationData\Vellelio\<MenuUI
       ' folder>\<exe>, and the folder name depends on the release.
       applicazionePopup = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "Vellelio")
-      If CType(Env.ProductRelease, vellelio.configuration.env.ProductReleaseEnum) = 310 Then
+      If Env.ProductRelease = vellelio.configuration.env.ProductReleaseEnum.VS2003 Then
         applicazionePopup = Path.Combine(applicazionePopup, "Vellelio310.MenuUI")
         applicazionePopup = Path.Combine(applicazionePopup, "Vellelio310.PopUpNotifica.exe")
-      ElseIf CType(Env.ProductRelease, vellelio.configuration.env.ProductReleaseEnum) = vellelio.configuration.env.ProductReleaseEnum.VS2015 Then
+      ElseIf Env.ProductRelease = vellelio.configuration.env.ProductReleaseEnum.VS2015 Then
         applicazionePopup = Path.Combine(applicazionePopup, "Vellelio.MenuUI")
         applicazionePopup = Path.Combine(applicazionePopup, "Vellelio.PopUpNotifica.exe")
       End If

@@ -1772,8 +1772,7 @@ Fine:
     Public Function ReadFromCurrentDirectory(ByVal tableName As String, Optional ByVal context As String = "") As FdSearchConfiguration
         ' The file name is table, underscore, context and ".xml" in the current directory. An
         ' empty context gives e.g. "Articoli_.xml".
-        Dim searchConfig As FdSearchConfiguration = FdSearchConfiguration.Read(tableName & "_" & context & ".xml")
-        Return searchConfig
+        Return FdSearchConfiguration.Read(tableName & "_" & context & ".xml")
     End Function
 
     Public Sub WriteToCurrentDirectory(ByVal tableName As String, ByVal config As FdSearchConfiguration, Optional ByVal context As String = "")
