@@ -105,7 +105,7 @@ Public Class SearchTests
         Dim folder = Path.Combine(Path.GetTempPath, "csv-" & Guid.NewGuid.ToString("N"))
         Directory.CreateDirectory(folder)
         Dim searchPath = Environment.GetEnvironmentVariable("PATH")
-        Dim opener As New DialogJobsTests.Opener
+        Dim opener As New SmallDialogsTests.Opener
         Try
             Dim export As New FdExportForm
             export.rdbCsv.Checked = True

@@ -7,7 +7,7 @@ Imports Xunit
 ''' The small dialogs of 006 opened as their callers open them and answered as a user would,
 ''' in the Italian culture the programs run in.
 ''' </summary>
-Public Class DialogJobsTests
+Public Class SmallDialogsTests
     Implements IDisposable
 
     Private ReadOnly _messages As New MessageBoxes
