@@ -3,7 +3,7 @@ Imports Vellelio.UI
 Imports Xunit
 
 ''' <summary>
-''' OR7-OR12: the archive screens of 010, opened as a user opens them: 009's "Gestione archivi"
+''' The archive screens of 010, opened as a user opens them: 009's "Gestione archivi"
 ''' (MainForm), the archive's button (X.Lancio: the search form with ShowDialog). In it the user adds a
 ''' row (saved with no warning, the editor closed), adds it again (refused, the editor cancelled),
 ''' lists the rows, modifies a row that was there and deletes the one added.
@@ -190,7 +190,7 @@ Public Class ArchiviTests
     End Sub
 
     ''' <summary>
-    ''' UI5 on 010's shop search: a column hidden in the columns editor stays hidden when the screen
+    ''' The saved search layout, on 010's shop search: a column hidden in the columns editor stays hidden when the screen
     ''' is opened again (its layout kept in SearchXML at closing, read back at loading).
     ''' </summary>
     <Fact>

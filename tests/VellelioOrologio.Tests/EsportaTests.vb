@@ -3,7 +3,7 @@ Imports Vellelio.Orologio.GestionePresenze
 Imports Xunit
 
 ''' <summary>
-''' OR6: raw punches of 009 (EsportaTimbratureGrezzeForm, from its button): a filter is required; the chosen punches
+''' Raw punches of 009 (EsportaTimbratureGrezzeForm, from its button): a filter is required; the chosen punches
 ''' are marked exported with the date asked (InserimentoDataMarcaturaForm), the others stay not
 ''' exported (Estratta 01/01/2000).
 ''' </summary>

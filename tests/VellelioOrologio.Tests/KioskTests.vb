@@ -1,7 +1,7 @@
 Imports Xunit
 
 ''' <summary>
-''' OR1: clocking in and out at the shop kiosk (011 TimbratureForm) with an iButton key on the reader
+''' Clocking in and out at the shop kiosk (011 TimbratureForm) with an iButton key on the reader
 ''' stand-in. The kiosk runs as a process of its own behind the licence (StartProgram "kiosk": 011's
 ''' Main from the read connection file on), on a shop of its own with its reader, a person and the key.
 ''' </summary>

@@ -1,7 +1,7 @@
 Imports Xunit
 
 ''' <summary>
-''' OR16: 009 and 011 started as processes (StartProgram "009"/"011": their own Main) in a
+''' 009 and 011 started as processes (StartProgram "009"/"011": their own Main) in a
 ''' folder without licence file stop at the licence question; declining it ends them with the exit
 ''' code the code gives (Environment.Exit(-1), 255 as a process exit status). Accepting it imports the
 ''' file picked (FunzioniSharedClass.ImportazioneDellaLicenza), which refuses a file that is no licence.

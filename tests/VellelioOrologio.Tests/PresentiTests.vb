@@ -2,7 +2,7 @@ Imports Vellelio.Orologio.Library
 Imports Xunit
 
 ''' <summary>
-''' OR2, OR3: who is present (010 PresentiForm), from the shop kiosk (today, its own shop, in the layout that
+''' Who is present (010 PresentiForm), from the shop kiosk (today, its own shop, in the layout that
 ''' 011 ships beside its exe, copied beside the tests) and from the office (shop groups and a date range);
 ''' green = in, orange ("Rosso") = left.
 ''' </summary>

@@ -5,7 +5,7 @@ Imports Vellelio.Orologio.GestionePresenze
 Imports Xunit
 
 ''' <summary>
-''' OR4, OR5: the daily and monthly punch printouts of 009 (GestioneTimbratureForm): a shop group,
+''' The daily and monthly punch printouts of 009 (GestioneTimbratureForm): a shop group,
 ''' its shop and a person are chosen as the user does, "Visualizza" builds the report, and its data
 ''' is read back from the report stand-in (the .rpt export holds the data set as XML).
 ''' </summary>

@@ -4,7 +4,7 @@ Imports Vellelio.Orologio.Library
 Imports Xunit
 
 ''' <summary>
-''' OR13, OR14, OR15: the codes a helper program sends to 010's RiceviCodici... window, the
+''' The codes a helper program sends to 010's RiceviCodici... window, the
 ''' workstation users of 010 (UtentiSearchForm, NuovoUtenteForm) and the change of the own SQL
 ''' password (CambioPasswordForm, which ends the program: run as StartProgram "password").
 ''' </summary>
