@@ -9,20 +9,20 @@ Public Class FunzioniSharedComuniGiornalieraMensileClass
     Dim datiElaborati As New ElaborazioneComuneDataSet
     Dim vettoreEntrate() As Date = {}
     Dim vettoreUscite() As Date = {}
-    Dim numeroTimbrateEntrate, numeroTimbrateUscite, minTimbrate, maxTimbrate, contatore, numeroRecordDaCreare, indice, numRecordDaCreare As Integer
+    Dim numeroTimbrateEntrate, numeroTimbrateUscite, minTimbrate, maxTimbrate, contatore, colonnaNelRigo, indice, numRecordDaCreare As Integer
 
     Dim vettoreAggiuntivo() As ElaborazioneComuneDataSet.TimbratureRow = {}
 
     Dim nrTimbrate As Integer
 
-    Dim elaborazioneComuneDataRowTemp As ElaborazioneComuneDataSet.TimbratureRow
+    Dim primaRiga As ElaborazioneComuneDataSet.TimbratureRow
     Dim pos1, i As Integer
 
     'creo il primo rigo
-    elaborazioneComuneDataRowTemp = datiElaborati.Timbrature.NewTimbratureRow
+    primaRiga = datiElaborati.Timbrature.NewTimbratureRow
     ' This first row holds slots 1 to 6 and the Errore flag. Later rows only take punches from the
     ' seventh onward.
-    datiElaborati.Timbrature.AddTimbratureRow(elaborazioneComuneDataRowTemp)
+    datiElaborati.Timbrature.AddTimbratureRow(primaRiga)
 
     'inizializzo le variabili
     contatore = 0
@@ -48,26 +48,26 @@ Public Class FunzioniSharedComuniGiornalieraMensileClass
       ReDim Preserve vettoreEntrate(numeroTimbrateEntrate - 1)
       ReDim Preserve vettoreUscite(numeroTimbrateUscite - 1)
 
-      ' Despite the names, minTimbrate takes the larger count and maxTimbrate the smaller.
+      ' maxTimbrate takes the larger count and minTimbrate the smaller.
       If numeroTimbrateEntrate >= numeroTimbrateUscite Then
-        minTimbrate = numeroTimbrateEntrate
-        maxTimbrate = numeroTimbrateUscite
-      Else
-        minTimbrate = numeroTimbrateUscite
         maxTimbrate = numeroTimbrateEntrate
+        minTimbrate = numeroTimbrateUscite
+      Else
+        maxTimbrate = numeroTimbrateUscite
+        minTimbrate = numeroTimbrateEntrate
       End If
 
       'ricavo il numero dei record aggiuntivi (1 record aggiuntivo ogni 6 timbrate) (-1 poichè a seconda degli indici che partono da 0 e da 1);
-      minTimbrate = MathClass.Arrotonda((minTimbrate - 1) / 6, 0, 0)
+      maxTimbrate = MathClass.Arrotonda((maxTimbrate - 1) / 6, 0, 0)
 
 
       'ridimensiono il vettore del numero di righe aggiuntivi;
-      If minTimbrate >= 1 Then
+      If maxTimbrate >= 1 Then
         ' The fill loops put punch k (1-based) in row (k - 1) \ 6, so the extra rows must cover
         ' that index. For example, 13 entries use rows 0 to 2, two of them extra.
-        ReDim Preserve vettoreAggiuntivo(minTimbrate - 1)
+        ReDim Preserve vettoreAggiuntivo(maxTimbrate - 1)
 
-        For numRecordDaCreare = 0 To minTimbrate - 1
+        For numRecordDaCreare = 0 To maxTimbrate - 1
           vettoreAggiuntivo(numRecordDaCreare) = datiElaborati.Timbrature.NewTimbratureRow
           datiElaborati.Timbrature.AddTimbratureRow(vettoreAggiuntivo(numRecordDaCreare))
         Next
@@ -90,7 +90,7 @@ Public Class FunzioniSharedComuniGiornalieraMensileClass
             nrTimbrate = 1
           End If
           If contatore = 0 Then
-            elaborazioneComuneDataRowTemp("Entrata" & nrTimbrate) = CDate(vettoreTimbratureGiornaliere(i)("DataOra")).ToString("HH:mm")
+            primaRiga("Entrata" & nrTimbrate) = CDate(vettoreTimbratureGiornaliere(i)("DataOra")).ToString("HH:mm")
           Else
             vettoreAggiuntivo(contatore - 1)("Entrata" & nrTimbrate) = CDate(vettoreTimbratureGiornaliere(i)("DataOra")).ToString("HH:mm")
           End If
@@ -115,7 +115,7 @@ Public Class FunzioniSharedComuniGiornalieraMensileClass
             nrTimbrate = 1
           End If
           If contatore = 0 Then
-            elaborazioneComuneDataRowTemp("Uscita" & nrTimbrate) = CDate(vettoreTimbratureGiornaliere(i)("DataOra")).ToString("HH:mm")
+            primaRiga("Uscita" & nrTimbrate) = CDate(vettoreTimbratureGiornaliere(i)("DataOra")).ToString("HH:mm")
           Else
             vettoreAggiuntivo(contatore - 1)("Uscita" & nrTimbrate) = CDate(vettoreTimbratureGiornaliere(i)("DataOra")).ToString("HH:mm")
           End If
@@ -126,9 +126,9 @@ Public Class FunzioniSharedComuniGiornalieraMensileClass
     End If
 
     'controllo che ogni entrata abbia la sua uscita
-    elaborazioneComuneDataRowTemp.Errore = False
+    primaRiga.Errore = False
     If vettoreUscite.Length <> vettoreEntrate.Length Then
-      elaborazioneComuneDataRowTemp.Errore = True
+      primaRiga.Errore = True
     End If
 
     If vettoreEntrate.Length > vettoreUscite.Length Then
@@ -138,8 +138,8 @@ Public Class FunzioniSharedComuniGiornalieraMensileClass
         ' get ":" and the MANCA colour.
         contatore = MathClass.Arrotonda(i / 6, 0, 0)
         If contatore = 0 Then
-          elaborazioneComuneDataRowTemp("ColoreU" & (i + 1).ToString) = Globale.ColoriSuReportEnum.MANCA.ToString
-          elaborazioneComuneDataRowTemp("Uscita" & (i + 1).ToString) = ":"
+          primaRiga("ColoreU" & (i + 1).ToString) = Globale.ColoriSuReportEnum.MANCA.ToString
+          primaRiga("Uscita" & (i + 1).ToString) = ":"
         Else
           vettoreAggiuntivo(contatore - 1)("ColoreU" & (i + 1 - contatore * 6).ToString) = Globale.ColoriSuReportEnum.MANCA.ToString
           vettoreAggiuntivo(contatore - 1)("Uscita" & (i + 1 - contatore * 6).ToString) = ":"
@@ -151,8 +151,8 @@ Public Class FunzioniSharedComuniGiornalieraMensileClass
         For i = vettoreEntrate.Length To vettoreUscite.Length - 1
           contatore = MathClass.Arrotonda(i / 6, 0, 0)
           If contatore = 0 Then
-            elaborazioneComuneDataRowTemp("ColoreE" & (i + 1).ToString) = Globale.ColoriSuReportEnum.MANCA.ToString
-            elaborazioneComuneDataRowTemp("Entrata" & (i + 1).ToString) = ":"
+            primaRiga("ColoreE" & (i + 1).ToString) = Globale.ColoriSuReportEnum.MANCA.ToString
+            primaRiga("Entrata" & (i + 1).ToString) = ":"
           Else
             vettoreAggiuntivo(contatore - 1)("ColoreE" & (i + 1 - contatore * 6).ToString) = Globale.ColoriSuReportEnum.MANCA.ToString
             vettoreAggiuntivo(contatore - 1)("Entrata" & (i + 1 - contatore * 6).ToString) = ":"
@@ -163,18 +163,18 @@ Public Class FunzioniSharedComuniGiornalieraMensileClass
     End If
 
     'segnalo le uscite inferiori all'entrata corrispondente
-    For indice = 0 To maxTimbrate - 1
+    For indice = 0 To minTimbrate - 1
       If vettoreUscite(indice) < vettoreEntrate(indice) Then
         contatore = MathClass.Arrotonda(indice / 6, 0, 0)
-        ' Here numeroRecordDaCreare holds the column 1 to 6 within the row, not a number of rows.
-        numeroRecordDaCreare = indice + 1 - (contatore * 6)
+        ' The column 1 to 6 within the row.
+        colonnaNelRigo = indice + 1 - (contatore * 6)
 
         If contatore = 0 Then
-          elaborazioneComuneDataRowTemp("ColoreU" & numeroRecordDaCreare.ToString) = Globale.ColoriSuReportEnum.USCITAINFERIORE.ToString
-          elaborazioneComuneDataRowTemp("ColoreE" & numeroRecordDaCreare.ToString) = Globale.ColoriSuReportEnum.USCITAINFERIORE.ToString
+          primaRiga("ColoreU" & colonnaNelRigo.ToString) = Globale.ColoriSuReportEnum.USCITAINFERIORE.ToString
+          primaRiga("ColoreE" & colonnaNelRigo.ToString) = Globale.ColoriSuReportEnum.USCITAINFERIORE.ToString
         Else
-          vettoreAggiuntivo(contatore - 1)("ColoreU" & numeroRecordDaCreare.ToString) = Globale.ColoriSuReportEnum.USCITAINFERIORE.ToString
-          vettoreAggiuntivo(contatore - 1)("ColoreE" & numeroRecordDaCreare.ToString) = Globale.ColoriSuReportEnum.USCITAINFERIORE.ToString
+          vettoreAggiuntivo(contatore - 1)("ColoreU" & colonnaNelRigo.ToString) = Globale.ColoriSuReportEnum.USCITAINFERIORE.ToString
+          vettoreAggiuntivo(contatore - 1)("ColoreE" & colonnaNelRigo.ToString) = Globale.ColoriSuReportEnum.USCITAINFERIORE.ToString
         End If
 
       End If
