@@ -321,7 +321,7 @@ Public Class PresentiForm
 
 #End Region
 
-    Private Sub btnVisualizza_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTimer.Click
+    Private Sub btnTimer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTimer.Click
         ' The button text is the timer's on/off state.
         If btnTimer.Text = timerAggiornamentoStartText Then
             ' The refresh period must be 30 to 900 seconds.

@@ -4,7 +4,7 @@ Public Class RiceviCodiciDalLettoreDaAltraApplicazioneForm
 
     Public Argomenti As String
 
-    Private WithEvents BS As New AltraApplicazioneCodificaDecodificaStringaPerInvio
+    Private WithEvents Decodifica As New AltraApplicazioneCodificaDecodificaStringaPerInvio
     Private WithEvents timer As New Timer
     Private WithEvents timerAvvioBottone As New Timer
 
@@ -43,14 +43,14 @@ Public Class RiceviCodiciDalLettoreDaAltraApplicazioneForm
             Case 1024
 
                 ' 1024 is WM_USER, the message the helper uses to send codes.
-                BS.BuildString(m.LParam)
+                Decodifica.BuildString(m.LParam)
             Case Else
                 ' Qualsiasi altro messaggio, lo passo in base  
                 MyBase.WndProc(m)
         End Select
     End Sub
 
-    Private Sub SB_StringOK(Result As String) Handles BS.StringOK
+    Private Sub Decodifica_StringOK(Result As String) Handles Decodifica.StringOK
         Me.txtTestoRicevente.AppendText(Result & vbCrLf)
     End Sub
 

@@ -27,7 +27,7 @@ Public Class UtentiSearchForm
         Vellelio.UI.Common.Base.WriteToDocumentsAndSettings(cntSearchUtenti, cntSearchUtenti.FdTableName, _contesto, "", False, False)
     End Sub
 
-    Private Sub cntSearchPresenti_FdCancelRequested(ByVal sender As Object, ByVal e As System.EventArgs) Handles cntSearchUtenti.FdCancelRequested
+    Private Sub cntSearchUtenti_FdCancelRequested(ByVal sender As Object, ByVal e As System.EventArgs) Handles cntSearchUtenti.FdCancelRequested
         Me.Close()
     End Sub
 
