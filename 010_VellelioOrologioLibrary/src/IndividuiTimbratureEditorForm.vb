@@ -401,19 +401,19 @@ Public Class IndividuiTimbratureEditorForm
     Protected Overrides Sub FdSetDefaults()
         ' The table is expected to be the typed vwIndividuiTimbrature table; any other table type
         ' fails this assignment.
-        Dim tDataRow As DB.FdDataset.vwIndividuiTimbratureDataTable
+        Dim tabella As DB.FdDataset.vwIndividuiTimbratureDataTable
 
-        tDataRow = FdDataset.Tables(FdTableName)
+        tabella = FdDataset.Tables(FdTableName)
 
         'enum entrata/uscita
         Common.Base.ComboBoxBindToEnum(Me.cmbEntrataUscita, GetType(IndividuiTimbrature.EntrataUscitaEnum), Common.Base.ComboBoxEnumBindType.BindToName, False)
         ' The default direction is the first column of the first enum item. With an empty list,
         ' the column keeps its previous default.
         If Me.cmbEntrataUscita.Items.Count > 0 Then
-            tDataRow.Columns(_dbOrologio.vwIndividuiTimbrature.EntrataUscitaColumn.ColumnName).DefaultValue = DirectCast(Me.cmbEntrataUscita.Items(0), DataRowView).Row(0)
+            tabella.Columns(_dbOrologio.vwIndividuiTimbrature.EntrataUscitaColumn.ColumnName).DefaultValue = DirectCast(Me.cmbEntrataUscita.Items(0), DataRowView).Row(0)
         End If
 
-        tDataRow.Columns(_dbOrologio.vwIndividuiTimbrature.TickColumn.ColumnName).DefaultValue = Now.Ticks
+        tabella.Columns(_dbOrologio.vwIndividuiTimbrature.TickColumn.ColumnName).DefaultValue = Now.Ticks
     End Sub
 
     Protected Overrides Sub FdInitialize()

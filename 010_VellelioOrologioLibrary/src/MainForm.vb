@@ -56,11 +56,11 @@ Public Class MainForm
     End Sub
 
     Private Sub btnUtenti_Click(sender As System.Object, e As System.EventArgs) Handles btnUtenti.Click
-        Dim TrmForm As UtentiSearchForm = New UtentiSearchForm
+        Dim frmUtenti As UtentiSearchForm = New UtentiSearchForm
 
         ' Passing Me makes this menu the owner and blocks here until the search form closes.
-        TrmForm.ShowDialog(Me)
-        TrmForm.Dispose()
+        frmUtenti.ShowDialog(Me)
+        frmUtenti.Dispose()
     End Sub
 
     Private Sub btnCambiaPassword_Click(sender As System.Object, e As System.EventArgs) Handles btnCambiaPassword.Click
