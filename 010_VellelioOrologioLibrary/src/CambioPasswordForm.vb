@@ -18,16 +18,16 @@ Public Class CambioPasswordForm
             Exit Sub
         End If
         Dim Lunghezza As Integer
-        Dim InizioPassword As Integer = Globale.db.Database.ConnectionString.ToUpper().IndexOf("USER ID=")
-        If InizioPassword = -1 Then
+        Dim InizioUtente As Integer = Globale.db.Database.ConnectionString.ToUpper().IndexOf("USER ID=")
+        If InizioUtente = -1 Then
             Interaction.MsgBox("La stringa di connessione non contiene un utente", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
-        Lunghezza = Globale.db.Database.ConnectionString.ToUpper().Substring(InizioPassword).IndexOf(";")
-        If Lunghezza = -1 Then Lunghezza = Globale.db.Database.ConnectionString.Length - InizioPassword
+        Lunghezza = Globale.db.Database.ConnectionString.ToUpper().Substring(InizioUtente).IndexOf(";")
+        If Lunghezza = -1 Then Lunghezza = Globale.db.Database.ConnectionString.Length - InizioUtente
         ' The name starts 8 characters after "USER ID=" and ends at the next semicolon or at the end of the string, so "User
         ' ID=sa;" gives Lunghezza 10 and the name "sa".
-        Dim User As String = Globale.db.Database.ConnectionString.Substring(InizioPassword + 8, Lunghezza - 8)
+        Dim User As String = Globale.db.Database.ConnectionString.Substring(InizioUtente + 8, Lunghezza - 8)
         Dim q As Data.FdNonQuery = New Data.FdNonQuery(Globale.db.Database, 30)
         ' Doubling "]" keeps the login name inside the bracketed identifier.
         q.CommandText = "ALTER LOGIN [" & User.Replace("]", "]]") & "] WITH PASSWORD=" & Shortcut.TraApici(Me.txtNuovaPassword.Text, "'", "'", True)
