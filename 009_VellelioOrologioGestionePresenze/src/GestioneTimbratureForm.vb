@@ -423,7 +423,7 @@ Public Class GestioneTimbratureForm
             aMsg = "Impossibile creare il report richiesto" + Shortcut.CrLfDoppio
             aMsg = aMsg + "La possibile causa è il raggiungimento del limite impostato sul registro di configurazione (Regedit)" + Shortcut.CrLfDoppio
             aMsg = aMsg + "Provare ad impostare a 0 (zero) la seguente chiave di registro:" + Shortcut.CrLf
-            aMsg = aMsg + "HKEY_LOCAL_MACHINE\SOFTWARE\SAP BusinessObjects\Crystal Reports for .NET Framework 4.0\Report Application Server\Server\PrintJobLimit"
+            aMsg = aMsg + Globale.ChiaveDaModificarePerLimiteDiCrystal
             MsgBox.Warning(Me, aMsg)
         End Try
 
@@ -627,7 +627,7 @@ Public Class GestioneTimbratureForm
             aMsg = "Impossibile creare il report richiesto" + Shortcut.CrLfDoppio
             aMsg = aMsg + "La possibile causa è il raggiungimento del limite impostato sul registro di configurazione (Regedit)" + Shortcut.CrLfDoppio
             aMsg = aMsg + "Provare ad impostare a 0 (zero) la seguente chiave di registro:" + Shortcut.CrLf
-            aMsg = aMsg + "HKEY_LOCAL_MACHINE\SOFTWARE\SAP BusinessObjects\Crystal Reports for .NET Framework 4.0\Report Application Server\Server\PrintJobLimit"
+            aMsg = aMsg + Globale.ChiaveDaModificarePerLimiteDiCrystal
             MsgBox.Warning(Me, aMsg)
         End Try
     End Sub
