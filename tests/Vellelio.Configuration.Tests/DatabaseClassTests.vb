@@ -2,7 +2,7 @@ Imports System.IO
 Imports Xunit
 
 ''' <summary>
-''' CF8, CF9, CF6, CF20: the databases of the current user and execution environment, from the
+''' The databases of the current user and execution environment, its working date and the databases' availability, from the
 ''' configuration rows of SelveLia on the SQL Server stand-in, read as Env.Initialize reads them (user
 ''' settings, then the user's environments).
 ''' </summary>
@@ -22,25 +22,25 @@ Public Class DatabaseClassTests
 
     <Fact>
     Public Sub MnemonicGivesTheConnectionStringStoredForTheUsersEnvironment()
-        ' User cf8 in two environments: CF8 (in use) and CF8Prova, each with its own mnemonic for the
+        ' User mnemonici in two environments: Mnemonici (in use) and MnemoniciProva, each with its own mnemonic for the
         ' database use VellelioOrologio.
-        Execute("SelveLia", "DELETE FROM CfgNomiUtenti_AmbientiDiEsecuzione WHERE NomeUtente = @0", "cf8")
-        AddUserEnvironment("cf8", "CF8", "CF8Orologio", "VellelioOrologio", "OrologioFULL", True)
-        AddUserEnvironment("cf8", "CF8Prova", "CF8Prova", "VellelioOrologio", "Prova", False)
+        Execute("SelveLia", "DELETE FROM CfgNomiUtenti_AmbientiDiEsecuzione WHERE NomeUtente = @0", "mnemonici")
+        AddUserEnvironment("mnemonici", "Mnemonici", "MnemoniciOrologio", "VellelioOrologio", "OrologioFULL", True)
+        AddUserEnvironment("mnemonici", "MnemoniciProva", "MnemoniciProva", "VellelioOrologio", "Prova", False)
 
-        Dim folder = LoadUser("cf8")
+        Dim folder = LoadUser("mnemonici")
         Try
 
-            Assert.Equal({"CF8", "CF8Prova"}, Env.User.ActiveExecutionEnvironments.Select(Function(e) e.Name).OrderBy(Function(n) n))
-            Assert.Equal("CF8", Env.User.CurrentExecutionEnvironment.Name)
-            Assert.Equal("CF8Orologio", DatabaseClass.GetDBName("VellelioOrologio"))
+            Assert.Equal({"Mnemonici", "MnemoniciProva"}, Env.User.ActiveExecutionEnvironments.Select(Function(e) e.Name).OrderBy(Function(n) n))
+            Assert.Equal("Mnemonici", Env.User.CurrentExecutionEnvironment.Name)
+            Assert.Equal("MnemoniciOrologio", DatabaseClass.GetDBName("VellelioOrologio"))
             ' The string stored for the mnemonic, with the SQL login of the settings in place of
             ' integrated security.
             Assert.Equal("Provider=SQLOLEDB.1;User ID=" & Setting("VELLELIO_SQL_USER") & ";Password=" & Setting("VELLELIO_SQL_PASSWORD") &
-                         ";Persist Security Info=True;Initial Catalog=OrologioFULL;Data Source=" & Setting("VELLELIO_SQL_DATASOURCE"), DatabaseClass.GetConnectionString("CF8Orologio"))
+                         ";Persist Security Info=True;Initial Catalog=OrologioFULL;Data Source=" & Setting("VELLELIO_SQL_DATASOURCE"), DatabaseClass.GetConnectionString("MnemoniciOrologio"))
             ' A mnemonic of another of the user's environments is not served.
-            Assert.Equal("", DatabaseClass.GetConnectionString("CF8Prova"))
-            Assert.Equal("OrologioFULL", DatabaseClass.GetDBNameRealOnServer("CF8Orologio"))
+            Assert.Equal("", DatabaseClass.GetConnectionString("MnemoniciProva"))
+            Assert.Equal("OrologioFULL", DatabaseClass.GetDBNameRealOnServer("MnemoniciOrologio"))
         Finally
             Env.Reset()
             DatabaseClass.databasesForExecutionEnvironmentInUse_Loaded = False
@@ -50,12 +50,12 @@ Public Class DatabaseClassTests
 
     <Fact>
     Public Sub MnemonicIsConfiguredBeforeAnyOtherLookup()
-        AddUserEnvironment("cf9", "CF9", "CF9Orologio", "VellelioOrologio", "OrologioFULL", True)
-        Dim folder = LoadUser("cf9")
+        AddUserEnvironment("configurato", "Configurato", "ConfiguratoOrologio", "VellelioOrologio", "OrologioFULL", True)
+        Dim folder = LoadUser("configurato")
         Try
             ' The first lookup of the program asks whether the mnemonic is configured.
-            Assert.True(DatabaseClass.IsConfigured("CF9Orologio"))
-            Assert.False(DatabaseClass.IsConfigured("CF9Altro"))
+            Assert.True(DatabaseClass.IsConfigured("ConfiguratoOrologio"))
+            Assert.False(DatabaseClass.IsConfigured("ConfiguratoAltro"))
         Finally
             Env.Reset()
             DatabaseClass.databasesForExecutionEnvironmentInUse_Loaded = False
@@ -65,8 +65,8 @@ Public Class DatabaseClassTests
 
     <Fact>
     Public Sub WorkdateChangeIsKeptForTheUsersEnvironment()
-        AddUserEnvironment("cf6", "CF6", "CF6Orologio", "VellelioOrologio", "OrologioFULL", True)
-        Dim folder = LoadUser("cf6")
+        AddUserEnvironment("datalavoro", "DataLavoro", "DataLavoroOrologio", "VellelioOrologio", "OrologioFULL", True)
+        Dim folder = LoadUser("datalavoro")
         Dim raised As Boolean = False
         Dim handler As Configuration.Env.WorkdateChangedEventHandler = Sub(sender, e) raised = True
         AddHandler Env.WorkdateChanged, handler
@@ -77,7 +77,7 @@ Public Class DatabaseClassTests
             Assert.Equal(New Date(2024, 3, 15), Env.Workdate)
             Assert.True(Env.WorkdateManual)
             Dim row As New SelveLia.DB.FdCfgNomiUtenti_AmbientiDiEsecuzione(Env.ConfigurationDatabase, New SelveLia.DB.FdDataset().CfgNomiUtenti_AmbientiDiEsecuzione)
-            Assert.True(row.Read("cf6", "CF6"))
+            Assert.True(row.Read("datalavoro", "DataLavoro"))
             Assert.Equal(New Date(2024, 3, 15), row.Row.WorkDate)
             Assert.True(row.Row.WorkDateManual)
             ' The SQL literal of a date in the default format.

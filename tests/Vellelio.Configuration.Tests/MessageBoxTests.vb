@@ -4,7 +4,7 @@ Imports Xunit
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' CF15: the message boxes of MsgBox and MsgBox_Fatto open under Xvfb and give back the button pressed.
+''' The message boxes of MsgBox and MsgBox_Fatto open under Xvfb and give back the button pressed.
 ''' </summary>
 Public Class MessageBoxTests
 

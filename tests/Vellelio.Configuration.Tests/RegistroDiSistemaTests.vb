@@ -1,7 +1,7 @@
 Imports Xunit
 
 ''' <summary>
-''' CF18: the registry helpers (Env.Initialize reads and deletes a value of HKCU with them) on Mono's registry.
+''' The registry helpers (Env.Initialize reads and deletes a value of HKCU with them) on Mono's registry.
 ''' </summary>
 Public Class RegistroDiSistemaTests
 

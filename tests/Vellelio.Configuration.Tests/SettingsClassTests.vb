@@ -2,13 +2,13 @@ Imports System.IO
 Imports Xunit
 
 ''' <summary>
-''' CF10: the per-user settings file.
+''' The per-user settings file.
 ''' </summary>
 Public Class SettingsClassTests
 
     <Fact>
     Public Sub SettingsFileRoundTripsThroughSaveAndRead()
-        Dim folder = Path.Combine(Path.GetTempPath, "cf10-" & Guid.NewGuid.ToString("N"))
+        Dim folder = Path.Combine(Path.GetTempPath, "impostazioni-" & Guid.NewGuid.ToString("N"))
         ' Save makes the folder it needs.
         Dim file = Path.Combine(folder, "Vellelio", "Vellelio310System.xml#prova")
         Dim saved As New SettingsClass With {

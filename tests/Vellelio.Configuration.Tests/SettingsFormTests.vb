@@ -3,13 +3,13 @@ Imports System.Windows.Forms
 Imports Xunit
 
 ''' <summary>
-''' CF12, CF13: choosing a saved settings copy and editing the settings with the connection check of 005's
+''' Choosing a saved settings copy and editing the settings with the connection check of 005's
 ''' DatabaseConnectionControl (through the SQL-DMO stand-in), on the SQL Server stand-in.
 ''' </summary>
 Public Class SettingsFormTests
 
     Private Shared Function SettingsFolder(ByVal settings As SettingsClass) As String
-        Dim folder = NewFolder("cf13")
+        Dim folder = NewFolder("impostazioni")
         SettingsClass.Save(settings, Path.Combine(folder, "Vellelio310System.xml"))
         Env.Reset()
         Env.User.SettingsFileName = Path.Combine(folder, "Vellelio310System.xml")

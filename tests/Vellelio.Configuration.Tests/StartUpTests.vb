@@ -2,15 +2,15 @@ Imports System.IO
 Imports Xunit
 
 ''' <summary>
-''' CF1 with CF14, CF11, CF2, CF3, CF4, CF5, CF16: Env.Initialize in a process of its own (StartUpProgram), with a
+''' The start-up with its SQL login, environment choice, licence, permission, version, package and language: Env.Initialize in a process of its own (StartUpProgram), with a
 ''' user settings file under its application-data folder, on SelveLia and OrologioFULL of the SQL Server
 ''' stand-in.
 ''' </summary>
 Public Class StartUpTests
 
-    ''' <summary>The user cf1, in environment CF1, with the time-clock database OrologioFULL of the stand-in.</summary>
+    ''' <summary>The user avvio, in environment Avvio, with the time-clock database OrologioFULL of the stand-in.</summary>
     Shared Sub New()
-        AddUserEnvironment("cf1", "CF1", "CF1Orologio", "VellelioOrologio", "OrologioFULL", True)
+        AddUserEnvironment("avvio", "Avvio", "AvvioOrologio", "VellelioOrologio", "OrologioFULL", True)
     End Sub
 
     ''' <summary>
@@ -18,7 +18,7 @@ Public Class StartUpTests
     ''' copy is set) and a working folder without licence file; gives its exit code and output lines.
     ''' </summary>
     Private Shared Function Start(ByVal settings As SettingsClass, ByVal copy As Boolean, ByVal licence As String, ByVal datasetVersion As String, Optional ByVal program As String = Nothing, Optional ByVal keptHome As String = Nothing) As Tuple(Of Integer, String(), String)
-        Dim home = If(keptHome, NewFolder("cf1"))
+        Dim home = If(keptHome, NewFolder("avvio"))
         Try
             Dim settingsFolder = Path.Combine(home, ".config", "Vellelio")
             SettingsClass.Save(settings, Path.Combine(settingsFolder, "Vellelio310System.xml"))
@@ -42,37 +42,37 @@ Public Class StartUpTests
 
     <Fact>
     Public Sub StartWithoutLicenceFileStopsAtTheLicenceWithExitCode99()
-        Dim home = NewFolder("cf1")
+        Dim home = NewFolder("avvio")
         Try
             ' No password in the file: the SQL login dialog asks for it (and is told to remember it).
             ' Two settings files: the environment picker opens.
-            Dim run = Start(NewSettings("cf1", False), True, "VellelioLicenzaTimbrature.txt_Criptato", "01-11-2007", Nothing, home)
+            Dim run = Start(NewSettings("avvio", False), True, "VellelioLicenzaTimbrature.txt_Criptato", "01-11-2007", Nothing, home)
 
             Dim refusal = "FdMessageBoxForm_Fatto Manca il file criptato: '" & Path.Combine(run.Item3, "VellelioLicenzaTimbrature.txt_Criptato") & "'   L'applicazione non può essere eseguita"
             Assert.Equal(99, run.Item1)
-            Assert.Equal({"SQLLoginForm " & Setting("VELLELIO_SQL_USER"), "SelectExecutionEnvironmentForm CF1", refusal}, run.Item2)
+            Assert.Equal({"SQLLoginForm " & Setting("VELLELIO_SQL_USER"), "SelectExecutionEnvironmentForm Avvio", refusal}, run.Item2)
 
-            ' The next start takes the remembered login (CF14) and asks nothing.
-            run = Start(NewSettings("cf1", False), True, "VellelioLicenzaTimbrature.txt_Criptato", "01-11-2007", Nothing, home)
+            ' The next start takes the remembered login and asks nothing.
+            run = Start(NewSettings("avvio", False), True, "VellelioLicenzaTimbrature.txt_Criptato", "01-11-2007", Nothing, home)
 
             Assert.Equal(99, run.Item1)
-            Assert.Equal({"SelectExecutionEnvironmentForm CF1", refusal}, run.Item2)
+            Assert.Equal({"SelectExecutionEnvironmentForm Avvio", refusal}, run.Item2)
         Finally
             Directory.Delete(home, True)
         End Try
     End Sub
 
-    ''' <summary>CF14: a remembered login that cannot be read is asked again.</summary>
+    ''' <summary>A remembered login that cannot be read is asked again.</summary>
     <Fact>
     Public Sub StartWithAnUnreadableRememberedLoginAsksForTheLogin()
-        Dim home = NewFolder("cf1")
+        Dim home = NewFolder("avvio")
         Try
             ' Env.PasswordCriptataPathEFile under the child's application-data folder.
             Dim remembered = Path.Combine(home, ".config") & "\Vellelio\Cookies\UserPasswordSQL_Criptata.txt"
             Directory.CreateDirectory(Path.GetDirectoryName(remembered))
             File.WriteAllText(remembered, "illeggibile")
 
-            Dim run = Start(NewSettings("cf1", False), False, "-", "01-11-2007", Nothing, home)
+            Dim run = Start(NewSettings("avvio", False), False, "-", "01-11-2007", Nothing, home)
 
             Assert.Equal({"SQLLoginForm " & Setting("VELLELIO_SQL_USER"), "Initialized"}, run.Item2)
             Assert.Equal(0, run.Item1)
@@ -84,7 +84,7 @@ Public Class StartUpTests
     ''' <summary>A program that asks for no licence file (as 002 starts) goes through to the end.</summary>
     <Fact>
     Public Sub StartWithoutLicenceRequirementEndsInitialized()
-        Dim run = Start(NewSettings("cf1", True), False, "-", "01-11-2007")
+        Dim run = Start(NewSettings("avvio", True), False, "-", "01-11-2007")
 
         Assert.Equal({"Initialized"}, run.Item2)
         Assert.Equal(0, run.Item1)
@@ -92,39 +92,39 @@ Public Class StartUpTests
 
     <Fact>
     Public Sub StartWithAnotherDatasetVersionEndsWithExitCode0()
-        Dim run = Start(NewSettings("cf1", True), False, "-", "02-02-2002")
+        Dim run = Start(NewSettings("avvio", True), False, "-", "02-02-2002")
 
         Assert.Equal({"FdMessageBoxForm_Fatto La versione del database (01-11-2007) non coincide con quella del dataset (02-02-2002)."}, run.Item2)
         Assert.Equal(0, run.Item1)
     End Sub
 
-    ''' <summary>CF16: a user whose language is EN reads the messages in the translations of LingueFrasiTradotte.</summary>
+    ''' <summary>A user whose language is EN reads the messages in the translations of LingueFrasiTradotte.</summary>
     <Fact>
     Public Sub MessagesAreTranslatedIntoTheUsersLanguage()
-        AddUserEnvironment("cf16", "CF16", "CF16Orologio", "VellelioOrologio", "OrologioFULL", True, "EN")
+        AddUserEnvironment("inglese", "Inglese", "IngleseOrologio", "VellelioOrologio", "OrologioFULL", True, "EN")
         Execute("SelveLia", "DELETE FROM LingueFrasiTradotte WHERE Lingua = @0", "EN")
         Execute("SelveLia", "DELETE FROM Lingue WHERE Lingua = @0", "EN")
         Execute("SelveLia", "INSERT INTO Lingue (Lingua, Descrizione, AntePerInesistente, AntePerStringEmpty) VALUES (@0, @1, @2, @3)", "EN", "English", "(EN?)", "(EN-)")
         Execute("SelveLia", "INSERT INTO LingueFrasiTradotte (Lingua, Progressivo, Frase, Traduzione, Automatico) VALUES (@0, 1, @1, @2, 0)", "EN", "La versione del database", "The database version")
         Execute("SelveLia", "INSERT INTO LingueFrasiTradotte (Lingua, Progressivo, Frase, Traduzione, Automatico) VALUES (@0, 2, @1, @2, 0)", "EN", "non coincide con quella del dataset", "differs from the dataset version")
 
-        Dim run = Start(NewSettings("cf16", True), False, "-", "02-02-2002")
+        Dim run = Start(NewSettings("inglese", True), False, "-", "02-02-2002")
 
         Assert.Equal({"FdMessageBoxForm_Fatto The database version (01-11-2007) differs from the dataset version (02-02-2002)."}, run.Item2)
         Assert.Equal(0, run.Item1)
     End Sub
 
-    ''' <summary>CF5: run from the package cache, a program whose package has a newer version on the server stops.</summary>
+    ''' <summary>Run from the package cache, a program whose package has a newer version on the server stops.</summary>
     <Fact>
     Public Sub StartFromThePackageCacheOfAnOlderPackageEndsWithExitCode0()
         Dim program = Path.GetFileName(GetType(StartUpProgram).Assembly.Location)
         For Each table In {"VellelioPackagesBinaryDettaglio", "VellelioPackagesBinary", "PackagesDeploy"}
-            Execute("SelveLia", "DELETE FROM " & table & " WHERE Utilizzo = @0", "CF5")
+            Execute("SelveLia", "DELETE FROM " & table & " WHERE Utilizzo = @0", "CacheAvvio")
         Next
-        Execute("SelveLia", "INSERT INTO VellelioPackagesBinaryDettaglio (Utilizzo, Package, Nome, Dati) VALUES (@0, @1, @2, @3)", "CF5", "Orologio", program, New Byte() {0})
-        Execute("SelveLia", "INSERT INTO VellelioPackagesBinary (Utilizzo, Package, Versione) VALUES (@0, @1, @2)", "CF5", "Orologio", "2.0")
-        Execute("SelveLia", "INSERT INTO PackagesDeploy (Utilizzo, Package, ProvenienzaPath, PathCache) VALUES (@0, @1, @2, @3)", "CF5", "Orologio", "Orologio", "Orologio")
-        Dim cache = Path.Combine(NewFolder("cf5"), "Vellelio", "PackageCache", "Orologio")
+        Execute("SelveLia", "INSERT INTO VellelioPackagesBinaryDettaglio (Utilizzo, Package, Nome, Dati) VALUES (@0, @1, @2, @3)", "CacheAvvio", "Orologio", program, New Byte() {0})
+        Execute("SelveLia", "INSERT INTO VellelioPackagesBinary (Utilizzo, Package, Versione) VALUES (@0, @1, @2)", "CacheAvvio", "Orologio", "2.0")
+        Execute("SelveLia", "INSERT INTO PackagesDeploy (Utilizzo, Package, ProvenienzaPath, PathCache) VALUES (@0, @1, @2, @3)", "CacheAvvio", "Orologio", "Orologio", "Orologio")
+        Dim cache = Path.Combine(NewFolder("cache"), "Vellelio", "PackageCache", "Orologio")
         Try
             Directory.CreateDirectory(cache)
             For Each file In Directory.GetFiles(Path.GetDirectoryName(GetType(StartUpProgram).Assembly.Location))
@@ -132,7 +132,7 @@ Public Class StartUpTests
             Next
             IO.File.WriteAllText(Path.Combine(cache, "VellelioPackage.xml"), "<VellelioPackage><Package><PackageName>Orologio</PackageName><Version>1.0</Version></Package></VellelioPackage>")
 
-            Dim run = Start(NewSettings("cf1", True), False, "-", "01-11-2007", Path.Combine(cache, program))
+            Dim run = Start(NewSettings("avvio", True), False, "-", "01-11-2007", Path.Combine(cache, program))
 
             Assert.Single(run.Item2)
             Assert.StartsWith("FdMessageBoxForm_Fatto E' disponibile una nuova versione del programma:  - versione corrente: 1.0 - ultima versione disponibile: 2.0", run.Item2(0))
@@ -140,7 +140,7 @@ Public Class StartUpTests
         Finally
             Directory.Delete(Path.GetDirectoryName(Path.GetDirectoryName(Path.GetDirectoryName(cache))), True)
             For Each table In {"VellelioPackagesBinaryDettaglio", "VellelioPackagesBinary", "PackagesDeploy"}
-                Execute("SelveLia", "DELETE FROM " & table & " WHERE Utilizzo = @0", "CF5")
+                Execute("SelveLia", "DELETE FROM " & table & " WHERE Utilizzo = @0", "CacheAvvio")
             Next
         End Try
     End Sub
@@ -151,7 +151,7 @@ Public Class StartUpTests
         Execute("SelveLia", "DELETE FROM PackagesPermessiProgrammi WHERE Applicazione = @0", program)
         Execute("SelveLia", "INSERT INTO PackagesPermessiProgrammi (Applicazione, Utente, Permetti) VALUES (@0, @1, 0)", program, "All")
         Try
-            Dim run = Start(NewSettings("cf1", True), False, "-", "01-11-2007")
+            Dim run = Start(NewSettings("avvio", True), False, "-", "01-11-2007")
 
             Assert.Equal({"MessageBox Non è ammesso l'accesso all'esecuzione di questo programma"}, run.Item2)
             Assert.Equal(0, run.Item1)

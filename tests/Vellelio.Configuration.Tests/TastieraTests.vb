@@ -5,7 +5,7 @@ Imports Vellelio.UI
 Imports Xunit
 
 ''' <summary>
-''' CF22: FdTastieraBloccaSbloccaClass blocks keyboard and mouse (BlockInput, through the Win32 stand-in:
+''' FdTastieraBloccaSbloccaClass blocks keyboard and mouse (BlockInput, through the Win32 stand-in:
 ''' the X keyboard and pointer grabbed) until it unblocks them. Another X client of the same display sees
 ''' the block: it can't grab the keyboard while the input is blocked.
 ''' </summary>
