@@ -1,9 +1,9 @@
 ''' <summary>
 ''' Example host of 005 (a library): a form with the database comparer (DatabaseComparerControl: the two
-''' connections, DC7; Compare, DC1, opens the changes to align, DC2-DC4) and buttons for the jobs no form of
-''' 005 starts: Elenco database (DatabaseListControl, DC8), Copia dataset (the dataset named in the box from
-''' the source to the destination, DC5), Fuori dai dataset (DC6), and on the source's server Crea/Elimina
-''' database and Chiudi connessioni of the database named in the box (FdSQLDMO, DC9). The servers offered are
+''' connections; Compare, which opens the changes to align) and buttons for the jobs no form of
+''' 005 starts: Elenco database (DatabaseListControl), Copia dataset (the dataset named in the box from
+''' the source to the destination), Fuori dai dataset, and on the source's server Crea/Elimina
+''' database and Chiudi connessioni of the database named in the box (FdSQLDMO). The servers offered are
 ''' those of the environment variable SQLDMO_SERVERS (the SQL-DMO stand-in's setting).
 ''' </summary>
 Module Program

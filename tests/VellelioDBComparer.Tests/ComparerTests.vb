@@ -1,7 +1,7 @@
 Imports Xunit
 
 ''' <summary>
-''' The comparer jobs (DC1-DC5) on two databases of the SQL Server stand-in, through SQL-DMO's stand-in.
+''' The comparer's jobs (compare, align, table details, script, dataset copy) on two databases of the SQL Server stand-in, through SQL-DMO's stand-in.
 ''' </summary>
 Public Class ComparerTests
     Implements IDisposable
@@ -197,7 +197,7 @@ Public Class ComparerTests
     <Fact>
     Public Sub DatasetCopiedAgainIntoTheCommerceDatabaseReplacesItsDefinition()
         ' 021's schema, as the README's example compares it: the details hang on their header.
-        Dim name = "DC5" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim name = "Copia" & Guid.NewGuid().ToString("N").Substring(0, 8)
         _dbs.Execute(_dbs.Source,
             "INSERT INTO VellelioDataset (DataSet, ProgettoNome, ProgettoPath) VALUES (@p0, 'Clienti', 'C:\Progetti')" & vbCrLf &
             "INSERT INTO VellelioDatasetDettaglio (DataSet, OggettoNome, OggettoTipo) VALUES (@p0, 'Clienti', 'Tables')", name)

@@ -1,8 +1,8 @@
 Imports Xunit
 
 ''' <summary>
-''' DatabaseConnectionControl (DC7, hosted by 004's SettingsForm and 014) and the SQL Server helpers of
-''' FdSQLDMO (DC9) and 007's DAC.FdSqlServer (FW14) on the SQL Server stand-in.
+''' DatabaseConnectionControl (hosted by 004's SettingsForm and 014) and the SQL Server helpers of
+''' FdSQLDMO and 007's DAC.FdSqlServer on the SQL Server stand-in.
 ''' </summary>
 Public Class ConnectionTests
     Implements IDisposable
