@@ -3,9 +3,9 @@ Imports Vellelio.Configuration
 ''' <summary>
 ''' Example host of 014 (a library): a program of the system database (the database use SelveLia, then
 ''' Vellelio.Configuration.Env.Initialize) whose buttons open 014's consoles and dialogs, one a job:
-''' maintenance (UT4), backup and restore with 005's comparer (UT2), stored SQL commands and the tables
-''' (UT10), packages and search configurations exported and imported (UT9), the clipboard as a table (UT11),
-''' the password kept as an encrypted parameter (UT1, UT12), the processes started between two snapshots (UT18).
+''' maintenance, backup and restore with 005's comparer, stored SQL commands and the tables,
+''' packages and search configurations exported and imported, the clipboard as a table,
+''' the password kept as an encrypted parameter, the processes started between two snapshots.
 ''' </summary>
 Module Program
 
@@ -39,7 +39,7 @@ Module Program
                              Call New SicurezzaPasswordCambiaForm().ShowDialog(form, If(vecchia, "").ToString, selveLia.Database, selveLia.VellelioParametri.Table, "Sicurezza", "Password", -1, Env.User.Name)
                          End Sub)
         apri("Processi", Sub()
-                             ' The host's part of UT18: the processes of a name before and after one is started, the list shown, the new
+                             ' The host's part of the two snapshots: the processes of a name before and after one is started, the list shown, the new
                              ' one ended. A copy of sleep with a name of its own: other programs start and end sleeps at any time.
                              Dim programma = IO.Path.Combine(IO.Path.GetTempPath, "VellelioAttesa")
                              If Not IO.File.Exists(programma) Then IO.File.Copy("/bin/sleep", programma)

@@ -4,7 +4,7 @@ Imports Vellelio.Utilities
 Imports Xunit
 
 ''' <summary>
-''' UT2 as far as it runs here: the SQL Server stand-in has no BACKUP/RESTORE DATABASE, so SQL-DMO's
+''' Backup and restore as far as it runs here: the SQL Server stand-in has no BACKUP/RESTORE DATABASE, so SQL-DMO's
 ''' Backup2/Restore2 are code-only, and so is the zipped backup (7za.exe is looked for under Mono's empty
 ''' ProgramFiles, a relative path with backslashes that Mono does not map). What runs: the restore's
 ''' first step (the backup copied from the server's folder into the agent's) and the adaptation of the
@@ -15,7 +15,7 @@ Public Class BackupRestoreTests
 
     <Fact>
     Public Sub AggiornaConnectsToTheServerAndTheAgentWithTheIniSqlLogin()
-        Dim home = StandIn.NewFolder("ut2"), installazione = Path.Combine(home, "Vellelio", "Installazione")
+        Dim home = StandIn.NewFolder("backup"), installazione = Path.Combine(home, "Vellelio", "Installazione")
         Dim server = StandIn.Setting("VELLELIO_SQL_DATASOURCE"), user = StandIn.Setting("VELLELIO_SQL_USER"), password = StandIn.Setting("VELLELIO_SQL_PASSWORD")
         ' The agent's settings and a restore procedure, signed as the installation signs them; a SQL login on both sides.
         Dim files = {
@@ -74,7 +74,7 @@ Public Class BackupRestoreTests
 
     <Fact>
     Public Sub TheBackupIsCopiedForTheAgentAndTheRestoredDatabaseIsAdapted()
-        Dim name = StandIn.NewName("ut2")
+        Dim name = StandIn.NewName("backup")
         Dim folder = Path.Combine(Path.GetTempPath, name)
         Dim server = Path.Combine(folder, "server")
         Directory.CreateDirectory(server)

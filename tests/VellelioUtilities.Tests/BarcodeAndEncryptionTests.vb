@@ -4,7 +4,7 @@ Imports Vellelio.Utilities
 Imports Xunit
 
 ''' <summary>
-''' UT13 and UT14: the EAN-128 barcode image (012 prints it on its labels) and the DES helper
+''' The EAN-128 barcode image (012 prints it on its labels) and the DES helper
 ''' Encryption64 (008 and 010 decrypt with it).
 ''' </summary>
 Public Class BarcodeAndEncryptionTests

@@ -3,7 +3,7 @@ Imports Vellelio.Utilities
 Imports Xunit
 
 ''' <summary>
-''' UT11: cells copied from a spreadsheet (tab-separated lines on the clipboard) become a table in
+''' Cells copied from a spreadsheet (tab-separated lines on the clipboard) become a table in
 ''' the search control, the first line naming the columns, rows filtered by column values; each paste
 ''' on the open form lists its table.
 ''' </summary>

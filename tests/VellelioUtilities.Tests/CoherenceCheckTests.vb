@@ -4,7 +4,7 @@ Imports Vellelio.Utilities
 Imports Xunit
 
 ''' <summary>
-''' UT4: the maintenance console's check of the program's data set against the database (SYSOBJECTS,
+''' The maintenance console's check of the program's data set against the database (SYSOBJECTS,
 ''' SYSCOLUMNS joined with SYSTYPES) and its creation of the missing rowguid columns, on a database of the
 ''' SQL Server stand-in.
 ''' </summary>
@@ -12,7 +12,7 @@ Public Class CoherenceCheckTests
 
     <Fact>
     Public Sub TheCheckReportsWhatDiffersFromTheDataSetAndTheMissingRowguidsAreCreated()
-        Dim name = StandIn.NewName("ut4")
+        Dim name = StandIn.NewName("coerenza")
         StandIn.Execute("master", "CREATE DATABASE " & name)
         StandIn.Execute(name, "CREATE TABLE Ordini (Ordine int NOT NULL PRIMARY KEY, Cliente varchar(10) NOT NULL, Nota varchar(30) NULL, Data datetime NULL)")
         StandIn.Execute(name, "INSERT INTO Ordini (Ordine, Cliente) VALUES (1, 'C1'), (2, 'C2')")
@@ -66,7 +66,7 @@ Public Class CoherenceCheckTests
 
     <Fact>
     Public Sub TheMissingUserAndDateColumnsAreAddedBesideThoseAlreadyThere()
-        Dim name = StandIn.NewName("ut4")
+        Dim name = StandIn.NewName("coerenza")
         StandIn.Execute("master", "CREATE DATABASE " & name)
         StandIn.Execute(name, "CREATE TABLE Ordini (Ordine int NOT NULL PRIMARY KEY, DataCreazione datetime NULL, UtenteModifica varchar(30) NULL, DataModifica datetime NULL)")
         Dim aggiunte As String

@@ -5,7 +5,7 @@ Imports Xunit
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' UT5: DatabaseFunctions.CommitDatabase saves a data set table by table, parents first, and
+''' DatabaseFunctions.CommitDatabase saves a data set table by table, parents first, and
 ''' stamps the user and date columns of the rows it saves.
 ''' </summary>
 Public Class CommitDatabaseTests

@@ -4,7 +4,7 @@ Imports Vellelio.Utilities
 Imports Xunit
 
 ''' <summary>
-''' UT6 and UT9: a system database reached by instance, name and SQL login; its saved search-control
+''' A system database reached by instance, name and SQL login; its saved search-control
 ''' configurations exported to an XML file and imported for another user from the forms the example opens,
 ''' whose buttons are within reach.
 ''' </summary>

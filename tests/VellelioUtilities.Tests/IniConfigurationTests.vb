@@ -5,7 +5,7 @@ Imports Xunit
 Imports A = Vellelio.Utilities.AllineamentoConfigurazioniClass
 
 ''' <summary>
-''' UT3: the agent's installation settings (Allineamenti_Configurazioni.ini), signed with 015's
+''' The agent's installation settings (Allineamenti_Configurazioni.ini), signed with 015's
 ''' IOFileClass, are checked and read into AllineamentoConfigurazioniClass.
 ''' </summary>
 Public Class IniConfigurationTests

@@ -4,7 +4,7 @@ Imports Vellelio.Utilities
 Imports Xunit
 
 ''' <summary>
-''' UT8: a package folder deployed into VellelioPackagesBinary(Dettaglio) of the database its mnemonic
+''' A package folder deployed into VellelioPackagesBinary(Dettaglio) of the database its mnemonic
 ''' names (SelveLia on the SQL Server stand-in), after the package's database update program has run.
 ''' The *.VersioneDBUpdate.exe programs are not in the repository: the package here holds a script of
 ''' that name that keeps the arguments it gets and ends with the exit code the test writes in it.
@@ -13,7 +13,7 @@ Public Class PackageDeployTests
 
     <Fact>
     Public Sub ThePackageFilesAreStoredAfterItsUpdateProgramAndKeptWhenTheProgramFails()
-        Dim user = Logins.UseNewUser("ut8")
+        Dim user = Logins.UseNewUser("deploy")
         Dim folder = Path.Combine(Path.GetTempPath, user)
         Directory.CreateDirectory(folder)
         Try

@@ -3,7 +3,7 @@ Imports VellelioCommerce.DB
 Imports Xunit
 
 ''' <summary>
-''' UT1: the parameter store over the commerce database's Parametri table and vwParametri view,
+''' The parameter store over the commerce database's Parametri table and vwParametri view,
 ''' as 002 and 003 call it.
 ''' </summary>
 Public Class ParametersTests
@@ -16,7 +16,7 @@ Public Class ParametersTests
 
     <Fact>
     Public Sub AParameterWrittenEncryptedIsReadBackAsItsTypeAndRewrittenInPlace()
-        Dim categoria = StandIn.NewName("Ut014")
+        Dim categoria = StandIn.NewName("Categoria")
         Dim db = Open()
         Parameters.SetStringEncrypted(db.Database, db.Parametri.Table, categoria, "Password", -1, "Sistema", "prima password", True)
         Parameters.SetStringEncrypted(db.Database, db.Parametri.Table, categoria, "Password", -1, "Sistema", "seconda password", True)
@@ -34,7 +34,7 @@ Public Class ParametersTests
 
     <Fact>
     Public Sub AValueIsTakenForTheWorkstationThenTheDepositThenTheSystem()
-        Dim categoria = StandIn.NewName("Ut014")
+        Dim categoria = StandIn.NewName("Categoria")
         Dim insert = "INSERT INTO Parametri (Categoria, Parametro, Deposito, Postazione, ValoreIntero, ValoreBooleano) VALUES (@0, @1, @2, @3, @4, @5)"
         StandIn.Execute("VellelioCommerce", insert, categoria, "Listino", -1, "Sistema", 1, False)
         StandIn.Execute("VellelioCommerce", insert, categoria, "Listino", 5, "Sistema", 2, False)

@@ -4,13 +4,13 @@ Imports VellelioCommerce.DB
 Imports Xunit
 
 ''' <summary>
-''' UT12: the password change dialog keeps the new password as an encrypted parameter.
+''' The password change dialog keeps the new password as an encrypted parameter.
 ''' </summary>
 Public Class PasswordChangeTests
 
     <Fact>
     Public Sub TheNewPasswordIsSavedEncryptedWhenTheOldOneMatches()
-        Dim categoria = StandIn.NewName("Ut014")
+        Dim categoria = StandIn.NewName("Categoria")
         Dim db As New AdDBVellelioCommerce
         db.InitializeWithConnectionString(StandIn.ConnectionString("VellelioCommerce"))
 

@@ -5,7 +5,7 @@ Imports Vellelio.Utilities
 Imports Xunit
 
 ''' <summary>
-''' UT17: the serial reader hands on each 59-character record until the STOP record, on one end of a
+''' The serial reader hands on each 59-character record until the STOP record, on one end of a
 ''' socat pty pair (stubs/Rs232 over System.IO.Ports) while the test writes to the other end.
 ''' </summary>
 Public Class SerialReaderTests

@@ -3,7 +3,7 @@ Imports Vellelio.Utilities
 Imports Xunit
 
 ''' <summary>
-''' UT16: IOClass creates a shortcut, reads its target back and deletes it (Shell32 and WScript.Shell
+''' IOClass creates a shortcut, reads its target back and deletes it (Shell32 and WScript.Shell
 ''' through stubs/Shell32).
 ''' </summary>
 Public Class ShortcutTests

@@ -5,16 +5,16 @@ Imports Vellelio.Utilities
 Imports Xunit
 
 ''' <summary>
-''' UT10: the stored SQL commands of VellelioComandiSQL (SelveLia on the SQL Server stand-in): a
+''' The stored SQL commands of VellelioComandiSQL (SelveLia on the SQL Server stand-in): a
 ''' command's ##name#type#suggestion## blocks asked on the console and run, its rows shown; any
 ''' table or view of the database browsed, and the stored commands listed from there.
 ''' </summary>
 Public Class StoredSqlCommandsTests
     Implements IDisposable
 
-    Private ReadOnly _categoria As String = StandIn.NewName("UT10_")
+    Private ReadOnly _categoria As String = StandIn.NewName("Comandi_")
     ' The search controls read and save their layouts for the user of Env.
-    Private ReadOnly _user As String = Logins.UseNewUser("ut10")
+    Private ReadOnly _user As String = Logins.UseNewUser("comandi")
     ' The new user has no saved layout: each search control offers those of other contexts, and the
     ' user goes on without one (Annulla).
     Private ReadOnly _layouts As New Timer With {.Interval = 100}

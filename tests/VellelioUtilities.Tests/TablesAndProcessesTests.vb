@@ -4,7 +4,7 @@ Imports Vellelio.Utilities
 Imports Xunit
 
 ''' <summary>
-''' UT20: copying rows between two tables of the same structure; UT18: killing the processes that
+''' Copying rows between two tables of the same structure; killing the processes that
 ''' appeared between two snapshots.
 ''' </summary>
 Public Class TablesAndProcessesTests

@@ -4,7 +4,7 @@ Imports Vellelio.Utilities
 Imports Xunit
 
 ''' <summary>
-''' UT14: numbers in words, the fixed-width text writer and the log file with its outcome in the
+''' Numbers in words, the fixed-width text writer and the log file with its outcome in the
 ''' name (012 writes its label runs with it).
 ''' </summary>
 Public Class TextToolsTests
