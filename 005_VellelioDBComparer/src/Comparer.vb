@@ -27,8 +27,8 @@ Public Class Comparer
         Unique
     End Enum
     ''' <summary>
-    ''' The numeric values matter. Added = 0, Removed = 1 and Changed = 2, and CompareTables passes
-    ''' these as literal numbers to Add_TablesRow, so the members must keep this order.
+    ''' The numeric values matter. Added = 0, Removed = 1 and Changed = 2 are what the DiffType
+    ''' columns of AdChangesList hold, so the members must keep this order.
     ''' </summary>
     Friend Enum ChangeType
         Added
@@ -829,9 +829,9 @@ Public Class Comparer
 
                         intReturnValue = 1
                         If Not saveIncoherence Then Exit For
-                        ' 2 is ChangeType.Changed, and the row count comes from the destination
+                        ' The row count comes from the destination
                         ' table.
-                        dstChanges._Tables.Add_TablesRow(objName, 2, destTable.Rows)
+                        dstChanges._Tables.Add_TablesRow(objName, ChangeType.Changed, destTable.Rows)
                         ' As in CompareViewes, this prevents a second Changed row after
                         ' CheckTableReletedObj.
                         indxOrTrigChanged = True
@@ -841,7 +841,7 @@ Public Class Comparer
                         intReturnValue = 1
                         If Not saveIncoherence Then Exit For
 
-                        dstChanges._Tables.Add_TablesRow(objName, 2, destTable.Rows)
+                        dstChanges._Tables.Add_TablesRow(objName, ChangeType.Changed, destTable.Rows)
                     End If
                 Else
                     intReturnValue = 1
@@ -849,9 +849,9 @@ Public Class Comparer
 
                     CheckTableReletedObj(CType(sourceTblList(objName), Table2), Nothing, dstChanges, False, saveIncoherence)
 
-                    ' 0 is ChangeType.Added. The row count is 0 because the table does not exist
+                    ' The row count is 0 because the table does not exist
                     ' in the destination.
-                    dstChanges._Tables.Add_TablesRow(objName, 0, 0)
+                    dstChanges._Tables.Add_TablesRow(objName, ChangeType.Added, 0)
                 End If
             End If
 
@@ -871,8 +871,8 @@ Public Class Comparer
                         Dim ta As Table2 = CType(dstTblList(objName), Table2)
 
                         CheckTableReletedObj(Nothing, ta, dstChanges, False, saveIncoherence)
-                        ' 1 is ChangeType.Removed, with the destination table's row count.
-                        dstChanges._Tables.Add_TablesRow(objName, 1, ta.Rows)
+                        ' With the destination table's row count.
+                        dstChanges._Tables.Add_TablesRow(objName, ChangeType.Removed, ta.Rows)
                     End If
                 End If
             Next objName

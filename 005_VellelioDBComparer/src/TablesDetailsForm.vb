@@ -326,7 +326,7 @@ Friend Class TablesDetailsForm
                 Dim changeRow As AdChangesList.TableColumnsRow
                 changeRow = dstChanges.TableColumns.FindByTableNameName(_tableName, lsvTableDestination.SelectedItems(i).Text)
                 ' Solo se sono gia` FALSE non posso modificare il valore della visible
-                If mniDelete.Visible = True AndAlso (changeRow Is Nothing OrElse changeRow.DiffType <> 1) Then
+                If mniDelete.Visible = True AndAlso (changeRow Is Nothing OrElse changeRow.DiffType <> Comparer.ChangeType.Removed) Then
                     ' Once hidden, the item stays hidden for the rest of the loop.
                     mniDelete.Visible = False
                 End If
@@ -348,7 +348,7 @@ Friend Class TablesDetailsForm
     End Sub
 
     ''' <summary>
-    ''' Copy is shown only when every selected column has a change row with DiffType 0. The first
+    ''' Copy is shown only when every selected column has a change row with DiffType Added. The first
     ''' column that fails this hides the item and ends the loop.
     ''' </summary>
     Private Sub cmnSource_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmnSource.Popup
@@ -356,7 +356,7 @@ Friend Class TablesDetailsForm
             For i As Integer = 0 To lsvTableSource.SelectedItems.Count - 1
                 Dim changeRow As AdChangesList.TableColumnsRow
                 changeRow = dstChanges.TableColumns.FindByTableNameName(_tableName, lsvTableSource.SelectedItems(i).Text)
-                If Not changeRow Is Nothing AndAlso changeRow.DiffType = 0 Then
+                If Not changeRow Is Nothing AndAlso changeRow.DiffType = Comparer.ChangeType.Added Then
                     mniCopy.Visible = True
                 Else
                     mniCopy.Visible = False
