@@ -216,9 +216,9 @@ Partial Public Class FdSQLDMO
 
                 ' Named instances come back as "MACHINE\INSTANCE", so element 0 is the machine
                 ' name, e.g. "PC01\SQLEXPRESS" gives "PC01".
-                Dim Pippo() As String = arrayServer(indexArray).ToString.Split("\")
-                If Pippo.Length > 0 Then
-                    If Pippo(0) = System.Environment.MachineName Then
+                Dim serverNameParts() As String = arrayServer(indexArray).ToString.Split("\")
+                If serverNameParts.Length > 0 Then
+                    If serverNameParts(0) = System.Environment.MachineName Then
                         Findex = NumeroServer + 1
                     End If
                 End If
