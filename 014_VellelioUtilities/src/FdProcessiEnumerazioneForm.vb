@@ -7,7 +7,7 @@ Partial Public Class FdProcessiEnumerazioneForm
     Inherits System.Windows.Forms.Form
 #Region " Variabili "
     Private ProcObj As New Process
-    Private WithEvents Form1 As System.Windows.Forms.Form
+    Private WithEvents thisForm As System.Windows.Forms.Form
     Private processi As Process()
 #End Region
 
@@ -20,8 +20,8 @@ Partial Public Class FdProcessiEnumerazioneForm
 
     Public Sub New()
         MyBase.New()
-        ' Form1 refers to this same instance.
-        Me.Form1 = Me
+        ' thisForm refers to this same instance.
+        Me.thisForm = Me
         InitializeComponent()
         'Add some columns...
         Dim ListCols As ListView.ColumnHeaderCollection = Me.lvwProcs.Columns
