@@ -162,8 +162,7 @@ Public Class IOFileClass
 
             flussoDati.Write(bytesInput, 0, bytesInput.Length)
             flussoDati.FlushFinalBlock()
-            Dim bytesOutput As String = Encoding.UTF8.GetString(memoriaExp.ToArray())
-            Return bytesOutput
+            Return Encoding.UTF8.GetString(memoriaExp.ToArray())
 
         Catch ex As Exception
             Return "-1"
