@@ -2,7 +2,7 @@ Imports Vellelio.Commerce.Sistema
 Imports Xunit
 
 ''' <summary>
-''' SI3, SI5, SI10: the parameter catalogue, fiscal years, stock, document statuses and a customer's group,
+''' The parameter catalogue, fiscal years, stock, document statuses and a customer's group,
 ''' read from the commerce database of the stand-in.
 ''' </summary>
 Public Class ArchiviTests

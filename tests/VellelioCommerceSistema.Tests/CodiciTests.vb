@@ -1,7 +1,7 @@
 Imports Vellelio.Commerce.Sistema
 Imports Xunit
 
-''' <summary>SI6: the check digits of Italian bank coordinates (CIN, IBAN), tax codes and VAT numbers.</summary>
+''' <summary>The check digits of Italian bank coordinates (CIN, IBAN), tax codes and VAT numbers.</summary>
 Public Class CodiciTests
 
     <Fact>

@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports Vellelio.Commerce.Sistema.StoredProcedures
 Imports Xunit
 
-''' <summary>SI7: price-list pricing, through dbo.ListinoGlobale and dbo.ListinoGlobaleDaQuery on the stand-in, and its discounts.</summary>
+''' <summary>Price-list pricing, through dbo.ListinoGlobale and dbo.ListinoGlobaleDaQuery on the stand-in, and its discounts.</summary>
 Public Class ListinoTests
 
     Private Shared Function NewOutputRow() As StoredProceduresSchema.ListiniOutRow
@@ -28,7 +28,7 @@ Public Class ListinoTests
     <Fact>
     Public Sub CalcoloListinoTakesThePriceInOrderAndCascadesTheDiscounts()
         Dim personalizzato = NewKey()
-        Execute("VellelioCommerce", "INSERT INTO Listini (Listino, Descrizione) VALUES (@0, @1)", personalizzato, "SI7 personalizzato")
+        Execute("VellelioCommerce", "INSERT INTO Listini (Listino, Descrizione) VALUES (@0, @1)", personalizzato, "Listino personalizzato")
         Dim db = CommerceDatabase()
         Dim ds As New VellelioCommerce.DB.FdDataset
 
@@ -96,7 +96,7 @@ Public Class ListinoTests
         Dim key = NewKey()
         Dim produttore = "G" & key
         For Each gruppi In {"ClientiInsiemiStrutture", "ArticoliInsiemiStrutture"}
-            Execute("VellelioCommerce", "INSERT INTO " & gruppi & " (ID, IDPadre, IDRadice, Progressivo, Descrizione, Livello) VALUES (@0, 0, @0, 1, 'SI7', 1), (@1, @0, @0, 1, 'SI7 sotto', 2)", key, key + 1)
+            Execute("VellelioCommerce", "INSERT INTO " & gruppi & " (ID, IDPadre, IDRadice, Progressivo, Descrizione, Livello) VALUES (@0, 0, @0, 1, 'Gruppo', 1), (@1, @0, @0, 1, 'Sottogruppo', 2)", key, key + 1)
         Next
         Execute("VellelioCommerce", "INSERT INTO Clienti_ClientiInsiemiStrutture (ID, Cliente, Contatto) VALUES (@0, @1, 0)", key + 1, key)
         Execute("VellelioCommerce", "INSERT INTO Articoli_ArticoliInsiemiStrutture (ID, Produttore, Articolo) VALUES (@0, @1, 'A1')", key + 1, produttore)

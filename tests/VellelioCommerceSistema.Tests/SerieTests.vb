@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports Vellelio.Commerce.Sistema
 Imports Xunit
 
-''' <summary>SI4: the series of a workstation and the numbers of a series, on the stand-in.</summary>
+''' <summary>The series of a workstation and the numbers of a series, on the stand-in.</summary>
 Public Class SerieTests
 
     <Fact>

@@ -3,7 +3,7 @@ Imports Vellelio.Commerce.UI
 Imports Xunit
 
 ''' <summary>
-''' CU2: with "Attiva ricerca per catalogo" on, a producer and part of a code in the entry control open the
+''' The article search by catalogue: with "Attiva ricerca per catalogo" on, a producer and part of a code in the entry control open the
 ''' catalogue; the group picked in its tree lists the group's active articles, the one double-clicked is taken.
 ''' </summary>
 Public Class CatalogoTests

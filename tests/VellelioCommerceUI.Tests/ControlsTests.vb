@@ -1,7 +1,7 @@
 Imports Vellelio.Commerce.UI
 Imports Xunit
 
-''' <summary>CU7: the list controls of 003 as 009/010 fill them (FdFiltriControlExt) and the ordered list.</summary>
+''' <summary>The list controls of 003 as 009/010 fill them (FdFiltriControlExt) and the ordered list.</summary>
 Public Class ControlsTests
 
     <Fact>

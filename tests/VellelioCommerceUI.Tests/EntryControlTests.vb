@@ -3,9 +3,9 @@ Imports Vellelio.Commerce.UI
 Imports Xunit
 
 ''' <summary>
-''' CU1: SearchProduttoreArticoloControl on a form, on the commerce database of the stand-in, as a
+''' SearchProduttoreArticoloControl on a form, on the commerce database of the stand-in, as a
 ''' document form hosts it (AdDatabase, AdDataset, barcode and size ruler shown): validation of
-''' producer, article, barcode and size, and the article search it opens (CU2, the search with prices).
+''' producer, article, barcode and size, and the article search it opens (the search with prices).
 ''' </summary>
 Public Class EntryControlTests
     Implements IDisposable
@@ -125,8 +125,8 @@ Public Class EntryControlTests
     End Sub
 
     ''' <summary>
-    ''' CU2: an article typed in part opens the article search with prices on the codes starting with it;
-    ''' its list's menu shows a row's info records (CU5, on the data set the control gives the search) in the
+    ''' An article typed in part opens the article search with prices on the codes starting with it;
+    ''' its list's menu shows a row's info records (on the data set the control gives the search) in the
     ''' columns of the developer's layout of the search's context.
     ''' </summary>
     <Fact>
@@ -164,7 +164,7 @@ Public Class EntryControlTests
     End Sub
 
     ''' <summary>
-    ''' CU2 with a price list ticked on the rows listed: Chiudi goes back to the entry control (nothing
+    ''' The search with prices, with a price list ticked on the rows listed: Chiudi goes back to the entry control (nothing
     ''' taken), and so does the row double-clicked, which is taken (the program ended on both).
     ''' </summary>
     <Fact>

@@ -1,7 +1,7 @@
 Imports Vellelio.Commerce.UI
 Imports Xunit
 
-''' <summary>CU9: formatted texts joined (FunzioniSharedClass.RichTextConcatena).</summary>
+''' <summary>Formatted texts joined (FunzioniSharedClass.RichTextConcatena).</summary>
 Public Class FunzioniTests
 
     <Fact>

@@ -2,7 +2,7 @@ Imports Vellelio.UI
 Imports Xunit
 
 ''' <summary>
-''' UI24 in a commerce program: a text box's multiline editor imports a description of the program's own
+''' In a commerce program, a text box's multiline editor imports a description of the program's own
 ''' database (VellelioDescrizioni of VellelioCommerce), double-clicked in its list.
 ''' </summary>
 Public Class ImportaDescrizioneTests

@@ -2,7 +2,7 @@ Imports Vellelio.Commerce.UI
 Imports Xunit
 
 ''' <summary>
-''' CU6: the enquiry (IndagineInformazioniManager.Lancio) over the customers of a group: in the group view the
+''' The enquiry (IndagineInformazioniManager.Lancio) over the customers of a group: in the group view the
 ''' group picked in the tree lists its customers only, and the first one's info records below, the first time and the next;
 ''' the lists show their columns (the developer's layouts of SelveLia the first time, the user's then), for suppliers too.
 ''' </summary>

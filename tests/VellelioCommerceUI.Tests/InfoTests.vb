@@ -2,7 +2,7 @@ Imports Vellelio.Commerce.UI
 Imports Xunit
 
 ''' <summary>
-''' CU5: the info records of an article (Info.ArticoliInformazioniManager), listed in the search form they open, on the commerce data layer
+''' The info records of an article (Info.ArticoliInformazioniManager), listed in the search form they open, on the commerce data layer
 ''' (021's AdDBVellelioCommerce) as a program hands it in.
 ''' </summary>
 Public Class InfoTests

@@ -2,7 +2,7 @@ Imports Vellelio.Commerce.UI
 Imports Xunit
 
 ''' <summary>
-''' CU4: ListiniForm lists an article's price on every price list (dbo.ListinoGlobaleDaQuery through
+''' ListiniForm lists an article's price on every price list (dbo.ListinoGlobaleDaQuery through
 ''' 002's Listino), with the list's description, as the entry control's price-list button opens it.
 ''' </summary>
 Public Class ListiniTests

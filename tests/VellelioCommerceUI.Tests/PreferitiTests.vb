@@ -2,7 +2,7 @@ Imports Vellelio.Commerce.UI
 Imports Xunit
 
 ''' <summary>
-''' CU3: the favourite articles of a customer (the list of codes in its ClientiDettaglio record of the
+''' The favourite articles of a customer (the list of codes in its ClientiDettaglio record of the
 ''' favourites' type) in SearchProduttoreArticolo_ArticoliPreferitiForm; one is removed from the list, a double
 ''' click returns another.
 ''' </summary>

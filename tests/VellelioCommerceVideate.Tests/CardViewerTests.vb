@@ -7,7 +7,7 @@ Imports Vellelio.Commerce.Videate.UI.Execution
 Imports Xunit
 
 ''' <summary>
-''' VD4: the card viewer (Manager.OpenForm) built from the panel rows of a utilizzo on the stand-in: the
+''' The card viewer (Manager.OpenForm) built from the panel rows of a utilizzo on the stand-in: the
 ''' startup panel, a button leading to another panel, and there the article button the user picks; keys
 ''' pressed in it are its own also where the program has a designer.
 ''' </summary>
@@ -16,12 +16,12 @@ Public Class CardViewerTests
     <Fact>
     Public Sub TheViewerReturnsTheProducerAndArticleOfTheClickedButton()
         Dim key As String = NewKey()
-        Dim utilizzo As String = "VD4-" & key
+        Dim utilizzo As String = "Viewer-" & key
         Dim info As DataDragDropBaseInfo = DesignerTests.ButtonClass()
-        info.ClassName = "VD4-" & key
+        info.ClassName = "Viewer-" & key
         Execute("VellelioCommerce", "INSERT INTO UISceltaArticoliClassi (Classe, Proprieta) VALUES (@0, @1)", info.ClassName, info.ClassSerializedValues)
         Using workSpace As New ContainerBase
-            Dim startup As String = "VD4S-" & key, others As String = "VD4A-" & key
+            Dim startup As String = "ViewerStart-" & key, others As String = "ViewerOther-" & key
             Execute("VellelioCommerce", "INSERT INTO UISceltaArticoliPannelli (Pannello, Descrizione, Utilizzo, Startup, Proprieta) VALUES (@0, @0, @1, 1, @2)", startup, utilizzo, BaseProperties.Serialize(workSpace))
             Execute("VellelioCommerce", "INSERT INTO UISceltaArticoliPannelli (Pannello, Descrizione, Utilizzo, Startup, Proprieta) VALUES (@0, @0, @1, 0, @2)", others, utilizzo, BaseProperties.Serialize(workSpace))
             Detail(startup, 1, info, "Altri", New Point(10, 10), Sub(button) button.Panel = others)
@@ -44,7 +44,7 @@ Public Class CardViewerTests
                 End Sub
 
             Assert.Equal(DialogResult.OK, manager.OpenForm(Nothing))
-            Assert.Equal({"VD4S-" & key, "VD4A-" & key}, shown)
+            Assert.Equal({"ViewerStart-" & key, "ViewerOther-" & key}, shown)
             Assert.Equal("PRD" & key, manager.ReturnProducer)
             Assert.Equal("DADO", manager.ReturnArticle)
             Assert.Equal("PRD" & key & " - DADO", manager.ReturnText)
@@ -52,16 +52,16 @@ Public Class CardViewerTests
     End Sub
 
     ''' <summary>
-    ''' VD6: a button with an image shows it full size in a form of its own, closed by a click on the
+    ''' A button with an image shows it full size in a form of its own, closed by a click on the
     ''' picture; the close button then ends the viewer with Cancel.
     ''' </summary>
     <Fact>
     Public Sub AnImageButtonShowsTheImageFullSize()
         Dim key As String = NewKey()
-        Dim utilizzo As String = "VD6-" & key, panel As String = "VD6-" & key
+        Dim utilizzo As String = "Image-" & key, panel As String = "Image-" & key
         Dim info As DataDragDropBaseInfo = DesignerTests.ButtonClass()
-        info.ClassName = "VD6-" & key
-        Dim picture As String = IO.Path.Combine(IO.Path.GetTempPath, "vd6-" & key & ".png")
+        info.ClassName = "Image-" & key
+        Dim picture As String = IO.Path.Combine(IO.Path.GetTempPath, "image-" & key & ".png")
         ' 24 bpp, as a photo's JPEG or an RGB PNG.
         Using image As New Bitmap(320, 200, Imaging.PixelFormat.Format24bppRgb), g = Graphics.FromImage(image)
             g.Clear(Color.Red)

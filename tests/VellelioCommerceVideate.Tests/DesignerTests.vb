@@ -6,7 +6,7 @@ Imports Vellelio.Commerce.Videate.Util
 Imports Xunit
 
 ''' <summary>
-''' VD1-VD3: a button panel designed in a DesignerEditor as its host drives it (controls dropped from the
+''' A button panel designed in a DesignerEditor as its host drives it (controls dropped from the
 ''' toolbox, moved with the arrow keys, the history undone and redone), saved as the XML of its rows and
 ''' loaded back into another designer.
 ''' </summary>

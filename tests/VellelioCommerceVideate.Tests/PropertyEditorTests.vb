@@ -10,7 +10,7 @@ Imports Vellelio.Commerce.Videate.UI.Design
 Imports Xunit
 
 ''' <summary>
-''' VD5: the property editor of a designer button's Article, as a property grid opens it: the search
+''' The property editor of a designer button's Article, as a property grid opens it: the search
 ''' form on the articles of the commerce database (the stand-in), the double-clicked row returned as
 ''' the button's LinkableArticle.
 ''' </summary>
@@ -18,7 +18,7 @@ Public Class PropertyEditorTests
 
     <Fact>
     Public Sub SearchEditorReturnsTheArticleOfTheDoubleClickedRow()
-        Dim producer As String = "VD5-" & NewKey()
+        Dim producer As String = "Editor-" & NewKey()
         Execute("VellelioCommerce", "INSERT INTO Articoli (Produttore, Articolo, Descrizione) VALUES (@0, @1, @2)", producer, "BULL", "Bullone")
         Execute("VellelioCommerce", "INSERT INTO Articoli (Produttore, Articolo, Descrizione) VALUES (@0, @1, @2)", producer, "RON", "Rondella")
         Globals.CommerceDatabase = CommerceDatabase()
@@ -27,7 +27,7 @@ Public Class PropertyEditorTests
         If File.Exists(layout) Then File.Delete(layout)
 
         ' The search control warns that the commerce data set keeps no VellelioTabelleStorico: answered.
-        Using panel As New ContainerBase With {.Name = "VD5"}, button As New DesignerControl, messages As New MessageBoxes
+        Using panel As New ContainerBase With {.Name = "Editor"}, button As New DesignerControl, messages As New MessageBoxes
             panel.Controls.Add(button)
             Dim host As New PropertyGridHost(button, "Article")
             AddHandler host.DialogShown,
@@ -51,7 +51,7 @@ Public Class PropertyEditorTests
     ''' <summary>The "..." of a button's ImageEdit: the image typed in the editor's file dialog (of images) becomes its name.</summary>
     <Fact>
     Public Sub ImageNameEditorSetsTheImageChosenInItsFileDialog()
-        Dim image = Path.Combine(Path.GetTempPath, "VD5-" & NewKey() & ".png")
+        Dim image = Path.Combine(Path.GetTempPath, "Editor-" & NewKey() & ".png")
         File.WriteAllBytes(image, {})
         Dim filter As String = Nothing
         Dim timer As New Timer With {.Interval = 200}
@@ -66,7 +66,7 @@ Public Class PropertyEditorTests
                 dialog.Controls.OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()
             End Sub
         timer.Start()
-        Using panel As New ContainerBase With {.Name = "VD5"}, button As New DesignerControl
+        Using panel As New ContainerBase With {.Name = "Editor"}, button As New DesignerControl
             panel.Controls.Add(button)
             Dim host As New PropertyGridHost(button, "ImageEdit")
             host.PropertyDescriptor.SetValue(button, New ImageNameEditor().EditValue(host, host, button.ImageEdit))
