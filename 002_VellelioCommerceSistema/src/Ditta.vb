@@ -72,13 +72,13 @@ Public Class Ditta
       End If
     End If
     If CType(Vellelio.Utilities.Parameters.GetOptionalObject(db, tabella, Parameters.Ditta.GetCategoryName, "Quando avvia il programma avvisa se si è posizionati su TEST", -1, Env.User.Name, Vellelio.Utilities.Parameters.ParameterTypes.Boolean, False, ""), Boolean) Then
-      Dim nomeDisponde As String
-      nomeDisponde = Configuration.DatabaseClass.GetDBName(Configuration.Env.ApplicationDatabaseUse, True)
+      Dim nomeDatabase As String
+      nomeDatabase = Configuration.DatabaseClass.GetDBName(Configuration.Env.ApplicationDatabaseUse, True)
       ' The comparison ignores case because the name is upper-cased. A name ending in "_TEST", or
       ' exactly "PROVA" or "TEST", triggers the warning.
-      If (Configuration.DatabaseClass.GetDBNameRealOnServer(nomeDisponde).ToUpper.EndsWith("_TEST")) Or
-          (Configuration.DatabaseClass.GetDBNameRealOnServer(nomeDisponde).ToUpper = "PROVA") Or
-          (Configuration.DatabaseClass.GetDBNameRealOnServer(nomeDisponde).ToUpper = "TEST") Then
+      If (Configuration.DatabaseClass.GetDBNameRealOnServer(nomeDatabase).ToUpper.EndsWith("_TEST")) Or
+          (Configuration.DatabaseClass.GetDBNameRealOnServer(nomeDatabase).ToUpper = "PROVA") Or
+          (Configuration.DatabaseClass.GetDBNameRealOnServer(nomeDatabase).ToUpper = "TEST") Then
         MsgBox_Fatto.Information(Nothing, Traduci("Attenzione stai operando sull'ambiente di TEST"))
       End If
     End If

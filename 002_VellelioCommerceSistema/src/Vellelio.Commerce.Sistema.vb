@@ -1174,7 +1174,7 @@ Public Class Utilities
         ' The result starts at True, so a usage not listed below keeps archiving on. For a listed
         ' usage a missing parameter means False. Matching is exact and case-sensitive.
         Dim archiviaSharepoint As Boolean = True
-        Dim okParaturilizzi As Boolean = True
+        Dim utilizzoParametrizzato As Boolean = True
 
         Dim categoria As String = ""
         Dim parametro As String = ""
@@ -1216,11 +1216,11 @@ Public Class Utilities
                 parametro = "Archiviazione - Archivia su Sharepoint"
 
             Case Else
-                okParaturilizzi = False
+                utilizzoParametrizzato = False
         End Select
 
-        'se la variabile okParaturilizzi è true ho trovato la parametrizzazione che mi interessa e leggo i parametri nella tabella parametri
-        If okParaturilizzi Then
+        'se la variabile utilizzoParametrizzato è true ho trovato la parametrizzazione che mi interessa e leggo i parametri nella tabella parametri
+        If utilizzoParametrizzato Then
             Dim parametrizzazione As Object = Vellelio.Utilities.Parameters.GetOptionalObject(database, tabellaParametri, categoria, parametro, Env.Deposito, Env.Postazione, Vellelio.Utilities.Parameters.ParameterTypes.Boolean, False, "")
 
             If Not parametrizzazione Is Nothing Then

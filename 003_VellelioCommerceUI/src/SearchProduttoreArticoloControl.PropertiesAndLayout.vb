@@ -568,13 +568,13 @@ Partial Public Class SearchProduttoreArticoloControl
             ' wraps back to this control. ParentForm must exist here.
             If _readOnly Then
                 If Not (_allowEnterOnRO) Then
-                    Dim foui As Control
-                    foui = Me
+                    Dim nextControl As Control
+                    nextControl = Me
                     Do
-                        foui = (CType(Me.ParentForm.GetNextControl(foui, True), Control))
-                    Loop While ((Not foui.TabStop OrElse Not foui.CanFocus) AndAlso Not foui Is Me)
-                    foui.Focus()
-                    Me.ParentForm.ActiveControl = foui
+                        nextControl = (CType(Me.ParentForm.GetNextControl(nextControl, True), Control))
+                    Loop While ((Not nextControl.TabStop OrElse Not nextControl.CanFocus) AndAlso Not nextControl Is Me)
+                    nextControl.Focus()
+                    Me.ParentForm.ActiveControl = nextControl
                 End If
                 ' The permission from a click covers a single entry only.
                 _allowEnterOnRO = False
