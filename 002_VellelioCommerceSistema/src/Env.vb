@@ -91,8 +91,7 @@ Public Class Env
 
     ' This overload gets no command-line arguments to pass back, so it always returns an empty
     ' array.
-    Dim args As String() = {}
-    Return args
+    Return New String() {}
   End Function
 
   Public Shared Sub SetSplashScreen()

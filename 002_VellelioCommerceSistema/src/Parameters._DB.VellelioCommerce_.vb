@@ -105,10 +105,9 @@ Partial Public Class Parameters
         Case Else
           ' Non posso ritornare "Nothing" perchè questa
           ' funzione deve ritornare esplicitamente un tipo strutturato
-          Dim admittedValues As New Vellelio.Utilities.Parameters.ParameterAdmittedValuesStruct
           ' A New structure leaves its strings as Nothing and its flags as False, not the empty
           ' strings the explicit cases set.
-          Return admittedValues
+          Return New Vellelio.Utilities.Parameters.ParameterAdmittedValuesStruct
       End Select
     End Function
 
@@ -309,9 +308,8 @@ Partial Public Class Parameters
         Case Else
           ' Non posso ritornare "Nothing" perchè questa
           ' funzione deve ritornare esplicitamente un tipo strutturato
-          Dim admittedValues As New Vellelio.Utilities.Parameters.ParameterAdmittedValuesStruct
           ' As above, the strings of this structure are Nothing and its flags False.
-          Return admittedValues
+          Return New Vellelio.Utilities.Parameters.ParameterAdmittedValuesStruct
       End Select
     End Function
 

@@ -571,7 +571,7 @@ Partial Public Class SearchProduttoreArticoloControl
                     Dim nextControl As Control
                     nextControl = Me
                     Do
-                        nextControl = (CType(Me.ParentForm.GetNextControl(nextControl, True), Control))
+                        nextControl = Me.ParentForm.GetNextControl(nextControl, True)
                     Loop While ((Not nextControl.TabStop OrElse Not nextControl.CanFocus) AndAlso Not nextControl Is Me)
                     nextControl.Focus()
                     Me.ParentForm.ActiveControl = nextControl

@@ -34,8 +34,7 @@ Namespace ComponentModel
             End If
 
             If (destinationType Is GetType(String)) AndAlso (TypeOf value Is LinkableArticle) Then
-                Dim temp As Object = value
-                Dim articlevalue As LinkableArticle = If(value Is Nothing, Nothing, CType(temp, LinkableArticle))
+                Dim articlevalue As LinkableArticle = If(value Is Nothing, Nothing, CType(value, LinkableArticle))
 
                 ' The output always uses the invariant list separator, whatever culture is passed
                 ' in. Vendor "A" and CodeArt "B" give "A, B".
@@ -43,8 +42,8 @@ Namespace ComponentModel
                 displayString = culture.TextInfo.ListSeparator & " "
                 stringConverter = TypeDescriptor.GetConverter(GetType(String))
                 Dim entries(1) As String
-                entries(0) = stringConverter.ConvertToString(context, culture, CType(articlevalue, LinkableArticle).Vendor)
-                entries(1) = stringConverter.ConvertToString(context, culture, CType(articlevalue, LinkableArticle).CodeArt)
+                entries(0) = stringConverter.ConvertToString(context, culture, articlevalue.Vendor)
+                entries(1) = stringConverter.ConvertToString(context, culture, articlevalue.CodeArt)
                 stringRepresentation = String.Join(displayString, entries)
 
                 ' When both parts are empty the join is only the separator and a space, so an
@@ -94,8 +93,7 @@ Namespace ComponentModel
             ' The text must split into exactly two parts. Any other count, including a vendor or
             ' code that contains the separator, throws ArgumentException.
             If (intValues.Length = 2) Then
-                Dim articleValue As LinkableArticle = New LinkableArticle(intValues(0), intValues(1))
-                Return articleValue
+                Return New LinkableArticle(intValues(0), intValues(1))
             Else
                 Dim args(1) As Object
                 args(0) = str
