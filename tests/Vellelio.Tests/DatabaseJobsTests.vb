@@ -2,7 +2,7 @@ Imports Vellelio.Data
 Imports Xunit
 
 ''' <summary>
-''' FW1-FW3 over the SQL Server stand-in (README: VELLELIO_SQL_DATASOURCE, VELLELIO_SQL_USER,
+''' FdDatabase, FdQuery and the table adapters over the SQL Server stand-in (README: VELLELIO_SQL_DATASOURCE, VELLELIO_SQL_USER,
 ''' VELLELIO_SQL_PASSWORD), through FdDatabase's own SQL Server connection strings. Each test
 ''' class run works in a fresh database.
 ''' </summary>
@@ -51,7 +51,7 @@ Public Class DatabaseJobsTests
         Return ds
     End Function
 
-    ''' <summary>FW3: an adapter loads by partial key, reads and finds by full key, and commits a change.</summary>
+    ''' <summary>An adapter loads by partial key, reads and finds by full key, and commits a change.</summary>
     <Fact>
     Public Sub TableAdapterLoadsReadsFindsAndCommits()
         Using db As New FdDatabase(TestDatabase.ConnectionString(_Name))
@@ -80,7 +80,7 @@ Public Class DatabaseJobsTests
         End Using
     End Sub
 
-    ''' <summary>FW1: a DataSet is committed parents first, so a new child of a new parent goes in.</summary>
+    ''' <summary>A DataSet is committed parents first, so a new child of a new parent goes in.</summary>
     <Fact>
     Public Sub DataSetCommitsParentsBeforeChildren()
         Using db As New FdDatabase(TestDatabase.ConnectionString(_Name))
@@ -95,7 +95,7 @@ Public Class DatabaseJobsTests
         End Using
     End Sub
 
-    ''' <summary>FW28: a row deleted in a form's own table and committed leaves the form's data set too.</summary>
+    ''' <summary>A row deleted in a form's own table and committed leaves the form's data set too.</summary>
     <Fact>
     Public Sub CommittedDeletionLeavesTheDestinationDataSet()
         Using db As New FdDatabase(TestDatabase.ConnectionString(_Name))

@@ -4,11 +4,11 @@ Imports Vellelio.UI
 Imports Xunit
 
 ''' <summary>
-''' One test a framework job (FW* in shared/JOBS.md) that runs here without a database server.
+''' Tests of the framework that run here without a database server.
 ''' </summary>
 Public Class FrameworkJobsTests
 
-    ''' <summary>FW24 + FW29: a base form opens under Xvfb and removes its close item through the Win32 stand-in.</summary>
+    ''' <summary>A base form opens under Xvfb and removes its close item through the Win32 stand-in.</summary>
     <Fact>
     Public Sub EnvFormOpensAndItsCloseItemCanBeRestoredAndRemoved()
         Dim form As New FdEnvForm
@@ -43,7 +43,7 @@ Public Class FrameworkJobsTests
         End Sub
     End Class
 
-    ''' <summary>FW28: a table handed to the form runs the form's column check on each change, until it is taken back.</summary>
+    ''' <summary>A table handed to the form runs the form's column check on each change, until it is taken back.</summary>
     <Fact>
     Public Sub FormColumnCheckRunsOnTheTablesItWatches()
         Dim table As New DataTable("Righe")
@@ -63,7 +63,7 @@ Public Class FrameworkJobsTests
         End Using
     End Sub
 
-    ''' <summary>FW26: the filter builds the WHERE clause from the bound controls, with parameters.</summary>
+    ''' <summary>The filter builds the WHERE clause from the bound controls, with parameters.</summary>
     <Fact>
     Public Sub SqlQueryBuildsTheWhereClauseFromBoundControls()
         Dim negozio As New TextBox With {.Text = "N01"}
@@ -82,7 +82,7 @@ Public Class FrameworkJobsTests
         Assert.Matches("^SELECT \* +FROM Negozi +WHERE +Negozio = @1 +AND +Descrizione LIKE @2 +ORDER BY Negozio$", text)
     End Sub
 
-    ''' <summary>FW21: a report is exported to a file (Crystal Reports stand-in).</summary>
+    ''' <summary>A report is exported to a file (Crystal Reports stand-in).</summary>
     <Fact>
     Public Sub ReportIsExportedToPdf()
         Dim data As New DataSet("Timbrature")
@@ -99,7 +99,7 @@ Public Class FrameworkJobsTests
         IO.File.Delete(file)
     End Sub
 
-    ''' <summary>FW21: the preview opens under Xvfb and its viewer shows the rows of the data set.</summary>
+    ''' <summary>The preview opens under Xvfb and its viewer shows the rows of the data set.</summary>
     <Fact>
     Public Sub ReportPreviewShowsTheRows()
         Dim data As New DataSet("Timbrature")
@@ -135,7 +135,7 @@ Public Class FrameworkJobsTests
         Assert.Equal({"Mario Rossi", "Anna Bianchi"}, shown)
     End Sub
 
-    ''' <summary>FW11: the console makes one button a row and starts the row's program.</summary>
+    ''' <summary>The console makes one button a row and starts the row's program.</summary>
     <Fact>
     Public Sub ConsoleButtonsAreMadeFromTheirRows()
         Dim schema As New Vellelio.Console.FdConsoleSchema
@@ -162,7 +162,7 @@ Public Class FrameworkJobsTests
         End Using
     End Sub
 
-    ''' <summary>FW11: after the console's form is closed, its buttons are made again on a new form.</summary>
+    ''' <summary>After the console's form is closed, its buttons are made again on a new form.</summary>
     <Fact>
     Public Sub ConsoleButtonsAreMadeAgainAfterTheirFormIsClosed()
         Dim schema As New Vellelio.Console.FdConsoleSchema
@@ -181,7 +181,7 @@ Public Class FrameworkJobsTests
         End Using
     End Sub
 
-    ''' <summary>FW13: the file DSN dialog opens where the registry names no default DSN folder (none here); Annulla gives False.</summary>
+    ''' <summary>The file DSN dialog opens where the registry names no default DSN folder (none here); Annulla gives False.</summary>
     <Fact>
     Public Sub FileDsnDialogOpensWithoutTheOdbcRegistryKey()
         Dim seen As Boolean = False
@@ -204,20 +204,20 @@ Public Class FrameworkJobsTests
         Assert.True(seen)
     End Sub
 
-    ''' <summary>FW8: the licence check stays in force: a key that is not valid for the enterprise is refused.</summary>
+    ''' <summary>The licence check stays in force: a key that is not valid for the enterprise is refused.</summary>
     <Fact>
     Public Sub LicenceKeyNotMadeForTheEnterpriseIsRefused()
         Assert.False(Vellelio.Env.FdLicenseKey.CheckLicenseKey("12-34-56", 7, "Negozio Centrale"))
         Assert.False(Vellelio.Env.FdLicenseKey.CheckLicenseKey("chiave", 7, "Negozio Centrale"))
     End Sub
 
-    ''' <summary>FW18: an ICMP echo to this machine is answered.</summary>
+    ''' <summary>An ICMP echo to this machine is answered.</summary>
     <Fact>
     Public Sub PingOfTheLoopbackIsAnswered()
         Assert.True(Vellelio.Net.FdIcmpEcho.Request("127.0.0.1"), Vellelio.Net.FdIcmpEcho.ErrorMessage)
     End Sub
 
-    ''' <summary>FW18: an echo whose payload holds bytes above 127 carries a right checksum and is answered.</summary>
+    ''' <summary>An echo whose payload holds bytes above 127 carries a right checksum and is answered.</summary>
     <Fact>
     Public Sub PingWithAccentedPayloadIsAnswered()
         Vellelio.Net.FdIcmpEcho.SetPacketData(32, "è"c)
@@ -228,7 +228,7 @@ Public Class FrameworkJobsTests
         End Try
     End Sub
 
-    ''' <summary>FW18: a reply's IP header gives its 16-bit identification and an address ending above 127.</summary>
+    ''' <summary>A reply's IP header gives its 16-bit identification and an address ending above 127.</summary>
     <Fact>
     Public Sub IpHeaderIsReadInNetworkOrder()
         Dim header As New Vellelio.Net.FdIpPacket(New Byte() {&H45, 0, 0, 60, &H12, &H34, &H40, 0, 64, 1, 0, 0, 192, 168, 0, 200, 10, 0, 0, 1})
@@ -236,7 +236,7 @@ Public Class FrameworkJobsTests
         Assert.Equal("192.168.0.200", header.SourceIPAddress.ToString())
     End Sub
 
-    ''' <summary>FW31: a folder copied into one of its own subfolders is copied once, without the copy itself.</summary>
+    ''' <summary>A folder copied into one of its own subfolders is copied once, without the copy itself.</summary>
     <Fact>
     Public Sub FolderIsCopiedIntoItsOwnSubfolder()
         Dim folder = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))
@@ -254,7 +254,7 @@ Public Class FrameworkJobsTests
         End Try
     End Sub
 
-    ''' <summary>FW9: the application's data file keeps the rows that hold a value and drops the empty ones.</summary>
+    ''' <summary>The application's data file keeps the rows that hold a value and drops the empty ones.</summary>
     <Fact>
     Public Sub ApplicationDataIsWrittenAndReadBack()
         Dim data As New DataSet("Dati")
@@ -274,7 +274,7 @@ Public Class FrameworkJobsTests
         End Try
     End Sub
 
-    ''' <summary>FW9: an empty row ahead of a valued one is dropped and the valued row is still written.</summary>
+    ''' <summary>An empty row ahead of a valued one is dropped and the valued row is still written.</summary>
     <Fact>
     Public Sub ApplicationDataDropsAnEmptyRowAheadOfAValuedOne()
         Dim data As New DataSet("Dati")
@@ -293,7 +293,7 @@ Public Class FrameworkJobsTests
         End Try
     End Sub
 
-    ''' <summary>FW25: the list view makes one item a row, with the row's values in the columns.</summary>
+    ''' <summary>The list view makes one item a row, with the row's values in the columns.</summary>
     <Fact>
     Public Sub ListViewIsFilledFromATable()
         Dim table As New DataTable("Negozi")
@@ -332,7 +332,7 @@ Public Class FrameworkJobsTests
         End Using
     End Sub
 
-    ''' <summary>FW25: a combo box is filled from a table with a deleted row, which it leaves out.</summary>
+    ''' <summary>A combo box is filled from a table with a deleted row, which it leaves out.</summary>
     <Fact>
     Public Sub ComboBoxIsFilledFromATableWithoutItsDeletedRows()
         Dim table As New DataTable("Negozi")
@@ -348,7 +348,7 @@ Public Class FrameworkJobsTests
         End Using
     End Sub
 
-    ''' <summary>FW25: a grid bound to an array gives the array's type name as its mapping name.</summary>
+    ''' <summary>A grid bound to an array gives the array's type name as its mapping name.</summary>
     <Fact>
     Public Sub GridBoundToAnArrayHasAMappingName()
         Using form As New Form, grid As New FdDataGrid
@@ -359,7 +359,7 @@ Public Class FrameworkJobsTests
         End Using
     End Sub
 
-    ''' <summary>FW25: a row deleted and not yet saved keeps its item's columns, blank.</summary>
+    ''' <summary>A row deleted and not yet saved keeps its item's columns, blank.</summary>
     <Fact>
     Public Sub ListViewKeepsTheColumnsOfADeletedRow()
         Dim table As New DataTable("Negozi")
@@ -377,7 +377,7 @@ Public Class FrameworkJobsTests
         End Using
     End Sub
 
-    ''' <summary>FW25: a list filled again in background while its first fill runs ends with the second table's rows.</summary>
+    ''' <summary>A list filled again in background while its first fill runs ends with the second table's rows.</summary>
     <Fact>
     Public Sub ListViewFilledAgainInBackgroundShowsTheNewRowsOnly()
         Dim first As New DataTable("Negozi")
@@ -410,16 +410,16 @@ Public Class FrameworkJobsTests
         End Using
     End Sub
 
-    ''' <summary>FW20 (as FW11's console joins it): a single-instance console button starts its program, and while
+    ''' <summary>A single-instance console button starts its program, and while
     ''' it runs finds it by its executable's file name in the console session (SESSIONNAME unset or "Console";
     ''' another name is a terminal session) and starts no second one. Mono gives the process no main window,
     ''' so it is not brought to the foreground: the button says the program is already active.</summary>
     <Fact>
     Public Sub SingleInstanceButtonFindsItsRunningProgramAndStartsNoOther()
-        Dim folder = Path.Combine(Path.GetTempPath(), "fw20-" & Guid.NewGuid.ToString("N"))
+        Dim folder = Path.Combine(Path.GetTempPath(), "single-" & Guid.NewGuid.ToString("N"))
         Directory.CreateDirectory(folder)
         ' A short name of this run only (Linux keeps 15 characters of a process name).
-        Dim name = "fw20_" & Process.GetCurrentProcess.Id
+        Dim name = "single_" & Process.GetCurrentProcess.Id
         File.Copy("/bin/sleep", Path.Combine(folder, name))
         Dim schema As New Vellelio.Console.FdConsoleSchema
         Dim row = schema.Buttons.NewButtonsRow()
