@@ -1376,11 +1376,11 @@ ErrorePrg:
                 Dim dataTables(dataset.Tables.Count - 1) As DataTable
                 dataset.Tables.CopyTo(dataTables, 0)
 
-                Dim tempDataTables As New ArrayList
-                tempDataTables = TablesParentChildSort(dataTables)
+                Dim sortedDataTables As New ArrayList
+                sortedDataTables = TablesParentChildSort(dataTables)
 
-                ReDim dataTablesSortSingle(tempDataTables.Count - 1)
-                tempDataTables.CopyTo(dataTablesSortSingle)
+                ReDim dataTablesSortSingle(sortedDataTables.Count - 1)
+                sortedDataTables.CopyTo(dataTablesSortSingle)
                 GetDataTablesParentChildSortedLocalSingle = dataTablesSortSingle
             End If
         End Function
@@ -1422,29 +1422,29 @@ ErrorePrg:
             Dim dataTables(dataset.Tables.Count - 1) As DataTable
             dataset.Tables.CopyTo(dataTables, 0)
 
-            Dim tempDataTables As New ArrayList
-            tempDataTables = TablesParentChildSort(dataTables)
+            Dim sortedDataTables As New ArrayList
+            sortedDataTables = TablesParentChildSort(dataTables)
 
             Select Case indice
                 Case 0
-                    ReDim dataTablesSortArray0(tempDataTables.Count - 1)
-                    tempDataTables.CopyTo(dataTablesSortArray0)
+                    ReDim dataTablesSortArray0(sortedDataTables.Count - 1)
+                    sortedDataTables.CopyTo(dataTablesSortArray0)
                     GetDataTablesParentChildSortedLocalArray = dataTablesSortArray0
                 Case 1
-                    ReDim dataTablesSortArray1(tempDataTables.Count - 1)
-                    tempDataTables.CopyTo(dataTablesSortArray1)
+                    ReDim dataTablesSortArray1(sortedDataTables.Count - 1)
+                    sortedDataTables.CopyTo(dataTablesSortArray1)
                     GetDataTablesParentChildSortedLocalArray = dataTablesSortArray1
                 Case 2
-                    ReDim dataTablesSortArray2(tempDataTables.Count - 1)
-                    tempDataTables.CopyTo(dataTablesSortArray2)
+                    ReDim dataTablesSortArray2(sortedDataTables.Count - 1)
+                    sortedDataTables.CopyTo(dataTablesSortArray2)
                     GetDataTablesParentChildSortedLocalArray = dataTablesSortArray2
                 Case 3
-                    ReDim dataTablesSortArray3(tempDataTables.Count - 1)
-                    tempDataTables.CopyTo(dataTablesSortArray3)
+                    ReDim dataTablesSortArray3(sortedDataTables.Count - 1)
+                    sortedDataTables.CopyTo(dataTablesSortArray3)
                     GetDataTablesParentChildSortedLocalArray = dataTablesSortArray3
                 Case 4
-                    ReDim dataTablesSortArray4(tempDataTables.Count - 1)
-                    tempDataTables.CopyTo(dataTablesSortArray4)
+                    ReDim dataTablesSortArray4(sortedDataTables.Count - 1)
+                    sortedDataTables.CopyTo(dataTablesSortArray4)
                     GetDataTablesParentChildSortedLocalArray = dataTablesSortArray4
             End Select
         End Function

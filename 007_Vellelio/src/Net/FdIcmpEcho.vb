@@ -244,17 +244,17 @@ Public Class FdIcmpEcho
                 ' The same array is reused by every receive, so _ReceiveBuffer always shows the
                 ' latest datagram.
                 _ReceiveBuffer = ReceiveBuffer
-                Dim TempByte(_SendBuffer.Length - 1) As Byte
+                Dim IcmpBytes(_SendBuffer.Length - 1) As Byte
                 ' The 20 header bytes are skipped, assuming no IP options are present. The copy
-                ' runs before the length check, but TempByte is only parsed when the length
+                ' runs before the length check, but IcmpBytes is only parsed when the length
                 ' matches.
-                Array.Copy(ReceiveBuffer, 20, TempByte, 0, TempByte.Length)
+                Array.Copy(ReceiveBuffer, 20, IcmpBytes, 0, IcmpBytes.Length)
 
                 ' Only datagrams exactly as long as the request plus 20 bytes are parsed. Anything
                 ' else is ignored.
                 If ReceiveLen = SendLen + 20 Then
 
-                    _ReceivePacket = New FdIcmpPacketEcho(TempByte)
+                    _ReceivePacket = New FdIcmpPacketEcho(IcmpBytes)
 
                     ' A reply is accepted only with type and code 0 and the same identifier and
                     ' sequence number that were sent.
