@@ -77,7 +77,7 @@ Partial Public Class FdListEnvForm
 
     End Function
 
-    Private Function FdGetDataTableBind1() As DataTable Implements IFdDataTableSource.FdGetDataTableBind
+    Private Function IFdDataTableSource_FdGetDataTableBind() As DataTable Implements IFdDataTableSource.FdGetDataTableBind
 
         Return FdGetDataTableBind()
 
@@ -95,7 +95,7 @@ Partial Public Class FdListEnvForm
 
     End Function
 
-    Private Function FdGetDataTableBindingContext1() As BindingManagerBase Implements IFdDataTableSource.FdGetDataTableBindingContext
+    Private Function IFdDataTableSource_FdGetDataTableBindingContext() As BindingManagerBase Implements IFdDataTableSource.FdGetDataTableBindingContext
 
         Return FdGetDataTableBindingContext()
 
@@ -182,7 +182,7 @@ Partial Public Class FdListEnvForm
 
     End Sub
 
-    Private Sub FdCreateRowModalForm1() Implements IFdListEnvForm.FdCreateRowModalForm
+    Private Sub IFdListEnvForm_FdCreateRowModalForm() Implements IFdListEnvForm.FdCreateRowModalForm
 
         FdCreateRowModalForm()
 
@@ -506,7 +506,7 @@ Partial Public Class FdListEnvForm
 
     End Sub
 
-    Private Sub FdDataLoad1(ByVal sender As Object) Implements IFdDataLoad.FdDataLoad
+    Private Sub IFdDataLoad_FdDataLoad(ByVal sender As Object) Implements IFdDataLoad.FdDataLoad
 
         FdDataLoad(sender)
 
@@ -527,7 +527,7 @@ Partial Public Class FdListEnvForm
 
     End Sub
 
-    Private Sub FdCommands1(ByVal sender As FdCommand) Implements IFdCommand.FdCommands
+    Private Sub IFdCommand_FdCommands(ByVal sender As FdCommand) Implements IFdCommand.FdCommands
 
         FdCommands(sender)
 
