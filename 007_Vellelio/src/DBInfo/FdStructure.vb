@@ -98,14 +98,14 @@ Namespace DBInfo
             Dim dtbNew As DataTable = dstNew.Tables(dtbOld.TableName)
             Dim dtbNewRow, dtbOldRow As DataRow
             Dim intCpt As Integer
-            Dim objPrimaryKeyValues(0 To CInt(dtbNew.PrimaryKey.Length) - 1) As Object
+            Dim objPrimaryKeyValues(0 To dtbNew.PrimaryKey.Length - 1) As Object
             Dim blnChanges As Boolean = False
             Dim arrChanges As New ArrayList
 
             For i As Integer = 0 To dtbNew.Rows.Count - 1
                 dtbNewRow = dtbNew.Rows(i)
 
-                For intCpt = 0 To CInt(dtbNew.PrimaryKey.Length) - 1
+                For intCpt = 0 To dtbNew.PrimaryKey.Length - 1
                     objPrimaryKeyValues(intCpt) = dtbNewRow(dtbNew.PrimaryKey(intCpt))
                 Next
 
@@ -124,7 +124,7 @@ Namespace DBInfo
                     If compare = CompareMode.NewAndModifiedRows Then
                         ' Columns are compared by position and as text. DBNull gives an empty
                         ' string, so null and "" compare equal.
-                        For intCpt = 0 To CInt(dtbNew.Columns.Count) - 1
+                        For intCpt = 0 To dtbNew.Columns.Count - 1
                             If dtbOldRow(intCpt).ToString <> dtbNewRow(intCpt).ToString Then
                                 'C'è stata una modifica ==> la si aggiunge alla tabella
                                 dtbNewRow("Status") = FdStructure.ModifiedStatus

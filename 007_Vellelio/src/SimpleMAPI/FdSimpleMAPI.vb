@@ -677,8 +677,7 @@ Namespace SimpleMAPI
 
         Public Shared Function SendMessage_NONUSARE_NonFunziona(ByVal message As FdMessage, ByVal flags As SendFlags) As SendReturnValues
 
-            Dim ret As SendReturnValues = WrapperMAPISendMail(_Session, message, flags)
-            Return ret
+            Return WrapperMAPISendMail(_Session, message, flags)
 
         End Function
 

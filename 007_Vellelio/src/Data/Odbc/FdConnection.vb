@@ -39,8 +39,7 @@ Namespace Data.Odbc
         Public Shared Function GetConnectionStringFileDSN(ByVal fileDSN As String) As String
             ' The ODBC driver manager reads the file itself. For example, "a.dsn" gives
             ' "FileDSN=a.dsn;".
-            Dim connectionString As String = "FileDSN=" & fileDSN & ";"
-            Return connectionString
+            Return "FileDSN=" & fileDSN & ";"
 
         End Function
 
