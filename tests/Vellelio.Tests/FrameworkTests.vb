@@ -6,7 +6,7 @@ Imports Xunit
 ''' <summary>
 ''' Tests of the framework that run here without a database server.
 ''' </summary>
-Public Class FrameworkJobsTests
+Public Class FrameworkTests
 
     ''' <summary>A base form opens under Xvfb and removes its close item through the Win32 stand-in.</summary>
     <Fact>
