@@ -15,7 +15,7 @@ Public MustInherit Class FdForm
     ' Form from Stampare
     Public Shared Sub PrintForm(ByVal form As Form)
 
-        Dim activeFormTmp As Form = Form.ActiveForm
+        Dim previousActiveForm As Form = Form.ActiveForm
 
         Dim invisibleVisibility As Boolean = False
         If Not form.Visible Then
@@ -29,8 +29,8 @@ Public MustInherit Class FdForm
         If invisibleVisibility Then
             form.Visible = False
         End If
-        If activeFormTmp IsNot Nothing Then
-            activeFormTmp.Activate()
+        If previousActiveForm IsNot Nothing Then
+            previousActiveForm.Activate()
         End If
 
     End Sub

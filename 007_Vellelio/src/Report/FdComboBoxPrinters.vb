@@ -24,37 +24,37 @@ Friend Class FdComboBoxPrinters
     Protected Sub FdInitialize()
 
         ' Cicla tutte le stampanti installate
-        For Each strTmp As String In System.Drawing.Printing.PrinterSettings.InstalledPrinters
+        For Each installedPrinter As String In System.Drawing.Printing.PrinterSettings.InstalledPrinters
             ' Crea una nuova riga
-            Dim rowTmp As DataRow = dtbPrinters.NewRow
+            Dim printerRow As DataRow = dtbPrinters.NewRow
 
             ' Imposta il nome della stampante
-            rowTmp.Item(dclName.ColumnName) = strTmp
+            printerRow.Item(dclName.ColumnName) = installedPrinter
 
             ' Scompone il nome della stampante in computer/printername
             ' ed imposta i relativi valori
-            Dim strNames() As String = strTmp.Split(New Char() {"\"c})
+            Dim strNames() As String = installedPrinter.Split(New Char() {"\"c})
 
             If strNames.Length = 1 Then
                 ' Stampante locale
-                rowTmp.Item(dclLocal.ColumnName) = True
-                rowTmp.Item(dclPrinterName.ColumnName) = strTmp
-                rowTmp.Item(dclDescription.ColumnName) = strTmp
+                printerRow.Item(dclLocal.ColumnName) = True
+                printerRow.Item(dclPrinterName.ColumnName) = installedPrinter
+                printerRow.Item(dclDescription.ColumnName) = installedPrinter
             Else
                 ' Stampante remota
-                rowTmp.Item(dclLocal.ColumnName) = False
+                printerRow.Item(dclLocal.ColumnName) = False
                 ' "\\server\printer" splits into "", "", "server", "printer", so the last part is
                 ' the printer and the one before it is the computer.
-                rowTmp.Item(dclPrinterName.ColumnName) = strNames(strNames.Length - 1)
-                rowTmp.Item(dclComputerName.ColumnName) = strNames(strNames.Length - 2)
-                rowTmp.Item(dclDescription.ColumnName) = _
-                    rowTmp.Item(dclPrinterName.ColumnName).ToString + _
+                printerRow.Item(dclPrinterName.ColumnName) = strNames(strNames.Length - 1)
+                printerRow.Item(dclComputerName.ColumnName) = strNames(strNames.Length - 2)
+                printerRow.Item(dclDescription.ColumnName) = _
+                    printerRow.Item(dclPrinterName.ColumnName).ToString + _
                     " su " + _
-                    rowTmp.Item(dclComputerName.ColumnName).ToString
+                    printerRow.Item(dclComputerName.ColumnName).ToString
             End If
 
             ' Aggiunge la riga alla tabella
-            dtbPrinters.Rows.Add(rowTmp)
+            dtbPrinters.Rows.Add(printerRow)
         Next
     End Sub
 

@@ -55,7 +55,7 @@ Namespace UI
 
 
         Public Sub FdAddSqlFilter(ByVal command As Data.FdCommand) Implements IFdSqlFilter.FdAddSqlFilter
-            Dim appo As Boolean = False
+            Dim isChecked As Boolean = False
             For Each Item As FdSqlFilterItemBase In _FdSqlFilterItems
                 Dim oldCommandText As String = command.CommandText
                 command.CommandText = String.Empty
@@ -101,14 +101,14 @@ Namespace UI
                     Dim Control As Control = CType(ItemCast.FdControl, Control)
                     valid = Control IsNot Nothing And ItemCast.FdCondition IsNot String.Empty
                     If valid Then
-                        appo = False
+                        isChecked = False
                         If TypeOf Control Is CheckBox Then
-                            appo = CType(Control, CheckBox).Checked
+                            isChecked = CType(Control, CheckBox).Checked
                         ElseIf TypeOf Control Is RadioButton Then
-                            appo = CType(Control, RadioButton).Checked
+                            isChecked = CType(Control, RadioButton).Checked
                         End If
 
-                        If appo Then
+                        If isChecked Then
                             command.CommandText = ItemCast.FdCondition
                         End If
                     End If
@@ -151,7 +151,7 @@ Namespace UI
 
                 If valid Then
                     If TypeOf Item Is FdSqlFilterItemCondition Then
-                        If appo Then
+                        If isChecked Then
                             If Item.FdNOTFilter Then
                                 command.CommandText = " NOT " & command.CommandText
                             End If
