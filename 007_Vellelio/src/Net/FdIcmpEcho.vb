@@ -16,7 +16,7 @@ Public Class FdIcmpEcho
     Private Shared _TimeOut As Integer = TimeOutDefault
 
     Private Shared _ErrorMessage As String
-    Private Shared _Port As Integer = 7
+    Private Shared _Port As Integer = PortDefault
     Private Shared _IPAddress As System.Net.IPAddress
     Private Shared _ResponseTime As Double
 
@@ -228,7 +228,7 @@ Public Class FdIcmpEcho
 
         ' The reply arrives with a 20-byte IPv4 header in front. With the default payload, 8 + 32
         ' = 40 bytes are sent, so the buffer is 60.
-        Dim ReceiveBuffer(_SendBuffer.Length + 20 - 1) As Byte
+        Dim ReceiveBuffer(_SendBuffer.Length + FdIpPacket.HeaderSize - 1) As Byte
 
         ' TickCount is in milliseconds, so ResponseTime is a whole number of milliseconds. It
         ' includes any time spent skipping unrelated packets.
@@ -248,11 +248,11 @@ Public Class FdIcmpEcho
                 ' The 20 header bytes are skipped, assuming no IP options are present. The copy
                 ' runs before the length check, but IcmpBytes is only parsed when the length
                 ' matches.
-                Array.Copy(ReceiveBuffer, 20, IcmpBytes, 0, IcmpBytes.Length)
+                Array.Copy(ReceiveBuffer, FdIpPacket.HeaderSize, IcmpBytes, 0, IcmpBytes.Length)
 
                 ' Only datagrams exactly as long as the request plus 20 bytes are parsed. Anything
                 ' else is ignored.
-                If ReceiveLen = SendLen + 20 Then
+                If ReceiveLen = SendLen + FdIpPacket.HeaderSize Then
 
                     _ReceivePacket = New FdIcmpPacketEcho(IcmpBytes)
 
