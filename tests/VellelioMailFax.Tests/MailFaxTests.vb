@@ -4,8 +4,8 @@ Imports Vellelio.MailFax
 Imports Xunit
 
 ''' <summary>
-''' SP6, SP7, SP9: mail and fax from InterfacciaMailFaxClass.Attiva as 013 GestioneSpoolImmediato calls it,
-''' on SelveLia (SQL Server stand-in) and the SMTP server of the run; SP20: the POP3 reader on the POP3 server.
+''' Mail and fax from InterfacciaMailFaxClass.Attiva as 013 GestioneSpoolImmediato calls it,
+''' on SelveLia (SQL Server stand-in) and the SMTP server of the run; the POP3 reader on the POP3 server.
 ''' </summary>
 Public Class MailFaxTests
 
@@ -193,7 +193,7 @@ Public Class MailFaxTests
 
     <Fact>
     Public Sub OutlookContactsWithAnAddressFillTheRecipientBook()
-        ' SP8: the contacts folder of Outlook (its vCards) and its subfolders, read through New Outlook.Application.
+        ' The contacts folder of Outlook (its vCards) and its subfolders, read through New Outlook.Application.
         Dim folder = NewFolder("outlook")
         Directory.CreateDirectory(Path.Combine(folder, "Fornitori"))
         IO.File.WriteAllText(Path.Combine(folder, "rossi.vcf"), "BEGIN:VCARD" & vbCrLf & "VERSION:3.0" & vbCrLf & "FN:Mario Rossi" & vbCrLf & "ORG:Rossi Srl;Acquisti" & vbCrLf &

@@ -4,7 +4,7 @@ Imports Vellelio.UI
 Imports Xunit
 
 ''' <summary>
-''' SP8: from a compose form (mail) or from the program (fax, as 008's example) the user opens the recipients'
+''' From a compose form (mail) or from the program (fax, as 008's example) the user opens the recipients'
 ''' picker, takes a customer's and a supplier's address or fax number from VellelioCommerce (a contact's address
 ''' is not listed; the list shows its columns, the developer's layouts of SelveLia the first time; the records'
 ''' types are those 021's script ships), goes to the

@@ -5,7 +5,7 @@ Imports Vellelio.MailFax
 Imports Xunit
 
 ''' <summary>
-''' SP10, SP22: documents archived through the SharePoint web-service client (SharepointWebServiceClass) on
+''' Documents archived through the SharePoint web-service client (SharepointWebServiceClass) on
 ''' the SharePoint stand-in of the run, with the library's fields as SelveLia's SharePointTabelleDettaglio
 ''' defines them.
 ''' </summary>
@@ -76,7 +76,7 @@ Public Class SharePointTests
 
     <Fact>
     Public Sub LibraryFieldsUsersAndGroupsAreAdministeredOnTheSite()
-        ' SP22: the library gets the fields of SharePointTabelleDettaglio; a user joins a group of the site.
+        ' The library gets the fields of SharePointTabelleDettaglio; a user joins a group of the site.
         Dim library = "Ordini" & Guid.NewGuid.ToString("N").Substring(0, 8)
         Execute("SelveLia", "DELETE FROM SharePointTabelleDettaglio WHERE Tabella = @0", library)
         AddField(library, 1, "PathOrigineFile", True)
@@ -108,7 +108,7 @@ Public Class SharePointTests
 
     <Fact>
     Public Sub DocumentArchivedFromTheAddDocumentFormReachesTheLibrary()
-        ' SP10 as 013 ImmediataSharePoint reaches it: the archives of SpoolSharePoint listed with their columns (the
+        ' As 013 ImmediataSharePoint reaches it: the archives of SpoolSharePoint listed with their columns (the
         ' developer's layout the first time), the folder's double-clicked, the form of a new document, its fields filled
         ' from the library's definition and the file; OK archives it (and says so). The folder's viewer then lists it.
         Login()

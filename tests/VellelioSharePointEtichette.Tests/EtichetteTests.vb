@@ -8,7 +8,7 @@ Imports Vellelio.Utilities
 Imports Xunit
 
 ''' <summary>
-''' SP17-SP19: purchase invoices archived in a folder or on the SharePoint stand-in with their
+''' Purchase invoices archived in a folder or on the SharePoint stand-in with their
 ''' SharePointEtichette records, the label data set of a record, the viewer of a record's documents.
 ''' </summary>
 Public Class EtichetteTests

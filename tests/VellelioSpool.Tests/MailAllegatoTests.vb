@@ -4,7 +4,7 @@ Imports Vellelio.Spool
 Imports Xunit
 
 ''' <summary>
-''' SP5 (006's UI37): a report mailed with its PDF through the user's own mail program, the Outlook stand-in,
+''' A report mailed with its PDF through the user's own mail program, the Outlook stand-in,
 ''' whose message window the user sends from and whose outbox is a folder of .eml files; the mail's dialog adds an
 ''' Outlook contact (the stand-in's vCards) as To.
 ''' </summary>

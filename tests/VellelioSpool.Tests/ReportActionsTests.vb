@@ -5,8 +5,8 @@ Imports Vellelio.Spool
 Imports Xunit
 
 ''' <summary>
-''' The report actions of 013 from their starts: the action bar of a report form (SP1), the preview and its PDF (SP3), the raw data export (SP11), the
-''' deferred print and its queue (SP12), the reply written back to its source record (SP21).
+''' The report actions of 013 from their starts: the action bar of a report form, the preview and its PDF, the raw data export, the
+''' deferred print and its queue, the reply written back to its source record.
 ''' </summary>
 Public Class ReportActionsTests
 

@@ -5,7 +5,7 @@ Imports Vellelio.Spool
 Imports Xunit
 
 ''' <summary>
-''' SP13: a portion of the screen captured over a program's form (006's capture overlay, on the Win32
+''' A portion of the screen captured over a program's form (006's capture overlay, on the Win32
 ''' stand-in's screen reader) and printed through 013's report form.
 ''' </summary>
 Public Class SchermoTests

@@ -6,8 +6,8 @@ Imports Vellelio.UI
 Imports Xunit
 
 ''' <summary>
-''' The jobs of 013 from their starts: a report saved to file (SP4), mailed through the queue (SP6/SP7),
-''' the printer chooser and the station's default printer (SP14), pop-ups sent and received (SP15, SP16).
+''' The jobs of 013 from their starts: a report saved to file, mailed through the queue,
+''' the printer chooser and the station's default printer, pop-ups sent and received.
 ''' </summary>
 Public Class SpoolTests
 
