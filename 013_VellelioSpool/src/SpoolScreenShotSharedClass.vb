@@ -30,9 +30,9 @@ Public Class SpoolScreenShotSharedClass
     myCaptureImage.ShowDialog()
     ' Any failure here, including an empty capture array at index 0, is swallowed. The capture
     ' form is still disposed.
-    Dim printDivo As StampaPorzioneDiSchermoForm = Nothing
+    Dim stampaForm As StampaPorzioneDiSchermoForm = Nothing
     Try
-      printDivo = New StampaPorzioneDiSchermoForm()
+      stampaForm = New StampaPorzioneDiSchermoForm()
       Dim immFinale As System.Drawing.Bitmap
 
       If multiselect Then
@@ -53,17 +53,17 @@ Public Class SpoolScreenShotSharedClass
 
       End If
 
-      printDivo.pcbImmagine.Height = CType(immFinale.Height, System.Int32)
-      printDivo.pcbImmagine.Width = CType(immFinale.Width, System.Int32)
-      printDivo.pcbImmagine.Image = CType(immFinale, System.Drawing.Bitmap)
+      stampaForm.pcbImmagine.Height = CType(immFinale.Height, System.Int32)
+      stampaForm.pcbImmagine.Width = CType(immFinale.Width, System.Int32)
+      stampaForm.pcbImmagine.Image = CType(immFinale, System.Drawing.Bitmap)
 
-      printDivo.ShowDialog()
-      printDivo.Dispose()
-      printDivo = Nothing
+      stampaForm.ShowDialog()
+      stampaForm.Dispose()
+      stampaForm = Nothing
 
     Catch ex As System.Exception
     Finally
-      If printDivo IsNot Nothing Then printDivo.Dispose()
+      If stampaForm IsNot Nothing Then stampaForm.Dispose()
     End Try
 
     myCaptureImage.Dispose()
