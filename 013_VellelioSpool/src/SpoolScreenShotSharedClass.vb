@@ -53,9 +53,9 @@ Public Class SpoolScreenShotSharedClass
 
       End If
 
-      stampaForm.pcbImmagine.Height = CType(immFinale.Height, System.Int32)
-      stampaForm.pcbImmagine.Width = CType(immFinale.Width, System.Int32)
-      stampaForm.pcbImmagine.Image = CType(immFinale, System.Drawing.Bitmap)
+      stampaForm.pcbImmagine.Height = immFinale.Height
+      stampaForm.pcbImmagine.Width = immFinale.Width
+      stampaForm.pcbImmagine.Image = immFinale
 
       stampaForm.ShowDialog()
       stampaForm.Dispose()
