@@ -340,15 +340,13 @@ Public Class SpoolPrintControl
 
     ' The parameter settings are copied before selecting, for the same reason as in
     ' FdDefaultPrinter.
-    Dim retr_bln As Boolean
     Me.cmbPrinters.FdPrinterToSetDefaultCategoria = Me._printerToSetDefaultCategoria
     Me.cmbPrinters.FdPrinterToSetDefaultParametro = Me._printerToSetDefaultParametro
     Me.cmbPrinters.FdPrinterToSetDefaultPostazione = Me._printerToSetDefaultPostazione
     Me.cmbPrinters.FdPrinterToSetDefaultDeposito = Me._printerToSetDefaultDeposito
     Me.cmbPrinters.FdPrinterToSetDefaultDatabase = Me._printerToSetDefaultDatabase
     Me.cmbPrinters.FdPrinterToSetDefaultTableParametriName = Me._printerToSetDefaultTableParametriName
-    retr_bln = Me.cmbPrinters.FdPrinterSelection(nomeOPezzoDiNome, tipo)
-    Return retr_bln
+    Return Me.cmbPrinters.FdPrinterSelection(nomeOPezzoDiNome, tipo)
   End Function
 
   '''<summary>
