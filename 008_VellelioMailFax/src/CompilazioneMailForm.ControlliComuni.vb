@@ -157,10 +157,10 @@ Partial Public Class CompilazioneMailForm
         Dim varTemp As String
         Dim intestazione1 As String
         Dim intestazione2 As String
-        Dim test As Integer
+        Dim spaziTraColonne As Integer
         Dim listaDestinatarieAllegati As String
 
-        test = 4
+        spaziTraColonne = 4
         listaDestinatarieAllegati = ""
 
         intestazione1 = "INDIRIZZO"
@@ -182,7 +182,7 @@ Partial Public Class CompilazioneMailForm
             End If
         Next i
 
-        lunghezzaColonna = lunghezzaColonna + test
+        lunghezzaColonna = lunghezzaColonna + spaziTraColonne
         intestazione1 = intestazione1.PadRight(lunghezzaColonna)
 
         For i As Integer = 0 To elencoIndiceAllegati.Length - 1

@@ -416,7 +416,7 @@ Public Class SelezioneDestinatariFaxForm
     Private Sub mniAggiungiSelezionati_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Dim row As DataRow
-        Dim calcerAlmenoUnaRigaSelezionata As Boolean = False
+        Dim almenoUnaRigaSelezionata As Boolean = False
 
         For i As Integer = 0 To Me.cntSearchMain.FdRowsCount - 1
             row = Me.cntSearchMain.FdGetSelectedRowAt(i)
@@ -452,13 +452,13 @@ Public Class SelezioneDestinatariFaxForm
                             AggiungiSoggetto(row.Item("Società").ToString, row.Item("NumeroFaxUfficio").ToString)
                         End If
                 End Select
-                calcerAlmenoUnaRigaSelezionata = True
+                almenoUnaRigaSelezionata = True
             End If
 
         Next
 
         ' The right-hand list is searched again only if at least one selected row was processed.
-        If calcerAlmenoUnaRigaSelezionata Then
+        If almenoUnaRigaSelezionata Then
             Me.cntSearchElencoIndirizzi.FdPerformSearch(False, False)
         End If
     End Sub

@@ -1183,12 +1183,12 @@ Public Class SharepointWebServiceClass
         Dim tableFilter As String
         Dim id As Integer
         Dim listID As String
-        Dim listandards As Boolean
+        Dim erroriPresenti As Boolean
         Dim index As Integer
         Dim errorMessage As String
         Dim viewID As String
         Dim version As Xml.XmlAttribute
-        Dim standardPnlsRef As Xml.XmlNode
+        Dim risultatiUpdateList As Xml.XmlNode
         Dim fields As Xml.XmlNode
 
         Try
@@ -1267,12 +1267,12 @@ Public Class SharepointWebServiceClass
                 ' ***********************************************
                 ' update the library
                 ' ***********************************************
-                standardPnlsRef = listService.UpdateList(listID, Nothing, fields, Nothing, Nothing, version.Value)
+                risultatiUpdateList = listService.UpdateList(listID, Nothing, fields, Nothing, Nothing, version.Value)
 
                 ' ***********************************************
                 ' Check the results
                 ' ***********************************************
-                listandards = False
+                erroriPresenti = False
                 errorMessage = ""
                 id = 0
                 For index = 0 To _dbSystem.SharePointTabelleDettaglio.Table.Rows.Count - 1
@@ -1282,10 +1282,10 @@ Public Class SharepointWebServiceClass
                     ' that length, so changing the constant changes this slice. The child at
                     ' position index answers the Method with ID index+1, so rows and results line
                     ' up only while FieldToXML numbers its methods from 1.
-                    If standardPnlsRef.ChildNodes(0).ChildNodes(index).InnerText.Substring(0, ErrorCodeFolderNotExist) <> "0x00000000" Then
-                        listandards = True
+                    If risultatiUpdateList.ChildNodes(0).ChildNodes(index).InnerText.Substring(0, ErrorCodeFolderNotExist) <> "0x00000000" Then
+                        erroriPresenti = True
                         errorMessage += "Il campo: " & TraApici(_dbSystem.SharePointTabelleDettaglio.Row.Nome, "'", "'") & "non è stato creato" + CrLfDoppio() + _
-                                        "Codice di errore: " & standardPnlsRef.ChildNodes(0).ChildNodes(index).InnerText.Insert(ErrorCodeFolderNotExist, CrLf)
+                                        "Codice di errore: " & risultatiUpdateList.ChildNodes(0).ChildNodes(index).InnerText.Insert(ErrorCodeFolderNotExist, CrLf)
                     Else
                         ' id counts the fields created without error, for the success message.
                         id += 1
@@ -1295,7 +1295,7 @@ Public Class SharepointWebServiceClass
                 ' ***********************************************
                 ' return the results
                 ' ***********************************************
-                If Not listandards Then
+                If Not erroriPresenti Then
                     If Not silentMode Then MsgBox.Information(Nothing, "Sono stati creati con successo " & id.ToString & " campi della libreria" & TraApici(listName, "'", "'"))
                     Return True
                 Else

@@ -455,10 +455,10 @@ Public Class VellelioMailRemoteAccessClass
         Disconnetti()
 
         'output e formattazione dati
-        Dim hch(0) As Char
-        hch(0) = Chr(13)
+        Dim separatoreRighe(0) As Char
+        separatoreRighe(0) = Chr(13)
         ret = ret.Replace([Shortcut].CrLf, Chr(13))
-        Dim splittedString As String() = ret.Split(hch)
+        Dim splittedString As String() = ret.Split(separatoreRighe)
 
         'dimensiona le variabili esterne qualora non lo fossero
         ReDim VellelioMailRemoteAccessUtilityClass.MailNumeri(0 To splittedString.Length - 4)
@@ -471,8 +471,8 @@ Public Class VellelioMailRemoteAccessClass
         ' (empty) and no loop.
         For k = 1 To splittedString.Length - 3
 
-            Dim hchs As Char() = {Chr(32)}
-            numeri = splittedString(k).Split(hchs)
+            Dim separatoreCampi As Char() = {Chr(32)}
+            numeri = splittedString(k).Split(separatoreCampi)
             ' Each line is "number size". CInt throws if either part is not numeric.
             VellelioMailRemoteAccessUtilityClass.MailNumeri(k - 1) = CInt(numeri(0))
             VellelioMailRemoteAccessUtilityClass.MailNumeriDiBytes(k - 1) = CInt(numeri(1))

@@ -262,11 +262,11 @@ Public Class VellelioMailRemoteAccessUtilityClass
         End If
 
         If encodedStringWithCharset.StartsWith(EncodedStringPrefix) AndAlso encodedStringWithCharset.EndsWith(EncodedStringSuffix) AndAlso encodedStringWithCharset.IndexOf(encodingTerminator) > 0 Then
-            Dim lunghezzaTraJoltres As Integer = EncodedStringPrefix.Length
-            Dim indiceEncodingStartText As Integer = encodedStringWithCharset.IndexOf(encodingTerminator) - lunghezzaTraJoltres
+            Dim lunghezzaPrefisso As Integer = EncodedStringPrefix.Length
+            Dim indiceEncodingStartText As Integer = encodedStringWithCharset.IndexOf(encodingTerminator) - lunghezzaPrefisso
             Dim indiceEncodingStartCode As Integer = encodedStringWithCharset.IndexOf(encodingTerminator) + encodingTerminator.Length
             Dim indiceEncodingEndText As Integer = encodedStringWithCharset.IndexOf(EncodedStringSuffix) - indiceEncodingStartCode
-            Dim encodingText As String = encodedStringWithCharset.Substring(lunghezzaTraJoltres, indiceEncodingStartText)
+            Dim encodingText As String = encodedStringWithCharset.Substring(lunghezzaPrefisso, indiceEncodingStartText)
             Dim encodingCode As String = encodedStringWithCharset.Substring(indiceEncodingStartCode, indiceEncodingEndText)
             encodingCode = encodingCode.Replace(EncodedSpaceChar, " ")
             testoDecodificato = DecodeText(encodingCode, encodingText, encodingTerminator)
