@@ -183,9 +183,9 @@ Partial Public Class CompilazioneMailForm
             grbAllegatiEDestinatariDaExcel.Visible = False
             grbAllegati.Width = grbEmail.Width
             grbAllegati.Visible = True
-            grbEmail.Top = grbDestinatari.Bottom + 8
+            grbEmail.Top = grbDestinatari.Bottom + Spazio
             grbDestinatari.Visible = True
-            grbEmail.Height = pnlMain.Bottom - grbEmail.Top - 8
+            grbEmail.Height = pnlMain.Bottom - grbEmail.Top - Spazio
 
         ElseIf statoAllegati = OrigineAllegatiEnum.Excel Then
 
@@ -195,7 +195,7 @@ Partial Public Class CompilazioneMailForm
             grbAllegati.Visible = False
             grbEmail.Top = grbDestinatari.Top
             grbDestinatari.Visible = False
-            grbEmail.Height = pnlMain.Bottom - grbEmail.Top - 8
+            grbEmail.Height = pnlMain.Bottom - grbEmail.Top - Spazio
 
         End If
     End Sub   '---------------------------------------------------------------------------------------
