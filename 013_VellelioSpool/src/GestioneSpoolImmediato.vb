@@ -685,22 +685,22 @@ Public Module GestioneSpoolImmediato
         '--> Creazione ed aggiornamento del Dataset con i destinatari mail
         Globale.dstInterfacciaMailFax.DestinatariMail.Rows.Clear()
         If destinatari <> "" Then
-            Dim tmpDestinatariMailNewRowEspositore As InterfacciaMailFaxDataset.DestinatariMailRow = Globale.dstInterfacciaMailFax.DestinatariMail.NewRow
-            tmpDestinatariMailNewRowEspositore.Nome = destinatari
-            tmpDestinatariMailNewRowEspositore.Tipo = InterfacciaMailFaxClass.TipoDestinatarioEnum.[To].ToString
-            Globale.dstInterfacciaMailFax.DestinatariMail.Rows.Add(tmpDestinatariMailNewRowEspositore)
+            Dim destinatariMailNewRow As InterfacciaMailFaxDataset.DestinatariMailRow = Globale.dstInterfacciaMailFax.DestinatariMail.NewRow
+            destinatariMailNewRow.Nome = destinatari
+            destinatariMailNewRow.Tipo = InterfacciaMailFaxClass.TipoDestinatarioEnum.[To].ToString
+            Globale.dstInterfacciaMailFax.DestinatariMail.Rows.Add(destinatariMailNewRow)
         End If
         If CC <> "" Then
-            Dim tmpDestinatariMailNewRowEspositore As InterfacciaMailFaxDataset.DestinatariMailRow = Globale.dstInterfacciaMailFax.DestinatariMail.NewRow
-            tmpDestinatariMailNewRowEspositore.Nome = CC
-            tmpDestinatariMailNewRowEspositore.Tipo = InterfacciaMailFaxClass.TipoDestinatarioEnum.CC.ToString
-            Globale.dstInterfacciaMailFax.DestinatariMail.Rows.Add(tmpDestinatariMailNewRowEspositore)
+            Dim destinatariMailNewRow As InterfacciaMailFaxDataset.DestinatariMailRow = Globale.dstInterfacciaMailFax.DestinatariMail.NewRow
+            destinatariMailNewRow.Nome = CC
+            destinatariMailNewRow.Tipo = InterfacciaMailFaxClass.TipoDestinatarioEnum.CC.ToString
+            Globale.dstInterfacciaMailFax.DestinatariMail.Rows.Add(destinatariMailNewRow)
         End If
         If BCC <> "" Then
-            Dim tmpDestinatariMailNewRowEspositore As InterfacciaMailFaxDataset.DestinatariMailRow = Globale.dstInterfacciaMailFax.DestinatariMail.NewRow
-            tmpDestinatariMailNewRowEspositore.Nome = BCC
-            tmpDestinatariMailNewRowEspositore.Tipo = InterfacciaMailFaxClass.TipoDestinatarioEnum.BCC.ToString
-            Globale.dstInterfacciaMailFax.DestinatariMail.Rows.Add(tmpDestinatariMailNewRowEspositore)
+            Dim destinatariMailNewRow As InterfacciaMailFaxDataset.DestinatariMailRow = Globale.dstInterfacciaMailFax.DestinatariMail.NewRow
+            destinatariMailNewRow.Nome = BCC
+            destinatariMailNewRow.Tipo = InterfacciaMailFaxClass.TipoDestinatarioEnum.BCC.ToString
+            Globale.dstInterfacciaMailFax.DestinatariMail.Rows.Add(destinatariMailNewRow)
         End If
 
         '--> Creazione ed aggiornamento del Dataset con gli Allegati mail
