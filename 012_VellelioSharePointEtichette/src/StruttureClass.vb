@@ -136,8 +136,8 @@ Public Class StruttureClass
     Public Const FatturePaesePosition As Integer = 17
 
     ''' <summary>
-    ''' GenericoConPadreFittizioStrutturaInVettore and GenericoConPadreFittizioVettoreInStruttura
-    ''' use the literals 9 and 10 rather than this constant, so all three must change together.
+    ''' It sizes the array of GenericoConPadreFittizioStrutturaInVettore and is the exact length
+    ''' GenericoConPadreFittizioVettoreInStruttura accepts.
     ''' </summary>
     Public Const NumeroCampiGenericoConPadreFittizioStruttura As Integer = 10
 
@@ -357,7 +357,7 @@ Public Class StruttureClass
     End Function
     Public Shared Function GenericoConPadreFittizioStrutturaInVettore(ByVal struttura As GenericoConPadreFittizioStruttura) As String()
         ' Upper bound 9 gives ten elements, matching NumeroCampiGenericoConPadreFittizioStruttura.
-        Dim ris(9) As String
+        Dim ris(NumeroCampiGenericoConPadreFittizioStruttura - 1) As String
         ris(0) = struttura.PathOrigineFile
         ris(1) = struttura.NomeFileSuSharePoint
         ris(2) = struttura.NomeFilePadre
@@ -374,7 +374,7 @@ Public Class StruttureClass
         Dim ris As New GenericoConPadreFittizioStruttura
         ' Any other length shows the error and returns every field as Nothing, as for invoices. A
         ' Nothing array throws on Length before the check.
-        If vettoreCampiStruttura.Length = 10 Then
+        If vettoreCampiStruttura.Length = NumeroCampiGenericoConPadreFittizioStruttura Then
             ris.PathOrigineFile = vettoreCampiStruttura(0)
             ris.NomeFileSuSharePoint = vettoreCampiStruttura(1)
             ris.NomeFilePadre = vettoreCampiStruttura(2)
