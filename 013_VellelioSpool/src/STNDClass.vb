@@ -80,7 +80,7 @@ Public Class STNDClass
         If controlloStampe.FdTipoSalvaSuFile = GestioneSpoolImmediato.TipoSalvaSuFileEnum.InvioMail Then
             ' A confirmation is asked only for server mail with one report per header, because
             ' one mail is sent per header.
-            If CType(controlloStampe.chkUnReportPerOgniTestata, CheckBox).Checked Then
+            If controlloStampe.chkUnReportPerOgniTestata.Checked Then
                 If MsgBox_Fatto.Question(controlloStampe.FdFormPadre, Shortcut.Traduci("Vuoi eseguire l'invio tramite server di una mail per ogni report elaborato?")) = DialogResult.No Then
                     Return False
                 End If
@@ -153,7 +153,7 @@ Public Class STNDClass
             ' indici è possibile chiedere all'utente SOLO UNA VOLTA il path di salvata 
             Dim i As Integer = 0
 
-            If CType(controlloStampe.chkUnReportPerOgniTestata, CheckBox).Checked = True Then
+            If controlloStampe.chkUnReportPerOgniTestata.Checked = True Then
 
 
                 ' Se richiesto il salvataggio su file di report, chiede all'utente 
@@ -350,7 +350,7 @@ Public Class STNDClass
                 ' the last preview.
                 _visualizzazioneInterrotta = Not GestioneSpoolImmediato.ImmediataVisualizza(controlloStampe.FdReport, _
                                                                                             nomeStampante, controlloStampe.FdDataset, False, _
-                                                                                            Not CType(controlloStampe.chkUnReportPerOgniTestata, CheckBox).Checked, True, _
+                                                                                            Not controlloStampe.chkUnReportPerOgniTestata.Checked, True, _
                                                                                             _visualizzatoreInterrompiButtonText, finestra, wait)
 
                 ' False stops the per-header loop in Esegui: terminaInvioMail stays True here
@@ -366,14 +366,14 @@ Public Class STNDClass
 
                 ' In single-report mode nomeFile stays empty, and the configured
                 ' FdSalvaSuFileNomeFile or FdInvioMailNomeFile is used instead.
-                If CType(controlloStampe.chkUnReportPerOgniTestata, CheckBox).Checked Then
+                If controlloStampe.chkUnReportPerOgniTestata.Checked Then
 
                     ' Questa parte si verifica solo se è abilitato l'uso dei nomi file
                     ' provenienti dalla testata
 
                     ' Controlla che, in caso sia abilitato l'uso dei pezzi di Nome, uno di essi
                     ' o il prefisso sia INIZIALIZZATO, 
-                    If CType(controlloStampe.txtPrefisso, TextBox).Text = "" AndAlso controlloStampe.FdPezzoDiNomeSelect.Length = 0 Then
+                    If controlloStampe.txtPrefisso.Text = "" AndAlso controlloStampe.FdPezzoDiNomeSelect.Length = 0 Then
                         ' With both empty every header would get the same file name ".pdf".
                         ' For example, prefix "Fatt_" and piece "0012" give "Fatt_0012.pdf".
                         MsgBox_Fatto.Warning(controlloStampe.FdFormPadre, Shortcut.Traduci("Errore di programmazione") & ":" & Shortcut.CrLfDoppio & _
@@ -382,7 +382,7 @@ Public Class STNDClass
                         Return False
                     End If
 
-                    nomeFile = CType(controlloStampe.txtPrefisso, TextBox).Text
+                    nomeFile = controlloStampe.txtPrefisso.Text
 
                     ' Verifica che l'indice non ecceda quello del vettore 'FdPezzoDiNomeSelect'
                     If controlloStampe.FdPezzoDiNomeSelect.Length > indice Then
@@ -393,7 +393,7 @@ Public Class STNDClass
                 End If
 
                 If controlloStampe.FdTipoSalvaSuFile = GestioneSpoolImmediato.TipoSalvaSuFileEnum.SalvaSuFile Then
-                    If Not CType(controlloStampe.chkUnReportPerOgniTestata, CheckBox).Checked Then
+                    If Not controlloStampe.chkUnReportPerOgniTestata.Checked Then
                         Return GestioneSpoolImmediato.ImmediataSalvaSuFile(
                                    controlloStampe.FdFormPadre, controlloStampe.FdReport, nomeStampante,
                                    controlloStampe.FdDataset, clearDatasetMailFax, controlloStampe.FdSalvaSuFileDirectory,
@@ -410,7 +410,7 @@ Public Class STNDClass
 
                 ' Salvataggio su file tramite invio MAIL
                 If controlloStampe.FdTipoSalvaSuFile = GestioneSpoolImmediato.TipoSalvaSuFileEnum.InvioMailAllegato Then
-                    If Not CType(controlloStampe.chkUnReportPerOgniTestata, CheckBox).Checked Then
+                    If Not controlloStampe.chkUnReportPerOgniTestata.Checked Then
                         Return GestioneSpoolImmediato.ImmediataInvioMailAllegato(
                                    controlloStampe.FdFormPadre, controlloStampe.FdReport, nomeStampante, controlloStampe.FdDataset, _
                                    controlloStampe.FdInvioMailDestinatario, controlloStampe.FdInvioMailDirectory, _
@@ -436,7 +436,7 @@ Public Class STNDClass
 
                 If controlloStampe.FdTipoSalvaSuFile = GestioneSpoolImmediato.TipoSalvaSuFileEnum.EsportaDatiGrezzi Then
 
-                    If Not CType(controlloStampe.chkUnReportPerOgniTestata, CheckBox).Checked Then
+                    If Not controlloStampe.chkUnReportPerOgniTestata.Checked Then
 
                         Return GestioneSpoolImmediato.ImmediataEsportaDatiGrezzi(
                                    controlloStampe.FdDataset, controlloStampe.FdSalvaSuFileDirectory,
@@ -460,7 +460,7 @@ Public Class STNDClass
                 ' Salvataggio su file tramite invio su MAIL    
                 If controlloStampe.FdTipoSalvaSuFile = GestioneSpoolImmediato.TipoSalvaSuFileEnum.InvioMail Then
 
-                    If Not CType(controlloStampe.chkUnReportPerOgniTestata, CheckBox).Checked Then
+                    If Not controlloStampe.chkUnReportPerOgniTestata.Checked Then
                         Return GestioneSpoolImmediato.ImmediataInvioMail(controlloStampe.FdFormPadre, controlloStampe.FdReport, nomeStampante, controlloStampe.FdDataset, _
                                        controlloStampe.FdInvioMailDestinatario, controlloStampe.FdInvioMailDirectory, _
                                        controlloStampe.FdInvioMailNomeFile, controlloStampe.FdInvioMailRichiestaDialog, _
