@@ -317,18 +317,18 @@ Namespace DBInfo
                 ' The connection is opened only if needed. It is closed only when connectionClose
                 ' is True and Read succeeded.
                 If oledbConnection.State <> ConnectionState.Open Then oledbConnection.Open()
-                Dim dsCurrency As FdDBSchema = Read(oledbConnection)
+                Dim dsCurrent As FdDBSchema = Read(oledbConnection)
                 If connectionClose Then oledbConnection.Close()
 
                 If dsChanges IsNot Nothing Then
                     ' Clearing keeps results of earlier calls from mixing in.
                     dsChanges.Clear()
-                    IsModified = DataSetCompare(dsVersion, dsCurrency, dsChanges)
+                    IsModified = DataSetCompare(dsVersion, dsCurrent, dsChanges)
                     ' Codes are turned into names only after comparing, so the comparison uses raw
                     ' codes.
                     TypeConverter(dsChanges)
                 Else
-                    IsModified = DataSetCompare(dsVersion, dsCurrency, Nothing)
+                    IsModified = DataSetCompare(dsVersion, dsCurrent, Nothing)
                 End If
             Else
                 Throw New ApplicationException(String.Format("Il file {0} contenente la struttura di riferimento è inesistente.", xmlFileName.ToString))
