@@ -136,7 +136,7 @@ Public Class FdListView
 
     ''' -----------------------------------------------------------------------------
     ''' <summary>
-    ''' Evento scatenato al completamento del riempimento del molvo.
+    ''' Evento scatenato al completamento del riempimento del listview.
     ''' </summary>
     ''' <remarks>
     ''' </remarks>
@@ -145,7 +145,7 @@ Public Class FdListView
 
     ''' -----------------------------------------------------------------------------
     ''' <summary>
-    ''' Evento scatenato al completamento del riempimento del molvo.
+    ''' Evento scatenato al completamento del riempimento del listview.
     ''' </summary>
     ''' <remarks>
     ''' </remarks>
