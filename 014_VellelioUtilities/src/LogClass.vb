@@ -419,18 +419,18 @@ Public Class LogClass
         ' Ticks count 100 ns, so 10,000,000 ticks make one second. CInt rounds to the nearest
         ' whole second.
         Dim totale As Integer = CInt((dataFine.Ticks - dataInizio.Ticks) / 10000000)
-        ' Integer division gives whole minutes, and ream holds the seconds left over. For 135
+        ' Integer division gives whole minutes, and secondi holds the seconds left over. For 135
         ' seconds this is 2 and 15, written as "2 minuti e 15 secondi". Math.Abs keeps the seconds
         ' positive when dataFine is before dataInizio.
-        Dim isec As Integer = totale \ 60
-        Dim ream As Integer = Math.Abs((isec * 60) - totale)
+        Dim minuti As Integer = totale \ 60
+        Dim secondi As Integer = Math.Abs((minuti * 60) - totale)
 
-        If isec = 0 Then
-            testoPrecedenteADurata = testoPrecedenteADurata & ream & " secondi"
-        ElseIf isec = 1 Then
-            testoPrecedenteADurata = testoPrecedenteADurata & isec & " minuto e " & ream & " secondi"
+        If minuti = 0 Then
+            testoPrecedenteADurata = testoPrecedenteADurata & secondi & " secondi"
+        ElseIf minuti = 1 Then
+            testoPrecedenteADurata = testoPrecedenteADurata & minuti & " minuto e " & secondi & " secondi"
         Else
-            testoPrecedenteADurata = testoPrecedenteADurata & isec & " minuti e " & ream & " secondi"
+            testoPrecedenteADurata = testoPrecedenteADurata & minuti & " minuti e " & secondi & " secondi"
         End If
 
         ScriviTitolo( _
