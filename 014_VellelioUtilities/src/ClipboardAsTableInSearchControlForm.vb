@@ -52,7 +52,7 @@ Public Class ClipboardAsTableInSearchControlForm
 
             Dim ClipboardObject As System.Windows.Forms.IDataObject = System.Windows.Forms.Clipboard.GetDataObject
             '~ Controllo tutti i caratteri jolly che possono essere utilizzati e prendo quello idoneo
-            Dim prossimo As String = CStr(ClipboardObject.GetData(System.Windows.Forms.DataFormats.StringFormat, True))
+            Dim testoClipboard As String = CStr(ClipboardObject.GetData(System.Windows.Forms.DataFormats.StringFormat, True))
             ' The first of these characters that does not occur in the clipboard text replaces
             ' each line break, so the text can be split on a single Char. If all ten occur, the
             ' user is warned.
@@ -60,12 +60,12 @@ Public Class ClipboardAsTableInSearchControlForm
             Dim cjollyT As String = ""
             For xx As Integer = 0 To 9
                 cjollyT = CStr(cjolly.Substring(xx, 1))
-                If prossimo.IndexOf(cjollyT) = -1 Then Exit For
+                If testoClipboard.IndexOf(cjollyT) = -1 Then Exit For
                 If xx = 9 Then MsgBox_Fatto.Stop(Me, Funzione & CrLf() & Traduci("Esauriti i caratteri jolly nella ricerca (sono tutti utilizzati") & TraApici(cjolly, "'", "'", True), True)
             Next
-            prossimo = prossimo.Replace(CrLf(), cjollyT)
+            testoClipboard = testoClipboard.Replace(CrLf(), cjollyT)
 
-            Dim righe As String() = prossimo.Split(New Char() {CChar(cjollyT)})
+            Dim righe As String() = testoClipboard.Split(New Char() {CChar(cjollyT)})
             Dim re As DataTable = Nothing
             Dim lettere As String = "ABCDEFGHIJKLMNOPQRSTUVWXYZ" 'Stringa contenente le lettere dell'alfabeto
             For rr As Integer = primariga To righe.Length - 1
