@@ -773,7 +773,7 @@ Public Class FdFunzioniShared
         'TRATTAMENTO DELLA COPPIA DELLE DECINE
         'caso di PRIMO ACCOPPIAMENTO delle DECINE (da 00 a 19)
         Dim Coppia As String
-        Dim ParteCentinaia As String
+        Dim ParteDecine As String
         ' Tens and units under 20 have irregular names and are looked up as a pair. From 20
         ' upward the name is built from a stem plus a unit.
         If CType(input.Substring(1), Integer) < 20 Then
@@ -827,10 +827,10 @@ Public Class FdFunzioniShared
             End Select
         Else
             'SECONDO ACCOPPIAMENTO
-            ParteCentinaia = input.Substring(1, 1)
+            ParteDecine = input.Substring(1, 1)
             ' The middle digit picks the tens stem. A 1 in this position never gets here,
             ' because values under 20 were handled above.
-            Select Case ParteCentinaia
+            Select Case ParteDecine
                 Case "2"
                     Output &= "vent"
                 Case "3"
