@@ -110,10 +110,10 @@ Public Class IOFileClass
 
 
     Public Function Leggi(ByVal stringa As String, ByVal tipoFile As TipoFileEnum) As String
-        Dim test As String = ""
-        Dim key As String = ""
+        Dim accessoPubblico As String = ""
+        Dim accessoPrivato As String = ""
         Dim encStringa As String = ""
-        Dim terzo As String = ""
+        Dim chiaveComposta As String = ""
         Dim lunghezza As Integer
 
         '*********************************************
@@ -126,15 +126,15 @@ Public Class IOFileClass
             For counter1 As Integer = 0 To 47
                 encStringa = encStringa +
                 stringa.Substring(counter1 * lunghezza + counter1, lunghezza)
-                terzo = terzo +
+                chiaveComposta = chiaveComposta +
                 stringa.Substring(counter1 * lunghezza + counter1 + lunghezza, 1)
             Next
 
             encStringa = encStringa + stringa.Substring(48 * (lunghezza + 1))
 
             For counter1 As Integer = 0 To 23
-                test = test + terzo.Substring(counter1 * 2, 1)
-                key = key + terzo.Substring(counter1 * 2 + 1, 1)
+                accessoPubblico = accessoPubblico + chiaveComposta.Substring(counter1 * 2, 1)
+                accessoPrivato = accessoPrivato + chiaveComposta.Substring(counter1 * 2 + 1, 1)
             Next
         Catch ex As Exception
             Return "-1"
@@ -152,8 +152,8 @@ Public Class IOFileClass
                 _lettore = New System.Security.Cryptography.TripleDESCryptoServiceProvider()
                 _lunghezza = 24
             End If
-            _accessoPubblico = Encoding.UTF8.GetBytes(Strings.Left(test, _lunghezza))
-            _accessoPrivato = Encoding.UTF8.GetBytes(Strings.Left(key, _lunghezza))
+            _accessoPubblico = Encoding.UTF8.GetBytes(Strings.Left(accessoPubblico, _lunghezza))
+            _accessoPrivato = Encoding.UTF8.GetBytes(Strings.Left(accessoPrivato, _lunghezza))
 
             bytesInput = Convert.FromBase64String(encStringa)
 
