@@ -982,13 +982,13 @@ Namespace UI.Design
 
                         ' The location entry opens the macro (StartMacro) and the size entry
                         ' closes it (EndMacro), so the location entry must be stored first.
-                        Dim restoLocationAction As New HistoryManager.StoreActionEventArgs(HistoryManager.ActionType.ChangeLocation, _
+                        Dim resizeLocationAction As New HistoryManager.StoreActionEventArgs(HistoryManager.ActionType.ChangeLocation, _
                                                                      _historyLocationInfo, HistoryManager.StoreType.StartMacro, HistoryManager.PriorityType.Hight)
 
                         Dim resizeSizeAction As New HistoryManager.StoreActionEventArgs(HistoryManager.ActionType.ChangeSize, _
                                                                                _historySizeInfo, HistoryManager.StoreType.EndMacro, HistoryManager.PriorityType.Low)
 
-                        CType(Util.Components.GetBaseParentContainer(c).Parent, GUPanel).AdOnStoreAction(restoLocationAction)
+                        CType(Util.Components.GetBaseParentContainer(c).Parent, GUPanel).AdOnStoreAction(resizeLocationAction)
                         CType(Util.Components.GetBaseParentContainer(c).Parent, GUPanel).AdOnStoreAction(resizeSizeAction)
 
                         CType(Util.Components.GetBaseParentContainer(c).Parent, GUPanel).AdOnRefreshProperty()
@@ -1940,23 +1940,23 @@ Namespace UI.Design
 
                 If ctlTemp.GetType.GetInterface(GetType(IObjectInternal).FullName) Is Nothing = False Then
                     If Me.IsSelected(ctlTemp) = True Then
-                        Dim objectHost As IObject = CType(ctlTemp, IObject)
+                        Dim iObj As IObject = CType(ctlTemp, IObject)
 
 
                         ReDim Preserve objInfo(n)
                         objInfo(n) = HistoryManager.ObjectInfo.GetInfoForChangeLocationAction(ctlTemp)
                         n += 1
 
-                        If keyData = System.Windows.Forms.Keys.Down AndAlso objectHost.AdAllowVDrag Then
+                        If keyData = System.Windows.Forms.Keys.Down AndAlso iObj.AdAllowVDrag Then
                             ctlTemp.Top += 1
 
-                        ElseIf keyData = System.Windows.Forms.Keys.Up AndAlso objectHost.AdAllowVDrag Then
+                        ElseIf keyData = System.Windows.Forms.Keys.Up AndAlso iObj.AdAllowVDrag Then
                             If ctlTemp.Top > 0 Then ctlTemp.Top -= 1
 
-                        ElseIf keyData = System.Windows.Forms.Keys.Right AndAlso objectHost.AdAllowHDrag Then
+                        ElseIf keyData = System.Windows.Forms.Keys.Right AndAlso iObj.AdAllowHDrag Then
                             ctlTemp.Left += 1
 
-                        ElseIf keyData = System.Windows.Forms.Keys.Left AndAlso objectHost.AdAllowHDrag Then
+                        ElseIf keyData = System.Windows.Forms.Keys.Left AndAlso iObj.AdAllowHDrag Then
                             If ctlTemp.Left > 0 Then ctlTemp.Left -= 1
 
                         End If
