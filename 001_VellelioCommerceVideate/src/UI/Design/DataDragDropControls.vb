@@ -49,10 +49,10 @@ Namespace UI.Design
             _mainElement.Key = mainControl
             _mainElement.Value = rc
 
-            Dim annotation As IObjectInternal
+            Dim iObj As IObjectInternal
 
             For Each elem As Control In DirectCast(container, IObjectInternal).AdControlManager.GetSelectedObjectCollection()
-                annotation = DirectCast(elem, IObjectInternal)
+                iObj = DirectCast(elem, IObjectInternal)
 
                 ' Only a drag turns off AllowDrop, and it does so on every selected control, the
                 ' main one included. A copy leaves AllowDrop unchanged.
@@ -62,7 +62,7 @@ Namespace UI.Design
 
                 ' The main control is kept apart from the friend elements, so it appears only once
                 ' in GetElements.
-                If annotation IsNot mainControl Then
+                If iObj IsNot mainControl Then
                     rc = c.RectangleToScreen(New Rectangle(elem.Location, elem.Size))
                     _friendElements.Add(elem, rc)
                 End If
