@@ -151,8 +151,8 @@ Public Class FdFiltriControl
     ''' are shown.
     ''' </summary>
     Protected Overrides Sub SetBoundsCore(ByVal x As Integer, ByVal y As Integer, ByVal width As Integer, ByVal height As Integer, ByVal specified As System.Windows.Forms.BoundsSpecified)
-        Dim cosi As Integer = (If(Me.FdHideLabel = True AndAlso Me.FdShowButtons = BottoniAVideo.NessunBottone, 1, 0))
-        If cosi = 0 Then
+        Dim nascondiLbl As Integer = (If(Me.FdHideLabel = True AndAlso Me.FdShowButtons = BottoniAVideo.NessunBottone, 1, 0))
+        If nascondiLbl = 0 Then
             height = Math.Max(80, height)
         Else
             height = Math.Max(58, height)
