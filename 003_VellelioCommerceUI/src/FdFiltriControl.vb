@@ -484,11 +484,11 @@ Public Class FdFiltriControl
             ' When column 0 is hit, x is rescanned from 2 to 100 on the same y until an item is
             ' found. If none is found, the result at x 100 is kept.
             If fhti.Column = 0 Then
-                Dim sottoc As Integer = 2
-                While sottoc <= 100
-                    fhti = Vellelio.UI.FdListView.FdHitTest(Me.lsvElenco, sottoc, y)
+                Dim xNew As Integer = 2
+                While xNew <= 100
+                    fhti = Vellelio.UI.FdListView.FdHitTest(Me.lsvElenco, xNew, y)
                     If fhti.OnItem Then Exit While
-                    sottoc += 1
+                    xNew += 1
                 End While
             End If
 
