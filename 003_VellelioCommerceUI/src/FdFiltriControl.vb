@@ -169,27 +169,27 @@ Public Class FdFiltriControl
             Me.lsvElenco.SetBounds(0, Me.lblTitolo.Size.Height, width, height - Me.lblTitolo.Size.Height - Me.btnSelezionaTutti.Height)
         End If
 
-        Dim btnMetaBase As Integer = width
+        Dim larghezzaBottoni As Integer = width
         ' The delete button takes the right third. With width 300 the select buttons share 200, so
         ' each gets 100 when both are shown, and delete sits at x 200 with width 100.
         If btnCancella.Visible = True Then
-            btnMetaBase = width * 2 / 3
+            larghezzaBottoni = width * 2 / 3
         End If
         If Me.FdShowButtons = BottoniAVideo.SoloBottoneTutti Then
             Me.btnSelezionaTutti.Visible = True
             Me.btnSelezionaNessuno.Visible = False
             ' A single button is placed directly under the list. When both are shown they are
             ' placed against the bottom edge.
-            Me.btnSelezionaTutti.SetBounds(0, Me.lblTitolo.Size.Height + Me.lsvElenco.Height, btnMetaBase, Me.btnSelezionaTutti.Height)
+            Me.btnSelezionaTutti.SetBounds(0, Me.lblTitolo.Size.Height + Me.lsvElenco.Height, larghezzaBottoni, Me.btnSelezionaTutti.Height)
         ElseIf Me.FdShowButtons = BottoniAVideo.SoloBottoneNessuno Then
             Me.btnSelezionaTutti.Visible = False
             Me.btnSelezionaNessuno.Visible = True
-            Me.btnSelezionaNessuno.SetBounds(0, Me.lblTitolo.Size.Height + Me.lsvElenco.Height, btnMetaBase, Me.btnSelezionaNessuno.Height)
+            Me.btnSelezionaNessuno.SetBounds(0, Me.lblTitolo.Size.Height + Me.lsvElenco.Height, larghezzaBottoni, Me.btnSelezionaNessuno.Height)
         ElseIf Me.FdShowButtons = BottoniAVideo.EntrambiBottoni Then
             Me.btnSelezionaTutti.Visible = True
             Me.btnSelezionaNessuno.Visible = True
-            Me.btnSelezionaTutti.SetBounds(0, height - Me.btnSelezionaTutti.Height, btnMetaBase / 2, Me.btnSelezionaTutti.Height)
-            Me.btnSelezionaNessuno.SetBounds(btnMetaBase / 2, height - Me.btnSelezionaNessuno.Height, btnMetaBase / 2, Me.btnSelezionaNessuno.Height)
+            Me.btnSelezionaTutti.SetBounds(0, height - Me.btnSelezionaTutti.Height, larghezzaBottoni / 2, Me.btnSelezionaTutti.Height)
+            Me.btnSelezionaNessuno.SetBounds(larghezzaBottoni / 2, height - Me.btnSelezionaNessuno.Height, larghezzaBottoni / 2, Me.btnSelezionaNessuno.Height)
         Else
             Me.btnSelezionaTutti.Visible = False
             Me.btnSelezionaNessuno.Visible = False
