@@ -191,9 +191,9 @@ Public Class SearchProduttoreArticoloCatalogoSearchForm
     Private Sub FillListiniTableInput(ByVal listino As Integer, _
                                       ByVal rows() As DataRow)
         Dim loop1 As Integer
-        Dim dov As Date
+        Dim oggi As Date
 
-        dov = Today
+        oggi = Today
         _procBuilder.ExecutioMode = Sistema.StoredProcedures.Listino.ExecutionType.DirectCalls
         ' Clears the criteria left by the previous list, so each execution prices only these rows.
         _procBuilder.GetListInput.Clear()
