@@ -362,7 +362,7 @@ Namespace Serialization
         Public Shared Shadows Sub DeSerialize(ByVal obj As Control, ByVal serializedData As String)
             Dim pInfo As New ClassProperties
             Dim prop As PropertyDescriptor
-            Dim informazionePagina As PropertyInfo
+            Dim informazioneProprieta As PropertyInfo
             Dim properites As PropertyDescriptorCollection
 
             'This code part now does the real job: with the desarialize method it loads
@@ -375,10 +375,10 @@ Namespace Serialization
 
             ' The loop covers the XmlIgnore members too, so Image, InfoFont and the colors are
             ' rebuilt from their serialized forms and offered to the control under those names.
-            For Each informazionePagina In pInfo.GetType.GetProperties(BindingFlags.Public Or BindingFlags.Instance)
-                prop = properites.Find(informazionePagina.Name, True)
-                If Not prop Is Nothing AndAlso Not informazionePagina.GetValue(pInfo, Nothing) Is Nothing Then
-                    prop.SetValue(obj, informazionePagina.GetValue(pInfo, Nothing))
+            For Each informazioneProprieta In pInfo.GetType.GetProperties(BindingFlags.Public Or BindingFlags.Instance)
+                prop = properites.Find(informazioneProprieta.Name, True)
+                If Not prop Is Nothing AndAlso Not informazioneProprieta.GetValue(pInfo, Nothing) Is Nothing Then
+                    prop.SetValue(obj, informazioneProprieta.GetValue(pInfo, Nothing))
                 End If
             Next
         End Sub

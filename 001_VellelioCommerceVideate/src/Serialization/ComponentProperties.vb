@@ -153,7 +153,7 @@ Namespace Serialization
 
             Dim currentComponentProperty As ComponentProperties = New ComponentProperties
             Dim prop As PropertyDescriptor
-            Dim informazionePagina As PropertyInfo
+            Dim informazioneProprieta As PropertyInfo
             Dim properites As PropertyDescriptorCollection
             Dim xmlHandled As String
 
@@ -165,13 +165,13 @@ Namespace Serialization
 
             properites = TypeDescriptor.GetProperties(obj)
 
-            For Each informazionePagina In currentComponentProperty.GetType.GetProperties(BindingFlags.Public Or BindingFlags.Instance)
-                prop = properites.Find(informazionePagina.Name, True)
+            For Each informazioneProprieta In currentComponentProperty.GetType.GetProperties(BindingFlags.Public Or BindingFlags.Instance)
+                prop = properites.Find(informazioneProprieta.Name, True)
                 ' Boxed value-type members such as TabIndex or Location are never Nothing, so they
                 ' are always assigned. Only Nothing references leave the control's current value
                 ' in place.
-                If Not prop Is Nothing AndAlso Not informazionePagina.GetValue(currentComponentProperty, Nothing) Is Nothing Then
-                    prop.SetValue(obj, informazionePagina.GetValue(currentComponentProperty, Nothing))
+                If Not prop Is Nothing AndAlso Not informazioneProprieta.GetValue(currentComponentProperty, Nothing) Is Nothing Then
+                    prop.SetValue(obj, informazioneProprieta.GetValue(currentComponentProperty, Nothing))
                 End If
             Next
 
