@@ -87,15 +87,15 @@ Public Class OutlookClass
 
         Dim outlookContactItem As Outlook.ContactItem = outlookContactsItems.GetFirst
         Do Until outlookContactItem Is Nothing
-            Dim RinfoRige As InterfacciaMailFaxDataset.OutlookRow = CType(dsLocale.Outlook.NewRow, InterfacciaMailFaxDataset.OutlookRow)
+            Dim NuovaRiga As InterfacciaMailFaxDataset.OutlookRow = CType(dsLocale.Outlook.NewRow, InterfacciaMailFaxDataset.OutlookRow)
             ' VB string comparison treats Nothing as "", so contacts with no address are skipped
             ' too.
             If outlookContactItem.Email1Address <> "" Then
-                RinfoRige.Nome = outlookContactItem.FullName
-                RinfoRige.Società = outlookContactItem.CompanyName
-                RinfoRige.EMail = outlookContactItem.Email1Address
-                RinfoRige.NumeroFaxUfficio = outlookContactItem.BusinessFaxNumber
-                dsLocale.Outlook.Rows.Add(RinfoRige)
+                NuovaRiga.Nome = outlookContactItem.FullName
+                NuovaRiga.Società = outlookContactItem.CompanyName
+                NuovaRiga.EMail = outlookContactItem.Email1Address
+                NuovaRiga.NumeroFaxUfficio = outlookContactItem.BusinessFaxNumber
+                dsLocale.Outlook.Rows.Add(NuovaRiga)
             End If
             outlookContactItem = outlookContactsItems.GetNext
         Loop
