@@ -675,12 +675,12 @@ Public Module GestioneSpoolImmediato
 
         '--> Creazione ed aggiornamento del Dataset con i suggerimenti mail
         Globale.dstInterfacciaMailFax.SuggerimentiMail.Rows.Clear()
-        Dim SuggestioneMaiNewRow As InterfacciaMailFaxDataset.SuggerimentiMailRow = Globale.dstInterfacciaMailFax.SuggerimentiMail.NewRow
-        SuggestioneMaiNewRow.Oggetto = oggetto
-        SuggestioneMaiNewRow.Testo = testo
-        SuggestioneMaiNewRow.NomeServerSpoolServer = serverSpoolNome
-        SuggestioneMaiNewRow.MessaggioInvio = visualizzaMessaggioDopoInvio
-        Globale.dstInterfacciaMailFax.SuggerimentiMail.Rows.Add(SuggestioneMaiNewRow)
+        Dim suggerimentiMailNewRow As InterfacciaMailFaxDataset.SuggerimentiMailRow = Globale.dstInterfacciaMailFax.SuggerimentiMail.NewRow
+        suggerimentiMailNewRow.Oggetto = oggetto
+        suggerimentiMailNewRow.Testo = testo
+        suggerimentiMailNewRow.NomeServerSpoolServer = serverSpoolNome
+        suggerimentiMailNewRow.MessaggioInvio = visualizzaMessaggioDopoInvio
+        Globale.dstInterfacciaMailFax.SuggerimentiMail.Rows.Add(suggerimentiMailNewRow)
 
         '--> Creazione ed aggiornamento del Dataset con i destinatari mail
         Globale.dstInterfacciaMailFax.DestinatariMail.Rows.Clear()
