@@ -120,7 +120,7 @@ Public Class PresentiForm
         ' This is the starting point for finding each group's latest stamp, reset whenever
         ' individual, shop or day changes. A stamp at or before this moment never updates the
         ' colour.
-        Dim dataTimbi As Date = Date.MinValue
+        Dim dataUltimaTimbratura As Date = Date.MinValue
         Dim individuoPrec As Integer = -1
         Dim negozioPrec As Integer = -1
         Dim stringaDataPrec As String = ""
@@ -137,7 +137,7 @@ Public Class PresentiForm
                 individuoPrec = db.vwIndividuiTimbratureJoinIndividuiENegozi.Row.Individuo
                 negozioPrec = db.vwIndividuiTimbratureJoinIndividuiENegozi.Row.Negozio
                 stringaDataPrec = db.vwIndividuiTimbratureJoinIndividuiENegozi.Row.DataOra.ToString("dd-MM-yyyy")
-                dataTimbi = Date.MinValue
+                dataUltimaTimbratura = Date.MinValue
             End If
 
             If db.Individui.Find(db.vwIndividuiTimbratureJoinIndividuiENegozi.Row.Individuo) = False Then
@@ -174,8 +174,8 @@ Public Class PresentiForm
             End If
             ' The stamps are ascending, so the last stamp of the group decides the colour: an exit
             ' gives "Rosso" (left) and an entry gives "Verde" (in).
-            If dataTimbi < db.vwIndividuiTimbratureJoinIndividuiENegozi.Row.DataOra Then
-                dataTimbi = db.vwIndividuiTimbratureJoinIndividuiENegozi.Row.DataOra
+            If dataUltimaTimbratura < db.vwIndividuiTimbratureJoinIndividuiENegozi.Row.DataOra Then
+                dataUltimaTimbratura = db.vwIndividuiTimbratureJoinIndividuiENegozi.Row.DataOra
                 If db.vwIndividuiTimbratureJoinIndividuiENegozi.Row.EntrataUscita = "U" Then
                     stringaColore = "Rosso"
                 Else
