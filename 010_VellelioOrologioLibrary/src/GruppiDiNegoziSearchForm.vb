@@ -116,10 +116,10 @@ Public Class GruppiDiNegoziSearchForm
         Dim recordEditorForm As GruppiDiNegoziEditorForm = CType(cntSearch.FdRecordEditorForm, GruppiDiNegoziEditorForm)
         ' Uses screen coordinates because the editor is a separate form. Its bottom edge is placed
         ' on the bottom of this client area.
-        Dim rectProperty As Rectangle = RectangleToScreen(ClientRectangle)
-        recordEditorForm.Top = rectProperty.Bottom - recordEditorForm.Height
-        recordEditorForm.Left = rectProperty.Left
-        recordEditorForm.AdWidth = rectProperty.Width
+        Dim rectClient As Rectangle = RectangleToScreen(ClientRectangle)
+        recordEditorForm.Top = rectClient.Bottom - recordEditorForm.Height
+        recordEditorForm.Left = rectClient.Left
+        recordEditorForm.AdWidth = rectClient.Width
 
         pnlMain.Dock = DockStyle.Top
         ' The list panel is shrunk to end where the editor starts, e.g. editor top 500 and panel
