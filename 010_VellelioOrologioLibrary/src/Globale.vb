@@ -25,14 +25,14 @@ Public Class Globale
     Private Shared _applicationDatabase As FdDatabase
     Public Shared ReadOnly Property ApplicationDatabase() As FdDatabase
         Get
-            ' Built on first access only. If the provider name is empty or the lookup throws, the
+            ' Built on first access only. If the database name is empty or the lookup throws, the
             ' field stays Nothing and the next access tries again, so callers must handle a
             ' Nothing result.
             If _applicationDatabase Is Nothing Then
                 Try
-                    Dim providerDb As String = Vellelio.Configuration.DatabaseClass.GetDBName(Vellelio.Configuration.Env.ApplicationDatabaseUse, False)
-                    If (providerDb <> String.Empty) Then
-                        _applicationDatabase = New FdDatabase(Vellelio.Configuration.DatabaseClass.GetConnectionString(providerDb))
+                    Dim nomeDatabase As String = Vellelio.Configuration.DatabaseClass.GetDBName(Vellelio.Configuration.Env.ApplicationDatabaseUse, False)
+                    If (nomeDatabase <> String.Empty) Then
+                        _applicationDatabase = New FdDatabase(Vellelio.Configuration.DatabaseClass.GetConnectionString(nomeDatabase))
                     End If
                 Catch ex As Exception
                     MsgBox_Fatto.Error(Nothing, Shortcut.Traduci("Impossibile accedere al database di default poichè non è stata fatta l'inizializzazione dell'ambiente(Vellelio.Configuration.Env.Initialize)"), False)
