@@ -147,7 +147,7 @@ Friend Class FdInstanceSelectorForm
         ' can read it back for the next session.
         lsvInstances.View = _lastViewMode
 
-        Dim vensAlreadyOpened As Form()
+        Dim childrenAlreadyOpened As Form()
 
         Dim instRow As InstancesRow
         Dim item As ListViewItem
@@ -173,26 +173,26 @@ Friend Class FdInstanceSelectorForm
         ' cast or the MdiChildren read throws.
         Dim v As FdMDIContainerForm = _
             CType(Owner, Vellelio.MDIEnv.FdMDIContainerForm)
-        vensAlreadyOpened = v.MdiChildren
+        childrenAlreadyOpened = v.MdiChildren
 
         ' Popola la collezione delle istanze
-        Dim vena As Form
+        Dim child As Form
         Dim bHasAlreadyOpened As Boolean = False
-        For Each vena In vensAlreadyOpened
+        For Each child In childrenAlreadyOpened
 
             ' Only windows first opened from the same button are listed.
-            If _selectedButtonHashCode = Forms.GetFirstCallingButtonHashCode(vena) Then
-                instRow = Forms.GetInstance(vena)
+            If _selectedButtonHashCode = Forms.GetFirstCallingButtonHashCode(child) Then
+                instRow = Forms.GetInstance(child)
 
                 ' Windows that have child windows are left out of the list.
-                If Not Forms.HasChilds(vena) Then
+                If Not Forms.HasChilds(child) Then
                     item = Me.lsvInstances.Items.Add(instRow.Title)
                     ' The Tag holds the instance hash code, which becomes FdSelectedFormHashCode
                     ' when the item is selected.
                     item.Tag = instRow.HashCode
                     ' Icon 0 marks an instance whose recorded parent is still its current MDI
                     ' parent; icon 1 marks any other.
-                    If instRow.ParentHashCode = vena.ParentForm.GetHashCode Then
+                    If instRow.ParentHashCode = child.ParentForm.GetHashCode Then
                         item.ImageIndex = 0
                     Else
                         item.ImageIndex = 1
@@ -200,7 +200,7 @@ Friend Class FdInstanceSelectorForm
                 End If
             End If
             
-        Next vena
+        Next child
 
     End Sub
 
