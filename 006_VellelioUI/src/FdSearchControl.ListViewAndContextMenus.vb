@@ -104,10 +104,10 @@ Partial Public Class FdSearchControl
             If FdRowAt(_ultimaRigaMouseDown) Is Nothing Then Exit Sub
             If _ultimoNomeColonnaMouseMove <> "" Then
                 'Verifica se è stata richiesta l'annullamento dell'operazione
-                Dim aut As New FdRowClickEventArgs(FdRowAt(_ultimaRigaMouseDown), _ultimaRigaMouseMove, _ultimaColonnaMouseMove, _ultimoNomeColonnaMouseMove)
-                RaiseEvent FdClipboardFieldCopyTo(Me, aut)
+                Dim args As New FdRowClickEventArgs(FdRowAt(_ultimaRigaMouseDown), _ultimaRigaMouseMove, _ultimaColonnaMouseMove, _ultimoNomeColonnaMouseMove)
+                RaiseEvent FdClipboardFieldCopyTo(Me, args)
                 ' A handler can cancel the copy.
-                If aut.Cancel Then Exit Sub
+                If args.Cancel Then Exit Sub
                 'Cattura il valore associato alla cella.
                 Dim stringaDaMettereInClipBoard As String = FdRowAt(_ultimaRigaMouseDown).Item(_ultimoNomeColonnaMouseMove).ToString
                 ' Without the copy flag, the text stays on the clipboard only while the
@@ -184,9 +184,9 @@ Partial Public Class FdSearchControl
         If FdSelectedRowAt(0) Is Nothing Then Exit Sub
         If _ultimoNomeColonnaMouseMove = "" Then Exit Sub
         'Verifica se è stata richiesta la cancellazione dell'evento
-        Dim aut As New FdRowClickEventArgs(FdSelectedRowAt(0), _ultimaRigaMouseMove, _ultimaColonnaMouseMove, _ultimoNomeColonnaMouseMove)
-        RaiseEvent FdSumColumns(Me, aut)
-        If aut.Cancel Then Exit Sub
+        Dim args As New FdRowClickEventArgs(FdSelectedRowAt(0), _ultimaRigaMouseMove, _ultimaColonnaMouseMove, _ultimoNomeColonnaMouseMove)
+        RaiseEvent FdSumColumns(Me, args)
+        If args.Cancel Then Exit Sub
         ' The column type decides whether a sum is allowed. The values summed are the
         ' displayed texts below, not the DataRow values.
         If FdSelectedRowAt(0).Table.Columns(_ultimoNomeColonnaMouseMove).DataType Is GetType(Decimal) OrElse FdSelectedRowAt(0).Table.Columns(_ultimoNomeColonnaMouseMove).DataType Is GetType(Integer) OrElse FdSelectedRowAt(0).Table.Columns(_ultimoNomeColonnaMouseMove).DataType Is GetType(Short) OrElse FdSelectedRowAt(0).Table.Columns(_ultimoNomeColonnaMouseMove).DataType Is GetType(Single) OrElse FdSelectedRowAt(0).Table.Columns(_ultimoNomeColonnaMouseMove).DataType Is GetType(Long) OrElse FdSelectedRowAt(0).Table.Columns(_ultimoNomeColonnaMouseMove).DataType Is GetType(Double) Then
