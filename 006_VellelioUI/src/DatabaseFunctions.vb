@@ -119,10 +119,10 @@ Public Class DatabaseFunctions
     Dim daTrattare As Boolean
     Dim nTabelleCambiate As Integer = 0
     Dim i As Integer = 0
-    Dim trovatoMediaUtenteCreazione As Boolean
-    Dim trovatoMediaDataCreazione As Boolean
-    Dim trovatoMediaUtenteModifica As Boolean
-    Dim trovatoMediaDataModifica As Boolean
+    Dim trovatoUtenteCreazione As Boolean
+    Dim trovatoDataCreazione As Boolean
+    Dim trovatoUtenteModifica As Boolean
+    Dim trovatoDataModifica As Boolean
 
     For i = 0 To tutteLeTabelle.Length - 1
 
@@ -139,47 +139,47 @@ Public Class DatabaseFunctions
       If daTrattare Then
 
         'verifico presenza UtenteModifica DataModifica DataCreazione
-        trovatoMediaUtenteCreazione = False
-        trovatoMediaDataCreazione = False
-        trovatoMediaUtenteModifica = False
-        trovatoMediaDataModifica = False
+        trovatoUtenteCreazione = False
+        trovatoDataCreazione = False
+        trovatoUtenteModifica = False
+        trovatoDataModifica = False
         ' Audit columns are looked up by exact name. A table without them is still collected, just
         ' not stamped.
         If tutteLeTabelle(i).Columns.Contains("UtenteCreazione") Then
-          trovatoMediaUtenteCreazione = True
+          trovatoUtenteCreazione = True
         End If
         If tutteLeTabelle(i).Columns.Contains("DataCreazione") Then
-          trovatoMediaDataCreazione = True
+          trovatoDataCreazione = True
         End If
         If tutteLeTabelle(i).Columns.Contains("UtenteModifica") Then
-          trovatoMediaUtenteModifica = True
+          trovatoUtenteModifica = True
         End If
         If tutteLeTabelle(i).Columns.Contains("DataModifica") Then
-          trovatoMediaDataModifica = True
+          trovatoDataModifica = True
         End If
         For Each miaRiga As DataRow In tutteLeTabelle(i).Select("", "", DataViewRowState.Added)
-          If trovatoMediaUtenteCreazione Then
+          If trovatoUtenteCreazione Then
             miaRiga.Item("UtenteCreazione") = Vellelio.Configuration.Env.User.Name
           End If
-          If trovatoMediaDataCreazione Then
+          If trovatoDataCreazione Then
             ' Now() is called once per column and per row, so DataCreazione and DataModifica on
             ' the same row can differ slightly.
             miaRiga.Item("DataCreazione") = Now()
           End If
-          If trovatoMediaUtenteModifica Then
+          If trovatoUtenteModifica Then
             miaRiga.Item("UtenteModifica") = Vellelio.Configuration.Env.User.Name
           End If
-          If trovatoMediaDataModifica Then
+          If trovatoDataModifica Then
             miaRiga.Item("DataModifica") = Now()
           End If
         Next
 
         ' Creation columns are left untouched on modified rows.
         For Each miaRiga As DataRow In tutteLeTabelle(i).Select("", "", DataViewRowState.ModifiedCurrent)
-          If trovatoMediaUtenteModifica Then
+          If trovatoUtenteModifica Then
             miaRiga.Item("UtenteModifica") = Vellelio.Configuration.Env.User.Name
           End If
-          If trovatoMediaDataModifica Then
+          If trovatoDataModifica Then
             miaRiga.Item("DataModifica") = Now()
           End If
         Next
