@@ -10,8 +10,8 @@ Public Class FdExportForm
     If FdSearchControl.FdReportForm Is Nothing Then
       btnReport.Visible = False
     End If
-    Dim ectReportOption As FdSearchConfiguration.ExportFormat = Me.FdSearchControl.FdConfiguration.ExportInfo
-    If ectReportOption.IsNull Then
+    Dim exportInfo As FdSearchConfiguration.ExportFormat = Me.FdSearchControl.FdConfiguration.ExportInfo
+    If exportInfo.IsNull Then
       'carico la directory temp di windows
       Dim strTempPath As String = System.IO.Path.GetTempPath
       ' Only the drive root of the temp path is kept. For example, "C:\Users\...\Temp\" becomes
