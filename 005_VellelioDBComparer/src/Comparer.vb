@@ -1722,32 +1722,32 @@ Public Class Comparer
             Dim trigger As SQLDMO.Trigger2
             For Each trigger In tbl.Triggers
 
-                'colnorePerTrigg... = true indica che è stato richiesto di non comparare il trigger
-                Dim colnorePerTriggReplicaOpp As Boolean = False
+                'ignoraTrigger = true indica che è stato richiesto di non comparare il trigger
+                Dim ignoraTrigger As Boolean = False
 
                 If Not trigger.SystemObject AndAlso IsObjectToCheck(trigger.Name) Then
 
 
                     ' msmerge_ triggers are always skipped, whatever the flags.
-                    If trigger.Name.ToLower().StartsWith("msmerge_") Then colnorePerTriggReplicaOpp = True
+                    If trigger.Name.ToLower().StartsWith("msmerge_") Then ignoraTrigger = True
 
                     ' Autonodo triggers are skipped by name suffix unless the replica/autonodo
                     ' flag is set.
                     If Not _checkTriggerReplicaEAutonodo Then
                         If trigger.Name.ToLower().EndsWith("_delete__autonodo") Or
                             trigger.Name.ToLower().EndsWith("_insert__autonodo") Or
-                            trigger.Name.ToLower().EndsWith("_update__autonodo") Then colnorePerTriggReplicaOpp = True
+                            trigger.Name.ToLower().EndsWith("_update__autonodo") Then ignoraTrigger = True
                     End If
                     ' Storico triggers are skipped by name suffix unless the storico flag is set.
                     ' View triggers get none of these exclusions.
                     If Not _checkTriggerStorico Then
                         If trigger.Name.ToLower().EndsWith("__storico_aggiorna") Or
                             trigger.Name.ToLower().EndsWith("__storico_cancella") Or
-                            trigger.Name.ToLower().EndsWith("__storico_inserisci") Then colnorePerTriggReplicaOpp = True
+                            trigger.Name.ToLower().EndsWith("__storico_inserisci") Then ignoraTrigger = True
 
                     End If
 
-                    If Not colnorePerTriggReplicaOpp Then list.Add(trigger.Name.ToLower(), trigger)
+                    If Not ignoraTrigger Then list.Add(trigger.Name.ToLower(), trigger)
 
                 End If
             Next trigger
