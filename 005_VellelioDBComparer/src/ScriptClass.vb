@@ -245,7 +245,7 @@ Public Class ScriptClass
 
         ' The twelve spaces must match _spacingReplacingString and the literals below, or those
         ' Replace calls will find nothing.
-        Const firstSow As String = "            StringaComando &= """
+        Const nextRow As String = "            StringaComando &= """
         Const lastRow As String = """ & Vellelio.CrLf " & vbCrLf
 
         ' Each line break becomes the end of one VB string line plus the start of the next, so
@@ -258,10 +258,10 @@ Public Class ScriptClass
         ' scripted text are doubled first, except the one that opens each first assignment.
         script.Replace("""", """""")
         script.Replace(_firstRow.Replace("""", """"""), _firstRow)
-        script.Replace(vbCrLf, lastRow & firstSow)
+        script.Replace(vbCrLf, lastRow & nextRow)
         ' A marker at the very start of a generated line is the one placed before the command
         ' call. That line's empty StringaComando &= " prefix is swapped for plain indentation.
-        script.Replace(firstSow & _notReplacingString, _spacingReplacingString)
+        script.Replace(nextRow & _notReplacingString, _spacingReplacingString)
         script.Replace(_notReplacingString, vbCrLf & vbCrLf & _spacingReplacingString)
         ' Headers are appended straight after the previous command call with no line break. This
         ' separates consecutive blocks with blank lines.
