@@ -88,7 +88,7 @@ Public Class DatabaseClass
         Dim connStr As String
         Dim nomeFisico As String
         Dim msgErr As String
-        Dim err As Integer
+        Dim lunghezzaChiave As Integer
         Dim Inz As Integer
         Dim fine As Integer
 
@@ -100,7 +100,7 @@ Public Class DatabaseClass
         If connStr.ToLower.IndexOf("provider=sqloledb.1") <> -1 Then
 
             ' This is the length of "initial catalog=", so the value starts right after the key.
-            err = 16
+            lunghezzaChiave = 16
 
             Inz = connStr.ToLower.IndexOf("initial catalog=")
             If Inz = -1 Then
@@ -114,7 +114,7 @@ Public Class DatabaseClass
 
             fine = connStr.IndexOf(";", Inz)
 
-            nomeFisico = connStr.Substring(Inz + err, fine - Inz - err)
+            nomeFisico = connStr.Substring(Inz + lunghezzaChiave, fine - Inz - lunghezzaChiave)
 
         End If
 
