@@ -1211,8 +1211,8 @@ Namespace Configuration
             '<!--Fine Check Dataset Version-->
 
 
-            Dim g As String = DatabaseClass.GetDBName(User.CurrentExecutionEnvironment.Name, ApplicationDatabaseUse, True)
-            Dim dbName As String = DatabaseClass.GetDBNameRealOnServer(g)
+            Dim mnemonicoDatabase As String = DatabaseClass.GetDBName(User.CurrentExecutionEnvironment.Name, ApplicationDatabaseUse, True)
+            Dim dbName As String = DatabaseClass.GetDBNameRealOnServer(mnemonicoDatabase)
 
             If dbName.IndexOf(".") <> -1 Then
                 FdMsgBox.Exclamation("Il nome database '" & dbName & "' non è valido." & CrLfDoppio() & "Per essere utilizzato dai sistemi Vellelio il nome database non deve contenere il carattere '.' ")
