@@ -65,7 +65,7 @@ Public Class CoherenceCheckTests
     End Sub
 
     <Fact>
-    Public Sub TheMissingUserAndDateColumnsAreAddedBesideThoseAlreadyThere()
+    Public Sub TheMissingUserColumnIsAddedBesideTheDateColumnsAlreadyThere()
         Dim name = StandIn.NewName("coerenza")
         StandIn.Execute("master", "CREATE DATABASE " & name)
         StandIn.Execute(name, "CREATE TABLE Ordini (Ordine int NOT NULL PRIMARY KEY, DataCreazione datetime NULL, UtenteModifica varchar(30) NULL, DataModifica datetime NULL)")
