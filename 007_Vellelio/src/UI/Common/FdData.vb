@@ -63,9 +63,11 @@ Public Class FdData
                 ' Merge marks the matching destination rows Deleted; accepting that removes them.
                 For Each deleted As DataTable In deletedRecords
                     If deleted IsNot Nothing AndAlso dataSetDestination.Tables.Contains(deleted.TableName) Then
+                        ' Deletions the destination had not saved yet stay pending.
+                        Dim unsaved() As DataRow = dataSetDestination.Tables(deleted.TableName).Select("", "", DataViewRowState.Deleted)
                         dataSetDestination.Merge(deleted, False, MissingSchemaAction.Ignore)
                         For Each row As DataRow In dataSetDestination.Tables(deleted.TableName).Select("", "", DataViewRowState.Deleted)
-                            row.AcceptChanges()
+                            If Array.IndexOf(unsaved, row) = -1 Then row.AcceptChanges()
                         Next
                     End If
                 Next
