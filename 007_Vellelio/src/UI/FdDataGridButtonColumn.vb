@@ -273,8 +273,8 @@ Namespace UI
         Protected Overrides Sub Paint(ByVal g As Graphics, ByVal bounds As Rectangle, ByVal source As CurrencyManager, ByVal rowNum As Integer, ByVal backBrush As Brush, ByVal foreBrush As Brush, ByVal alignToRight As Boolean)
             Dim objColumnValue As Object = GetColumnValueAtRow(source, rowNum)
             Dim StrText As String
-            ' DBNull shows NullText; any other value shows its ToString as the caption.
-            If objColumnValue Is Convert.DBNull Then
+            ' Nothing or DBNull shows NullText; any other value shows its ToString as the caption.
+            If objColumnValue Is Nothing OrElse objColumnValue Is Convert.DBNull Then
                 StrText = NullText
             Else
                 StrText = objColumnValue.ToString
