@@ -85,7 +85,7 @@ Public Class FdTypePickerForm
         End If
       Next t
       Catch ex As Exception
-        MessageBox.Show(ex.Message)
+        FdMsgBox.ErrorWarning(ex.Message, False)
       Finally
       ' Elimino il dominio applicativo.
       AppDomain.Unload(ad)
