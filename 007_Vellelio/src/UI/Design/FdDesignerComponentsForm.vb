@@ -44,7 +44,7 @@ Public Class FdDesignerComponentsForm
         ' A new ImageList is built on every fill, so image indexes start again at 0 each time.
         Dim FdimlOldImage As ImageList = lsvComponent.SmallImageList
         lsvComponent.SmallImageList = FdimlImage
-        If FdimlOldImage IsNot Nothing AndAlso FdimlOldImage IsNot FdimlImage Then FdimlOldImage.Dispose()
+        If FdimlOldImage IsNot Nothing Then FdimlOldImage.Dispose()
 
         'We clear the Items of the ListView
         lsvComponent.Items.Clear()
