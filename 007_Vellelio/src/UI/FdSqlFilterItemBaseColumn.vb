@@ -14,11 +14,7 @@ Namespace UI
                 Return _FdColumnName
             End Get
             Set(ByVal Value As String)
-                If Value = String.Empty Then
-                    _FdColumnName = String.Empty
-                Else
-                    _FdColumnName = Value
-                End If
+                _FdColumnName = If(Value, String.Empty)
             End Set
         End Property
 
