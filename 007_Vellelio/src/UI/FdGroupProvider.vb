@@ -104,19 +104,19 @@ Namespace UI
         Public WriteOnly Property FdEnabled() As Boolean
             Set(ByVal value As Boolean)
                 Dim eKey As Object
-                For Each eKey In _FdHashtable.Keys
-                    If CBool(_FdHashtable(eKey)) Then CType(eKey, Control).Enabled = value
+                For Each eKey In FdGetControls()
+                    CType(eKey, Control).Enabled = value
                     ' A DataGrid gets an explicit layout pass only when the group is being
                     ' enabled.
-                    If value And CBool(_FdHashtable(eKey)) And TypeOf eKey Is DataGrid Then CType(eKey, DataGrid).PerformLayout()
+                    If value And TypeOf eKey Is DataGrid Then CType(eKey, DataGrid).PerformLayout()
                 Next
             End Set
         End Property
         Public WriteOnly Property FdVisible() As Boolean
             Set(ByVal value As Boolean)
                 Dim eKey As Object
-                For Each eKey In _FdHashtable.Keys
-                    If CBool(_FdHashtable(eKey)) Then CType(eKey, Control).Visible = value
+                For Each eKey In FdGetControls()
+                    CType(eKey, Control).Visible = value
                 Next
             End Set
         End Property
@@ -132,8 +132,8 @@ Namespace UI
         End Sub
 
         ''' <summary>
-        ''' Copies the keys into an array. Hashtable order is unspecified, so the result is not in
-        ''' tab or placement order.
+        ''' Copies the controls whose FdGroup flag is True into an array. Hashtable order is
+        ''' unspecified, so the result is not in tab or placement order.
         ''' </summary>
         Public Function FdGetControls() As Control()
             Dim oControl As Control
@@ -142,7 +142,7 @@ Namespace UI
 
             For Each eKey In _FdHashtable.Keys
                 oControl = CType(eKey, Control)
-                If CBool(_FdHashtable(eKey)) Then oControls.Add(oControl)
+                If GetFdGroup(oControl) Then oControls.Add(oControl)
             Next
 
             Dim eArray As Control()
