@@ -346,8 +346,8 @@ Public Class FdListView
     ''' -----------------------------------------------------------------------------
     Public Sub FdFillBackground(ByVal table As DataTable, _
                                 ByVal priority As System.Threading.ThreadPriority)
-        ' Each call creates a new thread and replaces the reference to the previous one.
-        ' FdFillBackgroundAbort reaches only the latest.
+        ' Each call first stops the previous thread, then creates a new one, so only one thread
+        ' fills the list and FdFillBackgroundAbort reaches it.
         Me.FdFillBackgroundAbort()
         Me._FdFillThread = New System.Threading.Thread(AddressOf Me.FdFillBackgroundStart)
         Me._FdFillThread.Priority = priority
