@@ -363,25 +363,20 @@ Public Class SincronizzazioneClass
                 If Not silentMode Then MsgBox.Information(Nothing, "Sincronizzazione alla pubblicazione" & TraApici(PublicationName, "'", "'", True) & CrLf() & "avvenuta con successo.")
             End If
 
-            'sconnette dall'area condivisa e dalla VPN.
-            connessioneAperta = False
-            If IPserver <> Nothing Then
+        Catch ex As Exception
+            MsgBox.Error(Nothing, "Errore nella sincronizzazione alla pubblicazione" & TraApici(PublicationName, "'", "'", True) & CrLfDoppio() & ex.Message, False)
+            Return False
+        Finally
+            'sconnette dall'area condivisa (se connessa) e dalla VPN, aperta dalla prima istruzione del Try.
+            If connessioneAperta AndAlso IPserver <> Nothing Then
                 If Not AccessoReteClass.DisconnettiShare(IPserver, silentMode) Then
                     ris = False
                 End If
             End If
             If eseguiConnessioneVPN Then AccessoReteClass.ConnessioneVPN(nomeConnessioneVPN, False, silentMode)
-
-            Return ris
-        Catch ex As Exception
-            MsgBox.Error(Nothing, "Errore nella sincronizzazione alla pubblicazione" & TraApici(PublicationName, "'", "'", True) & CrLfDoppio() & ex.Message, False)
-            Return False
-        Finally
-            If connessioneAperta Then
-                If IPserver <> Nothing Then AccessoReteClass.DisconnettiShare(IPserver, silentMode)
-                If eseguiConnessioneVPN Then AccessoReteClass.ConnessioneVPN(nomeConnessioneVPN, False, silentMode)
-            End If
         End Try
+
+        Return ris
 
     End Function
 
