@@ -59,7 +59,7 @@ Public Class EsportaTimbratureGrezzeForm
   Private Sub cntSearch_FdItemsContextMenuPopup(ByVal sender As Object, ByVal e As Vellelio.UI.FdRowContextMenuPopupEventArgs) Handles cntSearch.FdItemsContextMenuPopup
 
     ' Estratta = 1/1/2000 marks a punch not yet exported. One exported row in the selection keeps
-    ' the item disabled; with nothing selected it stays enabled.
+    ' the item disabled, and so does an empty selection.
     _mniMarcaComeEsportateLeTimbratureSelezionate.Enabled = False
 
 
@@ -71,7 +71,7 @@ Public Class EsportaTimbratureGrezzeForm
       End If
     Next
 
-    If Not esportata Then
+    If Not esportata AndAlso cntSearch.FdSelectedRowsCount > 0 Then
       _mniMarcaComeEsportateLeTimbratureSelezionate.Enabled = True
     End If
 
