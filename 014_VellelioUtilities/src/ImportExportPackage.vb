@@ -19,7 +19,6 @@ Public Class ImportExportPackage
     Friend Const NomeColonna_UtilizzoDatabase As String = "Utilizzo Database"
     Private Shared _datasetTemp As New FdDataset
     Private Shared _overwrite As Boolean = False
-    Private Shared _fileSkipped As Boolean = False
     Public Structure PackagesStruct
         Public Package As String
         Public UtilizzoDatabase As String
@@ -168,8 +167,7 @@ Public Class ImportExportPackage
             End If
             Dim file As String = ""
             For i As Integer = 0 To fileNames.Length - 1
-                ImportXMLOnDatabase(fileNames(i), db)
-                If Not _fileSkipped Then
+                If ImportXMLOnDatabase(fileNames(i), db) Then
                     file = file & IO.Path.GetFileName(fileNames(i)) & CrLf()
                 End If
             Next
@@ -246,17 +244,15 @@ Public Class ImportExportPackage
 
     ''' <summary>
     ''' Merges one exported file into the database. Each file is committed by its own Commit at the
-    ''' end, so a failure in a later file does not undo earlier files.
+    ''' end, so a failure in a later file does not undo earlier files. False when the file is skipped.
     ''' </summary>
-    Private Shared Sub ImportXMLOnDatabase(ByVal fileName As String, ByVal database As AdDBSelveLia)
+    Private Shared Function ImportXMLOnDatabase(ByVal fileName As String, ByVal database As AdDBSelveLia) As Boolean
         Dim datasetTemp As New FdDataset
-        _fileSkipped = False
         datasetTemp = ReadFileXML(datasetTemp, fileName, False)
         ' An unreadable file is skipped after its error box, and the caller moves on to the next
         ' file.
         If datasetTemp Is Nothing Then
-            _fileSkipped = True
-            Exit Sub
+            Return False
         End If
         ' Detail rows are matched on UtilizzoDatabase, Package and Progressivo. CInt throws on a
         ' null or non-numeric Progressivo, and that exception leaves this method before Commit.
@@ -306,7 +302,8 @@ Public Class ImportExportPackage
             End If
         Next
         database.Commit()
-    End Sub
+        Return True
+    End Function
 #End Region
 
 #End Region
