@@ -291,7 +291,6 @@ Public Class IOFileClass
                 Next
             Catch ex As Exception
                 MsgBox("Errore nell'enumerazione dei files " & ex.Message)
-                Continue While
             End Try
 
         End While
