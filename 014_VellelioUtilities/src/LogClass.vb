@@ -120,12 +120,8 @@ Public Class LogClass
             _nomeFile = _nomeFileSenzaEsito
         End If
         _directory = directoryDelFileDiLog
-        _pathEFile = _directory & "\" & _nomeFile
-        If nomeDelFileDiLog.Length > 3 Then
-            ' A name with a drive, such as "D:\logs\run.txt", is used as the full path. The length
-            ' check keeps Substring in range. Old-file cleanup still scans directoryDelFileDiLog.
-            If nomeDelFileDiLog.Substring(1, 2) = ":\" Then _pathEFile = nomeDelFileDiLog
-        End If
+        ' Old-file cleanup still scans directoryDelFileDiLog, even for a name with a drive.
+        ComponiPathEFile()
 
         If cancellaLogPreesistenteConStessoNome Then
             If System.IO.File.Exists(_pathEFile) Then
@@ -471,6 +467,15 @@ Public Class LogClass
         _scrittoreStruttura.Close()
     End Sub
 
+    Private Shared Sub ComponiPathEFile()
+        _pathEFile = _directory & "\" & _nomeFile
+        If _nomeFileSenzaEsito.Length > 3 Then
+            ' A name with a drive, such as "D:\logs\run.txt", is used as the full path. The length
+            ' check keeps Substring in range.
+            If _nomeFileSenzaEsito.Substring(1, 2) = ":\" Then _pathEFile = _nomeFileSenzaEsito
+        End If
+    End Sub
+
     Public Shared Sub SetNomeFile()
         Dim old As String = _pathEFile
         If Inizializzato Then
@@ -487,10 +492,7 @@ Public Class LogClass
             Else
                 _nomeFile = _nomeFileSenzaEsito
             End If
-            _pathEFile = _directory & "\" & _nomeFile
-            If _nomeFileSenzaEsito.Length > 3 Then
-                If _nomeFileSenzaEsito.Substring(1, 2) = ":\" Then _pathEFile = _nomeFileSenzaEsito
-            End If
+            ComponiPathEFile()
             If old <> _pathEFile Then
                 ' The file is renamed on disk whenever the computed path changes. This works
                 ' because every write closes the file again. If a file with the new name already
