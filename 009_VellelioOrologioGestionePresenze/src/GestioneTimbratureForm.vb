@@ -509,9 +509,7 @@ Public Class GestioneTimbratureForm
                         ReDim Preserve respTimbratureGiornaliereAltriNegoziAbitualiRows(0 To respTimbratureGiornaliereAltriNegoziAbitualiRows.Length)
                         respTimbratureGiornaliereAltriNegoziAbitualiRows(respTimbratureGiornaliereAltriNegoziAbitualiRows.Length - 1) = respTimbratureGiornaliereNegoziAbitualiRows(j)
 
-                        ' The flag becomes True here only on the last row.
-                        If j <> respTimbratureGiornaliereNegoziAbitualiRows.Length - 1 Then TimbraturaMessaInStampataQuiOSullaSuccessivaDelCicloFOR = False Else TimbraturaMessaInStampataQuiOSullaSuccessivaDelCicloFOR = True
-                        If TimbraturaMessaInStampataQuiOSullaSuccessivaDelCicloFOR = True Then
+                        If j = respTimbratureGiornaliereNegoziAbitualiRows.Length - 1 Then
                             FillTimbratureSuStampaGiornaliera(rigaIndividui, respTimbratureGiornaliereAltriNegoziAbitualiRows, False)
                             ReDim respTimbratureGiornaliereAltriNegoziAbitualiRows(-1)
                         End If
@@ -720,9 +718,7 @@ Public Class GestioneTimbratureForm
                             ReDim Preserve timbratureGiornaliereAltriNegoziAbitualiRows(0 To timbratureGiornaliereAltriNegoziAbitualiRows.Length)
                             timbratureGiornaliereAltriNegoziAbitualiRows(timbratureGiornaliereAltriNegoziAbitualiRows.Length - 1) = timbratureGiornaliereNegoziAbitualiRows(j)
 
-                            ' The flag turns True here only on the last row.
-                            If j <> timbratureGiornaliereNegoziAbitualiRows.Length - 1 Then TimbraturaMessaInStampataQuiOSullaSuccessivaDelCicloFOR = False Else TimbraturaMessaInStampataQuiOSullaSuccessivaDelCicloFOR = True
-                            If TimbraturaMessaInStampataQuiOSullaSuccessivaDelCicloFOR = True Then
+                            If j = timbratureGiornaliereNegoziAbitualiRows.Length - 1 Then
                                 FillTimbratureSuStampaMensile(rigaIndividui, annoFiltro, meseFiltro, giorno, timbratureGiornaliereAltriNegoziAbitualiRows, False)
                                 ReDim timbratureGiornaliereAltriNegoziAbitualiRows(-1)
                             End If
