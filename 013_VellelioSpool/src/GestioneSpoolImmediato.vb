@@ -964,6 +964,7 @@ Public Module GestioneSpoolImmediato
                                                Optional ByVal CC As String = "", Optional ByVal BCC As String = "",
                                                Optional ByVal databaseCommercePerVisualizzareClientiEFornitori As Vellelio.Data.FdDatabase = Nothing,
                                                Optional ByRef wait As Vellelio.UI.WaitStandaloneClass = Nothing) As Boolean
+        _invioMailAllegatoAborted = False
         ' Any exception in the whole sequence is shown to the user and turned into False.
         Try
             '--> Controlli preliminari 
@@ -1049,9 +1050,6 @@ Public Module GestioneSpoolImmediato
                 Catch ex As Exception
 
                 End Try
-                ' The flag is reset when the dialog was confirmed, and also in the branch
-                ' without a dialog.
-                _invioMailAllegatoAborted = False
                 directory = myInvioMaiAllegatoForm.FdMailDirectory
                 nomeFile = myInvioMaiAllegatoForm.FdMailNomeFile
                 oggetto = myInvioMaiAllegatoForm.FdMailOggetto
@@ -1062,7 +1060,6 @@ Public Module GestioneSpoolImmediato
                 cancellaFileDopoInvio = myInvioMaiAllegatoForm.FdMailCancellaFileDopoInvio
             Else
                 ' The default body is used only when no dialog ran and no text was given.
-                _invioMailAllegatoAborted = False
                 If testo = "" Then testo = "Invio mail automatica da programmi Vellelio"
             End If
 
