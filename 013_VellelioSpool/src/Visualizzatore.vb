@@ -103,7 +103,6 @@ Public Class Visualizzatore
     End Sub
 
     Private Sub btnInterrompi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInterrompi.Click
-        InterrompiProcessoPdf()
         If _fintaExtensionBaseForm IsNot Nothing Then
             _fintaExtensionBaseForm.Dispose()
         End If
