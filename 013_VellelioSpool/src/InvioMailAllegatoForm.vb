@@ -655,7 +655,7 @@ Public Class InvioMailAllegatoForm
                     ' The conversion throws if the account or contact cell is not integer text.
                     _soggettiDestinatari(_soggettiDestinatari.Length - 1).Conto = CType(_searchForm.cntSearch.lsvSearchResults.SelectedItems(i).SubItems(colonnaConto).Text, Integer)
                     _soggettiDestinatari(_soggettiDestinatari.Length - 1).Contatto = CType(_searchForm.cntSearch.lsvSearchResults.SelectedItems(i).SubItems(colonnaContatto).Text, Integer)
-                    _soggettiDestinatari(_soggettiDestinatari.Length - 1).IndirizzoEMail = _searchForm.cntSearch.FdRowAt(_searchForm.cntSearch.lsvSearchResults.SelectedItems(i).Index).Item(ColonnaIndirizzoEMailNome).ToString
+                    _soggettiDestinatari(_soggettiDestinatari.Length - 1).IndirizzoEMail = _searchForm.FdSelectedRowAt(i).Item(ColonnaIndirizzoEMailNome).ToString
                 End If
 
                 _soggettiDestinatari(_soggettiDestinatari.Length - 1).TipoDestinatario = tipoDestinatario
