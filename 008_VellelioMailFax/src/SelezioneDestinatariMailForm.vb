@@ -717,19 +717,10 @@ Public Class SelezioneDestinatariMailForm
 
     Private Sub btnAddManuale_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddManuale.Click
         If Not Me.txtDatoManuale.Text = "" Then
-            Dim rowSelected() As DataRow
-            Dim s As String
-            rowSelected = Globale.dstInterfacciaMailFax.DestinatariMail.Select("Nome = " & Shortcut.TraApici(Me.txtDatoManuale.Text.Trim, "'", "'", True))
-            If rowSelected.Length = 0 Then
-                ' Filtro sui sapzi all'inizio o alla fine -170919
-                s = Me.txtDatoManuale.Text.TrimStart
-                s = s.TrimEnd()
-                Globale.dstInterfacciaMailFax.DestinatariMail.AddDestinatariMailRow(s, Me.cmbGruppi.Text)
-            ElseIf rowSelected.Length = 1 Then
-                ' If the typed address is already in the list, only its group is replaced with the
-                ' one currently shown in cmbGruppi.
-                rowSelected(0).Item("Tipo") = Me.cmbGruppi.Text
-            End If
+            ' Filtro sui sapzi all'inizio o alla fine -170919
+            ' If the typed address is already in the list, only its group is replaced with the
+            ' one currently shown in cmbGruppi.
+            AggiungiSoggetto(Me.txtDatoManuale.Text.Trim, Me.cmbGruppi.Text)
             Globale.dstInterfacciaMailFax.DestinatariMail.AcceptChanges()
             Me.txtDatoManuale.Text = ""
             ' Index 0 is the blank entry added first in
