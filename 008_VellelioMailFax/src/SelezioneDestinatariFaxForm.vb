@@ -582,12 +582,13 @@ Public Class SelezioneDestinatariFaxForm
             ' Both fields are required. The name box gets the focus back in every outcome, ready
             ' for the next entry.
             If Me.txtNomeManuale.Text <> "" And Me.txtNumeroManuale.Text <> "" Then
-                If dstInterfacciaMailFax.DestinatariFax.Select("Numero = " & Shortcut.TraApici(SpurgaNumeroFax(Me.txtNumeroManuale.Text), "'", "'", True)).Length > 0 Then
+                Dim numero As String = SpurgaNumeroFax(Me.txtNumeroManuale.Text)
+                If dstInterfacciaMailFax.DestinatariFax.Select("Numero = " & Shortcut.TraApici(numero, "'", "'", True)).Length > 0 Then
                     MsgBox.Warning(Me, "Il numero inserito è già in elenco", False)
                     Me.txtNomeManuale.Focus()
                 Else
                     'Aggiungo in elenco
-                    dstInterfacciaMailFax.DestinatariFax.AddDestinatariFaxRow(Me.txtNomeManuale.Text, SpurgaNumeroFax(Me.txtNumeroManuale.Text))
+                    dstInterfacciaMailFax.DestinatariFax.AddDestinatariFaxRow(Me.txtNomeManuale.Text, numero)
                     ' The new row is committed at once, so the table holds no pending Added rows.
                     dstInterfacciaMailFax.DestinatariFax.AcceptChanges()
                     Me.txtNomeManuale.Text = ""
