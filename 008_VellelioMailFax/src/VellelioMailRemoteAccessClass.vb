@@ -171,17 +171,17 @@ Public Class VellelioMailRemoteAccessClass
                 _stream.Write(WriteBuffer, 0, WriteBuffer.Length)
             End If
 
-            tcpClient.Close()
             Return ErrMsg
         Catch ex As Exception
-            Try
-                tcpClient.Close()
-            Catch
-            End Try
             Dim ErrMsg As String = [Shortcut].CrLfDoppio & "'VellelioMailCoreClass' Funzione 'Chiudi'" & [Shortcut].CrLf
             ErrMsg &= "".PadRight(ErrMsg.Length, "-"c) & [Shortcut].CrLf
             ErrMsg &= ex.Message
             Return ErrMsg
+        Finally
+            Try
+                tcpClient.Close()
+            Catch
+            End Try
         End Try
 
     End Function
