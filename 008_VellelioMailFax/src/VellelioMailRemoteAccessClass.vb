@@ -266,7 +266,7 @@ Public Class VellelioMailRemoteAccessClass
     ''' <summary>
     ''' Returns "-1" when Read throws. With controllaPuntoEACapo False the loop stops on the first
     ''' read shorter than 4096 bytes, which fits single-line replies. With True it continues until
-    ''' the text ends with "." &amp; CrLf, Read returns 0, or the loop timeout passes.
+    ''' the text ends with CrLf &amp; "." &amp; CrLf (or is a whole "-ERR" line), Read returns 0, or the loop timeout passes.
     ''' </summary>
     Public Shared Function ReadMessage(Optional ByVal controllaPuntoEACapo As Boolean = False) As String
 
@@ -308,7 +308,8 @@ Public Class VellelioMailRemoteAccessClass
                 If nRead < packetSize Then Exit Do
             End If
 
-            If readTotal.ToString.EndsWith("." & [Shortcut].CrLf) Then Exit Do
+            ' A multi-line reply ends with a line holding only "."; an "-ERR" reply is one line.
+            If readTotal.ToString.EndsWith([Shortcut].CrLf & "." & [Shortcut].CrLf) OrElse (readTotal.ToString.StartsWith("-ERR") AndAlso readTotal.ToString.EndsWith([Shortcut].CrLf)) Then Exit Do
 
             System.Threading.Thread.Sleep(sleepTimeMilliSeconds)
             totalWaitMilliSeconds += sleepTimeMilliSeconds
