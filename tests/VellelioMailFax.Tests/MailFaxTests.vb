@@ -173,9 +173,10 @@ Public Class MailFaxTests
 
     <Fact>
     Public Sub Pop3ReaderReadsALongMessageWithAccentedLettersWhole()
-        ' A long plain-text reply in UTF-8 (8bit), as a mail program sends it, in the mailbox.
+        ' A long plain-text reply in UTF-8 (8bit), as a mail program sends it, in the mailbox. Its short lines end
+        ' with ".", so network reads end at "." & CrLf inside the message: only the line "." alone ends the reply.
         Dim oggetto = "Listino " & Guid.NewGuid.ToString("N")
-        Dim testo = String.Concat(Enumerable.Range(1, 3000).Select(Function(n) "Riga " & n & ": prezzo 12,50 € più IVA, consegna a Forlì perché è così" & vbCrLf))
+        Dim testo = String.Concat(Enumerable.Range(1, 3000).Select(Function(n) "Riga " & n & ": prezzo 12,50 €." & vbCrLf & "Più IVA." & vbCrLf & "A Forlì." & vbCrLf & "Perché è così." & vbCrLf))
         IO.File.WriteAllText(Path.Combine(Setting("VELLELIO_MAILDIR"), "new", oggetto & ".eml"),
                              "From: fornitore@example.org" & vbCrLf & "To: spool@vellelio.example" & vbCrLf & "Subject: " & oggetto & vbCrLf &
                              "MIME-Version: 1.0" & vbCrLf & "Content-Type: text/plain; charset=utf-8" & vbCrLf & "Content-Transfer-Encoding: 8bit" & vbCrLf & vbCrLf & testo,
