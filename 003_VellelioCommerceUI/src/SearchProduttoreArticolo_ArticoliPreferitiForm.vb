@@ -612,10 +612,10 @@ Public Class SearchProduttoreArticolo_ArticoliPreferitiForm
                         lista = lista.Replace(" " & articolo & " ", " ")
                         rimosso = True
                     ElseIf lista.StartsWith(articolo & " ") Then
-                        lista = lista.Replace(articolo & " ", " ")
+                        lista = lista.Substring(articolo.Length)
                         rimosso = True
                     ElseIf lista.EndsWith(" " & articolo) Then
-                        lista = lista.Replace(" " & articolo, " ")
+                        lista = lista.Substring(0, lista.Length - articolo.Length)
                         rimosso = True
                     ElseIf lista = articolo Then
                         lista = lista.Replace(articolo, "")

@@ -58,4 +58,30 @@ Public Class PreferitiTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub RemovingTheLastCodeKeepsACodeThatBeginsWithIt()
+        ' The list "G SC S": Cancella on the scarf S, last, leaves SC, whose code begins with S's.
+        Commerce("INSERT INTO Articoli (Produttore, Articolo, Descrizione, Status) VALUES (@0, @1, 'Sciarpa corta', 'Attivo')", _produttore, _produttore & "SC")
+        Commerce("UPDATE ClientiDettaglio SET DatoStringa = @1 WHERE Cliente = @0", _cliente, _produttore & "G " & _produttore & "SC " & _produttore & "S")
+        Dim left As String() = Nothing
+        Using form As New SearchProduttoreArticolo_ArticoliPreferitiForm With {
+                .DatabaseSoloPerConnessione = CommerceDatabase(), .ArticoliPreferitiConto = _cliente, .ArticoliPreferitiContatto = 0,
+                .ArticoliPreferitiClienteOFornitore = "C", .ArticoliPreferitiDettaglioDescrizione = "Articoli preferiti",
+                .ArticoliPreferitiGiorniStorico = 30, .ArticoliPreferitiPercentualeHeightPannelloStorico = 50}
+            Using Answer(Of SearchProduttoreArticolo_ArticoliPreferitiForm)(
+                Sub(f)
+                    Dim search = Find(Of Vellelio.UI.FdSearchControl)(f, "cntSearchPreferiti")
+                    search.FdPerformSearch(False, False)
+                    search.FdSelectItem(RowIndex(search, "Articolo", _produttore & "S"))
+                    _messages.Reply = "Sì"
+                    search.FdDelete()
+                    left = Enumerable.Range(0, search.FdRowsCount).Select(Function(i) search.FdRowAt(i)("Articolo").ToString).OrderBy(Function(a) a).ToArray
+                    f.Close()
+                End Sub, Function(f) Find(Of Vellelio.UI.FdSearchControl)(f, "cntSearchPreferiti").Visible)
+                form.ShowDialog()
+            End Using
+        End Using
+        Assert.Equal({_produttore & "G", _produttore & "SC"}, left)
+    End Sub
+
 End Class
