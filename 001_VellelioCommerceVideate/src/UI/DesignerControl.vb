@@ -301,7 +301,7 @@ Namespace UI
         End Sub
 
         ''' <summary>
-        ''' Outside the application designer, and before AdEnableNotifyMessage, the event is
+        ''' In the application designer, or before AdEnableNotifyMessage, the event is
         ''' dropped, not queued.
         ''' </summary>
         Protected Sub AdOnNotifyValueChanged(ByVal e As NotifyValueChangedEventArgs)
