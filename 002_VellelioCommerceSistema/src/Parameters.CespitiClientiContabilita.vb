@@ -30,8 +30,8 @@ Partial Public Class Parameters
 
       Public Shared Function GetParameterType(ByVal parameterName As String) As ParameterTypes
          Select Case parameterName
-            ' Both Mastro and Conto for the non-deductible account are keyed archive references,
-            ' so each is typed ArchivioConChiave.
+            ' Both Mastro and Conto for the non-deductible account are archive keys, kept as
+            ' integers.
             Case MastroIndetraibiliParameterName : Return ParameterTypes.Integer
             Case ContoIndetraibiliParameterName : Return ParameterTypes.Integer
             ' This is the only date-typed setting in Cespiti.
