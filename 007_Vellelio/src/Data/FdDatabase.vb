@@ -751,7 +751,8 @@ Namespace Data
                     If _UpdatedRowSource <> UpdateRowSource.None Then
                         '.Net removes Timestamp columns from the DataTable, we need to merge rows 
                         'that have identical primary keys (is case of UpdateRowSource=Both) before merging
-                        Dim currentTable As DataTable = originalTables(Array.IndexOf(changeTables, changes))
+                        changes = changeTables(Array.IndexOf(originalTables, originalTable))
+                        Dim currentTable As DataTable = originalTable
 
                         'remove from currentTable the added row because Timestamp is not updated
                         Dim rowToRemove() As DataRow = currentTable.Select(String.Empty, String.Empty, DataViewRowState.Added)
