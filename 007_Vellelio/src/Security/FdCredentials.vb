@@ -344,8 +344,8 @@ Public Class FdCredentials
         i.cbSize = System.Runtime.InteropServices.Marshal.SizeOf(i)
 
         flags = FdWin32.CREDUI_FLAGS.INCORRECT_PASSWORD
-        If validateUsernameValue Then flags = FdWin32.CREDUI_FLAGS.VALIDATE_USERNAME
-        If completeUsernameValue Then flags = FdWin32.CREDUI_FLAGS.COMPLETE_USERNAME
+        If validateUsernameValue Then flags = flags Or FdWin32.CREDUI_FLAGS.VALIDATE_USERNAME
+        If completeUsernameValue Then flags = flags Or FdWin32.CREDUI_FLAGS.COMPLETE_USERNAME
 
         ' Generic and RunAs add their own type flag; Domain adds none.
         If credentialTypeValue = CredentialTypes.Generic Then
