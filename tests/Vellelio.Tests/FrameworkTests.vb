@@ -332,6 +332,13 @@ Public Class FrameworkTests
         End Using
     End Sub
 
+    ''' <summary>An editable check cell's Indeterminate text differs from its Checked one, which the state is read back from.</summary>
+    <Fact>
+    Public Sub EditableCheckTextsTellIndeterminateFromChecked()
+        Assert.NotEqual(FdListView.FdGetCheckText(CheckState.Checked, FdListView.FdCheckStyle.CheckEditable),
+                        FdListView.FdGetCheckText(CheckState.Indeterminate, FdListView.FdCheckStyle.CheckEditable))
+    End Sub
+
     ''' <summary>A combo box is filled from a table with a deleted row, which it leaves out.</summary>
     <Fact>
     Public Sub ComboBoxIsFilledFromATableWithoutItsDeletedRows()

@@ -37,7 +37,7 @@ Public Class FdListView
     Private Const _FdCheckIndeterminateChar As Char = "n"c
     Private Const _FdCheckEditableCheckedChar As Char = "þ"c
     Private Const _FdCheckEditableUncheckedChar As Char = "¨"c
-    Private Const _FdCheckEditableIndeterminateChar As Char = "þ"c
+    Private Const _FdCheckEditableIndeterminateChar As Char = "ý"c
     ''' <summary>
     ''' The Default style writes and recognizes the Boolean texts "True" and "False", and an empty
     ''' string for Indeterminate.
