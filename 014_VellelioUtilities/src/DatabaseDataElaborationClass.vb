@@ -165,7 +165,7 @@ Public Class DatabaseDataElaborationClass
                 db.CommandTimeout = 3600
 
                 ' elimino le relazioni
-                For i As Integer = 0 To relationsToDelete_TableAndRelation.Length - 1
+                For i As Integer = 0 To relationsToDelete_TableAndRelationStruct.Length - 1
                     ' The drop runs only when a foreign key with this name belongs to this
                     ' table, so an already missing relation is a no-op.
                     Dim condition As String = " (SELECT * FROM sys.foreign_keys "

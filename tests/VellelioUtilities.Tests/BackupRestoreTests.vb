@@ -126,4 +126,20 @@ Public Class BackupRestoreTests
         Assert.Equal("A", StandIn.Query(name, "SELECT Chiave FROM ChiaviAgente").Rows(0)(0))
     End Sub
 
+    <Fact>
+    Public Sub TheRelationsToDropAreTakenFromTheirStructures()
+        Dim name = StandIn.NewName("relazioni")
+        StandIn.Execute("master", "CREATE DATABASE " & name)
+        StandIn.Execute(name, "CREATE TABLE Ordini (Ordine int NOT NULL PRIMARY KEY)")
+        StandIn.Execute(name, "CREATE TABLE OrdiniRighe (Ordine int NOT NULL, Riga int NOT NULL, PRIMARY KEY (Ordine, Riga), CONSTRAINT FK_OrdiniRighe_Ordini FOREIGN KEY (Ordine) REFERENCES Ordini (Ordine))")
+        Dim db As New SelveLia.DB.AdDBSelveLia
+        db.InitializeWithConnectionString(StandIn.ConnectionString(name))
+
+        ' The relation given as a structure only, with no text list beside it.
+        Assert.Equal("", DatabaseDataElaborationClass.SvuotaTabelle(db, {},
+            {New DatabaseDataElaborationClass.RelationToDeleteStructure With {.table = "OrdiniRighe", .relation = "FK_OrdiniRighe_Ordini"}},
+            {}, "", False, False))
+        Assert.Equal(0, StandIn.Query(name, "SELECT name FROM sys.foreign_keys WHERE name = 'FK_OrdiniRighe_Ordini'").Rows.Count)
+    End Sub
+
 End Class
