@@ -76,6 +76,9 @@ Public Class AllineamentoTabelleClass
                 Dim pippo As Integer
 
                 pippo = 89
+                ' A filter the table cannot evaluate (e.g. a date key in a form it does not read) stops
+                ' the copy, instead of taking the previous row's matches for this row.
+                Throw
             End Try
 
             ' -------------------------------------------------

@@ -38,6 +38,17 @@ Public Class TablesAndProcessesTests
     End Sub
 
     <Fact>
+    Public Sub AKeyTheFilterCannotReadStopsTheCopyWithItsError()
+        ' Keyed by date: the filter's date literal is not one the table compares here.
+        Dim source As New DataTable("Timbrature"), destination As New DataTable("Timbrature")
+        For Each table In {source, destination}
+            table.PrimaryKey = {table.Columns.Add("Data", GetType(Date))}
+        Next
+        source.Rows.Add(New Date(2024, 3, 5, 8, 30, 0)) : destination.Rows.Add(New Date(2024, 3, 5, 8, 30, 0))
+        Assert.Throws(Of EvaluateException)(Function() AllineamentoTabelleClass.CopiaIdatiDaUnaTabellaInUnAltraConIdenticaStruttura(source, destination, 0, False, False))
+    End Sub
+
+    <Fact>
     Public Sub OnlyTheProcessesStartedBetweenTheSnapshotsAreKilled()
         ' A copy of sleep with a name no other process has.
         Dim program = Path.Combine(Path.GetTempPath(), "dorme014")
