@@ -97,6 +97,8 @@ Public Class DatabaseControlloCaratteristicheForm
                                    Me.cntDatabaseConnectionControl.rdbWinAutSource.Checked, _
                                    Me.cntDatabaseConnectionControl.txtUserSource.Text, _
                                    Me.cntDatabaseConnectionControl.txtPasswordSource.Text)
+    ' A connection that could not be made (its error already shown) leaves the steps off.
+    If Me._database Is Nothing Then DisabilitaControlli() : Exit Sub
 
     ' Abilita controllo di esistenza delle proprietà rowguid
     Me.btnCheckRowguid.Enabled = True

@@ -236,13 +236,14 @@ Public Class DatabaseFunctions
     ''' Effettua la connessione al database (se il parametro windowsAuthentication = true 
     ''' la connessione viene eseguita utilizzando l’account di ‘Windows’ Integrated Security=SSPI; 
     ''' altrimenti si utilizza l’account di SQL specificando il Login e la Password 
-    ''' passati nei parametri SQLUtente e SQLPassword)
+    ''' passati nei parametri SQLUtente e SQLPassword).
+    ''' A failed connection, its error already shown, gives Nothing, as ConnectSQLDBSystem does.
     ''' </summary>
     Public Shared Function ConnectDatabase(istanza As String, database As String, windowsAuthentication As Boolean, Optional SQLUtente As String = "", Optional SQLPassword As String = "") As FdDatabase
-        Return ConnectSQLDBSystem(istanza, database, windowsAuthentication, SQLUtente, SQLPassword).Database
+        Return ConnectSQLDBSystem(istanza, database, windowsAuthentication, SQLUtente, SQLPassword)?.Database
     End Function
     Public Shared Function ConnectDatabase(istanza As String, database As String, authenticationType As Enums.AuthenticationTypeEnum, Optional ByVal SQLUtente As String = "", Optional ByVal SQLPassword As String = "") As FdDatabase
-        Return ConnectSQLDBSystem(istanza, database, authenticationType, SQLUtente, SQLPassword).Database
+        Return ConnectSQLDBSystem(istanza, database, authenticationType, SQLUtente, SQLPassword)?.Database
     End Function
 
     ''' <summary>

@@ -132,6 +132,7 @@ Public Class ImportExportPackage
                                      Optional ByVal SQLUtente As String = "", _
                                      Optional ByVal SQLpassword As String = "")
         Dim db As AdDBSelveLia = DatabaseFunctions.ConnectSQLDBSystem(istanza, database, authenticationType, SQLUtente, SQLpassword)
+        If db Is Nothing Then Return
         ShowExportForm(db)
     End Sub
     Public Shared Sub ShowExportForm(ByVal istanza As String, _

@@ -34,6 +34,15 @@ Public Class ConfigurationExportTests
         Assert.Equal({"Indagine", "Overview"}, rows.Select(Function(r) CStr(r(0))).ToArray())
     End Sub
 
+    <Fact>
+    Public Sub AConnectionThatCannotBeMadeGivesNoDatabaseAfterItsError()
+        ' A password with a semicolon, which the connection string does not hold.
+        Using messages As New MessageBoxes
+            Assert.Null(DatabaseFunctions.ConnectDatabase(StandIn.Setting("VELLELIO_SQL_DATASOURCE"), "SelveLia", False, StandIn.Setting("VELLELIO_SQL_USER"), "parola;chiave"))
+            Assert.StartsWith("Errore nella connessione al database", messages.Texts.Single)
+        End Using
+    End Sub
+
     ''' <summary>
     ''' Shows form as the example does; once shown, checks that its buttons stand above the status bar of 006's base
     ''' form and beside its logo, where a click reaches them, then (after scelta on its list) clicks the button named.
