@@ -377,11 +377,10 @@ Public Class DatabaseBackupAndRestoreClass
                 If Not silentModeOnError Then MsgBox.Error(parentForm, MessageRestore, False)
                 Return False
             Else
-                ' Only the first row of the backup's file list is read. It is taken as the
-                ' logical data file name, and the log's logical name is assumed to be that
-                ' name plus "_log". With logical name "Sales", database "Test" and
+                ' The first row of the backup's file list is the data file, the second the log.
+                ' With logical names "Sales" and "Sales_Log2", database "Test" and
                 ' PrimaryFilePath "D:\Data\", RelocateFiles becomes "Sales ,
-                ' [D:\Data\Test.mdf] , Sales_log , [D:\Data\Test_log.ldf]".
+                ' [D:\Data\Test.mdf] , Sales_Log2 , [D:\Data\Test_log.ldf]".
                 Dim nomeLogico As String = restorelogical.GetColumnString(1, 1)
                 ' A logical name ending in "_Data" is rejected before any restore is
                 ' attempted, and the existing database is left untouched.
@@ -401,7 +400,7 @@ Public Class DatabaseBackupAndRestoreClass
                 ' is joined directly to the name, so it has to end with a path separator.
                 sql &= " , [" & serverSQL.Databases.Item(databaseName).PrimaryFilePath & databaseName & ".mdf]"
 
-                sql &= " , " & nomeLogico & "_log"
+                sql &= " , " & restorelogical.GetColumnString(2, 1)
                 sql &= " , [" & serverSQL.Databases.Item(databaseName).PrimaryFilePath & databaseName & "_log.ldf]"
 
                 restoreSQLDMO.RelocateFiles = sql
