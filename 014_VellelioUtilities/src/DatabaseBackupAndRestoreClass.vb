@@ -418,7 +418,7 @@ Public Class DatabaseBackupAndRestoreClass
                 ' Triggers are removed only after a successful restore. Two separate calls are
                 ' made on the connection that ConnectSQLDBSystem returns.
                 If deleteAllTriggers Then
-                    Dim databaseSystem As SelveLia.DB.AdDBSelveLia = DatabaseFunctions.ConnectSQLDBSystem(serverAndInstanceName, databaseName, False, SQLUser, SQLpassword)
+                    Dim databaseSystem As SelveLia.DB.AdDBSelveLia = DatabaseFunctions.ConnectSQLDBSystem(serverAndInstanceName, databaseName, authenticationType, SQLUser, SQLpassword)
                     DatabaseControlloCaratteristicheClass.FdTriggerCancella(databaseSystem.Database, silentModeOnInformation, False, "")
                     FdHistoryCommonClass.CancellaTriggersInTutteLeTabelle(databaseSystem.Database, silentModeOnInformation, False, "")
                 End If
