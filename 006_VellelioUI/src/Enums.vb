@@ -40,8 +40,12 @@ Public Class Enums
     End Function
     Public Shared Function GetDescrizioneEnumerativoDaValore(enumerativoTipo As Type, enumerativoValore As Integer) As String
         ' Only single defined values have a name. FilterType 3 (Contains Or Equal) has none, so
-        ' GetName returns Nothing.
+        ' GetName returns Nothing: a combined Flags value gives the descriptions of its members,
+        ' e.g. "Contiene, Uguale a".
         Dim nomeEnumerativoMembro As String = [Enum].GetName(enumerativoTipo, enumerativoValore)
+        If nomeEnumerativoMembro Is Nothing Then
+            Return String.Join(", ", [Enum].ToObject(enumerativoTipo, enumerativoValore).ToString.Split({", "}, StringSplitOptions.None).Select(Function(nome) GetDescrizioneEnumerativo(enumerativoTipo, nome)))
+        End If
         Return GetDescrizioneEnumerativo(enumerativoTipo, nomeEnumerativoMembro)
     End Function
 #Region "Enumerativo che servono per il componente FdButton/FdLinkLabel"

@@ -197,6 +197,12 @@ Public Class SearchTests
         Assert.Equal({"Negozio 1", "Negozio 3"}, Enumerable.Range(0, _search.FdRowsCount).Select(Function(i) _search.FdRowAt(i)("Descrizione").ToString).OrderBy(Function(d) d))
     End Sub
 
+    ''' <summary>A combined filter type (Contains with Equal) reads as its members' descriptions.</summary>
+    <Fact>
+    Public Sub CombinedFilterTypeReadsAsItsMembersDescriptions()
+        Assert.Equal("Contiene, Uguale a", Enums.GetDescrizioneEnumerativoDaValore(GetType(Enums.FilterType), Enums.FilterType.Contains Or Enums.FilterType.Equal))
+    End Sub
+
     ''' <summary>The modal search form returns the row the user selects and confirms.</summary>
     <Fact>
     Public Sub SearchFormReturnsTheSelectedRow()
