@@ -2169,7 +2169,7 @@ Public Class SharepointWebServiceClass
         ' ***********************************************
         ' Check if the attachment has to be deleted
         ' ***********************************************
-        If deleteOriginalFile Then
+        If deleteOriginalFile AndAlso AddAttachmentCustom Then
             Try
                 System.IO.File.Delete(attachmentPath)
             Catch ex As Exception

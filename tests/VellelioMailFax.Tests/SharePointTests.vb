@@ -75,6 +75,29 @@ Public Class SharePointTests
     End Sub
 
     <Fact>
+    Public Sub AttachmentNotArchivedKeepsItsFile()
+        ' An attachment to be deleted once archived keeps its file when it is refused (its Cliente, taken from the parent's
+        ' values, is empty; under Mono, where Path.Combine joins library and folder with "/", its folder is not found first).
+        Dim library = "Ordini" & Guid.NewGuid.ToString("N").Substring(0, 8)
+        Execute("SelveLia", "DELETE FROM SharePointTabelleDettaglio WHERE Tabella = @0", library)
+        AddField(library, 1, "PathOrigineFile", True)
+        AddField(library, 2, "NomeFileSuSharePoint", True)
+        AddField(library, 3, "NomeFilePadre", False)
+        AddField(library, 4, "Cliente", True)
+        Dim connection = "Provider=SQLOLEDB.1;Data Source=" & Setting("VELLELIO_SQL_DATASOURCE") & ";Initial Catalog=SelveLia;User ID=" & Setting("VELLELIO_SQL_USER") & ";Password=" & Setting("VELLELIO_SQL_PASSWORD")
+        SharepointWebServiceClass.SharePointInitialize(connection, Setting("VELLELIO_SHAREPOINT_SITE"), False, "mailfax008")
+        Assert.True(SharepointWebServiceClass.LibraryCreate(SharepointWebServiceClass.listService, library, "Ordini", SharepointWebServiceClass.LibraryTemplateID, True))
+        Assert.True(SharepointWebServiceClass.FolderCreate(SharepointWebServiceClass.dwsService, library, "Vendite", True))
+        Dim folder = NewFolder("sharepoint"), message As String = ""
+        File.WriteAllText(Path.Combine(folder, "ordine.pdf"), "%PDF ordine")
+        File.WriteAllText(Path.Combine(folder, "allegato.pdf"), "%PDF allegato")
+        Dim ordine = SharepointWebServiceClass.FillSharePointDataVector(library, {Path.Combine(folder, "ordine.pdf"), "ordine.pdf", "", "Rossi"})
+        Assert.True(SharepointWebServiceClass.LibraryAddItems(SharepointWebServiceClass.listService, library, library & "\Vendite", ordine, False, True, message), message)
+        Assert.False(SharepointWebServiceClass.AddAttachmentCustom(SharepointWebServiceClass.listService, library, "Vendite", "allegato.pdf", Path.Combine(folder, "allegato.pdf"), {Path.Combine(folder, "ordine.pdf"), "ordine.pdf", "", ""}, True, True, message))
+        Assert.True(File.Exists(Path.Combine(folder, "allegato.pdf")))
+    End Sub
+
+    <Fact>
     Public Sub LibraryFieldsUsersAndGroupsAreAdministeredOnTheSite()
         ' The library gets the fields of SharePointTabelleDettaglio; a user joins a group of the site.
         Dim library = "Ordini" & Guid.NewGuid.ToString("N").Substring(0, 8)
