@@ -276,7 +276,37 @@ Optional ByVal useTempOrder As Boolean = False)
 
                 If filtro <> String.Empty Then
                     'Prepara il filtro del FdQuery totalmente slegato e lo esegue per leggere il database
-                    If _query.CommandText.ToUpper.IndexOf(" WHERE ") = -1 Then
+                    ' The filter joins only the command's own WHEREs, not a subquery's (inside parentheses) nor a
+                    ' text between quotes; filter and condition (up to GROUP BY, HAVING, ORDER BY or UNION) each go in
+                    ' parentheses, so an OR keeps its meaning: "... WHERE A = 1 OR B IN (SELECT B FROM T WHERE C = 2)"
+                    ' becomes "... WHERE (filtro) AND (A = 1 OR B IN (SELECT B FROM T WHERE C = 2))".
+                    Dim comando As String = _query.CommandText.ToUpper
+                    Dim comandoFiltrato As New System.Text.StringBuilder
+                    Dim livello As Integer = 0
+                    Dim traApici As Boolean = False
+                    Dim condizioneAperta As Boolean = False
+                    Dim whereTrovato As Boolean = False
+                    Dim i As Integer = 0
+                    Do While i < comando.Length
+                        If Not traApici AndAlso livello = 0 AndAlso condizioneAperta AndAlso {" GROUP BY ", " HAVING ", " ORDER BY ", " UNION "}.Any(Function(k) String.CompareOrdinal(comando, i, k, 0, k.Length) = 0) Then
+                            comandoFiltrato.Append(")")
+                            condizioneAperta = False
+                        End If
+                        If Not traApici AndAlso livello = 0 AndAlso String.CompareOrdinal(comando, i, " WHERE ", 0, 7) = 0 Then
+                            comandoFiltrato.Append(" WHERE (" & filtro & ") AND (")
+                            condizioneAperta = True
+                            whereTrovato = True
+                            i += 7
+                            Continue Do
+                        End If
+                        If comando(i) = "'"c Then traApici = Not traApici
+                        If Not traApici AndAlso comando(i) = "("c Then livello += 1
+                        If Not traApici AndAlso comando(i) = ")"c Then livello -= 1
+                        comandoFiltrato.Append(comando(i))
+                        i += 1
+                    Loop
+                    If condizioneAperta Then comandoFiltrato.Append(")")
+                    If Not whereTrovato Then
                         MsgBox_Fatto.Information(Me.ParentForm, _
                             Shortcut.Traduci("Sono presenti dei criteri di ricerca, la clausola 'WHERE' deve essere presente nel comando"))
                         If _showWaitOnSearch Then _waitdialog.FdClose()
@@ -284,8 +314,7 @@ Optional ByVal useTempOrder As Boolean = False)
                         _searchInEsecuzione = False
                         Exit Sub
                     End If
-                    _query.CommandText = _
-                        _query.CommandText.ToUpper.Replace(" WHERE ", " WHERE " & filtro & " AND ")
+                    _query.CommandText = comandoFiltrato.ToString
                 End If
                 If sort <> "" Then
                     If _query.CommandText.ToUpper.IndexOf(" ORDER BY ") <> -1 Then

@@ -203,6 +203,25 @@ Public Class SearchTests
         Assert.Equal("Contiene, Uguale a", Enums.GetDescrizioneEnumerativoDaValore(GetType(Enums.FilterType), Enums.FilterType.Contains Or Enums.FilterType.Equal))
     End Sub
 
+    ''' <summary>A command whose condition holds an OR lists, under the search's filter, only the filter's rows.</summary>
+    <Fact>
+    Public Sub CommandWithAnOrListsOnlyTheFiltersRows()
+        Using form As New Form, search As New FdSearchControl With {.Dock = DockStyle.Fill}
+            form.Controls.Add(search)
+            form.Show()
+            search.FdDatabase = New FdDatabase(ConnectionString())
+            search.FdDataset = New DataSet
+            search.FdQueryCommandText(False) = "SELECT * FROM Negozi WHERE 1=1 AND Negozio = " & (BaseKey() + 1) & " OR Negozio = " & (BaseKey() + 9)
+            search.FdTableName = "_tmpNegozi"
+            search.FdConfiguration = New FdSearchConfiguration
+            search.FdSQLFilter = "GruppoDiNegozi = '" & _gruppo & "'"
+            search.Visible = True
+            Application.DoEvents()
+            search.FdPerformSearch()
+            Assert.Equal({"Negozio 1"}, Enumerable.Range(0, search.FdRowsCount).Select(Function(i) search.FdRowAt(i)("Descrizione").ToString))
+        End Using
+    End Sub
+
     ''' <summary>The modal search form returns the row the user selects and confirms.</summary>
     <Fact>
     Public Sub SearchFormReturnsTheSelectedRow()
