@@ -198,7 +198,9 @@ Public Class AccodamentoEmailClass
                 dbSpool.SpoolMail.Row.ID = id
                 dbSpool.SpoolMail.Row.ServerSpool = serverDaUtilizzare
                 dbSpool.SpoolMail.Row.Utente = utente
-                dbSpool.SpoolMail.Row.DataOraEseguiIlAlle = dataOraEseguiIlAlle
+                ' With attachments the header is committed first with a far-future execution time, so the
+                ' spooler skips it; the real time is written only in the final commit, with the attachments.
+                dbSpool.SpoolMail.Row.DataOraEseguiIlAlle = If(allegati.Length > 0, #12/31/2100#, dataOraEseguiIlAlle)
                 dbSpool.SpoolMail.Row.DataOraAccodatoIlAlle = Now
                 dbSpool.SpoolMail.Row.Popup = popup
                 dbSpool.SpoolMail.Row.PopupColore = popupColore

@@ -106,6 +106,28 @@ Public Class MailFaxTests
     End Sub
 
     <Fact>
+    Public Sub MailWhoseAttachmentCannotBeStoredIsNotDue()
+        ' An attachment over 2 GB is not stored: the mail queued before it must not be sent without it.
+        Login()
+        AddSpoolServer(Utente, "")
+        Dim oggetto = "Filmato " & Guid.NewGuid.ToString("N")
+        Dim allegato = Path.Combine(NewFolder("mailfax"), "filmato.mp4")
+        Using grande As New FileStream(allegato, FileMode.Create)
+            grande.SetLength(3L * 1024 * 1024 * 1024)
+        End Using
+
+        Using operatore As New Operatore("", "")
+            InterfacciaMailFaxClass.Attiva(Nothing, Dataset(oggetto, allegato), InterfacciaMailFaxClass.FormDaVisualizzareEnum.InviaMailInDifferitaSenzaVisualizzareForm)
+            Application.DoEvents()
+        End Using
+        IO.File.Delete(allegato)
+
+        Dim mail = Query("SelveLia", "SELECT * FROM SpoolMail WHERE MailOggetto = @0", oggetto)
+        Assert.Equal(1, mail.Rows.Count)
+        Assert.True(CDate(mail.Rows(0)("DataOraEseguiIlAlle")) > Now.AddYears(1))
+    End Sub
+
+    <Fact>
     Public Sub FaxIsQueuedWithItsDocumentAndCoverForEachRecipient()
         Login()
         Dim copertina = Documento("copertina.txt", "copertina del fax")
