@@ -467,7 +467,7 @@ Public Class SharepointWebServiceClass
             ' **********************************************
             ' Read the manual password
             ' **********************************************
-            If DB.SharePointUtenti.Row.IsManualeUtenteNull Then
+            If DB.SharePointUtenti.Row.IsManualePasswordNull Then
                 newCredential.ManualPassword = ""
             ElseIf DB.SharePointUtenti.Row.ManualePassword = "" Then
                 newCredential.ManualPassword = ""

@@ -98,6 +98,16 @@ Public Class SharePointTests
     End Sub
 
     <Fact>
+    Public Sub ManualUserWithoutPasswordReachesTheSite()
+        ' A manual user recorded without a password: the site is reached with the default credentials.
+        Execute("SelveLia", "DELETE FROM SharePointUtenti WHERE NomeUtente = 'senzapassword'")
+        Execute("SelveLia", "INSERT INTO SharePointUtenti (NomeUtente, ManualeUtente, ManualeDominio) VALUES ('senzapassword', 'mario', 'VELLELIO')")
+        Dim connection = "Provider=SQLOLEDB.1;Data Source=" & Setting("VELLELIO_SQL_DATASOURCE") & ";Initial Catalog=SelveLia;User ID=" & Setting("VELLELIO_SQL_USER") & ";Password=" & Setting("VELLELIO_SQL_PASSWORD")
+        SharepointWebServiceClass.SharePointInitialize(connection, Setting("VELLELIO_SHAREPOINT_SITE"), False, "senzapassword")
+        Assert.Contains("Members", SharepointWebServiceClass.GetGroups())
+    End Sub
+
+    <Fact>
     Public Sub LibraryFieldsUsersAndGroupsAreAdministeredOnTheSite()
         ' The library gets the fields of SharePointTabelleDettaglio; a user joins a group of the site.
         Dim library = "Ordini" & Guid.NewGuid.ToString("N").Substring(0, 8)
