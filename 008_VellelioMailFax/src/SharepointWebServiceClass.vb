@@ -478,7 +478,7 @@ Public Class SharepointWebServiceClass
             ' **********************************************
             ' Read the manual domain
             ' **********************************************
-            If DB.SharePointUtenti.Row.IsManualeUtenteNull Then
+            If DB.SharePointUtenti.Row.IsManualeDominioNull Then
                 newCredential.ManualDomain = ""
             Else
                 newCredential.ManualDomain = DB.SharePointUtenti.Row.ManualeDominio

@@ -108,6 +108,16 @@ Public Class SharePointTests
     End Sub
 
     <Fact>
+    Public Sub ManualUserWithoutDomainReachesTheSite()
+        ' A manual user recorded without a domain: its domain is empty.
+        Execute("SelveLia", "DELETE FROM SharePointUtenti WHERE NomeUtente = 'senzadominio'")
+        Execute("SelveLia", "INSERT INTO SharePointUtenti (NomeUtente, ManualeUtente, ManualePassword) VALUES ('senzadominio', 'mario', '')")
+        Dim connection = "Provider=SQLOLEDB.1;Data Source=" & Setting("VELLELIO_SQL_DATASOURCE") & ";Initial Catalog=SelveLia;User ID=" & Setting("VELLELIO_SQL_USER") & ";Password=" & Setting("VELLELIO_SQL_PASSWORD")
+        SharepointWebServiceClass.SharePointInitialize(connection, Setting("VELLELIO_SHAREPOINT_SITE"), False, "senzadominio")
+        Assert.Contains("Members", SharepointWebServiceClass.GetGroups())
+    End Sub
+
+    <Fact>
     Public Sub LibraryFieldsUsersAndGroupsAreAdministeredOnTheSite()
         ' The library gets the fields of SharePointTabelleDettaglio; a user joins a group of the site.
         Dim library = "Ordini" & Guid.NewGuid.ToString("N").Substring(0, 8)
