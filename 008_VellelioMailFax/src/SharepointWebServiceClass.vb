@@ -1348,7 +1348,7 @@ Public Class SharepointWebServiceClass
         ' is upper-cased.
         returnValue += "Name='" + fieldsRow.Nome + _
                        "' DisplayName='" + fieldsRow.Nome + _
-                       "' Description='" + fieldsRow.Descrizione + _
+                       "' Description='" + System.Security.SecurityElement.Escape(fieldsRow.Descrizione) + _
                        "' Required='" + fieldsRow.Richiesto.ToString.ToUpper + _
                        "' AllowDeletion='TRUE' " + _
                        "ShowInDisplayForm='TRUE' " + _
@@ -1376,7 +1376,7 @@ Public Class SharepointWebServiceClass
 
             Case FieldTypeEnum.Text.ToString
                 returnValue += "MaxLength='" & fieldsRow.TextLunghezzaMassima & "' " & _
-                               "><Default>" & fieldsRow.TextDefault & "</Default>"
+                               "><Default>" & System.Security.SecurityElement.Escape(fieldsRow.TextDefault) & "</Default>"
 
             Case FieldTypeEnum.DateTime.ToString
                 ' The default date is written as "yyyy-MM-dd HH:mm:ss" with en-US, independent of

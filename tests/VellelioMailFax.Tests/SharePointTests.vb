@@ -98,6 +98,27 @@ Public Class SharePointTests
     End Sub
 
     <Fact>
+    Public Sub LibraryFieldWithAnApostropheInItsDescriptionIsCreated()
+        Dim library = "Ordini" & Guid.NewGuid.ToString("N").Substring(0, 8)
+        Execute("SelveLia", "DELETE FROM SharePointTabelleDettaglio WHERE Tabella = @0", library)
+        AddField(library, 1, "PathOrigineFile", True)
+        AddField(library, 2, "NomeFileSuSharePoint", True)
+        AddField(library, 3, "NomeFilePadre", False)
+        Execute("SelveLia", "INSERT INTO SharePointTabelleDettaglio (Tabella, Progressivo, Sequenza, Nome, Tipo, Descrizione, Richiesto, InDefaultView, TextLunghezzaMassima, TextDefault, NumberValoreMinimo, NumberValoreMassimo, NumberDecimaliNumero, NumberDefault, DateTimeSoloData, DateTimeDefault, BooleanDefault) " &
+                "VALUES (@0, 4, 4, 'Cliente', 'Text', 'Ragione sociale dell''intestatario', 0, 1, 255, 'Rossi & C.', 0, 0, 0, 0, 0, @1, 0)", library, New Date(2024, 1, 1))
+        Dim connection = "Provider=SQLOLEDB.1;Data Source=" & Setting("VELLELIO_SQL_DATASOURCE") & ";Initial Catalog=SelveLia;User ID=" & Setting("VELLELIO_SQL_USER") & ";Password=" & Setting("VELLELIO_SQL_PASSWORD")
+        SharepointWebServiceClass.SharePointInitialize(connection, Setting("VELLELIO_SHAREPOINT_SITE"), False, "mailfax008")
+        Assert.True(SharepointWebServiceClass.LibraryCreate(SharepointWebServiceClass.listService, library, "Ordini", SharepointWebServiceClass.LibraryTemplateID, True))
+
+        Using operatore As New Operatore("", "")
+            Assert.True(SharepointWebServiceClass.LibraryAddFields(SharepointWebServiceClass.listService, SharepointWebServiceClass.viewService, "All Documents", library, True))
+        End Using
+        Dim cliente = SharepointWebServiceClass.listService.GetList(library).SelectSingleNode("*[local-name()='Fields']/*[local-name()='Field'][@Name='Cliente']")
+        Assert.Equal("Ragione sociale dell'intestatario", cliente.Attributes("Description").Value)
+        Assert.Equal("Rossi & C.", cliente.InnerText)
+    End Sub
+
+    <Fact>
     Public Sub ManualUserWithoutPasswordReachesTheSite()
         ' A manual user recorded without a password: the site is reached with the default credentials.
         Execute("SelveLia", "DELETE FROM SharePointUtenti WHERE NomeUtente = 'senzapassword'")
