@@ -402,6 +402,7 @@ Public Class ArchiviazioneClass
                                     File.Delete(pathOrigineAllegato)
                                     fileTrovato = True
                                 Catch ex As Exception
+                                    wait.Close(True)
                                     message = Traduci("Impossibile cancellare il file di origine") & CrLf() & TraApici(pathOrigineAllegato, "'", "'", True) & CrLfDoppio() & ex.Message
                                     If Not silentMode Then
                                         MsgBox_Fatto.AutoSize = True
