@@ -237,8 +237,9 @@ Public Class TimbratureForm
                 txtErrore.Text = ""
                 tempo = Now
 
-                timbraturaAcquisita = -1
-                letto = True
+                ' Nothing is stored for this key: as after a stored punch, listening stops until the
+                ' result clears, and a key still on the reader then is read as a new punch.
+                iButton.InterrompiAscolto()
                 timerInterno.Enabled = True
                 Exit Sub
             End If

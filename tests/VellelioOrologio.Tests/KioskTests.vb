@@ -112,6 +112,22 @@ Public Class KioskTests
         Assert.Empty(Timbrature())
     End Sub
 
+    ''' <summary>A key put on while the last outcome is still shown is told "not acquired" and writes no punch when taken off.</summary>
+    <Fact>
+    Public Sub AKeyPutOnWhileTheLastOutcomeIsShownWritesNoPunch()
+        Apri()
+        Assert.StartsWith("Entrata ore", Appoggia())
+        Sql("OrologioFULL", "DELETE FROM IButton WHERE CodiceIButton = @0", chiave)
+        Reader.TakeOff()
+        Assert.NotNull(kiosk.WaitFor("txtAcquisita TIMBRATURA NON ACQUISITA", 15))
+        Sql("OrologioFULL", "INSERT INTO IButton (CodiceIButton, Individuo) VALUES (@0, @1)", chiave, individuo)
+        Reader.Put(chiave)
+        Assert.EndsWith("TIMBRATURA NON ACQUISITA", kiosk.WaitFor("FdMessageBoxForm", 15))
+        Reader.TakeOff()
+        Assert.Null(kiosk.WaitFor("txtAcquisita Timbratura", 5))
+        Assert.Empty(Timbrature())
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         If kiosk IsNot Nothing Then kiosk.Dispose()
         Reader.TakeOff()
