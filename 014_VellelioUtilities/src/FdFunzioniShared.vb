@@ -102,9 +102,9 @@ Public Class FdFunzioniShared
             ' The array grows by one slot for each subdirectory found.
             ReDim Preserve vettoreDiNomiDirectories(vettoreDiNomiDirectories.Length)
             ' This strips the base path and one separator to get a relative path: base "C:\a"
-            ' and "C:\a\b\c" give "b\c". It requires directoryBase to match the prefix of
-            ' FullName and to have no trailing separator.
-            vettoreDiNomiDirectories(vettoreDiNomiDirectories.Length - 1) = sottodir.FullName.Substring(directoryBase.Length + 1)
+            ' and "C:\a\b\c" give "b\c". The base is taken as a full path without trailing
+            ' separator, as FullName is, also when given relative or with one ("a", "C:\a\").
+            vettoreDiNomiDirectories(vettoreDiNomiDirectories.Length - 1) = sottodir.FullName.Substring(New DirectoryInfo(directoryBase).FullName.TrimEnd(Path.DirectorySeparatorChar, Path.AltDirectorySeparatorChar).Length + 1)
             CaricaDirAndSotDir(directoryBase, sottodir.FullName, vettoreDiNomiDirectories)
         Next
     End Function

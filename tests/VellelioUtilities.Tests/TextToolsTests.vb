@@ -77,4 +77,15 @@ Public Class TextToolsTests
         Assert.Contains("Articolo non trovato", text)
     End Sub
 
+    <Fact>
+    Public Sub AFolderGivenWithATrailingSeparatorIsCopiedWithItsSubfolders()
+        Dim input = Path.Combine(Path.GetTempPath(), StandIn.NewName("copia014"))
+        Directory.CreateDirectory(Path.Combine(input, "Listini", "2024"))
+        IO.File.WriteAllText(Path.Combine(input, "Listini", "2024", "base.txt"), "prezzi")
+
+        FdFunzioniShared.CopiaDirectory(input & Path.DirectorySeparatorChar, input & "-copia")
+
+        Assert.Equal("prezzi", IO.File.ReadAllText(Path.Combine(input & "-copia", "Listini", "2024", "base.txt")))
+    End Sub
+
 End Class
