@@ -67,7 +67,8 @@ Public Class SincronizzazioneClass
 
             'cerco nella tabella 'diploreplica' e 'diploreplicasottoscrizioni' utenze, stringhe
             'di connessione e nomi delle istanze di publish e subscribe.
-            AccediTabelleReplica(dbN, pubblicazioni(i).nome, nodoLocale, argDBPubblicazione, argDBSottoscrizione)
+            ' A publication missing from either table, already reported, is not synchronized.
+            If Not AccediTabelleReplica(dbN, pubblicazioni(i).nome, nodoLocale, argDBPubblicazione, argDBSottoscrizione) Then Continue For
 
             SincronizzaSingolaSottoscrizione(pubblicazioni(i).nome, pubblicazioni(i).reinit, False, nomeConnessioneVPN, argDBPubblicazione, argDBSottoscrizione, IPserver, user, password, silentMode)
         Next
@@ -402,7 +403,7 @@ Public Class SincronizzazioneClass
     End Sub
 
 
-    Friend Shared Sub AccediTabelleReplica(ByVal db As AdDBSelveLia, ByVal NomePubblicazione As String, ByVal nodoLocale As String, ByRef argDBPubblicazione As ConnectionArgs, ByRef argDBSottoscrizione As ConnectionArgs)
+    Friend Shared Function AccediTabelleReplica(ByVal db As AdDBSelveLia, ByVal NomePubblicazione As String, ByVal nodoLocale As String, ByRef argDBPubblicazione As ConnectionArgs, ByRef argDBSottoscrizione As ConnectionArgs) As Boolean
         Dim q As New Data.FdQuery(db.Database, 30)
 
         q.CommandText = "SELECT * FROM VellelioReplica WHERE Pubblicazione = '" & Replace(NomePubblicazione, "'", "''") & "' "
@@ -424,7 +425,7 @@ Public Class SincronizzazioneClass
         Catch
             MsgBox.Error(Nothing, "La pubblicazione" & TraApici(NomePubblicazione, "'", "'", True) & _
                            "non è presente nella tabella 'VellelioReplica", False)
-            Exit Sub
+            Return False
         End Try
 
 
@@ -451,9 +452,10 @@ Public Class SincronizzazioneClass
         Catch
             MsgBox.Error(Nothing, "La pubblicazione" & TraApici(NomePubblicazione, "'", "'", True) & _
                            "non è presente nella tabella 'VellelioReplicaSottoscrizioni", False)
-            Exit Sub
+            Return False
         End Try
-    End Sub
+        Return True
+    End Function
 
 
     Public Shared Sub ReinizializzaSottoscrizioneMerge(ByVal pubblicationName As String, ByVal databasePublication As String, ByVal serverPublication As String, ByVal silentMode As Boolean)

@@ -43,6 +43,27 @@ Public Class ConfigurationExportTests
         End Using
     End Sub
 
+    ''' <summary>A system database of node 7 whose replica tables hold the subscription of publication P1 alone.</summary>
+    Private Shared Function DatabaseDiReplica() As AdDBSelveLia
+        Dim name = StandIn.NewName("replica")
+        StandIn.Execute("master", "CREATE DATABASE " & name)
+        StandIn.Execute(name, "CREATE TABLE VellelioNodoGeograficoLocale (Chiave int NOT NULL PRIMARY KEY, NodoLocaleCodice int NOT NULL, Replica bit NOT NULL)")
+        StandIn.Execute(name, "CREATE TABLE VellelioReplica (Pubblicazione varchar(60) NOT NULL PRIMARY KEY, IstanzaDiPubblicazione varchar(60), DataBasePubblicazione varchar(60), Autenticazione varchar(60))")
+        StandIn.Execute(name, "CREATE TABLE VellelioReplicaSottoscrizioni (Nodo int NOT NULL, Pubblicazione varchar(60) NOT NULL, IstanzaDiSottoscrizione varchar(60), DatabaseSottoscrizione varchar(60), Autenticazione varchar(60))")
+        StandIn.Execute(name, "INSERT INTO VellelioNodoGeograficoLocale VALUES (1, 7, 1) INSERT INTO VellelioReplicaSottoscrizioni VALUES (7, 'P1', 'S', 'D', 'WindowsAuthentication')")
+        Dim db As New AdDBSelveLia
+        db.InitializeWithConnectionString(StandIn.ConnectionString(name))
+        Return db
+    End Function
+
+    <Fact>
+    Public Sub APublicationMissingFromTheReplicaTableIsReportedAndNotSynchronized()
+        Using messages As New MessageBoxes
+            SincronizzazioneClass.SincronizzaSottoscrizioni(DatabaseDiReplica(), {New SincronizzazioneClass.PubblicazioneStruct With {.nome = "P1"}}, False, "", Nothing, "", "", True)
+            Assert.Equal("La pubblicazione 'P1' non è presente nella tabella 'VellelioReplica", messages.Texts.Single)
+        End Using
+    End Sub
+
     ''' <summary>
     ''' Shows form as the example does; once shown, checks that its buttons stand above the status bar of 006's base
     ''' form and beside its logo, where a click reaches them, then (after scelta on its list) clicks the button named.
