@@ -6,7 +6,7 @@ Imports Xunit
 
 ''' <summary>
 ''' DatabaseFunctions.CommitDatabase saves a data set table by table, parents first, and
-''' stamps the user and date columns of the rows it saves.
+''' stamps the user and date columns of the rows it saves; its trigger switches end the program on a failure.
 ''' </summary>
 Public Class CommitDatabaseTests
 
@@ -66,6 +66,17 @@ Public Class CommitDatabaseTests
         Assert.Equal("crea014", changed("UtenteCreazione"))
         Assert.Equal("modifica014", changed("UtenteModifica"))
         Assert.Equal("crea014", StandIn.Query(catalog, "SELECT UtenteModifica FROM OrdiniRighe WHERE Riga = 1").Rows(0)(0))
+    End Sub
+
+    ''' <summary>Triggers that can not be switched in silent mode end the program as the message's Stop does (99), not as a success.</summary>
+    <Theory>
+    <InlineData("enable")>
+    Public Sub TriggersThatCanNotBeSwitchedInSilentModeEndWithTheStopsExitCode(ByVal azione As String)
+        Dim info As New ProcessStartInfo("mono", String.Format("""{0}"" {1} ""{2}"" Ordini", GetType(TriggerProgram).Assembly.Location, azione, StandIn.ConnectionString(StandIn.NewName("manca014")))) With {.UseShellExecute = False}
+        Using child = Process.Start(info)
+            If Not child.WaitForExit(120000) Then child.Kill()
+            Assert.Equal(99, child.ExitCode)
+        End Using
     End Sub
 
 End Class
