@@ -379,7 +379,7 @@ Public Class DatabaseFunctions
             If Not silentMode Then
                 MsgBox.Stop(Nothing, "Impossibile disabilitare i trigger per la tabella" + tableName.TraApici("'", "'", True) + CrLfDoppio() + "Stringa di connessione " + CrLf() + database.ConnectionString + CrLfDoppio() + ex.Message, True)
             Else
-                Environment.Exit(0)
+                Environment.Exit(99)
             End If
         End Try
 

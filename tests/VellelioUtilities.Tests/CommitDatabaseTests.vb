@@ -71,6 +71,7 @@ Public Class CommitDatabaseTests
     ''' <summary>Triggers that can not be switched in silent mode end the program as the message's Stop does (99), not as a success.</summary>
     <Theory>
     <InlineData("enable")>
+    <InlineData("disable")>
     Public Sub TriggersThatCanNotBeSwitchedInSilentModeEndWithTheStopsExitCode(ByVal azione As String)
         Dim info As New ProcessStartInfo("mono", String.Format("""{0}"" {1} ""{2}"" Ordini", GetType(TriggerProgram).Assembly.Location, azione, StandIn.ConnectionString(StandIn.NewName("manca014")))) With {.UseShellExecute = False}
         Using child = Process.Start(info)
