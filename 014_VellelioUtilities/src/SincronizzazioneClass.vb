@@ -52,7 +52,7 @@ Public Class SincronizzazioneClass
             ReDim pubblicazioni(q.Count - 1)
             For i As Integer = 0 To q.Count - 1
                 q.MoveAt(i)
-                pubblicazioni(i).nome = q.Row("NomePubblicazione").ToString
+                pubblicazioni(i).nome = q.Row("Pubblicazione").ToString
             Next
         End If
 

@@ -6,7 +6,7 @@ Imports Xunit
 ''' <summary>
 ''' A system database reached by instance, name and SQL login; its saved search-control
 ''' configurations exported to an XML file and imported for another user from the forms the example opens,
-''' whose buttons are within reach.
+''' whose buttons are within reach; the replica's publications of a system database synchronized.
 ''' </summary>
 Public Class ConfigurationExportTests
 
@@ -60,6 +60,14 @@ Public Class ConfigurationExportTests
     Public Sub APublicationMissingFromTheReplicaTableIsReportedAndNotSynchronized()
         Using messages As New MessageBoxes
             SincronizzazioneClass.SincronizzaSottoscrizioni(DatabaseDiReplica(), {New SincronizzazioneClass.PubblicazioneStruct With {.nome = "P1"}}, False, "", Nothing, "", "", True)
+            Assert.Equal("La pubblicazione 'P1' non è presente nella tabella 'VellelioReplica", messages.Texts.Single)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub WithNoPublicationGivenTheSubscriptionsOfTheLocalNodeAreTaken()
+        Using messages As New MessageBoxes
+            SincronizzazioneClass.SincronizzaSottoscrizioni(DatabaseDiReplica(), Nothing, False, "", Nothing, "", "", True)
             Assert.Equal("La pubblicazione 'P1' non è presente nella tabella 'VellelioReplica", messages.Texts.Single)
         End Using
     End Sub
