@@ -424,7 +424,7 @@ Public Class ConvertitoreCsv
             Dim sb As StringBuilder = New StringBuilder
             If columnsHeaderTrueDefault = True Then
                 For Each oDataColumn As DataColumn In oDataTable.Columns
-                    sb.Append(oDataColumn.ColumnName & separatorCommaDefault)
+                    sb.Append(Campo(oDataColumn.ColumnName, separatorCommaDefault) & separatorCommaDefault)
                 Next
                 ' Trims one character off the built header line, dropping the separator appended
                 ' after the last column. The header is trimmed this way regardless of the
@@ -435,7 +435,7 @@ Public Class ConvertitoreCsv
             sb.Length = 0
             For Each oDataRow As DataRow In oDataTable.Rows
                 For Each oDataColumn As DataColumn In oDataTable.Columns
-                    sb.Append(oDataRow.Item(oDataColumn.ColumnName).ToString & separatorCommaDefault)
+                    sb.Append(Campo(oDataRow.Item(oDataColumn.ColumnName).ToString, separatorCommaDefault) & separatorCommaDefault)
                 Next
                 Dim lunghezzaStringa As Integer = sb.ToString.Length
                 ' When the flag is False, the last character is cut. When it is True, each data
@@ -450,6 +450,16 @@ Public Class ConvertitoreCsv
             oStreamWriter.Close()
         End Try
         Return filePathName
+    End Function
+
+    ''' <summary>
+    ''' A value holding the separator, a quote or a line break is written between quotes, its
+    ''' quotes doubled, so that a program reading the file finds it whole in its own column:
+    ''' with "," the value 1,5 is written "1,5" and Il "Centro" is written "Il ""Centro""".
+    ''' </summary>
+    Private Shared Function Campo(ByVal valore As String, ByVal separatore As String) As String
+        If valore.IndexOf(separatore) = -1 AndAlso valore.IndexOfAny(New Char() {""""c, ControlChars.Cr, ControlChars.Lf}) = -1 Then Return valore
+        Return """" & valore.Replace("""", """""") & """"
     End Function
 
 End Class

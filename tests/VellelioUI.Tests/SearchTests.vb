@@ -134,6 +134,28 @@ Public Class SearchTests
         End Try
     End Sub
 
+    ''' <summary>A value holding the separator and quotes is written between quotes, its quotes doubled.</summary>
+    <Fact>
+    Public Sub ValueWithACommaAndQuotesIsExportedWholeToCsv()
+        Execute("UPDATE Negozi SET Descrizione = @0 WHERE Negozio = @1", "Negozio 2, il ""Centro""", BaseKey() + 2)
+        _search.FdPerformSearch()
+        Dim folder = Directory.CreateDirectory(Path.Combine(Path.GetTempPath, "csv-" & Guid.NewGuid.ToString("N"))).FullName
+        Try
+            Dim export As New FdExportForm
+            export.rdbCsv.Checked = True
+            export.rdbTutteLeRighe.Checked = True
+            export.rdbCampiTutti.Checked = True
+            export.chkLancioApplicazioneAssociata.Checked = False
+            export.txtPath.Text = folder
+            export.txtFileName.Text = "negozi.csv"
+            Assert.Equal("OK", _search.FdExport(export))
+            Dim line = File.ReadAllLines(Path.Combine(folder, "negozi.csv")).Single(Function(l) l.Contains("Centro"))
+            Assert.Contains(",""Negozio 2, il """"Centro"""""",", line)
+        Finally
+            Directory.Delete(folder, True)
+        End Try
+    End Sub
+
     ''' <summary>A lone minus in a number field's scattered values is skipped, and the search still lists.</summary>
     <Fact>
     Public Sub NumberFieldWithALoneMinusStillSearches()
