@@ -405,7 +405,11 @@ EsciCiSiamo:
 
 		' cerca nel dataset riga da modificare
 		rowWorking = _dataset.Tables(_tableName).Rows.Find(pk)
-		If rowWorking Is Nothing Then
+		If rowWorking Is Nothing AndAlso Not _database Is Nothing AndAlso _tableName_Visualization <> _tableName Then
+			' A visualization table of its own need not hold every column of the working table
+			' (FdTableName_Visualization_ColumnsUnchecked): the row is read from the database.
+			rowWorking = _database.Read(_dataset.Tables(_tableName), pk)
+		ElseIf rowWorking Is Nothing Then
 			' inserisce la riga nel dataset
 			rowWorking = _dataset.Tables(_tableName).NewRow
 			Dim col As DataColumn
@@ -493,10 +497,12 @@ EsciCiSiamo:
 					' esiste, confronto valore per valore
 					Dim tutteUguali As Boolean = True
 					Dim col As DataColumn
-					' Only the columns of _tableCheckOnModifyBefore are compared, so the displayed
-					' row must contain all of them. Null against non-null counts as a change.
-					' Other values are compared as text.
+					' The columns of _tableCheckOnModifyBefore that the displayed row holds are
+					' compared (a visualization table of its own may lack some, see
+					' FdTableName_Visualization_ColumnsUnchecked). Null against non-null counts as a
+					' change. Other values are compared as text.
 					For Each col In _tableCheckOnModifyBefore.Columns
+						If Not rowVecchia.Table.Columns.Contains(col.ColumnName) Then Continue For
 						If rowNuova.IsNull(col.ColumnName) AndAlso Not rowVecchia.IsNull(col.ColumnName) Then
 							tutteUguali = False
 							Exit For

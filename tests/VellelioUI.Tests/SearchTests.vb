@@ -86,6 +86,30 @@ Public Class SearchTests
     End Sub
 
     ''' <summary>
+    ''' Listed from the view vwNegozi, which lacks the columns rowguid and __AutoNodo of Negozi (left
+    ''' unchecked), a row is edited as the Negozi row read from the database.
+    ''' </summary>
+    <Fact>
+    Public Sub EditorOpenedForARowOfAViewWithFewerColumnsCommitsTheEdit()
+        _search.FdTableName_Visualization_ColumnsUnchecked = "rowguid,__AutoNodo"
+        _search.FdTableName_Visualization = "vwNegozi"
+        _search.FdPerformSearch()
+        _search.FdSelectItem(Enumerable.Range(0, 3).First(Function(i) _search.FdRowAt(i)("Descrizione").ToString = "Negozio 2"))
+        Dim seen As NegozioEditorForm = Nothing
+        Using Answer(Of NegozioEditorForm)(
+            Sub(editor)
+                seen = editor
+                editor.txtDescrizione.Text = "Negozio 2 modificato"
+                editor.PerformOk()
+            End Sub)
+            _search.FdModify()
+        End Using
+        Assert.NotNull(seen)
+        Assert.Equal("Negozio 2", seen.DescrizioneMostrata)
+        Assert.Equal("Negozio 2 modificato", Scalar("SELECT Descrizione FROM Negozi WHERE Negozio = @0", BaseKey() + 2))
+    End Sub
+
+    ''' <summary>
     ''' A loaded search named again (as 014's clipboard form does at each paste) refreshes and
     ''' searches, its rows' menu as it was (the items the first refresh removed are not removed again).
     ''' </summary>
