@@ -758,9 +758,10 @@ Friend Class TablesDetailsForm
                         ByVal linkedColumn As SQLDMO.Column2, Optional ByVal canModify As Boolean = True)
             _linkedColumn = linkedColumn
             _db = database
-            ' The type is looked up by the column's Datatype name in the database's
-            ' SystemDatatypes, and it decides which setters may act.
-            _type = DirectCast(_db.SystemDatatypes.Item(_linkedColumn.Datatype), SQLDMO.SystemDatatype2)
+            ' The type is looked up by the column's base type name (PhysicalDatatype, which for a
+            ' user-defined type names its system type) in the database's SystemDatatypes, and it
+            ' decides which setters may act.
+            _type = DirectCast(_db.SystemDatatypes.Item(_linkedColumn.PhysicalDatatype), SQLDMO.SystemDatatype2)
             _canModify = canModify
         End Sub
 
