@@ -8,7 +8,7 @@ Public Class FdVisualizzaDataset
     ' tutte le chiamate interne
     Private Shared frm As FdVisualizzaDataset
     ''' <summary>
-    ''' Set to True only by Avanti and to False by Chiudi. It is the value returned by every
+    ''' Set to False at each showing and by Chiudi, to True only by Avanti. It is the value returned by every
     ''' Visualizza overload.
     ''' </summary>
     Private Shared avanti As Boolean = False
@@ -67,7 +67,8 @@ Public Class FdVisualizzaDataset
         frm.dgrMain.DataSource = ds.Tables(tabella)
 
         ' This blocks until the dialog closes, so the flag read next holds the button the user
-        ' pressed.
+        ' pressed; a close by any other way than Avanti leaves it False.
+        avanti = False
         frm.ShowDialog() ' visualizzo il form in modo modale
 
         Return (avanti)

@@ -259,6 +259,18 @@ Public Class SmallDialogsTests
         End Try
     End Sub
 
+    ''' <summary>The viewer closed by its window, after a showing ended with Avanti, returns False.</summary>
+    <Fact>
+    Public Sub DatasetViewerClosedByItsWindowAfterAvantiReturnsFalse()
+        Dim table As New DataTable("Articoli")
+        Using Answer(Of FdVisualizzaDataset)(Sub(f) f.btnAvanti.PerformClick())
+            Assert.True(FdVisualizzaDataset.Visualizza(table))
+        End Using
+        Using Answer(Of FdVisualizzaDataset)(Sub(f) f.Close())
+            Assert.False(FdVisualizzaDataset.Visualizza(table))
+        End Using
+    End Sub
+
     ''' <summary>
     ''' "Adatta larghezza colonne" gives each column of the shown table the width of its widest
     ''' cell and a space, and shows the grid again.
