@@ -1,21 +1,21 @@
 Public Class TempClass
 
     Public Const SQL_HANDLE_DBC As Integer = 2
-    Declare Function SQLAllocEnv Lib "odbc32.dll" (ByRef phenv As Integer) As Integer
+    Declare Function SQLAllocEnv Lib "odbc32.dll" (ByRef phenv As IntPtr) As Integer
     Declare Function SQLAllocHandle Lib "odbc32.dll" (ByVal hType As Short, _
-                                                     ByVal hInput As Integer, _
-                                                     ByRef phOutput As Integer) As Integer
+                                                     ByVal hInput As IntPtr, _
+                                                     ByRef phOutput As IntPtr) As Integer
 
-    Declare Function SQLBrowseConnect Lib "odbc32.dll" (ByVal hDbc As Integer, _
+    Declare Function SQLBrowseConnect Lib "odbc32.dll" (ByVal hDbc As IntPtr, _
                                                         ByVal szConnStrIn As String, _
                                                         ByVal cbConnStrIn As Integer, _
                                                         ByVal szConnStrOut As String, _
                                                         ByVal cbConnStrOutMax As Integer, _
                                                         ByRef pcbconnstrout As Short) As Short
 
-    Declare Function SQLDisconnect Lib "odbc32.dll" (ByVal hDbc As Integer) As Integer
-    Declare Function SQLFreeConnect Lib "odbc32.dll" (ByVal hDbc As Integer) As Integer
-    Declare Function SQLFreeEnv Lib "odbc32.dll" (ByVal hEnv As Integer) As Integer
+    Declare Function SQLDisconnect Lib "odbc32.dll" (ByVal hDbc As IntPtr) As Integer
+    Declare Function SQLFreeConnect Lib "odbc32.dll" (ByVal hDbc As IntPtr) As Integer
+    Declare Function SQLFreeEnv Lib "odbc32.dll" (ByVal hEnv As IntPtr) As Integer
 
 
     ''' <summary>
@@ -25,7 +25,8 @@ Public Class TempClass
     Public Shared Function GetSQLServers() As String
 
         Dim sSQLServers As String
-        Dim dwRet, hdbc, henv As Integer
+        Dim dwRet As Integer
+        Dim hdbc, henv As IntPtr
         Dim dwStrLen As Short
         ' With only the driver keyword given, SQLBrowseConnect answers with the values allowed for
         ' the next keyword, the server.
