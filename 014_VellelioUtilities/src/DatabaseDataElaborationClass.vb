@@ -138,8 +138,8 @@ Public Class DatabaseDataElaborationClass
     ''' <summary>
     ''' Runs in a fixed order: rename the key table, disable constraints, drop relations, empty
     ''' tables, then restore the name and re-enable constraints. The rename back uses the fixed
-    ''' name 'VellelioChiavi', so an exception or an early Return after the first rename leaves
-    ''' the key table under that name, with constraints still off.
+    ''' name 'VellelioChiavi'. An exception or an early Return while dropping or emptying still
+    ''' re-enables the table's triggers, renames the key table back and re-enables constraints.
     ''' </summary>
     Public Shared Function SvuotaTabelle(ByVal database As Data.FdDatabase, ByVal relationsToDelete_TableAndRelation() As String, ByVal relationsToDelete_TableAndRelationStruct() As RelationToDeleteStructure, ByVal tablesToDelete_TableAndWhereStruct() As TablesToDeleteStructure, ByVal databaseChanges_KeyTableName As String, ByVal silentMode As Boolean, ByVal disableConstraints As Boolean) As String
         Dim db As FdNonQuery = New FdNonQuery(database, 30)
@@ -157,137 +157,142 @@ Public Class DatabaseDataElaborationClass
             db.Execute()
         End If
 
-        If relationsToDelete_TableAndRelationStruct.Length <> 0 Or tablesToDelete_TableAndWhereStruct.Length <> 0 Then
-            If True Then
-                Dim rs As FdQuery = New FdQuery(database, 30)
-                ' Deletes on large tables can run far past the 30 s given to the constructor,
-                ' so the limit is raised to one hour.
-                db.CommandTimeout = 3600
+        Try
+            If relationsToDelete_TableAndRelationStruct.Length <> 0 Or tablesToDelete_TableAndWhereStruct.Length <> 0 Then
+                If True Then
+                    Dim rs As FdQuery = New FdQuery(database, 30)
+                    ' Deletes on large tables can run far past the 30 s given to the constructor,
+                    ' so the limit is raised to one hour.
+                    db.CommandTimeout = 3600
 
-                ' elimino le relazioni
-                For i As Integer = 0 To relationsToDelete_TableAndRelationStruct.Length - 1
-                    ' The drop runs only when a foreign key with this name belongs to this
-                    ' table, so an already missing relation is a no-op.
-                    Dim condition As String = " (SELECT * FROM sys.foreign_keys "
-                    condition &= " WHERE object_id = OBJECT_ID('" & relationsToDelete_TableAndRelationStruct(i).relation & "')"
-                    condition &= " AND parent_object_id = OBJECT_ID('" & relationsToDelete_TableAndRelationStruct(i).table & "'))"
-                    db.CommandText = "  IF EXISTS "
-                    db.CommandText &= condition
-                    db.CommandText &= " ALTER TABLE " & relationsToDelete_TableAndRelationStruct(i).table
-                    db.CommandText &= " DROP CONSTRAINT " & relationsToDelete_TableAndRelationStruct(i).relation
+                    ' elimino le relazioni
+                    For i As Integer = 0 To relationsToDelete_TableAndRelationStruct.Length - 1
+                        ' The drop runs only when a foreign key with this name belongs to this
+                        ' table, so an already missing relation is a no-op.
+                        Dim condition As String = " (SELECT * FROM sys.foreign_keys "
+                        condition &= " WHERE object_id = OBJECT_ID('" & relationsToDelete_TableAndRelationStruct(i).relation & "')"
+                        condition &= " AND parent_object_id = OBJECT_ID('" & relationsToDelete_TableAndRelationStruct(i).table & "'))"
+                        db.CommandText = "  IF EXISTS "
+                        db.CommandText &= condition
+                        db.CommandText &= " ALTER TABLE " & relationsToDelete_TableAndRelationStruct(i).table
+                        db.CommandText &= " DROP CONSTRAINT " & relationsToDelete_TableAndRelationStruct(i).relation
 
-                    Try
-                        db.Execute()
-                    Catch ex As Exception
-                        If silentMode = False Then
-                            MsgBox.Stop(Nothing, ex.Message, True)
-                        Else
-                            ' In silent mode any failure ends the process with exit code 0.
-                            Environment.Exit(0)
-                        End If
-                    End Try
+                        Try
+                            db.Execute()
+                        Catch ex As Exception
+                            If silentMode = False Then
+                                MsgBox.Stop(Nothing, ex.Message, True)
+                            Else
+                                ' In silent mode any failure ends the process with exit code 0.
+                                Environment.Exit(0)
+                            End If
+                        End Try
 
-                    ' Checks by name alone that the constraint is gone. In silent mode a
-                    ' survivor returns its message at once, skipping every later step.
-                    rs.CommandText = "SELECT * FROM sys.foreign_keys "
-                    rs.CommandText &= " WHERE name = " & TraApici(relationsToDelete_TableAndRelationStruct(i).relation, "'", "'", True)
-                    rs.Execute()
-                    If rs.Count <> 0 Then
-                        Dim tmpMsg As String = "Il vincolo" & TraApici(relationsToDelete_TableAndRelationStruct(i).table & "," & relationsToDelete_TableAndRelationStruct(i).relation, "'", "'", True) & "non è stato cancellato"
-                        If silentMode = False Then
-                            MsgBox.Warning(Nothing, tmpMsg, False)
-                        Else
-                            Return tmpMsg
-                        End If
-                    End If
-
-                Next
-
-                ' svuoto le tabelle
-                For i As Integer = 0 To tablesToDelete_TableAndWhereStruct.Length - 1
-                    Dim fieldsName0(), fieldsName1() As String
-                    ' Triggers are off only around the delete of this one table, so deleted
-                    ' rows fire none of its triggers.
-                    DatabaseFunctions.TriggersDisable(database, tablesToDelete_TableAndWhereStruct(i).tableName, False)
-                    If tablesToDelete_TableAndWhereStruct(i).join1TableName <> "" Then
-                        rs.CommandText = "SELECT * FROM " & tablesToDelete_TableAndWhereStruct(i).join1TableName
-                        If tablesToDelete_TableAndWhereStruct(i).join1TableWhere <> String.Empty Then rs.CommandText &= " WHERE " & tablesToDelete_TableAndWhereStruct(i).join1TableWhere
+                        ' Checks by name alone that the constraint is gone. In silent mode a
+                        ' survivor returns its message at once, skipping every later step.
+                        rs.CommandText = "SELECT * FROM sys.foreign_keys "
+                        rs.CommandText &= " WHERE name = " & TraApici(relationsToDelete_TableAndRelationStruct(i).relation, "'", "'", True)
                         rs.Execute()
-
-                        ' Only the first two names of each ';' list are used. For example,
-                        ' join1FieldsName0 "IdDoc;Riga" on the target and a join row with
-                        ' values 12 and 3 yield the match '12#3'.
-                        fieldsName0 = tablesToDelete_TableAndWhereStruct(i).join1FieldsName0.Split(";"c)
-                        fieldsName1 = tablesToDelete_TableAndWhereStruct(i).join1FieldsName1.Split(";"c)
-                        db.CommandText = "DELETE " & CrLf()
-                        db.CommandText &= "FROM " & tablesToDelete_TableAndWhereStruct(i).tableName & CrLf()
-                        db.CommandText &= "WHERE " & CrLf()
-                        ' The two key fields are compared as one string joined by '#', so the
-                        ' pair must also be joined by '#' on the join table side.
-                        db.CommandText &= "CONVERT(varchar," & tablesToDelete_TableAndWhereStruct(i).tableName & "." & fieldsName0(0).Trim & ") + '#' + CONVERT(varchar," & tablesToDelete_TableAndWhereStruct(i).tableName & "." & fieldsName0(1).Trim & ")" & CrLf()
-                        db.CommandText &= "IN ( "
-
-                        Dim sb As New System.Text.StringBuilder
-                        ' Every row but the last gets a trailing comma. The last row is
-                        ' appended after the loop without one, keeping the IN list well
-                        ' formed.
-                        For j As Integer = 0 To rs.Count - 2
-                            rs.MoveAt(j)
-                            sb.Append(TraApici(rs.Row(fieldsName1(0).Trim).ToString & "#" & rs.Row(fieldsName1(1).Trim).ToString, "'", "'", True) & ",")
-                        Next
-                        db.CommandText &= sb.ToString
-                        rs.MoveAt(rs.Count - 1)
-                        db.CommandText &= TraApici(rs.Row(fieldsName1(0).Trim).ToString & "#" & rs.Row(fieldsName1(1).Trim).ToString, "'", "'", True)
-                        db.CommandText &= ")"
-                        db.Execute()
-
-                    Else
-                        If tablesToDelete_TableAndWhereStruct(i).tableWhere <> "" Then
-                            db.CommandText = " DELETE "
-                            db.CommandText &= " FROM " & tablesToDelete_TableAndWhereStruct(i).tableName
-                            db.CommandText &= " WHERE " & tablesToDelete_TableAndWhereStruct(i).tableWhere
-
-                            Try
-                                db.Execute()
-                            Catch ex As Exception
-                                If silentMode = False Then
-                                    MsgBox.Stop(Nothing, ex.Message, True)
-                                Else
-                                    Environment.Exit(0)
-                                End If
-                            End Try
-                        Else
-                            ' With no WHERE the whole table is truncated. SQL Server refuses
-                            ' TRUNCATE TABLE while a foreign key references the table, even a
-                            ' disabled one, so the listed relations are dropped first.
-                            db.CommandText = " TRUNCATE TABLE " & tablesToDelete_TableAndWhereStruct(i).tableName
-                            Try
-                                db.Execute()
-                            Catch ex As Exception
-                                If silentMode = False Then
-                                    MsgBox.Stop(Nothing, ex.Message, True)
-                                Else
-                                    Environment.Exit(0)
-                                End If
-                            End Try
+                        If rs.Count <> 0 Then
+                            Dim tmpMsg As String = "Il vincolo" & TraApici(relationsToDelete_TableAndRelationStruct(i).table & "," & relationsToDelete_TableAndRelationStruct(i).relation, "'", "'", True) & "non è stato cancellato"
+                            If silentMode = False Then
+                                MsgBox.Warning(Nothing, tmpMsg, False)
+                            Else
+                                Return tmpMsg
+                            End If
                         End If
-                    End If
-                    DatabaseFunctions.TriggersEnable(database, tablesToDelete_TableAndWhereStruct(i).tableName, False)
-                Next
+
+                    Next
+
+                    ' svuoto le tabelle
+                    For i As Integer = 0 To tablesToDelete_TableAndWhereStruct.Length - 1
+                        Dim fieldsName0(), fieldsName1() As String
+                        ' Triggers are off only around the delete of this one table, so deleted
+                        ' rows fire none of its triggers.
+                        DatabaseFunctions.TriggersDisable(database, tablesToDelete_TableAndWhereStruct(i).tableName, False)
+                        Try
+                            If tablesToDelete_TableAndWhereStruct(i).join1TableName <> "" Then
+                                rs.CommandText = "SELECT * FROM " & tablesToDelete_TableAndWhereStruct(i).join1TableName
+                                If tablesToDelete_TableAndWhereStruct(i).join1TableWhere <> String.Empty Then rs.CommandText &= " WHERE " & tablesToDelete_TableAndWhereStruct(i).join1TableWhere
+                                rs.Execute()
+
+                                ' Only the first two names of each ';' list are used. For example,
+                                ' join1FieldsName0 "IdDoc;Riga" on the target and a join row with
+                                ' values 12 and 3 yield the match '12#3'.
+                                fieldsName0 = tablesToDelete_TableAndWhereStruct(i).join1FieldsName0.Split(";"c)
+                                fieldsName1 = tablesToDelete_TableAndWhereStruct(i).join1FieldsName1.Split(";"c)
+                                db.CommandText = "DELETE " & CrLf()
+                                db.CommandText &= "FROM " & tablesToDelete_TableAndWhereStruct(i).tableName & CrLf()
+                                db.CommandText &= "WHERE " & CrLf()
+                                ' The two key fields are compared as one string joined by '#', so the
+                                ' pair must also be joined by '#' on the join table side.
+                                db.CommandText &= "CONVERT(varchar," & tablesToDelete_TableAndWhereStruct(i).tableName & "." & fieldsName0(0).Trim & ") + '#' + CONVERT(varchar," & tablesToDelete_TableAndWhereStruct(i).tableName & "." & fieldsName0(1).Trim & ")" & CrLf()
+                                db.CommandText &= "IN ( "
+
+                                Dim sb As New System.Text.StringBuilder
+                                ' Every row but the last gets a trailing comma. The last row is
+                                ' appended after the loop without one, keeping the IN list well
+                                ' formed.
+                                For j As Integer = 0 To rs.Count - 2
+                                    rs.MoveAt(j)
+                                    sb.Append(TraApici(rs.Row(fieldsName1(0).Trim).ToString & "#" & rs.Row(fieldsName1(1).Trim).ToString, "'", "'", True) & ",")
+                                Next
+                                db.CommandText &= sb.ToString
+                                rs.MoveAt(rs.Count - 1)
+                                db.CommandText &= TraApici(rs.Row(fieldsName1(0).Trim).ToString & "#" & rs.Row(fieldsName1(1).Trim).ToString, "'", "'", True)
+                                db.CommandText &= ")"
+                                db.Execute()
+
+                            Else
+                                If tablesToDelete_TableAndWhereStruct(i).tableWhere <> "" Then
+                                    db.CommandText = " DELETE "
+                                    db.CommandText &= " FROM " & tablesToDelete_TableAndWhereStruct(i).tableName
+                                    db.CommandText &= " WHERE " & tablesToDelete_TableAndWhereStruct(i).tableWhere
+
+                                    Try
+                                        db.Execute()
+                                    Catch ex As Exception
+                                        If silentMode = False Then
+                                            MsgBox.Stop(Nothing, ex.Message, True)
+                                        Else
+                                            Environment.Exit(0)
+                                        End If
+                                    End Try
+                                Else
+                                    ' With no WHERE the whole table is truncated. SQL Server refuses
+                                    ' TRUNCATE TABLE while a foreign key references the table, even a
+                                    ' disabled one, so the listed relations are dropped first.
+                                    db.CommandText = " TRUNCATE TABLE " & tablesToDelete_TableAndWhereStruct(i).tableName
+                                    Try
+                                        db.Execute()
+                                    Catch ex As Exception
+                                        If silentMode = False Then
+                                            MsgBox.Stop(Nothing, ex.Message, True)
+                                        Else
+                                            Environment.Exit(0)
+                                        End If
+                                    End Try
+                                End If
+                            End If
+                        Finally
+                            DatabaseFunctions.TriggersEnable(database, tablesToDelete_TableAndWhereStruct(i).tableName, False)
+                        End Try
+                    Next
+                End If
             End If
-        End If
+        Finally
+            If databaseChanges_KeyTableName <> "" Then
+                db.CommandText = "EXEC sp_rename 'VellelioChiavi' , " & TraApici(databaseChanges_KeyTableName, "'", "'", True)
+                db.Execute()
+            End If
 
-        If databaseChanges_KeyTableName <> "" Then
-            db.CommandText = "EXEC sp_rename 'VellelioChiavi' , " & TraApici(databaseChanges_KeyTableName, "'", "'", True)
-            db.Execute()
-        End If
-
-        If disableConstraints = True Then
-            ' CHECK without WITH CHECK enables the constraints only for new writes. Rows
-            ' already stored are not revalidated.
-            db.CommandText = "EXEC sp_MSForEachTable 'ALTER TABLE ? CHECK CONSTRAINT ALL'"
-            db.Execute()
-        End If
+            If disableConstraints = True Then
+                ' CHECK without WITH CHECK enables the constraints only for new writes. Rows
+                ' already stored are not revalidated.
+                db.CommandText = "EXEC sp_MSForEachTable 'ALTER TABLE ? CHECK CONSTRAINT ALL'"
+                db.Execute()
+            End If
+        End Try
         Return ""
     End Function
 

@@ -142,4 +142,42 @@ Public Class BackupRestoreTests
         Assert.Equal(0, StandIn.Query(name, "SELECT name FROM sys.foreign_keys WHERE name = 'FK_OrdiniRighe_Ordini'").Rows.Count)
     End Sub
 
+    ' A restored database as the adaptation finds it: the key table, orders, their rows (with their relation and
+    ' delete trigger) and a join table of transferred rows.
+    Private Shared Function NewRestoredDatabase(ByVal prefix As String) As String
+        Dim name = StandIn.NewName(prefix)
+        StandIn.Execute("master", "CREATE DATABASE " & name)
+        StandIn.Execute(name, "CREATE TABLE ChiaviAgente (Chiave nvarchar(30) NOT NULL PRIMARY KEY)")
+        StandIn.Execute(name, "INSERT INTO ChiaviAgente (Chiave) VALUES ('A')")
+        StandIn.Execute(name, "CREATE TABLE Ordini (Ordine int NOT NULL PRIMARY KEY)")
+        StandIn.Execute(name, "CREATE TABLE OrdiniRighe (Ordine int NOT NULL, Riga int NOT NULL, PRIMARY KEY (Ordine, Riga), CONSTRAINT FK_OrdiniRighe_Ordini FOREIGN KEY (Ordine) REFERENCES Ordini (Ordine))")
+        StandIn.Execute(name, "CREATE TRIGGER OrdiniRighe_Delete__AutoNodo ON OrdiniRighe FOR DELETE AS SELECT 1")
+        StandIn.Execute(name, "CREATE TABLE OrdiniTrasferiti (Ordine int NOT NULL, Riga int NOT NULL)")
+        StandIn.Execute(name, "INSERT INTO Ordini (Ordine) VALUES (1)")
+        StandIn.Execute(name, "INSERT INTO OrdiniRighe (Ordine, Riga) VALUES (1, 1), (1, 2)")
+        Return name
+    End Function
+
+    ' The key table back under its own name, the relation checked and the rows' trigger on again, no row deleted.
+    Private Shared Sub AssertRestoredAndKept(ByVal name As String)
+        Assert.Equal("A", StandIn.Query(name, "SELECT Chiave FROM ChiaviAgente").Rows(0)(0))
+        Assert.False(CBool(StandIn.Query(name, "SELECT is_disabled FROM sys.foreign_keys WHERE name = 'FK_OrdiniRighe_Ordini'").Rows(0)(0)))
+        Assert.False(CBool(StandIn.Query(name, "SELECT is_disabled FROM sys.triggers WHERE name = 'OrdiniRighe_Delete__AutoNodo'").Rows(0)(0)))
+        Assert.Equal(2, StandIn.Query(name, "SELECT Riga FROM OrdiniRighe").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub AFailingJoinDeleteStillRestoresTheKeyTableTheConstraintsAndTheTriggers()
+        Dim name = NewRestoredDatabase("joinerrore")
+        StandIn.Execute(name, "INSERT INTO OrdiniTrasferiti (Ordine, Riga) VALUES (1, 1)")
+        Dim db As New SelveLia.DB.AdDBSelveLia
+        db.InitializeWithConnectionString(StandIn.ConnectionString(name))
+
+        ' The rows' second field misspelled: the DELETE fails.
+        Assert.ThrowsAny(Of Exception)(Function() DatabaseDataElaborationClass.SvuotaTabelle(db, {}, {},
+            {New DatabaseDataElaborationClass.TablesToDeleteStructure With {.tableName = "OrdiniRighe", .join1TableName = "OrdiniTrasferiti", .join1FieldsName0 = "Ordine;Rig", .join1FieldsName1 = "Ordine;Riga"}},
+            "ChiaviAgente", False, True))
+        AssertRestoredAndKept(name)
+    End Sub
+
 End Class
