@@ -237,11 +237,14 @@ Public Class DatabaseDataElaborationClass
                                     rs.MoveAt(j)
                                     sb.Append(TraApici(rs.Row(fieldsName1(0).Trim).ToString & "#" & rs.Row(fieldsName1(1).Trim).ToString, "'", "'", True) & ",")
                                 Next
-                                db.CommandText &= sb.ToString
-                                rs.MoveAt(rs.Count - 1)
-                                db.CommandText &= TraApici(rs.Row(fieldsName1(0).Trim).ToString & "#" & rs.Row(fieldsName1(1).Trim).ToString, "'", "'", True)
-                                db.CommandText &= ")"
-                                db.Execute()
+                                ' An empty join table matches no row: nothing to delete.
+                                If rs.Count <> 0 Then
+                                    db.CommandText &= sb.ToString
+                                    rs.MoveAt(rs.Count - 1)
+                                    db.CommandText &= TraApici(rs.Row(fieldsName1(0).Trim).ToString & "#" & rs.Row(fieldsName1(1).Trim).ToString, "'", "'", True)
+                                    db.CommandText &= ")"
+                                    db.Execute()
+                                End If
 
                             Else
                                 If tablesToDelete_TableAndWhereStruct(i).tableWhere <> "" Then

@@ -180,4 +180,17 @@ Public Class BackupRestoreTests
         AssertRestoredAndKept(name)
     End Sub
 
+    <Fact>
+    Public Sub AnEmptyJoinTableDeletesNothing()
+        Dim name = NewRestoredDatabase("joinvuoto")
+        Dim db As New SelveLia.DB.AdDBSelveLia
+        db.InitializeWithConnectionString(StandIn.ConnectionString(name))
+
+        ' No transferred row: no order row matches.
+        Assert.Equal("", DatabaseDataElaborationClass.SvuotaTabelle(db, {}, {},
+            {New DatabaseDataElaborationClass.TablesToDeleteStructure With {.tableName = "OrdiniRighe", .join1TableName = "OrdiniTrasferiti", .join1FieldsName0 = "Ordine;Riga", .join1FieldsName1 = "Ordine;Riga"}},
+            "ChiaviAgente", False, True))
+        AssertRestoredAndKept(name)
+    End Sub
+
 End Class
