@@ -183,8 +183,8 @@ Public Class DatabaseDataElaborationClass
                             If silentMode = False Then
                                 MsgBox.Stop(Nothing, ex.Message, True)
                             Else
-                                ' In silent mode any failure ends the process with exit code 0.
-                                Environment.Exit(0)
+                                ' In silent mode any failure returns its message (the database restored below).
+                                Return ex.Message
                             End If
                         End Try
 
@@ -258,7 +258,7 @@ Public Class DatabaseDataElaborationClass
                                         If silentMode = False Then
                                             MsgBox.Stop(Nothing, ex.Message, True)
                                         Else
-                                            Environment.Exit(0)
+                                            Return ex.Message
                                         End If
                                     End Try
                                 Else
@@ -272,7 +272,7 @@ Public Class DatabaseDataElaborationClass
                                         If silentMode = False Then
                                             MsgBox.Stop(Nothing, ex.Message, True)
                                         Else
-                                            Environment.Exit(0)
+                                            Return ex.Message
                                         End If
                                     End Try
                                 End If

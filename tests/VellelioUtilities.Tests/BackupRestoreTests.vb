@@ -193,4 +193,18 @@ Public Class BackupRestoreTests
         AssertRestoredAndKept(name)
     End Sub
 
+    <Fact>
+    Public Sub InSilentModeAFailedTruncateReturnsItsMessageAndRestoresTheDatabase()
+        Dim name = NewRestoredDatabase("silenzioso")
+        Dim db As New SelveLia.DB.AdDBSelveLia
+        db.InitializeWithConnectionString(StandIn.ConnectionString(name))
+
+        ' The orders truncated with their rows' relation not listed for dropping: the TRUNCATE is refused.
+        Dim result = DatabaseDataElaborationClass.SvuotaTabelle(db, {}, {},
+            {New DatabaseDataElaborationClass.TablesToDeleteStructure With {.tableName = "Ordini", .tableWhere = ""}}, "ChiaviAgente", True, True)
+        Assert.NotEqual("", result)
+        AssertRestoredAndKept(name)
+        Assert.Equal(1, StandIn.Query(name, "SELECT Ordine FROM Ordini").Rows.Count)
+    End Sub
+
 End Class
