@@ -183,13 +183,14 @@ Public Class DatabaseDataElaborationClass
                             If silentMode = False Then
                                 MsgBox.Stop(Nothing, ex.Message, True)
                             Else
-                                ' In silent mode any failure returns its message (the database restored below).
+                                ' In silent mode any failure returns its message (the database is restored below).
                                 Return ex.Message
                             End If
                         End Try
 
                         ' Checks by name alone that the constraint is gone. In silent mode a
-                        ' survivor returns its message at once, skipping every later step.
+                        ' survivor returns its message at once, skipping the later drops and
+                        ' deletes (the database is restored below).
                         rs.CommandText = "SELECT * FROM sys.foreign_keys "
                         rs.CommandText &= " WHERE name = " & TraApici(relationsToDelete_TableAndRelationStruct(i).relation, "'", "'", True)
                         rs.Execute()

@@ -207,4 +207,17 @@ Public Class BackupRestoreTests
         Assert.Equal(1, StandIn.Query(name, "SELECT Ordine FROM Ordini").Rows.Count)
     End Sub
 
+    <Fact>
+    Public Sub InSilentModeARelationNotDroppedReturnsItsMessageAndRestoresTheDatabase()
+        Dim name = NewRestoredDatabase("vincolo")
+        Dim db As New SelveLia.DB.AdDBSelveLia
+        db.InitializeWithConnectionString(StandIn.ConnectionString(name))
+
+        ' The relation listed under the orders, not under its rows' table: it is not dropped.
+        Dim result = DatabaseDataElaborationClass.SvuotaTabelle(db, {}, {New DatabaseDataElaborationClass.RelationToDeleteStructure With {.table = "Ordini", .relation = "FK_OrdiniRighe_Ordini"}},
+            {New DatabaseDataElaborationClass.TablesToDeleteStructure With {.tableName = "OrdiniRighe", .tableWhere = ""}}, "ChiaviAgente", True, True)
+        Assert.Contains("non è stato cancellato", result)
+        AssertRestoredAndKept(name)
+    End Sub
+
 End Class
