@@ -95,6 +95,27 @@ Public Class DatabaseJobsTests
         End Using
     End Sub
 
+    ''' <summary>CommitMySelf puts a three-level hierarchy parents first, the grandchild's table coming first in the DataSet.</summary>
+    <Fact>
+    Public Sub CommitMySelfCommitsGrandparentParentAndChildInOrder()
+        Using db As New FdDatabase(TestDatabase.ConnectionString(_Name))
+            db.ExecuteNonQuery("CREATE TABLE Timbrature (Negozio nvarchar(10) NOT NULL, Individuo int NOT NULL, Tick int NOT NULL, PRIMARY KEY (Negozio, Individuo, Tick), FOREIGN KEY (Negozio, Individuo) REFERENCES Individui (Negozio, Individuo))")
+            Dim ds As New DataSet
+            ds.Tables.Add(db.FillSchema("Timbrature"))
+            ds.Tables.Add(db.FillSchema("Negozi"))
+            ds.Tables.Add(db.FillSchema("Individui"))
+            ds.Relations.Add("NegoziIndividui", ds.Tables("Negozi").Columns("Negozio"), ds.Tables("Individui").Columns("Negozio"), False)
+            ds.Relations.Add("IndividuiTimbrature", {ds.Tables("Individui").Columns("Negozio"), ds.Tables("Individui").Columns("Individuo")}, {ds.Tables("Timbrature").Columns("Negozio"), ds.Tables("Timbrature").Columns("Individuo")}, False)
+            ds.Tables("Negozi").Rows.Add("N03", "Mercato")
+            ds.Tables("Individui").Rows.Add("N03", 1, "Sara")
+            ds.Tables("Timbrature").Rows.Add("N03", 1, 1)
+
+            db.CommitMySelf(ds)
+
+            Assert.Equal(1, CInt(db.ExecuteScalar("SELECT COUNT(*) FROM Timbrature WHERE Negozio = 'N03'")))
+        End Using
+    End Sub
+
     ''' <summary>A row deleted in a form's own table and committed leaves the form's data set too.</summary>
     <Fact>
     Public Sub CommittedDeletionLeavesTheDestinationDataSet()

@@ -1453,8 +1453,9 @@ ErrorePrg:
         ''' <summary>
         ''' Orders tables so that every parent comes before the children that reference it through a
         ''' DataRelation. Each table is inserted just before the first already placed table that has
-        ''' it as a parent, or is appended if there is none. Example: the input [OrderLines,
-        ''' Orders], where OrderLines has a parent relation to Orders, gives [Orders, OrderLines].
+        ''' it as a parent or an ancestor, or is appended if there is none. Example: the input [OrderLines,
+        ''' Orders], where OrderLines has a parent relation to Orders, gives [Orders, OrderLines];
+        ''' [OrderLines, Customers, Orders], Orders child of Customers, gives [Customers, Orders, OrderLines].
         ''' </summary>
         Private Function TablesParentChildSort(ByVal dataTables() As DataTable) As ArrayList
             Dim resultDataTables As New ArrayList()
@@ -1462,7 +1463,7 @@ ErrorePrg:
             For Each sourceTable As DataTable In dataTables
                 For Each dataTableChild As DataTable In resultDataTables
                     For Each parentRelation As DataRelation In dataTableChild.ParentRelations
-                        If parentRelation.ParentTable Is sourceTable Then
+                        If parentRelation.ParentTable Is sourceTable OrElse IsAncestor(sourceTable, parentRelation.ParentTable, New ArrayList()) Then
                             ' The list is changed while it is being enumerated. The checks that
                             ' follow must leave both loops before the enumerator moves again, or
                             ' ArrayList throws InvalidOperationException.
@@ -1478,6 +1479,19 @@ ErrorePrg:
                 If resultDataTables.Contains(sourceTable) = False Then resultDataTables.Add(sourceTable)
             Next
             Return resultDataTables
+        End Function
+
+        ''' <summary>
+        ''' True when ancestor is a parent of table, or of one of its parents, through DataRelations.
+        ''' A table already met (a relation to itself or a cycle) is not followed again.
+        ''' </summary>
+        Private Function IsAncestor(ByVal ancestor As DataTable, ByVal table As DataTable, ByVal visited As ArrayList) As Boolean
+            If visited.Contains(table) Then Return False
+            visited.Add(table)
+            For Each parentRelation As DataRelation In table.ParentRelations
+                If parentRelation.ParentTable Is ancestor OrElse IsAncestor(ancestor, parentRelation.ParentTable, visited) Then Return True
+            Next
+            Return False
         End Function
 
 #End Region
