@@ -417,6 +417,44 @@ Public Class FrameworkTests
         End Using
     End Sub
 
+    ''' <summary>A task that throws still closes the wait dialog, gives its owner back and raises FdStop;
+    ''' the waiting FdStart then throws the task's exception.</summary>
+    <Fact>
+    Public Sub WaitDialogTaskThatThrowsEndsAndItsExceptionReachesTheCaller()
+        Using owner As New Form, dialog As New FdWaitDialog
+            owner.Show()
+            Dim stopped As Boolean = False
+            AddHandler dialog.FdStop, Sub(sender, e) stopped = owner.Enabled
+            Dim ex = Assert.Throws(Of IOException)(Sub() dialog.FdStart(owner, Sub() Throw New IOException("Archivio non trovato"), True))
+            Assert.Equal("Archivio non trovato", ex.Message)
+            Assert.True(stopped)
+            Assert.False(dialog.FdIsVisible)
+        End Using
+    End Sub
+
+    ''' <summary>Not waited for, a task that throws still raises FdStop, and its exception goes to the form's
+    ''' thread as Application.ThreadException.</summary>
+    <Fact>
+    Public Sub WaitDialogNotWaitedForHandsTheTaskExceptionToTheFormThread()
+        Using owner As New Form, dialog As New FdWaitDialog
+            owner.Show()
+            Dim stopped As Boolean = False
+            Dim caught As Exception = Nothing
+            Dim handler As Threading.ThreadExceptionEventHandler = Sub(sender, e) caught = e.Exception
+            AddHandler Application.ThreadException, handler
+            AddHandler dialog.FdStop, Sub(sender, e) stopped = True
+            dialog.FdStart(owner, Sub() Throw New IOException("Archivio non trovato"), False)
+            For i = 1 To 100
+                If caught IsNot Nothing Then Exit For
+                Application.DoEvents()
+                Threading.Thread.Sleep(20)
+            Next
+            RemoveHandler Application.ThreadException, handler
+            Assert.True(stopped)
+            Assert.Equal("Archivio non trovato", Assert.IsType(Of IOException)(caught).Message)
+        End Using
+    End Sub
+
     ''' <summary>A single-instance console button starts its program, and while
     ''' it runs finds it by its executable's file name in the console session (SESSIONNAME unset or "Console";
     ''' another name is a terminal session) and starts no second one. Mono gives the process no main window,

@@ -1,6 +1,7 @@
 Option Explicit On
 
 Imports System.ComponentModel
+Imports System.Runtime.ExceptionServices
 Imports System.Threading
 Imports Vellelio.ComponentModel
 
@@ -413,6 +414,11 @@ Namespace UI
 
 #Region " Run & Exec "
         Private _FdThreadStart As ThreadStart
+        ''' <summary>
+        ''' The exception the last task ended with (Nothing if none), and whether its FdStart waits.
+        ''' </summary>
+        Private _FdTaskException As Exception
+        Private _FdTaskWait As Boolean
 
         Public Sub FdPerformStep()
             If FdForm.InvokeRequired Then
@@ -475,6 +481,8 @@ Namespace UI
             t.IsBackground = True
 
             _FdThreadStart = startTask
+            _FdTaskException = Nothing
+            _FdTaskWait = wait
             t.Start()
 
             If wait Then
@@ -485,13 +493,19 @@ Namespace UI
                     Application.DoEvents()
                 Loop Until (t.ThreadState And System.Threading.ThreadState.Stopped) <> 0
                 t = Nothing
+                ' A task that threw has ended as any other, then its exception is thrown here.
+                If _FdTaskException IsNot Nothing Then ExceptionDispatchInfo.Capture(_FdTaskException).Throw()
             End If
         End Sub
 
         Private Sub FdThreadTask()
-            ' If the task throws, FdClose and FdStop are never reached, and the exception is
-            ' unhandled on this thread.
-            _FdThreadStart.Invoke()
+            ' If the task throws, the dialog still closes and FdStop is still raised; the exception
+            ' then reaches the caller on the form's thread.
+            Try
+                _FdThreadStart.Invoke()
+            Catch ex As Exception
+                _FdTaskException = ex
+            End Try
 
             ' Close before raising FdStop, so handlers see the owner enabled and the dialog
             ' hidden.
@@ -503,6 +517,11 @@ Namespace UI
             ' until they return. FdStop is raised even after an abort, because the abort does not
             ' end the task.
             FdForm.Invoke(New FdWaitDialogStopEventHandler(AddressOf FdInvokeOnStop), Me, e)
+
+            ' A waiting FdStart throws it itself; otherwise it goes to the form's thread as an
+            ' unhandled exception of one of its event handlers does (Application.ThreadException).
+            Dim taskException As Exception = _FdTaskException
+            If taskException IsNot Nothing AndAlso Not _FdTaskWait Then FdForm.BeginInvoke(New MethodInvoker(Sub() Application.OnThreadException(taskException)))
         End Sub
 #End Region
 
