@@ -48,8 +48,7 @@ Public Class FdCredentials
         Const MinMinorVersion As Integer = 1
 
         If Environment.OSVersion.Platform <> PlatformID.Win32NT OrElse _
-                Environment.OSVersion.Version.Major < MinMajorVersion OrElse _
-                Environment.OSVersion.Version.Minor < MinMinorVersion Then _
+                Environment.OSVersion.Version < New Version(MinMajorVersion, MinMinorVersion) Then _
             Throw New PlatformNotSupportedException("The Credential Management API requires Windows XP / Windows Server 2003 or later.")
 
         ' This check runs after the platform check, so on an unsupported system that exception
