@@ -43,6 +43,26 @@ Public Class FrameworkTests
         End Sub
     End Class
 
+    ''' <summary>The standard menu merged on load shows the on-line guide and its separator only while the
+    ''' guide is enabled, and the File separator only above items of the form's own.</summary>
+    <Fact>
+    Public Sub MergedStandardMenuShowsTheOnLineGuideOnlyWhenEnabled()
+        Using form As New FdFormBase
+            form.Menu = New MainMenu({New MenuItem("&File") With {.MergeType = MenuMerge.MergeItems}})
+            form.FdMergeMenuStandardOnLoad = True
+            form.Show()
+            Dim file = form.Menu.MenuItems(0)
+            Dim help = form.Menu.MenuItems(1)
+            Assert.False(file.MenuItems(0).Visible)
+            Assert.False(help.MenuItems(0).Visible)
+            Assert.False(help.MenuItems(1).Visible)
+
+            form.FdOnLineGuideEnabled = True
+            Assert.True(help.MenuItems(0).Visible)
+            Assert.True(help.MenuItems(1).Visible)
+        End Using
+    End Sub
+
     ''' <summary>A table handed to the form runs the form's column check on each change, until it is taken back.</summary>
     <Fact>
     Public Sub FormColumnCheckRunsOnTheTablesItWatches()

@@ -1034,10 +1034,12 @@ Namespace UI
                 ' no File items gives 2 and a hidden one.
                 mniStandardFileExitSeparator.Enabled = Menu.MenuItems(mniStandardFile.MergeOrder).MenuItems.Count > 2
                 mniStandardFileExitSeparator.Visible = Menu.MenuItems(mniStandardFile.MergeOrder).MenuItems.Count > 2
+                FdRefreshMenuStandardShown(mniStandardFileExitSeparator)
             End If
             If Not mniStandardHelpOnLineGuide Is Nothing Then
                 mniStandardHelpOnLineGuide.Enabled = _FdOnLineGuideEnabled
                 mniStandardHelpOnLineGuide.Visible = _FdOnLineGuideEnabled
+                FdRefreshMenuStandardShown(mniStandardHelpOnLineGuide)
             End If
             If Not mniStandardHelpAboutSeparator Is Nothing Then
                 ' A count of 3 means Help holds only the standard items. With the guide hidden,
@@ -1049,8 +1051,30 @@ Namespace UI
                     mniStandardHelpAboutSeparator.Enabled = True
                     mniStandardHelpAboutSeparator.Visible = True
                 End If
+                FdRefreshMenuStandardShown(mniStandardHelpAboutSeparator)
             End If
 
+        End Sub
+
+        '''<summary>
+        '''The merge shows copies of the standard items in the form's menu. .NET's copies share the
+        '''state of the original, Mono's take it once, when merged: so the state is given again to the
+        '''copy, at the original's place in a top-level menu of the form ending with copies of the
+        '''original's menu items (same texts).
+        '''</summary>
+        Private Sub FdRefreshMenuStandardShown(ByVal item As MenuItem)
+            Dim standardItems As Menu.MenuItemCollection = item.Parent.MenuItems
+            For Each shown As MenuItem In Menu.MenuItems
+                Dim offset As Integer = shown.MenuItems.Count - standardItems.Count
+                Dim same As Boolean = offset >= 0
+                For i As Integer = 0 To standardItems.Count - 1
+                    same = same AndAlso shown.MenuItems(offset + i).Text = standardItems(i).Text
+                Next
+                If same Then
+                    shown.MenuItems(offset + item.Index).Enabled = item.Enabled
+                    shown.MenuItems(offset + item.Index).Visible = item.Visible
+                End If
+            Next
         End Sub
 
         Protected Overridable Sub FdMenuStandardFileExitOnClick(ByVal sender As Object, ByVal e As EventArgs)
