@@ -202,7 +202,7 @@ Public Class ArchiviazioneClass
     ''' <summary>
     ''' Archives to a folder. The destination folder is created when missing, and an existing
     ''' destination file is replaced only after the user confirms. deleteOriginalFile chooses move
-    ''' or copy.
+    ''' or copy. A file already at its destination is left there, and True is returned.
     ''' </summary>
     Public Shared Function ArchiviaSuEsploraRisorseDocumentoGenerico(ByVal pathAndFileNameOriginal As String, ByVal pathAndFileNameDestination As String, ByVal deleteOriginalFile As Boolean, ByVal silentMode As Boolean, ByRef message As String) As Boolean
         Dim percorsoCartella As String
@@ -228,6 +228,12 @@ Public Class ArchiviazioneClass
                 End If
                 Return False
             End Try
+        End If
+
+        ' A file already at its destination stays as it is: there is nothing to copy, move or
+        ' overwrite (paths are compared as Windows does, ignoring case).
+        If String.Equals(pathAndFileNameOriginal, pathAndFileNameDestination, StringComparison.OrdinalIgnoreCase) Then
+            Return True
         End If
 
         If File.Exists(pathAndFileNameDestination) Then
@@ -359,7 +365,7 @@ Public Class ArchiviazioneClass
                 Else
                     Dim percorsoCartella As String
                     ' On disk the attachment is placed in the parent file's folder under its own
-                    ' file name. If a file with that name is already there,
+                    ' file name. If another file with that name is already there,
                     ' ArchiviaSuEsploraRisorseDocumentoGenerico asks whether to overwrite it.
                     percorsoCartella = Path.GetDirectoryName(vettoreEtichetta(0))
                     pathAllegato = Path.Combine(percorsoCartella, Path.GetFileName(pathOrigineAllegato))
@@ -396,7 +402,8 @@ Public Class ArchiviazioneClass
                         'Il DB è stato aggiornato
                         'Se richiesto cancello il file di partenza
                         If cancellaFileOriginale Then
-                            If File.Exists(pathOrigineAllegato) Then
+                            ' An attachment already beside the parent is the attached file itself and stays.
+                            If File.Exists(pathOrigineAllegato) AndAlso Not String.Equals(pathOrigineAllegato, pathAllegato, StringComparison.OrdinalIgnoreCase) Then
                                 Try
                                     ' fileTrovato now serves as the success flag reported below.
                                     File.Delete(pathOrigineAllegato)

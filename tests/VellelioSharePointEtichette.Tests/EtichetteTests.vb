@@ -87,6 +87,30 @@ Public Class EtichetteTests
     End Sub
 
     <Fact>
+    Public Sub AttachmentAlreadyBesideTheInvoiceIsKeptAndRecorded()
+        Login()
+        Dim numero = NuovoNumero()
+        Dim destinazione = ArchiviaInCartella(numero)
+        Dim bolla = Path.Combine(Path.GetDirectoryName(destinazione), "bolla.pdf")
+        File.WriteAllText(bolla, "%PDF bolla")
+
+        ' Asked whether to overwrite the file, the user says yes. The original is to be deleted once attached.
+        Using rispondi As New Timer With {.Interval = 100}
+            AddHandler rispondi.Tick,
+                Sub()
+                    For Each domanda In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible AndAlso f.GetType.Name = "FdMessageBoxForm").ToList()
+                        domanda.Controls.Find("pnlButtons", True)(0).Controls.OfType(Of Button)().First(Function(b) b.DialogResult = DialogResult.Yes).PerformClick()
+                    Next
+                End Sub
+            rispondi.Start()
+            Assert.True(ArchiviazioneClass.AllegaDocumento(ConnectionString("SelveLia"), Ambiente, "FA", numero, bolla, "Bolla", False, True, True, ""))
+        End Using
+
+        Assert.Equal("%PDF bolla", File.ReadAllText(bolla))
+        Assert.Equal({bolla, "bolla.pdf", "FA_" & numero & ".pdf"}, Records(numero)(1).Take(3))
+    End Sub
+
+    <Fact>
     Public Sub InvoiceArchivedOnSharePointLeavesItsRecordWithItsNameInTheLibrary()
         Login()
         Dim numero = NuovoNumero()
