@@ -386,9 +386,11 @@ Public Class STNDClass
 
                     ' Verifica che l'indice non ecceda quello del vettore 'FdPezzoDiNomeSelect'
                     If controlloStampe.FdPezzoDiNomeSelect.Length > indice Then
-                        ' Headers past the end of FdPezzoDiNomeSelect get only the prefix, so
-                        ' they all share one file name.
                         nomeFile = nomeFile & controlloStampe.FdPezzoDiNomeSelect(indice)
+                    Else
+                        ' Headers past the end of FdPezzoDiNomeSelect get their number (from 1)
+                        ' after the prefix, so each keeps its own file.
+                        nomeFile = nomeFile & (indice + 1).ToString()
                     End If
                 End If
 

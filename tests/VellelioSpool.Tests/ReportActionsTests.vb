@@ -135,6 +135,42 @@ Public Class ReportActionsTests
         End Using
     End Sub
 
+    ''' <summary>A classe specifica of OrdiniForm that names only the first order's file.</summary>
+    Public Class OrdiniStampaUnPezzo
+        Inherits OrdiniStampa
+
+        Public Shadows Sub PreparaSelectSQL()
+            MyBase.PreparaSelectSQL()
+            ControlloStampe.FdPezzoDiNomeSelect = ControlloStampe.FdPezzoDiNomeSelect.Take(1).ToArray()
+        End Sub
+    End Class
+
+    <Fact>
+    Public Sub OrdersPastTheNamePiecesSaveEachToItsOwnNumberedFile()
+        Login()
+        Dim cartella = NewFolder("pezzi")
+        Using form As New OrdiniForm, operatore As New Operatore()
+            For Each riga In {"7:Viti", "8:Dadi", "9:Bulloni"}
+                form.Righe.Rows.Add(riga.Split(":"c))
+            Next
+            form.Show()
+            Application.DoEvents()
+            form.Barra.FdInitializationStandard(New OrdiniStampaUnPezzo)
+            Operatore.Trova(Of CheckBox)(form.Barra, "chkUnReportPerOgniTestata").Checked = True
+            form.Barra.FdPrefisso = "ordine_"
+            form.Barra.FdSalvaSuFileDirectory = cartella
+            form.Barra.FdSalvaSuFileRichiestaDialog = False
+            form.Barra.cntSpoolImmediatoControl.FdPerformSaveFile(GestioneSpoolImmediato.TipoSalvaSuFileEnum.SalvaSuFile)
+
+            ' The first order takes its piece, the others, past the pieces, their numbers.
+            Assert.Equal({"ordine_2.pdf", "ordine_3.pdf", "ordine_7.pdf"}, Directory.GetFiles(cartella).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(f) f))
+            Assert.Contains("Ordine 7) Tj", File.ReadAllText(Path.Combine(cartella, "ordine_7.pdf")))
+            Assert.Contains("Ordine 8) Tj", File.ReadAllText(Path.Combine(cartella, "ordine_2.pdf")))
+            Assert.Contains("Ordine 9) Tj", File.ReadAllText(Path.Combine(cartella, "ordine_3.pdf")))
+            Assert.Empty(operatore.Messaggi)
+        End Using
+    End Sub
+
     ''' <summary>
     ''' The text of the PDF that cups-pdf wrote for this user since inizio with testo in it (by Ghostscript,
     ''' which cups-pdf stands on), or Nothing after a minute.
