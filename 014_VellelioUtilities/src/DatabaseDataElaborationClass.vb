@@ -313,10 +313,10 @@ Public Class DatabaseDataElaborationClass
                 db.CfgMnemoniciDatabases.Load()
                 For j As Integer = 0 To db.CfgMnemoniciDatabases.Table.Rows.Count - 1
                     db.CfgMnemoniciDatabases.MoveAt(j)
-                    ' Replace is a case-sensitive substring match. Old server "SRV" also turns
-                    ' "Data Source=SRV2" into "Data Source=" plus the new name plus "2".
-                    newStringaDiConnessione = db.CfgMnemoniciDatabases.Row.StringaDiConnessione.Replace("Data Source=" & serverChanges_ServerStruct(i).oldServer, "Data Source=" & serverChanges_ServerStruct(i).newServer)
-                    newStringaDiConnessione = newStringaDiConnessione.Replace("Initial Catalog=" & databaseChanges_DatabaseStruct(i).oldDatabase, "Initial Catalog=" & databaseChanges_DatabaseStruct(i).newDatabase)
+                    ' Case-sensitive, and only the whole value up to its ';' or the end: old server
+                    ' "SRV" leaves "Data Source=SRV2" as it is.
+                    newStringaDiConnessione = System.Text.RegularExpressions.Regex.Replace(db.CfgMnemoniciDatabases.Row.StringaDiConnessione, "Data Source=" & System.Text.RegularExpressions.Regex.Escape(serverChanges_ServerStruct(i).oldServer) & "(?=;|$)", "Data Source=" & serverChanges_ServerStruct(i).newServer.Replace("$", "$$"))
+                    newStringaDiConnessione = System.Text.RegularExpressions.Regex.Replace(newStringaDiConnessione, "Initial Catalog=" & System.Text.RegularExpressions.Regex.Escape(databaseChanges_DatabaseStruct(i).oldDatabase) & "(?=;|$)", "Initial Catalog=" & databaseChanges_DatabaseStruct(i).newDatabase.Replace("$", "$$"))
                     db.CfgMnemoniciDatabases.Row.StringaDiConnessione = newStringaDiConnessione
                 Next
                 db.CfgMnemoniciDatabases.Commit()

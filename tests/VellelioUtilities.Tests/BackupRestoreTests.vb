@@ -127,6 +127,24 @@ Public Class BackupRestoreTests
     End Sub
 
     <Fact>
+    Public Sub OnlyTheWholeOldServerAndDatabaseNamesAreReplaced()
+        Dim name = StandIn.NewName("stringhe")
+        StandIn.Execute("master", "CREATE DATABASE " & name)
+        StandIn.Execute(name, "CREATE TABLE CfgMnemoniciDatabases (rowguid uniqueidentifier NULL, MnemonicoDatabase nvarchar(60) NOT NULL PRIMARY KEY, Descrizione nvarchar(60) NULL, TipoConnessione int NULL, StringaDiConnessione nvarchar(1000) NULL, UtilizzoDatabase nvarchar(60) NULL, Attivo bit NULL, Aggiornabile bit NULL, Owner nvarchar(30) NULL, FormatoData nvarchar(30) NULL, UtenteCreazione nvarchar(30) NULL, DataCreazione datetime NULL, UtenteModifica nvarchar(30) NULL, DataModifica datetime NULL, __AutoNodo int NULL)")
+        ' A second mnemonic whose server and database names start with the ones being moved.
+        StandIn.Execute(name, "INSERT INTO CfgMnemoniciDatabases (MnemonicoDatabase, StringaDiConnessione) VALUES ('Commerce', 'Provider=SQLOLEDB.1;Initial Catalog=CommerceSede;Data Source=SRVSEDE'), ('Storico', 'Provider=SQLOLEDB.1;Data Source=SRVSEDE2;Initial Catalog=CommerceSedeStorico')")
+        Dim db As New SelveLia.DB.AdDBSelveLia
+        db.InitializeWithConnectionString(StandIn.ConnectionString(name))
+        DatabaseDataElaborationClass.CambiaStringheDiConnessione(db,
+            {New DatabaseDataElaborationClass.ServerChangesStructure With {.oldServer = "SRVSEDE", .newServer = "(local)"}},
+            {New DatabaseDataElaborationClass.DatabaseChangesStructure With {.oldDatabase = "CommerceSede", .newDatabase = "CommerceAgente"}})
+
+        Dim strings = StandIn.Query(name, "SELECT MnemonicoDatabase, StringaDiConnessione FROM CfgMnemoniciDatabases ORDER BY MnemonicoDatabase")
+        Assert.Equal("Provider=SQLOLEDB.1;Initial Catalog=CommerceAgente;Data Source=(local)", strings.Rows(0)(1))
+        Assert.Equal("Provider=SQLOLEDB.1;Data Source=SRVSEDE2;Initial Catalog=CommerceSedeStorico", strings.Rows(1)(1))
+    End Sub
+
+    <Fact>
     Public Sub TheRelationsToDropAreTakenFromTheirStructures()
         Dim name = StandIn.NewName("relazioni")
         StandIn.Execute("master", "CREATE DATABASE " & name)
