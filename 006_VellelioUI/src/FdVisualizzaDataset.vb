@@ -175,6 +175,11 @@ Public Class FdVisualizzaDataset
 
     Private Sub btnEsportaTabella_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEsportaTabella.Click
 
+        If txtTabella.FdValue < 0 OrElse txtTabella.FdValue > dsInterno.Tables.Count - 1 Then
+            MsgBox_Fatto.Information(Me, Shortcut.Traduci("La tabella indicata non esiste nel dataset"))
+            Return
+        End If
+
         Dim saveDialog1 As New SaveFileDialog
         saveDialog1.InitialDirectory = "C:\Temp"
         saveDialog1.OverwritePrompt = False

@@ -259,6 +259,39 @@ Public Class SmallDialogsTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' A table number typed out of range empties the viewer (the box reads -1); exporting the table then
+    ''' says that the table does not exist and writes no file, instead of failing.
+    ''' </summary>
+    <Fact>
+    Public Sub DatasetViewerExportsNoTableForANumberOutOfRange()
+        Dim ds As New DataSet
+        ds.Tables.Add("Articoli").Columns.Add("Descrizione")
+        Dim target = Path.Combine(Path.GetTempPath, "tabella" & Guid.NewGuid.ToString("N") & ".xls")
+        Dim failure As Exception = Nothing
+        Dim typed As String = Nothing
+        Using Answer(Of FdVisualizzaDataset)(
+            Sub(f)
+                f.txtTabella.Text = "5"
+                Raise(f.txtTabella, "OnValidating", New System.ComponentModel.CancelEventArgs)
+                typed = f.txtTabella.Text
+                Using AnswerSaveDialog(target)
+                    Try
+                        f.btnEsportaTabella.PerformClick()
+                    Catch ex As Exception
+                        failure = ex
+                    End Try
+                End Using
+                f.btnChiudi.PerformClick()
+            End Sub)
+            FdVisualizzaDataset.Visualizza(ds, "Articoli")
+        End Using
+        Assert.Equal("-1", typed)
+        Assert.Null(failure)
+        Assert.False(File.Exists(target))
+        Assert.Equal({"La tabella indicata non esiste nel dataset", "La tabella indicata non esiste nel dataset"}, _messages.Texts)
+    End Sub
+
     ''' <summary>The viewer closed by its window, after a showing ended with Avanti, returns False.</summary>
     <Fact>
     Public Sub DatasetViewerClosedByItsWindowAfterAvantiReturnsFalse()
