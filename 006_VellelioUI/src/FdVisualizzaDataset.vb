@@ -206,6 +206,11 @@ Public Class FdVisualizzaDataset
 
     Private Sub btnAdattaLarghezzaColonne_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdattaLarghezzaColonne.Click
 
+        ' With no table selected in the combo the grid is empty and there is nothing to fit.
+        If cmbNomeTabelle.SelectedIndex = -1 Then
+            Return
+        End If
+
         Dim g As Graphics
         g = dgrMain.CreateGraphics
         Dim lunghezzaMassima As Integer

@@ -338,6 +338,35 @@ Public Class SmallDialogsTests
     End Sub
 
     ''' <summary>
+    ''' After a table number typed out of range has emptied the viewer, "Adatta larghezza colonne" has
+    ''' no table to fit: it leaves the grid shown, instead of failing with the grid hidden.
+    ''' </summary>
+    <Fact>
+    Public Sub DatasetViewerFitsNoColumnsForANumberOutOfRange()
+        Dim ds As New DataSet
+        ds.Tables.Add("Articoli").Columns.Add("Descrizione")
+        Dim failure As Exception = Nothing
+        Dim visible = False
+        Using Answer(Of FdVisualizzaDataset)(
+            Sub(f)
+                f.txtTabella.Text = "5"
+                Raise(f.txtTabella, "OnValidating", New System.ComponentModel.CancelEventArgs)
+                Try
+                    f.btnAdattaLarghezzaColonne.PerformClick()
+                Catch ex As Exception
+                    failure = ex
+                End Try
+                visible = f.dgrMain.Visible
+                f.btnChiudi.PerformClick()
+            End Sub)
+            FdVisualizzaDataset.Visualizza(ds, "Articoli")
+        End Using
+        Assert.Null(failure)
+        Assert.True(visible)
+        Assert.Equal("La tabella indicata non esiste nel dataset", _messages.Texts.Single)
+    End Sub
+
+    ''' <summary>
     ''' The middle button of a decimal box opens the calculator on the box's value; the result
     ''' comes back cut to the box's decimals.
     ''' </summary>
